@@ -1,0 +1,71 @@
+Namespace vellaLix.UI
+Partial Class Options_FinExports
+    Inherits DevExpress.XtraEditors.XtraUserControl
+
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents Root As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents txtMYOBPassword As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtMYOBUsername As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents btnMYOBSelectFile As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem3 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents txtMYOBFileName As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem4 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblMYOBFileFinYear As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LayoutControlItem5 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ErrorProvider As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
+    Friend WithEvents txtMYOBUri As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlItem6 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents chkCloud As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents LayoutControlItem7 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem2 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents txtMYOBDepositAccNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents DxErrorProvider1 As DevExpress.XtraEditors.DXErrorProvider.DXErrorProvider
+    Friend WithEvents LayoutControlItem27 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControl2 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents ddStatementLocationAddress As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnStatementTemplate As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents btnChangeRefundNo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkMultipleClientsPerThirdPartyInvoice As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnInvoiceTemplateLocation As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents chkInvoicePrintedConfirmation As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ddThirdPartyInvoice As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ddStandardInvoice As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ddLocation As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents chkAllowInvoicePriceEditing As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkUseDiffInvNosPerLocation As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnChangePaymentNo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtPracticeLogo As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents btnChangeInvoiceNo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents chkInvoicesUseClientID As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents chkWatermark As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents btnPaymentTemplate As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtWatermark As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem8 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem9 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem10 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents TabbedControlGroup1 As DevExpress.XtraLayout.TabbedControlGroup
+    Friend WithEvents LayoutControlGroup4 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem11 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem12 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem13 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem14 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem15 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem16 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup5 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem17 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem18 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem19 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem20 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem22 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem23 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlItem24 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem3 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents LayoutControlGroup6 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlItem25 As DevExpress.XtraLayout.LayoutControlItem
+End Class
+End Namespace

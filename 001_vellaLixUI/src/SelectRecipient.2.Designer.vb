@@ -1,0 +1,70 @@
+Namespace vellaLix.UI
+Partial Class SelectRecipient
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LayoutControl1 As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents grdAddress As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvAddress As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents LayoutControlItem1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ReferrersBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colReferrerGUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerTitleGUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerTitleDescription As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerFirstName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerLastName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerOrganisation As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerCreated As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerFullName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerLastFirstName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerPhone1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerPhone2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerFax As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerAddressLine1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerAddressLine2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerPostcodeGUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerProviderID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerSuburb As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerPostcode As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerStateID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerStateRegion As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerEmail As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerFullNameAndTitle As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferralSourceGUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colArgusEmailAddress As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferrerSecureMessagingProvider As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colReferralNetUserID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colVelviTiaUserID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents DataLayoutControl1 As DevExpress.XtraDataLayout.DataLayoutControl
+    Friend WithEvents ReferrerGUIDTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerTitleGUIDLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ReferrerTitleDescriptionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerFirstNameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerLastNameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerOrganisationTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerCreatedDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ReferrerFullNameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerLastFirstNameTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerPhone1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerPhone2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerFaxTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerAddressLine1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerAddressLine2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerPostcodeGUIDLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ReferrerProviderIDTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerSuburbTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerPostcodeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerStateRegionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerEmailTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferrerFullNameAndTitleTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferralSourceGUIDLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ArgusEmailAddressTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ReferralNetUserIDTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents VelviTiaUserIDTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForReferrerGUID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForReferrerTitleDescription As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForReferrerCreated As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForReferrerFullName As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForReferrerLastFirstName As DevExpress.XtraLayout.LayoutControlItem
+End Class
+End Namespace

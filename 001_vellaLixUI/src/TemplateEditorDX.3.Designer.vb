@@ -1,0 +1,466 @@
+Namespace vellaLix.UI
+Partial Class TemplateEditorDX
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart3()
+        Dim GalleryItemGroup2 As DevExpress.XtraBars.Ribbon.GalleryItemGroup = New DevExpress.XtraBars.Ribbon.GalleryItemGroup()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TemplateEditorDX))
+        Me.BarButtonGroup6.ItemLinks.Add(Me.ToggleBulletedListItem1)
+        Me.BarButtonGroup6.ItemLinks.Add(Me.ToggleNumberingListItem1)
+        Me.BarButtonGroup6.ItemLinks.Add(Me.ToggleMultiLevelListItem1)
+        Me.BarButtonGroup6.Name = "BarButtonGroup6"
+        Me.BarButtonGroup6.Tag = "{0B3A7A43-3079-4ce0-83A8-3789F5F6DC9F}"
+        Me.ToggleBulletedListItem1.Id = 58
+        Me.ToggleBulletedListItem1.Name = "ToggleBulletedListItem1"
+        Me.ToggleNumberingListItem1.Id = 59
+        Me.ToggleNumberingListItem1.Name = "ToggleNumberingListItem1"
+        Me.ToggleMultiLevelListItem1.Id = 60
+        Me.ToggleMultiLevelListItem1.Name = "ToggleMultiLevelListItem1"
+        Me.BarButtonGroup7.Id = 23
+        Me.BarButtonGroup7.ItemLinks.Add(Me.DecreaseIndentItem1)
+        Me.BarButtonGroup7.ItemLinks.Add(Me.IncreaseIndentItem1)
+        Me.BarButtonGroup7.ItemLinks.Add(Me.ToggleShowWhitespaceItem1)
+        Me.BarButtonGroup7.Name = "BarButtonGroup7"
+        Me.BarButtonGroup7.Tag = "{4747D5AB-2BEB-4ea6-9A1D-8E4FB36F1B40}"
+        Me.DecreaseIndentItem1.Id = 61
+        Me.DecreaseIndentItem1.Name = "DecreaseIndentItem1"
+        Me.IncreaseIndentItem1.Id = 62
+        Me.IncreaseIndentItem1.Name = "IncreaseIndentItem1"
+        Me.ToggleShowWhitespaceItem1.Id = 63
+        Me.ToggleShowWhitespaceItem1.Name = "ToggleShowWhitespaceItem1"
+        Me.BarButtonGroup8.Id = 24
+        Me.BarButtonGroup8.ItemLinks.Add(Me.ToggleParagraphAlignmentLeftItem1)
+        Me.BarButtonGroup8.ItemLinks.Add(Me.ToggleParagraphAlignmentCenterItem1)
+        Me.BarButtonGroup8.ItemLinks.Add(Me.ToggleParagraphAlignmentRightItem1)
+        Me.BarButtonGroup8.ItemLinks.Add(Me.ToggleParagraphAlignmentJustifyItem1)
+        Me.BarButtonGroup8.Name = "BarButtonGroup8"
+        Me.BarButtonGroup8.Tag = "{8E89E775-996E-49a0-AADA-DE338E34732E}"
+        Me.ToggleParagraphAlignmentLeftItem1.Id = 64
+        Me.ToggleParagraphAlignmentLeftItem1.Name = "ToggleParagraphAlignmentLeftItem1"
+        Me.ToggleParagraphAlignmentCenterItem1.Id = 65
+        Me.ToggleParagraphAlignmentCenterItem1.Name = "ToggleParagraphAlignmentCenterItem1"
+        Me.ToggleParagraphAlignmentRightItem1.Id = 66
+        Me.ToggleParagraphAlignmentRightItem1.Name = "ToggleParagraphAlignmentRightItem1"
+        Me.ToggleParagraphAlignmentJustifyItem1.Id = 67
+        Me.ToggleParagraphAlignmentJustifyItem1.Name = "ToggleParagraphAlignmentJustifyItem1"
+        Me.BarButtonGroup9.Id = 25
+        Me.BarButtonGroup9.ItemLinks.Add(Me.ChangeParagraphLineSpacingItem1)
+        Me.BarButtonGroup9.ItemLinks.Add(Me.ChangeParagraphBackColorItem1)
+        Me.BarButtonGroup9.Name = "BarButtonGroup9"
+        Me.BarButtonGroup9.Tag = "{9A8DEAD8-3890-4857-A395-EC625FD02217}"
+        Me.ChangeParagraphLineSpacingItem1.Id = 68
+        Me.ChangeParagraphLineSpacingItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetSingleParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSesquialteralParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetDoubleParagraphSpacingItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowLineSpacingFormItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.AddSpacingBeforeParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.RemoveSpacingBeforeParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.AddSpacingAfterParagraphItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.RemoveSpacingAfterParagraphItem1)})
+        Me.ChangeParagraphLineSpacingItem1.Name = "ChangeParagraphLineSpacingItem1"
+        Me.SetSingleParagraphSpacingItem1.Id = 69
+        Me.SetSingleParagraphSpacingItem1.Name = "SetSingleParagraphSpacingItem1"
+        Me.SetSesquialteralParagraphSpacingItem1.Id = 70
+        Me.SetSesquialteralParagraphSpacingItem1.Name = "SetSesquialteralParagraphSpacingItem1"
+        Me.SetDoubleParagraphSpacingItem1.Id = 71
+        Me.SetDoubleParagraphSpacingItem1.Name = "SetDoubleParagraphSpacingItem1"
+        Me.ShowLineSpacingFormItem1.Id = 72
+        Me.ShowLineSpacingFormItem1.Name = "ShowLineSpacingFormItem1"
+        Me.AddSpacingBeforeParagraphItem1.Id = 73
+        Me.AddSpacingBeforeParagraphItem1.Name = "AddSpacingBeforeParagraphItem1"
+        Me.RemoveSpacingBeforeParagraphItem1.Id = 74
+        Me.RemoveSpacingBeforeParagraphItem1.Name = "RemoveSpacingBeforeParagraphItem1"
+        Me.AddSpacingAfterParagraphItem1.Id = 75
+        Me.AddSpacingAfterParagraphItem1.Name = "AddSpacingAfterParagraphItem1"
+        Me.RemoveSpacingAfterParagraphItem1.Id = 76
+        Me.RemoveSpacingAfterParagraphItem1.Name = "RemoveSpacingAfterParagraphItem1"
+        Me.ChangeParagraphBackColorItem1.Id = 77
+        Me.ChangeParagraphBackColorItem1.Name = "ChangeParagraphBackColorItem1"
+        Me.GalleryChangeStyleItem1.Gallery.ColumnCount = 10
+        Me.GalleryChangeStyleItem1.Gallery.Groups.AddRange(New DevExpress.XtraBars.Ribbon.GalleryItemGroup() {GalleryItemGroup2})
+        Me.GalleryChangeStyleItem1.Gallery.ImageSize = New System.Drawing.Size(65, 46)
+        Me.GalleryChangeStyleItem1.Id = 78
+        Me.GalleryChangeStyleItem1.Name = "GalleryChangeStyleItem1"
+        Me.FindItem1.Id = 79
+        Me.FindItem1.Name = "FindItem1"
+        Me.ReplaceItem1.Id = 80
+        Me.ReplaceItem1.Name = "ReplaceItem1"
+        Me.GoToPageHeaderItem1.Id = 81
+        Me.GoToPageHeaderItem1.Name = "GoToPageHeaderItem1"
+        Me.GoToPageFooterItem1.Id = 82
+        Me.GoToPageFooterItem1.Name = "GoToPageFooterItem1"
+        Me.GoToNextHeaderFooterItem1.Id = 83
+        Me.GoToNextHeaderFooterItem1.Name = "GoToNextHeaderFooterItem1"
+        Me.GoToPreviousHeaderFooterItem1.Id = 84
+        Me.GoToPreviousHeaderFooterItem1.Name = "GoToPreviousHeaderFooterItem1"
+        Me.ToggleLinkToPreviousItem1.Id = 85
+        Me.ToggleLinkToPreviousItem1.Name = "ToggleLinkToPreviousItem1"
+        Me.ToggleDifferentFirstPageItem1.Id = 86
+        Me.ToggleDifferentFirstPageItem1.Name = "ToggleDifferentFirstPageItem1"
+        Me.ToggleDifferentOddAndEvenPagesItem1.Id = 87
+        Me.ToggleDifferentOddAndEvenPagesItem1.Name = "ToggleDifferentOddAndEvenPagesItem1"
+        Me.ClosePageHeaderFooterItem1.Id = 88
+        Me.ClosePageHeaderFooterItem1.Name = "ClosePageHeaderFooterItem1"
+        Me.ChangeSectionPageMarginsItem1.Id = 89
+        Me.ChangeSectionPageMarginsItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetNormalSectionPageMarginsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetNarrowSectionPageMarginsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetModerateSectionPageMarginsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetWideSectionPageMarginsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowPageMarginsSetupFormItem1)})
+        Me.ChangeSectionPageMarginsItem1.Name = "ChangeSectionPageMarginsItem1"
+        Me.SetNormalSectionPageMarginsItem1.Id = 90
+        Me.SetNormalSectionPageMarginsItem1.Name = "SetNormalSectionPageMarginsItem1"
+        Me.SetNarrowSectionPageMarginsItem1.Id = 91
+        Me.SetNarrowSectionPageMarginsItem1.Name = "SetNarrowSectionPageMarginsItem1"
+        Me.SetModerateSectionPageMarginsItem1.Id = 92
+        Me.SetModerateSectionPageMarginsItem1.Name = "SetModerateSectionPageMarginsItem1"
+        Me.SetWideSectionPageMarginsItem1.Id = 93
+        Me.SetWideSectionPageMarginsItem1.Name = "SetWideSectionPageMarginsItem1"
+        Me.ShowPageMarginsSetupFormItem1.Id = 94
+        Me.ShowPageMarginsSetupFormItem1.Name = "ShowPageMarginsSetupFormItem1"
+        Me.SetPortraitPageOrientationItem1.Id = 96
+        Me.SetPortraitPageOrientationItem1.Name = "SetPortraitPageOrientationItem1"
+        Me.SetLandscapePageOrientationItem1.Id = 97
+        Me.SetLandscapePageOrientationItem1.Name = "SetLandscapePageOrientationItem1"
+        Me.ChangeSectionColumnsItem1.Id = 99
+        Me.ChangeSectionColumnsItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionOneColumnItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionTwoColumnsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionThreeColumnsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowColumnsSetupFormItem1)})
+        Me.ChangeSectionColumnsItem1.Name = "ChangeSectionColumnsItem1"
+        Me.SetSectionOneColumnItem1.Id = 100
+        Me.SetSectionOneColumnItem1.Name = "SetSectionOneColumnItem1"
+        Me.SetSectionTwoColumnsItem1.Id = 101
+        Me.SetSectionTwoColumnsItem1.Name = "SetSectionTwoColumnsItem1"
+        Me.SetSectionThreeColumnsItem1.Id = 102
+        Me.SetSectionThreeColumnsItem1.Name = "SetSectionThreeColumnsItem1"
+        Me.ShowColumnsSetupFormItem1.Id = 103
+        Me.ShowColumnsSetupFormItem1.Name = "ShowColumnsSetupFormItem1"
+        Me.InsertBreakItem1.Id = 104
+        Me.InsertBreakItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.InsertPageBreakItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertColumnBreakItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertSectionBreakNextPageItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertSectionBreakEvenPageItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertSectionBreakOddPageItem1)})
+        Me.InsertBreakItem1.Name = "InsertBreakItem1"
+        Me.InsertPageBreakItem1.Id = 105
+        Me.InsertPageBreakItem1.Name = "InsertPageBreakItem1"
+        Me.InsertColumnBreakItem1.Id = 106
+        Me.InsertColumnBreakItem1.Name = "InsertColumnBreakItem1"
+        Me.InsertSectionBreakNextPageItem1.Id = 107
+        Me.InsertSectionBreakNextPageItem1.Name = "InsertSectionBreakNextPageItem1"
+        Me.InsertSectionBreakEvenPageItem1.Id = 108
+        Me.InsertSectionBreakEvenPageItem1.Name = "InsertSectionBreakEvenPageItem1"
+        Me.InsertSectionBreakOddPageItem1.Id = 109
+        Me.InsertSectionBreakOddPageItem1.Name = "InsertSectionBreakOddPageItem1"
+        Me.ChangeSectionLineNumberingItem1.Id = 110
+        Me.ChangeSectionLineNumberingItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionLineNumberingNoneItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionLineNumberingContinuousItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionLineNumberingRestartNewPageItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetSectionLineNumberingRestartNewSectionItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleParagraphSuppressLineNumbersItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ShowLineNumberingFormItem1)})
+        Me.ChangeSectionLineNumberingItem1.Name = "ChangeSectionLineNumberingItem1"
+        Me.SetSectionLineNumberingNoneItem1.Id = 111
+        Me.SetSectionLineNumberingNoneItem1.Name = "SetSectionLineNumberingNoneItem1"
+        Me.SetSectionLineNumberingContinuousItem1.Id = 112
+        Me.SetSectionLineNumberingContinuousItem1.Name = "SetSectionLineNumberingContinuousItem1"
+        Me.SetSectionLineNumberingRestartNewPageItem1.Id = 113
+        Me.SetSectionLineNumberingRestartNewPageItem1.Name = "SetSectionLineNumberingRestartNewPageItem1"
+        Me.SetSectionLineNumberingRestartNewSectionItem1.Id = 114
+        Me.SetSectionLineNumberingRestartNewSectionItem1.Name = "SetSectionLineNumberingRestartNewSectionItem1"
+        Me.ToggleParagraphSuppressLineNumbersItem1.Id = 115
+        Me.ToggleParagraphSuppressLineNumbersItem1.Name = "ToggleParagraphSuppressLineNumbersItem1"
+        Me.ShowLineNumberingFormItem1.Id = 116
+        Me.ShowLineNumberingFormItem1.Name = "ShowLineNumberingFormItem1"
+        Me.ChangePageColorItem1.Id = 117
+        Me.ChangePageColorItem1.Name = "ChangePageColorItem1"
+        Me.InsertTableItem1.Id = 118
+        Me.InsertTableItem1.Name = "InsertTableItem1"
+        Me.InsertPictureItem1.Id = 119
+        Me.InsertPictureItem1.Name = "InsertPictureItem1"
+        Me.InsertFloatingPictureItem1.Id = 120
+        Me.InsertFloatingPictureItem1.Name = "InsertFloatingPictureItem1"
+        Me.InsertBookmarkItem1.Id = 121
+        Me.InsertBookmarkItem1.Name = "InsertBookmarkItem1"
+        Me.InsertHyperlinkItem1.Id = 122
+        Me.InsertHyperlinkItem1.Name = "InsertHyperlinkItem1"
+        Me.EditPageHeaderItem1.Id = 123
+        Me.EditPageHeaderItem1.Name = "EditPageHeaderItem1"
+        Me.EditPageFooterItem1.Id = 124
+        Me.EditPageFooterItem1.Name = "EditPageFooterItem1"
+        Me.InsertPageNumberItem1.Id = 125
+        Me.InsertPageNumberItem1.Name = "InsertPageNumberItem1"
+        Me.InsertPageCountItem1.Id = 126
+        Me.InsertPageCountItem1.Name = "InsertPageCountItem1"
+        Me.InsertTextBoxItem1.Id = 127
+        Me.InsertTextBoxItem1.Name = "InsertTextBoxItem1"
+        Me.InsertSymbolItem1.Id = 128
+        Me.InsertSymbolItem1.Name = "InsertSymbolItem1"
+        Me.SwitchToSimpleViewItem1.Id = 129
+        Me.SwitchToSimpleViewItem1.Name = "SwitchToSimpleViewItem1"
+        Me.SwitchToDraftViewItem1.Id = 130
+        Me.SwitchToDraftViewItem1.Name = "SwitchToDraftViewItem1"
+        Me.SwitchToPrintLayoutViewItem1.Id = 131
+        Me.SwitchToPrintLayoutViewItem1.Name = "SwitchToPrintLayoutViewItem1"
+        Me.ToggleShowHorizontalRulerItem1.Id = 132
+        Me.ToggleShowHorizontalRulerItem1.Name = "ToggleShowHorizontalRulerItem1"
+        Me.ToggleShowVerticalRulerItem1.Id = 133
+        Me.ToggleShowVerticalRulerItem1.Name = "ToggleShowVerticalRulerItem1"
+        Me.ZoomOutItem1.Id = 134
+        Me.ZoomOutItem1.Name = "ZoomOutItem1"
+        Me.ZoomInItem1.Id = 135
+        Me.ZoomInItem1.Name = "ZoomInItem1"
+        Me.ChangeFloatingObjectFillColorItem1.Id = 136
+        Me.ChangeFloatingObjectFillColorItem1.Name = "ChangeFloatingObjectFillColorItem1"
+        Me.ChangeFloatingObjectOutlineColorItem1.Id = 137
+        Me.ChangeFloatingObjectOutlineColorItem1.Name = "ChangeFloatingObjectOutlineColorItem1"
+        Me.ChangeFloatingObjectOutlineWeightItem1.Edit = Me.RepositoryItemFloatingObjectOutlineWeight1
+        Me.ChangeFloatingObjectOutlineWeightItem1.EditValue = 20
+        Me.ChangeFloatingObjectOutlineWeightItem1.Id = 138
+        Me.ChangeFloatingObjectOutlineWeightItem1.Name = "ChangeFloatingObjectOutlineWeightItem1"
+        Me.RepositoryItemFloatingObjectOutlineWeight1.AutoHeight = False
+        Me.RepositoryItemFloatingObjectOutlineWeight1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemFloatingObjectOutlineWeight1.Control = Me.RichEditControl
+        Me.RepositoryItemFloatingObjectOutlineWeight1.Name = "RepositoryItemFloatingObjectOutlineWeight1"
+        Me.ChangeFloatingObjectTextWrapTypeItem1.Id = 139
+        Me.ChangeFloatingObjectTextWrapTypeItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectSquareTextWrapTypeItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectTightTextWrapTypeItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectThroughTextWrapTypeItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectTopAndBottomTextWrapTypeItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectBehindTextWrapTypeItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectInFrontOfTextWrapTypeItem1)})
+        Me.ChangeFloatingObjectTextWrapTypeItem1.Name = "ChangeFloatingObjectTextWrapTypeItem1"
+        Me.SetFloatingObjectSquareTextWrapTypeItem1.Id = 140
+        Me.SetFloatingObjectSquareTextWrapTypeItem1.Name = "SetFloatingObjectSquareTextWrapTypeItem1"
+        Me.SetFloatingObjectTightTextWrapTypeItem1.Id = 141
+        Me.SetFloatingObjectTightTextWrapTypeItem1.Name = "SetFloatingObjectTightTextWrapTypeItem1"
+        Me.SetFloatingObjectThroughTextWrapTypeItem1.Id = 142
+        Me.SetFloatingObjectThroughTextWrapTypeItem1.Name = "SetFloatingObjectThroughTextWrapTypeItem1"
+        Me.SetFloatingObjectTopAndBottomTextWrapTypeItem1.Id = 143
+        Me.SetFloatingObjectTopAndBottomTextWrapTypeItem1.Name = "SetFloatingObjectTopAndBottomTextWrapTypeItem1"
+        Me.SetFloatingObjectBehindTextWrapTypeItem1.Id = 144
+        Me.SetFloatingObjectBehindTextWrapTypeItem1.Name = "SetFloatingObjectBehindTextWrapTypeItem1"
+        Me.SetFloatingObjectInFrontOfTextWrapTypeItem1.Id = 145
+        Me.SetFloatingObjectInFrontOfTextWrapTypeItem1.Name = "SetFloatingObjectInFrontOfTextWrapTypeItem1"
+        Me.ChangeFloatingObjectAlignmentItem1.Id = 146
+        Me.ChangeFloatingObjectAlignmentItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectTopLeftAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectTopCenterAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectTopRightAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectMiddleLeftAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectMiddleCenterAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectMiddleRightAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectBottomLeftAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectBottomCenterAlignmentItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetFloatingObjectBottomRightAlignmentItem1)})
+        Me.ChangeFloatingObjectAlignmentItem1.Name = "ChangeFloatingObjectAlignmentItem1"
+        Me.SetFloatingObjectTopLeftAlignmentItem1.Id = 147
+        Me.SetFloatingObjectTopLeftAlignmentItem1.Name = "SetFloatingObjectTopLeftAlignmentItem1"
+        Me.SetFloatingObjectTopCenterAlignmentItem1.Id = 148
+        Me.SetFloatingObjectTopCenterAlignmentItem1.Name = "SetFloatingObjectTopCenterAlignmentItem1"
+        Me.SetFloatingObjectTopRightAlignmentItem1.Id = 149
+        Me.SetFloatingObjectTopRightAlignmentItem1.Name = "SetFloatingObjectTopRightAlignmentItem1"
+        Me.SetFloatingObjectMiddleLeftAlignmentItem1.Id = 150
+        Me.SetFloatingObjectMiddleLeftAlignmentItem1.Name = "SetFloatingObjectMiddleLeftAlignmentItem1"
+        Me.SetFloatingObjectMiddleCenterAlignmentItem1.Id = 151
+        Me.SetFloatingObjectMiddleCenterAlignmentItem1.Name = "SetFloatingObjectMiddleCenterAlignmentItem1"
+        Me.SetFloatingObjectMiddleRightAlignmentItem1.Id = 152
+        Me.SetFloatingObjectMiddleRightAlignmentItem1.Name = "SetFloatingObjectMiddleRightAlignmentItem1"
+        Me.SetFloatingObjectBottomLeftAlignmentItem1.Id = 153
+        Me.SetFloatingObjectBottomLeftAlignmentItem1.Name = "SetFloatingObjectBottomLeftAlignmentItem1"
+        Me.SetFloatingObjectBottomCenterAlignmentItem1.Id = 154
+        Me.SetFloatingObjectBottomCenterAlignmentItem1.Name = "SetFloatingObjectBottomCenterAlignmentItem1"
+        Me.SetFloatingObjectBottomRightAlignmentItem1.Id = 155
+        Me.SetFloatingObjectBottomRightAlignmentItem1.Name = "SetFloatingObjectBottomRightAlignmentItem1"
+        Me.FloatingObjectBringForwardSubItem1.Id = 156
+        Me.FloatingObjectBringForwardSubItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.FloatingObjectBringForwardItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.FloatingObjectBringToFrontItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.FloatingObjectBringInFrontOfTextItem1)})
+        Me.FloatingObjectBringForwardSubItem1.Name = "FloatingObjectBringForwardSubItem1"
+        Me.FloatingObjectBringForwardItem1.Id = 157
+        Me.FloatingObjectBringForwardItem1.Name = "FloatingObjectBringForwardItem1"
+        Me.FloatingObjectBringToFrontItem1.Id = 158
+        Me.FloatingObjectBringToFrontItem1.Name = "FloatingObjectBringToFrontItem1"
+        Me.FloatingObjectBringInFrontOfTextItem1.Id = 159
+        Me.FloatingObjectBringInFrontOfTextItem1.Name = "FloatingObjectBringInFrontOfTextItem1"
+        Me.FloatingObjectSendBackwardSubItem1.Id = 160
+        Me.FloatingObjectSendBackwardSubItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.FloatingObjectSendBackwardItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.FloatingObjectSendToBackItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.FloatingObjectSendBehindTextItem1)})
+        Me.FloatingObjectSendBackwardSubItem1.Name = "FloatingObjectSendBackwardSubItem1"
+        Me.FloatingObjectSendBackwardItem1.Id = 161
+        Me.FloatingObjectSendBackwardItem1.Name = "FloatingObjectSendBackwardItem1"
+        Me.FloatingObjectSendToBackItem1.Id = 162
+        Me.FloatingObjectSendToBackItem1.Name = "FloatingObjectSendToBackItem1"
+        Me.FloatingObjectSendBehindTextItem1.Id = 163
+        Me.FloatingObjectSendBehindTextItem1.Name = "FloatingObjectSendBehindTextItem1"
+        Me.ChangeTableCellsShadingItem1.Id = 164
+        Me.ChangeTableCellsShadingItem1.Name = "ChangeTableCellsShadingItem1"
+        Me.ChangeTableBordersItem1.Id = 165
+        Me.ChangeTableBordersItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsBottomBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsTopBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsLeftBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsRightBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ResetTableCellsAllBordersItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsAllBordersItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsOutsideBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsInsideBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsInsideHorizontalBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableCellsInsideVerticalBorderItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleShowTableGridLinesItem1)})
+        Me.ChangeTableBordersItem1.Name = "ChangeTableBordersItem1"
+        Me.ToggleTableCellsBottomBorderItem1.Id = 166
+        Me.ToggleTableCellsBottomBorderItem1.Name = "ToggleTableCellsBottomBorderItem1"
+        Me.ToggleTableCellsTopBorderItem1.Id = 167
+        Me.ToggleTableCellsTopBorderItem1.Name = "ToggleTableCellsTopBorderItem1"
+        Me.ToggleTableCellsLeftBorderItem1.Id = 168
+        Me.ToggleTableCellsLeftBorderItem1.Name = "ToggleTableCellsLeftBorderItem1"
+        Me.ToggleTableCellsRightBorderItem1.Id = 169
+        Me.ToggleTableCellsRightBorderItem1.Name = "ToggleTableCellsRightBorderItem1"
+        Me.ResetTableCellsAllBordersItem1.Id = 170
+        Me.ResetTableCellsAllBordersItem1.Name = "ResetTableCellsAllBordersItem1"
+        Me.ToggleTableCellsAllBordersItem1.Id = 171
+        Me.ToggleTableCellsAllBordersItem1.Name = "ToggleTableCellsAllBordersItem1"
+        Me.ToggleTableCellsOutsideBorderItem1.Id = 172
+        Me.ToggleTableCellsOutsideBorderItem1.Name = "ToggleTableCellsOutsideBorderItem1"
+        Me.ToggleTableCellsInsideBorderItem1.Id = 173
+        Me.ToggleTableCellsInsideBorderItem1.Name = "ToggleTableCellsInsideBorderItem1"
+        Me.ToggleTableCellsInsideHorizontalBorderItem1.Id = 174
+        Me.ToggleTableCellsInsideHorizontalBorderItem1.Name = "ToggleTableCellsInsideHorizontalBorderItem1"
+        Me.ToggleTableCellsInsideVerticalBorderItem1.Id = 175
+        Me.ToggleTableCellsInsideVerticalBorderItem1.Name = "ToggleTableCellsInsideVerticalBorderItem1"
+        Me.ToggleShowTableGridLinesItem1.Id = 176
+        Me.ToggleShowTableGridLinesItem1.Name = "ToggleShowTableGridLinesItem1"
+        Me.ChangeTableBorderLineStyleItem1.Edit = Me.RepositoryItemBorderLineStyle1
+        Me.ChangeTableBorderLineStyleItem1.EditWidth = 130
+        Me.ChangeTableBorderLineStyleItem1.Id = 177
+        Me.ChangeTableBorderLineStyleItem1.Name = "ChangeTableBorderLineStyleItem1"
+        Me.RepositoryItemBorderLineStyle1.AutoHeight = False
+        Me.RepositoryItemBorderLineStyle1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemBorderLineStyle1.Control = Me.RichEditControl
+        Me.RepositoryItemBorderLineStyle1.Name = "RepositoryItemBorderLineStyle1"
+        Me.ChangeTableBorderLineWeightItem1.Edit = Me.RepositoryItemBorderLineWeight1
+        Me.ChangeTableBorderLineWeightItem1.EditValue = 20
+        Me.ChangeTableBorderLineWeightItem1.EditWidth = 130
+        Me.ChangeTableBorderLineWeightItem1.Id = 178
+        Me.ChangeTableBorderLineWeightItem1.Name = "ChangeTableBorderLineWeightItem1"
+        Me.RepositoryItemBorderLineWeight1.AutoHeight = False
+        Me.RepositoryItemBorderLineWeight1.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
+        Me.RepositoryItemBorderLineWeight1.Control = Me.RichEditControl
+        Me.RepositoryItemBorderLineWeight1.Name = "RepositoryItemBorderLineWeight1"
+        Me.ChangeTableBorderColorItem1.Id = 179
+        Me.ChangeTableBorderColorItem1.Name = "ChangeTableBorderColorItem1"
+        Me.SelectTableElementsItem1.Id = 180
+        Me.SelectTableElementsItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SelectTableCellItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SelectTableColumnItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SelectTableRowItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SelectTableItem1)})
+        Me.SelectTableElementsItem1.Name = "SelectTableElementsItem1"
+        Me.SelectTableCellItem1.Id = 181
+        Me.SelectTableCellItem1.Name = "SelectTableCellItem1"
+        Me.SelectTableColumnItem1.Id = 182
+        Me.SelectTableColumnItem1.Name = "SelectTableColumnItem1"
+        Me.SelectTableRowItem1.Id = 183
+        Me.SelectTableRowItem1.Name = "SelectTableRowItem1"
+        Me.SelectTableItem1.Id = 184
+        Me.SelectTableItem1.Name = "SelectTableItem1"
+        Me.ShowTablePropertiesFormItem1.Id = 185
+        Me.ShowTablePropertiesFormItem1.Name = "ShowTablePropertiesFormItem1"
+        Me.DeleteTableElementsItem1.Id = 186
+        Me.DeleteTableElementsItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ShowDeleteTableCellsFormItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.DeleteTableColumnsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.DeleteTableRowsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.DeleteTableItem1)})
+        Me.DeleteTableElementsItem1.Name = "DeleteTableElementsItem1"
+        Me.ShowDeleteTableCellsFormItem1.Id = 187
+        Me.ShowDeleteTableCellsFormItem1.Name = "ShowDeleteTableCellsFormItem1"
+        Me.DeleteTableColumnsItem1.Id = 188
+        Me.DeleteTableColumnsItem1.Name = "DeleteTableColumnsItem1"
+        Me.DeleteTableRowsItem1.Id = 189
+        Me.DeleteTableRowsItem1.Name = "DeleteTableRowsItem1"
+        Me.DeleteTableItem1.Id = 190
+        Me.DeleteTableItem1.Name = "DeleteTableItem1"
+        Me.InsertTableRowAboveItem1.Id = 191
+        Me.InsertTableRowAboveItem1.Name = "InsertTableRowAboveItem1"
+        Me.InsertTableRowBelowItem1.Id = 192
+        Me.InsertTableRowBelowItem1.Name = "InsertTableRowBelowItem1"
+        Me.InsertTableColumnToLeftItem1.Id = 193
+        Me.InsertTableColumnToLeftItem1.Name = "InsertTableColumnToLeftItem1"
+        Me.InsertTableColumnToRightItem1.Id = 194
+        Me.InsertTableColumnToRightItem1.Name = "InsertTableColumnToRightItem1"
+        Me.MergeTableCellsItem1.Id = 195
+        Me.MergeTableCellsItem1.Name = "MergeTableCellsItem1"
+        Me.ShowSplitTableCellsForm1.Id = 196
+        Me.ShowSplitTableCellsForm1.Name = "ShowSplitTableCellsForm1"
+        Me.SplitTableItem1.Id = 197
+        Me.SplitTableItem1.Name = "SplitTableItem1"
+        Me.ToggleTableAutoFitItem1.Id = 198
+        Me.ToggleTableAutoFitItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableAutoFitContentsItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableAutoFitWindowItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.ToggleTableFixedColumnWidthItem1)})
+        Me.ToggleTableAutoFitItem1.Name = "ToggleTableAutoFitItem1"
+        Me.ToggleTableAutoFitContentsItem1.Id = 199
+        Me.ToggleTableAutoFitContentsItem1.Name = "ToggleTableAutoFitContentsItem1"
+        Me.ToggleTableAutoFitWindowItem1.Id = 200
+        Me.ToggleTableAutoFitWindowItem1.Name = "ToggleTableAutoFitWindowItem1"
+        Me.ToggleTableFixedColumnWidthItem1.Id = 201
+        Me.ToggleTableFixedColumnWidthItem1.Name = "ToggleTableFixedColumnWidthItem1"
+        Me.ToggleTableCellsTopLeftAlignmentItem1.Id = 202
+        Me.ToggleTableCellsTopLeftAlignmentItem1.Name = "ToggleTableCellsTopLeftAlignmentItem1"
+        Me.ToggleTableCellsMiddleLeftAlignmentItem1.Id = 203
+        Me.ToggleTableCellsMiddleLeftAlignmentItem1.Name = "ToggleTableCellsMiddleLeftAlignmentItem1"
+        Me.ToggleTableCellsBottomLeftAlignmentItem1.Id = 204
+        Me.ToggleTableCellsBottomLeftAlignmentItem1.Name = "ToggleTableCellsBottomLeftAlignmentItem1"
+        Me.ToggleTableCellsTopCenterAlignmentItem1.Id = 205
+        Me.ToggleTableCellsTopCenterAlignmentItem1.Name = "ToggleTableCellsTopCenterAlignmentItem1"
+        Me.ToggleTableCellsMiddleCenterAlignmentItem1.Id = 206
+        Me.ToggleTableCellsMiddleCenterAlignmentItem1.Name = "ToggleTableCellsMiddleCenterAlignmentItem1"
+        Me.ToggleTableCellsBottomCenterAlignmentItem1.Id = 207
+        Me.ToggleTableCellsBottomCenterAlignmentItem1.Name = "ToggleTableCellsBottomCenterAlignmentItem1"
+        Me.ToggleTableCellsTopRightAlignmentItem1.Id = 208
+        Me.ToggleTableCellsTopRightAlignmentItem1.Name = "ToggleTableCellsTopRightAlignmentItem1"
+        Me.ToggleTableCellsMiddleRightAlignmentItem1.Id = 209
+        Me.ToggleTableCellsMiddleRightAlignmentItem1.Name = "ToggleTableCellsMiddleRightAlignmentItem1"
+        Me.ToggleTableCellsBottomRightAlignmentItem1.Id = 210
+        Me.ToggleTableCellsBottomRightAlignmentItem1.Name = "ToggleTableCellsBottomRightAlignmentItem1"
+        Me.ShowTableOptionsFormItem1.Id = 211
+        Me.ShowTableOptionsFormItem1.Name = "ShowTableOptionsFormItem1"
+        Me.InsertTableOfContentsItem1.Id = 224
+        Me.InsertTableOfContentsItem1.Name = "InsertTableOfContentsItem1"
+        Me.UpdateTableOfContentsItem1.Id = 225
+        Me.UpdateTableOfContentsItem1.Name = "UpdateTableOfContentsItem1"
+        Me.AddParagraphsToTableOfContentItem1.Id = 226
+        Me.AddParagraphsToTableOfContentItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem1), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem2), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem3), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem4), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem5), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem6), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem7), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem8), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem9), New DevExpress.XtraBars.LinkPersistInfo(Me.SetParagraphHeadingLevelItem10)})
+        Me.AddParagraphsToTableOfContentItem1.Name = "AddParagraphsToTableOfContentItem1"
+        Me.SetParagraphHeadingLevelItem1.Id = 227
+        Me.SetParagraphHeadingLevelItem1.Name = "SetParagraphHeadingLevelItem1"
+        Me.SetParagraphHeadingLevelItem1.OutlineLevel = 0
+        Me.SetParagraphHeadingLevelItem2.Id = 228
+        Me.SetParagraphHeadingLevelItem2.Name = "SetParagraphHeadingLevelItem2"
+        Me.SetParagraphHeadingLevelItem2.OutlineLevel = 1
+        Me.SetParagraphHeadingLevelItem3.Id = 229
+        Me.SetParagraphHeadingLevelItem3.Name = "SetParagraphHeadingLevelItem3"
+        Me.SetParagraphHeadingLevelItem3.OutlineLevel = 2
+        Me.SetParagraphHeadingLevelItem4.Id = 230
+        Me.SetParagraphHeadingLevelItem4.Name = "SetParagraphHeadingLevelItem4"
+        Me.SetParagraphHeadingLevelItem4.OutlineLevel = 3
+        Me.SetParagraphHeadingLevelItem5.Id = 231
+        Me.SetParagraphHeadingLevelItem5.Name = "SetParagraphHeadingLevelItem5"
+        Me.SetParagraphHeadingLevelItem5.OutlineLevel = 4
+        Me.SetParagraphHeadingLevelItem6.Id = 232
+        Me.SetParagraphHeadingLevelItem6.Name = "SetParagraphHeadingLevelItem6"
+        Me.SetParagraphHeadingLevelItem6.OutlineLevel = 5
+        Me.SetParagraphHeadingLevelItem7.Id = 233
+        Me.SetParagraphHeadingLevelItem7.Name = "SetParagraphHeadingLevelItem7"
+        Me.SetParagraphHeadingLevelItem7.OutlineLevel = 6
+        Me.SetParagraphHeadingLevelItem8.Id = 234
+        Me.SetParagraphHeadingLevelItem8.Name = "SetParagraphHeadingLevelItem8"
+        Me.SetParagraphHeadingLevelItem8.OutlineLevel = 7
+        Me.SetParagraphHeadingLevelItem9.Id = 235
+        Me.SetParagraphHeadingLevelItem9.Name = "SetParagraphHeadingLevelItem9"
+        Me.SetParagraphHeadingLevelItem9.OutlineLevel = 8
+        Me.SetParagraphHeadingLevelItem10.Id = 236
+        Me.SetParagraphHeadingLevelItem10.Name = "SetParagraphHeadingLevelItem10"
+        Me.SetParagraphHeadingLevelItem10.OutlineLevel = 9
+        Me.InsertCaptionPlaceholderItem1.Id = 237
+        Me.InsertCaptionPlaceholderItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.InsertFiguresCaptionItems1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertTablesCaptionItems1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertEquationsCaptionItems1)})
+        Me.InsertCaptionPlaceholderItem1.Name = "InsertCaptionPlaceholderItem1"
+        Me.InsertFiguresCaptionItems1.Id = 238
+        Me.InsertFiguresCaptionItems1.Name = "InsertFiguresCaptionItems1"
+        Me.InsertTablesCaptionItems1.Id = 239
+        Me.InsertTablesCaptionItems1.Name = "InsertTablesCaptionItems1"
+        Me.InsertEquationsCaptionItems1.Id = 240
+        Me.InsertEquationsCaptionItems1.Name = "InsertEquationsCaptionItems1"
+        Me.InsertTableOfFiguresPlaceholderItem1.Id = 241
+        Me.InsertTableOfFiguresPlaceholderItem1.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.InsertTableOfFiguresItems1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertTableOfTablesItems1), New DevExpress.XtraBars.LinkPersistInfo(Me.InsertTableOfEquationsItems1)})
+        Me.InsertTableOfFiguresPlaceholderItem1.Name = "InsertTableOfFiguresPlaceholderItem1"
+        Me.InsertTableOfFiguresItems1.Id = 242
+        Me.InsertTableOfFiguresItems1.Name = "InsertTableOfFiguresItems1"
+        Me.InsertTableOfTablesItems1.Id = 243
+        Me.InsertTableOfTablesItems1.Name = "InsertTableOfTablesItems1"
+        Me.InsertTableOfEquationsItems1.Id = 244
+        Me.InsertTableOfEquationsItems1.Name = "InsertTableOfEquationsItems1"
+        Me.bbiNewLabelTemplate.Caption = "Create New Label Template"
+        Me.bbiNewLabelTemplate.Glyph = CType(resources.GetObject("bbiNewLabelTemplate.Glyph"), System.Drawing.Image)
+        Me.bbiNewLabelTemplate.Id = 20
+        Me.bbiNewLabelTemplate.LargeGlyph = CType(resources.GetObject("bbiNewLabelTemplate.LargeGlyph"), System.Drawing.Image)
+        Me.bbiNewLabelTemplate.Name = "bbiNewLabelTemplate"
+        Me.bbiNewLabelTemplate.RibbonStyle = DevExpress.XtraBars.Ribbon.RibbonItemStyles.SmallWithText
+        Me.bbiSaveAsTemplate.Caption = "Save Template"
+        Me.bbiSaveAsTemplate.Glyph = CType(resources.GetObject("bbiSaveAsTemplate.Glyph"), System.Drawing.Image)
+        Me.bbiSaveAsTemplate.Id = 21
+        Me.bbiSaveAsTemplate.Name = "bbiSaveAsTemplate"
+        Me.bbiStartMerge.Caption = "Start Merge"
+        Me.bbiStartMerge.Glyph = CType(resources.GetObject("bbiStartMerge.Glyph"), System.Drawing.Image)
+        Me.bbiStartMerge.Id = 22
+        Me.bbiStartMerge.LargeGlyph = CType(resources.GetObject("bbiStartMerge.LargeGlyph"), System.Drawing.Image)
+        Me.bbiStartMerge.Name = "bbiStartMerge"
+        Me.bbiLabelWizard.Caption = "Label Wizard"
+        Me.bbiLabelWizard.Glyph = CType(resources.GetObject("bbiLabelWizard.Glyph"), System.Drawing.Image)
+        Me.bbiLabelWizard.Id = 24
+        Me.bbiLabelWizard.LargeGlyph = CType(resources.GetObject("bbiLabelWizard.LargeGlyph"), System.Drawing.Image)
+        Me.bbiLabelWizard.Name = "bbiLabelWizard"
+        Me.bbiListSelection.Caption = "List Selection"
+        Me.bbiListSelection.Glyph = CType(resources.GetObject("bbiListSelection.Glyph"), System.Drawing.Image)
+        Me.bbiListSelection.Id = 25
+        Me.bbiListSelection.LargeGlyph = CType(resources.GetObject("bbiListSelection.LargeGlyph"), System.Drawing.Image)
+        Me.bbiListSelection.Name = "bbiListSelection"
+        Me.bciCheckAsTyped.Caption = "Check As You Type"
+        Me.bciCheckAsTyped.Glyph = CType(resources.GetObject("bciCheckAsTyped.Glyph"), System.Drawing.Image)
+        Me.bciCheckAsTyped.GlyphDisabled = CType(resources.GetObject("bciCheckAsTyped.GlyphDisabled"), System.Drawing.Image)
+        Me.bciCheckAsTyped.Id = 246
+        Me.bciCheckAsTyped.Name = "bciCheckAsTyped"
+        Me.ProtectDocumentItem1.Id = 249
+        Me.ProtectDocumentItem1.Name = "ProtectDocumentItem1"
+        Me.ChangeRangeEditingPermissionsItem1.Id = 250
+        Me.ChangeRangeEditingPermissionsItem1.Name = "ChangeRangeEditingPermissionsItem1"
+    End Sub
+
+End Class
+End Namespace

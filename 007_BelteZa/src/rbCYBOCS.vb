@@ -1,0 +1,12 @@
+Public Class rbCYBOCS
+
+    Public Event ScoreChanged()
+    Private Sub rbCYBOCS_EditValueChanged(sender As Object, e As EventArgs)
+        RaiseEvent ScoreChanged()
+    End Sub
+
+    Private Sub rbCYBOCS_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Attached on Load, so answers set before the control loads raise no ScoreChanged.
+        AddHandler Me.RadioGroup1.EditValueChanged, AddressOf rbCYBOCS_EditValueChanged
+    End Sub
+End Class
