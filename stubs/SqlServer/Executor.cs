@@ -575,7 +575,7 @@ sealed class Executor
             for (int i = 0; i < rd.FieldCount; i++)
             {
                 var n = rd.GetName(i);
-                if (Regex.IsMatch(n, @"[(\s]")) n = ""; // unnamed expression, as SQL Server leaves it
+                if (!Regex.IsMatch(n, @"^[A-Za-z_#][\w#$]*$") || n.Equals("NULL", StringComparison.OrdinalIgnoreCase)) n = ""; // unnamed expression, as SQL Server leaves it
                 cols.Add(new Column { Name = n, Kind = Values.KindOf(decl[i], rows, i) });
             }
             _w.ColMetadata(cols);
@@ -659,7 +659,7 @@ static class TableSql
         if (k < item.Count && item[k].IsOp("("))
         {
             int c = Translator.Close(item, k);
-            sb.Append('(').Append(string.Join(",", item.Skip(k + 1).Take(c - k - 1).Where(x => !x.IsOp(",")).Select(x => x.Text.ToLowerInvariant()))).Append(')');
+            sb.Append('(').Append(string.Join(",", item.Skip(k + 1).Take(c - k - 1).Where(x => !x.IsOp(",")).Select(x => x.Is("max") ? "-1" : x.Text.ToLowerInvariant()))).Append(')');
             k = c + 1;
         }
         return sb.ToString();

@@ -154,10 +154,6 @@ sealed partial class Session
             w.Message(true, e is SqlError se ? se.Number : 50000, 16, e.Message, ServerName);
             w.Done(m.Type == 3 ? (byte)0xFE : (byte)0xFD, TokenWriter.DoneError, 0, 0);
         }
-        finally
-        {
-            if (!InTran) CloseConnection();
-        }
         _tds.Write(4, w.ToArray());
     }
 

@@ -132,6 +132,9 @@ static class Values
                 break;
         }
         if (vals.Count == 0) return t is "integer" or "int" ? ColKind.Int4 : ColKind.NVarChar;
+        // an expression's dates and GUIDs come back in the form this server keeps them in
+        if (t == "" && vals.All(v => v is string s && s.Length == 23 && DateTime.TryParseExact(s, DateFormat, Inv, DateTimeStyles.None, out _))) return ColKind.DateTime;
+        if (t == "" && vals.All(v => v is string s && s.Length == 36 && s == s.ToUpperInvariant() && Guid.TryParse(s, out _))) return ColKind.Guid;
         if (vals.All(v => v is long)) return fitsInt ? ColKind.Int4 : ColKind.Int8;
         if (vals.All(v => v is long or double)) return ColKind.Float;
         if (vals.All(v => v is byte[])) return ColKind.VarBinaryMax;
