@@ -1,0 +1,133 @@
+Imports DevExpress.Xpo
+Imports System
+Imports System.Collections
+Imports System.Linq
+
+Namespace vellaLix.Data
+    Partial Public Class Client
+        ''' <summary>
+        ''' First and last name with one space between; the alias lets criteria and sorting use it.
+        ''' </summary>
+        <PersistentAlias("Concat([FirstName], ' ', [LastName])")>
+        Public ReadOnly Property ClientFirstLastName() As String
+            Get
+                Return JoinNames(FirstName, LastName, " ")
+            End Get
+        End Property
+
+        <PersistentAlias("Concat([LastName], ', ', [FirstName])")>
+        Public ReadOnly Property ClientLastFirstName() As String
+            Get
+                Return JoinNames(LastName, FirstName, ", ")
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The name as printed on letters: the preferred name in quotes when it differs from the
+        ''' first name.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property FullName() As String
+            Get
+                If Not String.IsNullOrEmpty(PreferredName) AndAlso PreferredName <> FirstName Then
+                    Return JoinNames(JoinNames(FirstName, """" & PreferredName & """", " "), LastName, " ")
+                End If
+                Return ClientFirstLastName
+            End Get
+        End Property
+
+        Friend Shared Function JoinNames(ByVal first As String, ByVal second As String, ByVal separator As String) As String
+            If String.IsNullOrEmpty(first) Then Return If(second, "")
+            If String.IsNullOrEmpty(second) Then Return first
+            Return first & separator & second
+        End Function
+
+        ''' <summary>
+        ''' The health identifier marked current, or Nothing when the client has none.
+        ''' </summary>
+        Public Function CurrentHealthIdentifier() As ClientHealthIdentifier
+            Return ClientHealthIdentifier.FirstOrDefault(Function(h) h.IsCurrent)
+        End Function
+
+        ''' <summary>
+        ''' The client's mobile numbers (phones whose type is a mobile type), comma separated.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property MobilePhoneNumbers() As String
+            Get
+                Return String.Join(",", PhoneNumbers.Where(Function(p) p.PhoneType IsNot Nothing AndAlso p.PhoneType.IsMobilePhoneType AndAlso Not String.IsNullOrEmpty(p.PhoneNo)).Select(Function(p) p.PhoneNo))
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The home address: the primary address, or else the first one. Nothing when the client
+        ''' has no address.
+        ''' </summary>
+        Private Function HomeAddress() As Address
+            Dim primary As Address = Addresses.FirstOrDefault(Function(a) a.PrimaryAddress)
+            If primary IsNot Nothing Then Return primary
+            Return Addresses.FirstOrDefault()
+        End Function
+
+        ''' <summary>
+        ''' The home address as lines: address line 1, address line 2 (when present) and
+        ''' "suburb state postcode". Empty when the client has no address.
+        ''' </summary>
+        Public Function GetHomeAddress() As ArrayList
+            Dim lines As New ArrayList
+            Dim a As Address = HomeAddress()
+            If a Is Nothing Then Return lines
+            If Not String.IsNullOrEmpty(a.AddressLine1) Then lines.Add(a.AddressLine1)
+            If Not String.IsNullOrEmpty(a.AddressLine2) Then lines.Add(a.AddressLine2)
+            If a.Postcode IsNot Nothing Then
+                lines.Add(String.Join(" ", New String() {a.Postcode.Suburb, a.Postcode.StateText, a.Postcode.Postcode_}.Where(Function(s) Not String.IsNullOrEmpty(s))))
+            End If
+            Return lines
+        End Function
+
+        <NonPersistent()>
+        Public ReadOnly Property HomeAddress_SingleLine() As String
+            Get
+                Return String.Join(", ", GetHomeAddress().Cast(Of String)())
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Tasks of this client not yet completed.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property IncompleteTaskCount() As Integer
+            Get
+                Return CInt(Session.Evaluate(Of Task)(DevExpress.Data.Filtering.CriteriaOperator.Parse("Count()"),
+                    DevExpress.Data.Filtering.CriteriaOperator.Parse("[Client.ClientGUID] = ? And [Completed] = False", ClientGUID)))
+            End Get
+        End Property
+
+        Private fAppointmentQtyOnLoad As Object
+        ''' <summary>
+        ''' The number of appointments the client had when the record was loaded (DBNull until a
+        ''' caller sets it).
+        ''' </summary>
+        <NonPersistent()>
+        Public Property AppointmentQtyOnLoad() As Object
+            Get
+                If fAppointmentQtyOnLoad Is Nothing Then Return DBNull.Value
+                Return fAppointmentQtyOnLoad
+            End Get
+            Set(ByVal value As Object)
+                fAppointmentQtyOnLoad = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' What the client owes: invoices less what has been paid on them.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property BalanceOwing() As Decimal
+            Get
+                Dim invoices As New XPCollection(Of GeneralLedger)(Session, DevExpress.Data.Filtering.CriteriaOperator.Parse("[Client.ClientGUID] = ? And [GLTransactionTypeID] = ?", ClientGUID, CInt(TransactionType.Invoice)))
+                Return invoices.Sum(Function(g) g.InvoiceBalanceOwing)
+            End Get
+        End Property
+    End Class
+End Namespace

@@ -1,0 +1,107 @@
+Namespace vellaLix.Data
+    ''' <summary>
+    ''' Permission ids: the ID column of the Permissions table, which RolePermissions rows refer
+    ''' to. Screens that test an id by number use the same values.
+    ''' </summary>
+    Public Enum Permission
+        EditItems = 18
+        AccessOptions = 1025
+        EditInvoices = 2001
+        DeleteRefunds = 2003
+        CanIssueRefunds = 2010
+        ApproveMedicareClaims = 2020
+        CoreData = 3001
+        DeleteReferrers = 3002
+        UpdateMBS = 3021
+        DeleteDocuments = 4023
+        UserAdmin = 5000
+        BulkEditClients = 5001
+        PracticeOptions = 5004
+        ClientIdentifiers = 5005
+        InvoiceOptions = 5008
+        CalendarAdmin = 5010
+        CanUseMailMerge = 6000
+    End Enum
+
+    ''' <summary>
+    ''' The permission ids that ClientForm names by their feature.
+    ''' </summary>
+    Public Enum PermissionName
+        ClientDelete = 5001
+        ClaimsMedicare = 2020
+    End Enum
+
+    Public Enum SecureFeatures
+        MBSImport = Permission.UpdateMBS
+    End Enum
+
+    Public Enum PermissionSets
+        General_Social_Functions = Permission.CanUseMailMerge
+    End Enum
+
+    ''' <summary>
+    ''' Holder of the permission enums that Options_Users names as Enums.Permission and
+    ''' Enums.SecurityPermissions.
+    ''' </summary>
+    Public Class Enums
+        Public Enum Permission
+            UserAdmin = Data.Permission.UserAdmin
+        End Enum
+        Public Enum SecurityPermissions
+            ChangeUserSecurity = Data.Permission.UserAdmin
+        End Enum
+    End Class
+
+    ''' <summary>
+    ''' Client entry types (Client.ClientEntryTypeID): a current client, a prospect, a third party
+    ''' that invoices can be billed to, and an archived client.
+    ''' </summary>
+    Public Enum CEntryType
+        CurrentClient = 1
+        Prospect = 2
+        ThirdParty = 3
+        Archived = 4
+    End Enum
+
+    ''' <summary>
+    ''' Holder of the enums ClientNew imports.
+    ''' </summary>
+    Public Class clsEnums
+        Public Enum ClientEntryType
+            CurrentClient = CEntryType.CurrentClient
+            Prospect = CEntryType.Prospect
+            ThirdParty = CEntryType.ThirdParty
+            Archived = CEntryType.Archived
+        End Enum
+    End Class
+
+    Public Class Practice
+        ''' <summary>
+        ''' The kind of practice the program is set up for (MPSettings.PracticeType).
+        ''' </summary>
+        Public Enum PracticeTypes
+            General = 0
+            PodiatrySA = 1
+            PodiatryOther = 2
+            CaseLoadAccountingMedical = 3
+            CaseLoadAccountingLegal = 4
+        End Enum
+    End Class
+
+    ''' <summary>
+    ''' How an invoice is (to be) paid; the claiming screens choose by it.
+    ''' </summary>
+    Public Enum PayMethod
+        None = 0
+        Cash = 1
+        Cheque = 2
+        EFTPOS = 3
+        Medicare = 4
+        BulkBill = 5
+        BulkBilling = BulkBill
+        DVA = 6
+        VAA = 7
+        VETERANS = VAA
+        Credit = 8
+    End Enum
+End Namespace

@@ -1,0 +1,100 @@
+Imports DevExpress.Xpo
+Imports System
+Imports DevExpress.Xpo.DB
+Imports DevExpress.Data.Filtering
+
+Namespace vellaLix.Data
+    <Persistent("ReportDefinition")>
+    Partial Public Class ReportDefinition
+        Inherits MPBaseObject
+        Private fID As Integer
+        <Key(True)>
+        Public Property ID() As Integer
+            Get
+                Return fID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ID", fID, value)
+            End Set
+        End Property
+        Private fReportName As String
+        <Size(100)>
+        Public Property ReportName() As String
+            Get
+                Return fReportName
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReportName", fReportName, value)
+            End Set
+        End Property
+        Private fReportSQL As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property ReportSQL() As String
+            Get
+                Return fReportSQL
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReportSQL", fReportSQL, value)
+            End Set
+        End Property
+        Private fReportLayout As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property ReportLayout() As String
+            Get
+                Return fReportLayout
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReportLayout", fReportLayout, value)
+            End Set
+        End Property
+        Public Sub New(ByVal session As Session)
+            MyBase.New(session)
+        End Sub
+        Public Sub New()
+            MyBase.New(DevExpress.Xpo.Session.DefaultSession)
+        End Sub
+        Public Overrides Sub AfterConstruction()
+            MyBase.AfterConstruction()
+        End Sub
+        Private Shared _Fields As FieldsClass
+        Public Shared Shadows ReadOnly Property Fields() As FieldsClass
+            Get
+                If ReferenceEquals(_Fields, Nothing) Then _Fields = New FieldsClass()
+                Return _Fields
+            End Get
+        End Property
+        Public Shadows Class FieldsClass
+            Inherits MPBaseObject.FieldsClass
+            Public Const IDFieldName As String = "ID"
+            Public Const ReportNameFieldName As String = "ReportName"
+            Public Const ReportSQLFieldName As String = "ReportSQL"
+            Public Const ReportLayoutFieldName As String = "ReportLayout"
+            Public Sub New()
+                MyBase.New()
+            End Sub
+            Public Sub New(ByVal propertyName As String)
+                MyBase.New(propertyName)
+            End Sub
+            Public ReadOnly Property ID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReportName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReportNameFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReportSQL() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReportSQLFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReportLayout() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReportLayoutFieldName))
+                End Get
+            End Property
+        End Class
+    End Class
+End Namespace
