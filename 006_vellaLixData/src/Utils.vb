@@ -23,7 +23,7 @@ Namespace vellaLix.Data
         ''' </summary>
         Private Shared Function GetOption(ByVal optionKey As String) As String
             Using uow As New UOWBPA(XpoDefault.DataLayer)
-                Dim value As Object = uow.ExecuteScalar("SELECT OptionValue FROM options_ WHERE OptionKey = @p0", New String() {"p0"}, New Object() {optionKey})
+                Dim value As Object = uow.ExecuteScalar("SELECT OptionValue FROM options_ WHERE OptionKey = @p0", New DevExpress.Xpo.DB.QueryParameterCollection(New DevExpress.Data.Filtering.OperandValue(optionKey)))
                 If value Is Nothing OrElse IsDBNull(value) Then Return ""
                 Return value.ToString()
             End Using
