@@ -27,4 +27,25 @@ Public Class XpoTests
         Assert.Equal(42, Config.GetNextInvoiceID)
     End Sub
 
+    ' Users and their Role saved by one unit of work are read back by another, as the program's
+    ' start builds its user lists (MyApplication.ActiveUserList and the login's role lookup).
+    <Fact>
+    Public Sub UsersAndRoleCommittedByOneUnitOfWorkComeBackInAnother()
+        UseFreshDatabase()
+        Dim uow As New UnitOfWork(XpoDefault.DataLayer)
+        Dim admin As New vellaLix.Data.Role(uow) With {.Role = "Admin"}
+        uow.CommitChanges()
+        Dim zoe As New vellaLix.Data.Users(uow) With {.UserFirstName = "Zoe", .UserLastName = "Adams", .UserEnabled = True, .RoleID = admin.RoleID}
+        Dim amy As New vellaLix.Data.Users(uow) With {.UserFirstName = "Amy", .UserLastName = "Brown", .UserEnabled = True, .RoleID = admin.RoleID}
+        Dim old As New vellaLix.Data.Users(uow) With {.UserFirstName = "Bob", .UserLastName = "Old", .UserEnabled = False, .RoleID = admin.RoleID}
+        uow.CommitChanges()
+
+        Dim uow2 As New UnitOfWork(XpoDefault.DataLayer)
+        Dim active As New XPCollection(Of vellaLix.Data.Users)(uow2, DevExpress.Data.Filtering.CriteriaOperator.Parse("UserEnabled = 1"),
+                                                               New SortProperty("UserFirstLastName", DB.SortingDirection.Ascending))
+        Assert.Equal({"Amy Brown", "Zoe Adams"}, active.Select(Function(u) u.UserFirstLastName).ToArray())
+        Assert.Equal("Admin", uow2.GetObjectByKey(Of vellaLix.Data.Role)(active(1).RoleID).Role)
+        Assert.NotEqual(zoe.UserID, amy.UserID)
+    End Sub
+
 End Class
