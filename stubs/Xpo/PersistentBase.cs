@@ -62,7 +62,8 @@ namespace DevExpress.Xpo
         internal void BeginLoad() { loading++; }
         internal void EndLoad() { if (loading > 0) loading--; if (loading == 0) OnLoaded(); }
 
-        public virtual void AfterConstruction() { }
+        /// <summary>Runs once for a new object; in a unit of work it marks the object to be saved.</summary>
+        public virtual void AfterConstruction() { Session.MarkChanged(this); }
         protected virtual void OnSaving() { }
         protected virtual void OnSaved() { }
         protected virtual void OnDeleting() { }

@@ -48,6 +48,12 @@ namespace DevExpress.Xpo
         public OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
         public LockingOption LockingOption { get; set; }
         public bool IsConnected { get { return DataLayer != null; } }
+        public bool? IsObjectModifiedOnNonPersistentPropertyChange { get; set; }
+        public XPDictionary Dictionary { get { return dictionary; } }
+        static readonly XPDictionary dictionary = new XPDictionary();
+
+        /// <summary>True while the session holds changes not yet written (objects to save or delete).</summary>
+        public bool TrackingChanges { get { return IsInTransaction && (toSave.Count > 0 || toDelete.Count > 0); } }
 
         public void Connect()
         {
@@ -96,12 +102,11 @@ namespace DevExpress.Xpo
         internal void RegisterNew(PersistentBase obj)
         {
             newObjects.Add(obj);
-            if (IsInTransaction && !toSave.Contains(obj)) toSave.Add(obj);
         }
 
         internal void MarkChanged(PersistentBase obj)
         {
-            if (IsInTransaction && !obj.IsDeleted && !toSave.Contains(obj)) toSave.Add(obj);
+            if (IsInTransaction && !obj.IsDeleted && obj.ClassInfo.IsPersistent && !toSave.Contains(obj)) toSave.Add(obj);
         }
 
         protected virtual bool IsInTransaction { get { return transactionLevel > 0; } }
@@ -232,6 +237,12 @@ namespace DevExpress.Xpo
                 var val = b.RightOperand as OperandValue;
                 if (ReferenceEquals(prop, null) || ReferenceEquals(val, null) || val.Value == null) continue;
                 var m = ci.FindMember(prop.PropertyName);
+                var path = prop.PropertyName.Split('.');
+                if (m == null && path.Length == 2)
+                {
+                    var r = ci.FindMember(path[0]);
+                    if (r != null && r.ReferenceType != null && r.ReferenceType.KeyProperty != null && r.ReferenceType.KeyProperty.Name == path[1]) m = r;
+                }
                 if (m == null || !m.IsPersistent || m.Converter != null) continue;
                 var st = m.StorageType;
                 if (!(st == typeof(int) || st == typeof(Guid) || st == typeof(long) || st == typeof(short) || st.IsEnum)) continue;

@@ -63,27 +63,49 @@ namespace DevExpress.Data.Filtering
 
         internal static CriteriaOperator Wrap(object value)
         {
-            return value as CriteriaOperator ?? new OperandValue(value);
+            var op = value as CriteriaOperator;
+            return !ReferenceEquals(op, null) ? op : new OperandValue(value);
         }
 
+        // Comparisons and arithmetic build operators; a plain value on either side becomes an OperandValue.
         public static CriteriaOperator operator ==(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Equal); }
+        public static CriteriaOperator operator ==(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Equal); }
+        public static CriteriaOperator operator ==(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Equal); }
         public static CriteriaOperator operator !=(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.NotEqual); }
+        public static CriteriaOperator operator !=(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.NotEqual); }
+        public static CriteriaOperator operator !=(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.NotEqual); }
         public static CriteriaOperator operator >(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Greater); }
+        public static CriteriaOperator operator >(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Greater); }
+        public static CriteriaOperator operator >(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Greater); }
         public static CriteriaOperator operator <(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Less); }
+        public static CriteriaOperator operator <(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Less); }
+        public static CriteriaOperator operator <(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Less); }
         public static CriteriaOperator operator >=(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.GreaterOrEqual); }
+        public static CriteriaOperator operator >=(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.GreaterOrEqual); }
+        public static CriteriaOperator operator >=(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.GreaterOrEqual); }
         public static CriteriaOperator operator <=(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.LessOrEqual); }
+        public static CriteriaOperator operator <=(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.LessOrEqual); }
+        public static CriteriaOperator operator <=(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.LessOrEqual); }
         public static CriteriaOperator operator +(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Plus); }
+        public static CriteriaOperator operator +(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Plus); }
+        public static CriteriaOperator operator +(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Plus); }
         public static CriteriaOperator operator -(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Minus); }
+        public static CriteriaOperator operator -(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Minus); }
+        public static CriteriaOperator operator -(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Minus); }
         public static CriteriaOperator operator *(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Multiply); }
+        public static CriteriaOperator operator *(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Multiply); }
+        public static CriteriaOperator operator *(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Multiply); }
         public static CriteriaOperator operator /(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Divide); }
+        public static CriteriaOperator operator /(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Divide); }
+        public static CriteriaOperator operator /(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Divide); }
         public static CriteriaOperator operator %(CriteriaOperator left, CriteriaOperator right) { return new BinaryOperator(left, right, BinaryOperatorType.Modulo); }
+        public static CriteriaOperator operator %(CriteriaOperator left, object right) { return new BinaryOperator(left, Wrap(right), BinaryOperatorType.Modulo); }
+        public static CriteriaOperator operator %(object left, CriteriaOperator right) { return new BinaryOperator(Wrap(left), right, BinaryOperatorType.Modulo); }
         public static CriteriaOperator operator &(CriteriaOperator left, CriteriaOperator right) { return And(left, right); }
         public static CriteriaOperator operator |(CriteriaOperator left, CriteriaOperator right) { return Or(left, right); }
         public static CriteriaOperator operator !(CriteriaOperator operand) { return new UnaryOperator(UnaryOperatorType.Not, operand); }
         public static CriteriaOperator operator ~(CriteriaOperator operand) { return new UnaryOperator(UnaryOperatorType.Not, operand); }
         public static CriteriaOperator operator -(CriteriaOperator operand) { return new UnaryOperator(UnaryOperatorType.Minus, operand); }
-        public static bool operator true(CriteriaOperator operand) { return false; }
-        public static bool operator false(CriteriaOperator operand) { return false; }
     }
 
     public class OperandProperty : CriteriaOperator
