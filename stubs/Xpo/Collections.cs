@@ -19,7 +19,7 @@ namespace DevExpress.Xpo
     public class SortProperty
     {
         public SortProperty() { }
-        public SortProperty(string propertyName, SortingDirection direction) : this(new OperandProperty(propertyName), direction) { }
+        public SortProperty(string propertyName, SortingDirection direction) : this(CriteriaOperator.Parse(propertyName), direction) { }
         public SortProperty(CriteriaOperator property, SortingDirection direction) { Property = property; Direction = direction; }
         public CriteriaOperator Property { get; set; }
         public SortingDirection Direction { get; set; }
@@ -30,11 +30,20 @@ namespace DevExpress.Xpo
         }
     }
 
+    /// <summary>Sort order of a collection or view; a change makes the owner sort again.</summary>
     public class SortingCollection : List<SortProperty>
     {
         public SortingCollection() { }
         public SortingCollection(params SortProperty[] sortProperties) : base(sortProperties.Where(s => s != null)) { }
         public SortingCollection(object owner, params SortProperty[] sortProperties) : this(sortProperties) { }
+        internal event EventHandler Changed;
+        void OnChanged() { Changed?.Invoke(this, EventArgs.Empty); }
+        public new void Add(SortProperty item) { base.Add(item); OnChanged(); }
+        public new void AddRange(IEnumerable<SortProperty> items) { base.AddRange(items); OnChanged(); }
+        public new void Insert(int index, SortProperty item) { base.Insert(index, item); OnChanged(); }
+        public new bool Remove(SortProperty item) { var r = base.Remove(item); OnChanged(); return r; }
+        public new void RemoveAt(int index) { base.RemoveAt(index); OnChanged(); }
+        public new void Clear() { base.Clear(); OnChanged(); }
     }
 
     /// <summary>Property descriptor that follows a dotted path such as "Client.ClientFirstLastName".</summary>
@@ -115,7 +124,7 @@ namespace DevExpress.Xpo
         PropertyDescriptor sortProperty;
         ListSortDirection sortDirection;
 
-        protected XPBaseCollection() { LoadingEnabled = true; BindingBehavior = CollectionBindingBehavior.AllowNew | CollectionBindingBehavior.AllowRemove; }
+        protected XPBaseCollection() { sorting.Changed += SortingChanged; LoadingEnabled = true; BindingBehavior = CollectionBindingBehavior.AllowNew | CollectionBindingBehavior.AllowRemove; }
 
         public event ListChangedEventHandler ListChanged;
         public event EventHandler<XPCollectionChangedEventArgs> CollectionChanged;
@@ -143,7 +152,18 @@ namespace DevExpress.Xpo
             set { Criteria = string.IsNullOrEmpty(value) ? null : CriteriaOperator.Parse(value); }
         }
         public CriteriaOperator Filter { get { return filter; } set { filter = value; Unload(); } }
-        public SortingCollection Sorting { get { return sorting; } set { sorting = value ?? new SortingCollection(); Unload(); } }
+        public SortingCollection Sorting
+        {
+            get { return sorting; }
+            set
+            {
+                sorting.Changed -= SortingChanged;
+                sorting = value ?? new SortingCollection();
+                sorting.Changed += SortingChanged;
+                Unload();
+            }
+        }
+        void SortingChanged(object sender, EventArgs e) { Unload(); }
         public int TopReturnedObjects { get; set; }
         public int SkipReturnedObjects { get; set; }
         public bool LoadingEnabled { get; set; }

@@ -46,9 +46,9 @@ namespace DevExpress.Xpo
             return c;
         }
 
-        static SqlCommand Command(SqlConnection conn, string sql, IList<object> parameters, string[] names = null, CommandType type = CommandType.Text)
+        internal static SqlCommand Command(SqlConnection conn, string sql, IList<object> parameters, string[] names = null, CommandType type = CommandType.Text, SqlTransaction tran = null)
         {
-            var cmd = new SqlCommand(sql, conn) { CommandType = type };
+            var cmd = new SqlCommand(sql, conn, tran) { CommandType = type };
             if (parameters != null)
                 for (int i = 0; i < parameters.Count; i++)
                 {
@@ -61,6 +61,34 @@ namespace DevExpress.Xpo
                     if (v is byte[]) p.SqlDbType = SqlDbType.VarBinary;
                 }
             return cmd;
+        }
+
+        /// <summary>Opens a connection with a transaction for the writes of one commit.</summary>
+        public Writer BeginWrite() { return new Writer(Open()); }
+
+        public sealed class Writer : IDisposable
+        {
+            readonly SqlConnection conn;
+            SqlTransaction tran;
+            internal Writer(SqlConnection conn) { this.conn = conn; tran = conn.BeginTransaction(); }
+            public int ExecuteNonQuery(string sql, IList<object> parameters)
+            {
+                using (var cmd = Command(conn, sql, parameters, null, CommandType.Text, tran)) return cmd.ExecuteNonQuery();
+            }
+            public object ExecuteScalar(string sql, IList<object> parameters)
+            {
+                using (var cmd = Command(conn, sql, parameters, null, CommandType.Text, tran))
+                {
+                    var v = cmd.ExecuteScalar();
+                    return v is DBNull ? null : v;
+                }
+            }
+            public void Commit() { tran.Commit(); tran = null; }
+            public void Dispose()
+            {
+                if (tran != null) { try { tran.Rollback(); } catch (Exception) { } }
+                conn.Dispose();
+            }
         }
 
         public int ExecuteNonQuery(string sql, IList<object> parameters = null, string[] names = null)

@@ -475,7 +475,7 @@ namespace DevExpress.Xpo
 
         public void DropIdentityMap() { identityMap.Clear(); }
 
-        /// <summary>Writes the objects to save and deletes the objects to delete.</summary>
+        /// <summary>Writes the objects to save and deletes the objects to delete, in one database transaction.</summary>
         protected void Flush()
         {
             var store = Store;
@@ -486,70 +486,80 @@ namespace DevExpress.Xpo
                 if (batch.Count == 0) break;
                 foreach (var o in batch) { o.DoSaving(); done.Add(o); }
             }
-            var saving = toSave.Where(o => !o.IsDeleted).ToList();
+            var saving = toSave.Where(o => !o.IsDeleted && o.ClassInfo.IsPersistent).ToList();
+            var deleting = toDelete.ToList();
+            foreach (var ci in saving.Concat(deleting).Select(o => o.ClassInfo).Distinct()) store.EnsureTable(ci);
+            var inserted = new List<PersistentBase>();
+            using (var w = store.BeginWrite())
+            {
+                AssignKeys(w, saving.Where(o => newObjects.Contains(o)));
+                foreach (var o in saving)
+                {
+                    var ci = o.ClassInfo;
+                    var k = ci.KeyProperty;
+                    var members = ci.PersistentProperties.Where(m => !m.IsKey).ToList();
+                    if (newObjects.Contains(o))
+                    {
+                        var all = new[] { k }.Concat(members).ToList();
+                        w.ExecuteNonQuery("INSERT INTO [" + ci.TableName + "] (" + string.Join(", ", all.Select(m => "[" + m.MappingField + "]"))
+                            + ") VALUES (" + string.Join(", ", all.Select((m, i) => "@p" + i)) + ")", all.Select(m => ToStorage(m, m.GetValue(o))).ToList());
+                        inserted.Add(o);
+                        continue;
+                    }
+                    if (TrackPropertiesModifications || XpoDefault.TrackPropertiesModifications)
+                        members = members.Where(m => o.modifiedMembers.Contains(m.Name)).ToList();
+                    if (members.Count == 0) continue;
+                    var values = members.Select(m => ToStorage(m, m.GetValue(o))).ToList();
+                    values.Add(ToStorage(k, k.GetValue(o)));
+                    w.ExecuteNonQuery("UPDATE [" + ci.TableName + "] SET " + string.Join(", ", members.Select((m, i) => "[" + m.MappingField + "] = @p" + i))
+                        + " WHERE [" + k.MappingField + "] = @p" + members.Count, values);
+                }
+                foreach (var o in deleting)
+                {
+                    var ci = o.ClassInfo;
+                    w.ExecuteNonQuery("DELETE FROM [" + ci.TableName + "] WHERE [" + ci.KeyProperty.MappingField + "] = @p0", new[] { ToStorage(ci.KeyProperty, ci.GetId(o)) });
+                }
+                w.Commit();
+            }
+            foreach (var o in inserted)
+            {
+                newObjects.Remove(o);
+                identityMap[MapKey(o.ClassInfo, NormalizeKey(o.ClassInfo, o.ClassInfo.GetId(o)))] = o;
+            }
+            foreach (var o in deleting) identityMap.Remove(MapKey(o.ClassInfo, NormalizeKey(o.ClassInfo, o.ClassInfo.GetId(o))));
+            foreach (var o in saving) o.ClearModified();
+            toSave.Clear();
+            toDelete.Clear();
+            foreach (var o in saving) o.DoSaved();
+        }
+
+        /// <summary>Gives new objects their generated keys: a new Guid, or the table's highest integer key plus one.</summary>
+        void AssignKeys(DataStore.Writer w, IEnumerable<PersistentBase> objects)
+        {
             var nextIds = new Dictionary<Type, long>();
-            foreach (var o in saving.Where(o => newObjects.Contains(o)))
+            foreach (var o in objects)
             {
                 var ci = o.ClassInfo;
-                store.EnsureTable(ci);
                 var k = ci.KeyProperty;
                 if (k == null) throw new InvalidOperationException(ci.FullName + " has no key property");
+                if (!k.IsAutoGenerate) continue;
                 var id = k.GetValue(o);
-                if (k.StorageType == typeof(Guid) && (id == null || (Guid)id == Guid.Empty))
+                if (k.StorageType == typeof(Guid))
                 {
-                    if (k.IsAutoGenerate) k.SetValue(o, Guid.NewGuid());
+                    if (id == null || (Guid)id == Guid.Empty) k.SetValue(o, Guid.NewGuid());
                 }
-                else if ((k.StorageType == typeof(int) || k.StorageType == typeof(long)) && k.IsAutoGenerate && Convert.ToInt64(id) <= 0)
+                else if ((k.StorageType == typeof(int) || k.StorageType == typeof(long)) && Convert.ToInt64(id) <= 0)
                 {
                     long next;
                     if (!nextIds.TryGetValue(ci.ClassType, out next))
                     {
-                        var max = store.ExecuteScalar("SELECT MAX([" + k.MappingField + "]) FROM [" + ci.TableName + "]");
+                        var max = w.ExecuteScalar("SELECT MAX([" + k.MappingField + "]) FROM [" + ci.TableName + "]", null);
                         next = max == null ? 1 : Convert.ToInt64(max) + 1;
                     }
                     nextIds[ci.ClassType] = next + 1;
                     k.SetValue(o, ConvertTo(next, k.MemberType));
                 }
             }
-            foreach (var o in saving)
-            {
-                var ci = o.ClassInfo;
-                store.EnsureTable(ci);
-                var k = ci.KeyProperty;
-                var members = ci.PersistentProperties.Where(m => !m.IsKey).ToList();
-                if (newObjects.Contains(o))
-                {
-                    var all = new[] { k }.Concat(members).ToList();
-                    var values = all.Select(m => ToStorage(m, m.GetValue(o))).ToList();
-                    store.ExecuteNonQuery("INSERT INTO [" + ci.TableName + "] (" + string.Join(", ", all.Select(m => "[" + m.MappingField + "]"))
-                        + ") VALUES (" + string.Join(", ", all.Select((m, i) => "@p" + i)) + ")", values);
-                    newObjects.Remove(o);
-                    identityMap[MapKey(ci, NormalizeKey(ci, k.GetValue(o)))] = o;
-                }
-                else
-                {
-                    if (TrackPropertiesModifications || XpoDefault.TrackPropertiesModifications)
-                        members = members.Where(m => o.modifiedMembers.Contains(m.Name)).ToList();
-                    if (members.Count > 0)
-                    {
-                        var values = members.Select(m => ToStorage(m, m.GetValue(o))).ToList();
-                        values.Add(ToStorage(k, k.GetValue(o)));
-                        store.ExecuteNonQuery("UPDATE [" + ci.TableName + "] SET " + string.Join(", ", members.Select((m, i) => "[" + m.MappingField + "] = @p" + i))
-                            + " WHERE [" + k.MappingField + "] = @p" + members.Count, values);
-                    }
-                }
-                o.ClearModified();
-            }
-            foreach (var o in toDelete)
-            {
-                var ci = o.ClassInfo;
-                store.EnsureTable(ci);
-                store.ExecuteNonQuery("DELETE FROM [" + ci.TableName + "] WHERE [" + ci.KeyProperty.MappingField + "] = @p0", new[] { ToStorage(ci.KeyProperty, ci.GetId(o)) });
-                identityMap.Remove(MapKey(ci, NormalizeKey(ci, ci.GetId(o))));
-            }
-            toSave.Clear();
-            toDelete.Clear();
-            foreach (var o in saving) o.DoSaved();
         }
 
         protected override void Dispose(bool disposing) { base.Dispose(disposing); }

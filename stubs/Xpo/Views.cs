@@ -146,7 +146,7 @@ namespace DevExpress.Xpo
         CriteriaOperator criteria, filter;
         SortingCollection sorting = new SortingCollection();
 
-        public XPView() { Properties = new ViewPropertiesCollection(this); }
+        public XPView() { Properties = new ViewPropertiesCollection(this); sorting.Changed += SortingChanged; }
         public XPView(IContainer container) : this() { if (container != null) container.Add(this); }
         public XPView(Session session, Type objType) : this() { this.session = session; ObjectType = objType; }
         public XPView(Session session, XPClassInfo objClassInfo) : this(session, objClassInfo.ClassType) { }
@@ -168,7 +168,18 @@ namespace DevExpress.Xpo
             set { Criteria = string.IsNullOrEmpty(value) ? null : CriteriaOperator.Parse(value); }
         }
         public CriteriaOperator Filter { get { return filter; } set { filter = value; Changed(); } }
-        public SortingCollection Sorting { get { return sorting; } set { sorting = value ?? new SortingCollection(); Changed(); } }
+        public SortingCollection Sorting
+        {
+            get { return sorting; }
+            set
+            {
+                sorting.Changed -= SortingChanged;
+                sorting = value ?? new SortingCollection();
+                sorting.Changed += SortingChanged;
+                Changed();
+            }
+        }
+        void SortingChanged(object sender, EventArgs e) { Changed(); }
         public int TopReturnedRecords { get; set; }
         public int SkipReturnedRecords { get; set; }
 
@@ -187,7 +198,7 @@ namespace DevExpress.Xpo
             var groups = props.Where(p => p.Group).ToList();
             if (groups.Count > 0)
             {
-                var grouped = objs.GroupBy(o => string.Join("\u0001", groups.Select(g => Convert.ToString(ExpressionEvaluator.GetPathValue(Session, o, "This") == null ? null : ev.Evaluate(o, g.Property)))));
+                var grouped = objs.GroupBy(o => string.Join("\u0001", groups.Select(g => GroupKey(ev.Evaluate(o, g.Property)))));
                 foreach (var g in grouped)
                 {
                     var items = g.ToList();
@@ -209,6 +220,12 @@ namespace DevExpress.Xpo
             var final = result.Cast<ViewRecord>().ToList();
             records.Clear();
             records.AddRange(final);
+        }
+
+        static string GroupKey(object value)
+        {
+            var pb = value as PersistentBase;
+            return Convert.ToString(pb != null ? pb.ClassInfo.GetId(pb) : value, System.Globalization.CultureInfo.InvariantCulture);
         }
 
         protected override IList Records { get { Load(); return records; } }
