@@ -45,5 +45,11 @@ Namespace vellaLix.Data
 		Refund
 		Credit
 		Quote
+		None = All
+		GLPayment = Payment
+		GLInvoice = Invoice
+		GLRefund = Refund
+		GLCredit = Credit
+		GLQuote = Quote
 	End Enum
 End Namespace

@@ -92,6 +92,24 @@ Namespace vellaLix.Data
                 SetPropertyValue("ItemInactive", fItemInactive, value)
             End Set
         End Property
+        Private fItemColour As Integer
+        Public Property ItemColour() As Integer
+            Get
+                Return fItemColour
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ItemColour", fItemColour, value)
+            End Set
+        End Property
+        Private fIsConsultation As Boolean
+        Public Property IsConsultation() As Boolean
+            Get
+                Return fIsConsultation
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsConsultation", fIsConsultation, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -121,6 +139,8 @@ Namespace vellaLix.Data
             Public Const MBSScheduleFeeFieldName As String = "MBSScheduleFee"
             Public Const DVAFeeFieldName As String = "DVAFee"
             Public Const ItemInactiveFieldName As String = "ItemInactive"
+            Public Const ItemColourFieldName As String = "ItemColour"
+            Public Const IsConsultationFieldName As String = "IsConsultation"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -170,6 +190,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property ItemInactive() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ItemInactiveFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ItemColour() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ItemColourFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsConsultation() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsConsultationFieldName))
                 End Get
             End Property
         End Class

@@ -1,0 +1,56 @@
+Imports DevExpress.Xpo
+Imports DevExpress.Xpo.DB
+Imports DevExpress.Xpo.Metadata
+Imports DevExpress.Data.Filtering
+Imports System
+Imports System.Linq
+
+Namespace vellaLix.Data
+    ''' <summary>
+    ''' Reads the rows of a database view class (the vw* classes, one per view in Views.sql):
+    ''' as an XPView over the class, or as an XPDataView filled by a SELECT of the class's
+    ''' columns from the view with a WHERE clause whose values are parameters.
+    ''' </summary>
+    Friend NotInheritable Class ViewData
+        ''' <summary>
+        ''' An XPView of every column of the view class, with the criteria, sorted by sortBy
+        ''' when given.
+        ''' </summary>
+        Friend Shared Function View(ByVal type As Type, ByVal criteria As CriteriaOperator, ByVal sortBy As String) As XPView
+            Dim uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim ci As XPClassInfo = uow.GetClassInfo(type)
+            Dim xpv As New XPView(uow, type)
+            For Each m As XPMemberInfo In ci.PersistentProperties
+                xpv.Properties.Add(New ViewProperty(m.Name, If(m.Name = sortBy, SortDirection.Ascending, SortDirection.None), "[" & m.Name & "]", False, True))
+            Next
+            xpv.Criteria = criteria
+            Return xpv
+        End Function
+
+        ''' <summary>
+        ''' The SELECT of the view class's columns from its view, followed by whereClause (which
+        ''' may name @p0, @p1 … for the values given).
+        ''' </summary>
+        Friend Shared Function Data(ByVal type As Type, ByVal whereClause As String, ByVal ParamArray values() As Object) As SelectedData
+            Dim uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim ci As XPClassInfo = uow.GetClassInfo(type)
+            Dim sql As String = "SELECT " & String.Join(", ", ci.PersistentProperties.Select(Function(m) "[" & m.MappingField & "]")) &
+                " FROM [" & ci.TableName & "] TM1 " & If(whereClause, "")
+            Return uow.ExecuteQuery(sql, New QueryParameterCollection(values.Select(Function(v) New OperandValue(v)).ToArray()))
+        End Function
+
+        Friend Shared Function DataView(ByVal type As Type, ByVal whereClause As String, ByVal ParamArray values() As Object) As XPDataView
+            Dim uow As New UOWBPA(XpoDefault.DataLayer)
+            Return New XPDataView(New ReflectionDictionary(), uow.GetClassInfo(type), Data(type, whereClause, values))
+        End Function
+
+        ''' <summary>
+        ''' A filter given as "Column = 'x'" or "WHERE Column = 'x'" (or empty) as a WHERE clause.
+        ''' </summary>
+        Friend Shared Function Where(ByVal filter As String) As String
+            If String.IsNullOrWhiteSpace(filter) Then Return ""
+            If filter.TrimStart().StartsWith("WHERE", StringComparison.OrdinalIgnoreCase) Then Return filter
+            Return "WHERE " & filter
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,121 @@
+Imports DevExpress.Xpo
+Imports System
+Imports DevExpress.Xpo.DB
+Imports DevExpress.Data.Filtering
+
+Namespace vellaLix.Data
+    ''' <summary>
+    ''' The items that have an accounting code, for account invoices.
+    ''' </summary>
+    <Persistent("vwAccountItems")>
+    Partial Public Class vwAccountItems
+        Inherits MPBaseObject
+        Private fItemGUID As Guid
+        <Key(False)>
+        Public Property ItemGUID() As Guid
+            Get
+                Return fItemGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("ItemGUID", fItemGUID, value)
+            End Set
+        End Property
+        Private fItemCode As String
+        <Size(50)>
+        Public Property ItemCode() As String
+            Get
+                Return fItemCode
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ItemCode", fItemCode, value)
+            End Set
+        End Property
+        Private fItemDescription As String
+        <Size(250)>
+        Public Property ItemDescription() As String
+            Get
+                Return fItemDescription
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ItemDescription", fItemDescription, value)
+            End Set
+        End Property
+        Private fAccountingItemCode As String
+        <Size(50)>
+        Public Property AccountingItemCode() As String
+            Get
+                Return fAccountingItemCode
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("AccountingItemCode", fAccountingItemCode, value)
+            End Set
+        End Property
+        Private fItemSellPrice As Decimal
+        Public Property ItemSellPrice() As Decimal
+            Get
+                Return fItemSellPrice
+            End Get
+            Set(ByVal value As Decimal)
+                SetPropertyValue("ItemSellPrice", fItemSellPrice, value)
+            End Set
+        End Property
+        Public Sub New(ByVal session As Session)
+            MyBase.New(session)
+        End Sub
+        Public Sub New()
+            MyBase.New(DevExpress.Xpo.Session.DefaultSession)
+        End Sub
+        Public Overrides Sub AfterConstruction()
+            MyBase.AfterConstruction()
+        End Sub
+        Public Shared Function GetData() As XPDataView
+            Return ViewData.DataView(GetType(vwAccountItems), "ORDER BY ItemCode")
+        End Function
+        Private Shared _Fields As FieldsClass
+        Public Shared Shadows ReadOnly Property Fields() As FieldsClass
+            Get
+                If ReferenceEquals(_Fields, Nothing) Then _Fields = New FieldsClass()
+                Return _Fields
+            End Get
+        End Property
+        Public Shadows Class FieldsClass
+            Inherits MPBaseObject.FieldsClass
+            Public Const ItemGUIDFieldName As String = "ItemGUID"
+            Public Const ItemCodeFieldName As String = "ItemCode"
+            Public Const ItemDescriptionFieldName As String = "ItemDescription"
+            Public Const AccountingItemCodeFieldName As String = "AccountingItemCode"
+            Public Const ItemSellPriceFieldName As String = "ItemSellPrice"
+            Public Sub New()
+                MyBase.New()
+            End Sub
+            Public Sub New(ByVal propertyName As String)
+                MyBase.New(propertyName)
+            End Sub
+            Public ReadOnly Property ItemGUID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ItemGUIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ItemCode() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ItemCodeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ItemDescription() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ItemDescriptionFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property AccountingItemCode() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(AccountingItemCodeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ItemSellPrice() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ItemSellPriceFieldName))
+                End Get
+            End Property
+        End Class
+    End Class
+End Namespace
