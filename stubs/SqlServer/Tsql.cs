@@ -245,6 +245,8 @@ sealed class Parser
                 return first != "INSERT";
             case "BEGIN":
                 return true;
+            case "IF": // DROP TABLE IF EXISTS ...
+                return p is not ("TABLE" or "VIEW" or "PROCEDURE" or "PROC" or "TRIGGER" or "INDEX" or "DATABASE" or "FUNCTION" or "SCHEMA" or "TYPE" or "USER" or "LOGIN" or "COLUMN" or "CONSTRAINT");
             default:
                 return Always.Contains(tok.Text) && !(tok.Is("CREATE") && first == "CREATE") && !(tok.Is("INSERT") && p is "ON" or "FOR" or ",");
         }
@@ -346,7 +348,8 @@ sealed class Translator
     string Virtual(string schema, string name)
     {
         string db = _s.CurrentDb.Replace("'", "''");
-        const string own = "name NOT LIKE 'sqlite!_%' ESCAPE '!' AND name NOT LIKE '!_!_%' ESCAPE '!'";
+        static string Own(string col) => $"{col} NOT LIKE 'sqlite!_%' ESCAPE '!' AND {col} NOT LIKE '!_!_%' ESCAPE '!'";
+        string own = Own("name");
         switch ((schema + "." + name).ToLowerInvariant())
         {
             case "sys.server_principals":
@@ -365,7 +368,7 @@ sealed class Translator
                 string filter = name.ToLowerInvariant() switch { "tables" => "type = 'table' AND ", "views" => "type = 'view' AND ", _ => "" };
                 if (name.Equals("procedures", StringComparison.OrdinalIgnoreCase))
                     return "(SELECT name, 'P' AS type, 'P' AS xtype, 0 AS object_id, 0 AS id FROM __procs)";
-                return $"(SELECT name, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS type, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS xtype, rowid AS object_id, rowid AS id FROM sqlite_master WHERE {filter}{own} UNION ALL SELECT name, 'P', 'P', 0, 0 FROM __procs)";
+                return $"(SELECT name, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS type, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS xtype, rowid AS object_id, rowid AS id FROM sqlite_master WHERE {filter}{own}{(filter == "" ? " UNION ALL SELECT name, 'P', 'P', 0, 0 FROM __procs" : "")})";
             case "information_schema.tables":
                 return $"(SELECT '{db}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM sqlite_master WHERE type IN ('table','view') AND {own})";
             case "information_schema.views":
@@ -375,7 +378,7 @@ sealed class Translator
                        "CASE WHEN p.\"notnull\" THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, " +
                        "CASE WHEN instr(p.type, '(') > 0 THEN lower(trim(substr(p.type, 1, instr(p.type, '(') - 1))) ELSE lower(p.type) END AS DATA_TYPE, " +
                        "CASE WHEN instr(p.type, '(') > 0 THEN CASE WHEN lower(p.type) LIKE '%(max)%' THEN -1 ELSE CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END END AS CHARACTER_MAXIMUM_LENGTH " +
-                       $"FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.{own})";
+                       $"FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND {Own("m.name")})";
             case "information_schema.routines":
                 return $"(SELECT '{db}' AS ROUTINE_CATALOG, 'dbo' AS ROUTINE_SCHEMA, name AS ROUTINE_NAME, 'PROCEDURE' AS ROUTINE_TYPE FROM __procs)";
         }
