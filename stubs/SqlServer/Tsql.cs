@@ -271,6 +271,8 @@ sealed class Translator
     {
         var t = new List<Tok>(input);
         Names(t);
+        UpdateTargets(t);
+        NestedJoins(t);
         Functions(t);
         Top(t);
         SelectAliases(t);
@@ -630,6 +632,139 @@ sealed class Translator
             }
             t.Splice(start, end - start, repl);
         }
+    }
+
+    // UPDATE t SET t.col = ... : SQLite takes the column name alone.
+    static void UpdateTargets(List<Tok> t)
+    {
+        if (t.Count == 0 || !t[0].Is("UPDATE")) return;
+        int set = t.FindIndex(x => x.Is("SET"));
+        if (set < 0) return;
+        int d = 0;
+        bool start = true;
+        for (int k = set + 1; k < t.Count; k++)
+        {
+            if (t[k].IsOp("(")) d++;
+            else if (t[k].IsOp(")")) d--;
+            if (d != 0) { start = false; continue; }
+            if (t[k].Is("WHERE") || t[k].Is("FROM")) break;
+            if (start && k + 3 < t.Count && t[k].IsName && t[k + 1].IsOp(".") && t[k + 2].IsName && t[k + 3].IsOp("="))
+                t.RemoveRange(k, 2);
+            start = t[k].IsOp(",");
+        }
+    }
+
+    static readonly HashSet<string> JoinWords = new(StringComparer.OrdinalIgnoreCase) { "LEFT", "RIGHT", "FULL", "INNER", "CROSS", "JOIN", "OUTER" };
+    static readonly HashSet<string> FromEnd = new(StringComparer.OrdinalIgnoreCase) { "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "LIMIT", "FOR", "OPTION" };
+
+    // T-SQL's nested joins (A JOIN B JOIN C ON c1 ON c2: each ON closes the latest open JOIN) get the
+    // parentheses SQLite needs: A JOIN (B JOIN C ON c1) ON c2.
+    static void NestedJoins(List<Tok> t)
+    {
+        for (int k = 0; k < t.Count; k++)
+        {
+            if (!t[k].Is("FROM")) continue;
+            int d = 0, end = k + 1;
+            for (; end < t.Count; end++)
+            {
+                if (t[end].IsOp("(")) d++;
+                else if (t[end].IsOp(")")) { if (d == 0) break; d--; }
+                else if (d == 0 && (FromEnd.Contains(t[end].Text) && t[end].Kind == TokKind.Word || t[end].IsOp(";"))) break;
+            }
+            var clause = t.GetRange(k + 1, end - k - 1);
+            if (!IsNested(clause)) continue;
+            int pos = 0;
+            var r = JoinChain(clause, ref pos, false);
+            if (pos != clause.Count) continue;
+            t.Splice(k + 1, end - k - 1, r);
+        }
+    }
+
+    static bool IsJoinAt(List<Tok> c, int i) => i < c.Count && c[i].Kind == TokKind.Word && JoinWords.Contains(c[i].Text);
+
+    // A join operator that follows a table without an ON in between.
+    static bool IsNested(List<Tok> c)
+    {
+        int d = 0, open = 0;
+        for (int i = 0; i < c.Count; i++)
+        {
+            if (c[i].IsOp("(")) d++;
+            else if (c[i].IsOp(")")) d--;
+            if (d != 0) continue;
+            if (c[i].Is("JOIN") && !(i > 0 && c[i - 1].Is("CROSS"))) { open++; if (open > 1) return true; }
+            if (c[i].Is("ON")) open--;
+        }
+        return false;
+    }
+
+    static List<Tok> Primary(List<Tok> c, ref int i)
+    {
+        var r = new List<Tok>();
+        if (c[i].IsOp("(")) { int e = Close(c, i); r.AddRange(c.GetRange(i, e - i + 1)); i = e + 1; }
+        else
+        {
+            r.Add(c[i++]);
+            while (i + 1 < c.Count && c[i].IsOp(".")) { r.Add(c[i]); r.Add(c[i + 1]); i += 2; }
+            if (i < c.Count && c[i].IsOp("(")) { int e = Close(c, i); r.AddRange(c.GetRange(i, e - i + 1)); i = e + 1; }
+        }
+        if (i < c.Count && c[i].Is("AS")) r.Add(c[i++]);
+        if (i < c.Count && (c[i].Kind == TokKind.QId || c[i].Kind == TokKind.Word && !JoinWords.Contains(c[i].Text) && !c[i].Is("ON"))) r.Add(c[i++]);
+        return r;
+    }
+
+    static List<Tok> JoinOp(List<Tok> c, ref int i)
+    {
+        var r = new List<Tok>();
+        while (i < c.Count && !c[i].Is("JOIN")) r.Add(c[i++]);
+        r.Add(c[i++]);
+        return r;
+    }
+
+    static List<Tok> Condition(List<Tok> c, ref int i)
+    {
+        var r = new List<Tok>();
+        int d = 0;
+        for (; i < c.Count; i++)
+        {
+            if (c[i].IsOp("(")) d++;
+            else if (c[i].IsOp(")")) d--;
+            if (d == 0 && (IsJoinAt(c, i) || c[i].Is("ON") || c[i].IsOp(","))) break;
+            r.Add(c[i]);
+        }
+        return r;
+    }
+
+    // nested: the right side of a JOIN, which takes further joins until an ON that is not its own.
+    static List<Tok> JoinChain(List<Tok> c, ref int i, bool nested)
+    {
+        var left = Primary(c, ref i);
+        while (i < c.Count && (IsJoinAt(c, i) || (!nested && c[i].IsOp(","))))
+        {
+            if (c[i].IsOp(",")) { left.Add(c[i++]); left.AddRange(Primary(c, ref i)); continue; }
+            var op = JoinOp(c, ref i);
+            bool cross = op[0].Is("CROSS");
+            var right = cross ? Primary(c, ref i) : JoinChain(c, ref i, true);
+            left.AddRange(op);
+            if (HasJoin(right)) { left.Add(Tok.O("(")); left.AddRange(right); left.Add(Tok.O(")")); }
+            else left.AddRange(right);
+            if (cross) continue;
+            if (i >= c.Count || !c[i].Is("ON")) return left; // unbalanced: left to SQLite as it is
+            left.Add(c[i++]);
+            left.AddRange(Condition(c, ref i));
+        }
+        return left;
+    }
+
+    static bool HasJoin(List<Tok> t)
+    {
+        int d = 0;
+        foreach (var x in t)
+        {
+            if (x.IsOp("(")) d++;
+            else if (x.IsOp(")")) d--;
+            else if (d == 0 && x.Is("JOIN")) return true;
+        }
+        return false;
     }
 
     static bool OperandEnd(Tok x) =>
