@@ -245,6 +245,8 @@ sealed class Parser
                 return first != "INSERT";
             case "BEGIN":
                 return true;
+            case "IF": // DROP TABLE IF EXISTS ...
+                return p is not ("TABLE" or "VIEW" or "PROCEDURE" or "PROC" or "TRIGGER" or "INDEX" or "DATABASE" or "FUNCTION" or "SCHEMA" or "TYPE" or "USER" or "LOGIN" or "COLUMN" or "CONSTRAINT");
             default:
                 return Always.Contains(tok.Text) && !(tok.Is("CREATE") && first == "CREATE") && !(tok.Is("INSERT") && p is "ON" or "FOR" or ",");
         }
@@ -269,6 +271,8 @@ sealed class Translator
     {
         var t = new List<Tok>(input);
         Names(t);
+        UpdateTargets(t);
+        NestedJoins(t);
         Functions(t);
         Top(t);
         SelectAliases(t);
@@ -346,7 +350,8 @@ sealed class Translator
     string Virtual(string schema, string name)
     {
         string db = _s.CurrentDb.Replace("'", "''");
-        const string own = "name NOT LIKE 'sqlite!_%' ESCAPE '!' AND name NOT LIKE '!_!_%' ESCAPE '!'";
+        static string Own(string col) => $"{col} NOT LIKE 'sqlite!_%' ESCAPE '!' AND {col} NOT LIKE '!_!_%' ESCAPE '!'";
+        string own = Own("name");
         switch ((schema + "." + name).ToLowerInvariant())
         {
             case "sys.server_principals":
@@ -365,7 +370,7 @@ sealed class Translator
                 string filter = name.ToLowerInvariant() switch { "tables" => "type = 'table' AND ", "views" => "type = 'view' AND ", _ => "" };
                 if (name.Equals("procedures", StringComparison.OrdinalIgnoreCase))
                     return "(SELECT name, 'P' AS type, 'P' AS xtype, 0 AS object_id, 0 AS id FROM __procs)";
-                return $"(SELECT name, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS type, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS xtype, rowid AS object_id, rowid AS id FROM sqlite_master WHERE {filter}{own} UNION ALL SELECT name, 'P', 'P', 0, 0 FROM __procs)";
+                return $"(SELECT name, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS type, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'IX' END AS xtype, rowid AS object_id, rowid AS id FROM sqlite_master WHERE {filter}{own}{(filter == "" ? " UNION ALL SELECT name, 'P', 'P', 0, 0 FROM __procs" : "")})";
             case "information_schema.tables":
                 return $"(SELECT '{db}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM sqlite_master WHERE type IN ('table','view') AND {own})";
             case "information_schema.views":
@@ -375,7 +380,7 @@ sealed class Translator
                        "CASE WHEN p.\"notnull\" THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, " +
                        "CASE WHEN instr(p.type, '(') > 0 THEN lower(trim(substr(p.type, 1, instr(p.type, '(') - 1))) ELSE lower(p.type) END AS DATA_TYPE, " +
                        "CASE WHEN instr(p.type, '(') > 0 THEN CASE WHEN lower(p.type) LIKE '%(max)%' THEN -1 ELSE CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END END AS CHARACTER_MAXIMUM_LENGTH " +
-                       $"FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.{own})";
+                       $"FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND {Own("m.name")})";
             case "information_schema.routines":
                 return $"(SELECT '{db}' AS ROUTINE_CATALOG, 'dbo' AS ROUTINE_SCHEMA, name AS ROUTINE_NAME, 'PROCEDURE' AS ROUTINE_TYPE FROM __procs)";
         }
@@ -627,6 +632,139 @@ sealed class Translator
             }
             t.Splice(start, end - start, repl);
         }
+    }
+
+    // UPDATE t SET t.col = ... : SQLite takes the column name alone.
+    static void UpdateTargets(List<Tok> t)
+    {
+        if (t.Count == 0 || !t[0].Is("UPDATE")) return;
+        int set = t.FindIndex(x => x.Is("SET"));
+        if (set < 0) return;
+        int d = 0;
+        bool start = true;
+        for (int k = set + 1; k < t.Count; k++)
+        {
+            if (t[k].IsOp("(")) d++;
+            else if (t[k].IsOp(")")) d--;
+            if (d != 0) { start = false; continue; }
+            if (t[k].Is("WHERE") || t[k].Is("FROM")) break;
+            if (start && k + 3 < t.Count && t[k].IsName && t[k + 1].IsOp(".") && t[k + 2].IsName && t[k + 3].IsOp("="))
+                t.RemoveRange(k, 2);
+            start = t[k].IsOp(",");
+        }
+    }
+
+    static readonly HashSet<string> JoinWords = new(StringComparer.OrdinalIgnoreCase) { "LEFT", "RIGHT", "FULL", "INNER", "CROSS", "JOIN", "OUTER" };
+    static readonly HashSet<string> FromEnd = new(StringComparer.OrdinalIgnoreCase) { "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "LIMIT", "FOR", "OPTION" };
+
+    // T-SQL's nested joins (A JOIN B JOIN C ON c1 ON c2: each ON closes the latest open JOIN) get the
+    // parentheses SQLite needs: A JOIN (B JOIN C ON c1) ON c2.
+    static void NestedJoins(List<Tok> t)
+    {
+        for (int k = 0; k < t.Count; k++)
+        {
+            if (!t[k].Is("FROM")) continue;
+            int d = 0, end = k + 1;
+            for (; end < t.Count; end++)
+            {
+                if (t[end].IsOp("(")) d++;
+                else if (t[end].IsOp(")")) { if (d == 0) break; d--; }
+                else if (d == 0 && (FromEnd.Contains(t[end].Text) && t[end].Kind == TokKind.Word || t[end].IsOp(";"))) break;
+            }
+            var clause = t.GetRange(k + 1, end - k - 1);
+            if (!IsNested(clause)) continue;
+            int pos = 0;
+            var r = JoinChain(clause, ref pos, false);
+            if (pos != clause.Count) continue;
+            t.Splice(k + 1, end - k - 1, r);
+        }
+    }
+
+    static bool IsJoinAt(List<Tok> c, int i) => i < c.Count && c[i].Kind == TokKind.Word && JoinWords.Contains(c[i].Text);
+
+    // A join operator that follows a table without an ON in between.
+    static bool IsNested(List<Tok> c)
+    {
+        int d = 0, open = 0;
+        for (int i = 0; i < c.Count; i++)
+        {
+            if (c[i].IsOp("(")) d++;
+            else if (c[i].IsOp(")")) d--;
+            if (d != 0) continue;
+            if (c[i].Is("JOIN") && !(i > 0 && c[i - 1].Is("CROSS"))) { open++; if (open > 1) return true; }
+            if (c[i].Is("ON")) open--;
+        }
+        return false;
+    }
+
+    static List<Tok> Primary(List<Tok> c, ref int i)
+    {
+        var r = new List<Tok>();
+        if (c[i].IsOp("(")) { int e = Close(c, i); r.AddRange(c.GetRange(i, e - i + 1)); i = e + 1; }
+        else
+        {
+            r.Add(c[i++]);
+            while (i + 1 < c.Count && c[i].IsOp(".")) { r.Add(c[i]); r.Add(c[i + 1]); i += 2; }
+            if (i < c.Count && c[i].IsOp("(")) { int e = Close(c, i); r.AddRange(c.GetRange(i, e - i + 1)); i = e + 1; }
+        }
+        if (i < c.Count && c[i].Is("AS")) r.Add(c[i++]);
+        if (i < c.Count && (c[i].Kind == TokKind.QId || c[i].Kind == TokKind.Word && !JoinWords.Contains(c[i].Text) && !c[i].Is("ON"))) r.Add(c[i++]);
+        return r;
+    }
+
+    static List<Tok> JoinOp(List<Tok> c, ref int i)
+    {
+        var r = new List<Tok>();
+        while (i < c.Count && !c[i].Is("JOIN")) r.Add(c[i++]);
+        r.Add(c[i++]);
+        return r;
+    }
+
+    static List<Tok> Condition(List<Tok> c, ref int i)
+    {
+        var r = new List<Tok>();
+        int d = 0;
+        for (; i < c.Count; i++)
+        {
+            if (c[i].IsOp("(")) d++;
+            else if (c[i].IsOp(")")) d--;
+            if (d == 0 && (IsJoinAt(c, i) || c[i].Is("ON") || c[i].IsOp(","))) break;
+            r.Add(c[i]);
+        }
+        return r;
+    }
+
+    // nested: the right side of a JOIN, which takes further joins until an ON that is not its own.
+    static List<Tok> JoinChain(List<Tok> c, ref int i, bool nested)
+    {
+        var left = Primary(c, ref i);
+        while (i < c.Count && (IsJoinAt(c, i) || (!nested && c[i].IsOp(","))))
+        {
+            if (c[i].IsOp(",")) { left.Add(c[i++]); left.AddRange(Primary(c, ref i)); continue; }
+            var op = JoinOp(c, ref i);
+            bool cross = op[0].Is("CROSS");
+            var right = cross ? Primary(c, ref i) : JoinChain(c, ref i, true);
+            left.AddRange(op);
+            if (HasJoin(right)) { left.Add(Tok.O("(")); left.AddRange(right); left.Add(Tok.O(")")); }
+            else left.AddRange(right);
+            if (cross) continue;
+            if (i >= c.Count || !c[i].Is("ON")) return left; // unbalanced: left to SQLite as it is
+            left.Add(c[i++]);
+            left.AddRange(Condition(c, ref i));
+        }
+        return left;
+    }
+
+    static bool HasJoin(List<Tok> t)
+    {
+        int d = 0;
+        foreach (var x in t)
+        {
+            if (x.IsOp("(")) d++;
+            else if (x.IsOp(")")) d--;
+            else if (d == 0 && x.Is("JOIN")) return true;
+        }
+        return false;
     }
 
     static bool OperandEnd(Tok x) =>
