@@ -7,14 +7,14 @@ Namespace vellaLix.Data
     <Persistent("MaintenanceItems")>
     Partial Public Class MaintenanceItems
         Inherits MPBaseObject
-        Private fMaintenanceItemsGUID As Guid
-        <Key(False)>
-        Public Property MaintenanceItemsGUID() As Guid
+        Private fMaintenanceItemID As Integer
+        <Key(True)>
+        Public Property MaintenanceItemID() As Integer
             Get
-                Return fMaintenanceItemsGUID
+                Return fMaintenanceItemID
             End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("MaintenanceItemsGUID", fMaintenanceItemsGUID, value)
+            Set(ByVal value As Integer)
+                SetPropertyValue("MaintenanceItemID", fMaintenanceItemID, value)
             End Set
         End Property
         Private fAppComponent As String
@@ -38,7 +38,7 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fMaintenanceItemDescriptionLong As String
-        <Size(SizeAttribute.Unlimited)>
+        <Size(255)>
         Public Property MaintenanceItemDescriptionLong() As String
             Get
                 Return fMaintenanceItemDescriptionLong
@@ -64,8 +64,6 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
-            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
-            MaintenanceItemsGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -76,7 +74,7 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const MaintenanceItemsGUIDFieldName As String = "MaintenanceItemsGUID"
+            Public Const MaintenanceItemIDFieldName As String = "MaintenanceItemID"
             Public Const AppComponentFieldName As String = "AppComponent"
             Public Const MaintenanceItemDescriptionFieldName As String = "MaintenanceItemDescription"
             Public Const MaintenanceItemDescriptionLongFieldName As String = "MaintenanceItemDescriptionLong"
@@ -87,9 +85,9 @@ Namespace vellaLix.Data
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property MaintenanceItemsGUID() As OperandProperty
+            Public ReadOnly Property MaintenanceItemID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(MaintenanceItemsGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(MaintenanceItemIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property AppComponent() As OperandProperty
