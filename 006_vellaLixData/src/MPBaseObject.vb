@@ -27,7 +27,9 @@ Namespace vellaLix.Data
             Public Property Value As Object
         End Class
 
-        Private ReadOnly _changes As New List(Of Change)
+        ' Made on first use: AfterConstruction (which sets new objects' keys) runs inside the base
+        ' constructor, before this class's field initialisers.
+        Private _changes As List(Of Change)
 
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
@@ -39,6 +41,7 @@ Namespace vellaLix.Data
         ''' </summary>
         Public ReadOnly Property Changes As List(Of Change)
             Get
+                If _changes Is Nothing Then _changes = New List(Of Change)
                 Return _changes
             End Get
         End Property
@@ -46,9 +49,9 @@ Namespace vellaLix.Data
         Protected Overrides Sub OnChanged(ByVal propertyName As String, ByVal oldValue As Object, ByVal newValue As Object)
             MyBase.OnChanged(propertyName, oldValue, newValue)
             If IsLoading Then Return
-            Dim existing As Change = _changes.Find(Function(c) c.PropertyName = propertyName)
+            Dim existing As Change = Changes.Find(Function(c) c.PropertyName = propertyName)
             If existing Is Nothing Then
-                _changes.Add(New Change(propertyName, oldValue, newValue))
+                Changes.Add(New Change(propertyName, oldValue, newValue))
             Else
                 existing.Value = newValue
             End If
@@ -56,7 +59,7 @@ Namespace vellaLix.Data
 
         Protected Overrides Sub OnSaved()
             MyBase.OnSaved()
-            _changes.Clear()
+            Changes.Clear()
         End Sub
 
         Public Shadows Class FieldsClass

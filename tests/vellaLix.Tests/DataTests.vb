@@ -1,0 +1,124 @@
+Imports CalteBex
+Imports DevExpress.Data.Filtering
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+
+' vellaLix.Data's persistent classes, kept by the XPO stand-in in a database of the SQL Server
+' stand-in, reached as the program's start does (Config.GetXPOConn, SchemaOnly).
+Public Class DataTests
+
+    Private Shared Sub UseNewDatabase(dbName As String)
+        TestDatabase.CreateDatabase(dbName)
+        XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DevExpress.Xpo.DB.AutoCreateOption.SchemaOnly)
+        PermissionsManager.CurrentUser = Nothing
+    End Sub
+
+    Private Shared Function NewClient(uow As UnitOfWork, first As String, last As String) As Client
+        Return New Client(uow) With {.FirstName = first, .LastName = last, .ClientEntryTypeID = CEntryType.CurrentClient}
+    End Function
+
+    <Fact>
+    Public Sub ClientWithAddressAndPhoneIsReadBack()
+        UseNewDatabase("vellaLixTestDataClient")
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim mobile As New PhoneType(uow) With {.PhoneType_ = "Mobile", .IsMobilePhoneType = True}
+            Dim pc As New Postcode(uow) With {.Postcode_ = "2000", .Suburb = "Sydney", .StateRegion = New StateRegion(uow) With {.StateRegion = "NSW"}}
+            Dim c = NewClient(uow, "Ann", "Lee")
+            c.Addresses.Add(New Address(uow) With {.AddressLine1 = "1 Bay St", .Postcode = pc, .PrimaryAddress = True})
+            c.PhoneNumbers.Add(New Phone(uow) With {.PhoneNo = "0400 000 001", .PhoneType = mobile})
+            id = c.ClientGUID
+            uow.CommitChanges()
+        End Using
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim c = uow.GetObjectByKey(Of Client)(id)
+            Assert.Equal("Ann Lee", c.ClientFirstLastName)
+            Assert.Equal("Lee, Ann", c.ClientLastFirstName)
+            Assert.Equal("1 Bay St, Sydney NSW 2000", c.HomeAddress_SingleLine)
+            Assert.Equal("0400 000 001", c.MobilePhoneNumbers)
+            Assert.Same(c, c.PhoneNumbers(0).Client)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AppointmentOfClientIsFoundByDate()
+        UseNewDatabase("vellaLixTestDataAppt")
+        Dim day As New Date(2026, 3, 2)
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim c = NewClient(uow, "Bo", "Tan")
+            Dim a As New Appointments(uow) With {.Client = c, .PractitionerID = 1, .AppointmentDate = day,
+                .AppointmentStartTime = day.AddHours(9), .AppointmentEndTime = day.AddHours(10)}
+            id = a.AppointmentGUID
+            uow.CommitChanges()
+        End Using
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim found As New XPCollection(Of Appointments)(uow, Appointments.Fields.AppointmentDate = New OperandValue(day))
+            Assert.Equal(1, found.Count)
+            Assert.Equal(id, found(0).AppointmentGUID)
+            Assert.Equal("Bo Tan", found(0).Client.ClientFirstLastName)
+        End Using
+        Assert.Equal(day, Utils.GetAppointmentDate(id))
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceTotalsComeFromItemsAndPayments()
+        UseNewDatabase("vellaLixTestDataInvoice")
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim c = NewClient(uow, "Cy", "Ng")
+            Dim inv As New GeneralLedger(uow) With {.Client = c, .GLTransactionTypeID = TransactionType.Invoice, .GLTransactionDateTime = Now}
+            inv.InvoicesItems.Add(New InvoicesItems(uow) With {.InvoiceItemCode = "C1", .InvoiceItemSellPrice = 100, .ItemDiscount = 10, .ItemGSTAmount = 9, .ItemQuantity = 2})
+            inv.InvoicesItems.Add(New InvoicesItems(uow) With {.InvoiceItemCode = "C2", .InvoiceItemSellPrice = 50, .ItemQuantity = 1})
+            Dim pay As New GeneralLedger(uow) With {.Client = c, .GLTransactionTypeID = TransactionType.Payment, .GLAmount = 60}
+            Dim alloc As New GeneralLedgerPayment(uow) With {.GLGUID = pay, .GLPaymentForGLGUID = inv, .AmountPaid = 60}
+            id = inv.GLGUID
+            uow.CommitChanges()
+        End Using
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim inv = uow.GetObjectByKey(Of GeneralLedger)(id)
+            Assert.Equal(2, inv.InvoicesItems.Count)
+            Assert.Equal(248D, inv.InvoiceGrandTotal)
+            Assert.Equal(188D, inv.InvoiceBalanceOwing)
+            Assert.Equal(188D, inv.Client.BalanceOwing)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HasPermissionAnswersFromTheUsersRole()
+        UseNewDatabase("vellaLixTestDataPermission")
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim reception As New Role(uow) With {.Role = "Reception"}
+            Dim refunds As New Permissions(uow) With {.ID = Permission.CanIssueRefunds, .PermissionName = "Issue refunds"}
+            Dim invoices As New Permissions(uow) With {.ID = Permission.EditInvoices, .PermissionName = "Edit invoices"}
+            reception.RolePermissions.Add(New RolePermissions(uow) With {.Permissions = refunds, .Permitted = True})
+            reception.RolePermissions.Add(New RolePermissions(uow) With {.Permissions = invoices, .Permitted = False})
+            uow.CommitChanges()
+            Dim u As New Users(uow) With {.UserFirstName = "Di", .UserLastName = "Ho", .RoleID = reception.RoleID, .UserEnabled = True}
+            uow.CommitChanges()
+            Assert.False(PermissionsManager.HasPermission(Permission.CanIssueRefunds))
+            PermissionsManager.CurrentUser = u
+        End Using
+        Assert.True(PermissionsManager.HasPermission(Permission.CanIssueRefunds))
+        Assert.False(PermissionsManager.HasPermission(Permission.EditInvoices))
+        Assert.False(PermissionsManager.HasPermission(Permission.UserAdmin))
+    End Sub
+
+    <Fact>
+    Public Sub ClientListHoldsOnlyClientsTheUserHasAccessTo()
+        UseNewDatabase("vellaLixTestDataAccess")
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim u As New Users(uow) With {.UserFirstName = "Ed", .UserLastName = "Fox", .RoleID = 9}
+            Dim seen = NewClient(uow, "Fay", "Go")
+            NewClient(uow, "Gus", "Hu")
+            uow.CommitChanges()
+            seen.ClientAccess.Add(New ClientAccess(uow) With {.User = u, .Demographics = 1})
+            uow.CommitChanges()
+            PermissionsManager.CurrentUser = u
+            Dim list = PermissionsManager.ClientList(False, False, False, False, False)
+            Assert.Equal({"Fay Go"}, list.Select(Function(c) c.ClientFirstLastName).ToArray())
+            Assert.True(PermissionsManager.CanAccessClient(seen.ClientGUID))
+        End Using
+    End Sub
+
+End Class
