@@ -21,7 +21,7 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fClient As Client
-        <Persistent("ClientGUID")>
+        <Association("Client-Appointments"), Persistent("ClientGUID")>
         Public Property Client() As Client
             Get
                 Return fClient

@@ -55,6 +55,15 @@ Namespace vellaLix.Data
                 SetPropertyValue("CalendarBackColour", fCalendarBackColour, value)
             End Set
         End Property
+        Private fCalendarReadOnly As Boolean
+        Public Property CalendarReadOnly() As Boolean
+            Get
+                Return fCalendarReadOnly
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("CalendarReadOnly", fCalendarReadOnly, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -80,6 +89,7 @@ Namespace vellaLix.Data
             Public Const PractitionerFieldName As String = "Practitioner"
             Public Const ShowCalendarFieldName As String = "ShowCalendar"
             Public Const CalendarBackColourFieldName As String = "CalendarBackColour"
+            Public Const CalendarReadOnlyFieldName As String = "CalendarReadOnly"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -109,6 +119,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property CalendarBackColour() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(CalendarBackColourFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property CalendarReadOnly() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(CalendarReadOnlyFieldName))
                 End Get
             End Property
         End Class

@@ -43,21 +43,24 @@ Namespace vellaLix.Data
         End Function
 
         ''' <summary>
-        ''' The health identifier marked current, or Nothing when the client has none.
-        ''' </summary>
-        Public Function CurrentHealthIdentifier() As ClientHealthIdentifier
-            Return ClientHealthIdentifier.FirstOrDefault(Function(h) h.IsCurrent)
-        End Function
-
-        ''' <summary>
         ''' The client's mobile numbers (phones whose type is a mobile type), comma separated.
         ''' </summary>
         <NonPersistent()>
         Public ReadOnly Property MobilePhoneNumbers() As String
             Get
-                Return String.Join(",", PhoneNumbers.Where(Function(p) p.PhoneType IsNot Nothing AndAlso p.PhoneType.IsMobilePhoneType AndAlso Not String.IsNullOrEmpty(p.PhoneNo)).Select(Function(p) p.PhoneNo))
+                Return String.Join(",", Phones.Where(Function(p) p.PhoneType IsNot Nothing AndAlso p.PhoneType.IsMobilePhoneType AndAlso Not String.IsNullOrEmpty(p.PhoneNo)).Select(Function(p) p.PhoneNo))
             End Get
         End Property
+
+        ''' <summary>
+        ''' The client's phone numbers as "type: number", the primary one first: one per line for
+        ''' a tooltip, else on one line separated by commas.
+        ''' </summary>
+        Public Function PhoneNumbers(ByVal isTooltip As Boolean) As String
+            Dim entries = Phones.Where(Function(p) Not String.IsNullOrEmpty(p.PhoneNo)).OrderByDescending(Function(p) p.PrimaryPhone).Select(
+                Function(p) If(p.PhoneType Is Nothing OrElse String.IsNullOrEmpty(p.PhoneType.PhoneType_), p.PhoneNo, p.PhoneType.PhoneType_ & ": " & p.PhoneNo))
+            Return String.Join(If(isTooltip, vbCrLf, ", "), entries)
+        End Function
 
         ''' <summary>
         ''' The home address: the primary address, or else the first one. Nothing when the client

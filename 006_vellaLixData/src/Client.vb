@@ -420,16 +420,99 @@ Namespace vellaLix.Data
                 SetPropertyValue("ClientCreated", fClientCreated, value)
             End Set
         End Property
+        Private fClientCreatedBy As Integer
+        Public Property ClientCreatedBy() As Integer
+            Get
+                Return fClientCreatedBy
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ClientCreatedBy", fClientCreatedBy, value)
+            End Set
+        End Property
+        Private fClientLastUpdated As DateTime
+        Public Property ClientLastUpdated() As DateTime
+            Get
+                Return fClientLastUpdated
+            End Get
+            Set(ByVal value As DateTime)
+                SetPropertyValue("ClientLastUpdated", fClientLastUpdated, value)
+            End Set
+        End Property
+        Private fClientLastUpdatedBy As Integer
+        Public Property ClientLastUpdatedBy() As Integer
+            Get
+                Return fClientLastUpdatedBy
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ClientLastUpdatedBy", fClientLastUpdatedBy, value)
+            End Set
+        End Property
+        Private fDeceased As Boolean
+        Public Property Deceased() As Boolean
+            Get
+                Return fDeceased
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("Deceased", fDeceased, value)
+            End Set
+        End Property
+        Private fNDISNumber As String
+        <Size(50)>
+        Public Property NDISNumber() As String
+            Get
+                Return fNDISNumber
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("NDISNumber", fNDISNumber, value)
+            End Set
+        End Property
+        Private fDVACardTypeExpanded As String
+        <Size(50)>
+        Public Property DVACardTypeExpanded() As String
+            Get
+                Return fDVACardTypeExpanded
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("DVACardTypeExpanded", fDVACardTypeExpanded, value)
+            End Set
+        End Property
+        Private fPreferredPaymentType As Guid
+        Public Property PreferredPaymentType() As Guid
+            Get
+                Return fPreferredPaymentType
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("PreferredPaymentType", fPreferredPaymentType, value)
+            End Set
+        End Property
         <Association("Client-Addresses")>
         Public ReadOnly Property Addresses() As XPCollection(Of Address)
             Get
                 Return GetCollection(Of Address)("Addresses")
             End Get
         End Property
-        <Association("Client-PhoneNumbers")>
-        Public ReadOnly Property PhoneNumbers() As XPCollection(Of Phone)
+        <Association("Client-Phones")>
+        Public ReadOnly Property Phones() As XPCollection(Of Phone)
             Get
-                Return GetCollection(Of Phone)("PhoneNumbers")
+                Return GetCollection(Of Phone)("Phones")
+            End Get
+        End Property
+        <Association("Client-Appointments")>
+        Public ReadOnly Property Appointments() As XPCollection(Of Appointments)
+            Get
+                Return GetCollection(Of Appointments)("Appointments")
+            End Get
+        End Property
+        <Association("Client-Task")>
+        Public ReadOnly Property Task() As XPCollection(Of Task)
+            Get
+                Return GetCollection(Of Task)("Task")
+            End Get
+        End Property
+        <Association("Client-Segments")>
+        Public ReadOnly Property Segments() As XPCollection(Of ClientSegment)
+            Get
+                Return GetCollection(Of ClientSegment)("Segments")
             End Get
         End Property
         <Association("Client-Emails")>
@@ -520,12 +603,24 @@ Namespace vellaLix.Data
             Public Const LockedByUserIDFieldName As String = "LockedByUserID"
             Public Const LockedDateTimeFieldName As String = "LockedDateTime"
             Public Const ClientCreatedFieldName As String = "ClientCreated"
+            Public Const ClientCreatedByFieldName As String = "ClientCreatedBy"
+            Public Const ClientLastUpdatedFieldName As String = "ClientLastUpdated"
+            Public Const ClientLastUpdatedByFieldName As String = "ClientLastUpdatedBy"
+            Public Const DeceasedFieldName As String = "Deceased"
+            Public Const NDISNumberFieldName As String = "NDISNumber"
+            Public Const DVACardTypeExpandedFieldName As String = "DVACardTypeExpanded"
+            Public Const PreferredPaymentTypeFieldName As String = "PreferredPaymentType"
             Public Const AddressesFieldName As String = "Addresses"
-            Public Const PhoneNumbersFieldName As String = "PhoneNumbers"
+            Public Const PhonesFieldName As String = "Phones"
+            Public Const AppointmentsFieldName As String = "Appointments"
+            Public Const TaskFieldName As String = "Task"
+            Public Const SegmentsFieldName As String = "Segments"
             Public Const EmailsFieldName As String = "Emails"
             Public Const ReferralsFieldName As String = "Referrals"
             Public Const ClientHealthIdentifierFieldName As String = "ClientHealthIdentifier"
             Public Const ClientAccessFieldName As String = "ClientAccess"
+            Public Const ClientFirstLastNameFieldName As String = "ClientFirstLastName"
+            Public Const ClientLastFirstNameFieldName As String = "ClientLastFirstName"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -752,14 +847,64 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ClientCreatedFieldName))
                 End Get
             End Property
+            Public ReadOnly Property ClientCreatedBy() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientCreatedByFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClientLastUpdated() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientLastUpdatedFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClientLastUpdatedBy() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientLastUpdatedByFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Deceased() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(DeceasedFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property NDISNumber() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(NDISNumberFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property DVACardTypeExpanded() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(DVACardTypeExpandedFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property PreferredPaymentType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(PreferredPaymentTypeFieldName))
+                End Get
+            End Property
             Public ReadOnly Property Addresses() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(AddressesFieldName))
                 End Get
             End Property
-            Public ReadOnly Property PhoneNumbers() As OperandProperty
+            Public ReadOnly Property Phones() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(PhoneNumbersFieldName))
+                    Return New OperandProperty(GetNestedName(PhonesFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Appointments() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(AppointmentsFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Task() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(TaskFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Segments() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SegmentsFieldName))
                 End Get
             End Property
             Public ReadOnly Property Emails() As OperandProperty
@@ -780,6 +925,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property ClientAccess() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ClientAccessFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClientFirstLastName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientFirstLastNameFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClientLastFirstName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientLastFirstNameFieldName))
                 End Get
             End Property
         End Class

@@ -7,9 +7,9 @@ Imports System.Linq
 Namespace vellaLix.Data
     ''' <summary>
     ''' Keeps ClientAccess rows (one per user and client) in line with the users' roles. A role
-    ''' that may see all clients gets full access (1) to demographics, history, consultations and
-    ''' documents of every client; other roles get access only to the clients whose practitioner
-    ''' the user is. Rows marked ManualUpdate can be left alone.
+    ''' that may see all clients gets full access to demographics, history, consultations and
+    ''' documents of every client; other roles get full access only to the clients whose
+    ''' practitioner the user is, and none to the rest. Rows marked ManualUpdate can be left alone.
     ''' </summary>
     Public Class ClientAccessHelper
         Public Class ClientAccessResults
@@ -34,8 +34,8 @@ Namespace vellaLix.Data
         End Function
 
         Private Shared Function DefaultLevel(ByVal seesAll As Boolean, ByVal user As Users, ByVal client As Client) As Integer
-            If seesAll OrElse (client IsNot Nothing AndAlso client.ClientPractitionerID = user.UserID) Then Return 1
-            Return 0
+            If seesAll OrElse (client IsNot Nothing AndAlso client.ClientPractitionerID = user.UserID) Then Return ClientAccess.SecurityLevels.FullAccess
+            Return ClientAccess.SecurityLevels.NoAccess
         End Function
 
         ''' <summary>

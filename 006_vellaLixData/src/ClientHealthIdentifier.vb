@@ -37,23 +37,21 @@ Namespace vellaLix.Data
                 SetPropertyValue("HealthIdentifier", fHealthIdentifier, value)
             End Set
         End Property
-        Private fNumberStatus As String
-        <Size(20)>
-        Public Property NumberStatus() As String
+        Private fNumberStatus As Integer
+        Public Property NumberStatus() As Integer
             Get
                 Return fNumberStatus
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 SetPropertyValue("NumberStatus", fNumberStatus, value)
             End Set
         End Property
-        Private fRecordStatus As String
-        <Size(20)>
-        Public Property RecordStatus() As String
+        Private fRecordStatus As Integer
+        Public Property RecordStatus() As Integer
             Get
                 Return fRecordStatus
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Integer)
                 SetPropertyValue("RecordStatus", fRecordStatus, value)
             End Set
         End Property

@@ -18,7 +18,7 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fClient As Client
-        <Persistent("ClientGUID")>
+        <Association("Client-Segments"), Persistent("ClientGUID")>
         Public Property Client() As Client
             Get
                 Return fClient

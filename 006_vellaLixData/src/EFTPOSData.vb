@@ -8,13 +8,33 @@ Namespace vellaLix.Data
     Partial Public Class EFTPOSData
         Inherits MPBaseObject
         Private fID As Integer
-        <Key(True)>
+        <Key(False)>
         Public Property ID() As Integer
             Get
                 Return fID
             End Get
             Set(ByVal value As Integer)
                 SetPropertyValue("ID", fID, value)
+            End Set
+        End Property
+        Private fStatus As String
+        <Size(50)>
+        Public Property Status() As String
+            Get
+                Return fStatus
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("Status", fStatus, value)
+            End Set
+        End Property
+        Private fTransactionType As String
+        <Size(50)>
+        Public Property TransactionType() As String
+            Get
+                Return fTransactionType
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("TransactionType", fTransactionType, value)
             End Set
         End Property
         Private fClientGUID As Guid
@@ -151,6 +171,8 @@ Namespace vellaLix.Data
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
             Public Const IDFieldName As String = "ID"
+            Public Const StatusFieldName As String = "Status"
+            Public Const TransactionTypeFieldName As String = "TransactionType"
             Public Const ClientGUIDFieldName As String = "ClientGUID"
             Public Const GLGUIDFieldName As String = "GLGUID"
             Public Const AmountFieldName As String = "Amount"
@@ -172,6 +194,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property ID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(IDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Status() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(StatusFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property TransactionType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(TransactionTypeFieldName))
                 End Get
             End Property
             Public ReadOnly Property ClientGUID() As OperandProperty

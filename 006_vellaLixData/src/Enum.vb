@@ -51,5 +51,7 @@ Namespace vellaLix.Data
 		GLRefund = Refund
 		GLCredit = Credit
 		GLQuote = Quote
+		Bank
+		Income
 	End Enum
 End Namespace

@@ -223,6 +223,26 @@ Namespace vellaLix.Data
                 SetPropertyValue("GLTyroTransactionID", fGLTyroTransactionID, value)
             End Set
         End Property
+        Private fChequeNumber As String
+        <Size(50)>
+        Public Property ChequeNumber() As String
+            Get
+                Return fChequeNumber
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ChequeNumber", fChequeNumber, value)
+            End Set
+        End Property
+        Private fHealthFund As HealthFund
+        <Persistent("HealthFundGUID")>
+        Public Property HealthFund() As HealthFund
+            Get
+                Return fHealthFund
+            End Get
+            Set(ByVal value As HealthFund)
+                SetPropertyValue("HealthFund", fHealthFund, value)
+            End Set
+        End Property
         <Association("GeneralLedger-InvoicesItems")>
         Public ReadOnly Property InvoicesItems() As XPCollection(Of InvoicesItems)
             Get
@@ -290,6 +310,8 @@ Namespace vellaLix.Data
             Public Const ReconciledFieldName As String = "Reconciled"
             Public Const GLHistoryFieldName As String = "GLHistory"
             Public Const GLTyroTransactionIDFieldName As String = "GLTyroTransactionID"
+            Public Const ChequeNumberFieldName As String = "ChequeNumber"
+            Public Const HealthFundFieldName As String = "HealthFund"
             Public Const InvoicesItemsFieldName As String = "InvoicesItems"
             Public Const InvoicesFieldName As String = "Invoices"
             Public Const PaymentsFieldName As String = "Payments"
@@ -413,6 +435,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property GLTyroTransactionID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(GLTyroTransactionIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ChequeNumber() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ChequeNumberFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property HealthFund() As Global.vellaLix.Data.HealthFund.FieldsClass
+                Get
+                    Return New Global.vellaLix.Data.HealthFund.FieldsClass(GetNestedName(HealthFundFieldName))
                 End Get
             End Property
             Public ReadOnly Property InvoicesItems() As OperandProperty

@@ -37,6 +37,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("InsuranceType_", fInsuranceType_, value)
             End Set
         End Property
+        Private fHFDigits As String
+        <Size(20)>
+        Public Property HFDigits() As String
+            Get
+                Return fHFDigits
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("HFDigits", fHFDigits, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -60,6 +70,7 @@ Namespace vellaLix.Data
             Public Const HealthFundGUIDFieldName As String = "HealthFundGUID"
             Public Const HealthFund_FieldName As String = "HealthFund_"
             Public Const InsuranceType_FieldName As String = "InsuranceType_"
+            Public Const HFDigitsFieldName As String = "HFDigits"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -79,6 +90,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property InsuranceType_() As Global.vellaLix.Data.InsuranceType.FieldsClass
                 Get
                     Return New Global.vellaLix.Data.InsuranceType.FieldsClass(GetNestedName(InsuranceType_FieldName))
+                End Get
+            End Property
+            Public ReadOnly Property HFDigits() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(HFDigitsFieldName))
                 End Get
             End Property
         End Class

@@ -83,6 +83,34 @@ Namespace vellaLix.Data
                 SetPropertyValue("TransactionID", fTransactionID, value)
             End Set
         End Property
+        Private fTransactionDateTime As DateTime
+        Public Property TransactionDateTime() As DateTime
+            Get
+                Return fTransactionDateTime
+            End Get
+            Set(ByVal value As DateTime)
+                SetPropertyValue("TransactionDateTime", fTransactionDateTime, value)
+            End Set
+        End Property
+        Private fSettlementDateTime As DateTime
+        Public Property SettlementDateTime() As DateTime
+            Get
+                Return fSettlementDateTime
+            End Get
+            Set(ByVal value As DateTime)
+                SetPropertyValue("SettlementDateTime", fSettlementDateTime, value)
+            End Set
+        End Property
+        Private fHealthFundDigits As String
+        <Size(20)>
+        Public Property HealthFundDigits() As String
+            Get
+                Return fHealthFundDigits
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("HealthFundDigits", fHealthFundDigits, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -111,6 +139,9 @@ Namespace vellaLix.Data
             Public Const LoyaltyAmountFieldName As String = "LoyaltyAmount"
             Public Const ClaimDateTimeFieldName As String = "ClaimDateTime"
             Public Const TransactionIDFieldName As String = "TransactionID"
+            Public Const TransactionDateTimeFieldName As String = "TransactionDateTime"
+            Public Const SettlementDateTimeFieldName As String = "SettlementDateTime"
+            Public Const HealthFundDigitsFieldName As String = "HealthFundDigits"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -155,6 +186,21 @@ Namespace vellaLix.Data
             Public ReadOnly Property TransactionID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(TransactionIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property TransactionDateTime() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(TransactionDateTimeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property SettlementDateTime() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SettlementDateTimeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property HealthFundDigits() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(HealthFundDigitsFieldName))
                 End Get
             End Property
         End Class

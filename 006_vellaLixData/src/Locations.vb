@@ -106,6 +106,26 @@ Namespace vellaLix.Data
                 SetPropertyValue("LocationInactive", fLocationInactive, value)
             End Set
         End Property
+        Private fLocationAbbreviation As String
+        <Size(20)>
+        Public Property LocationAbbreviation() As String
+            Get
+                Return fLocationAbbreviation
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("LocationAbbreviation", fLocationAbbreviation, value)
+            End Set
+        End Property
+        Private fLocationColour As String
+        <Size(20)>
+        Public Property LocationColour() As String
+            Get
+                Return fLocationColour
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("LocationColour", fLocationColour, value)
+            End Set
+        End Property
         Private fSystem As Boolean
         Public Property System() As Boolean
             Get
@@ -143,6 +163,8 @@ Namespace vellaLix.Data
             Public Const LocationEmailFieldName As String = "LocationEmail"
             Public Const LocationTypeCodeFieldName As String = "LocationTypeCode"
             Public Const LocationInactiveFieldName As String = "LocationInactive"
+            Public Const LocationAbbreviationFieldName As String = "LocationAbbreviation"
+            Public Const LocationColourFieldName As String = "LocationColour"
             Public Const SystemFieldName As String = "System"
             Public Sub New()
                 MyBase.New()
@@ -198,6 +220,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property LocationInactive() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(LocationInactiveFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property LocationAbbreviation() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(LocationAbbreviationFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property LocationColour() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(LocationColourFieldName))
                 End Get
             End Property
             Public ReadOnly Property System() As OperandProperty

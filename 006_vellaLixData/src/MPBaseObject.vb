@@ -9,7 +9,7 @@ Namespace vellaLix.Data
     ''' was edited (the appointment book reads Changes after an edit) before committing.
     ''' </summary>
     <NonPersistent(), DeferredDeletion(False)>
-    Public MustInherit Class MPBaseObject
+    Partial Public MustInherit Class MPBaseObject
         Inherits XPCustomObject
 
         ''' <summary>

@@ -37,6 +37,34 @@ Namespace vellaLix.Data
                 SetPropertyValue("ClaimTransactionID", fClaimTransactionID, value)
             End Set
         End Property
+        Private fClaimID As String
+        <Size(50)>
+        Public Property ClaimID() As String
+            Get
+                Return fClaimID
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ClaimID", fClaimID, value)
+            End Set
+        End Property
+        Private fAuthGroupID As Integer
+        Public Property AuthGroupID() As Integer
+            Get
+                Return fAuthGroupID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("AuthGroupID", fAuthGroupID, value)
+            End Set
+        End Property
+        Private fitemDistance As Decimal
+        Public Property itemDistance() As Decimal
+            Get
+                Return fitemDistance
+            End Get
+            Set(ByVal value As Decimal)
+                SetPropertyValue("itemDistance", fitemDistance, value)
+            End Set
+        End Property
         Private fClaimStatus As String
         <Size(50)>
         Public Property ClaimStatus() As String
@@ -148,6 +176,9 @@ Namespace vellaLix.Data
             Public Const MedicareClaimHistoryGUIDFieldName As String = "MedicareClaimHistoryGUID"
             Public Const InvoiceItemFieldName As String = "InvoiceItem"
             Public Const ClaimTransactionIDFieldName As String = "ClaimTransactionID"
+            Public Const ClaimIDFieldName As String = "ClaimID"
+            Public Const AuthGroupIDFieldName As String = "AuthGroupID"
+            Public Const itemDistanceFieldName As String = "itemDistance"
             Public Const ClaimStatusFieldName As String = "ClaimStatus"
             Public Const ClaimNotesFieldName As String = "ClaimNotes"
             Public Const LastStatusCheckFieldName As String = "LastStatusCheck"
@@ -176,6 +207,21 @@ Namespace vellaLix.Data
             Public ReadOnly Property ClaimTransactionID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ClaimTransactionIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClaimID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClaimIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property AuthGroupID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(AuthGroupIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property itemDistance() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(itemDistanceFieldName))
                 End Get
             End Property
             Public ReadOnly Property ClaimStatus() As OperandProperty

@@ -81,6 +81,24 @@ Namespace vellaLix.Data
                 SetPropertyValue("SendAsPopup", fSendAsPopup, value)
             End Set
         End Property
+        Private fUserAcknowledged As Boolean
+        Public Property UserAcknowledged() As Boolean
+            Get
+                Return fUserAcknowledged
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("UserAcknowledged", fUserAcknowledged, value)
+            End Set
+        End Property
+        Private fUserAcknowledgedTime As DateTime?
+        Public Property UserAcknowledgedTime() As DateTime?
+            Get
+                Return fUserAcknowledgedTime
+            End Get
+            Set(ByVal value As DateTime?)
+                SetPropertyValue("UserAcknowledgedTime", fUserAcknowledgedTime, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -109,6 +127,8 @@ Namespace vellaLix.Data
             Public Const NoteTextFieldName As String = "NoteText"
             Public Const IsPublicFieldName As String = "IsPublic"
             Public Const SendAsPopupFieldName As String = "SendAsPopup"
+            Public Const UserAcknowledgedFieldName As String = "UserAcknowledged"
+            Public Const UserAcknowledgedTimeFieldName As String = "UserAcknowledgedTime"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -153,6 +173,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property SendAsPopup() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(SendAsPopupFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property UserAcknowledged() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(UserAcknowledgedFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property UserAcknowledgedTime() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(UserAcknowledgedTimeFieldName))
                 End Get
             End Property
         End Class

@@ -4,19 +4,12 @@ Imports DevExpress.Xpo.DB
 Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
-    <Persistent("PaymentDetails")>
+    ''' <summary>
+    ''' The details of one payment being taken (method, amount, terminal, invoice and ledger entry), passed between the payment screens; not stored.
+    ''' </summary>
+    <NonPersistent()>
     Partial Public Class PaymentDetails
         Inherits MPBaseObject
-        Private fPaymentDetailsGUID As Guid
-        <Key(False)>
-        Public Property PaymentDetailsGUID() As Guid
-            Get
-                Return fPaymentDetailsGUID
-            End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("PaymentDetailsGUID", fPaymentDetailsGUID, value)
-            End Set
-        End Property
         Private fInvoice As GeneralLedger
         <Persistent("InvoiceGLGUID")>
         Public Property Invoice() As GeneralLedger
@@ -102,6 +95,42 @@ Namespace vellaLix.Data
                 SetPropertyValue("TID", fTID, value)
             End Set
         End Property
+        Private fClientEntryTypeID As Integer
+        Public Property ClientEntryTypeID() As Integer
+            Get
+                Return fClientEntryTypeID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ClientEntryTypeID", fClientEntryTypeID, value)
+            End Set
+        End Property
+        Private fLocationID As Integer
+        Public Property LocationID() As Integer
+            Get
+                Return fLocationID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("LocationID", fLocationID, value)
+            End Set
+        End Property
+        Private fProcessedBy As Integer
+        Public Property ProcessedBy() As Integer
+            Get
+                Return fProcessedBy
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ProcessedBy", fProcessedBy, value)
+            End Set
+        End Property
+        Private fTransactionType As TransactionType
+        Public Property TransactionType() As TransactionType
+            Get
+                Return fTransactionType
+            End Get
+            Set(ByVal value As TransactionType)
+                SetPropertyValue("TransactionType", fTransactionType, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -110,8 +139,6 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
-            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
-            PaymentDetailsGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -122,7 +149,6 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const PaymentDetailsGUIDFieldName As String = "PaymentDetailsGUID"
             Public Const InvoiceFieldName As String = "Invoice"
             Public Const GLRecordFieldName As String = "GLRecord"
             Public Const MethodFieldName As String = "Method"
@@ -132,17 +158,16 @@ Namespace vellaLix.Data
             Public Const CashOutFieldName As String = "CashOut"
             Public Const MIDFieldName As String = "MID"
             Public Const TIDFieldName As String = "TID"
+            Public Const ClientEntryTypeIDFieldName As String = "ClientEntryTypeID"
+            Public Const LocationIDFieldName As String = "LocationID"
+            Public Const ProcessedByFieldName As String = "ProcessedBy"
+            Public Const TransactionTypeFieldName As String = "TransactionType"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property PaymentDetailsGUID() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(PaymentDetailsGUIDFieldName))
-                End Get
-            End Property
             Public ReadOnly Property Invoice() As Global.vellaLix.Data.GeneralLedger.FieldsClass
                 Get
                     Return New Global.vellaLix.Data.GeneralLedger.FieldsClass(GetNestedName(InvoiceFieldName))
@@ -186,6 +211,26 @@ Namespace vellaLix.Data
             Public ReadOnly Property TID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(TIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClientEntryTypeID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientEntryTypeIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property LocationID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(LocationIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ProcessedBy() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ProcessedByFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property TransactionType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(TransactionTypeFieldName))
                 End Get
             End Property
         End Class

@@ -18,7 +18,7 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fClient As Client
-        <Association("Client-PhoneNumbers"), Persistent("ClientGUID")>
+        <Association("Client-Phones"), Persistent("ClientGUID")>
         Public Property Client() As Client
             Get
                 Return fClient

@@ -212,6 +212,8 @@ Namespace vellaLix.Data
             Public Const ArgusEmailAddressFieldName As String = "ArgusEmailAddress"
             Public Const VelviTiaUserIDFieldName As String = "VelviTiaUserID"
             Public Const ReferrerInactiveFieldName As String = "ReferrerInactive"
+            Public Const ReferrerFirstLastNameFieldName As String = "ReferrerFirstLastName"
+            Public Const ReferrerLastFirstNameFieldName As String = "ReferrerLastFirstName"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -301,6 +303,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property ReferrerInactive() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ReferrerInactiveFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerFirstLastName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerFirstLastNameFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerLastFirstName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerLastFirstNameFieldName))
                 End Get
             End Property
         End Class

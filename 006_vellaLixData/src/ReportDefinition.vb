@@ -7,13 +7,13 @@ Namespace vellaLix.Data
     <Persistent("ReportDefinition")>
     Partial Public Class ReportDefinition
         Inherits MPBaseObject
-        Private fID As Integer
-        <Key(True)>
-        Public Property ID() As Integer
+        Private fID As Guid
+        <Key(False)>
+        Public Property ID() As Guid
             Get
                 Return fID
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As Guid)
                 SetPropertyValue("ID", fID, value)
             End Set
         End Property
@@ -27,14 +27,14 @@ Namespace vellaLix.Data
                 SetPropertyValue("ReportName", fReportName, value)
             End Set
         End Property
-        Private fReportSQL As String
+        Private fReportQueryString As String
         <Size(SizeAttribute.Unlimited)>
-        Public Property ReportSQL() As String
+        Public Property ReportQueryString() As String
             Get
-                Return fReportSQL
+                Return fReportQueryString
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("ReportSQL", fReportSQL, value)
+                SetPropertyValue("ReportQueryString", fReportQueryString, value)
             End Set
         End Property
         Private fReportLayout As String
@@ -55,6 +55,8 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
+            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
+            ID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -67,7 +69,7 @@ Namespace vellaLix.Data
             Inherits MPBaseObject.FieldsClass
             Public Const IDFieldName As String = "ID"
             Public Const ReportNameFieldName As String = "ReportName"
-            Public Const ReportSQLFieldName As String = "ReportSQL"
+            Public Const ReportQueryStringFieldName As String = "ReportQueryString"
             Public Const ReportLayoutFieldName As String = "ReportLayout"
             Public Sub New()
                 MyBase.New()
@@ -85,9 +87,9 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ReportNameFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ReportSQL() As OperandProperty
+            Public ReadOnly Property ReportQueryString() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ReportSQLFieldName))
+                    Return New OperandProperty(GetNestedName(ReportQueryStringFieldName))
                 End Get
             End Property
             Public ReadOnly Property ReportLayout() As OperandProperty

@@ -18,7 +18,7 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fClient As Client
-        <Persistent("Client")>
+        <Association("Client-Task"), Persistent("Client")>
         Public Property Client() As Client
             Get
                 Return fClient

@@ -192,6 +192,53 @@ Namespace vellaLix.Data
                 SetPropertyValue("LastLoggedOn", fLastLoggedOn, value)
             End Set
         End Property
+        Private fGoogleSyncEnabled As Boolean
+        Public Property GoogleSyncEnabled() As Boolean
+            Get
+                Return fGoogleSyncEnabled
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("GoogleSyncEnabled", fGoogleSyncEnabled, value)
+            End Set
+        End Property
+        Private fGooglePwd As String
+        <Size(255)>
+        Public Property GooglePwd() As String
+            Get
+                Return fGooglePwd
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("GooglePwd", fGooglePwd, value)
+            End Set
+        End Property
+        Private fDefaultA4Printer As Integer
+        Public Property DefaultA4Printer() As Integer
+            Get
+                Return fDefaultA4Printer
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("DefaultA4Printer", fDefaultA4Printer, value)
+            End Set
+        End Property
+        Private fUseBusinessMedicareCertificate As Boolean
+        Public Property UseBusinessMedicareCertificate() As Boolean
+            Get
+                Return fUseBusinessMedicareCertificate
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("UseBusinessMedicareCertificate", fUseBusinessMedicareCertificate, value)
+            End Set
+        End Property
+        Private fUserMedicareCertificateThumbprint As String
+        <Size(100)>
+        Public Property UserMedicareCertificateThumbprint() As String
+            Get
+                Return fUserMedicareCertificateThumbprint
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("UserMedicareCertificateThumbprint", fUserMedicareCertificateThumbprint, value)
+            End Set
+        End Property
         Private fUsersTimestamp As DateTime
         Public Property UsersTimestamp() As DateTime
             Get
@@ -244,8 +291,14 @@ Namespace vellaLix.Data
             Public Const SendDailyTaskListFieldName As String = "SendDailyTaskList"
             Public Const GoogleTokenFieldName As String = "GoogleToken"
             Public Const LastLoggedOnFieldName As String = "LastLoggedOn"
+            Public Const GoogleSyncEnabledFieldName As String = "GoogleSyncEnabled"
+            Public Const GooglePwdFieldName As String = "GooglePwd"
+            Public Const DefaultA4PrinterFieldName As String = "DefaultA4Printer"
+            Public Const UseBusinessMedicareCertificateFieldName As String = "UseBusinessMedicareCertificate"
+            Public Const UserMedicareCertificateThumbprintFieldName As String = "UserMedicareCertificateThumbprint"
             Public Const UsersTimestampFieldName As String = "UsersTimestamp"
             Public Const ProviderDetailsFieldName As String = "ProviderDetails"
+            Public Const UserFirstLastNameFieldName As String = "UserFirstLastName"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -347,6 +400,31 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(LastLoggedOnFieldName))
                 End Get
             End Property
+            Public ReadOnly Property GoogleSyncEnabled() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GoogleSyncEnabledFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property GooglePwd() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GooglePwdFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property DefaultA4Printer() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(DefaultA4PrinterFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property UseBusinessMedicareCertificate() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(UseBusinessMedicareCertificateFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property UserMedicareCertificateThumbprint() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(UserMedicareCertificateThumbprintFieldName))
+                End Get
+            End Property
             Public ReadOnly Property UsersTimestamp() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(UsersTimestampFieldName))
@@ -355,6 +433,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property ProviderDetails() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ProviderDetailsFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property UserFirstLastName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(UserFirstLastNameFieldName))
                 End Get
             End Property
         End Class

@@ -26,7 +26,7 @@ Public Class DataTests
             Dim pc As New Postcode(uow) With {.Postcode_ = "2000", .Suburb = "Sydney", .StateRegion = New StateRegion(uow) With {.StateRegion = "NSW"}}
             Dim c = NewClient(uow, "Ann", "Lee")
             c.Addresses.Add(New Address(uow) With {.AddressLine1 = "1 Bay St", .Postcode = pc, .PrimaryAddress = True})
-            c.PhoneNumbers.Add(New Phone(uow) With {.PhoneNo = "0400 000 001", .PhoneType = mobile})
+            c.Phones.Add(New Phone(uow) With {.PhoneNo = "0400 000 001", .PhoneType = mobile})
             id = c.ClientGUID
             uow.CommitChanges()
         End Using
@@ -36,7 +36,7 @@ Public Class DataTests
             Assert.Equal("Lee, Ann", c.ClientLastFirstName)
             Assert.Equal("1 Bay St, Sydney NSW 2000", c.HomeAddress_SingleLine)
             Assert.Equal("0400 000 001", c.MobilePhoneNumbers)
-            Assert.Same(c, c.PhoneNumbers(0).Client)
+            Assert.Equal("Mobile: 0400 000 001", c.PhoneNumbers(False))
         End Using
     End Sub
 
