@@ -45,5 +45,13 @@ Namespace vellaLix.Data
 		Refund
 		Credit
 		Quote
+		None = All
+		GLPayment = Payment
+		GLInvoice = Invoice
+		GLRefund = Refund
+		GLCredit = Credit
+		GLQuote = Quote
+		Bank
+		Income
 	End Enum
 End Namespace
