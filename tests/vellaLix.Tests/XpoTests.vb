@@ -1,29 +1,23 @@
 Imports CalteBex
 Imports DevExpress.Xpo
-
-' The tests share one database, XPO's default data layer and the registry settings: run them one at a time.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+Imports DevExpress.Data.Filtering
 
 ' The program's data goes through XPO's default data layer to the local database that Config names.
 Public Class XpoTests
 
-    ' Points the local database settings at this machine, makes the database afresh and sets the
-    ' data layer as MyApplication.SetXPODefaults does.
-    Friend Shared Sub UseFreshDatabase()
-        My.Computer.Registry.SetValue(Config.RegistryBase_User, "localsqlserver", "127.0.0.1")
-        My.Computer.Registry.SetValue(Config.RegistryBase_User, "localdbname", "vellalix_xpotests")
-        Config.DropAndCreateLocalSQLDatabase()
+    ' A fresh database from the shipped script, with the data layer set as MyApplication.SetXPODefaults does.
+    Private Shared Sub UseNewDatabase(dbName As String)
+        TestDatabase.CreateDatabase(dbName)
         XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DB.AutoCreateOption.SchemaOnly)
     End Sub
 
     <Fact>
     Public Sub NextInvoiceIDIsOneOnEmptyTableThenMaxPlusOne()
-        UseFreshDatabase()
-        Dim uow As New UnitOfWork(XpoDefault.DataLayer)
-        uow.ExecuteNonQuery("CREATE TABLE Invoices_ (InvoiceID int NOT NULL, LocationID int NULL)")
+        UseNewDatabase("vellaLixTestXpoInvoiceID")
         Assert.Equal(1, Config.GetNextInvoiceID)
+        Dim uow As New UnitOfWork(XpoDefault.DataLayer)
         uow.ExecuteNonQuery("INSERT INTO Invoices_ (InvoiceID, LocationID) VALUES (@p0, @p1)",
-                            New DB.QueryParameterCollection(New DevExpress.Data.Filtering.OperandValue(41), New DevExpress.Data.Filtering.OperandValue(2)))
+                            New DB.QueryParameterCollection(New OperandValue(41), New OperandValue(2)))
         Assert.Equal(42, Config.GetNextInvoiceID)
     End Sub
 
@@ -31,7 +25,7 @@ Public Class XpoTests
     ' start builds its user lists (MyApplication.ActiveUserList and the login's role lookup).
     <Fact>
     Public Sub UsersAndRoleCommittedByOneUnitOfWorkComeBackInAnother()
-        UseFreshDatabase()
+        UseNewDatabase("vellaLixTestXpoUsers")
         Dim uow As New UnitOfWork(XpoDefault.DataLayer)
         Dim admin As New vellaLix.Data.Role(uow) With {.Role = "Admin"}
         uow.CommitChanges()
@@ -41,7 +35,7 @@ Public Class XpoTests
         uow.CommitChanges()
 
         Dim uow2 As New UnitOfWork(XpoDefault.DataLayer)
-        Dim active As New XPCollection(Of vellaLix.Data.Users)(uow2, DevExpress.Data.Filtering.CriteriaOperator.Parse("UserEnabled = 1"),
+        Dim active As New XPCollection(Of vellaLix.Data.Users)(uow2, CriteriaOperator.Parse("UserEnabled = 1"),
                                                                New SortProperty("UserFirstLastName", DB.SortingDirection.Ascending))
         Assert.Equal({"Amy Brown", "Zoe Adams"}, active.Select(Function(u) u.UserFirstLastName).ToArray())
         Assert.Equal("Admin", uow2.GetObjectByKey(Of vellaLix.Data.Role)(active(1).RoleID).Role)
