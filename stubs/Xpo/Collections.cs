@@ -278,6 +278,9 @@ namespace DevExpress.Xpo
             return true;
         }
 
+        /// <summary>The object at the index of the loaded list.</summary>
+        public object Object(int index) { return Items[index]; }
+
         public object Lookup(object key)
         {
             var k = Session.NormalizeKey(classInfo, key);
@@ -419,6 +422,7 @@ namespace DevExpress.Xpo
         public void Clear() { foreach (var o in Items.ToList()) BaseRemove(o); }
         public void CopyTo(T[] array, int arrayIndex) { Items.Cast<T>().ToList().CopyTo(array, arrayIndex); }
         public new T Lookup(object key) { return (T)base.Lookup(key); }
+        public new T Object(int index) { return (T)Items[index]; }
         bool ICollection<T>.IsReadOnly { get { return false; } }
         public new IEnumerator<T> GetEnumerator() { return Items.Cast<T>().ToList().GetEnumerator(); }
         IEnumerator<T> IEnumerable<T>.GetEnumerator() { return GetEnumerator(); }
