@@ -204,6 +204,7 @@ namespace DevExpress.Xpo
             if (loaded) return;
             loaded = true;
             items.Clear();
+            Session.RegisterCollection(this);
             if (classInfo == null || !LoadingEnabled) return;
             var ev = new ExpressionEvaluator(Session);
             IEnumerable<object> found;

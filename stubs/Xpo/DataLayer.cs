@@ -158,8 +158,10 @@ namespace DevExpress.Xpo
                     }
                     else
                     {
+                        // A view (the vw* classes) cannot take new columns: what it lacks stays unmapped.
                         foreach (var m in cols.Where(m => !existing.Contains(m.MappingField, StringComparer.OrdinalIgnoreCase)))
-                            ExecuteNonQuery("ALTER TABLE [" + ci.TableName + "] ADD [" + m.MappingField + "] " + SqlType(m) + " NULL");
+                            try { ExecuteNonQuery("ALTER TABLE [" + ci.TableName + "] ADD [" + m.MappingField + "] " + SqlType(m) + " NULL"); }
+                            catch (SqlException) { }
                     }
                 }
                 ensured.Add(ci.FullName);

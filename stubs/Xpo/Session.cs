@@ -390,6 +390,24 @@ namespace DevExpress.Xpo
 
         // ---------- saving and deleting ----------
 
+        readonly List<WeakReference> loadedCollections = new List<WeakReference>();
+
+        internal void RegisterCollection(XPBaseCollection collection)
+        {
+            loadedCollections.RemoveAll(w => !w.IsAlive);
+            if (!loadedCollections.Any(w => ReferenceEquals(w.Target, collection))) loadedCollections.Add(new WeakReference(collection));
+        }
+
+        /// <summary>Takes a deleted or dropped object out of the loaded collections of this session.</summary>
+        void RemoveFromCollections(PersistentBase obj)
+        {
+            foreach (var w in loadedCollections.ToList())
+            {
+                var c = w.Target as XPBaseCollection;
+                if (c != null) c.BaseRemoveFromList(obj);
+            }
+        }
+
         internal IEnumerable<object> PendingObjects(XPClassInfo ci)
         {
             return newObjects.Where(o => ci.ClassType.IsInstanceOfType(o) && !o.IsDeleted).Cast<object>().ToList();
@@ -421,6 +439,7 @@ namespace DevExpress.Xpo
                 if (children != null) foreach (var c in children.Cast<object>().ToList()) Delete(c);
             }
             obj.IsDeleted = true;
+            RemoveFromCollections(obj);
             toSave.Remove(obj);
             if (newObjects.Contains(obj)) newObjects.Remove(obj);
             else if (!toDelete.Contains(obj)) toDelete.Add(obj);
@@ -462,7 +481,7 @@ namespace DevExpress.Xpo
             foreach (var o in changed)
             {
                 o.IsDeleted = false;
-                if (newObjects.Contains(o)) { o.IsDeleted = true; continue; }
+                if (newObjects.Contains(o)) { o.IsDeleted = true; RemoveFromCollections(o); continue; }
                 Reload(o);
             }
             newObjects.Clear();
