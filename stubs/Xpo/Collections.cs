@@ -110,7 +110,7 @@ namespace DevExpress.Xpo
         }
     }
 
-    public abstract class XPBaseCollection : Component, IBindingList, ITypedList, ISupportInitialize
+    public abstract class XPBaseCollection : Component, IBindingList, ITypedList, ISupportInitialize, ICancelAddNew
     {
         readonly List<object> items = new List<object>();
         bool loaded;
@@ -318,8 +318,23 @@ namespace DevExpress.Xpo
         {
             var obj = classInfo.CreateNewObject(Session);
             BaseAdd(obj);
+            pendingNew = obj;
             return obj;
         }
+
+        object pendingNew;
+
+        /// <summary>A row added through the binding and then cancelled is dropped from the list and the session.</summary>
+        public void CancelNew(int itemIndex)
+        {
+            if (pendingNew == null || itemIndex < 0 || itemIndex >= Items.Count || !ReferenceEquals(Items[itemIndex], pendingNew)) return;
+            var obj = pendingNew;
+            pendingNew = null;
+            BaseRemove(obj);
+            if (Session.IsNewObject(obj)) Session.Delete(obj);
+        }
+
+        public void EndNew(int itemIndex) { pendingNew = null; }
 
         public void ApplySort(PropertyDescriptor property, ListSortDirection direction)
         {

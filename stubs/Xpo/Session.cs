@@ -498,6 +498,13 @@ namespace DevExpress.Xpo
         protected void Flush()
         {
             var store = Store;
+            // New objects that the saved objects refer to are saved with them.
+            for (int i = 0; i < toSave.Count; i++)
+                foreach (var m in toSave[i].ClassInfo.PersistentProperties.Where(m => m.ReferenceType != null))
+                {
+                    var referred = m.GetValue(toSave[i]) as PersistentBase;
+                    if (referred != null && !referred.IsDeleted && newObjects.Contains(referred) && !toSave.Contains(referred)) toSave.Add(referred);
+                }
             var done = new HashSet<PersistentBase>();
             while (true)
             {
