@@ -127,7 +127,6 @@ namespace DevExpress.Xpo
         protected XPBaseCollection() { sorting.Changed += SortingChanged; LoadingEnabled = true; BindingBehavior = CollectionBindingBehavior.AllowNew | CollectionBindingBehavior.AllowRemove; }
 
         public event ListChangedEventHandler ListChanged;
-        public event EventHandler<XPCollectionChangedEventArgs> CollectionChanged;
 
         public Session Session
         {
@@ -165,7 +164,6 @@ namespace DevExpress.Xpo
         }
         void SortingChanged(object sender, EventArgs e) { Unload(); }
         public int TopReturnedObjects { get; set; }
-        public int SkipReturnedObjects { get; set; }
         public bool LoadingEnabled { get; set; }
         public bool DeleteObjectOnRemove { get; set; }
         public bool SelectDeleted { get; set; }
@@ -220,9 +218,8 @@ namespace DevExpress.Xpo
                 found = ev.Sort(found, sorting);
             }
             else
-                found = Session.GetObjects(classInfo, criteria, sorting, SkipReturnedObjects > 0 ? 0 : TopReturnedObjects, SelectDeleted, false).Cast<object>();
+                found = Session.GetObjects(classInfo, criteria, sorting, TopReturnedObjects, SelectDeleted, false).Cast<object>();
             if (!ReferenceEquals(filter, null)) found = found.Where(o => ev.Fit(o, filter));
-            if (SkipReturnedObjects > 0) found = found.Skip(SkipReturnedObjects);
             if (TopReturnedObjects > 0) found = found.Take(TopReturnedObjects);
             items.AddRange(found.Where(o => !(o is PersistentBase) || !((PersistentBase)o).IsDeleted));
         }
@@ -234,7 +231,6 @@ namespace DevExpress.Xpo
             if (!loaded || items.Contains(obj)) return;
             items.Add(obj);
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemAdded, items.Count - 1));
-            CollectionChanged?.Invoke(this, new XPCollectionChangedEventArgs(XPCollectionChangedType.AfterAdd, obj));
         }
 
         internal void BaseRemoveFromList(object obj)
@@ -244,7 +240,6 @@ namespace DevExpress.Xpo
             if (i < 0) return;
             items.RemoveAt(i);
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemDeleted, i));
-            CollectionChanged?.Invoke(this, new XPCollectionChangedEventArgs(XPCollectionChangedType.AfterRemove, obj));
         }
 
         protected virtual void OnListChanged(ListChangedEventArgs e) { ListChanged?.Invoke(this, e); }
@@ -374,15 +369,6 @@ namespace DevExpress.Xpo
             }
             return new PathPropertyDescriptorCollection(ObjectType, list.ToArray());
         }
-    }
-
-    public enum XPCollectionChangedType { BeforeAdd, AfterAdd, BeforeRemove, AfterRemove }
-
-    public class XPCollectionChangedEventArgs : EventArgs
-    {
-        public XPCollectionChangedEventArgs(XPCollectionChangedType type, object changedObject) { CollectionChangedType = type; ChangedObject = changedObject; }
-        public XPCollectionChangedType CollectionChangedType { get; private set; }
-        public object ChangedObject { get; private set; }
     }
 
     public class XPCollection : XPBaseCollection

@@ -13,7 +13,6 @@ namespace DevExpress.Xpo
 {
     public enum OptimisticLockingReadBehavior { Default, Ignore, ReloadObject, Mixed, ThrowException, MergeCollisionIgnore }
     public enum LockingOption { None, Optimistic }
-    public enum PersistentCriteriaEvaluationBehavior { BeforeTransaction, InTransaction }
 
     public interface IDataLayer : IDisposable
     {
@@ -170,7 +169,6 @@ namespace DevExpress.Xpo
 
         internal static string SqlType(XPMemberInfo m)
         {
-            if (m.DbType != null) return m.DbType;
             var t = m.StorageType;
             if (t.IsEnum) t = Enum.GetUnderlyingType(t);
             if (t == typeof(string))
@@ -206,11 +204,6 @@ namespace DevExpress.Xpo
         public DataStore Store { get; private set; }
         public static bool SuppressReentrancyAndThreadSafetyCheck { get; set; }
         public void Dispose() { }
-    }
-
-    public class ThreadSafeDataLayer : SimpleDataLayer
-    {
-        public ThreadSafeDataLayer(string connectionString, AutoCreateOption autoCreateOption) : base(connectionString, autoCreateOption) { }
     }
 
     public static class XpoDefault

@@ -8,28 +8,8 @@ using DevExpress.Xpo.Metadata;
 
 namespace DevExpress.Xpo
 {
-    public interface IXPSimpleObject
-    {
-        Session Session { get; }
-        XPClassInfo ClassInfo { get; }
-    }
-
-    public delegate void ObjectChangeEventHandler(object sender, ObjectChangeEventArgs e);
-
-    public class ObjectChangeEventArgs : EventArgs
-    {
-        public ObjectChangeEventArgs(object obj, string propertyName, object oldValue, object newValue)
-        {
-            Object = obj; PropertyName = propertyName; OldValue = oldValue; NewValue = newValue;
-        }
-        public object Object { get; private set; }
-        public string PropertyName { get; private set; }
-        public object OldValue { get; private set; }
-        public object NewValue { get; private set; }
-    }
-
     [NonPersistent]
-    public abstract class PersistentBase : IXPSimpleObject, INotifyPropertyChanged
+    public abstract class PersistentBase : INotifyPropertyChanged
     {
         readonly Dictionary<string, object> values = new Dictionary<string, object>();
         readonly Dictionary<string, XPBaseCollection> collections = new Dictionary<string, XPBaseCollection>();
@@ -75,7 +55,6 @@ namespace DevExpress.Xpo
         internal void DoDeleting() { OnDeleting(); }
         internal void DoDeleted() { OnDeleted(); }
 
-        public event ObjectChangeEventHandler Changed;
         public event PropertyChangedEventHandler PropertyChanged;
 
         protected virtual void OnChanged(string propertyName, object oldValue, object newValue)
@@ -95,7 +74,6 @@ namespace DevExpress.Xpo
                 }
             }
             Session.MarkChanged(this);
-            Changed?.Invoke(this, new ObjectChangeEventArgs(this, propertyName, oldValue, newValue));
             PropertyChanged?.Invoke(this, new PropertyChangedEventArgs(propertyName));
         }
 
@@ -135,10 +113,6 @@ namespace DevExpress.Xpo
             return v == null ? default(T) : (T)v;
         }
 
-        protected T GetDelayedPropertyValue<T>(string propertyName) { return GetPropertyValue<T>(propertyName); }
-        protected object GetDelayedPropertyValue(string propertyName) { return GetPropertyValue(propertyName); }
-        protected bool SetDelayedPropertyValue<T>(string propertyName, T value) { return SetPropertyValue<T>(propertyName, value); }
-        protected bool SetDelayedPropertyValue(string propertyName, object value) { return SetPropertyValue<object>(propertyName, value); }
 
         protected XPCollection<T> GetCollection<T>(string propertyName)
         {

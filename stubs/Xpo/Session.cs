@@ -25,7 +25,6 @@ namespace DevExpress.Xpo
         readonly List<PersistentBase> toDelete = new List<PersistentBase>();
         readonly HashSet<PersistentBase> newObjects = new HashSet<PersistentBase>();
         IDataLayer dataLayer;
-        int transactionLevel;
 
         public Session() : this((IDataLayer)null) { }
         public Session(IContainer container) : this((IDataLayer)null) { if (container != null) container.Add(this); }
@@ -47,7 +46,6 @@ namespace DevExpress.Xpo
         public bool TrackPropertiesModifications { get; set; }
         public OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
         public LockingOption LockingOption { get; set; }
-        public bool IsConnected { get { return DataLayer != null; } }
         public bool? IsObjectModifiedOnNonPersistentPropertyChange { get; set; }
         public XPDictionary Dictionary { get { return dictionary; } }
         static readonly XPDictionary dictionary = new XPDictionary();
@@ -109,8 +107,8 @@ namespace DevExpress.Xpo
             if (IsInTransaction && !obj.IsDeleted && obj.ClassInfo.IsPersistent && !toSave.Contains(obj)) toSave.Add(obj);
         }
 
-        protected virtual bool IsInTransaction { get { return transactionLevel > 0; } }
-        public bool InTransaction { get { return IsInTransaction; } }
+        /// <summary>A unit of work keeps its changes until CommitChanges; a plain session writes each Save and Delete at once.</summary>
+        protected virtual bool IsInTransaction { get { return false; } }
 
         // ---------- identity map ----------
 
@@ -162,7 +160,6 @@ namespace DevExpress.Xpo
 
         object FromStorage(XPMemberInfo m, object value)
         {
-            if (m.Converter != null) return m.Converter.ConvertFromStorageType(ConvertTo(value, m.Converter.StorageType));
             if (m.ReferenceType != null)
             {
                 if (value == null) return null;
@@ -177,7 +174,6 @@ namespace DevExpress.Xpo
 
         object ToStorage(XPMemberInfo m, object value)
         {
-            if (m.Converter != null) return m.Converter.ConvertToStorageType(value);
             if (value is PersistentBase) return ((PersistentBase)value).ClassInfo.GetId(value);
             if (value is Enum) return Convert.ToInt32(value);
             if (value is DateTime && (DateTime)value == DateTime.MinValue) return null;
@@ -243,7 +239,7 @@ namespace DevExpress.Xpo
                     var r = ci.FindMember(path[0]);
                     if (r != null && r.ReferenceType != null && r.ReferenceType.KeyProperty != null && r.ReferenceType.KeyProperty.Name == path[1]) m = r;
                 }
-                if (m == null || !m.IsPersistent || m.Converter != null) continue;
+                if (m == null || !m.IsPersistent) continue;
                 var st = m.StorageType;
                 if (!(st == typeof(int) || st == typeof(Guid) || st == typeof(long) || st == typeof(short) || st.IsEnum)) continue;
                 object v;
@@ -316,18 +312,6 @@ namespace DevExpress.Xpo
         public T FindObject<T>(CriteriaOperator criteria) { return (T)FindObject(XPClassInfo.Get(typeof(T)), criteria, false); }
         public T FindObject<T>(CriteriaOperator criteria, bool selectDeleted) { return (T)FindObject(XPClassInfo.Get(typeof(T)), criteria, selectDeleted); }
 
-        public object FindObject(PersistentCriteriaEvaluationBehavior behavior, Type type, CriteriaOperator criteria)
-        {
-            if (behavior == PersistentCriteriaEvaluationBehavior.InTransaction)
-            {
-                var ev = new ExpressionEvaluator(this);
-                var pending = newObjects.Where(o => type.IsInstanceOfType(o) && !o.IsDeleted && ev.Fit(o, criteria)).FirstOrDefault();
-                if (pending != null) return pending;
-            }
-            return FindObject(type, criteria);
-        }
-
-        public T FindObject<T>(PersistentCriteriaEvaluationBehavior behavior, CriteriaOperator criteria) { return (T)FindObject(behavior, typeof(T), criteria); }
 
         public object Evaluate(XPClassInfo classInfo, CriteriaOperator expression, CriteriaOperator criteria)
         {
@@ -379,14 +363,8 @@ namespace DevExpress.Xpo
         public object ExecuteScalar(string sql, QueryParameterCollection parameters) { return Store.ExecuteScalar(sql, parameters == null ? null : parameters.Cast<object>().ToList()); }
         public int ExecuteNonQuery(string sql) { return Store.ExecuteNonQuery(sql); }
         public int ExecuteNonQuery(string sql, QueryParameterCollection parameters) { return Store.ExecuteNonQuery(sql, parameters == null ? null : parameters.Cast<object>().ToList()); }
-        public int ExecuteNonQuery(string sql, string[] parameterNames, object[] parameterValues) { return Store.ExecuteNonQuery(sql, parameterValues, parameterNames.Select(n => n.StartsWith("@") ? n : "@" + n).ToArray()); }
         public SelectedData ExecuteQuery(string sql) { return Store.SelectData(sql, null); }
         public SelectedData ExecuteQuery(string sql, QueryParameterCollection parameters) { return Store.SelectData(sql, parameters == null ? null : parameters.Cast<object>().ToList()); }
-        public SelectedData ExecuteSproc(string sprocName, params OperandValue[] parameters)
-        {
-            var names = Enumerable.Range(0, parameters == null ? 0 : parameters.Length).Select(i => "@p" + i);
-            return Store.SelectData("EXEC " + sprocName + " " + string.Join(", ", names), parameters == null ? null : parameters.Cast<object>().ToList());
-        }
 
         // ---------- saving and deleting ----------
 
@@ -414,10 +392,7 @@ namespace DevExpress.Xpo
         }
 
         public bool IsNewObject(object theObject) { var pb = theObject as PersistentBase; return pb != null && newObjects.Contains(pb); }
-        public bool IsObjectToSave(object theObject) { return theObject is PersistentBase && toSave.Contains((PersistentBase)theObject); }
-        public bool IsObjectToDelete(object theObject) { return theObject is PersistentBase && toDelete.Contains((PersistentBase)theObject); }
         public ICollection GetObjectsToSave() { return toSave.Where(o => !o.IsDeleted).ToList(); }
-        public ICollection GetObjectsToDelete() { return toDelete.ToList(); }
 
         public void Save(object theObject)
         {
@@ -458,19 +433,12 @@ namespace DevExpress.Xpo
             toSave.Remove(obj);
         }
 
-        public void BeginTransaction() { transactionLevel++; }
 
-        public void CommitTransaction()
-        {
-            Flush();
-            if (transactionLevel > 0) transactionLevel--;
-        }
 
-        public virtual void RollbackTransaction()
-        {
-            DropChanges();
-            if (transactionLevel > 0) transactionLevel--;
-        }
+        /// <summary>Writes the changes the session holds.</summary>
+        public void CommitTransaction() { Flush(); }
+
+        public void RollbackTransaction() { DropChanges(); }
 
         /// <summary>Forgets unsaved changes: changed objects are read again from the database, new ones are dropped.</summary>
         public void DropChanges()
@@ -492,7 +460,6 @@ namespace DevExpress.Xpo
             foreach (var o in toSave.Where(o => !newObjects.Contains(o)).ToList()) Reload(o);
         }
 
-        public void DropIdentityMap() { identityMap.Clear(); }
 
         /// <summary>Writes the objects to save and deletes the objects to delete, in one database transaction.</summary>
         protected void Flush()
@@ -600,13 +567,5 @@ namespace DevExpress.Xpo
         protected override bool IsInTransaction { get { return true; } }
 
         public void CommitChanges() { Flush(); }
-
-        public override void RollbackTransaction() { DropChanges(); }
-    }
-
-    public class NestedUnitOfWork : UnitOfWork
-    {
-        public NestedUnitOfWork(Session parent) : base(parent.DataLayer) { Parent = parent; }
-        public Session Parent { get; private set; }
     }
 }

@@ -181,7 +181,6 @@ namespace DevExpress.Xpo
         }
         void SortingChanged(object sender, EventArgs e) { Changed(); }
         public int TopReturnedRecords { get; set; }
-        public int SkipReturnedRecords { get; set; }
 
         internal void Changed() { if (loaded) { loaded = false; records.Clear(); RaiseReset(); } }
         public void Reload() { loaded = false; records.Clear(); Load(); RaiseReset(); }
@@ -215,7 +214,6 @@ namespace DevExpress.Xpo
                 .Select(p => new SortProperty(new OperandProperty(p.Name), p.Sorting == SortDirection.Ascending ? SortingDirection.Ascending : SortingDirection.Descending)).ToArray());
             sorts.AddRange(sorting.Select(s => new SortProperty(new OperandProperty(props.Any(p => p.Name == s.PropertyName) ? s.PropertyName : s.PropertyName), s.Direction)));
             result = ev.Sort(result, sorts);
-            if (SkipReturnedRecords > 0) result = result.Skip(SkipReturnedRecords);
             if (TopReturnedRecords > 0) result = result.Take(TopReturnedRecords);
             var final = result.Cast<ViewRecord>().ToList();
             records.Clear();
@@ -302,20 +300,18 @@ namespace DevExpress.Xpo
             foreach (var name in properties)
             {
                 var m = classInfo.FindMember(name);
-                AddProperty(name, m == null ? typeof(object) : m.MemberType);
+                Properties.Add(name, m == null ? typeof(object) : m.MemberType);
             }
             LoadData(data);
         }
 
         public DataViewPropertiesCollection Properties { get; private set; }
 
-        public void AddProperty(string name, Type valueType) { Properties.Add(name, valueType); }
-        public void AddProperty(string name, Type valueType, bool fetchOnly) { Properties.Add(name, valueType); }
 
-        public void PopulateProperties(XPClassInfo classInfo)
+        void PopulateProperties(XPClassInfo classInfo)
         {
             Properties.Clear();
-            foreach (var m in classInfo.PersistentProperties) AddProperty(m.Name, m.ReferenceType != null ? m.StorageType : m.MemberType);
+            foreach (var m in classInfo.PersistentProperties) Properties.Add(m.Name, m.ReferenceType != null ? m.StorageType : m.MemberType);
         }
 
         public void LoadData(SelectedData data)
@@ -351,13 +347,7 @@ namespace DevExpress.Xpo
         public Session Session { get; set; }
         public Type ObjectType { get; set; }
         public CriteriaOperator FixedFilterCriteria { get; set; }
-        public string FixedFilterString
-        {
-            get { return CriteriaOperator.ToString(FixedFilterCriteria); }
-            set { FixedFilterCriteria = string.IsNullOrEmpty(value) ? null : CriteriaOperator.Parse(value); }
-        }
         public string DisplayableProperties { get; set; }
-        public string DefaultSorting { get; set; }
         public bool AllowNew { get; set; }
         public bool AllowRemove { get; set; }
         public bool AllowEdit { get; set; }
@@ -371,13 +361,6 @@ namespace DevExpress.Xpo
             {
                 list = new XPCollection(Session ?? Session.DefaultSession, ObjectType, FixedFilterCriteria);
                 if (!string.IsNullOrEmpty(DisplayableProperties)) list.DisplayableProperties = DisplayableProperties;
-                if (!string.IsNullOrEmpty(DefaultSorting))
-                    list.Sorting = new SortingCollection(DefaultSorting.Split(';').Select(s =>
-                    {
-                        var parts = s.Trim().Split(' ');
-                        bool desc = parts.Length > 1 && parts[1].Equals("DESC", StringComparison.OrdinalIgnoreCase);
-                        return new SortProperty(parts[0].Trim('[', ']'), desc ? SortingDirection.Descending : SortingDirection.Ascending);
-                    }).ToArray());
             }
             return (IList)list ?? new object[0];
         }

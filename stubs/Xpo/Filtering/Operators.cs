@@ -36,11 +36,6 @@ namespace DevExpress.Data.Filtering
             return CriteriaParser.Parse(criteria, parameters);
         }
 
-        public static CriteriaOperator TryParse(string criteria, params object[] parameters)
-        {
-            try { return Parse(criteria, parameters); } catch (CriteriaParserException) { return null; }
-        }
-
         public static CriteriaOperator And(params CriteriaOperator[] operands) { return Group(GroupOperatorType.And, operands); }
         public static CriteriaOperator And(IEnumerable<CriteriaOperator> operands) { return Group(GroupOperatorType.And, operands); }
         public static CriteriaOperator Or(params CriteriaOperator[] operands) { return Group(GroupOperatorType.Or, operands); }
@@ -55,8 +50,6 @@ namespace DevExpress.Data.Filtering
         }
 
         public static string ToString(CriteriaOperator criteria) { return ReferenceEquals(criteria, null) ? string.Empty : criteria.ToString(); }
-        public static bool CriterionEquals(CriteriaOperator a, CriteriaOperator b) { return ToString(a) == ToString(b); }
-
         public override string ToString() { return CriteriaWriter.Write(this); }
         public override bool Equals(object obj) { return obj is CriteriaOperator && ToString() == obj.ToString(); }
         public override int GetHashCode() { return ToString().GetHashCode(); }
@@ -137,12 +130,6 @@ namespace DevExpress.Data.Filtering
         public static implicit operator OperandValue(byte[] value) { return new OperandValue(value); }
     }
 
-    public class ConstantValue : OperandValue
-    {
-        public ConstantValue() { }
-        public ConstantValue(object value) : base(value) { }
-    }
-
     public class OperandParameter : OperandValue
     {
         public OperandParameter() { }
@@ -186,11 +173,6 @@ namespace DevExpress.Data.Filtering
         }
         public GroupOperatorType OperatorType { get; set; }
         public CriteriaOperatorCollection Operands { get; private set; }
-
-        public static CriteriaOperator Combine(GroupOperatorType type, params CriteriaOperator[] operands)
-        {
-            return type == GroupOperatorType.And ? And(operands) : Or(operands);
-        }
     }
 
     public class UnaryOperator : CriteriaOperator
@@ -200,19 +182,6 @@ namespace DevExpress.Data.Filtering
         public UnaryOperator(UnaryOperatorType operatorType, string propertyName) : this(operatorType, new OperandProperty(propertyName)) { }
         public UnaryOperatorType OperatorType { get; set; }
         public CriteriaOperator Operand { get; set; }
-    }
-
-    public class NotOperator : UnaryOperator
-    {
-        public NotOperator() : base(UnaryOperatorType.Not, (CriteriaOperator)null) { }
-        public NotOperator(CriteriaOperator operand) : base(UnaryOperatorType.Not, operand) { }
-    }
-
-    public class NullOperator : UnaryOperator
-    {
-        public NullOperator() : base(UnaryOperatorType.IsNull, (CriteriaOperator)null) { }
-        public NullOperator(string propertyName) : base(UnaryOperatorType.IsNull, propertyName) { }
-        public NullOperator(CriteriaOperator operand) : base(UnaryOperatorType.IsNull, operand) { }
     }
 
     public class InOperator : CriteriaOperator
@@ -289,13 +258,6 @@ namespace DevExpress.Data.Filtering
         public CriteriaOperator Condition { get; set; }
         public Aggregate AggregateType { get; set; }
         public CriteriaOperator AggregatedExpression { get; set; }
-    }
-
-    public class ContainsOperator : AggregateOperand
-    {
-        public ContainsOperator() { AggregateType = Aggregate.Exists; }
-        public ContainsOperator(OperandProperty collectionProperty, CriteriaOperator condition) : base(collectionProperty, null, Aggregate.Exists, condition) { }
-        public ContainsOperator(string collectionProperty, CriteriaOperator condition) : this(new OperandProperty(collectionProperty), condition) { }
     }
 
     public class CriteriaParserException : Exception

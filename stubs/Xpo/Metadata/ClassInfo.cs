@@ -96,17 +96,12 @@ namespace DevExpress.Xpo.Metadata
             var size = (SizeAttribute)mi.GetCustomAttributes(typeof(SizeAttribute), true).FirstOrDefault();
             var assoc = (AssociationAttribute)mi.GetCustomAttributes(typeof(AssociationAttribute), true).FirstOrDefault();
             var alias = (PersistentAliasAttribute)mi.GetCustomAttributes(typeof(PersistentAliasAttribute), true).FirstOrDefault();
-            var dbType = (DbTypeAttribute)mi.GetCustomAttributes(typeof(DbTypeAttribute), true).FirstOrDefault();
-            var conv = (ValueConverterAttribute)mi.GetCustomAttributes(typeof(ValueConverterAttribute), true).FirstOrDefault();
             bool nonPersistent = mi.IsDefined(typeof(NonPersistentAttribute), true);
             IsKey = key != null;
             IsAutoGenerate = key != null && key.AutoGenerate;
             Size = size != null ? size.Size : 100;
             HasSizeAttribute = size != null;
-            DbType = dbType != null ? dbType.DbColumnTypeName : null;
             IsAggregated = mi.IsDefined(typeof(AggregatedAttribute), true);
-            IsDelayed = mi.IsDefined(typeof(DelayedAttribute), true);
-            if (conv != null) Converter = (ValueConverter)Activator.CreateInstance(conv.ConverterType);
             if (alias != null) PersistentAlias = alias.AliasExpression;
             bool collection = typeof(XPBaseCollection).IsAssignableFrom(MemberType) || typeof(System.Collections.IList).IsAssignableFrom(MemberType) && MemberType != typeof(byte[]);
             if (assoc != null)
@@ -121,7 +116,7 @@ namespace DevExpress.Xpo.Metadata
             }
             IsPersistent = !nonPersistent && alias == null && !collection && !IsAssociationList
                 && (writable || persistent != null || IsKey)
-                && (persistent != null || IsKey || property == null || property.GetSetMethod(false) != null || IsDelayed);
+                && (persistent != null || IsKey || property == null || property.GetSetMethod(false) != null);
             MappingField = persistent != null && !string.IsNullOrEmpty(persistent.MapTo) ? persistent.MapTo : Name;
         }
 
@@ -133,7 +128,6 @@ namespace DevExpress.Xpo.Metadata
         public bool IsAutoGenerate { get; private set; }
         public bool IsReadOnly { get; private set; }
         public bool IsAggregated { get; private set; }
-        public bool IsDelayed { get; private set; }
         public bool IsAssociationList { get; private set; }
         public bool IsAssociation { get { return AssociationName != null || IsAssociationList; } }
         public string AssociationName { get; private set; }
@@ -141,15 +135,12 @@ namespace DevExpress.Xpo.Metadata
         public string MappingField { get; private set; }
         public int Size { get; private set; }
         internal bool HasSizeAttribute { get; private set; }
-        public string DbType { get; private set; }
         public string PersistentAlias { get; private set; }
         public bool IsAliased { get { return PersistentAlias != null; } }
-        public ValueConverter Converter { get; private set; }
         public Type StorageType
         {
             get
             {
-                if (Converter != null) return Converter.StorageType;
                 if (ReferenceType != null) return ReferenceType.KeyProperty != null ? ReferenceType.KeyProperty.StorageType : typeof(Guid);
                 return Nullable.GetUnderlyingType(MemberType) ?? MemberType;
             }
