@@ -242,6 +242,13 @@ namespace DevExpress.Xpo
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemDeleted, i));
         }
 
+        internal void BaseItemChanged(object obj)
+        {
+            if (!loaded) return;
+            int i = items.IndexOf(obj);
+            if (i >= 0) OnListChanged(new ListChangedEventArgs(ListChangedType.ItemChanged, i));
+        }
+
         protected virtual void OnListChanged(ListChangedEventArgs e) { ListChanged?.Invoke(this, e); }
 
         public int Count { get { return Items.Count; } }

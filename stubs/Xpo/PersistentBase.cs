@@ -74,6 +74,7 @@ namespace DevExpress.Xpo
                 }
             }
             Session.MarkChanged(this);
+            Session.NotifyItemChanged(this);
             PropertyChanged?.Invoke(this, new PropertyChangedEventArgs(propertyName));
         }
 

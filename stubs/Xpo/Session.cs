@@ -386,6 +386,16 @@ namespace DevExpress.Xpo
             }
         }
 
+        /// <summary>Tells the loaded collections that hold the object that it changed (grids redraw its row).</summary>
+        internal void NotifyItemChanged(PersistentBase obj)
+        {
+            foreach (var w in loadedCollections.ToList())
+            {
+                var c = w.Target as XPBaseCollection;
+                if (c != null) c.BaseItemChanged(obj);
+            }
+        }
+
         internal IEnumerable<object> PendingObjects(XPClassInfo ci)
         {
             return newObjects.Where(o => ci.ClassType.IsInstanceOfType(o) && !o.IsDeleted).Cast<object>().ToList();

@@ -195,7 +195,10 @@ namespace DevExpress.Xpo
             var objs = Session.GetObjects(classInfo, criteria, null, 0, false, false).Cast<object>().ToList();
             var props = Properties.ToList();
             var groups = props.Where(p => p.Group).ToList();
-            if (groups.Count > 0)
+            bool aggregates = props.Any(p => p.Property is AggregateOperand && ((AggregateOperand)p.Property).IsTopLevel);
+            if (groups.Count == 0 && aggregates)
+                records.Add(new ViewRecord(this, props.Select(p => ev.EvaluateOver(objs, p.Property)).ToArray(), null));
+            else if (groups.Count > 0)
             {
                 var grouped = objs.GroupBy(o => string.Join("\u0001", groups.Select(g => GroupKey(ev.Evaluate(o, g.Property)))));
                 foreach (var g in grouped)
