@@ -173,6 +173,12 @@ namespace DevExpress.Data.Filtering
         }
         public GroupOperatorType OperatorType { get; set; }
         public CriteriaOperatorCollection Operands { get; private set; }
+
+        /// <summary>The operands joined by the type; empty ones are left out, and one operand stands alone.</summary>
+        public static CriteriaOperator Combine(GroupOperatorType type, params CriteriaOperator[] operands)
+        {
+            return type == GroupOperatorType.And ? And(operands) : Or(operands);
+        }
     }
 
     public class UnaryOperator : CriteriaOperator
