@@ -402,6 +402,7 @@ namespace DevExpress.Xpo
         }
 
         public bool IsNewObject(object theObject) { var pb = theObject as PersistentBase; return pb != null && newObjects.Contains(pb); }
+        public bool IsObjectToDelete(object theObject) { var pb = theObject as PersistentBase; return pb != null && toDelete.Contains(pb); }
         public ICollection GetObjectsToSave() { return toSave.Where(o => !o.IsDeleted).ToList(); }
 
         public void Save(object theObject)
