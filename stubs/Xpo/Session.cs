@@ -466,6 +466,9 @@ namespace DevExpress.Xpo
             newObjects.Clear();
         }
 
+        /// <summary>Forgets the loaded objects, so that the next reads build them afresh from the database.</summary>
+        public void DropIdentityMap() { identityMap.Clear(); }
+
         public void ReloadChangedObjects()
         {
             foreach (var o in toSave.Where(o => !newObjects.Contains(o)).ToList()) Reload(o);
