@@ -216,7 +216,39 @@ namespace DevExpress.Xpo
             Store.EnsureTable(ci);
             string[] columns;
             var rows = Store.Select("SELECT * FROM [" + ci.TableName + "]" + where, parameters, out columns);
+            Prefetch(ci, columns, rows);
             return rows.Select(r => Materialize(ci, columns, r, reload)).ToList();
+        }
+
+        readonly HashSet<Tuple<Type, object>> fetching = new HashSet<Tuple<Type, object>>();
+
+        /// <summary>Loads the objects that the rows refer to with one query per class, rather than one per reference.</summary>
+        void Prefetch(XPClassInfo ci, string[] columns, List<object[]> rows)
+        {
+            if (rows.Count < 2) return;
+            foreach (var m in ci.PersistentProperties.Where(m => m.ReferenceType != null && m.ReferenceType.IsPersistent && m.ReferenceType.KeyProperty != null))
+            {
+                int i = Array.FindIndex(columns, c => string.Equals(c, m.MappingField, StringComparison.OrdinalIgnoreCase));
+                if (i < 0) continue;
+                var rci = m.ReferenceType;
+                var keys = new List<object>();
+                foreach (var row in rows)
+                {
+                    object k;
+                    try { k = NormalizeKey(rci, row[i]); } catch (Exception) { continue; }
+                    if (k == null || identityMap.ContainsKey(MapKey(rci, k)) || !fetching.Add(MapKey(rci, k))) continue;
+                    keys.Add(k);
+                }
+                try
+                {
+                    for (int start = 0; start < keys.Count; start += 200)
+                    {
+                        var chunk = keys.Skip(start).Take(200).ToList();
+                        LoadRows(rci, " WHERE [" + rci.KeyProperty.MappingField + "] IN (" + string.Join(", ", chunk.Select((k, n) => "@p" + n)) + ")", chunk);
+                    }
+                }
+                finally { foreach (var k in keys) fetching.Remove(MapKey(rci, k)); }
+            }
         }
 
         /// <summary>Turns the plain equalities of the criteria into a WHERE clause; the whole criteria is still evaluated on the objects.</summary>
