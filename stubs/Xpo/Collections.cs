@@ -383,12 +383,8 @@ namespace DevExpress.Xpo
         public XPCollection() { }
         public XPCollection(IContainer container) { if (container != null) container.Add(this); }
         public XPCollection(Session session, Type objType) { Session = session; ObjectType = objType; }
-        public XPCollection(Session session, Type objType, bool loadingEnabled) : this(session, objType) { LoadingEnabled = loadingEnabled; }
         public XPCollection(Session session, Type objType, CriteriaOperator theCriteria, params SortProperty[] sortProperties)
             : this(session, objType) { Criteria = theCriteria; Sorting = new SortingCollection(sortProperties ?? new SortProperty[0]); }
-        public XPCollection(Session session, XPClassInfo objInfo, CriteriaOperator theCriteria, params SortProperty[] sortProperties)
-            : this(session, objInfo.ClassType, theCriteria, sortProperties) { }
-        public XPCollection(Type objType) : this(Session.DefaultSession, objType) { }
         internal XPCollection(Session session, PersistentBase owner, XPMemberInfo member)
         {
             Session = session; SetClassInfo(XPClassInfo.Get(member.CollectionElementType)); this.owner = owner; ownerMember = member;
@@ -401,20 +397,11 @@ namespace DevExpress.Xpo
 
     public class XPCollection<T> : XPBaseCollection, IList<T>
     {
-        public XPCollection() { ObjectType = typeof(T); }
         public XPCollection(Session session) { Session = session; ObjectType = typeof(T); }
-        public XPCollection(Session session, bool loadingEnabled) : this(session) { LoadingEnabled = loadingEnabled; }
         public XPCollection(Session session, CriteriaOperator theCriteria, params SortProperty[] sortProperties) : this(session)
         {
             Criteria = theCriteria; Sorting = new SortingCollection(sortProperties ?? new SortProperty[0]);
         }
-        public XPCollection(Session session, IEnumerable<T> originalCollection) : this(session, false)
-        {
-            LoadingEnabled = true;
-            Load();
-            foreach (var o in originalCollection) BaseAddToList(o);
-        }
-        public XPCollection(CriteriaOperator theCriteria, params SortProperty[] sortProperties) : this(Session.DefaultSession, theCriteria, sortProperties) { }
         internal XPCollection(Session session, PersistentBase owner, XPMemberInfo member)
         {
             Session = session; SetClassInfo(XPClassInfo.Get(member.CollectionElementType ?? typeof(T))); this.owner = owner; ownerMember = member;

@@ -198,7 +198,6 @@ namespace DevExpress.Xpo
             AutoCreateOption = autoCreateOption;
             Store = new DataStore(connectionString, autoCreateOption);
         }
-        public SimpleDataLayer(string connectionString) : this(connectionString, AutoCreateOption.SchemaOnly) { }
         public string ConnectionString { get; private set; }
         public AutoCreateOption AutoCreateOption { get; private set; }
         public DataStore Store { get; private set; }
@@ -208,9 +207,7 @@ namespace DevExpress.Xpo
 
     public static class XpoDefault
     {
-        static Session session;
         public static IDataLayer DataLayer { get; set; }
-        public static string ConnectionString { get; set; }
         public static bool TrackPropertiesModifications { get; set; }
         public static OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
 
@@ -218,19 +215,6 @@ namespace DevExpress.Xpo
         {
             if (string.IsNullOrEmpty(connectionString)) throw new ArgumentException("connectionString");
             return new SimpleDataLayer(connectionString, autoCreateOption);
-        }
-
-        public static Session Session
-        {
-            get { return session ?? (session = new Session()); }
-            set { session = value; }
-        }
-
-        internal static IDataLayer GetOrCreateDataLayer()
-        {
-            if (DataLayer == null && !string.IsNullOrEmpty(ConnectionString))
-                DataLayer = GetDataLayer(ConnectionString, AutoCreateOption.SchemaOnly);
-            return DataLayer;
         }
     }
 }

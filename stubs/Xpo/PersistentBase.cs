@@ -21,11 +21,7 @@ namespace DevExpress.Xpo
         protected PersistentBase(Session session)
         {
             Session = session ?? Session.DefaultSession;
-            if (Session.IsConstructingForLoad)
-            {
-                loading++;
-                Session.ConstructedForLoad = this;
-            }
+            if (Session.IsConstructingForLoad) loading++;
             else
             {
                 Session.RegisterNew(this);

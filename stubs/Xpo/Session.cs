@@ -18,7 +18,6 @@ namespace DevExpress.Xpo
     {
         static Session defaultSession;
         [ThreadStatic] static bool constructingForLoad;
-        [ThreadStatic] internal static PersistentBase ConstructedForLoad;
 
         readonly Dictionary<Tuple<Type, object>, PersistentBase> identityMap = new Dictionary<Tuple<Type, object>, PersistentBase>();
         readonly List<PersistentBase> toSave = new List<PersistentBase>();
@@ -39,10 +38,9 @@ namespace DevExpress.Xpo
 
         public IDataLayer DataLayer
         {
-            get { return dataLayer ?? XpoDefault.GetOrCreateDataLayer(); }
+            get { return dataLayer ?? XpoDefault.DataLayer; }
         }
 
-        public string ConnectionString { get; set; }
         public bool TrackPropertiesModifications { get; set; }
         public OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
         public LockingOption LockingOption { get; set; }
@@ -53,17 +51,10 @@ namespace DevExpress.Xpo
         /// <summary>True while the session holds changes not yet written (objects to save or delete).</summary>
         public bool TrackingChanges { get { return IsInTransaction && (toSave.Count > 0 || toDelete.Count > 0); } }
 
-        public void Connect()
-        {
-            if (dataLayer == null && !string.IsNullOrEmpty(ConnectionString))
-                dataLayer = XpoDefault.GetDataLayer(ConnectionString, AutoCreateOption.SchemaOnly);
-        }
-
         DataStore Store
         {
             get
             {
-                if (dataLayer == null && !string.IsNullOrEmpty(ConnectionString)) Connect();
                 var layer = DataLayer;
                 if (layer == null) throw new InvalidOperationException("The session has no data layer: set XpoDefault.DataLayer first.");
                 return layer.Store;
@@ -90,9 +81,7 @@ namespace DevExpress.Xpo
             constructingForLoad = true;
             try
             {
-                ConstructedForLoad = null;
-                var obj = (PersistentBase)Construct(ci.ClassType, this);
-                return obj;
+                return (PersistentBase)Construct(ci.ClassType, this);
             }
             finally { constructingForLoad = false; }
         }
