@@ -1,0 +1,120 @@
+// Stand-in for DevExpress.XtraEditors.SimpleButton, CheckButton, LabelControl: Windows Forms Button, CheckBox (button look) and Label.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using DevExpress.Utils;
+using DevExpress.LookAndFeel;
+
+namespace DevExpress.XtraEditors
+{
+    public partial class SimpleButtonImageOptions
+    {
+        public Image Image { get; set; }
+        public ImageLocation Location { get; set; }
+        public int ImageIndex { get; set; } = -1;
+        public object ImageList { get; set; }
+        public System.Windows.Forms.Padding ImageToTextIndent { get; set; }
+        public DevExpress.Utils.Svg.SvgImage SvgImage { get; set; }
+        public Size SvgImageSize { get; set; }
+    }
+
+    public partial class SimpleButton : Button
+    {
+        public SimpleButton() { }
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public AppearanceObject AppearanceHovered { get; } = new AppearanceObject();
+        public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
+        public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public SimpleButtonImageOptions ImageOptions { get; } = new SimpleButtonImageOptions();
+        public IStyleController StyleController { get; set; }
+        public ToolTipController ToolTipController { get; set; }
+        public SuperToolTip SuperTip { get; set; }
+        public string ToolTip { get; set; }
+        public DevExpress.XtraEditors.Controls.BorderStyles ButtonStyle { get; set; }
+        public bool AllowFocus { get { return GetStyle(ControlStyles.Selectable); } set { SetStyle(ControlStyles.Selectable, value); } }
+        public bool AllowHtmlDraw { get; set; }
+        public bool AutoWidthInLayoutControl { get; set; }
+        public new ImageLocation ImageLocation { get; set; }
+        public new Image Image { get { return base.Image; } set { base.Image = value; ImageOptions.Image = value; } }
+    }
+
+    public partial class CheckButton : CheckBox
+    {
+        public CheckButton() { base.Appearance = System.Windows.Forms.Appearance.Button; TextAlign = ContentAlignment.MiddleCenter; }
+        public new AppearanceObject Appearance { get; } = new AppearanceObject();
+        public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        public IStyleController StyleController { get; set; }
+        public SuperToolTip SuperTip { get; set; }
+        public int GroupIndex { get; set; } = -1;
+        public bool AllowAllUnchecked { get; set; }
+        public new Image Image { get { return base.Image; } set { base.Image = value; } }
+        public ImageLocation ImageLocation { get; set; }
+        public SimpleButtonImageOptions ImageOptions { get; } = new SimpleButtonImageOptions();
+
+        protected override void OnCheckedChanged(EventArgs e)
+        {
+            base.OnCheckedChanged(e);
+            if (Checked && GroupIndex >= 0 && Parent != null)
+                foreach (Control c in Parent.Controls)
+                {
+                    var other = c as CheckButton;
+                    if (other != null && other != this && other.GroupIndex == GroupIndex) other.Checked = false;
+                }
+        }
+    }
+
+    public partial class LabelControl : Label
+    {
+        public LabelControl() { AutoSize = true; }
+        public new AppearanceObject Appearance { get; } = new AppearanceObject();
+        public AppearanceObject AppearanceHovered { get; } = new AppearanceObject();
+        public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
+        public AppearanceObject AppearanceDisabled { get; } = new AppearanceObject();
+        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
+        LabelAutoSizeMode _mode;
+        public LabelAutoSizeMode AutoSizeMode
+        {
+            get { return _mode; }
+            set { _mode = value; AutoSize = value == LabelAutoSizeMode.Default || value == LabelAutoSizeMode.Horizontal; }
+        }
+        public LabelLineOrientation LineOrientation { get; set; }
+        public LabelLineStyle LineLocation { get; set; }
+        public bool LineVisible { get; set; }
+        public Color LineColor { get; set; }
+        public bool AllowHtmlString { get; set; }
+        public IStyleController StyleController { get; set; }
+        public ToolTipController ToolTipController { get; set; }
+        public SuperToolTip SuperTip { get; set; }
+        public string ToolTip { get; set; }
+        public DevExpress.XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
+        public new ImageAlign ImageAlign { get; set; }
+        public LabelControlImageOptions ImageOptions { get; } = new LabelControlImageOptions();
+        public event EventHandler<HyperlinkClickEventArgs> HyperlinkClick;
+        internal void RaiseHyperlinkClick(HyperlinkClickEventArgs e) { HyperlinkClick?.Invoke(this, e); }
+    }
+
+    public partial class LabelControlImageOptions
+    {
+        public Image Image { get; set; }
+        public ContentAlignment Alignment { get; set; }
+    }
+
+    public enum LabelLineOrientation { Default, Horizontal, Vertical }
+    public enum LabelLineStyle { Default, Center, Top, Bottom, Left, Right }
+    public enum ImageAlign { Default, Left, Right, Top, Bottom, TopLeft, TopRight, BottomLeft, BottomRight, MiddleLeft, MiddleCenter, MiddleRight }
+
+    public partial class HyperlinkClickEventArgs : EventArgs
+    {
+        public string Link { get; set; }
+        public string Text { get; set; }
+        public MouseEventArgs MouseArgs { get; set; }
+    }
+}
+
+namespace DevExpress.Utils.Svg
+{
+    // Stand-in for DevExpress.Utils.Svg.SvgImage: holds nothing but lets designers assign it.
+    public partial class SvgImage { }
+}
