@@ -72,7 +72,6 @@ namespace DevExpress.XtraEditors.Repository
         public bool CycleOnDblClick { get; set; } = true;
         public bool UseCtrlScroll { get; set; }
         public bool AutoComplete { get; set; } = true;
-        public bool HighlightedItemStyle2 { get; set; }
         public event ProcessNewValueEventHandler ProcessNewValue;
         public event EventHandler SelectedIndexChanged;
         public event EventHandler SelectedValueChanged;

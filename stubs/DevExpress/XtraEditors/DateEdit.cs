@@ -40,7 +40,6 @@ namespace DevExpress.XtraEditors.Repository
 
     public partial class RepositoryItemBaseSpinEdit : RepositoryItemButtonEdit
     {
-        public bool AllowNullInput2 { get; set; }
         public DevExpress.XtraEditors.Controls.SpinStyles SpinStyle { get; set; }
     }
 
@@ -51,7 +50,6 @@ namespace DevExpress.XtraEditors.Repository
         public DateTime NullDate { get; set; } = DateTime.MinValue;
         public string EditMask { get { return Mask.EditMask; } set { Mask.EditMask = value; } }
         public TimeEditStyle TimeEditStyle { get; set; }
-        public bool ShowDropDown2 { get; set; }
         public override BaseEdit CreateEditor() { var e = new TimeEdit(); e.Properties.Assign(this); return e; }
     }
 

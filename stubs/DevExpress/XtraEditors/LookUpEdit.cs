@@ -248,6 +248,10 @@ namespace DevExpress.XtraEditors
             Properties.RaiseCloseUp(this, new CloseUpEventArgs(EditValue, true));
             Properties.RaiseClosed(this, EventArgs.Empty);
         }
+        protected override void OnEditorButtonClick(EditorButton button)
+        {
+            if (button.Kind == ButtonPredefines.Combo || button.Kind == ButtonPredefines.DropDown) ShowPopup();
+        }
         public void CancelPopup() { var c = InnerControl as ComboBox; if (c != null) c.DroppedDown = false; }
 
         protected ComboBox Combo { get { return InnerControl as ComboBox; } }

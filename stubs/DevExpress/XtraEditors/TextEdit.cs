@@ -231,7 +231,10 @@ namespace DevExpress.XtraEditors
             var e = new ButtonPressedEventArgs(button);
             Properties.RaiseButtonPressed(this, e);
             Properties.RaiseButtonClick(this, e);
+            OnEditorButtonClick(button);
         }
+
+        protected virtual void OnEditorButtonClick(EditorButton button) { }
     }
 
     public partial class MemoEdit : TextEdit
