@@ -1,0 +1,289 @@
+// Stand-in for DevExpress.XtraGrid.GridControl: a DataGridView that shows the rows of its main view.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.XtraEditors.Repository;
+using DevExpress.XtraGrid.Views.Base;
+using DevExpress.XtraGrid.Views.Grid;
+using DevExpress.XtraGrid.Columns;
+
+namespace DevExpress.XtraGrid
+{
+    public partial class GridControl : DataGridView, ISupportInitialize
+    {
+        public const int InvalidRowHandle = int.MinValue;
+        public const int NewItemRowHandle = int.MinValue + 1;
+        public const int AutoFilterRowHandle = int.MinValue + 2;
+
+        object _dataSource;
+        string _dataMember = "";
+        BaseView _mainView;
+        int _updateLock;
+        bool _syncing;
+        internal List<int> DisplayHandles = new List<int>();
+
+        public GridControl()
+        {
+            AutoGenerateColumns = false;
+            AllowUserToAddRows = false;
+            AllowUserToDeleteRows = false;
+            RowHeadersVisible = false;
+            SelectionMode = DataGridViewSelectionMode.FullRowSelect;
+            ViewCollection = new ViewRepositoryCollection(this);
+            LevelTree = new GridLevelTree(this);
+            RepositoryItems = new RepositoryItemCollection();
+            EmbeddedNavigator = new GridControlNavigator(this);
+            CurrentCellChanged += OnGridCurrentCellChanged;
+            CellValueChanged += OnGridCellValueChanged;
+            CellBeginEdit += OnGridCellBeginEdit;
+            CellClick += OnGridCellClick;
+            CellDoubleClick += (s, e) => { if (DefaultView != null) DefaultView.RaiseDoubleClick(e); };
+            SelectionChanged += OnGridSelectionChanged;
+            UserAddedRow += OnGridUserAddedRow;
+            RowValidating += OnGridRowValidating;
+            KeyDown += (s, e) => { if (DefaultView != null) DefaultView.RaiseKeyDown(e); };
+            KeyUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseKeyUp(e); };
+            MouseDown += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseDown(e); };
+            MouseMove += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseMove(e); };
+            MouseUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseUp(e); };
+            DataError += (s, e) => { e.ThrowException = false; };
+        }
+
+        [DefaultValue(null), AttributeProvider(typeof(IListSource))]
+        public new object DataSource
+        {
+            get { return _dataSource; }
+            set
+            {
+                if (ReferenceEquals(_dataSource, value)) return;
+                _dataSource = value;
+                OnDataSourceChanged();
+            }
+        }
+
+        [DefaultValue("")]
+        public new string DataMember
+        {
+            get { return _dataMember; }
+            set { _dataMember = value ?? ""; OnDataSourceChanged(); }
+        }
+
+        void OnDataSourceChanged()
+        {
+            foreach (BaseView v in ViewCollection.ToArray())
+                if (v.GridControl == this && (v == MainView)) v.OnGridDataSourceChanged();
+        }
+
+        public BaseView MainView
+        {
+            get { return _mainView; }
+            set
+            {
+                _mainView = value;
+                if (value != null)
+                {
+                    if (!ViewCollection.Contains(value)) ViewCollection.Add(value);
+                    value.GridControl = this;
+                    value.OnGridDataSourceChanged();
+                }
+            }
+        }
+        public BaseView DefaultView => MainView;
+        internal BindingSource CurrencySource => _dataSource as BindingSource;
+        public BaseView FocusedView { get { return MainView; } set { } }
+        public ViewRepositoryCollection ViewCollection { get; private set; }
+        public BaseView[] Views => ViewCollection.ToArray();
+        public GridLevelTree LevelTree { get; private set; }
+        public RepositoryItemCollection RepositoryItems { get; private set; }
+        public PersistentRepository ExternalRepository { get; set; }
+        public GridControlNavigator EmbeddedNavigator { get; private set; }
+        public bool UseEmbeddedNavigator { get; set; }
+        public bool ShowOnlyPredefinedDetails { get; set; }
+        public object MenuManager { get; set; }
+        public DevExpress.Utils.ToolTipController ToolTipController { get; set; }
+
+        public void BeginUpdate() { _updateLock++; }
+        public void EndUpdate() { if (_updateLock > 0 && --_updateLock == 0) RefreshDataSource(); }
+        internal bool IsUpdateLocked => _updateLock > 0;
+        public void BeginInit() { _updateLock++; }
+        public void EndInit() { EndUpdate(); }
+        public void ForceInitialize() { if (MainView != null) MainView.OnGridDataSourceChanged(); }
+        public void RefreshDataSource() { if (MainView != null) MainView.RefreshData(); }
+
+        public bool IsPrintingAvailable => true;
+        public void ShowPrintPreview() { if (MainView != null) MainView.ShowPrintPreview(); }
+        public void ShowRibbonPrintPreview() { ShowPrintPreview(); }
+        public void Print() { if (MainView != null) MainView.Print(); }
+        public void ExportToXls(string filePath) { MainView?.ExportToXls(filePath); }
+        public void ExportToXlsx(string filePath) { MainView?.ExportToXlsx(filePath); }
+        public void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options) { MainView?.ExportToXlsx(filePath, options); }
+        public void ExportToCsv(string filePath) { MainView?.ExportToCsv(filePath); }
+        public void ExportToPdf(string filePath) { MainView?.ExportToPdf(filePath); }
+
+        // ---- the drawing grid: columns and rows copied from the main view ----
+        internal void RebuildColumns(ColumnView view)
+        {
+            if (view != MainView) return;
+            _syncing = true;
+            try
+            {
+                Columns.Clear();
+                foreach (GridColumn c in view.VisibleColumns)
+                {
+                    DataGridViewColumn col;
+                    if (c.ColumnType == typeof(bool) || c.UnboundType == DevExpress.Data.UnboundColumnType.Boolean)
+                        col = new DataGridViewCheckBoxColumn();
+                    else
+                        col = new DataGridViewTextBoxColumn();
+                    col.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
+                    col.HeaderText = c.GetCaption();
+                    col.Width = Math.Max(c.Width, 5);
+                    col.ReadOnly = !c.CanEdit;
+                    col.Tag = c;
+                    col.SortMode = DataGridViewColumnSortMode.Programmatic;
+                    Columns.Add(col);
+                }
+                ReadOnly = !view.IsEditable;
+                MultiSelect = view.IsMultiSelect;
+            }
+            finally { _syncing = false; }
+        }
+
+        internal void RebuildRows(ColumnView view)
+        {
+            if (view != MainView || IsUpdateLocked) return;
+            if (Columns.Count == 0 && view.VisibleColumns.Count > 0) RebuildColumns(view);
+            _syncing = true;
+            try
+            {
+                Rows.Clear();
+                DisplayHandles = view.GetDisplayHandles();
+                foreach (int handle in DisplayHandles)
+                {
+                    var values = new object[Columns.Count];
+                    for (int i = 0; i < Columns.Count; i++)
+                    {
+                        var c = (GridColumn)Columns[i].Tag;
+                        values[i] = Columns[i] is DataGridViewCheckBoxColumn ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
+                    }
+                    Rows.Add(values);
+                }
+                SyncCurrentCell(view);
+            }
+            finally { _syncing = false; }
+        }
+
+        internal void SyncCurrentCell(ColumnView view)
+        {
+            if (view != MainView) return;
+            int i = DisplayHandles.IndexOf(view.FocusedRowHandle);
+            bool old = _syncing;
+            _syncing = true;
+            try
+            {
+                if (i >= 0 && i < Rows.Count && Columns.Count > 0)
+                {
+                    int ci = 0;
+                    if (view.FocusedColumn != null)
+                        for (int k = 0; k < Columns.Count; k++) if (Columns[k].Tag == view.FocusedColumn) ci = k;
+                    try { CurrentCell = Rows[i].Cells[ci]; } catch (InvalidOperationException) { }
+                }
+            }
+            finally { _syncing = old; }
+        }
+
+        int HandleOfRow(int rowIndex) => rowIndex >= 0 && rowIndex < DisplayHandles.Count ? DisplayHandles[rowIndex] : InvalidRowHandle;
+        GridColumn ColumnOf(int colIndex) => colIndex >= 0 && colIndex < Columns.Count ? Columns[colIndex].Tag as GridColumn : null;
+
+        void OnGridCurrentCellChanged(object sender, EventArgs e)
+        {
+            var view = MainView as ColumnView;
+            if (_syncing || view == null || CurrentCell == null) return;
+            view.FocusedColumn = ColumnOf(CurrentCell.ColumnIndex);
+            view.FocusedRowHandle = HandleOfRow(CurrentCell.RowIndex);
+        }
+
+        void OnGridCellBeginEdit(object sender, DataGridViewCellCancelEventArgs e)
+        {
+            var view = MainView as ColumnView;
+            if (_syncing || view == null) return;
+            if (!view.RaiseShowingEditor()) e.Cancel = true;
+        }
+
+        void OnGridCellValueChanged(object sender, DataGridViewCellEventArgs e)
+        {
+            var view = MainView as ColumnView;
+            if (_syncing || view == null || e.RowIndex < 0 || e.ColumnIndex < 0) return;
+            var handle = HandleOfRow(e.RowIndex);
+            var column = ColumnOf(e.ColumnIndex);
+            if (handle == InvalidRowHandle || column == null) return;
+            view.SetRowCellValue(handle, column, Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+        }
+
+        void OnGridCellClick(object sender, DataGridViewCellEventArgs e)
+        {
+            var view = MainView as GridView;
+            if (_syncing || view == null || e.RowIndex < 0) return;
+            view.RaiseRowClick(HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex));
+        }
+
+        void OnGridSelectionChanged(object sender, EventArgs e)
+        {
+            var view = MainView as ColumnView;
+            if (_syncing || view == null || !view.IsMultiSelect) return;
+            view.SetSelectionFromGrid(SelectedRows.Cast<DataGridViewRow>().Select(r => HandleOfRow(r.Index)).Where(h => h != InvalidRowHandle));
+        }
+
+        void OnGridUserAddedRow(object sender, DataGridViewRowEventArgs e)
+        {
+            var view = MainView as ColumnView;
+            if (_syncing || view == null) return;
+            view.AddNewRow();
+        }
+
+        void OnGridRowValidating(object sender, DataGridViewCellCancelEventArgs e)
+        {
+            var view = MainView as ColumnView;
+            if (_syncing || view == null) return;
+            if (!view.UpdateCurrentRow()) e.Cancel = true;
+        }
+    }
+
+    public partial class ViewRepositoryCollection : CollectionBase
+    {
+        readonly GridControl _grid;
+        internal ViewRepositoryCollection(GridControl grid) { _grid = grid; }
+        public BaseView this[int index] => (BaseView)List[index];
+        public void Add(BaseView view) { if (!List.Contains(view)) { List.Add(view); if (view.GridControl == null) view.GridControl = _grid; } }
+        public void AddRange(BaseView[] views) { foreach (var v in views) Add(v); }
+        public bool Contains(BaseView view) => List.Contains(view);
+        public BaseView[] ToArray() => InnerList.Cast<BaseView>().ToArray();
+    }
+
+    public partial class GridLevelTree : GridLevelNode
+    {
+        internal GridLevelTree(GridControl grid) { Grid = grid; }
+        public GridControl Grid { get; private set; }
+    }
+
+    public partial class GridLevelNode
+    {
+        public GridLevelNode() { Nodes = new GridLevelNodeCollection(); }
+        public BaseView LevelTemplate { get; set; }
+        public string RelationName { get; set; }
+        public GridLevelNodeCollection Nodes { get; private set; }
+    }
+
+    public partial class GridLevelNodeCollection : CollectionBase
+    {
+        public GridLevelNode this[int index] => (GridLevelNode)List[index];
+        public GridLevelNode this[string relationName] => InnerList.Cast<GridLevelNode>().FirstOrDefault(n => n.RelationName == relationName);
+        public GridLevelNode Add(string relationName, BaseView template) { var n = new GridLevelNode { RelationName = relationName, LevelTemplate = template }; List.Add(n); return n; }
+        public void Add(GridLevelNode node) { List.Add(node); }
+        public void AddRange(GridLevelNode[] nodes) { foreach (var n in nodes) List.Add(n); }
+    }
+}

@@ -1,0 +1,379 @@
+// Stand-in for DevExpress.XtraGrid.Views.Grid.GridView: the table view, with its options (plain property bags),
+// row events, group and total summaries.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Linq;
+using System.Windows.Forms;
+using DevExpress.Data;
+using DevExpress.Utils;
+using DevExpress.XtraGrid.Columns;
+using DevExpress.XtraGrid.Views.Base;
+using DevExpress.XtraGrid.Views.Grid.ViewInfo;
+
+namespace DevExpress.XtraGrid.Views.Grid
+{
+    public enum NewItemRowPosition { None, Top, Bottom }
+    public enum DrawFocusRectStyle { None, CellFocus, RowFocus, RowFullFocus }
+    public enum GroupFooterShowMode { Hidden, VisibleIfExpanded, VisibleAlways }
+    public enum GridMultiSelectMode { RowSelect, CellSelect, CheckBoxRowSelect }
+
+    public partial class GridView : ColumnView
+    {
+        public GridView() : this(null) { }
+        public GridView(GridControl grid)
+        {
+            OptionsBehavior = new GridOptionsBehavior();
+            OptionsCustomization = new GridOptionsCustomization();
+            OptionsDetail = new GridOptionsDetail();
+            OptionsEditForm = new GridOptionsEditForm();
+            OptionsFilter = new GridOptionsFilter();
+            OptionsFind = new ColumnViewOptionsFind();
+            OptionsLayout = new OptionsLayoutGrid();
+            OptionsMenu = new GridOptionsMenu();
+            OptionsPrint = new GridOptionsPrint();
+            OptionsSelection = new GridOptionsSelection();
+            OptionsView = new GridOptionsView();
+            Appearance = new GridViewAppearances();
+            AppearancePrint = new GridViewAppearances();
+            GroupSummary = new GridGroupSummaryItemCollection();
+            if (grid != null) GridControl = grid;
+        }
+
+        public GridOptionsBehavior OptionsBehavior { get; private set; }
+        public GridOptionsCustomization OptionsCustomization { get; private set; }
+        public GridOptionsDetail OptionsDetail { get; private set; }
+        public GridOptionsEditForm OptionsEditForm { get; private set; }
+        public GridOptionsFilter OptionsFilter { get; private set; }
+        public ColumnViewOptionsFind OptionsFind { get; private set; }
+        public OptionsLayoutGrid OptionsLayout { get; private set; }
+        public GridOptionsMenu OptionsMenu { get; private set; }
+        public GridOptionsPrint OptionsPrint { get; private set; }
+        public GridOptionsSelection OptionsSelection { get; private set; }
+        public GridOptionsView OptionsView { get; private set; }
+        public GridViewAppearances Appearance { get; private set; }
+        public GridViewAppearances AppearancePrint { get; private set; }
+        public GridGroupSummaryItemCollection GroupSummary { get; private set; }
+        public DrawFocusRectStyle FocusRectStyle { get; set; }
+        public string NewItemRowText { get; set; }
+        public string PreviewFieldName { get; set; }
+        public string ChildGridLevelName { get; set; }
+        public string GroupFormat { get; set; }
+        public int ColumnPanelRowHeight { get; set; } = -1;
+        public int IndicatorWidth { get; set; } = -1;
+        public int RowHeight { get; set; } = -1;
+        public int RowSeparatorHeight { get; set; }
+        public int HorzScrollStep { get; set; }
+        public int BestFitMaxRowCount { get; set; } = -1;
+        public Rectangle CustomizationFormBounds { get; set; }
+        public int GroupCount => Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0);
+
+        public override bool IsEditable => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
+        internal override bool IsMultiSelect => OptionsSelection.MultiSelect;
+        internal override bool NewRowOnTop => OptionsView.NewItemRowPosition != NewItemRowPosition.Bottom;
+        protected override string LayoutVersion => OptionsLayout.LayoutVersion;
+        protected override IEnumerable<GridColumn> FindColumns
+        {
+            get
+            {
+                var names = OptionsFind.FindFilterColumns;
+                if (string.IsNullOrEmpty(names) || names == "*") return base.FindColumns;
+                var fields = names.Split(';').Select(n => n.Trim());
+                return fields.Select(f => Columns.ColumnByFieldName(f)).Where(c => c != null);
+            }
+        }
+
+        public event RowClickEventHandler RowClick;
+        public event RowCellClickEventHandler RowCellClick;
+        public event RowStyleEventHandler RowStyle;
+        public event RowCellStyleEventHandler RowCellStyle;
+        public event CustomRowCellEditEventHandler CustomRowCellEdit;
+        public event CustomDrawEventHandler CustomDrawEmptyForeground;
+        public event RowCellCustomDrawEventHandler CustomDrawCell;
+        public event ColumnHeaderCustomDrawEventHandler CustomDrawColumnHeader;
+        public event FooterCellCustomDrawEventHandler CustomDrawFooterCell;
+        public event RowIndicatorCustomDrawEventHandler CustomDrawRowIndicator;
+        public event RowObjectCustomDrawEventHandler CustomDrawGroupRow;
+        public event PopupMenuShowingEventHandler PopupMenuShowing;
+        public event CustomSummaryEventHandler CustomSummaryCalculate;
+        public event CustomColumnGroupEventHandler CustomColumnGroup;
+        public event EventHandler EndGrouping;
+
+        internal void RaiseRowClick(int rowHandle, GridColumn column)
+        {
+            var m = new MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0);
+            RowClick?.Invoke(this, new RowClickEventArgs(m, rowHandle));
+            if (column != null) RowCellClick?.Invoke(this, new RowCellClickEventArgs(m, rowHandle, column, GetRowCellValue(rowHandle, column)));
+            RaiseClick(m);
+        }
+
+        /// <summary>The editor a cell uses: the column's ColumnEdit unless CustomRowCellEdit gives another.</summary>
+        public DevExpress.XtraEditors.Repository.RepositoryItem GetRowCellRepositoryItem(int rowHandle, GridColumn column)
+        {
+            var e = new CustomRowCellEditEventArgs(rowHandle, column, column?.ColumnEdit);
+            CustomRowCellEdit?.Invoke(this, e);
+            return e.RepositoryItem;
+        }
+
+        internal override void RaiseCustomSummary(CustomSummaryEventArgs e) => CustomSummaryCalculate?.Invoke(this, e);
+
+        // ---- summaries ----
+        public void UpdateTotalSummary()
+        {
+            foreach (GridColumn c in Columns)
+                foreach (GridColumnSummaryItem s in c.Summary)
+                {
+                    if (string.IsNullOrEmpty(s.FieldName)) s.FieldName = c.FieldName;
+                    s.SetValue(ComputeSummary(s, VisibleSourceRows.ToList(), OptionsBehavior.SummariesIgnoreNullValues));
+                }
+        }
+        public void UpdateSummary() => UpdateTotalSummary();
+        public override void RefreshData()
+        {
+            base.RefreshData();
+            if (!IsUpdateLocked) UpdateTotalSummary();
+        }
+
+        // ---- grouping ----
+        public void ClearGrouping() { BeginUpdate(); foreach (GridColumn c in Columns) c.GroupIndex = -1; EndUpdate(); EndGrouping?.Invoke(this, EventArgs.Empty); }
+        public void ExpandAllGroups() { }
+        public void CollapseAllGroups() { }
+        public void CollapseAllDetails() { }
+        public void ExpandMasterRow(int rowHandle) { }
+        public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
+        public BaseView GetDetailView(int rowHandle, int relationIndex) => null;
+        public object GetGroupRowValue(int rowHandle) => GetGroupRowValue(rowHandle, Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex).FirstOrDefault());
+        public object GetGroupRowValue(int rowHandle, GridColumn column) => column == null ? null : GetRowCellValue(rowHandle < 0 ? 0 : rowHandle, column);
+        public string GetGroupSummaryText(int rowHandle)
+        {
+            var column = Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex).FirstOrDefault();
+            if (column == null) return "";
+            var value = GetGroupRowValue(rowHandle, column);
+            var rows = VisibleSourceRows.Where(i => Equals(GetListSourceRowCellValue(i, column), value)).ToList();
+            return string.Join(", ", GroupSummary.Cast<GridGroupSummaryItem>().Select(s => s.GetDisplayText(ComputeSummary(s, rows, OptionsBehavior.SummariesIgnoreNullValues))));
+        }
+
+        // ---- find panel ----
+        public void ShowFindPanel() { OptionsFind.AlwaysVisible = true; }
+        public void HideFindPanel() { ApplyFindFilter(""); }
+
+        public void BestFitColumns() { }
+        public void BestFitColumns(bool fast) { }
+        public void ShowCustomization() { }
+        public void HideCustomization() { }
+
+        // ---- hit testing and view info ----
+        public GridHitInfo CalcHitInfo(Point pt) => CalcHitInfo(pt.X, pt.Y);
+        public GridHitInfo CalcHitInfo(int x, int y)
+        {
+            var info = new GridHitInfo { HitPoint = new Point(x, y) };
+            if (GridControl == null) return info;
+            var hit = GridControl.HitTest(x, y);
+            if (hit.RowIndex >= 0 && hit.RowIndex < GridControl.DisplayHandles.Count)
+            {
+                info.RowHandle = GridControl.DisplayHandles[hit.RowIndex];
+                info.HitTest = hit.ColumnIndex >= 0 ? GridHitTest.RowCell : GridHitTest.Row;
+            }
+            if (hit.ColumnIndex >= 0) info.Column = GridControl.Columns[hit.ColumnIndex].Tag as GridColumn;
+            if (hit.Type == DataGridViewHitTestType.ColumnHeader) info.HitTest = GridHitTest.Column;
+            if (hit.Type == DataGridViewHitTestType.None) info.HitTest = GridHitTest.EmptyRow;
+            return info;
+        }
+        public GridViewInfo GetViewInfo() => new GridViewInfo(this);
+    }
+
+    public partial class CustomColumnGroupEventArgs : EventArgs
+    {
+        public CustomColumnGroupEventArgs(GridColumn column, object value1, object value2) { Column = column; Value1 = value1; Value2 = value2; }
+        public GridColumn Column { get; private set; }
+        public object Value1 { get; private set; }
+        public object Value2 { get; private set; }
+        public int Result { get; set; }
+        public bool Handled { get; set; }
+    }
+    public delegate void CustomColumnGroupEventHandler(object sender, CustomColumnGroupEventArgs e);
+
+    // ---- options: plain property bags ----
+    public partial class ColumnViewOptionsBehavior
+    {
+        public bool Editable { get; set; } = true;
+        public bool ReadOnly { get; set; }
+        public DefaultBoolean AllowAddRows { get; set; }
+        public DefaultBoolean AllowDeleteRows { get; set; }
+        public bool AllowIncrementalSearch { get; set; }
+        public EditorShowMode EditorShowMode { get; set; }
+        public CacheRowValuesMode CacheValuesOnRowUpdating { get; set; }
+        public bool SummariesIgnoreNullValues { get; set; }
+        public bool AutoFocusNewRow { get; set; }
+    }
+    public partial class GridOptionsBehavior : ColumnViewOptionsBehavior
+    {
+        public DefaultBoolean AllowFixedGroups { get; set; }
+        public DefaultBoolean AllowGroupExpandAnimation { get; set; }
+        public DefaultBoolean AllowPixelScrolling { get; set; }
+        public DefaultBoolean AllowSortAnimation { get; set; }
+        public bool AutoExpandAllGroups { get; set; }
+    }
+    public partial class GridOptionsCustomization
+    {
+        public bool AllowColumnMoving { get; set; } = true;
+        public bool AllowColumnResizing { get; set; } = true;
+        public bool AllowFilter { get; set; } = true;
+        public bool AllowGroup { get; set; } = true;
+        public bool AllowQuickHideColumns { get; set; } = true;
+        public bool AllowRowSizing { get; set; }
+        public bool AllowSort { get; set; } = true;
+    }
+    public partial class GridOptionsDetail
+    {
+        public bool AllowExpandEmptyDetails { get; set; }
+        public bool AllowZoomDetail { get; set; } = true;
+        public bool EnableDetailToolTip { get; set; }
+        public bool EnableMasterViewMode { get; set; } = true;
+        public bool ShowDetailTabs { get; set; } = true;
+        public bool SmartDetailExpand { get; set; } = true;
+    }
+    public partial class GridOptionsEditForm
+    {
+        public int EditFormColumnCount { get; set; } = 3;
+    }
+    public partial class GridOptionsFilter
+    {
+        public bool AllowColumnMRUFilterList { get; set; } = true;
+        public bool AllowFilterEditor { get; set; } = true;
+        public bool AllowMRUFilterList { get; set; } = true;
+        public bool ShowAllTableValuesInFilterPopup { get; set; }
+        public bool AllowFilterIncrementalSearch { get; set; } = true;
+    }
+    public partial class ColumnViewOptionsFind
+    {
+        public bool AllowFindPanel { get; set; } = true;
+        public bool AlwaysVisible { get; set; }
+        public bool ClearFindOnClose { get; set; } = true;
+        public string FindFilterColumns { get; set; } = "*";
+        public DevExpress.XtraEditors.FindMode FindMode { get; set; }
+        public bool SearchInPreview { get; set; }
+        public bool ShowClearButton { get; set; } = true;
+        public bool ShowCloseButton { get; set; } = true;
+        public bool ShowFindButton { get; set; } = true;
+        public string FindNullPrompt { get; set; }
+    }
+    public partial class GridOptionsMenu
+    {
+        public bool EnableColumnMenu { get; set; } = true;
+        public bool EnableFooterMenu { get; set; } = true;
+        public bool EnableGroupPanelMenu { get; set; } = true;
+    }
+    public partial class GridOptionsPrint
+    {
+        public bool AllowPrint { get; set; } = true;
+        public bool EnableAppearanceEvenRow { get; set; }
+        public bool EnableAppearanceOddRow { get; set; }
+        public bool ExpandAllDetails { get; set; }
+        public bool ExpandAllGroups { get; set; } = true;
+        public bool PrintDetails { get; set; }
+        public bool PrintGroupFooter { get; set; } = true;
+        public bool PrintPreview { get; set; }
+    }
+    public partial class GridOptionsSelection
+    {
+        public bool EnableAppearanceFocusedCell { get; set; } = true;
+        public bool EnableAppearanceFocusedRow { get; set; } = true;
+        public bool MultiSelect { get; set; }
+        public GridMultiSelectMode MultiSelectMode { get; set; }
+        public DefaultBoolean ShowCheckBoxSelectorInGroupRow { get; set; }
+        public bool UseIndicatorForSelection { get; set; } = true;
+    }
+    public partial class ColumnViewOptionsView
+    {
+        public bool ShowAutoFilterRow { get; set; }
+        public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
+        public ShowButtonModeEnum ShowButtonMode { get; set; }
+        public bool ShowViewCaption { get; set; }
+        public GridAnimationType AnimationType { get; set; }
+        public DevExpress.XtraEditors.WaitAnimationOptions WaitAnimationOptions { get; set; }
+        public int BestFitMaxRowCount { get; set; } = -1;
+    }
+    public partial class GridOptionsView : ColumnViewOptionsView
+    {
+        public bool AllowHtmlDrawHeaders { get; set; }
+        public bool AutoCalcPreviewLineCount { get; set; }
+        public bool ColumnAutoWidth { get; set; } = true;
+        public bool EnableAppearanceEvenRow { get; set; }
+        public bool EnableAppearanceOddRow { get; set; }
+        public GroupFooterShowMode GroupFooterShowMode { get; set; }
+        public DevExpress.XtraEditors.Controls.FilterButtonShowMode HeaderFilterButtonShowMode { get; set; }
+        public NewItemRowPosition NewItemRowPosition { get; set; }
+        public bool RowAutoHeight { get; set; }
+        public bool ShowColumnHeaders { get; set; } = true;
+        public bool ShowDetailButtons { get; set; } = true;
+        public bool ShowFooter { get; set; }
+        public bool ShowGroupExpandCollapseButtons { get; set; } = true;
+        public bool ShowGroupPanel { get; set; } = true;
+        public bool ShowGroupPanelColumnsAsSingleRow { get; set; }
+        public DefaultBoolean ShowHorizontalLines { get; set; }
+        public DefaultBoolean ShowVerticalLines { get; set; }
+        public bool ShowIndicator { get; set; } = true;
+        public bool ShowPreview { get; set; }
+    }
+
+    public partial class GridViewAppearances
+    {
+        AppearanceObject A() => new AppearanceObject();
+        public GridViewAppearances()
+        {
+            ColumnFilterButton = A(); ColumnFilterButtonActive = A(); Empty = A(); EvenRow = A(); FilterCloseButton = A(); FilterPanel = A();
+            FixedLine = A(); FocusedCell = A(); FocusedRow = A(); FooterPanel = A(); GroupButton = A(); GroupFooter = A(); GroupPanel = A();
+            GroupRow = A(); HeaderPanel = A(); HideSelectionRow = A(); HorzLine = A(); OddRow = A(); Preview = A(); Row = A();
+            RowSeparator = A(); SelectedRow = A(); TopNewRow = A(); VertLine = A(); ViewCaption = A();
+        }
+        public AppearanceObject ColumnFilterButton { get; private set; }
+        public AppearanceObject ColumnFilterButtonActive { get; private set; }
+        public AppearanceObject Empty { get; private set; }
+        public AppearanceObject EvenRow { get; private set; }
+        public AppearanceObject FilterCloseButton { get; private set; }
+        public AppearanceObject FilterPanel { get; private set; }
+        public AppearanceObject FixedLine { get; private set; }
+        public AppearanceObject FocusedCell { get; private set; }
+        public AppearanceObject FocusedRow { get; private set; }
+        public AppearanceObject FooterPanel { get; private set; }
+        public AppearanceObject GroupButton { get; private set; }
+        public AppearanceObject GroupFooter { get; private set; }
+        public AppearanceObject GroupPanel { get; private set; }
+        public AppearanceObject GroupRow { get; private set; }
+        public AppearanceObject HeaderPanel { get; private set; }
+        public AppearanceObject HideSelectionRow { get; private set; }
+        public AppearanceObject HorzLine { get; private set; }
+        public AppearanceObject OddRow { get; private set; }
+        public AppearanceObject Preview { get; private set; }
+        public AppearanceObject Row { get; private set; }
+        public AppearanceObject RowSeparator { get; private set; }
+        public AppearanceObject SelectedRow { get; private set; }
+        public AppearanceObject TopNewRow { get; private set; }
+        public AppearanceObject VertLine { get; private set; }
+        public AppearanceObject ViewCaption { get; private set; }
+    }
+}
+
+namespace DevExpress.Utils
+{
+    /// <summary>What a grid view's saved layout holds (OptionsLayout of the grid views).</summary>
+    public partial class OptionsLayoutGrid : OptionsLayoutBase
+    {
+        public OptionsLayoutGrid() { Columns = new OptionsColumnLayout(); }
+        public OptionsColumnLayout Columns { get; private set; }
+        public bool StoreAllOptions { get; set; }
+        public bool StoreAppearance { get; set; }
+        public bool StoreDataSettings { get; set; } = true;
+        public bool StoreVisualOptions { get; set; } = true;
+    }
+    public partial class OptionsColumnLayout
+    {
+        public bool AddNewColumns { get; set; } = true;
+        public bool RemoveOldColumns { get; set; } = true;
+        public bool StoreAllOptions { get; set; }
+        public bool StoreAppearance { get; set; }
+        public bool StoreLayout { get; set; } = true;
+    }
+}
