@@ -67,6 +67,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public virtual int RowCount => 0;
         public virtual object DataSource => null;
         public bool IsPrintingAvailable => true;
+        public virtual DevExpress.XtraGrid.Views.Base.ViewInfo.BaseViewInfo GetViewInfo() => null;
         public void Invalidate() { _grid?.Invalidate(); }
         public void LayoutChanged() { RefreshData(); }
         public void Focus() { _grid?.Focus(); }

@@ -11,6 +11,7 @@ using System.Xml.Linq;
 using DevExpress.Data;
 using DevExpress.Data.Filtering;
 using DevExpress.XtraGrid.Columns;
+using System.Data;
 
 namespace DevExpress.XtraGrid.Views.Base
 {
@@ -606,6 +607,7 @@ namespace DevExpress.XtraGrid.Views.Base
             return a.CompareTo(b);
         }
 
+        internal static int ColumnViewCompare(object a, object b) => CompareValues(a, b);
         static int CompareValues(object a, object b)
         {
             bool na = a == null || a is DBNull, nb = b == null || b is DBNull;

@@ -180,7 +180,40 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (hit.Type == DataGridViewHitTestType.None) info.HitTest = GridHitTest.EmptyRow;
             return info;
         }
-        public GridViewInfo GetViewInfo() => new GridViewInfo(this);
+        public override DevExpress.XtraGrid.Views.Base.ViewInfo.BaseViewInfo GetViewInfo() => new GridViewInfo(this);
+        protected virtual string ViewName => "GridView";
+        protected virtual DevExpress.XtraGrid.Controls.FindControl CreateFindPanel(object findPanelProperties) => new DevExpress.XtraGrid.Controls.FindControl(this, findPanelProperties);
+
+        /// <summary>Applies to an appearance the view's style conditions that hold for a cell.</summary>
+        internal void ApplyFormatRules(int rowHandle, GridColumn column, AppearanceObject appearance)
+        {
+            foreach (StyleFormatCondition c in FormatConditions)
+            {
+                if (!c.Enabled || (!c.ApplyToRow && c.Column != null && c.Column != column)) continue;
+                var value = c.Column == null ? null : GetRowCellValue(rowHandle, c.Column);
+                if (StyleConditionHolds(c, value, rowHandle)) appearance.Assign(c.Appearance);
+            }
+        }
+
+        bool StyleConditionHolds(StyleFormatCondition c, object value, int rowHandle)
+        {
+            int Cmp(object other) => ColumnViewCompare(value, other);
+            switch (c.Condition)
+            {
+                case FormatConditionEnum.Equal: return Cmp(c.Value1) == 0;
+                case FormatConditionEnum.NotEqual: return Cmp(c.Value1) != 0;
+                case FormatConditionEnum.Less: return Cmp(c.Value1) < 0;
+                case FormatConditionEnum.LessOrEqual: return Cmp(c.Value1) <= 0;
+                case FormatConditionEnum.Greater: return Cmp(c.Value1) > 0;
+                case FormatConditionEnum.GreaterOrEqual: return Cmp(c.Value1) >= 0;
+                case FormatConditionEnum.Between: return Cmp(c.Value1) >= 0 && Cmp(c.Value2) <= 0;
+                case FormatConditionEnum.NotBetween: return Cmp(c.Value1) < 0 || Cmp(c.Value2) > 0;
+                case FormatConditionEnum.Expression:
+                    var row = GetRow(rowHandle);
+                    return row != null && !string.IsNullOrEmpty(c.Expression) && GridFilter.Fit(null, DevExpress.Data.Filtering.CriteriaOperator.Parse(c.Expression), row);
+            }
+            return false;
+        }
     }
 
     public partial class CustomColumnGroupEventArgs : EventArgs

@@ -1,0 +1,43 @@
+// Stand-in for DevExpress.XtraEditors base types (owner: dx-forms), pending the owner's version; delete when it arrives.
+using System;
+using System.Collections;
+
+namespace DevExpress.XtraEditors
+{
+    public enum FindMode { Default, Always, FindClick }
+    public partial class WaitAnimationOptions { }
+    public partial class FormatConditionRuleBase { }
+    public enum NavigatorButtonType { Custom, First, PrevPage, Prev, Next, NextPage, Last, Append, Remove, Edit, EndEdit, CancelEdit }
+    public enum NavigatorButtonsTextLocation { None, Center, Begin, End }
+    public partial class NavigatorButton
+    {
+        public NavigatorButton(NavigatorButtonType type) { ButtonType = type; }
+        public NavigatorButtonType ButtonType { get; private set; }
+        public string Hint { get; set; }
+        public bool Visible { get; set; } = true;
+        public bool Enabled { get; set; } = true;
+    }
+    public partial class NavigatorButtonClickEventArgs : EventArgs
+    {
+        public NavigatorButtonClickEventArgs(NavigatorButton button) { Button = button; }
+        public NavigatorButton Button { get; private set; }
+        public bool Handled { get; set; }
+    }
+    public delegate void NavigatorButtonClickEventHandler(object sender, NavigatorButtonClickEventArgs e);
+    public partial class BaseEdit : System.Windows.Forms.Control { }
+    public partial class DXErrorProvider { public enum ErrorType { None, Default, Information, Warning, Critical, User1 } }
+}
+namespace DevExpress.XtraEditors.Controls
+{
+    public enum FilterButtonShowMode { Default, SmartTag, Button }
+}
+namespace DevExpress.XtraEditors.Repository
+{
+    public partial class RepositoryItem : System.ComponentModel.Component { }
+    public partial class RepositoryItemCollection : CollectionBase
+    {
+        public void Add(RepositoryItem item) { List.Add(item); }
+        public void AddRange(RepositoryItem[] items) { foreach (var i in items) List.Add(i); }
+    }
+    public partial class PersistentRepository : System.ComponentModel.Component { public RepositoryItemCollection Items { get; } = new RepositoryItemCollection(); }
+}
