@@ -1,6 +1,5 @@
-// Stand-in for DevExpress.XtraEditors base types (owner: dx-forms), pending the owner's version; delete when it arrives.
+// Stand-in for DevExpress.XtraEditors types (owner: dx-forms), pending the owner's version; delete when it arrives.
 using System;
-using System.Collections;
 
 namespace DevExpress.XtraEditors
 {
@@ -24,20 +23,5 @@ namespace DevExpress.XtraEditors
         public bool Handled { get; set; }
     }
     public delegate void NavigatorButtonClickEventHandler(object sender, NavigatorButtonClickEventArgs e);
-    public partial class BaseEdit : System.Windows.Forms.Control { }
     public partial class DXErrorProvider { public enum ErrorType { None, Default, Information, Warning, Critical, User1 } }
-}
-namespace DevExpress.XtraEditors.Controls
-{
-    public enum FilterButtonShowMode { Default, SmartTag, Button }
-}
-namespace DevExpress.XtraEditors.Repository
-{
-    public partial class RepositoryItem : System.ComponentModel.Component { }
-    public partial class RepositoryItemCollection : CollectionBase
-    {
-        public void Add(RepositoryItem item) { List.Add(item); }
-        public void AddRange(RepositoryItem[] items) { foreach (var i in items) List.Add(i); }
-    }
-    public partial class PersistentRepository : System.ComponentModel.Component { public RepositoryItemCollection Items { get; } = new RepositoryItemCollection(); }
 }
