@@ -143,15 +143,12 @@ namespace DevExpress.XtraGrid.Columns
 
         public void BestFit() { }
 
-        /// <summary>The text a cell of this column shows for a value: the column's display format, else the value's text.</summary>
+        /// <summary>The text a cell of this column shows for a value: through the column's editor (lookups show their display
+        /// member), with the column's display format when it has one.</summary>
         internal string FormatValue(object value)
         {
-            if (value == null || value is DBNull) return "";
-            var fs = DisplayFormat?.FormatString;
-            if (!string.IsNullOrEmpty(fs) && value is IFormattable f)
-                return fs.Contains("{0") ? string.Format(CultureInfo.CurrentCulture, fs, value) : f.ToString(fs, CultureInfo.CurrentCulture);
-            if (value is bool b) return b ? "Checked" : "Unchecked";
-            return Convert.ToString(value, CultureInfo.CurrentCulture);
+            if (ColumnEdit != null) return ColumnEdit.GetDisplayText(DisplayFormat.IsEmpty ? ColumnEdit.DisplayFormat : DisplayFormat, value) ?? "";
+            return DisplayFormat.GetDisplayText(value);
         }
 
         public override string ToString() => GetCaption();
