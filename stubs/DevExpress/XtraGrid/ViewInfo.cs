@@ -152,3 +152,30 @@ namespace DevExpress.XtraGrid
         public BaseView CreateView(string name) => AvailableViews[name]?.CreateView(this);
     }
 }
+
+namespace DevExpress.XtraGrid.Views.Base
+{
+    /// <summary>The cell a grid tooltip belongs to.</summary>
+    public partial class CellToolTipInfo
+    {
+        public CellToolTipInfo(int rowHandle, DevExpress.XtraGrid.Columns.GridColumn column, string type) { RowHandle = rowHandle; Column = column; Type = type; }
+        public int RowHandle { get; private set; }
+        public DevExpress.XtraGrid.Columns.GridColumn Column { get; private set; }
+        public string Type { get; private set; }
+        public override bool Equals(object obj) => obj is CellToolTipInfo c && c.RowHandle == RowHandle && c.Column == Column && c.Type == Type;
+        public override int GetHashCode() => RowHandle ^ (Column?.GetHashCode() ?? 0);
+    }
+}
+
+namespace DevExpress.XtraGrid
+{
+    /// <summary>The object a grid tooltip is shown for: a view and one of its cells.</summary>
+    public partial class GridToolTipInfo
+    {
+        public GridToolTipInfo(BaseView view, object info) { View = view; Info = info; }
+        public BaseView View { get; private set; }
+        public object Info { get; private set; }
+        public override bool Equals(object obj) => obj is GridToolTipInfo g && g.View == View && Equals(g.Info, Info);
+        public override int GetHashCode() => Info?.GetHashCode() ?? 0;
+    }
+}

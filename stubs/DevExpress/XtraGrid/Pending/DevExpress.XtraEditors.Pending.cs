@@ -8,13 +8,10 @@ namespace DevExpress.XtraEditors
     public partial class FormatConditionRuleBase { }
     public enum NavigatorButtonType { Custom, First, PrevPage, Prev, Next, NextPage, Last, Append, Remove, Edit, EndEdit, CancelEdit }
     public enum NavigatorButtonsTextLocation { None, Center, Begin, End }
-    public partial class NavigatorButton
+    public partial class NavigatorButton : NavigatorButtonBase
     {
         public NavigatorButton(NavigatorButtonType type) { ButtonType = type; }
         public NavigatorButtonType ButtonType { get; private set; }
-        public string Hint { get; set; }
-        public bool Visible { get; set; } = true;
-        public bool Enabled { get; set; } = true;
     }
     public partial class NavigatorButtonClickEventArgs : EventArgs
     {
@@ -24,4 +21,14 @@ namespace DevExpress.XtraEditors
     }
     public delegate void NavigatorButtonClickEventHandler(object sender, NavigatorButtonClickEventArgs e);
     public partial class DXErrorProvider { public enum ErrorType { None, Default, Information, Warning, Critical, User1 } }
+}
+namespace DevExpress.XtraEditors
+{
+    public partial class NavigatorButtonBase
+    {
+        public string Hint { get; set; }
+        public bool Visible { get; set; } = true;
+        public bool Enabled { get; set; } = true;
+        public int ImageIndex { get; set; } = -1;
+    }
 }
