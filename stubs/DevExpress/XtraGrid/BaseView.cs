@@ -107,17 +107,18 @@ namespace DevExpress.XtraGrid.Views.Base
         protected abstract void RestoreLayoutText(string text);
 
         // ---- printing and export: real files with the rows shown ----
-        public virtual void ExportToXls(string filePath) => GridExporter.ExportText(this, filePath, "\t");
-        public virtual void ExportToXls(string filePath, DevExpress.XtraPrinting.XlsExportOptions options) => ExportToXls(filePath);
-        public virtual void ExportToXlsx(string filePath) => GridExporter.ExportText(this, filePath, "\t");
-        public virtual void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options) => ExportToXlsx(filePath);
-        public virtual void ExportToCsv(string filePath) => GridExporter.ExportText(this, filePath, ",");
-        public virtual void ExportToText(string filePath) => GridExporter.ExportText(this, filePath, "\t");
-        public virtual void ExportToHtml(string filePath) => GridExporter.ExportHtml(this, filePath);
-        public virtual void ExportToPdf(string filePath) => GridExporter.ExportPdf(this, filePath);
-        public virtual void Print() { RaisePrintInitialize(new PrintInitializeEventArgs(null, null)); GridExporter.Print(this); }
-        public virtual void ShowPrintPreview() { RaisePrintInitialize(new PrintInitializeEventArgs(null, null)); GridExporter.ShowPreview(this); }
-        public virtual void ShowRibbonPrintPreview() => ShowPrintPreview();
+        internal void OnPrintInitialize(PrintInitializeEventArgs e) => RaisePrintInitialize(e);
+        public virtual void ExportToXls(string filePath) => GridExporter.Link(this).ExportToXls(filePath);
+        public virtual void ExportToXls(string filePath, DevExpress.XtraPrinting.XlsExportOptions options) => GridExporter.Link(this).ExportToXls(filePath, options ?? new DevExpress.XtraPrinting.XlsExportOptions());
+        public virtual void ExportToXlsx(string filePath) => GridExporter.Link(this).ExportToXlsx(filePath);
+        public virtual void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options) => GridExporter.Link(this).ExportToXlsx(filePath, options ?? new DevExpress.XtraPrinting.XlsxExportOptions());
+        public virtual void ExportToCsv(string filePath) => GridExporter.Link(this).ExportToCsv(filePath);
+        public virtual void ExportToText(string filePath) => GridExporter.Document(this).ExportToText(filePath);
+        public virtual void ExportToHtml(string filePath) => GridExporter.Document(this).ExportToHtml(filePath);
+        public virtual void ExportToPdf(string filePath) => GridExporter.Link(this).ExportToPdf(filePath);
+        public virtual void Print() => GridExporter.Link(this).Print();
+        public virtual void ShowPrintPreview() => GridExporter.Link(this).ShowPreview();
+        public virtual void ShowRibbonPrintPreview() => GridExporter.Link(this).ShowRibbonPreview();
     }
 
     internal static class LayoutRegistry

@@ -146,9 +146,9 @@ namespace DevExpress.XtraGrid.Views.Base
 
     public partial class PrintInitializeEventArgs : EventArgs
     {
-        public PrintInitializeEventArgs(object printingSystem, object link) { PrintingSystem = printingSystem; Link = link; }
-        public object PrintingSystem { get; private set; }
-        public object Link { get; private set; }
+        public PrintInitializeEventArgs(DevExpress.XtraPrinting.PrintingSystemBase printingSystem, DevExpress.XtraPrinting.LinkBase link) { PrintingSystem = printingSystem; Link = link; }
+        public DevExpress.XtraPrinting.PrintingSystemBase PrintingSystem { get; private set; }
+        public DevExpress.XtraPrinting.LinkBase Link { get; private set; }
     }
     public delegate void PrintInitializeEventHandler(object sender, PrintInitializeEventArgs e);
 }
