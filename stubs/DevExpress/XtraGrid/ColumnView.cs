@@ -83,7 +83,7 @@ namespace DevExpress.XtraGrid.Views.Base
             {
                 _list = ds is IList l && string.IsNullOrEmpty(GridControl.DataMember) ? l : ListBindingHelper.GetList(ds, GridControl.DataMember) as IList;
                 if (_list == null && ds is IEnumerable en) _list = en.Cast<object>().ToList();
-                _props = ListBindingHelper.GetListItemProperties(ds, GridControl.DataMember, null);
+                _props = ItemProperties(_list);
                 _bindingList = _list as IBindingList;
                 if (_bindingList != null) _bindingList.ListChanged += OnListChanged;
                 if (GridControl.CurrencySource != null) GridControl.CurrencySource.PositionChanged += OnCurrencyPositionChanged;
@@ -106,7 +106,7 @@ namespace DevExpress.XtraGrid.Views.Base
             }
             if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged)
             {
-                _props = GridControl?.DataSource == null ? null : ListBindingHelper.GetListItemProperties(GridControl.DataSource, GridControl.DataMember, null);
+                _props = _list == null ? null : ItemProperties(_list);
                 if (e.ListChangedType == ListChangedType.PropertyDescriptorChanged) GridControl?.RebuildColumns(this);
             }
             if (e.ListChangedType == ListChangedType.ItemAdded && GridControl?.CurrencySource != null && !_addingNew)
@@ -132,6 +132,15 @@ namespace DevExpress.XtraGrid.Views.Base
             if (pos >= 0) FocusedRowHandle = GetRowHandle(pos);
         }
         bool _syncPosition;
+
+        /// <summary>The properties of a list's rows: a typed list's own, else those of its item type (or first item).</summary>
+        internal static PropertyDescriptorCollection ItemProperties(IList list)
+        {
+            if (list is ITypedList typed) return typed.GetItemProperties(null);
+            var type = ListBindingHelper.GetListItemType(list);
+            if ((type == null || type == typeof(object)) && list.Count > 0 && list[0] != null) return TypeDescriptor.GetProperties(list[0]);
+            return TypeDescriptor.GetProperties(type ?? typeof(object));
+        }
 
         internal PropertyDescriptor FindProperty(string name)
         {

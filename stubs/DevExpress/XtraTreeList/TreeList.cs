@@ -139,7 +139,7 @@ namespace DevExpress.XtraTreeList
                 ClearNodes();
                 var list = _dataSource == null ? null : ListBindingHelper.GetList(_dataSource, _dataMember) as IList;
                 if (list == null) return;
-                var props = ListBindingHelper.GetListItemProperties(_dataSource, _dataMember, null);
+                var props = DevExpress.XtraGrid.Views.Base.ColumnView.ItemProperties(list);
                 var key = props.Find(KeyFieldName, true);
                 var parent = props.Find(ParentFieldName, true);
                 var byKey = new Dictionary<object, TreeListNode>();
