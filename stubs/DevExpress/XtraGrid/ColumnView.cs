@@ -710,6 +710,8 @@ namespace DevExpress.XtraGrid.Views.Base
             return null;
         }
         internal virtual void RaiseCustomSummary(CustomSummaryEventArgs e) { }
+        internal virtual void StyleRow(int rowHandle, DataGridViewRow row) { }
+        internal virtual void RaiseEmptyForeground(PaintEventArgs e) { }
         internal IEnumerable<int> VisibleSourceRows => _visible;
 
         // ---- layout text: the columns' order, width, visibility, sort and grouping ----

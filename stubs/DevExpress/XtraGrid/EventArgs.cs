@@ -129,7 +129,12 @@ namespace DevExpress.XtraGrid.Views.Base
         public Rectangle Bounds { get; private set; }
         public AppearanceObject Appearance { get; private set; }
         public bool Handled { get; set; }
-        public void DefaultDraw() { }
+        public DevExpress.Utils.Drawing.GraphicsCache Cache => _cache ?? (_cache = Graphics == null ? null : new DevExpress.Utils.Drawing.GraphicsCache(Graphics));
+        DevExpress.Utils.Drawing.GraphicsCache _cache;
+        public DevExpress.Utils.Drawing.ObjectInfoArgs Info { get; protected set; }
+        public DevExpress.Utils.Drawing.ObjectPainter Painter { get; protected set; } = new DevExpress.Utils.Drawing.ObjectPainter();
+        /// <summary>Draws the element's default look.</summary>
+        public void DefaultDraw() { if (Info != null) { Info.Cache = Cache; Painter.DrawObject(Info); } Handled = true; }
     }
     public delegate void CustomDrawEventHandler(object sender, CustomDrawEventArgs e);
 
@@ -228,12 +233,12 @@ namespace DevExpress.XtraGrid.Views.Grid
     public partial class FooterCellCustomDrawEventArgs : CustomDrawEventArgs
     {
         public FooterCellCustomDrawEventArgs(Graphics graphics, Rectangle bounds, AppearanceObject appearance, int rowHandle, GridColumn column, string text)
-            : base(graphics, bounds, appearance) { RowHandle = rowHandle; Column = column; Info = new FooterCellInfoArgs { DisplayText = text, Column = column }; }
+            : base(graphics, bounds, appearance) { RowHandle = rowHandle; Column = column; Info = new FooterCellInfoArgs { DisplayText = text, Column = column, Bounds = bounds }; }
         public int RowHandle { get; private set; }
         public GridColumn Column { get; private set; }
-        public FooterCellInfoArgs Info { get; private set; }
+        public new FooterCellInfoArgs Info { get { return (FooterCellInfoArgs)base.Info; } private set { base.Info = value; } }
     }
-    public partial class FooterCellInfoArgs
+    public partial class FooterCellInfoArgs : DevExpress.Utils.Drawing.ObjectInfoArgs
     {
         public string DisplayText { get; set; }
         public GridColumn Column { get; set; }
@@ -244,11 +249,11 @@ namespace DevExpress.XtraGrid.Views.Grid
     public partial class RowIndicatorCustomDrawEventArgs : CustomDrawEventArgs
     {
         public RowIndicatorCustomDrawEventArgs(Graphics graphics, Rectangle bounds, AppearanceObject appearance, int rowHandle)
-            : base(graphics, bounds, appearance) { RowHandle = rowHandle; Info = new IndicatorInfoArgs(); }
+            : base(graphics, bounds, appearance) { RowHandle = rowHandle; Info = new IndicatorInfoArgs { Bounds = bounds }; }
         public int RowHandle { get; private set; }
-        public IndicatorInfoArgs Info { get; private set; }
+        public new IndicatorInfoArgs Info { get { return (IndicatorInfoArgs)base.Info; } private set { base.Info = value; } }
     }
-    public partial class IndicatorInfoArgs
+    public partial class IndicatorInfoArgs : DevExpress.Utils.Drawing.ObjectInfoArgs
     {
         public string DisplayText { get; set; }
         public bool IsRowIndicator { get; set; } = true;
@@ -259,15 +264,20 @@ namespace DevExpress.XtraGrid.Views.Grid
     public partial class ColumnHeaderCustomDrawEventArgs : CustomDrawEventArgs
     {
         public ColumnHeaderCustomDrawEventArgs(Graphics graphics, Rectangle bounds, AppearanceObject appearance, GridColumn column)
-            : base(graphics, bounds, appearance) { Column = column; }
+            : base(graphics, bounds, appearance)
+        {
+            Column = column;
+            Info = new DevExpress.Utils.Drawing.HeaderObjectInfoArgs { Caption = column?.GetCaption() ?? "", CaptionRect = bounds, Bounds = bounds, Appearance = Appearance };
+        }
         public GridColumn Column { get; private set; }
+        public new DevExpress.Utils.Drawing.HeaderObjectInfoArgs Info { get { return (DevExpress.Utils.Drawing.HeaderObjectInfoArgs)base.Info; } private set { base.Info = value; } }
     }
     public delegate void ColumnHeaderCustomDrawEventHandler(object sender, ColumnHeaderCustomDrawEventArgs e);
 
     public partial class RowObjectCustomDrawEventArgs : CustomDrawEventArgs
     {
-        public RowObjectCustomDrawEventArgs(Graphics graphics, Rectangle bounds, AppearanceObject appearance, int rowHandle)
-            : base(graphics, bounds, appearance) { RowHandle = rowHandle; }
+        public RowObjectCustomDrawEventArgs(Graphics graphics, Rectangle bounds, AppearanceObject appearance, int rowHandle, DevExpress.Utils.Drawing.ObjectInfoArgs info)
+            : base(graphics, bounds, appearance) { RowHandle = rowHandle; Info = info; }
         public int RowHandle { get; private set; }
     }
     public delegate void RowObjectCustomDrawEventHandler(object sender, RowObjectCustomDrawEventArgs e);

@@ -170,7 +170,8 @@ namespace DevExpress.XtraGrid
                         var c = (GridColumn)Columns[i].Tag;
                         values[i] = Columns[i] is DataGridViewCheckBoxColumn ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
                     }
-                    Rows.Add(values);
+                    int r = Rows.Add(values);
+                    view.StyleRow(handle, Rows[r]);
                 }
                 SyncCurrentCell(view);
             }
@@ -194,6 +195,12 @@ namespace DevExpress.XtraGrid
                 }
             }
             finally { _syncing = old; }
+        }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            (MainView as ColumnView)?.RaiseEmptyForeground(e);
         }
 
         int HandleOfRow(int rowIndex) => rowIndex >= 0 && rowIndex < DisplayHandles.Count ? DisplayHandles[rowIndex] : InvalidRowHandle;

@@ -118,6 +118,42 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         internal override void RaiseCustomSummary(CustomSummaryEventArgs e) => CustomSummaryCalculate?.Invoke(this, e);
 
+        /// <summary>Colours a drawn row and its cells as the view's row appearance, style conditions and RowStyle/RowCellStyle handlers say.</summary>
+        internal override void StyleRow(int rowHandle, DataGridViewRow row)
+        {
+            var a = new AppearanceObject();
+            a.Assign(Appearance.Row);
+            ApplyFormatRules(rowHandle, null, a);
+            RowStyle?.Invoke(this, new RowStyleEventArgs(rowHandle, a));
+            Apply(a, row.DefaultCellStyle);
+            if (RowCellStyle == null && FormatConditions.Count == 0) return;
+            foreach (DataGridViewCell cell in row.Cells)
+            {
+                var column = GridControl.Columns[cell.ColumnIndex].Tag as GridColumn;
+                if (column == null) continue;
+                var ca = new AppearanceObject();
+                ca.Assign(a);
+                ApplyFormatRules(rowHandle, column, ca);
+                var e = new RowCellStyleEventArgs(rowHandle, column, ca) { CellValue = GetRowCellValue(rowHandle, column) };
+                RowCellStyle?.Invoke(this, e);
+                Apply(ca, cell.Style);
+            }
+        }
+
+        static void Apply(AppearanceObject a, DataGridViewCellStyle style)
+        {
+            if (!a.BackColor.IsEmpty) style.BackColor = a.BackColor;
+            if (!a.ForeColor.IsEmpty) style.ForeColor = a.ForeColor;
+            if (a.Options.UseFont || !ReferenceEquals(a.Font, Control.DefaultFont)) style.Font = a.Font;
+        }
+
+        internal override void RaiseEmptyForeground(PaintEventArgs e)
+        {
+            if (CustomDrawEmptyForeground == null || DataRowCount > 0) return;
+            var info = (GridViewInfo)GetViewInfo();
+            CustomDrawEmptyForeground(this, new CustomDrawEventArgs(e.Graphics, info.ViewRects.EmptyRows, Appearance.Empty));
+        }
+
         // ---- summaries ----
         public void UpdateTotalSummary()
         {

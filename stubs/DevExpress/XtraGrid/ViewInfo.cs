@@ -80,7 +80,7 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         public GridColumn Column { get; private set; }
     }
 
-    public partial class GridRowInfo
+    public partial class GridRowInfo : DevExpress.Utils.Drawing.ObjectInfoArgs
     {
         public GridViewInfo ViewInfo { get; protected set; }
         public int RowHandle { get; protected set; }
@@ -90,6 +90,18 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
     public partial class GridDataRowInfo : GridRowInfo
     {
         public GridDataRowInfo(GridViewInfo viewInfo, int rowHandle, int level) { ViewInfo = viewInfo; RowHandle = rowHandle; Level = level; }
+    }
+
+    /// <summary>A group row: the grouped column, its value and the text shown.</summary>
+    public partial class GridGroupRowInfo : GridRowInfo
+    {
+        public GridGroupRowInfo(GridViewInfo viewInfo, int rowHandle, int level, GridColumn column, string groupText)
+        { ViewInfo = viewInfo; RowHandle = rowHandle; Level = level; Column = column; GroupText = groupText; }
+        public GridColumn Column { get; private set; }
+        public string GroupText { get; set; }
+        public object EditValue { get; set; }
+        public Rectangle ButtonBounds { get; set; }
+        public bool GroupExpanded { get; set; } = true;
     }
 
     public partial class GridCellInfo
