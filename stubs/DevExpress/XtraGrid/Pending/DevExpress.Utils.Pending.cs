@@ -5,6 +5,4 @@ namespace DevExpress.Utils
 {
     public enum EditorShowMode { Default, MouseDown, MouseUp, Click, MouseDownFocused }
     public partial class OptionsLayoutBase { public string LayoutVersion { get; set; } = ""; }
-    public partial class LayoutUpgradeEventArgs : EventArgs { public LayoutUpgradeEventArgs(string previousVersion) { PreviousVersion = previousVersion; } public string PreviousVersion { get; private set; } }
-    public delegate void LayoutUpgradeEventHandler(object sender, LayoutUpgradeEventArgs e);
 }
