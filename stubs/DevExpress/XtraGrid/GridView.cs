@@ -264,18 +264,6 @@ namespace DevExpress.XtraGrid.Views.Grid
     public delegate void CustomColumnGroupEventHandler(object sender, CustomColumnGroupEventArgs e);
 
     // ---- options: plain property bags ----
-    public partial class ColumnViewOptionsBehavior
-    {
-        public bool Editable { get; set; } = true;
-        public bool ReadOnly { get; set; }
-        public DefaultBoolean AllowAddRows { get; set; }
-        public DefaultBoolean AllowDeleteRows { get; set; }
-        public bool AllowIncrementalSearch { get; set; }
-        public EditorShowMode EditorShowMode { get; set; }
-        public CacheRowValuesMode CacheValuesOnRowUpdating { get; set; }
-        public bool SummariesIgnoreNullValues { get; set; }
-        public bool AutoFocusNewRow { get; set; }
-    }
     public partial class GridOptionsBehavior : ColumnViewOptionsBehavior
     {
         public DefaultBoolean AllowFixedGroups { get; set; }
@@ -315,19 +303,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public bool ShowAllTableValuesInFilterPopup { get; set; }
         public bool AllowFilterIncrementalSearch { get; set; } = true;
     }
-    public partial class ColumnViewOptionsFind
-    {
-        public bool AllowFindPanel { get; set; } = true;
-        public bool AlwaysVisible { get; set; }
-        public bool ClearFindOnClose { get; set; } = true;
-        public string FindFilterColumns { get; set; } = "*";
-        public DevExpress.XtraEditors.FindMode FindMode { get; set; }
-        public bool SearchInPreview { get; set; }
-        public bool ShowClearButton { get; set; } = true;
-        public bool ShowCloseButton { get; set; } = true;
-        public bool ShowFindButton { get; set; } = true;
-        public string FindNullPrompt { get; set; }
-    }
     public partial class GridOptionsMenu
     {
         public bool EnableColumnMenu { get; set; } = true;
@@ -353,16 +328,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridMultiSelectMode MultiSelectMode { get; set; }
         public DefaultBoolean ShowCheckBoxSelectorInGroupRow { get; set; }
         public bool UseIndicatorForSelection { get; set; } = true;
-    }
-    public partial class ColumnViewOptionsView
-    {
-        public bool ShowAutoFilterRow { get; set; }
-        public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
-        public ShowButtonModeEnum ShowButtonMode { get; set; }
-        public bool ShowViewCaption { get; set; }
-        public GridAnimationType AnimationType { get; set; }
-        public DevExpress.XtraEditors.WaitAnimationOptions WaitAnimationOptions { get; set; }
-        public int BestFitMaxRowCount { get; set; } = -1;
     }
     public partial class GridOptionsView : ColumnViewOptionsView
     {
@@ -444,5 +409,47 @@ namespace DevExpress.Utils
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
         public bool StoreLayout { get; set; } = true;
+    }
+}
+
+namespace DevExpress.XtraGrid.Views.Base
+{
+    using DevExpress.Data;
+    using DevExpress.Utils;
+
+    public partial class ColumnViewOptionsBehavior
+    {
+        public bool Editable { get; set; } = true;
+        public bool ReadOnly { get; set; }
+        public DefaultBoolean AllowAddRows { get; set; }
+        public DefaultBoolean AllowDeleteRows { get; set; }
+        public bool AllowIncrementalSearch { get; set; }
+        public EditorShowMode EditorShowMode { get; set; }
+        public CacheRowValuesMode CacheValuesOnRowUpdating { get; set; }
+        public bool SummariesIgnoreNullValues { get; set; }
+        public bool AutoFocusNewRow { get; set; }
+    }
+    public partial class ColumnViewOptionsFind
+    {
+        public bool AllowFindPanel { get; set; } = true;
+        public bool AlwaysVisible { get; set; }
+        public bool ClearFindOnClose { get; set; } = true;
+        public string FindFilterColumns { get; set; } = "*";
+        public DevExpress.XtraEditors.FindMode FindMode { get; set; }
+        public bool SearchInPreview { get; set; }
+        public bool ShowClearButton { get; set; } = true;
+        public bool ShowCloseButton { get; set; } = true;
+        public bool ShowFindButton { get; set; } = true;
+        public string FindNullPrompt { get; set; }
+    }
+    public partial class ColumnViewOptionsView
+    {
+        public bool ShowAutoFilterRow { get; set; }
+        public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
+        public ShowButtonModeEnum ShowButtonMode { get; set; }
+        public bool ShowViewCaption { get; set; }
+        public GridAnimationType AnimationType { get; set; }
+        public DevExpress.XtraEditors.WaitAnimationOptions WaitAnimationOptions { get; set; }
+        public int BestFitMaxRowCount { get; set; } = -1;
     }
 }
