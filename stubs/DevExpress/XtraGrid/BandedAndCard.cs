@@ -115,19 +115,6 @@ namespace DevExpress.XtraGrid.Views.Card
     }
 }
 
-namespace DevExpress.XtraGrid.Controls
-{
-    using DevExpress.XtraGrid.Views.Base;
-
-    /// <summary>The find panel of a column view: its text filters the view's rows.</summary>
-    public partial class FindControl : System.Windows.Forms.UserControl
-    {
-        public FindControl() { }
-        public FindControl(ColumnView view, object properties) { View = view; }
-        public ColumnView View { get; private set; }
-    }
-}
-
 namespace DevExpress.XtraGrid.Menu
 {
     public partial class GridViewMenu

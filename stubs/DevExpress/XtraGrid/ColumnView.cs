@@ -216,7 +216,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public bool IsValidRowHandle(int rowHandle) => SourceIndex(rowHandle) >= 0;
         public bool IsDataRow(int rowHandle) => rowHandle >= 0 && rowHandle < _visible.Count;
         public bool IsNewItemRow(int rowHandle) => rowHandle == GridControl.NewItemRowHandle;
-        public virtual bool IsGroupRow(int rowHandle) => false;
         public bool IsFirstRow => FocusedRowHandle == 0;
         public bool IsLastRow => FocusedRowHandle == _visible.Count - 1;
 
@@ -635,6 +634,110 @@ namespace DevExpress.XtraGrid.Views.Base
                     if (i != _newItemIndex && Fits(i)) rows.Add(i);
             if (SortedColumns.Any()) rows.Sort(Compare);
             _visible = rows;
+            BuildGroups();
+        }
+
+        // ---- group rows: handles -1, -2 ... in display order, over the sorted data rows ----
+        sealed class GroupRow
+        {
+            public int Handle, Level, Parent = GridControl.InvalidRowHandle;
+            public GridColumn Column;
+            public object Value;
+            public List<int> Children = new List<int>();
+            public bool Expanded;
+        }
+        readonly List<GroupRow> _groups = new List<GroupRow>();
+
+        internal List<GridColumn> GroupedColumns => Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex).ToList();
+
+        internal object GroupKey(GridColumn c, object value)
+        {
+            if (value is DateTime d)
+                switch (c.GroupInterval)
+                {
+                    case DevExpress.XtraGrid.ColumnGroupInterval.Date: return d.Date;
+                    case DevExpress.XtraGrid.ColumnGroupInterval.DateMonth: return new DateTime(d.Year, d.Month, 1);
+                    case DevExpress.XtraGrid.ColumnGroupInterval.DateYear: return new DateTime(d.Year, 1, 1);
+                }
+            if (c.GroupInterval == DevExpress.XtraGrid.ColumnGroupInterval.Alphabetical)
+            {
+                var t = c.FormatValue(value);
+                return t.Length == 0 ? "" : t.Substring(0, 1).ToUpperInvariant();
+            }
+            if (c.GroupInterval == DevExpress.XtraGrid.ColumnGroupInterval.DisplayText) return c.FormatValue(value);
+            return value is DBNull ? null : value;
+        }
+
+        void BuildGroups()
+        {
+            _groups.Clear();
+            var columns = GroupedColumns;
+            if (columns.Count == 0) return;
+            AddGroups(columns, 0, Enumerable.Range(0, _visible.Count).ToList(), GridControl.InvalidRowHandle);
+        }
+
+        void AddGroups(List<GridColumn> columns, int level, List<int> handles, int parent)
+        {
+            var column = columns[level];
+            int i = 0;
+            while (i < handles.Count)
+            {
+                var key = GroupKey(column, GetCellValueBySource(_visible[handles[i]], column));
+                int j = i;
+                while (j < handles.Count && Equals(GroupKey(column, GetCellValueBySource(_visible[handles[j]], column)), key)) j++;
+                var g = new GroupRow { Handle = -(_groups.Count + 1), Level = level, Parent = parent, Column = column, Value = key };
+                _groups.Add(g);
+                if (parent != GridControl.InvalidRowHandle) GroupOf(parent).Children.Add(g.Handle);
+                var inner = handles.GetRange(i, j - i);
+                if (level + 1 < columns.Count) AddGroups(columns, level + 1, inner, g.Handle);
+                else g.Children.AddRange(inner);
+                i = j;
+            }
+        }
+
+        GroupRow GroupOf(int rowHandle) => rowHandle < 0 && -rowHandle <= _groups.Count ? _groups[-rowHandle - 1] : null;
+        public virtual bool IsGroupRow(int rowHandle) => GroupOf(rowHandle) != null;
+        public int GetChildRowCount(int rowHandle) => GroupOf(rowHandle)?.Children.Count ?? 0;
+        public int GetChildRowHandle(int rowHandle, int childIndex)
+        {
+            var g = GroupOf(rowHandle);
+            return g != null && childIndex >= 0 && childIndex < g.Children.Count ? g.Children[childIndex] : GridControl.InvalidRowHandle;
+        }
+        public int GetParentRowHandle(int rowHandle)
+        {
+            var g = GroupOf(rowHandle);
+            if (g != null) return g.Parent;
+            foreach (var grp in _groups) if (grp.Level == _groups.Max(x => x.Level) && grp.Children.Contains(rowHandle)) return grp.Handle;
+            return GridControl.InvalidRowHandle;
+        }
+        public int GetRowLevel(int rowHandle) => GroupOf(rowHandle)?.Level ?? GroupedColumns.Count;
+        public object GetGroupRowValue(int rowHandle) => GroupOf(rowHandle)?.Value;
+        public object GetGroupRowValue(int rowHandle, GridColumn column)
+        {
+            var g = GroupOf(rowHandle);
+            while (g != null && g.Column != column) g = GroupOf(g.Parent);
+            return g?.Value;
+        }
+        public bool GetRowExpanded(int rowHandle) => GroupOf(rowHandle)?.Expanded ?? false;
+        public void SetRowExpanded(int rowHandle, bool expanded) => SetRowExpanded(rowHandle, expanded, false);
+        public void SetRowExpanded(int rowHandle, bool expanded, bool recursive)
+        {
+            var g = GroupOf(rowHandle);
+            if (g == null) return;
+            g.Expanded = expanded;
+            if (recursive) foreach (var c in g.Children) SetRowExpanded(c, expanded, true);
+        }
+        public void ExpandAllGroups() { foreach (var g in _groups) g.Expanded = true; }
+        public void CollapseAllGroups() { foreach (var g in _groups) g.Expanded = false; }
+        /// <summary>The source rows under a group row (all levels).</summary>
+        internal List<int> GroupSourceRows(int rowHandle)
+        {
+            var g = GroupOf(rowHandle);
+            var rows = new List<int>();
+            if (g == null) return rows;
+            foreach (var c in g.Children)
+                if (c < 0) rows.AddRange(GroupSourceRows(c)); else rows.Add(_visible[c]);
+            return rows;
         }
 
         public override void RefreshData()

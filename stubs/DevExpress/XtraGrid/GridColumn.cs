@@ -142,6 +142,10 @@ namespace DevExpress.XtraGrid.Columns
         }
 
         public void BestFit() { }
+        public int VisibleWidth => Visible ? Width : 0;
+        /// <summary>Groups the view by this column, after the columns already grouped.</summary>
+        public void Group() { if (GroupIndex < 0 && View != null) GroupIndex = View.Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0); }
+        public void UnGroup() { GroupIndex = -1; }
 
         /// <summary>The text a cell of this column shows for a value: through the column's editor (lookups show their display
         /// member), with the column's display format when it has one.</summary>

@@ -21,6 +21,9 @@ namespace DevExpress.XtraEditors.Repository
         public bool ShowFooter { get; set; } = true;
         public bool ImmediatePopup { get; set; }
         public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
+        public DevExpress.Utils.AppearanceObject AppearanceDropDown { get; } = new DevExpress.Utils.AppearanceObject();
+        /// <summary>The data source row whose value member equals the key.</summary>
+        public object GetRowByKeyValue(object keyValue) => GetDataSourceRowByKeyValue(keyValue);
         /// <summary>The display text of the row whose value member equals the key.</summary>
         public object GetDisplayValueByKeyValue(object keyValue)
         {

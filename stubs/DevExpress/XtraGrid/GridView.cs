@@ -173,22 +173,21 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         // ---- grouping ----
         public void ClearGrouping() { BeginUpdate(); foreach (GridColumn c in Columns) c.GroupIndex = -1; EndUpdate(); EndGrouping?.Invoke(this, EventArgs.Empty); }
-        public void ExpandAllGroups() { }
-        public void CollapseAllGroups() { }
         public void CollapseAllDetails() { }
         public void ExpandMasterRow(int rowHandle) { }
         public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
         public BaseView GetDetailView(int rowHandle, int relationIndex) => null;
-        public object GetGroupRowValue(int rowHandle) => GetGroupRowValue(rowHandle, Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex).FirstOrDefault());
-        public object GetGroupRowValue(int rowHandle, GridColumn column) => column == null ? null : GetRowCellValue(rowHandle < 0 ? 0 : rowHandle, column);
+        /// <summary>The group summaries of a group row, computed from its rows: "(a, b)".</summary>
         public string GetGroupSummaryText(int rowHandle)
         {
-            var column = Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex).FirstOrDefault();
-            if (column == null) return "";
-            var value = GetGroupRowValue(rowHandle, column);
-            var rows = VisibleSourceRows.Where(i => Equals(GetListSourceRowCellValue(i, column), value)).ToList();
-            return string.Join(", ", GroupSummary.Cast<GridGroupSummaryItem>().Select(s => s.GetDisplayText(ComputeSummary(s, rows, OptionsBehavior.SummariesIgnoreNullValues))));
+            if (!IsGroupRow(rowHandle) || GroupSummary.Count == 0) return "";
+            var rows = GroupSourceRows(rowHandle);
+            return "(" + string.Join(", ", GroupSummary.Cast<GridGroupSummaryItem>().Select(s => s.GetDisplayText(ComputeSummary(s, rows, OptionsBehavior.SummariesIgnoreNullValues)))) + ")";
         }
+        public object GetGroupSummaryValue(int rowHandle, GridGroupSummaryItem item) => IsGroupRow(rowHandle) ? ComputeSummary(item, GroupSourceRows(rowHandle), OptionsBehavior.SummariesIgnoreNullValues) : null;
+        public void BeginSort() => BeginUpdate();
+        public void EndSort() => EndUpdate();
+        public AppearanceObject PaintAppearance => Appearance.Row;
 
         // ---- find panel ----
         public void ShowFindPanel() { OptionsFind.AlwaysVisible = true; }

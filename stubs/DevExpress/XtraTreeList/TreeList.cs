@@ -79,6 +79,8 @@ namespace DevExpress.XtraTreeList
         public void EndUnboundLoad() { if (_unboundLoad > 0) { _unboundLoad--; EndUpdate(); } }
 
         internal int NextId() => _nextId++;
+        public void BeginSort() { BeginUpdate(); }
+        public void EndSort() { EndUpdate(); }
 
         public TreeListNode AppendNode(object nodeData, int parentNodeId) => AppendNode(nodeData, FindNodeByID(parentNodeId));
         public TreeListNode AppendNode(object nodeData, int parentNodeId, int imageIndex, int selectImageIndex, int stateImageIndex)
