@@ -500,9 +500,10 @@ namespace DevExpress.XtraGrid.Views.Base
             {
                 var ex = new InvalidRowExceptionEventArgs(e.ErrorText, null, _focused, row);
                 InvalidRowException?.Invoke(this, ex);
-                if (ex.ExceptionMode == ExceptionMode.DisplayError)
-                    MessageBox.Show(e.ErrorText + Environment.NewLine + "Do you want to correct the value?", ex.WindowCaption);
-                if (ex.ExceptionMode != ExceptionMode.Ignore) return false;
+                if (ex.ExceptionMode == DevExpress.XtraEditors.Controls.ExceptionMode.DisplayError)
+                    MessageBox.Show(e.ErrorText + Environment.NewLine + "Do you want to correct the value?", ex.WindowCaption ?? "Error");
+                if (ex.ExceptionMode == DevExpress.XtraEditors.Controls.ExceptionMode.ThrowException) throw ex.Exception ?? new InvalidOperationException(e.ErrorText);
+                if (ex.ExceptionMode != DevExpress.XtraEditors.Controls.ExceptionMode.Ignore) return false;
             }
             (row as IEditableObject)?.EndEdit();
             if (_newItemIndex >= 0) (_list as ICancelAddNew)?.EndNew(_newItemIndex);

@@ -53,18 +53,7 @@ namespace DevExpress.XtraGrid.Views.Base
     }
     public delegate void ValidateRowEventHandler(object sender, ValidateRowEventArgs e);
 
-    public enum ExceptionMode { DisplayError, ThrowException, NoAction, Ignore }
-
-    public partial class ExceptionEventArgs : EventArgs
-    {
-        public ExceptionEventArgs(string errorText, Exception exception) { ErrorText = errorText; Exception = exception; }
-        public string ErrorText { get; set; }
-        public string WindowCaption { get; set; } = "Error";
-        public Exception Exception { get; private set; }
-        public ExceptionMode ExceptionMode { get; set; } = ExceptionMode.DisplayError;
-    }
-
-    public partial class InvalidRowExceptionEventArgs : ExceptionEventArgs
+    public partial class InvalidRowExceptionEventArgs : DevExpress.XtraEditors.Controls.ExceptionEventArgs
     {
         public InvalidRowExceptionEventArgs(string errorText, Exception exception, int rowHandle, object row) : base(errorText, exception)
         { RowHandle = rowHandle; Row = row; }
@@ -170,8 +159,9 @@ namespace DevExpress.XtraGrid.Views.Grid
 
     public partial class CustomRowCellEditEventArgs : EventArgs
     {
-        public CustomRowCellEditEventArgs(int rowHandle, GridColumn column, RepositoryItem repositoryItem)
-        { RowHandle = rowHandle; Column = column; RepositoryItem = repositoryItem; }
+        public CustomRowCellEditEventArgs(int rowHandle, GridColumn column, RepositoryItem repositoryItem, object cellValue)
+        { RowHandle = rowHandle; Column = column; RepositoryItem = repositoryItem; CellValue = cellValue; }
+        public object CellValue { get; private set; }
         public int RowHandle { get; private set; }
         public GridColumn Column { get; private set; }
         public RepositoryItem RepositoryItem { get; set; }

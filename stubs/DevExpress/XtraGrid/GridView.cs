@@ -111,7 +111,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         /// <summary>The editor a cell uses: the column's ColumnEdit unless CustomRowCellEdit gives another.</summary>
         public DevExpress.XtraEditors.Repository.RepositoryItem GetRowCellRepositoryItem(int rowHandle, GridColumn column)
         {
-            var e = new CustomRowCellEditEventArgs(rowHandle, column, column?.ColumnEdit);
+            var e = new CustomRowCellEditEventArgs(rowHandle, column, column?.ColumnEdit, column == null ? null : GetRowCellValue(rowHandle, column));
             CustomRowCellEdit?.Invoke(this, e);
             return e.RepositoryItem;
         }
