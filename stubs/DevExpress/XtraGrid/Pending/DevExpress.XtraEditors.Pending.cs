@@ -20,7 +20,6 @@ namespace DevExpress.XtraEditors
         public bool Handled { get; set; }
     }
     public delegate void NavigatorButtonClickEventHandler(object sender, NavigatorButtonClickEventArgs e);
-    public partial class DXErrorProvider { public enum ErrorType { None, Default, Information, Warning, Critical, User1 } }
 }
 namespace DevExpress.XtraEditors
 {
@@ -31,4 +30,8 @@ namespace DevExpress.XtraEditors
         public bool Enabled { get; set; } = true;
         public int ImageIndex { get; set; } = -1;
     }
+}
+namespace DevExpress.XtraEditors.DXErrorProvider
+{
+    public enum ErrorType { None, Default, Information, Warning, Critical, User1, User2, User3, User4, User5, User6, User7, User8, User9 }
 }
