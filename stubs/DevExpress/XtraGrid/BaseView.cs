@@ -55,11 +55,12 @@ namespace DevExpress.XtraGrid.Views.Base
         protected void RaisePrintInitialize(PrintInitializeEventArgs e) => PrintInitialize?.Invoke(this, e);
 
         public virtual void BeginUpdate() { _updateLock++; }
-        public virtual void EndUpdate() { if (_updateLock > 0 && --_updateLock == 0) RefreshData(); }
+        public virtual void EndUpdate() { if (_updateLock > 0 && --_updateLock == 0) OnEndUpdate(); }
+        internal virtual void OnEndUpdate() => RefreshData();
         public void BeginDataUpdate() => BeginUpdate();
         public void EndDataUpdate() => EndUpdate();
         public void BeginInit() { _updateLock++; }
-        public void EndInit() { if (_updateLock > 0) _updateLock--; }
+        public void EndInit() => EndUpdate();
         protected bool IsUpdateLocked => _updateLock > 0 || (_grid != null && _grid.IsUpdateLocked);
 
         public abstract void RefreshData();

@@ -759,6 +759,12 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         public void RefreshRow(int rowHandle) => GridControl?.RebuildRows(this);
 
+        internal override void OnEndUpdate()
+        {
+            if (GridControl != null && !GridControl.IsUpdateLocked) GridControl.RebuildColumns(this);
+            RefreshData();
+        }
+
         internal void OnColumnsChanged()
         {
             if (IsUpdateLocked) return;

@@ -101,16 +101,35 @@ namespace DevExpress.XtraGrid
         public RepositoryItemCollection RepositoryItems { get; private set; }
         public PersistentRepository ExternalRepository { get; set; }
         public GridControlNavigator EmbeddedNavigator { get; private set; }
-        public bool UseEmbeddedNavigator { get; set; }
+        bool _useNavigator;
+        public bool UseEmbeddedNavigator
+        {
+            get { return _useNavigator; }
+            set { _useNavigator = value; if (!_initializing) EmbeddedNavigator.Show(value && EmbeddedNavigator.Visible); }
+        }
+        bool _initializing;
         public bool ShowOnlyPredefinedDetails { get; set; }
         public object MenuManager { get; set; }
         public DevExpress.Utils.ToolTipController ToolTipController { get; set; }
 
         public void BeginUpdate() { _updateLock++; }
-        public void EndUpdate() { if (_updateLock > 0 && --_updateLock == 0) RefreshDataSource(); }
+        public void EndUpdate()
+        {
+            if (_updateLock > 0 && --_updateLock == 0)
+            {
+                if (MainView is ColumnView cv) RebuildColumns(cv);
+                RefreshDataSource();
+            }
+        }
         internal bool IsUpdateLocked => _updateLock > 0;
-        public void BeginInit() { _updateLock++; }
-        public void EndInit() { EndUpdate(); }
+        public void BeginInit() { _updateLock++; _initializing = true; }
+        public void EndInit()
+        {
+            _initializing = false;
+            if (MainView == null) MainView = CreateDefaultView();
+            EmbeddedNavigator.Show(_useNavigator && EmbeddedNavigator.Visible);
+            EndUpdate();
+        }
         public void ForceInitialize() { if (MainView != null) MainView.OnGridDataSourceChanged(); }
         public void RefreshDataSource() { if (MainView != null) MainView.RefreshData(); }
 
@@ -135,8 +154,11 @@ namespace DevExpress.XtraGrid
                 foreach (GridColumn c in view.VisibleColumns)
                 {
                     DataGridViewColumn col;
+                    var lookup = c.ColumnEdit as RepositoryItemLookUpEditBase;
                     if (c.ColumnType == typeof(bool) || c.UnboundType == DevExpress.Data.UnboundColumnType.Boolean)
                         col = new DataGridViewCheckBoxColumn();
+                    else if (lookup != null && lookup.DataSource != null && !string.IsNullOrEmpty(lookup.ValueMember))
+                        col = LookupColumn(lookup);
                     else
                         col = new DataGridViewTextBoxColumn();
                     col.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
@@ -153,6 +175,17 @@ namespace DevExpress.XtraGrid
             finally { _syncing = false; }
         }
 
+        /// <summary>A column whose cells pick a lookup row: they hold the value member and show the display member.</summary>
+        static DataGridViewColumn LookupColumn(RepositoryItemLookUpEditBase lookup)
+        {
+            var items = new List<KeyValuePair<object, string>>();
+            foreach (var row in lookup.GetRows())
+                items.Add(new KeyValuePair<object, string>(lookup.GetRowValue(row), lookup.GetRowDisplayText(row)));
+            return new DataGridViewComboBoxColumn { DataSource = items, ValueMember = "Key", DisplayMember = "Value", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
+        }
+
+        static bool HoldsValue(DataGridViewColumn c) => c is DataGridViewCheckBoxColumn || c is DataGridViewComboBoxColumn;
+
         internal void RebuildRows(ColumnView view)
         {
             if (view != MainView || IsUpdateLocked) return;
@@ -168,7 +201,7 @@ namespace DevExpress.XtraGrid
                     for (int i = 0; i < Columns.Count; i++)
                     {
                         var c = (GridColumn)Columns[i].Tag;
-                        values[i] = Columns[i] is DataGridViewCheckBoxColumn ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
+                        values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
                     }
                     int r = Rows.Add(values);
                     view.StyleRow(handle, Rows[r]);
@@ -228,7 +261,17 @@ namespace DevExpress.XtraGrid
             var handle = HandleOfRow(e.RowIndex);
             var column = ColumnOf(e.ColumnIndex);
             if (handle == InvalidRowHandle || column == null) return;
-            view.SetRowCellValue(handle, column, Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+            try
+            {
+                view.SetRowCellValue(handle, column, Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+                view.SetColumnError(column, null);
+            }
+            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
+            {
+                // The typed text is no value of the column's type: the cell shows the old value again.
+                view.SetColumnError(column, "Invalid value: " + ex.Message);
+                RebuildRows(view);
+            }
         }
 
         void OnGridCellClick(object sender, DataGridViewCellEventArgs e)

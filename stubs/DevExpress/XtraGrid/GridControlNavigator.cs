@@ -17,6 +17,43 @@ namespace DevExpress.XtraGrid
         public NavigatorButtonsTextLocation TextLocation { get; set; }
         public event NavigatorButtonClickEventHandler ButtonClick;
 
+        ToolStrip _strip;
+
+        /// <summary>Shows or hides the navigator's buttons at the bottom of the grid.</summary>
+        internal void Show(bool show)
+        {
+            if (!show) { if (_strip != null) { _grid.Controls.Remove(_strip); _strip = null; } return; }
+            if (_strip != null) return;
+            _strip = new ToolStrip { Dock = DockStyle.Bottom, GripStyle = ToolStripGripStyle.Hidden, Name = Name };
+            foreach (var b in new[] { Buttons.First, Buttons.PrevPage, Buttons.Prev, Buttons.Next, Buttons.NextPage, Buttons.Last, Buttons.Append, Buttons.Remove, Buttons.Edit, Buttons.EndEdit, Buttons.CancelEdit })
+            {
+                if (!b.Visible) continue;
+                var item = new ToolStripButton(Caption(b.ButtonType)) { ToolTipText = b.Hint, Enabled = b.Enabled, Tag = b };
+                item.Click += (s, e) => DoClick((NavigatorButton)((ToolStripItem)s).Tag);
+                _strip.Items.Add(item);
+            }
+            _grid.Controls.Add(_strip);
+        }
+
+        static string Caption(NavigatorButtonType t)
+        {
+            switch (t)
+            {
+                case NavigatorButtonType.First: return "|<";
+                case NavigatorButtonType.PrevPage: return "<<";
+                case NavigatorButtonType.Prev: return "<";
+                case NavigatorButtonType.Next: return ">";
+                case NavigatorButtonType.NextPage: return ">>";
+                case NavigatorButtonType.Last: return ">|";
+                case NavigatorButtonType.Append: return "+";
+                case NavigatorButtonType.Remove: return "-";
+                case NavigatorButtonType.Edit: return "Edit";
+                case NavigatorButtonType.EndEdit: return "OK";
+                case NavigatorButtonType.CancelEdit: return "Cancel";
+            }
+            return t.ToString();
+        }
+
         internal void DoClick(NavigatorButton button)
         {
             var e = new NavigatorButtonClickEventArgs(button);
