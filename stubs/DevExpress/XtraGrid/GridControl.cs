@@ -154,11 +154,8 @@ namespace DevExpress.XtraGrid
                 foreach (GridColumn c in view.VisibleColumns)
                 {
                     DataGridViewColumn col;
-                    var lookup = c.ColumnEdit as RepositoryItemLookUpEditBase;
                     if (c.ColumnType == typeof(bool) || c.UnboundType == DevExpress.Data.UnboundColumnType.Boolean)
                         col = new DataGridViewCheckBoxColumn();
-                    else if (lookup != null && lookup.DataSource != null && !string.IsNullOrEmpty(lookup.ValueMember))
-                        col = LookupColumn(lookup);
                     else
                         col = new DataGridViewTextBoxColumn();
                     col.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
@@ -175,16 +172,7 @@ namespace DevExpress.XtraGrid
             finally { _syncing = false; }
         }
 
-        /// <summary>A column whose cells pick a lookup row: they hold the value member and show the display member.</summary>
-        static DataGridViewColumn LookupColumn(RepositoryItemLookUpEditBase lookup)
-        {
-            var items = new List<KeyValuePair<object, string>>();
-            foreach (var row in lookup.GetRows())
-                items.Add(new KeyValuePair<object, string>(lookup.GetRowValue(row), lookup.GetRowDisplayText(row)));
-            return new DataGridViewComboBoxColumn { DataSource = items, ValueMember = "Key", DisplayMember = "Value", DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing };
-        }
-
-        static bool HoldsValue(DataGridViewColumn c) => c is DataGridViewCheckBoxColumn || c is DataGridViewComboBoxColumn;
+        static bool HoldsValue(DataGridViewColumn c) => c is DataGridViewCheckBoxColumn;
 
         internal void RebuildRows(ColumnView view)
         {
@@ -263,7 +251,12 @@ namespace DevExpress.XtraGrid
             if (handle == InvalidRowHandle || column == null) return;
             try
             {
-                view.SetRowCellValue(handle, column, Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+                var value = Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
+                // A lookup cell shows the display member: the typed text is turned back into the row's value member.
+                var lookup = column.ColumnEdit as RepositoryItemLookUpEditBase;
+                if (lookup != null && lookup.DataSource != null && value is string text)
+                    value = string.IsNullOrEmpty(text) ? null : lookup.GetKeyValueByDisplayText(text) ?? value;
+                view.SetRowCellValue(handle, column, value);
                 view.SetColumnError(column, null);
             }
             catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
