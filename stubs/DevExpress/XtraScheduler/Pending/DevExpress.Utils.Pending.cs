@@ -1,0 +1,84 @@
+// PENDING (owned by dx-forms): minimal stand-ins for DevExpress.Utils types the scheduler needs until dx-forms' versions arrive by merge.
+using System;
+using System.Collections.Generic;
+using System.Drawing;
+using System.Drawing.Drawing2D;
+using System.Windows.Forms;
+
+namespace DevExpress.Utils
+{
+    public enum HorzAlignment { Default, Near, Center, Far }
+    public partial class TextOptions
+    {
+        public HorzAlignment HAlignment { get; set; }
+        public StringFormat GetStringFormat()
+        {
+            var f = new StringFormat();
+            f.Alignment = HAlignment == HorzAlignment.Center ? StringAlignment.Center : HAlignment == HorzAlignment.Far ? StringAlignment.Far : StringAlignment.Near;
+            return f;
+        }
+    }
+    public partial class AppearanceObject
+    {
+        public Color BackColor { get; set; }
+        public Color ForeColor { get; set; }
+        public Font Font { get; set; } = Control.DefaultFont;
+        public TextOptions TextOptions { get; } = new TextOptions();
+    }
+    public partial class ToolTipController { }
+    public partial class LayoutUpgradeEventArgs : EventArgs
+    {
+        public LayoutUpgradeEventArgs(string previousVersion) { PreviousVersion = previousVersion; }
+        public string PreviousVersion { get; private set; }
+    }
+    public delegate void LayoutUpgradeEventHandler(object sender, LayoutUpgradeEventArgs e);
+}
+
+namespace DevExpress.Utils.Drawing
+{
+    public partial class GraphicsCache : IDisposable
+    {
+        public GraphicsCache(PaintEventArgs e) { Graphics = e.Graphics; }
+        public Graphics Graphics { get; private set; }
+        public Brush GetSolidBrush(Color c) { return new SolidBrush(c); }
+        public Pen GetPen(Color c, int width) { return new Pen(c, width); }
+        public Brush GetGradientBrush(Rectangle r, Color a, Color b, LinearGradientMode mode) { return new LinearGradientBrush(r, a, b, mode); }
+        public void FillRectangle(Brush b, Rectangle r) { Graphics.FillRectangle(b, r); }
+        public void DrawString(string s, Font f, Brush b, Rectangle r, StringFormat fmt) { Graphics.DrawString(s, f, b, r, fmt); }
+        public void Dispose() { }
+    }
+}
+
+namespace DevExpress.LookAndFeel
+{
+    public enum LookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, Skin }
+    public partial class UserLookAndFeel
+    {
+        public UserLookAndFeel(object owner) { }
+        public LookAndFeelStyle Style { get; set; }
+    }
+}
+
+namespace DevExpress.Utils.Menu
+{
+    public partial class DXMenuItem
+    {
+        public DXMenuItem() { }
+        public DXMenuItem(string caption) { Caption = caption; }
+        public string Caption { get; set; }
+        public bool Enabled { get; set; } = true;
+        public bool Visible { get; set; } = true;
+        public bool BeginGroup { get; set; }
+        public Image Image { get; set; }
+        public object Tag { get; set; }
+        public event EventHandler Click;
+        public void GenerateClickEvent() { var h = Click; if (h != null) h(this, EventArgs.Empty); }
+    }
+    public partial class DXMenuCheckItem : DXMenuItem { public bool Checked { get; set; } }
+    public partial class DXMenuItemCollection : List<DXMenuItem> { }
+    public partial class DXSubMenuItem : DXMenuItem
+    {
+        public DXMenuItemCollection Items { get; } = new DXMenuItemCollection();
+    }
+    public partial class DXPopupMenu : DXSubMenuItem { }
+}
