@@ -45,7 +45,7 @@ namespace DevExpress.XtraScheduler
             WorkDays = new WorkDaysCollection();
             SelectedAppointments = new AppointmentBaseCollection();
             Services = new SchedulerServices(state);
-            LookAndFeel = new DevExpress.LookAndFeel.UserLookAndFeel(this);
+            LookAndFeel = new DevExpress.LookAndFeel.UserLookAndFeel();
             BackColor = Color.White;
         }
         public SchedulerControl(SchedulerStorage storage) : this() { Storage = storage; }

@@ -7,25 +7,6 @@ using System.Windows.Forms;
 
 namespace DevExpress.Utils
 {
-    public enum HorzAlignment { Default, Near, Center, Far }
-    public partial class TextOptions
-    {
-        public HorzAlignment HAlignment { get; set; }
-        public StringFormat GetStringFormat()
-        {
-            var f = new StringFormat();
-            f.Alignment = HAlignment == HorzAlignment.Center ? StringAlignment.Center : HAlignment == HorzAlignment.Far ? StringAlignment.Far : StringAlignment.Near;
-            return f;
-        }
-    }
-    public partial class AppearanceObject
-    {
-        public Color BackColor { get; set; }
-        public Color ForeColor { get; set; }
-        public Font Font { get; set; } = Control.DefaultFont;
-        public TextOptions TextOptions { get; } = new TextOptions();
-    }
-    public partial class ToolTipController { }
     public partial class LayoutUpgradeEventArgs : EventArgs
     {
         public LayoutUpgradeEventArgs(string previousVersion) { PreviousVersion = previousVersion; }
@@ -36,26 +17,10 @@ namespace DevExpress.Utils
 
 namespace DevExpress.Utils.Drawing
 {
-    public partial class GraphicsCache : IDisposable
+    public partial class GraphicsCache
     {
-        public GraphicsCache(PaintEventArgs e) { Graphics = e.Graphics; }
-        public Graphics Graphics { get; private set; }
-        public Brush GetSolidBrush(Color c) { return new SolidBrush(c); }
         public Pen GetPen(Color c, int width) { return new Pen(c, width); }
         public Brush GetGradientBrush(Rectangle r, Color a, Color b, LinearGradientMode mode) { return new LinearGradientBrush(r, a, b, mode); }
-        public void FillRectangle(Brush b, Rectangle r) { Graphics.FillRectangle(b, r); }
-        public void DrawString(string s, Font f, Brush b, Rectangle r, StringFormat fmt) { Graphics.DrawString(s, f, b, r, fmt); }
-        public void Dispose() { }
-    }
-}
-
-namespace DevExpress.LookAndFeel
-{
-    public enum LookAndFeelStyle { Flat, UltraFlat, Style3D, Office2003, Skin }
-    public partial class UserLookAndFeel
-    {
-        public UserLookAndFeel(object owner) { }
-        public LookAndFeelStyle Style { get; set; }
     }
 }
 
