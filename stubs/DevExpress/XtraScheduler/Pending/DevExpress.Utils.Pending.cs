@@ -47,3 +47,11 @@ namespace DevExpress.Utils.Menu
     }
     public partial class DXPopupMenu : DXSubMenuItem { }
 }
+
+namespace DevExpress.LookAndFeel
+{
+    public partial class UserLookAndFeel
+    {
+        public UserLookAndFeel ParentLookAndFeel { get; set; }
+    }
+}
