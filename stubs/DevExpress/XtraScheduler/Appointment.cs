@@ -47,7 +47,7 @@ namespace DevExpress.XtraScheduler
         internal void CopyTo(CustomFieldCollection other) { foreach (var kv in values) other.values[kv.Key] = kv.Value; }
     }
 
-    public partial class Appointment : IPersistentObject
+    public partial class Appointment : IPersistentObject, IDisposable
     {
         DateTime start;
         TimeSpan duration;
@@ -208,6 +208,14 @@ namespace DevExpress.XtraScheduler
             return o;
         }
 
+        /// <summary>Releases an appointment that no storage holds (one in a storage stays usable).</summary>
+        public void Dispose()
+        {
+            if (storage != null || (pattern != null && pattern.storage != null)) return;
+            reminders.Clear();
+            IsDisposed = true;
+        }
+
         object IPersistentObject.Id { get { return Id; } }
         public override string ToString() { return string.Format("{0} {1:g}-{2:t}", subject, start, End); }
     }
@@ -217,6 +225,11 @@ namespace DevExpress.XtraScheduler
         public AppointmentBaseCollection() { }
         public AppointmentBaseCollection(IEnumerable<Appointment> items) : base(items) { }
         public new AppointmentBaseCollection FindAll(Predicate<Appointment> match) { return new AppointmentBaseCollection(base.FindAll(match)); }
+        int updateCount;
+        /// <summary>Marks a batch of changes to the list (it raises no notifications of its own).</summary>
+        public void BeginUpdate() { updateCount++; }
+        public void EndUpdate() { if (updateCount > 0) updateCount--; }
+        public bool IsUpdateLocked { get { return updateCount > 0; } }
     }
 
     public partial class AppointmentCollection : AppointmentBaseCollection { }

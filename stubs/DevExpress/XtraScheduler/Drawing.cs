@@ -81,6 +81,19 @@ namespace DevExpress.XtraScheduler.Drawing
     {
         /// <summary>Adds one of the scheduler's own markers (recurrence, exception, reminder).</summary>
         public void AddStandard(AppointmentImageType type) { Add(new AppointmentImageInfo { ImageType = type }); }
+        /// <summary>Where ImageIndex values point: an ImageList or an image collection.</summary>
+        public object Images { get; set; }
+        /// <summary>The picture of an item (its Image, else its ImageIndex in Images).</summary>
+        internal System.Drawing.Image ImageOf(AppointmentImageInfo info)
+        {
+            if (info.Image != null) return info.Image;
+            if (info.ImageIndex < 0) return null;
+            var list = Images as System.Windows.Forms.ImageList;
+            if (list != null) return info.ImageIndex < list.Images.Count ? list.Images[info.ImageIndex] : null;
+            var collection = Images as DevExpress.Utils.ImageCollection;
+            if (collection != null) return info.ImageIndex < collection.Images.Count ? collection.Images[info.ImageIndex] : null;
+            return null;
+        }
     }
 
     /// <summary>What a view has laid out: cells, headers and appointments, and the hit test over them.</summary>

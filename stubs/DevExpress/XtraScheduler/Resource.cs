@@ -31,6 +31,7 @@ namespace DevExpress.XtraScheduler
         public Color Color { get; set; }
         public Image Image { get; set; }
         public bool Visible { get; set; }
+        public void SetColor(Color color) { Color = color; }
         public CustomFieldCollection CustomFields { get; } = new CustomFieldCollection();
         public bool IsDisposed { get { return false; } }
         public object GetRow(ISchedulerStorageBase storage) { return row; }

@@ -369,9 +369,17 @@ namespace DevExpress.XtraScheduler
             Draw(CustomDrawAppointment, vi, vi.Bounds, cache, () =>
             {
                 g.DrawRectangle(SelectedAppointments.Contains(a) ? Pens.Blue : Pens.DimGray, vi.Bounds);
+                var textBounds = vi.Bounds;
+                foreach (var info in vi.ImageInfoList)
+                {
+                    var img = vi.ImageInfoList.ImageOf(info);
+                    if (img == null || !info.Visible || textBounds.Width < 16) continue;
+                    g.DrawImage(img, new Rectangle(textBounds.X + 1, textBounds.Y + 1, 12, 12));
+                    textBounds = new Rectangle(textBounds.X + 14, textBounds.Y, textBounds.Width - 14, textBounds.Height);
+                }
                 var s = string.Format("{0:HH:mm} {1}", a.Start, vi.DisplayText);
                 if (!string.IsNullOrEmpty(vi.Description)) s += " - " + vi.Description;
-                g.DrawString(s, Font, Brushes.Black, vi.Bounds);
+                g.DrawString(s, Font, Brushes.Black, textBounds);
             });
         }
 
@@ -721,7 +729,8 @@ namespace DevExpress.XtraScheduler
         public void Print() { SchedulerPrinter.Print(this, ActivePrintStyle); }
 
         // ---- services ----
-        protected override object GetService(Type service)
+        /// <summary>The scheduler's services (ISchedulerStateService), else the control's.</summary>
+        public new object GetService(Type service)
         {
             if (service == typeof(ISchedulerStateService)) return state;
             return base.GetService(service);

@@ -80,7 +80,7 @@ namespace DevExpress.XtraScheduler.UI
             r.Periodicity = (int)every.Value;
             WeekDays w = 0;
             for (int i = 0; i < 7; i++) if (days[i].Checked) w |= (WeekDays)(1 << i);
-            r.WeekDays = w == 0 ? (WeekDays)(1 << (int)s.DayOfWeek) : w;
+            r.WeekDays = w != 0 ? w : r.Type == RecurrenceType.Daily ? WeekDays.EveryDay : (WeekDays)(1 << (int)s.DayOfWeek);
             r.DayNumber = s.Day;
             r.Month = s.Month;
             r.Range = endBy.Checked ? RecurrenceRange.EndByDate : endAfter.Checked ? RecurrenceRange.OccurrenceCount : RecurrenceRange.NoEndDate;

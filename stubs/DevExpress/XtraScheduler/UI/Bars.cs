@@ -226,10 +226,10 @@ namespace DevExpress.XtraScheduler.UI
         protected override void Execute(SchedulerControl c) { var a = Commands.Selected(c); if (a != null) c.ShowEditAppointmentForm(a.RecurrencePattern ?? a, true); }
     }
 
-    public partial class DeleteAppointmentsItem : SchedulerCommandBarButtonItem
+    /// <summary>Deletes the selected appointments; its drop-down holds the occurrence / series choices.</summary>
+    public partial class DeleteAppointmentsItem : SchedulerCommandBarSubItem
     {
-        public DeleteAppointmentsItem() { Caption = "Delete"; }
-        protected override void Execute(SchedulerControl c) { c.DeleteSelectedAppointments(); }
+        public DeleteAppointmentsItem() { Caption = "Delete"; ItemClick += (s, e) => { if (SchedulerControl != null) SchedulerControl.DeleteSelectedAppointments(); }; }
     }
 
     public partial class DeleteOccurrenceItem : SchedulerCommandBarButtonItem
