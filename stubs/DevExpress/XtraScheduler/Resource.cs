@@ -128,3 +128,13 @@ namespace DevExpress.XtraScheduler
         }
     }
 }
+
+namespace DevExpress.XtraScheduler.Internal.Implementations
+{
+    /// <summary>The resources a storage builds from its data source.</summary>
+    public partial class ResourceInstance : Resource
+    {
+        public ResourceInstance() { }
+        public ResourceInstance(object id, string caption) : base(id, caption) { }
+    }
+}

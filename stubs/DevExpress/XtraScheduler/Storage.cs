@@ -511,7 +511,7 @@ namespace DevExpress.XtraScheduler
             foreach (var row in list)
             {
                 if (row == null) continue;
-                var r = new Resource(RowAccess.Read(row, Mappings.Id) ?? EmptyResourceId.Id, Convert.ToString(RowAccess.Read(row, Mappings.Caption)));
+                var r = new DevExpress.XtraScheduler.Internal.Implementations.ResourceInstance(RowAccess.Read(row, Mappings.Id) ?? EmptyResourceId.Id, Convert.ToString(RowAccess.Read(row, Mappings.Caption)));
                 var c = RowAccess.Read(row, Mappings.Color);
                 if (c is System.Drawing.Color) r.Color = (System.Drawing.Color)c;
                 else if (c != null) { int argb; if (int.TryParse(c.ToString(), out argb)) r.Color = System.Drawing.Color.FromArgb(argb); }
