@@ -19,7 +19,7 @@ namespace DevExpress.XtraScheduler
         public DateNavigator()
         {
             MaxSelectionCount = 42;
-            CalendarTimeProperties = new RepositoryItemButtonEdit();
+            CalendarTimeProperties = new RepositoryItemTimeEdit();
             lastValue = SelectionStart;
             DateChanged += (s, e) => OnDatesPicked();
         }
@@ -60,7 +60,7 @@ namespace DevExpress.XtraScheduler
         public bool HighlightHolidays { get; set; } = true;
         bool boldAppointmentDates = true;
         public bool BoldAppointmentDates { get { return boldAppointmentDates; } set { boldAppointmentDates = value; UpdateBoldDates(); } }
-        public RepositoryItemButtonEdit CalendarTimeProperties { get; private set; }
+        public RepositoryItemTimeEdit CalendarTimeProperties { get; private set; }
         public Padding CellPadding { get; set; }
         public bool AllowAnimatedContentChange { get; set; }
         public IStyleController StyleController { get; set; }

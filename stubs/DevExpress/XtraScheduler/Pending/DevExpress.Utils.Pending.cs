@@ -5,16 +5,6 @@ using System.Drawing;
 using System.Drawing.Drawing2D;
 using System.Windows.Forms;
 
-namespace DevExpress.Utils
-{
-    public partial class LayoutUpgradeEventArgs : EventArgs
-    {
-        public LayoutUpgradeEventArgs(string previousVersion) { PreviousVersion = previousVersion; }
-        public string PreviousVersion { get; private set; }
-    }
-    public delegate void LayoutUpgradeEventHandler(object sender, LayoutUpgradeEventArgs e);
-}
-
 namespace DevExpress.Utils.Drawing
 {
     public partial class GraphicsCache
