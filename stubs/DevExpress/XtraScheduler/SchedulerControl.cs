@@ -29,7 +29,8 @@ namespace DevExpress.XtraScheduler
         Resource selectedResource = ResourceEmpty.Resource;
         readonly SchedulerStateService state = new SchedulerStateService();
         const int HeaderHeight = 20, ResourceHeaderHeight = 20, AllDayHeight = 20, RulerWidth = 50, RowHeight = 18;
-        int scrollRow;
+        int scrollRow = -1;
+        bool autoScroll;
 
         public SchedulerControl()
         {
@@ -187,6 +188,7 @@ namespace DevExpress.XtraScheduler
         bool fetching;
         internal void LayoutChangedInternal()
         {
+            if (autoScroll) scrollRow = -1;
             if (updateCount > 0) { layoutPending = true; return; }
             layoutPending = false;
             Invalidate();
@@ -253,6 +255,15 @@ namespace DevExpress.XtraScheduler
             var shown = ActiveView.ShownTime;
             for (var t = shown.Start; t < shown.End; t += scale) rows.Add(t);
             if (rows.Count == 0) rows.Add(TimeSpan.Zero);
+            if (scrollRow < 0)
+            {
+                // until the user scrolls, the day starts at the view's top row time (else its work time)
+                var dv = ActiveView as DayView;
+                var topTime = pendingTopRow ?? (dv == null ? TimeSpan.Zero : dv.WorkTime.Start);
+                scrollRow = Math.Max(0, rows.FindIndex(t => t >= topTime));
+                autoScroll = true;
+            }
+            scrollRow = Math.Min(scrollRow, rows.Count - 1);
             int n = Math.Max(1, days.Count * resources.Count);
             int width = Math.Max(1, (ClientSize.Width - RulerWidth) / n);
             int top = HeaderHeight + ResourceHeaderHeight + AllDayHeight;
@@ -281,16 +292,44 @@ namespace DevExpress.XtraScheduler
                         info.Cells.Add(cell);
                         if (columns.Count == 1) info.VisibleRows.Add(cell);
                     }
-                    foreach (var a in AppointmentsFor(dayInterval, r))
+                    // overlapping appointments share the column side by side
+                    var apts = AppointmentsFor(dayInterval, r);
+                    var laneEnds = new List<DateTime>();
+                    var lanes = new Dictionary<Appointment, int>();
+                    foreach (var a in apts.Where(x => !x.AllDay && x.Duration < TimeSpan.FromDays(1)).OrderBy(x => x.Start))
+                    {
+                        int lane = laneEnds.FindIndex(end => end <= a.Start);
+                        if (lane < 0) { lane = laneEnds.Count; laneEnds.Add(a.End); } else laneEnds[lane] = a.End;
+                        lanes[a] = lane;
+                    }
+                    foreach (var a in apts)
                     {
                         var b = AppointmentBounds(col, a);
                         if (b.Height <= 0) continue;
-                        var vi = new AppointmentViewInfo(a, r, b);
-                        info.AppointmentInfos.Add(vi);
+                        int lane;
+                        if (laneEnds.Count > 1 && lanes.TryGetValue(a, out lane))
+                        {
+                            int w = b.Width / laneEnds.Count;
+                            b = new Rectangle(b.X + lane * w, b.Y, w - 1, b.Height);
+                        }
+                        info.AppointmentInfos.Add(new AppointmentViewInfo(a, r, b));
                     }
                     x += width;
                 }
             }
+        }
+
+        TimeSpan? pendingTopRow;
+        internal TimeSpan TopRowTime(DayView view)
+        {
+            if (view == ActiveView && scrollRow >= 0 && scrollRow < rows.Count) return rows[scrollRow];
+            return pendingTopRow ?? view.WorkTime.Start;
+        }
+        internal void ScrollToTime(DayView view, TimeSpan time)
+        {
+            pendingTopRow = time;
+            scrollRow = -1;
+            Invalidate();
         }
 
         Rectangle AppointmentBounds(Column col, Appointment a)
@@ -395,6 +434,7 @@ namespace DevExpress.XtraScheduler
         {
             base.OnMouseWheel(e);
             scrollRow = Math.Max(0, Math.Min(rows.Count - 1, scrollRow - Math.Sign(e.Delta) * 2));
+            autoScroll = false;
             Invalidate();
         }
 

@@ -93,7 +93,8 @@ namespace DevExpress.XtraScheduler
         public bool ShowAllAppointmentsAtTimeCells { get; set; }
         public bool ShowDayHeaders { get; set; } = true;
         public int DayCount { get; set; }
-        public TimeSpan TopRowTime { get; set; }
+        /// <summary>The time of the first row shown.</summary>
+        public TimeSpan TopRowTime { get { return Control.TopRowTime(this); } set { Control.ScrollToTime(this, value); } }
         public new SchedulerViewInfoBase ViewInfo { get { return base.ViewInfo; } }
 
         internal override IEnumerable<DateTime> VisibleDays()
