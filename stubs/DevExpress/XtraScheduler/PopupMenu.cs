@@ -41,7 +41,7 @@ namespace DevExpress.XtraScheduler
         public DXMenuItem GetMenuItemById(SchedulerMenuItemId id) { return GetMenuItemById(this, id, true); }
         public static DXMenuItem GetMenuItemById(DXSubMenuItem menu, SchedulerMenuItemId id, bool recursive)
         {
-            foreach (var item in menu.Items)
+            foreach (DXMenuItem item in menu.Items)
             {
                 if (IdOf(item) == id && id != SchedulerMenuItemId.Custom) return item;
                 var sub = item as DXSubMenuItem;
@@ -77,33 +77,9 @@ namespace DevExpress.XtraScheduler
         internal ContextMenuStrip ToContextMenuStrip()
         {
             var strip = new ContextMenuStrip();
-            Fill(strip.Items, this);
+            RaiseBeforePopup();
+            Fill(strip.Items);
             return strip;
-        }
-
-        static void Fill(ToolStripItemCollection target, DXSubMenuItem menu)
-        {
-            foreach (var item in menu.Items.ToList())
-            {
-                if (!item.Visible) continue;
-                if (item.BeginGroup && target.Count > 0) target.Add(new ToolStripSeparator());
-                var mi = new ToolStripMenuItem(item.Caption, item.Image) { Enabled = item.Enabled };
-                var check = item as DXMenuCheckItem;
-                if (check != null) mi.Checked = check.Checked;
-                var sub = item as DXSubMenuItem;
-                if (sub != null) Fill(mi.DropDownItems, sub);
-                else
-                {
-                    var it = item;
-                    mi.Click += (s, e) =>
-                    {
-                        var c = it as DXMenuCheckItem;
-                        if (c != null) c.Checked = !c.Checked;
-                        it.GenerateClickEvent();
-                    };
-                }
-                target.Add(mi);
-            }
         }
     }
 }

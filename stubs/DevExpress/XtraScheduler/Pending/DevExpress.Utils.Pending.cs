@@ -14,30 +14,6 @@ namespace DevExpress.Utils.Drawing
     }
 }
 
-namespace DevExpress.Utils.Menu
-{
-    public partial class DXMenuItem
-    {
-        public DXMenuItem() { }
-        public DXMenuItem(string caption) { Caption = caption; }
-        public string Caption { get; set; }
-        public bool Enabled { get; set; } = true;
-        public bool Visible { get; set; } = true;
-        public bool BeginGroup { get; set; }
-        public Image Image { get; set; }
-        public object Tag { get; set; }
-        public event EventHandler Click;
-        public void GenerateClickEvent() { var h = Click; if (h != null) h(this, EventArgs.Empty); }
-    }
-    public partial class DXMenuCheckItem : DXMenuItem { public bool Checked { get; set; } }
-    public partial class DXMenuItemCollection : List<DXMenuItem> { }
-    public partial class DXSubMenuItem : DXMenuItem
-    {
-        public DXMenuItemCollection Items { get; } = new DXMenuItemCollection();
-    }
-    public partial class DXPopupMenu : DXSubMenuItem { }
-}
-
 namespace DevExpress.LookAndFeel
 {
     public partial class UserLookAndFeel
