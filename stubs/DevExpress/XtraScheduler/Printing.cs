@@ -27,6 +27,8 @@ namespace DevExpress.XtraScheduler.Printing
         public bool CalendarHeaderVisible { get; set; }
         public bool UseActiveViewGroupType { get; set; } = true;
         public SchedulerGroupType GroupType { get; set; } = SchedulerGroupType.Resource;
+        /// <summary>The resources to print (Nothing: those the view shows).</summary>
+        public List<Resource> PrintResources { get; set; }
 
         internal virtual XElement ToXml()
         {
@@ -112,7 +114,9 @@ namespace DevExpress.XtraScheduler.Printing
                 for (var d = style.StartRangeDate.Date; d <= style.EndRangeDate.Date; d = d.AddDays(1)) list.Add(d);
                 days = list;
             }
-            var resources = control.ActiveView.GetFilteredResources();
+            var groupType = style == null || style.UseActiveViewGroupType ? control.GroupType : style.GroupType;
+            var resources = groupType == SchedulerGroupType.None ? new ResourceBaseCollection()
+                : style != null && style.PrintResources != null ? new ResourceBaseCollection(style.PrintResources) : control.ActiveView.GetFilteredResources();
             if (resources.Count == 0) resources.Add(ResourceEmpty.Resource);
             foreach (var d in days)
             {
