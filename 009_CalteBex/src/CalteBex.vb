@@ -15,7 +15,8 @@ Public Class CalteBex
             While True
                 proc.WaitForExit()
                 Dim toto = proc.ExitCode
-                If proc.ExitCode = 1011 Then
+                ' On Unix an exit status keeps only its low 8 bits: 1011 arrives as 243.
+                If proc.ExitCode = 1011 OrElse proc.ExitCode = (1011 And &HFF) Then
                     Exit Try
                 ElseIf proc.ExitCode = 1020 Then
                     XtraMessageBox.Show("Only win 7 or abouve", "Manage Programing", MessageBoxButtons.OK, MessageBoxIcon.Error)
