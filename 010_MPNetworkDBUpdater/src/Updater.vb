@@ -19,7 +19,8 @@ Module Updater
         Directory.CreateDirectory(Path.GetDirectoryName(logFile))
         _log = New StreamWriter(logFile, False)
         Try
-            Log("MPNetworkDBUpdater " & String.Join(" ", args.Select(Function(a) If(a.ToUpper.StartsWith("/P") OrElse a.ToLower.StartsWith("/connstring"), a.Split("="c, " "c)(0) & " …", a))))
+            Log("MPNetworkDBUpdater " & String.Join(" ", args.Select(Function(a, i) If(i > 0 AndAlso args(i - 1).ToUpper = "/P", "…",
+                Regex.Replace(a, "(Password|Pwd)=[^;""]*", "$1=…", RegexOptions.IgnoreCase)))))
             Dim options = ParseArguments(args)
             Dim connString As String = Nothing
             If options.ContainsKey("CONNSTRING") Then
@@ -172,10 +173,9 @@ Module Updater
     End Function
 
     Private Function ObjectExists(conn As SqlConnection, name As String) As Boolean
-        Using cmd As New SqlCommand("select object_id(@name)", conn)
-            cmd.Parameters.AddWithValue("@name", name)
-            Dim id = cmd.ExecuteScalar
-            Return id IsNot Nothing AndAlso Not IsDBNull(id)
+        Using cmd As New SqlCommand("select count(*) from sys.objects where name = @name", conn)
+            cmd.Parameters.AddWithValue("@name", PlainName(name))
+            Return CInt(cmd.ExecuteScalar) > 0
         End Using
     End Function
 

@@ -21,4 +21,42 @@ Public Class ProgramsTests
         End Try
     End Sub
 
+    ' MyApplication.UpdateDatabase starts MPNetworkDBUpdater.exe with Config.getUpdaterArguments(False,
+    ' DBVersionMin) and reads exit 0 or 7 as success. The UI does not compile yet, so the updater is
+    ' started here from the build's output with those same arguments.
+    Private Shared Function RunUpdater(arguments As String) As Integer
+        Dim info As New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MPNetworkDBUpdater.exe"), arguments) With {
+            .UseShellExecute = False, .WindowStyle = ProcessWindowStyle.Hidden}
+        Using p = Process.Start(info)
+            p.WaitForExit()
+            Return p.ExitCode
+        End Using
+    End Function
+
+    Private Shared Sub Execute(sql As String)
+        Using aCommand = CalteBex.Config.getDBCommand()
+            aCommand.CommandText = sql
+            aCommand.Connection.Open()
+            aCommand.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdaterBringsAnOlderDatabaseToTheProgramsVersion()
+        TestDatabase.CreateDatabase("vellaLixTestUpdater")
+        Execute("update dbinfo_ set KeyValue = '5900' where KeyName = 'DBVER'")
+        Execute("drop table options_")
+        Assert.Equal(5900, CalteBex.Config.getLocalDBVersion())
+
+        Assert.Equal(0, RunUpdater(CalteBex.Config.getUpdaterArguments(False, 6000)))
+
+        Assert.Equal(6000, CalteBex.Config.getLocalDBVersion())
+        Assert.Equal("6", CalteBex.Config.getDBOptionValue("Anaesthetist_Client_IDLength"))
+    End Sub
+
+    <Fact>
+    Public Sub UpdaterFailsWhenTheDatabaseCannotBeReached()
+        Assert.Equal(1, RunUpdater("/connstring=""Data Source=127.0.0.1,1;Initial Catalog=none;User ID=x;Password=y;Connect Timeout=2"" /dbversionmin=6000"))
+    End Sub
+
 End Class
