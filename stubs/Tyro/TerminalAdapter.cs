@@ -164,7 +164,7 @@ namespace Tyro.Integ
                 var count = Read().Count + 1;
                 var e = new Entry
                 {
-                    Id = Guid.NewGuid().ToString(), Type = type, Mid = mid, Tid = tid, Amount = amount, CashOut = cashOut,
+                    Id = count.ToString(), Type = type, Mid = mid, Tid = tid, Amount = amount, CashOut = cashOut,
                     Time = DateTime.Now, Authorisation = (count % 1000000).ToString("000000"), Reference = (100000 + count).ToString(),
                     CardType = "EFTPOS"
                 };
