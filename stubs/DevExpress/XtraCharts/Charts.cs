@@ -145,6 +145,7 @@ namespace DevExpress.XtraCharts
         public Color TextColor { get; set; } = Color.Black;
         public Font Font { get; set; }
         public bool Visible { get; set; }
+        public DefaultBoolean LineVisibility { get; set; } = DefaultBoolean.Default;
         public void BeginInit() { }
         public void EndInit() { }
     }

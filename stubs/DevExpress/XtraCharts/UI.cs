@@ -94,7 +94,7 @@ namespace DevExpress.XtraCharts.UI
     public partial class ChangePaletteGalleryBaseItem : ChartCommandBarButtonItem { }
     public partial class ChartAppearanceBar : ChartControlBar { }
     public partial class ChartControlCommandGalleryItemGroup2DArea : ChartControlCommandGalleryItemGroup { }
-    public partial class ChartControlCommandGalleryItemGroup2DBar : ChartControlBar { }
+    public partial class ChartControlCommandGalleryItemGroup2DBar : ChartControlCommandGalleryItemGroup { }
     public partial class ChartControlCommandGalleryItemGroup2DColumn : ChartControlCommandGalleryItemGroup { }
     public partial class ChartControlCommandGalleryItemGroup2DLine : ChartControlCommandGalleryItemGroup { }
     public partial class ChartControlCommandGalleryItemGroup2DPie : ChartControlCommandGalleryItemGroup { }
@@ -138,8 +138,8 @@ namespace DevExpress.XtraCharts.UI
     public partial class CreateCylinderStackedBar3DChartItem : ChartCommandGalleryItem { internal override ViewType ViewType { get { return ViewType.Bar; } } }
     public partial class CreateDoughnut3DChartItem : ChartCommandGalleryItem { internal override ViewType ViewType { get { return ViewType.Doughnut; } } }
     public partial class CreateDoughnutChartItem : ChartCommandGalleryItem { internal override ViewType ViewType { get { return ViewType.Doughnut; } } }
-    public partial class CreateExportBaseItem : ChartCommandBarButtonItem { }
-    public partial class CreateExportToImageBaseItem : ChartCommandBarButtonItem { }
+    public partial class CreateExportBaseItem : BarSubItem, IChartBarItem { public ChartControl Control { get; set; } public MenuDrawMode MenuDrawMode { get; set; } }
+    public partial class CreateExportToImageBaseItem : BarSubItem, IChartBarItem { public ChartControl Control { get; set; } public MenuDrawMode MenuDrawMode { get; set; } }
     public partial class CreateFullStackedArea3DChartItem : ChartCommandGalleryItem { internal override ViewType ViewType { get { return ViewType.Area; } } }
     public partial class CreateFullStackedAreaChartItem : ChartCommandGalleryItem { internal override ViewType ViewType { get { return ViewType.Area; } } }
     public partial class CreateFullStackedBar3DChartItem : ChartCommandGalleryItem { internal override ViewType ViewType { get { return ViewType.Bar; } } }

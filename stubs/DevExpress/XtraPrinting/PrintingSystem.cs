@@ -18,11 +18,18 @@ namespace DevExpress.XtraPrinting
 
     public delegate void PrintDocumentEventHandler(object sender, PrintDocumentEventArgs e);
 
+    public partial class LinkCollection : System.Collections.Generic.List<LinkBase>
+    {
+        public void AddRange(object[] links) { foreach (var l in links) { var link = l as LinkBase; if (link != null) Add(link); } }
+    }
+
     public partial class PrintingSystemBase : Component
     {
         PageList _pages = new PageList();
 
         public PageList Pages { get { return _pages; } }
+        /// <summary>The links that print into this printing system.</summary>
+        public LinkCollection Links { get; } = new LinkCollection();
         public ExportOptions ExportOptions { get; } = new ExportOptions();
         public string DocumentName { get; set; } = "Document";
         public bool ShowMarginsWarning { get; set; }

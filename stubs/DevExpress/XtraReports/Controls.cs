@@ -52,6 +52,7 @@ namespace DevExpress.XtraReports.UI
         public void AddRange(XRControl[] controls) { foreach (var c in controls) Add(c); }
         public void Remove(XRControl control) { if (_items.Remove(control)) control.Parent = null; }
         public void Clear() { foreach (var c in _items) c.Parent = null; _items.Clear(); }
+        public void Insert(int index, XRControl control) { if (control == null) return; control.Parent?.Controls.Remove(control); control.Parent = _owner; _items.Insert(Math.Max(0, Math.Min(index, _items.Count)), control); }
         public bool Contains(XRControl control) { return _items.Contains(control); }
         public int IndexOf(XRControl control) { return _items.IndexOf(control); }
         public IEnumerator<XRControl> GetEnumerator() { return _items.GetEnumerator(); }
@@ -154,8 +155,21 @@ namespace DevExpress.XtraReports.UI
             return AllControls().FirstOrDefault(c => string.Equals(c.Name, name, cmp));
         }
 
+        public XRControlStyles Styles { get; } = new XRControlStyles();
+
+        /// <summary>Puts the control last among its siblings, so it prints over them.</summary>
+        public void BringToFront() { var p = Parent; if (p == null) return; p.Controls.Remove(this); p.Controls.Add(this); }
+        public void SendToBack() { var p = Parent; if (p == null) return; p.Controls.Remove(this); p.Controls.Insert(0, this); }
+
         public void BeginInit() { }
         public void EndInit() { }
+    }
+
+    public partial class XRControlStyles
+    {
+        public XRControlStyle Style { get; set; }
+        public XRControlStyle EvenStyle { get; set; }
+        public XRControlStyle OddStyle { get; set; }
     }
 
     public partial class PrintOnPageEventArgs : EventArgs
@@ -212,6 +226,10 @@ namespace DevExpress.XtraReports.UI
         public void Add(XRTableRow row) { _table.Controls.Add(row); }
         public void AddRange(XRTableRow[] rows) { foreach (var r in rows) Add(r); }
         public void Remove(XRTableRow row) { _table.Controls.Remove(row); }
+        public void RemoveAt(int index) { _table.Controls.Remove(this[index]); }
+        public void Insert(int index, XRTableRow row) { _table.Controls.Insert(index, row); }
+        public void Clear() { _table.Controls.Clear(); }
+        public int IndexOf(XRTableRow row) { return _table.Controls.IndexOf(row); }
         public IEnumerator<XRTableRow> GetEnumerator() { return _table.Controls.OfType<XRTableRow>().GetEnumerator(); }
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }
     }
@@ -221,7 +239,26 @@ namespace DevExpress.XtraReports.UI
         public XRTableRowCollection Rows { get { return new XRTableRowCollection(this); } }
         public void BeginInit() { }
         public void EndInit() { }
+        public void SuspendLayout() { }
+        public void ResumeLayout() { }
         public void AdjustSize() { }
+
+        /// <summary>Adds an empty row after the given one, with as many cells of the same weights, and as high.</summary>
+        public XRTableRow InsertRowBelow(XRTableRow row)
+        {
+            var r = new XRTableRow { Weight = row.Weight, HeightF = row.HeightF };
+            foreach (var c in row.Cells) r.Cells.Add(new XRTableCell { Weight = c.Weight, WidthF = c.WidthF, TextAlignment = c.TextAlignment });
+            Rows.Insert(Rows.IndexOf(row) + 1, r);
+            HeightF += row.HeightF;
+            return r;
+        }
+        public XRTableRow InsertRowAbove(XRTableRow row)
+        {
+            var r = InsertRowBelow(row);
+            Rows.Remove(r);
+            Rows.Insert(Rows.IndexOf(row), r);
+            return r;
+        }
     }
 
     public partial class XRPanel : XRControl { }

@@ -57,6 +57,7 @@ namespace DevExpress.XtraReports.UI
         public void CreateDocument() { CreateDocument(false); }
         public void CreateDocument(bool buildPagesInBackground)
         {
+            if (!RequestParametersIfNeeded()) return;
             var ps = PrintingSystem;
             ps.DocumentName = string.IsNullOrEmpty(DisplayName) ? (Name ?? GetType().Name) : DisplayName;
             new ReportBuilder(this).Build(ps);

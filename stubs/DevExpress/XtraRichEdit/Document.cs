@@ -19,18 +19,12 @@ namespace DevExpress.XtraRichEdit.API.Native
         {
             _changed = changed;
             Sections = new SectionCollection(this);
-            Tables = new TableCollection(this);
-            Paragraphs = new ParagraphCollection(this);
-            Shapes = new ShapeCollection(this);
         }
 
         internal override void Changed() { _changed?.Invoke(); }
 
         public DocumentUnit Unit { get; set; } = DocumentUnit.Document;
         public SectionCollection Sections { get; private set; }
-        public TableCollection Tables { get; private set; }
-        public ParagraphCollection Paragraphs { get; private set; }
-        public ShapeCollection Shapes { get; private set; }
         public DocumentVariableCollection Variables { get; } = new DocumentVariableCollection();
         public ParagraphStyleCollection ParagraphStyles { get; } = new ParagraphStyleCollection();
         public TableStyleCollection TableStyles { get; } = new TableStyleCollection();
@@ -175,6 +169,7 @@ namespace DevExpress.XtraRichEdit.API.Native
     public partial class ReadOnlyShapeCollection : IEnumerable<Shape>
     {
         protected readonly List<Shape> Items = new List<Shape>();
+        internal void AddFrom(IEnumerable<Shape> shapes) { Items.AddRange(shapes); }
         public int Count { get { return Items.Count; } }
         public Shape this[int index] { get { return Items[index]; } }
         public IEnumerator<Shape> GetEnumerator() { return Items.GetEnumerator(); }
@@ -183,9 +178,16 @@ namespace DevExpress.XtraRichEdit.API.Native
 
     public partial class ShapeCollection : ReadOnlyShapeCollection
     {
-        readonly Document _doc;
-        internal ShapeCollection(Document doc) { _doc = doc; }
+        readonly SubDocument _doc;
+        internal ShapeCollection(SubDocument doc) { _doc = doc; }
         /// <summary>A text box anchored at the position; its text is kept in its own document.</summary>
         public Shape InsertTextBox(DocumentPosition pos) { var s = new Shape(_doc.Track(pos.Offset)); Items.Add(s); return s; }
+        /// <summary>The shapes anchored in the range.</summary>
+        public ReadOnlyShapeCollection Get(DocumentRange range)
+        {
+            var r = new ReadOnlyShapeCollection();
+            r.AddFrom(Items.Where(s => range.Contains(s.Range.Start)));
+            return r;
+        }
     }
 }

@@ -26,7 +26,11 @@ namespace DevExpress.XtraRichEdit.API.Native
     public partial class DocumentPosition : IComparable<DocumentPosition>
     {
         internal int Offset;
+        internal SubDocument Doc;
         internal DocumentPosition(int offset) { Offset = offset; }
+        /// <summary>The document this position is in, for editing.</summary>
+        public SubDocument BeginUpdateDocument() { return Doc; }
+        public void EndUpdateDocument(SubDocument document) { }
         public int ToInt() { return Offset; }
         public override string ToString() { return Offset.ToString(); }
         public int CompareTo(DocumentPosition other) { return Offset.CompareTo(other.Offset); }
@@ -39,6 +43,9 @@ namespace DevExpress.XtraRichEdit.API.Native
         public DocumentPosition End { get; private set; }
         public int Length { get { return End.Offset - Start.Offset; } }
         public bool Contains(DocumentPosition pos) { return pos.Offset >= Start.Offset && pos.Offset <= End.Offset; }
+        /// <summary>The document this range is in, for editing.</summary>
+        public SubDocument BeginUpdateDocument() { return Start.Doc; }
+        public void EndUpdateDocument(SubDocument document) { }
     }
 
     public interface ISearchResult
@@ -54,11 +61,21 @@ namespace DevExpress.XtraRichEdit.API.Native
         internal readonly RichTextBox Box;
         readonly List<WeakReference> _positions = new List<WeakReference>();
 
-        internal SubDocument(RichTextBox box) { Box = box; }
+        internal SubDocument(RichTextBox box)
+        {
+            Box = box;
+            Tables = new TableCollection(this);
+            Paragraphs = new ParagraphCollection(this);
+            Shapes = new ShapeCollection(this);
+        }
+
+        public TableCollection Tables { get; private set; }
+        public ParagraphCollection Paragraphs { get; private set; }
+        public ShapeCollection Shapes { get; private set; }
 
         internal DocumentPosition Track(int offset)
         {
-            var p = new DocumentPosition(Math.Max(0, Math.Min(offset, Box.TextLength)));
+            var p = new DocumentPosition(Math.Max(0, Math.Min(offset, Box.TextLength))) { Doc = this };
             if (_positions.Count > 256) _positions.RemoveAll(w => !w.IsAlive);
             _positions.Add(new WeakReference(p));
             return p;

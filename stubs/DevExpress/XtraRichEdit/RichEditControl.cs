@@ -56,6 +56,8 @@ namespace DevExpress.XtraRichEdit
 
     public partial class RichEditView { public Padding Padding { get; set; } }
 
+    public partial class RichEditAppearanceCollection { public DevExpress.Utils.AppearanceObject Text { get; } = new DevExpress.Utils.AppearanceObject(); }
+
     /// <summary>A page view: page count from the text and the page height of the first section.</summary>
     public partial class PageBasedRichEditView : RichEditView
     {
@@ -207,6 +209,13 @@ namespace DevExpress.XtraRichEdit
 
     public delegate void PopupMenuShowingEventHandler(object sender, PopupMenuShowingEventArgs e);
 
+    public partial class HeaderFooterEditingEventArgs : EventArgs
+    {
+        public HeaderFooterEditingEventArgs(API.Native.SubDocument document) { Document = document; }
+        public API.Native.SubDocument Document { get; private set; }
+    }
+    public delegate void HeaderFooterEditingEventHandler(object sender, HeaderFooterEditingEventArgs e);
+
     public partial class RichEditControl : UserControl, IRichEditControl, IServiceProvider
     {
         readonly RichEditControlCore _core;
@@ -231,6 +240,7 @@ namespace DevExpress.XtraRichEdit
         internal RichTextBox Box { get; private set; }
         public Document Document { get { return _core.Document; } }
         public RichEditControlOptions Options { get; } = new RichEditControlOptions();
+        public RichEditAppearanceCollection Appearance { get; } = new RichEditAppearanceCollection();
         public RichEditViewRepository Views { get; private set; }
         public RichEditViewType ActiveViewType { get; set; } = RichEditViewType.PrintLayout;
         public DocumentUnit Unit { get { return Document.Unit; } set { Document.Unit = value; } }
@@ -364,9 +374,17 @@ namespace DevExpress.XtraRichEdit
         public void AddService(Type serviceType, object serviceInstance) { _services.AddService(serviceType, serviceInstance); }
         public void RemoveService(Type serviceType) { _services.RemoveService(serviceType); }
 
-        /// <summary>Header/footer editing is kept in the section's own documents; the control stays on the main text.</summary>
-        public void StartHeaderFooterEditing() { }
-        public void FinishHeaderFooterEditing() { }
+        /// <summary>Raised when header/footer editing starts or ends (the stand-in keeps headers and footers in the section's own documents).</summary>
+        public event HeaderFooterEditingEventHandler StartHeaderFooterEditing;
+        public event HeaderFooterEditingEventHandler FinishHeaderFooterEditing;
+
+        /// <summary>Edits a section's header: raises StartHeaderFooterEditing, and FinishHeaderFooterEditing when done.</summary>
+        internal void EditHeaderFooter(API.Native.SubDocument part, Action<API.Native.SubDocument> edit)
+        {
+            StartHeaderFooterEditing?.Invoke(this, new HeaderFooterEditingEventArgs(part));
+            edit(part);
+            FinishHeaderFooterEditing?.Invoke(this, new HeaderFooterEditingEventArgs(part));
+        }
     }
 
     /// <summary>The document API without a window.</summary>

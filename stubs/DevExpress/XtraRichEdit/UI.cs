@@ -67,9 +67,24 @@ namespace DevExpress.XtraRichEdit.UI
         public void AddRange(BarItem[] items) { foreach (var i in items) Add(i); }
     }
 
+    internal static class HeaderFooterEditor
+    {
+        public static void Edit(API.Native.SubDocument part)
+        {
+            using (var form = new System.Windows.Forms.Form { Text = "Header / Footer", Width = 500, Height = 200 })
+            {
+                var box = new System.Windows.Forms.TextBox { Multiline = true, Dock = System.Windows.Forms.DockStyle.Fill, Text = part.Text };
+                var ok = new System.Windows.Forms.Button { Text = "Close", Dock = System.Windows.Forms.DockStyle.Bottom, DialogResult = System.Windows.Forms.DialogResult.OK };
+                form.Controls.Add(box); form.Controls.Add(ok); form.AcceptButton = ok;
+                if (form.ShowDialog() == System.Windows.Forms.DialogResult.OK && box.Text != part.Text) part.Replace(part.Range, box.Text);
+            }
+        }
+    }
+
     public partial class RichEditRibbonPageCategory : RibbonPageCategory
     {
         public RichEditControl Control { get; set; }
+        public int MergeOrder { get; set; }
     }
 
     public partial class AddParagraphsToTableOfContentItem : RichEditCommandBarSubItem { }
@@ -110,8 +125,16 @@ namespace DevExpress.XtraRichEdit.UI
     public partial class DeleteTableItem : RichEditCommandBarButtonItem { }
     public partial class DeleteTableRowsItem : RichEditCommandBarButtonItem { }
     public partial class DocumentViewsRibbonPageGroup : RibbonPageGroup { }
-    public partial class EditPageFooterItem : RichEditCommandBarButtonItem { }
-    public partial class EditPageHeaderItem : RichEditCommandBarButtonItem { }
+    /// <summary>Edits the first section's page footer text in a small window.</summary>
+    public partial class EditPageFooterItem : RichEditCommandBarButtonItem
+    {
+        public EditPageFooterItem() { ItemClick += (s, e) => { if (Control != null) Control.EditHeaderFooter(Control.Document.Sections[0].BeginUpdateFooter(), HeaderFooterEditor.Edit); }; }
+    }
+    /// <summary>Edits the first section's page header text in a small window.</summary>
+    public partial class EditPageHeaderItem : RichEditCommandBarButtonItem
+    {
+        public EditPageHeaderItem() { ItemClick += (s, e) => { if (Control != null) Control.EditHeaderFooter(Control.Document.Sections[0].BeginUpdateHeader(), HeaderFooterEditor.Edit); }; }
+    }
     public partial class EditingRibbonPageGroup : RibbonPageGroup { }
     public partial class FileNewItem : RichEditCommandBarButtonItem { protected override RichEditCommandId CommandId { get { return RichEditCommandId.FileNew; } } }
     public partial class FileOpenItem : RichEditCommandBarButtonItem { protected override RichEditCommandId CommandId { get { return RichEditCommandId.FileOpen; } } }
