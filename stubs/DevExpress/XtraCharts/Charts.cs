@@ -67,6 +67,9 @@ namespace DevExpress.XtraCharts
         public ConstantLineTitleAlignment Alignment { get; set; }
         public Color TextColor { get; set; } = Color.Black;
         public bool Visible { get; set; } = true;
+        public Font Font { get; set; }
+        public bool ShowBelowLine { get; set; }
+        public DefaultBoolean EnableAntialiasing { get; set; } = DefaultBoolean.Default;
     }
 
     public partial class ConstantLine
@@ -80,6 +83,7 @@ namespace DevExpress.XtraCharts
         public LineStyle LineStyle { get; } = new LineStyle();
         public ConstantLineTitle Title { get; } = new ConstantLineTitle();
         public bool ShowInLegend { get; set; }
+        public bool ShowBehind { get; set; }
         public bool Visible { get; set; } = true;
     }
 
@@ -88,7 +92,7 @@ namespace DevExpress.XtraCharts
         public void AddRange(ConstantLine[] lines) { base.AddRange(lines); }
     }
 
-    public partial class AxisLabel { public int Angle { get; set; } public bool EnableAntialiasing { get; set; } public string TextPattern { get; set; } public Font Font { get; set; } public bool Visible { get; set; } = true; }
+    public partial class AxisLabel { public int Angle { get; set; } public DefaultBoolean EnableAntialiasing { get; set; } = DefaultBoolean.Default; public string TextPattern { get; set; } public Font Font { get; set; } public bool Visible { get; set; } = true; }
     public partial class GridLines { public bool Visible { get; set; } = true; public Color Color { get; set; } = Color.Gainsboro; }
     public partial class Tickmarks { public bool Visible { get; set; } = true; public bool MinorVisible { get; set; } }
     public partial class AxisRange
@@ -146,6 +150,7 @@ namespace DevExpress.XtraCharts
         public Font Font { get; set; }
         public bool Visible { get; set; }
         public DefaultBoolean LineVisibility { get; set; } = DefaultBoolean.Default;
+        public DefaultBoolean EnableAntialiasing { get; set; } = DefaultBoolean.Default;
         public void BeginInit() { }
         public void EndInit() { }
     }
