@@ -71,6 +71,8 @@ namespace DevExpress.Utils
             TextOptions.WordWrap = source.TextOptions.WordWrap;
         }
 
+        public Brush GetForeBrush(DevExpress.Utils.Drawing.GraphicsCache cache) { return new SolidBrush(ForeColor.IsEmpty ? SystemColors.ControlText : ForeColor); }
+        public Brush GetBackBrush(DevExpress.Utils.Drawing.GraphicsCache cache) { return new SolidBrush(BackColor.IsEmpty ? SystemColors.Window : BackColor); }
         public object Clone() { var a = new AppearanceObject(Name); a.Assign(this); return a; }
 
         // Paints text with this appearance.
@@ -103,9 +105,29 @@ namespace DevExpress.Utils
     {
         public AppearanceDefault() { }
         public AppearanceDefault(Color foreColor, Color backColor) { ForeColor = foreColor; BackColor = backColor; }
+        public AppearanceDefault(Color foreColor, Color backColor, Color borderColor, Color backColor2, System.Drawing.Drawing2D.LinearGradientMode gradientMode)
+        { ForeColor = foreColor; BackColor = backColor; BorderColor = borderColor; BackColor2 = backColor2; GradientMode = gradientMode; }
+        public Color BorderColor { get; set; }
+        public Color BackColor2 { get; set; }
+        public System.Drawing.Drawing2D.LinearGradientMode GradientMode { get; set; }
         public Color ForeColor { get; set; }
         public Color BackColor { get; set; }
         public Font Font { get; set; }
+    }
+
+    /// <summary>Applies default colours to an appearance.</summary>
+    public static partial class AppearanceHelper
+    {
+        public static void Apply(AppearanceObject appearance, AppearanceDefault defaults)
+        {
+            if (appearance == null || defaults == null) return;
+            if (!defaults.ForeColor.IsEmpty) { appearance.ForeColor = defaults.ForeColor; appearance.Options.UseForeColor = true; }
+            if (!defaults.BackColor.IsEmpty) { appearance.BackColor = defaults.BackColor; appearance.Options.UseBackColor = true; }
+            if (!defaults.BorderColor.IsEmpty) { appearance.BorderColor = defaults.BorderColor; appearance.Options.UseBorderColor = true; }
+            if (!defaults.BackColor2.IsEmpty) appearance.BackColor2 = defaults.BackColor2;
+            appearance.GradientMode = defaults.GradientMode;
+            if (defaults.Font != null) { appearance.Font = defaults.Font; appearance.Options.UseFont = true; }
+        }
     }
 
     public partial class BaseAppearanceCollection

@@ -14,4 +14,5 @@ namespace DevExpress.Utils
     public enum ToolTipLocation { Default, BottomLeft, BottomCenter, BottomRight, TopLeft, TopCenter, TopRight, LeftTop, LeftCenter, LeftBottom, RightTop, RightCenter, RightBottom }
     public enum ToolTipType { Default, Standard, SuperTip, Flyout }
     public enum ToolTipIconSize { Small, Large }
+    public enum GroupElementLocation { Default, BeforeText, AfterText }
 }

@@ -27,6 +27,8 @@ namespace DevExpress.Utils
         public FlyoutPanelOptions Options { get; } = new FlyoutPanelOptions();
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public bool IsPopupOpen { get; private set; }
+        /// <summary>The state of the shown panel: the form that holds it.</summary>
+        public FlyoutPanelState FlyoutPanelState { get { return new FlyoutPanelState(FindForm()); } }
         public event EventHandler Shown;
         public event EventHandler Hidden;
 
@@ -59,6 +61,12 @@ namespace DevExpress.Utils
             IsPopupOpen = false;
             Hidden?.Invoke(this, EventArgs.Empty);
         }
+    }
+
+    public partial class FlyoutPanelState
+    {
+        public FlyoutPanelState(Form form) { Form = form; }
+        public Form Form { get; }
     }
 
     public partial class FlyoutPanelControl : Panel, ISupportInitialize

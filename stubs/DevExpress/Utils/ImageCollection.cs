@@ -18,6 +18,8 @@ namespace DevExpress.Utils
         public int Add(Image image, string key) { _keys.Add(key); return List.Add(image); }
         public void AddRange(Image[] images) { foreach (var i in images) Add(i); }
         public string[] Keys { get { return _keys.ToArray(); } }
+        public void SetKeyName(int index, string name) { while (_keys.Count <= index) _keys.Add(""); _keys[index] = name; }
+        public void Insert(int index, Image image, string key) { if (index < 0 || index > Count) index = Count; while (_keys.Count < Count) _keys.Add(""); List.Insert(index, image); _keys.Insert(index, key); }
         protected override void OnClearComplete() { _keys.Clear(); }
     }
 
@@ -34,6 +36,7 @@ namespace DevExpress.Utils
             set { if (value != null) foreach (var i in value.Images) Images.Add(i); }
         }
         public void AddImage(Image image) { Images.Add(image); }
+        public void InsertImage(Image image, string name, Type resourceType, int index) { Images.Insert(index, image, name); }
         public void AddImage(Image image, string key) { Images.Add(image, key); }
         public void BeginInit() { }
         public void EndInit() { }

@@ -36,6 +36,8 @@ namespace DevExpress.Utils.Menu
         }
     }
 
+    public partial interface IDXMenuManager { }
+
     public enum DXMenuItemPriority { Low, Normal, High }
 
     public partial class DXMenuCheckItem : DXMenuItem
@@ -67,6 +69,7 @@ namespace DevExpress.Utils.Menu
         public DXSubMenuItem(string caption) : base(caption) { }
         public DXSubMenuItem(string caption, EventHandler beforePopup) : base(caption) { if (beforePopup != null) BeforePopup += beforePopup; }
         public DXMenuItemCollection Items { get; } = new DXMenuItemCollection();
+        public AppearanceObject Appearance { get; } = new AppearanceObject();
         public event EventHandler BeforePopup;
         internal void RaiseBeforePopup() { BeforePopup?.Invoke(this, EventArgs.Empty); }
 

@@ -13,7 +13,7 @@ namespace DevExpress.XtraBars
     public enum BarItemVisibility { Always, Never, OnlyInCustomizing, OnlyInRuntime }
     public enum BarButtonStyle { Default, Check, DropDown, CheckDropDown }
     public enum BarItemPaintStyle { Standard, Caption, CaptionInMenu, CaptionGlyph }
-    public enum BarLinkUserDefines { None = 0, Caption = 1, Glyph = 2, PaintStyle = 4, Width = 8, KeyTip = 16, DropDownKeyTip = 32 }
+    [Flags] public enum BarLinkUserDefines { None = 0, FullText = 64, Caption = 1, Glyph = 2, PaintStyle = 4, Width = 8, KeyTip = 16, DropDownKeyTip = 32 }
     public enum CheckBoxVisibility { None, BeforeText, AfterText }
     public enum BarItemCaptionAlignment { Default, Near, Center, Far }
 
@@ -38,12 +38,14 @@ namespace DevExpress.XtraBars
     {
         public Image Image { get; set; }
         public Image LargeImage { get; set; }
+        public Image DisabledLargeImage { get; set; }
         public int ImageIndex { get; set; } = -1;
         public int LargeImageIndex { get; set; } = -1;
         public DevExpress.Utils.Svg.SvgImage SvgImage { get; set; }
     }
 
     public partial class BarItemAppearance : StateAppearances { }
+    public partial class MenuAppearance : StateAppearances { }
 
     public abstract partial class BarItem : Component
     {
@@ -145,6 +147,9 @@ namespace DevExpress.XtraBars
         bool _down;
         public BarButtonStyle ButtonStyle { get; set; }
         public int GroupIndex { get; set; }
+        public int LargeWidth { get; set; }
+        public MenuAppearance ItemInMenuAppearance { get; } = new MenuAppearance();
+        public MenuDrawMode MenuDrawMode { get; set; }
         public bool AllowAllUp { get; set; }
         public bool ActAsDropDown { get; set; }
         public PopupControl DropDownControl { get; set; }
@@ -235,6 +240,7 @@ namespace DevExpress.XtraBars
     {
         public LinkPersistInfo(BarItem item) { Item = item; }
         public LinkPersistInfo(BarItem item, bool beginGroup) { Item = item; BeginGroup = beginGroup; }
+        public LinkPersistInfo(BarLinkUserDefines userDefine, bool mostRecentlyUsed, BarItem item, bool beginGroup) { UserDefine = userDefine; Item = item; BeginGroup = beginGroup; }
         public LinkPersistInfo(BarLinkUserDefines userDefine, BarItem item, bool beginGroup) { UserDefine = userDefine; Item = item; BeginGroup = beginGroup; }
         public LinkPersistInfo(BarLinkUserDefines userDefine, BarItem item, string caption, bool beginGroup, bool visible, bool userVisible, int userWidth, Image glyph, BarItemPaintStyle paintStyle)
         { UserDefine = userDefine; Item = item; UserCaption = caption; BeginGroup = beginGroup; Visible = visible; UserGlyph = glyph; PaintStyle = paintStyle; }

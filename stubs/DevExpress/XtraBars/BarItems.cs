@@ -24,6 +24,7 @@ namespace DevExpress.XtraBars
         public BarLargeButtonItem() { }
         public BarLargeButtonItem(BarManager manager, string caption) : base(manager, caption) { }
         public Size MinSize { get; set; }
+        public Image LargeGlyphHot { get; set; }
     }
 
     public partial class BarCheckItem : BarItem
@@ -80,6 +81,9 @@ namespace DevExpress.XtraBars
         public int EditHeight { get; set; }
         public bool CanOpenEdit { get; set; } = true;
         public bool AutoFillWidth { get; set; }
+        public BarItemLinkAlignment Alignment { get; set; }
+        public void BeginUpdate() { }
+        public void EndUpdate() { Refresh(); }
         public event EventHandler EditValueChanged;
         public event EventHandler ShownEditor;
         public event EventHandler HiddenEditor;
@@ -129,6 +133,7 @@ namespace DevExpress.XtraBars
         public BarStaticItemSize AutoSize { get; set; }
         public bool AllowRightClickInMenu { get; set; }
         public bool ShowImageInToolbar { get; set; }
+        public BarItemLinkAlignment Alignment { get; set; }
         internal protected override ToolStripItem CreateToolStripItem(BarItemLink link, bool inMenu)
         {
             var t = new ToolStripLabel();
@@ -155,7 +160,7 @@ namespace DevExpress.XtraBars
     }
     public delegate void ListItemClickEventHandler(object sender, ListItemClickEventArgs e);
 
-    public partial class BarListItem : BarItem
+    public partial class BarListItem : BarLinkContainerItem
     {
         public StringCollection Strings { get; } = new StringCollection();
         public int ItemIndex { get; set; } = -1;

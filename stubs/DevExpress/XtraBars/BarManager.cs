@@ -12,6 +12,10 @@ using DevExpress.Utils;
 namespace DevExpress.XtraBars
 {
     public enum BarDockStyle { None, Left, Top, Right, Bottom, Standalone }
+    [Flags] public enum BarCanDockStyle { None = 0, Floating = 1, Left = 2, Top = 4, Right = 8, Bottom = 16, Standalone = 32, All = 63 }
+    public enum MenuDrawMode { Default, SmallImagesText, LargeImagesText, LargeImagesTextDescription }
+    public enum BarMenuMerge { Add, Replace, Remove, MergeItems }
+    public enum BarItemLinkAlignment { Default, Left, Right }
 
     public partial class BarManagerCategory
     {
@@ -83,7 +87,7 @@ namespace DevExpress.XtraBars
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
         public LinksInfo LinksPersistInfo { get; }
         public bool Visible { get { return _visible; } set { _visible = value; if (_strip != null) _strip.Visible = value; } }
-        public bool CanDockStyle(BarDockStyle style) { return true; }
+        public BarCanDockStyle CanDockStyle { get; set; } = BarCanDockStyle.All;
         public BarItemLink AddItem(BarItem item) { return ItemLinks.Add(item); }
         public void AddItems(BarItem[] items) { ItemLinks.AddRange(items); }
         public void ApplyDockRowCol() { }
@@ -133,13 +137,15 @@ namespace DevExpress.XtraBars
         public bool AllowCustomization { get; set; }
     }
 
-    public partial class BarManager : Component, ISupportInitialize
+    public partial class BarManager : Component, ISupportInitialize, DevExpress.Utils.Menu.IDXMenuManager
     {
         readonly List<Control> _hosts = new List<Control>();
         int _init;
 
         public BarManager() { Bars = new Bars(this); Items = new BarItems(this); }
         public BarManager(IContainer container) : this() { container?.Add(this); }
+        public DevExpress.XtraEditors.Repository.RepositoryItemCollection RepositoryItems { get; } = new DevExpress.XtraEditors.Repository.RepositoryItemCollection();
+        public DevExpress.XtraBars.Docking.DockManager DockManager { get; set; }
 
         public Bars Bars { get; }
         public virtual BarItems Items { get; }
@@ -225,6 +231,8 @@ namespace DevExpress.XtraBars
 
     public partial class BarControllerProperties
     {
+        public Size DefaultGlyphSize { get; set; } = new Size(16, 16);
+        public Size DefaultLargeGlyphSize { get; set; } = new Size(32, 32);
         public bool AllowLinkLighting { get; set; }
         public DevExpress.Utils.DefaultBoolean ScaleIcons { get; set; }
         public int LargeIconSize { get; set; }
@@ -279,6 +287,8 @@ namespace DevExpress.XtraBars
         public BarSubItem(BarManager manager, string caption) { Caption = caption; manager?.Items.Add(this); }
         public BarMenuAppearance MenuAppearance { get; } = new BarMenuAppearance();
         public bool AllowDrawArrow { get; set; }
+        public BarMenuMerge MergeType { get; set; }
+        public MenuDrawMode MenuDrawMode { get; set; }
         public DefaultBoolean ShowNavigationHeader { get; set; }
     }
 
@@ -321,6 +331,8 @@ namespace DevExpress.XtraBars
         public PopupMenu() { }
         public PopupMenu(IContainer container) { container?.Add(this); }
         public PopupMenu(BarManager manager) { Manager = manager; }
+        public string Name { get; set; }
+        public DevExpress.XtraBars.Ribbon.RibbonControl Ribbon { get; set; }
         public bool Visible { get { return _strip != null && _strip.Visible; } }
         public bool Opened { get { return Visible; } }
 

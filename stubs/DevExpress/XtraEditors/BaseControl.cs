@@ -27,6 +27,8 @@ namespace DevExpress.XtraEditors
         public string ToolTipTitle { get; set; }
         public ToolTipIconType ToolTipIconType { get; set; }
         public DefaultBoolean AllowHtmlTextInToolTip { get; set; }
+        public DevExpress.Utils.Menu.IDXMenuManager MenuManager { get; set; }
+        public bool AutoSizeInLayoutControl { get; set; }
         public virtual void BeginInit() { }
         public virtual void EndInit() { }
 

@@ -43,7 +43,7 @@ namespace DevExpress.XtraEditors.Repository
         PictureSizeMode _sizeMode;
         public PictureSizeMode SizeMode { get { return _sizeMode; } set { _sizeMode = value; OnPropertiesChanged(); } }
         public bool ShowMenu { get; set; } = true;
-        public bool ShowCameraMenuItem { get; set; }
+        public CameraMenuItemVisibility ShowCameraMenuItem { get; set; }
         public bool ShowZoomSubMenu { get; set; }
         public int ZoomAccelerationFactor { get; set; } = 1;
         public PictureStoreMode PictureStoreMode { get; set; }
@@ -75,6 +75,7 @@ namespace DevExpress.XtraEditors.Repository
         public bool ShowSystemColors { get; set; } = true;
         public bool ShowWebColors { get; set; } = true;
         public ColorText ColorText { get; set; }
+        public HorzAlignment ColorAlignment { get; set; }
         public override string GetDisplayText(FormatInfo format, object editValue)
         {
             if (editValue is int) editValue = Color.FromArgb((int)editValue);
@@ -82,7 +83,6 @@ namespace DevExpress.XtraEditors.Repository
         }
         public override BaseEdit CreateEditor() { var e = new ColorEdit(); e.Properties.Assign(this); return e; }
     }
-    public enum ColorText { Integer, Native }
 
     public partial class RepositoryItemCalcEdit : RepositoryItemPopupBase
     {
@@ -119,6 +119,8 @@ namespace DevExpress.XtraEditors.Repository
 
 namespace DevExpress.XtraEditors.Controls
 {
+    public enum ColorText { Integer, Native }
+    public enum CameraMenuItemVisibility { Auto, Always, Never }
     public partial class QueryResultValueEventArgs : EventArgs { public object Value { get; set; } }
     public delegate void QueryResultValueEventHandler(object sender, QueryResultValueEventArgs e);
     public partial class QueryDisplayTextEventArgs : EventArgs

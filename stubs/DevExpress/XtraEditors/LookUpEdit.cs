@@ -42,6 +42,7 @@ namespace DevExpress.XtraEditors.Controls
         public int Add(LookUpColumnInfo column) { return List.Add(column); }
         public void AddRange(LookUpColumnInfo[] columns) { foreach (var c in columns) List.Add(c); }
         public void Remove(LookUpColumnInfo column) { List.Remove(column); }
+        public int IndexOf(LookUpColumnInfo column) { return List.IndexOf(column); }
         public int VisibleCount { get { int n = 0; foreach (LookUpColumnInfo c in List) if (c.Visible) n++; return n; } }
     }
 }
@@ -173,6 +174,16 @@ namespace DevExpress.XtraEditors.Repository
             return null;
         }
 
+        public object GetDisplayValueByKeyValue(object keyValue) { var row = GetDataSourceRowByKeyValue(keyValue); return row == null ? null : GetRowDisplayText(row); }
+        public object GetKeyValueByDisplayValue(object displayValue) { return GetKeyValueByDisplayText(Convert.ToString(displayValue)); }
+        public int GetDataSourceRowIndex(string fieldName, object value)
+        {
+            var rows = GetRows();
+            for (int i = 0; i < rows.Count; i++) if (KeysEqual(GetFieldValue(rows[i], fieldName), value)) return i;
+            return -1;
+        }
+        public bool AllowMouseWheel { get; set; } = true;
+        public void ForceInitialize() { OnDataChanged(); }
         public object GetDataSourceValue(string fieldName, int rowIndex)
         {
             var rows = GetRows();

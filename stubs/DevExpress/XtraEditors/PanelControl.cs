@@ -49,6 +49,9 @@ namespace DevExpress.XtraEditors
     public partial class SplitGroupPanel : Panel, ISupportInitialize
     {
         public AppearanceObject Appearance { get; } = new AppearanceObject();
+        public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
+        public Locations CaptionLocation { get; set; }
+        public int MinSize { get; set; }
         public bool ShowCaption { get; set; }
         public void BeginInit() { }
         public void EndInit() { }
@@ -91,6 +94,7 @@ namespace DevExpress.XtraEditors
         public SplitFixedPanel FixedPanel { get { return _fixed; } set { _fixed = value; Arrange(); } }
         public SplitPanelVisibility PanelVisibility { get { return _visibility; } set { _visibility = value; Arrange(); } }
         public SplitCollapsePanel CollapsePanel { get; set; }
+        public bool ShowCaption { get; set; }
         public bool Collapsed { get { return _visibility != SplitPanelVisibility.Both; } set { PanelVisibility = value ? (CollapsePanel == SplitCollapsePanel.Panel2 ? SplitPanelVisibility.Panel1 : SplitPanelVisibility.Panel2) : SplitPanelVisibility.Both; } }
         public bool IsSplitterFixed { get { return !_splitter.Enabled; } set { _splitter.Enabled = !value; } }
         public event EventHandler SplitterPositionChanged;

@@ -108,6 +108,7 @@ namespace DevExpress.XtraEditors.Repository
         int _columns;
         public int Columns { get { return _columns; } set { _columns = value; OnPropertiesChanged(); } }
         public bool EnableFocusRect { get; set; }
+        public bool AllowAsyncSelection { get; set; }
         public HorzAlignment GlyphAlignment { get; set; }
         public RadioGroupItemsLayout ItemsLayout { get; set; }
         public event EventHandler SelectedIndexChanged;
@@ -230,6 +231,7 @@ namespace DevExpress.XtraEditors
     public partial class ListBoxControl : BaseListBoxControl
     {
         public ListBoxControl() { IntegralHeight = false; }
+        public SortOrder SortOrder { get { return Sorted ? SortOrder.Ascending : SortOrder.None; } set { Sorted = value != SortOrder.None; } }
     }
 
     public partial class ImageListBoxControl : ListBoxControl
@@ -290,6 +292,8 @@ namespace DevExpress.XtraEditors
             var li = item as ListBoxItem;
             return li != null ? li.Value : string.IsNullOrEmpty(ValueMember) ? item : RepositoryItemLookUpEditBase.GetFieldValue(item, ValueMember);
         }
+        public CheckedListBoxItem GetItem(int index) { return Items[index]; }
+        public int ItemCount { get { return base.Items.Count; } }
         public new bool GetItemChecked(int index) { return GetItemCheckState(index) == CheckState.Checked; }
         public void CheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, true); }
         public void UnCheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, false); }

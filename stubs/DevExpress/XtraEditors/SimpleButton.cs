@@ -31,6 +31,7 @@ namespace DevExpress.XtraEditors
         public ToolTipController ToolTipController { get; set; }
         public SuperToolTip SuperTip { get; set; }
         public string ToolTip { get; set; }
+        public ToolTipIconType ToolTipIconType { get; set; }
         public DevExpress.XtraEditors.Controls.BorderStyles ButtonStyle { get; set; }
         public bool AllowFocus { get { return GetStyle(ControlStyles.Selectable); } set { SetStyle(ControlStyles.Selectable, value); } }
         public bool AllowHtmlDraw { get; set; }
@@ -80,10 +81,12 @@ namespace DevExpress.XtraEditors
             set { _mode = value; AutoSize = value == LabelAutoSizeMode.Default || value == LabelAutoSizeMode.Horizontal; }
         }
         public LabelLineOrientation LineOrientation { get; set; }
-        public LabelLineStyle LineLocation { get; set; }
+        public LineLocation LineLocation { get; set; }
         public bool LineVisible { get; set; }
         public Color LineColor { get; set; }
         public bool AllowHtmlString { get; set; }
+        public ImageAlignToText ImageAlignToText { get; set; }
+        public bool ShowToolTips { get; set; } = true;
         public IStyleController StyleController { get; set; }
         public ToolTipController ToolTipController { get; set; }
         public SuperToolTip SuperTip { get; set; }
@@ -91,7 +94,7 @@ namespace DevExpress.XtraEditors
         public DevExpress.XtraEditors.Controls.BorderStyles BorderStyle { get; set; }
         public new ImageAlign ImageAlign { get; set; }
         public LabelControlImageOptions ImageOptions { get; } = new LabelControlImageOptions();
-        public event EventHandler<HyperlinkClickEventArgs> HyperlinkClick;
+        public event HyperlinkClickEventHandler HyperlinkClick;
         internal void RaiseHyperlinkClick(HyperlinkClickEventArgs e) { HyperlinkClick?.Invoke(this, e); }
     }
 
@@ -102,15 +105,22 @@ namespace DevExpress.XtraEditors
     }
 
     public enum LabelLineOrientation { Default, Horizontal, Vertical }
-    public enum LabelLineStyle { Default, Center, Top, Bottom, Left, Right }
+    public enum LineLocation { Default, Center, Top, Bottom, Left, Right }
+    public enum ImageAlignToText { None, LeftTop, LeftCenter, LeftBottom, RightTop, RightCenter, RightBottom, TopLeft, TopCenter, TopRight, BottomLeft, BottomCenter, BottomRight }
+    public enum FormBorderEffect { Default, None, Shadow, Glow }
     public enum ImageAlign { Default, Left, Right, Top, Bottom, TopLeft, TopRight, BottomLeft, BottomRight, MiddleLeft, MiddleCenter, MiddleRight }
 
+}
+
+namespace DevExpress.Utils
+{
     public partial class HyperlinkClickEventArgs : EventArgs
     {
         public string Link { get; set; }
         public string Text { get; set; }
         public MouseEventArgs MouseArgs { get; set; }
     }
+    public delegate void HyperlinkClickEventHandler(object sender, HyperlinkClickEventArgs e);
 }
 
 namespace DevExpress.Utils.Svg

@@ -107,6 +107,7 @@ namespace DevExpress.XtraEditors.Repository
         public bool AcceptsReturn { get; set; } = true;
         public bool AcceptsTab { get; set; }
         public int LinesCount { get; set; }
+        public bool UseOptimizedRendering { get; set; }
         public override BaseEdit CreateEditor() { var e = new MemoEdit(); e.Properties.Assign(this); return e; }
     }
 }

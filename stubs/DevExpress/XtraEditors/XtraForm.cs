@@ -16,6 +16,7 @@ namespace DevExpress.XtraEditors
         public bool AllowMdiBar { get; set; }
         public DefaultBoolean ShowMdiChildCaptionInParentTitle { get; set; }
         public string HtmlText { get; set; }
+        public FormBorderEffect FormBorderEffect { get; set; }
         public static bool AllowFormSkinGlobal { get; set; }
     }
 

@@ -24,6 +24,7 @@ namespace DevExpress.XtraLayout
         public bool AllowHotTrack { get; set; }
         public bool EnableIndentsInGroupsWithoutBorders { get; set; }
         public bool AlwaysScrollActiveControlIntoView { get; set; } = true;
+        public bool UseSkinIndents { get; set; }
     }
 
     public partial class OptionsCustomization
@@ -87,11 +88,8 @@ namespace DevExpress.XtraLayout
             set { _root = value; if (value != null) value.OwnerControl = this; Arrange(); }
         }
         public HiddenItemsCollection HiddenItems { get; } = new HiddenItemsCollection();
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
-        AppearanceObject IStyleController.Appearance { get { return Appearance; } }
-        public LayoutAppearanceCollection AppearanceLayout { get { return _appearances; } }
-        readonly LayoutAppearanceCollection _appearances = new LayoutAppearanceCollection();
-        public new LayoutAppearanceCollection Appearances { get { return _appearances; } }
+        public LayoutAppearanceCollection Appearance { get; } = new LayoutAppearanceCollection();
+        AppearanceObject IStyleController.Appearance { get { return Appearance.Control; } }
         public OptionsView OptionsView { get; } = new OptionsView();
         public OptionsCustomization OptionsCustomization { get; } = new OptionsCustomization();
         public OptionsCustomizationForm OptionsCustomizationForm { get; } = new OptionsCustomizationForm();
@@ -137,10 +135,13 @@ namespace DevExpress.XtraLayout
             if (t != null) foreach (LayoutGroup p in t.TabPages) Collect(p, all);
         }
 
+        public Control GetControlByName(string name) { foreach (var i in Items.OfType<LayoutControlItem>()) if (i.Control != null && i.Control.Name == name) return i.Control; return null; }
         public LayoutControlItem GetItemByControl(Control control) { return Items.OfType<LayoutControlItem>().FirstOrDefault(i => i.Control == control); }
 
+        XDocument _defaultLayout;
         public void BeginInit() { _update++; }
-        public void EndInit() { if (_update > 0) _update--; Arrange(); }
+        public void EndInit() { if (_update > 0) _update--; if (_update == 0 && _defaultLayout == null) _defaultLayout = SaveLayout(); Arrange(); }
+        public void RestoreDefaultLayout() { if (_defaultLayout != null) RestoreLayout(_defaultLayout); }
         public void BeginUpdate() { _update++; }
         public void EndUpdate() { if (_update > 0) _update--; Arrange(); }
         public void BestFit() { Arrange(); }

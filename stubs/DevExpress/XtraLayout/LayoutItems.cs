@@ -59,8 +59,6 @@ namespace DevExpress.XtraLayout
     public enum ItemDragDropMode { Default, Allow, Forbid }
     public enum CustomizationModes { Default, Quick }
     public enum SplitterItemResizeMode { Default, OnlyAdjacentControls, AllSiblings }
-    public enum GroupElementLocation { Default, BeforeText, AfterText }
-    public enum ExpandButtonMode { Normal, Inverted }
 
     public partial class BaseLayoutItemOptionsToolTip
     {
@@ -70,6 +68,13 @@ namespace DevExpress.XtraLayout
         public string IconToolTip { get; set; }
         public string IconToolTipTitle { get; set; }
         public ToolTipIconType IconToolTipIconType { get; set; }
+    }
+
+    public partial class BaseLayoutItemCustomizationOptions
+    {
+        public bool AllowDrag { get; set; } = true;
+        public bool AllowDrop { get; set; } = true;
+        public ItemDragDropMode AllowDragDrop { get; set; }
     }
 
     public partial class OptionsTableLayoutItem
@@ -106,7 +111,7 @@ namespace DevExpress.XtraLayout
         public LayoutControl Owner { get { return Parent != null ? Parent.Owner : OwnerControl; } }
         internal LayoutControl OwnerControl;
         public string CustomizationFormText { get; set; }
-        public virtual string Text { get { return _text; } set { _text = value ?? ""; Changed(); } }
+        public virtual string Text { get { return _text; } set { _text = value ?? ""; Changed(); TextChanged?.Invoke(this, EventArgs.Empty); } }
         public bool TextVisible { get { return _textVisible; } set { _textVisible = value; Changed(); } }
         public Size TextSize { get; set; }
         public Locations TextLocation { get; set; }
@@ -135,6 +140,9 @@ namespace DevExpress.XtraLayout
         public OptionsTableLayoutItem OptionsTableLayoutItem { get; } = new OptionsTableLayoutItem();
         public ItemDragDropMode DragDropMode { get; set; }
         public bool IsHidden { get; internal set; }
+        public bool ContentVisible { get; set; } = true;
+        public BaseLayoutItemCustomizationOptions OptionsCustomization { get; } = new BaseLayoutItemCustomizationOptions();
+        public event EventHandler TextChanged;
         public bool IsGroup { get { return this is LayoutGroup; } }
 
         public LayoutVisibility Visibility { get { return _visibility; } set { _visibility = value; Changed(); } }
@@ -151,6 +159,7 @@ namespace DevExpress.XtraLayout
         bool _enabled = true;
         public virtual bool Enabled { get { return _enabled; } set { _enabled = value; Changed(); } }
 
+        public void RestoreFromCustomization(BaseLayoutItem baseItem) { RestoreFromCustomization(baseItem, InsertType.Bottom); }
         public void RestoreFromCustomization() { RestoreFromCustomization(Parent ?? Owner?.Root, InsertType.Bottom); }
         public void RestoreFromCustomization(BaseLayoutItem baseItem, InsertType insertType)
         {
@@ -197,7 +206,6 @@ namespace DevExpress.XtraLayout
         public ContentAlignment ControlAlignment { get; set; }
         public bool TrimClientAreaToControl { get; set; } = true;
         public bool FillControlToClientArea { get; set; } = true;
-        public bool ContentVisible { get; set; } = true;
         public override bool Enabled { get { return _control == null || _control.Enabled; } set { if (_control != null) _control.Enabled = value; } }
         public bool HighlightFocusedItem { get; set; }
     }
@@ -259,13 +267,18 @@ namespace DevExpress.XtraLayout
         public DefaultBoolean EnableIndentsWithoutBorders { get; set; }
         public LayoutItemTextOptions OptionsItemText { get; } = new LayoutItemTextOptions();
         public AppearanceObject AppearanceGroup { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceTabPage { get; } = new AppearanceObject();
+        public DevExpress.XtraTab.PageAppearance AppearanceTabPage { get; } = new DevExpress.XtraTab.PageAppearance();
         public Image CaptionImage { get; set; }
         public bool AllowDrawBackground { get; set; } = true;
         public bool ExpandButtonVisible { get; set; }
-        public ExpandButtonMode ExpandButtonMode { get; set; }
+        public DevExpress.Utils.Controls.ExpandButtonMode ExpandButtonMode { get; set; }
         public Utils.LayoutType DefaultLayoutType { get; set; }
-        public GroupElementLocation HeaderButtonsLocation { get; set; }
+        public DevExpress.Utils.GroupElementLocation HeaderButtonsLocation { get; set; }
+        public bool ExpandOnDoubleClick { get; set; }
+        public DefaultBoolean ShowTabPageCloseButton { get; set; }
+        public ContentAlignment ContentImageAlignment { get; set; }
+        public System.Windows.Forms.Padding CaptionImagePadding { get; set; }
+        public DevExpress.XtraTab.Buttons.CustomHeaderButtonCollection CustomHeaderButtons { get; } = new DevExpress.XtraTab.Buttons.CustomHeaderButtonCollection();
         public bool Expanded { get { return _expanded; } set { _expanded = value; Changed(); } }
 
         /// <summary>Whether a child item is shown by this group (tabbed groups show the selected page only).</summary>
@@ -313,6 +326,7 @@ namespace DevExpress.XtraLayout
         public void Remove(LayoutGroup group) { List.Remove(group); }
         public int IndexOf(LayoutGroup group) { return List.IndexOf(group); }
         public bool Contains(LayoutGroup group) { return List.Contains(group); }
+        public LayoutGroup FindByName(string name) { foreach (LayoutGroup g in List) if (g.Name == name) return g; return null; }
         protected override void OnInsertComplete(int index, object value)
         {
             var g = (LayoutGroup)value;
@@ -348,6 +362,10 @@ namespace DevExpress.XtraLayout
         public bool ShowTabHeader { get; set; } = true;
         public DefaultBoolean ShowTabPageCloseButton { get; set; }
         public bool MultiLine { get; set; }
+        public DefaultBoolean HeaderAutoFill { get; set; }
+        public DevExpress.Utils.Animation.Transition Transition { get; set; }
+        public event DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventHandler CustomHeaderButtonClick;
+        public void PerformCustomHeaderButtonClick(DevExpress.XtraTab.Buttons.CustomHeaderButton button) { CustomHeaderButtonClick?.Invoke(this, new DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(button, SelectedTabPage)); }
         public int SelectedTabPageIndex
         {
             get { return _selected; }

@@ -114,6 +114,7 @@ namespace DevExpress.XtraBars.Alerter
         public bool ShowToolTips { get; set; } = true;
         public bool AllowHtmlText { get; set; }
         public bool AllowHotTrack { get; set; } = true;
+        public bool AutoHeight { get; set; }
         public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
         public AppearanceObject AppearanceText { get; } = new AppearanceObject();
         public AppearanceObject AppearanceHotTrackedText { get; } = new AppearanceObject();

@@ -15,13 +15,9 @@ namespace DevExpress.XtraBars.Docking
     public enum DockingStyle { Float, Top, Bottom, Left, Right, Fill }
     public enum DockVisibility { Visible, Hidden, AutoHide }
 
-    public partial class DockPanelOptions
+    public partial class DockPanelOptions : BaseDockOptions
     {
-        public bool ShowCloseButton { get; set; } = true;
-        public bool ShowMaximizeButton { get; set; } = true;
         public bool ShowAutoHideButton { get; set; } = true;
-        public bool FloatOnDblClick { get; set; } = true;
-        public bool AllowFloating { get; set; } = true;
         public bool AllowDockFill { get; set; } = true;
         public bool AllowDockLeft { get; set; } = true;
         public bool AllowDockRight { get; set; } = true;
@@ -67,9 +63,11 @@ namespace DevExpress.XtraBars.Docking
     }
     public delegate void VisibilityChangedEventHandler(object sender, VisibilityChangedEventArgs e);
 
-    public partial class CustomHeaderButton
+    public partial class CustomHeaderButton : DevExpress.XtraBars.Docking2010.IButton
     {
         public CustomHeaderButton() { }
+        public CustomHeaderButton(string caption, Image image, int imageIndex, DevExpress.XtraBars.Docking2010.HorizontalImageLocation imageLocation, DevExpress.XtraBars.Docking2010.ButtonStyle style, string toolTip, bool useCaption, int visibleIndex, bool enabled, SuperToolTip superTip, bool visible, bool isChecked, bool useImage, AppearanceObject appearance, object tag, object groupIndex, int imageWidth)
+        { Caption = caption; Image = image; ToolTip = toolTip; Visible = visible; Tag = tag; }
         public string Caption { get; set; }
         public Image Image { get; set; }
         public string ToolTip { get; set; }
@@ -81,7 +79,7 @@ namespace DevExpress.XtraBars.Docking
     {
         public CustomHeaderButton this[int index] { get { return (CustomHeaderButton)List[index]; } }
         public int Add(CustomHeaderButton button) { return List.Add(button); }
-        public void AddRange(object[] buttons) { foreach (var b in buttons) List.Add(b); }
+        public void AddRange(DevExpress.XtraBars.Docking2010.IButton[] buttons) { foreach (var b in buttons) List.Add(b); }
     }
 
     public partial class DockPanel : Panel
@@ -196,7 +194,10 @@ namespace DevExpress.XtraBars.Docking
         public void AddRange(AutoHideContainer[] containers) { foreach (var c in containers) List.Add(c); }
     }
 
-    public partial class DockingOptions : BaseDockOptions { }
+    public partial class DockingOptions : BaseDockOptions
+    {
+        public bool ShowCaptionImage { get; set; }
+    }
 
     public partial class DockManager : Component, ISupportInitialize
     {
@@ -213,6 +214,10 @@ namespace DevExpress.XtraBars.Docking
         public bool DockModeVS { get; set; }
         public string LayoutVersion { get; set; }
         public DockPanel ActivePanel { get; set; }
+        public int DockModeVS2005FadeSpeed { get; set; }
+        public int DockModeVS2005FadeFramesCount { get; set; }
+        public int AutoHideSpeed { get; set; }
+        public DevExpress.Utils.Menu.IDXMenuManager MenuManager { get; set; }
 
         /// <summary>Every panel the manager knows (root panels and the panels on its form).</summary>
         public DockPanelCollection Panels
@@ -261,6 +266,19 @@ namespace DevExpress.XtraBars.Docking
 
         public void SaveLayoutToStream(Stream stream) { Save().Save(stream); }
         public void RestoreLayoutFromStream(Stream stream) { Restore(XDocument.Load(stream)); }
+        public void SaveLayoutToRegistry(string path)
+        {
+            using (var key = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(path.Replace('/', '\\').TrimStart('\\')))
+                key.SetValue("Docking", Save().ToString(SaveOptions.DisableFormatting));
+        }
+        public void RestoreLayoutFromRegistry(string path)
+        {
+            using (var key = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(path.Replace('/', '\\').TrimStart('\\')))
+            {
+                var xml = key?.GetValue("Docking") as string;
+                if (!string.IsNullOrEmpty(xml)) Restore(XDocument.Parse(xml));
+            }
+        }
         public void SaveLayoutToXml(string file) { Save().Save(file); }
         public void RestoreLayoutFromXml(string file) { if (File.Exists(file)) Restore(XDocument.Load(file)); }
 
@@ -295,6 +313,9 @@ namespace DevExpress.XtraBars.Docking.Helpers
 
 namespace DevExpress.XtraBars.Docking2010
 {
+    public enum HorizontalImageLocation { Default, BeforeText, AfterText }
+    public enum ButtonStyle { PushButton, CheckButton }
+    public partial interface IButton { }
     public partial class ButtonEventArgs : EventArgs
     {
         public ButtonEventArgs(object button) { Button = button; }

@@ -344,7 +344,6 @@ namespace DevExpress.XtraBars.Ribbon
     {
         public ApplicationMenu() { }
         public ApplicationMenu(IContainer container) : base(container) { }
-        public RibbonControl Ribbon { get; set; }
         public bool ShowRightPane { get; set; }
         public int RightPaneWidth { get; set; }
         public Control RightPaneControlContainer { get; set; }

@@ -32,6 +32,7 @@ namespace DevExpress.XtraEditors.Repository
         public DefaultBoolean AllowHtmlDraw { get; set; }
         public ContextMenuStrip ContextMenuStrip { get; set; }
         public virtual string EditorTypeName { get { return "BaseEdit"; } }
+        public ExportMode ExportMode { get; set; }
 
         bool _readOnly;
         public bool ReadOnly { get { return _readOnly; } set { _readOnly = value; OnPropertiesChanged(); } }
@@ -127,6 +128,8 @@ namespace DevExpress.XtraEditors.Repository
             if (_updateCount == 0) OwnerEdit?.OnPropertiesChanged();
         }
     }
+
+    public enum ExportMode { Default, Value, DisplayText }
 
     public partial class RepositoryItemCollection : CollectionBase
     {

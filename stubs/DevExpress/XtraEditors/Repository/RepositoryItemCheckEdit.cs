@@ -27,6 +27,12 @@ namespace DevExpress.XtraEditors.Repository
         public Image PictureUnchecked { get; set; }
         public Image PictureGrayed { get; set; }
         public bool FullFocusRect { get; set; }
+        public bool AutoWidth { get; set; }
+        public string DisplayValueChecked { get; set; }
+        public string DisplayValueUnchecked { get; set; }
+        public string DisplayValueGrayed { get; set; }
+        public DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo CreateViewInfo() { return new DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo(this); }
+        public DevExpress.XtraEditors.Drawing.CheckEditPainter CreatePainter() { return new DevExpress.XtraEditors.Drawing.CheckEditPainter(); }
 
         public event EventHandler CheckedChanged;
         public event ChangingEventHandler QueryCheckStateByValue;
@@ -54,7 +60,11 @@ namespace DevExpress.XtraEditors.Repository
             try { return Equals(Convert.ChangeType(a, b.GetType()), b); } catch { return false; }
         }
 
-        public override string GetDisplayText(FormatInfo format, object editValue) { return CheckStateOf(editValue) == CheckState.Checked ? "Checked" : "Unchecked"; }
+        public override string GetDisplayText(FormatInfo format, object editValue)
+        {
+            var s = CheckStateOf(editValue);
+            return s == CheckState.Checked ? (DisplayValueChecked ?? "Checked") : s == CheckState.Unchecked ? (DisplayValueUnchecked ?? "Unchecked") : (DisplayValueGrayed ?? "");
+        }
         public override BaseEdit CreateEditor() { var e = new CheckEdit(); e.Properties.Assign(this); return e; }
 
         public override void Assign(RepositoryItem item)
