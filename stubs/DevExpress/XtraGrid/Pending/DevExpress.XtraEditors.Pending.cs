@@ -31,7 +31,3 @@ namespace DevExpress.XtraEditors
         public int ImageIndex { get; set; } = -1;
     }
 }
-namespace DevExpress.XtraEditors.DXErrorProvider
-{
-    public enum ErrorType { None, Default, Information, Warning, Critical, User1, User2, User3, User4, User5, User6, User7, User8, User9 }
-}
