@@ -114,6 +114,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public virtual void ExportToXlsx(string filePath) => GridExporter.Link(this).ExportToXlsx(filePath);
         public virtual void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options) => GridExporter.Link(this).ExportToXlsx(filePath, options ?? new DevExpress.XtraPrinting.XlsxExportOptions());
         public virtual void ExportToCsv(string filePath) => GridExporter.Link(this).ExportToCsv(filePath);
+        public virtual void ExportToCsv(string filePath, DevExpress.XtraPrinting.CsvExportOptions options) => GridExporter.Link(this).ExportToCsv(filePath, options ?? new DevExpress.XtraPrinting.CsvExportOptions());
         public virtual void ExportToText(string filePath) => GridExporter.Document(this).ExportToText(filePath);
         public virtual void ExportToHtml(string filePath) => GridExporter.Document(this).ExportToHtml(filePath);
         public virtual void ExportToPdf(string filePath) => GridExporter.Link(this).ExportToPdf(filePath);

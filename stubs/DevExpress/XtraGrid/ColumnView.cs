@@ -567,7 +567,7 @@ namespace DevExpress.XtraGrid.Views.Base
             set { ActiveFilterCriteria = string.IsNullOrEmpty(value) ? null : CriteriaOperator.Parse(value); }
         }
         public bool ActiveFilterEnabled { get; set; } = true;
-        public string FindFilterText => _findText;
+        public string FindFilterText { get { return _findText; } set { ApplyFindFilter(value); } }
         public void ApplyFindFilter(string text) { _findText = text ?? ""; RefreshData(); }
         public void ClearColumnsFilter() { ActiveFilterCriteria = null; }
 

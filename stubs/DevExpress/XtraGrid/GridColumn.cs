@@ -234,9 +234,23 @@ namespace DevExpress.XtraGrid.Columns
                 InnerList.Add(s);
                 s.Column.SortOrder = s.SortOrder;
             }
+            if (_groupCount > 0) ApplyGroupCount();
             _view.RefreshData();
         }
         public void ClearAndAddRange(GridColumnSortInfo[] infos) { ClearSorting(); AddRange(infos); }
+
+        int _groupCount;
+        /// <summary>The first GroupCount sorted columns group the rows.</summary>
+        public int GroupCount
+        {
+            get { return _groupCount; }
+            set { _groupCount = Math.Max(0, value); ApplyGroupCount(); }
+        }
+        void ApplyGroupCount()
+        {
+            var infos = InnerList.Cast<GridColumnSortInfo>().ToList();
+            for (int i = 0; i < infos.Count; i++) infos[i].Column.GroupIndex = i < _groupCount ? i : -1;
+        }
         public void ClearSorting()
         {
             foreach (var s in InnerList.Cast<GridColumnSortInfo>().ToList()) s.Column.SortOrder = ColumnSortOrder.None;

@@ -67,7 +67,12 @@ namespace DevExpress.XtraGrid.Views.Grid
         public int HorzScrollStep { get; set; }
         public int BestFitMaxRowCount { get; set; } = -1;
         public Rectangle CustomizationFormBounds { get; set; }
-        public int GroupCount => Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0);
+        /// <summary>How many columns group the rows; setting it groups by the first sorted columns (SortInfo).</summary>
+        public int GroupCount
+        {
+            get { return Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0); }
+            set { SortInfo.GroupCount = value; }
+        }
 
         public override bool IsEditable => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
         internal override bool IsMultiSelect => OptionsSelection.MultiSelect;
