@@ -50,6 +50,13 @@ namespace DevExpress.XtraGrid
         }
     }
 
+    /// <summary>A grid prints its main view: column captions, then the rows shown.</summary>
+    public partial class GridControl : IPrintable
+    {
+        void IPrintable.Initialize(PrintingSystemBase ps, LinkBase link) { if (MainView != null) new ViewPrintable(MainView).Initialize(ps, link); }
+        void IPrintable.CreateArea(string areaName, BrickGraphics graph) { if (MainView != null) new ViewPrintable(MainView).CreateArea(areaName, graph); }
+    }
+
     internal static class GridExporter
     {
         public static PrintableComponentLink Link(BaseView view)
