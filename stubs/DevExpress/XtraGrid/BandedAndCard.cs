@@ -117,7 +117,8 @@ namespace DevExpress.XtraGrid.Views.Card
 
 namespace DevExpress.XtraGrid.Menu
 {
-    public partial class GridViewMenu
+    /// <summary>The menu a grid view shows on a right click; handlers of PopupMenuShowing add their items to it.</summary>
+    public partial class GridViewMenu : DevExpress.Utils.Menu.DXPopupMenu
     {
         public GridViewMenu(DevExpress.XtraGrid.Views.Grid.GridView view) { View = view; }
         public DevExpress.XtraGrid.Views.Grid.GridView View { get; private set; }

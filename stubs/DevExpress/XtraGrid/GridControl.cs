@@ -49,7 +49,11 @@ namespace DevExpress.XtraGrid
             KeyUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseKeyUp(e); };
             MouseDown += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseDown(e); };
             MouseMove += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseMove(e); };
-            MouseUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseUp(e); };
+            MouseUp += (s, e) =>
+            {
+                if (DefaultView != null) DefaultView.RaiseMouseUp(e);
+                if (e.Button == MouseButtons.Right) (DefaultView as GridView)?.RaisePopupMenu(e.Location);
+            };
             DataError += (s, e) => { e.ThrowException = false; };
         }
 

@@ -113,6 +113,18 @@ namespace DevExpress.XtraGrid.Views.Grid
             RaiseClick(m);
         }
 
+        /// <summary>A right click: PopupMenuShowing decides whether the menu shows and what it holds.</summary>
+        internal void RaisePopupMenu(Point pt)
+        {
+            var hit = CalcHitInfo(pt);
+            var type = hit.InRow ? GridMenuType.Row : hit.InColumn ? GridMenuType.Column : GridMenuType.User;
+            var menu = new DevExpress.XtraGrid.Menu.GridViewMenu(this);
+            var e = new PopupMenuShowingEventArgs(type, menu, hit, pt);
+            PopupMenuShowing?.Invoke(this, e);
+            if (!e.Allow) return;
+            if (menu.Items.Count > 0) menu.ShowPopup(GridControl, pt);
+        }
+
         /// <summary>The editor a cell uses: the column's ColumnEdit unless CustomRowCellEdit gives another.</summary>
         public DevExpress.XtraEditors.Repository.RepositoryItem GetRowCellRepositoryItem(int rowHandle, GridColumn column)
         {
