@@ -107,7 +107,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged)
             {
                 _props = _list == null ? null : ItemProperties(_list);
-                if (e.ListChangedType == ListChangedType.PropertyDescriptorChanged) GridControl?.RebuildColumns(this);
+                if (!IsUpdateLocked) GridControl?.RebuildColumns(this);
             }
             if (e.ListChangedType == ListChangedType.ItemAdded && GridControl?.CurrencySource != null && !_addingNew)
             {
