@@ -187,6 +187,8 @@ namespace DevExpress.XtraGrid
             {
                 Rows.Clear();
                 DisplayHandles = view.GetDisplayHandles();
+                // A grid without columns shows no rows.
+                if (Columns.Count == 0) return;
                 foreach (int handle in DisplayHandles)
                 {
                     var values = new object[Columns.Count];

@@ -143,7 +143,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             ApplyFormatRules(rowHandle, null, a);
             RowStyle?.Invoke(this, new RowStyleEventArgs(rowHandle, a));
             Apply(a, row.DefaultCellStyle);
-            if (RowCellStyle == null && FormatConditions.Count == 0) return;
+            if (RowCellStyle == null && FormatConditions.Count == 0 && FormatRules.Count == 0) return;
             foreach (DataGridViewCell cell in row.Cells)
             {
                 var column = GridControl.Columns[cell.ColumnIndex].Tag as GridColumn;
@@ -236,35 +236,86 @@ namespace DevExpress.XtraGrid.Views.Grid
         protected virtual string ViewName => "GridView";
         protected virtual DevExpress.XtraGrid.Controls.FindControl CreateFindPanel(object findPanelProperties) => new DevExpress.XtraGrid.Controls.FindControl(this, findPanelProperties);
 
-        /// <summary>Applies to an appearance the view's style conditions that hold for a cell.</summary>
+        /// <summary>Applies to an appearance the view's style conditions and format rules that hold for a cell
+        /// (column Nothing: those that apply to the whole row).</summary>
         internal void ApplyFormatRules(int rowHandle, GridColumn column, AppearanceObject appearance)
         {
             foreach (StyleFormatCondition c in FormatConditions)
             {
-                if (!c.Enabled || (!c.ApplyToRow && c.Column != null && c.Column != column)) continue;
+                if (!c.Enabled || !(c.ApplyToRow || (column != null && (c.Column == null || c.Column == column)))) continue;
                 var value = c.Column == null ? null : GetRowCellValue(rowHandle, c.Column);
                 if (StyleConditionHolds(c, value, rowHandle)) appearance.Assign(c.Appearance);
             }
+            foreach (GridFormatRule r in FormatRules)
+            {
+                if (!r.Enabled || r.Rule == null) continue;
+                var target = r.ColumnApplyTo ?? r.Column;
+                if (!(r.ApplyToRow || (column != null && target == column))) continue;
+                if (!FormatRuleHolds(r, rowHandle)) continue;
+                var look = (r.Rule as DevExpress.XtraEditors.FormatConditionRuleAppearanceBase)?.Appearance;
+                if (look != null) Merge(appearance, look);
+                if (r.StopIfTrue) break;
+            }
+        }
+
+        static void Merge(AppearanceObject target, AppearanceObject source)
+        {
+            if (!source.BackColor.IsEmpty) target.BackColor = source.BackColor;
+            if (!source.ForeColor.IsEmpty) target.ForeColor = source.ForeColor;
+            if (source.Options.UseFont) { target.Font = source.Font; target.Options.UseFont = true; }
+        }
+
+        bool FormatRuleHolds(GridFormatRule r, int rowHandle)
+        {
+            var value = r.Column == null ? null : GetRowCellValue(rowHandle, r.Column);
+            switch (r.Rule)
+            {
+                case DevExpress.XtraEditors.FormatConditionRuleExpression x:
+                    return ExpressionHolds(x.Expression, rowHandle);
+                case DevExpress.XtraEditors.FormatConditionRuleValue v:
+                    if (v.Condition == DevExpress.XtraEditors.FormatCondition.Expression) return ExpressionHolds(v.Expression, rowHandle);
+                    return ConditionHolds((FormatConditionEnum)(int)v.Condition, value, v.Value1, v.Value2);
+                case DevExpress.XtraEditors.FormatConditionRuleUniqueDuplicate u:
+                    if (r.Column == null) return false;
+                    int same = VisibleSourceRows.Count(i => ColumnViewCompare(GetListSourceRowCellValue(i, r.Column), value) == 0);
+                    return u.FormatRule == DevExpress.XtraEditors.FormatRuleUniqueDuplicate.Duplicate ? same > 1 : same == 1;
+            }
+            return false;
+        }
+
+        bool ExpressionHolds(string expression, int rowHandle)
+        {
+            var row = GetRow(rowHandle);
+            return row != null && !string.IsNullOrEmpty(expression) && GridFilter.Fit(null, DevExpress.Data.Filtering.CriteriaOperator.Parse(expression), row);
+        }
+
+        static bool ConditionHolds(FormatConditionEnum condition, object value, object value1, object value2)
+        {
+            int Cmp(object other) => ColumnViewCompare(value, other is string s && value != null && !(value is string) ? ConvertLike(s, value) : other);
+            switch (condition)
+            {
+                case FormatConditionEnum.Equal: return Cmp(value1) == 0;
+                case FormatConditionEnum.NotEqual: return Cmp(value1) != 0;
+                case FormatConditionEnum.Less: return Cmp(value1) < 0;
+                case FormatConditionEnum.LessOrEqual: return Cmp(value1) <= 0;
+                case FormatConditionEnum.Greater: return Cmp(value1) > 0;
+                case FormatConditionEnum.GreaterOrEqual: return Cmp(value1) >= 0;
+                case FormatConditionEnum.Between: return Cmp(value1) >= 0 && Cmp(value2) <= 0;
+                case FormatConditionEnum.NotBetween: return Cmp(value1) < 0 || Cmp(value2) > 0;
+            }
+            return false;
+        }
+
+        static object ConvertLike(string text, object sample)
+        {
+            try { return TypeDescriptor.GetConverter(sample.GetType()).ConvertFromInvariantString(text); }
+            catch (Exception) { return text; }
         }
 
         bool StyleConditionHolds(StyleFormatCondition c, object value, int rowHandle)
         {
-            int Cmp(object other) => ColumnViewCompare(value, other);
-            switch (c.Condition)
-            {
-                case FormatConditionEnum.Equal: return Cmp(c.Value1) == 0;
-                case FormatConditionEnum.NotEqual: return Cmp(c.Value1) != 0;
-                case FormatConditionEnum.Less: return Cmp(c.Value1) < 0;
-                case FormatConditionEnum.LessOrEqual: return Cmp(c.Value1) <= 0;
-                case FormatConditionEnum.Greater: return Cmp(c.Value1) > 0;
-                case FormatConditionEnum.GreaterOrEqual: return Cmp(c.Value1) >= 0;
-                case FormatConditionEnum.Between: return Cmp(c.Value1) >= 0 && Cmp(c.Value2) <= 0;
-                case FormatConditionEnum.NotBetween: return Cmp(c.Value1) < 0 || Cmp(c.Value2) > 0;
-                case FormatConditionEnum.Expression:
-                    var row = GetRow(rowHandle);
-                    return row != null && !string.IsNullOrEmpty(c.Expression) && GridFilter.Fit(null, DevExpress.Data.Filtering.CriteriaOperator.Parse(c.Expression), row);
-            }
-            return false;
+            if (c.Condition == FormatConditionEnum.Expression) return ExpressionHolds(c.Expression, rowHandle);
+            return ConditionHolds(c.Condition, value, c.Value1, c.Value2);
         }
     }
 

@@ -5,7 +5,6 @@ namespace DevExpress.XtraEditors
 {
     public enum FindMode { Default, Always, FindClick }
     public enum WaitAnimationOptions { Default, Indicator, Panel }
-    public partial class FormatConditionRuleBase { }
     public enum NavigatorButtonType { Custom, First, PrevPage, Prev, Next, NextPage, Last, Append, Remove, Edit, EndEdit, CancelEdit }
     public enum NavigatorButtonsTextLocation { None, Center, Begin, End }
     public partial class NavigatorButton : NavigatorButtonBase
