@@ -244,7 +244,10 @@ namespace DevExpress.XtraGrid.Views.Base
             var row = _list[sourceIndex];
             if (column.IsUnbound)
             {
-                _unboundValues.TryGetValue(UnboundKey(sourceIndex, column), out var stored);
+                object stored;
+                if (!_unboundValues.TryGetValue(UnboundKey(sourceIndex, column), out stored) && !string.IsNullOrEmpty(column.UnboundExpression))
+                    stored = new DevExpress.Data.Filtering.Helpers.ExpressionEvaluator((row as DevExpress.Xpo.PersistentBase)?.Session)
+                        .Evaluate(row, CriteriaOperator.Parse(column.UnboundExpression));
                 var e = new CustomColumnDataEventArgs(column, sourceIndex, row, stored, true);
                 CustomUnboundColumnData?.Invoke(this, e);
                 return e.Value;
