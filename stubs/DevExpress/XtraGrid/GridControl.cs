@@ -245,7 +245,10 @@ namespace DevExpress.XtraGrid
         {
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
-            if (!view.RaiseShowingEditor()) e.Cancel = true;
+            if (!view.RaiseShowingEditor()) { e.Cancel = true; return; }
+            // The cell's editor (CustomRowCellEdit may give another one) can be read-only.
+            var editor = (view as GridView)?.GetRowCellRepositoryItem(HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex));
+            if (editor != null && editor.ReadOnly) e.Cancel = true;
         }
 
         void OnGridCellValueChanged(object sender, DataGridViewCellEventArgs e)
