@@ -55,6 +55,7 @@ namespace DevExpress.XtraGrid
                 if (e.Button == MouseButtons.Right) (DefaultView as GridView)?.RaisePopupMenu(e.Location);
             };
             DataError += (s, e) => { e.ThrowException = false; };
+            ColumnHeaderMouseClick += OnGridColumnHeaderClick;
         }
 
         [DefaultValue(null), AttributeProvider(typeof(IListSource))]
@@ -295,6 +296,21 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
             view.AddNewRow();
+        }
+
+        /// <summary>A click on a column header sorts by the column (again: the other way); without Shift the other sorts go.</summary>
+        void OnGridColumnHeaderClick(object sender, DataGridViewCellMouseEventArgs e)
+        {
+            var view = MainView as GridView;
+            var column = ColumnOf(e.ColumnIndex);
+            if (_syncing || view == null || column == null || e.Button != MouseButtons.Left) return;
+            if (!view.OptionsCustomization.AllowSort || column.OptionsColumn.AllowSort == DevExpress.Utils.DefaultBoolean.False) return;
+            var order = column.SortOrder == DevExpress.Data.ColumnSortOrder.Ascending ? DevExpress.Data.ColumnSortOrder.Descending : DevExpress.Data.ColumnSortOrder.Ascending;
+            view.BeginUpdate();
+            if ((ModifierKeys & Keys.Shift) == 0)
+                foreach (GridColumn c in view.Columns) if (c != column && c.GroupIndex < 0) c.SortOrder = DevExpress.Data.ColumnSortOrder.None;
+            column.SortOrder = order;
+            view.EndUpdate();
         }
 
         void OnGridRowValidating(object sender, DataGridViewCellCancelEventArgs e)
