@@ -127,7 +127,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
         void OnCurrencyPositionChanged(object sender, EventArgs e)
         {
-            if (_syncPosition) return;
+            if (_syncPosition || _addingNew) return;
             var pos = GridControl.CurrencySource.Position;
             if (pos >= 0) FocusedRowHandle = GetRowHandle(pos);
         }
