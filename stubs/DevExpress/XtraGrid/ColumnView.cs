@@ -118,7 +118,8 @@ namespace DevExpress.XtraGrid.Views.Base
             }
             if (e.ListChangedType == ListChangedType.ItemChanged && !IsUpdateLocked)
             {
-                GridControl?.RebuildRows(this);
+                var handle = GetRowHandle(e.NewIndex);
+                if (handle != GridControl.InvalidRowHandle) GridControl?.RefreshRowCells(this, handle);
                 return;
             }
             RefreshData();
@@ -313,7 +314,7 @@ namespace DevExpress.XtraGrid.Views.Base
             }
             _rowModified = true;
             CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
-            GridControl?.RebuildRows(this);
+            GridControl?.RefreshRowCells(this, rowHandle);
         }
         public void SetRowCellValue(int rowHandle, string fieldName, object value) => SetRowCellValue(rowHandle, Columns.ColumnByFieldName(fieldName), value);
         public void SetFocusedRowCellValue(GridColumn column, object value) => SetRowCellValue(FocusedRowHandle, column, value);
@@ -597,26 +598,41 @@ namespace DevExpress.XtraGrid.Views.Base
             Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex)
             .Concat(SortInfo.Cast<GridColumnSortInfo>().Select(s => s.Column).Where(c => c.GroupIndex < 0 && c.SortOrder != ColumnSortOrder.None));
 
-        int Compare(int a, int b)
+        /// <summary>Sorts source rows by the sorted columns; each row's sort values are read once.</summary>
+        void SortRows(List<int> rows)
         {
-            foreach (var c in SortedColumns)
+            var columns = SortedColumns.ToList();
+            var keys = new Dictionary<int, object[]>(rows.Count);
+            foreach (var i in rows)
             {
-                var order = c.SortOrder == ColumnSortOrder.Descending ? ColumnSortOrder.Descending : ColumnSortOrder.Ascending;
-                object va = GetCellValueBySource(a, c), vb = GetCellValueBySource(b, c);
-                int r;
-                if (c.SortMode == ColumnSortMode.Custom && CustomColumnSort != null)
+                var k = new object[columns.Count];
+                for (int j = 0; j < columns.Count; j++)
                 {
-                    var e = new CustomColumnSortEventArgs(c, va, vb, order, a, b);
-                    CustomColumnSort(this, e);
-                    r = e.Handled ? e.Result : CompareValues(va, vb);
+                    var v = GetCellValueBySource(i, columns[j]);
+                    k[j] = columns[j].SortMode == ColumnSortMode.DisplayText ? columns[j].FormatValue(v) : v;
                 }
-                else if (c.SortMode == ColumnSortMode.DisplayText)
-                    r = string.Compare(c.FormatValue(va), c.FormatValue(vb), StringComparison.CurrentCultureIgnoreCase);
-                else r = CompareValues(va, vb);
-                if (order == ColumnSortOrder.Descending) r = -r;
-                if (r != 0) return r;
+                keys[i] = k;
             }
-            return a.CompareTo(b);
+            rows.Sort((a, b) =>
+            {
+                object[] ka = keys[a], kb = keys[b];
+                for (int j = 0; j < columns.Count; j++)
+                {
+                    var c = columns[j];
+                    var order = c.SortOrder == ColumnSortOrder.Descending ? ColumnSortOrder.Descending : ColumnSortOrder.Ascending;
+                    int r;
+                    if (c.SortMode == ColumnSortMode.Custom && CustomColumnSort != null)
+                    {
+                        var e = new CustomColumnSortEventArgs(c, ka[j], kb[j], order, a, b);
+                        CustomColumnSort(this, e);
+                        r = e.Handled ? e.Result : CompareValues(ka[j], kb[j]);
+                    }
+                    else r = CompareValues(ka[j], kb[j]);
+                    if (order == ColumnSortOrder.Descending) r = -r;
+                    if (r != 0) return r;
+                }
+                return a.CompareTo(b);
+            });
         }
 
         internal static int ColumnViewCompare(object a, object b) => CompareValues(a, b);
@@ -636,7 +652,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (_list != null)
                 for (int i = 0; i < _list.Count; i++)
                     if (i != _newItemIndex && Fits(i)) rows.Add(i);
-            if (SortedColumns.Any()) rows.Sort(Compare);
+            if (SortedColumns.Any()) SortRows(rows);
             _visible = rows;
             BuildGroups();
         }
@@ -760,7 +776,7 @@ namespace DevExpress.XtraGrid.Views.Base
             else if (_focused != GridControl.InvalidRowHandle && _visible.Count == 0 && _newItemIndex < 0)
                 _focused = GridControl.InvalidRowHandle;
         }
-        public void RefreshRow(int rowHandle) => GridControl?.RebuildRows(this);
+        public void RefreshRow(int rowHandle) => GridControl?.RefreshRowCells(this, rowHandle);
 
         internal override void OnEndUpdate()
         {
@@ -790,7 +806,6 @@ namespace DevExpress.XtraGrid.Views.Base
                         Columns.AddVisible(p.Name);
             }
             finally { EndUpdate(); }
-            GridControl?.RebuildColumns(this);
         }
 
         // ---- summaries ----
@@ -823,7 +838,7 @@ namespace DevExpress.XtraGrid.Views.Base
             return null;
         }
         internal virtual void RaiseCustomSummary(CustomSummaryEventArgs e) { }
-        internal virtual void StyleRow(int rowHandle, DataGridViewRow row) { }
+        internal virtual void StyleRow(int rowHandle, DataGridViewRow row, DataGridViewColumnCollection columns) { }
         internal virtual void RaiseEmptyForeground(PaintEventArgs e) { }
         internal IEnumerable<int> VisibleSourceRows => _visible;
 

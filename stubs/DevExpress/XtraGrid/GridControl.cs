@@ -190,20 +190,46 @@ namespace DevExpress.XtraGrid
                 DisplayHandles = view.GetDisplayHandles();
                 // A grid without columns shows no rows.
                 if (Columns.Count == 0) return;
-                foreach (int handle in DisplayHandles)
+                var rows = new DataGridViewRow[DisplayHandles.Count];
+                for (int r = 0; r < rows.Length; r++)
                 {
-                    var values = new object[Columns.Count];
-                    for (int i = 0; i < Columns.Count; i++)
-                    {
-                        var c = (GridColumn)Columns[i].Tag;
-                        values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
-                    }
-                    int r = Rows.Add(values);
-                    view.StyleRow(handle, Rows[r]);
+                    rows[r] = new DataGridViewRow();
+                    rows[r].CreateCells(this, CellValues(view, DisplayHandles[r]));
+                    view.StyleRow(DisplayHandles[r], rows[r], Columns);
                 }
+                Rows.AddRange(rows);
                 SyncCurrentCell(view);
             }
             finally { _syncing = false; }
+        }
+
+        object[] CellValues(ColumnView view, int handle)
+        {
+            var values = new object[Columns.Count];
+            for (int i = 0; i < Columns.Count; i++)
+            {
+                var c = (GridColumn)Columns[i].Tag;
+                values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
+            }
+            return values;
+        }
+
+        /// <summary>Shows a row's values again after they changed.</summary>
+        internal void RefreshRowCells(ColumnView view, int handle)
+        {
+            if (view != MainView || IsUpdateLocked) return;
+            int r = DisplayHandles.IndexOf(handle);
+            if (r < 0 || r >= Rows.Count) { RebuildRows(view); return; }
+            bool old = _syncing;
+            _syncing = true;
+            try
+            {
+                var values = CellValues(view, handle);
+                var row = Rows[r];
+                for (int i = 0; i < values.Length && i < row.Cells.Count; i++) row.Cells[i].Value = values[i];
+                view.StyleRow(handle, row, Columns);
+            }
+            finally { _syncing = old; }
         }
 
         internal void SyncCurrentCell(ColumnView view)

@@ -136,7 +136,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal override void RaiseCustomSummary(CustomSummaryEventArgs e) => CustomSummaryCalculate?.Invoke(this, e);
 
         /// <summary>Colours a drawn row and its cells as the view's row appearance, style conditions and RowStyle/RowCellStyle handlers say.</summary>
-        internal override void StyleRow(int rowHandle, DataGridViewRow row)
+        internal override void StyleRow(int rowHandle, DataGridViewRow row, DataGridViewColumnCollection columns)
         {
             var a = new AppearanceObject();
             a.Assign(Appearance.Row);
@@ -144,9 +144,10 @@ namespace DevExpress.XtraGrid.Views.Grid
             RowStyle?.Invoke(this, new RowStyleEventArgs(rowHandle, a));
             Apply(a, row.DefaultCellStyle);
             if (RowCellStyle == null && FormatConditions.Count == 0 && FormatRules.Count == 0) return;
-            foreach (DataGridViewCell cell in row.Cells)
+            for (int i = 0; i < row.Cells.Count && i < columns.Count; i++)
             {
-                var column = GridControl.Columns[cell.ColumnIndex].Tag as GridColumn;
+                var cell = row.Cells[i];
+                var column = columns[i].Tag as GridColumn;
                 if (column == null) continue;
                 var ca = new AppearanceObject();
                 ca.Assign(a);
