@@ -149,7 +149,7 @@ namespace DevExpress.XtraTreeList
                 foreach (var item in list)
                 {
                     var node = new TreeListNode(this, NextId());
-                    foreach (PropertyDescriptor p in props) node.SetValue(p.Name, p.GetValue(item));
+                    foreach (PropertyDescriptor p in props) node.SetFieldValue(p.Name, p.GetValue(item));
                     var k = key?.GetValue(item);
                     if (k != null && !(k is DBNull)) byKey[k] = node;
                     pending.Add(Tuple.Create(node, parent?.GetValue(item)));
@@ -252,7 +252,9 @@ namespace DevExpress.XtraTreeList.Nodes
 {
     public partial class TreeListNode
     {
-        readonly Dictionary<string, object> _values = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
+        // Values given for a column (AppendNode) and values of a data source row's fields.
+        readonly Dictionary<TreeListColumn, object> _byColumn = new Dictionary<TreeListColumn, object>();
+        readonly Dictionary<string, object> _byField = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
         internal TreeListNode(TreeList owner, int id)
         {
             TreeList = owner; Id = id;
@@ -274,11 +276,28 @@ namespace DevExpress.XtraTreeList.Nodes
         public bool Expanded { get { return ViewNode.IsExpanded; } set { if (value) ViewNode.Expand(); else ViewNode.Collapse(); } }
         public bool Visible { get; set; } = true;
 
-        public object GetValue(TreeListColumn column) => column == null ? null : GetValue(string.IsNullOrEmpty(column.FieldName) ? column.Name : column.FieldName);
-        public object GetValue(string fieldName) => fieldName != null && _values.TryGetValue(fieldName, out var v) ? v : null;
+        public object GetValue(TreeListColumn column)
+        {
+            if (column == null) return null;
+            if (_byColumn.TryGetValue(column, out var v)) return v;
+            return !string.IsNullOrEmpty(column.FieldName) && _byField.TryGetValue(column.FieldName, out v) ? v : null;
+        }
+        public object GetValue(string fieldName)
+        {
+            var column = TreeList.Columns.ColumnByFieldName(fieldName);
+            if (column != null && _byColumn.ContainsKey(column)) return _byColumn[column];
+            return fieldName != null && _byField.TryGetValue(fieldName, out var v) ? v : null;
+        }
         public object GetValue(int columnIndex) => columnIndex >= 0 && columnIndex < TreeList.Columns.Count ? GetValue(TreeList.Columns[columnIndex]) : null;
-        public void SetValue(TreeListColumn column, object value) => SetValue(string.IsNullOrEmpty(column.FieldName) ? column.Name : column.FieldName, value);
-        public void SetValue(string fieldName, object value) { _values[fieldName] = value; ViewNode.Text = TreeList.NodeText(this); }
+        public void SetValue(TreeListColumn column, object value) { _byColumn[column] = value; ViewNode.Text = TreeList.NodeText(this); }
+        public void SetValue(string fieldName, object value)
+        {
+            var column = TreeList.Columns.ColumnByFieldName(fieldName);
+            if (column != null) _byColumn[column] = value; else _byField[fieldName] = value;
+            ViewNode.Text = TreeList.NodeText(this);
+        }
+        internal void SetFieldValue(string fieldName, object value) { _byField[fieldName] = value; ViewNode.Text = TreeList.NodeText(this); }
+        public void SetValue(int columnIndex, object value) { if (columnIndex >= 0 && columnIndex < TreeList.Columns.Count) SetValue(TreeList.Columns[columnIndex], value); }
         public object this[TreeListColumn column] { get { return GetValue(column); } set { SetValue(column, value); } }
         public object this[string fieldName] { get { return GetValue(fieldName); } set { SetValue(fieldName, value); } }
         public string GetDisplayText(TreeListColumn column) => Convert.ToString(GetValue(column));
@@ -315,7 +334,8 @@ namespace DevExpress.XtraTreeList.Columns
         public TreeListColumn() { OptionsColumn = new TreeListOptionsColumn(); AppearanceCell = new AppearanceObjectEx(); AppearanceHeader = new AppearanceObjectEx(); }
         public TreeList TreeList { get; internal set; }
         public string Name { get; set; }
-        public string FieldName { get; set; } = "";
+        string _fieldName = "";
+        public string FieldName { get { return _fieldName; } set { _fieldName = value ?? ""; if (TreeList != null) TreeList.RefreshTexts(TreeList.Nodes); } }
         public string Caption { get; set; } = "";
         public int Width { get; set; } = 50;
         public int MinWidth { get; set; } = 20;
