@@ -40,8 +40,10 @@ namespace DevExpress.XtraGrid.Controls
             Height = 40;
             btFind.Click += (s, e) => ApplyFindFilter();
             btClear.Click += (s, e) => { teFind.Text = ""; ApplyFindFilter(); };
-            btClose.Click += (s, e) => { teFind.Text = ""; ApplyFindFilter(); Visible = false; };
+            btClose.Click += (s, e) => { if (View is DevExpress.XtraGrid.Views.Grid.GridView g) g.HideFindPanel(); else { teFind.Text = ""; ApplyFindFilter(); Visible = false; } };
             teFind.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter) ApplyFindFilter(); };
+            // Finding follows the typing unless the view finds on the Find button only.
+            teFind.EditValueChanged += (s, e) => { if ((properties as DevExpress.XtraGrid.Views.Base.ColumnViewOptionsFind)?.FindMode != FindMode.FindClick) ApplyFindFilter(); };
         }
 
         public ColumnView View { get; private set; }

@@ -251,6 +251,12 @@ namespace DevExpress.XtraGrid
             finally { _syncing = old; }
         }
 
+        protected override void OnParentChanged(EventArgs e)
+        {
+            base.OnParentChanged(e);
+            (MainView as GridView)?.UpdateFindPanel();
+        }
+
         protected override void OnPaint(PaintEventArgs e)
         {
             base.OnPaint(e);

@@ -30,6 +30,7 @@ namespace DevExpress.XtraGrid.Views.Grid
             OptionsEditForm = new GridOptionsEditForm();
             OptionsFilter = new GridOptionsFilter();
             OptionsFind = new ColumnViewOptionsFind();
+            OptionsFind.Changed = UpdateFindPanel;
             OptionsLayout = new OptionsLayoutGrid();
             OptionsMenu = new GridOptionsMenu();
             OptionsPrint = new GridOptionsPrint();
@@ -208,8 +209,38 @@ namespace DevExpress.XtraGrid.Views.Grid
         public AppearanceObject PaintAppearance => Appearance.Row;
 
         // ---- find panel ----
-        public void ShowFindPanel() { OptionsFind.AlwaysVisible = true; }
-        public void HideFindPanel() { ApplyFindFilter(""); }
+        DevExpress.XtraGrid.Controls.FindControl _findPanel;
+        bool _findShown;
+        public bool IsFindPanelVisible => _findShown;
+        public void ShowFindPanel() { _findShown = true; UpdateFindPanel(); }
+        public void HideFindPanel()
+        {
+            _findShown = false;
+            if (OptionsFind.ClearFindOnClose) ApplyFindFilter("");
+            UpdateFindPanel();
+        }
+
+        /// <summary>Shows the find panel above the grid (in the grid's parent) while it is asked for.</summary>
+        internal void UpdateFindPanel()
+        {
+            bool show = (_findShown || OptionsFind.AlwaysVisible) && OptionsFind.AllowFindPanel;
+            var grid = GridControl;
+            if (show && _findPanel == null && grid != null && grid.MainView == this)
+                _findPanel = CreateFindPanel(OptionsFind);
+            if (_findPanel == null) return;
+            var parent = grid?.Parent;
+            if (show && parent != null && grid.Dock == DockStyle.Fill && !(parent is DevExpress.XtraLayout.LayoutControl))
+            {
+                if (_findPanel.Parent != parent)
+                {
+                    _findPanel.Dock = DockStyle.Top;
+                    parent.Controls.Add(_findPanel);
+                    parent.Controls.SetChildIndex(_findPanel, parent.Controls.GetChildIndex(grid) + 1);
+                }
+                _findPanel.Visible = true;
+            }
+            else _findPanel.Visible = false;
+        }
 
         public void BestFitColumns() { }
         public void BestFitColumns(bool fast) { }
@@ -500,7 +531,9 @@ namespace DevExpress.XtraGrid.Views.Base
     public partial class ColumnViewOptionsFind
     {
         public bool AllowFindPanel { get; set; } = true;
-        public bool AlwaysVisible { get; set; }
+        bool _alwaysVisible;
+        public bool AlwaysVisible { get { return _alwaysVisible; } set { _alwaysVisible = value; Changed?.Invoke(); } }
+        internal Action Changed;
         public bool ClearFindOnClose { get; set; } = true;
         public string FindFilterColumns { get; set; } = "*";
         public DevExpress.XtraEditors.FindMode FindMode { get; set; }
