@@ -14,10 +14,10 @@ namespace DevExpress.XtraGrid.Views.BandedGrid
     public partial class BandedGridView : GridView
     {
         public BandedGridView() : this(null) { }
-        public BandedGridView(GridControl grid) : base(grid) { Bands = new GridBandCollection(this); OptionsView = new BandedGridOptionsView(); }
+        public BandedGridView(GridControl grid) : base(grid) { Bands = new GridBandCollection(this); }
         public GridBandCollection Bands { get; private set; }
-        public new BandedGridOptionsView OptionsView { get; private set; }
-        internal override bool NewRowOnTop => OptionsView == null || OptionsView.NewItemRowPosition != NewItemRowPosition.Bottom;
+        public new BandedGridOptionsView OptionsView => (BandedGridOptionsView)base.OptionsView;
+        protected override GridOptionsView CreateOptionsView() => new BandedGridOptionsView();
     }
 
     public partial class AdvBandedGridView : BandedGridView

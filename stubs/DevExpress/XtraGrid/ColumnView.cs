@@ -224,7 +224,39 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             var handles = Enumerable.Range(0, _visible.Count).ToList();
             if (_newItemIndex >= 0) { if (NewRowOnTop) handles.Insert(0, GridControl.NewItemRowHandle); else handles.Add(GridControl.NewItemRowHandle); }
+            if (ShowsAutoFilterRow) handles.Insert(0, GridControl.AutoFilterRowHandle);
             return handles;
+        }
+
+        // ---- the auto filter row: a text per column that the rows' cell texts must match ----
+        readonly Dictionary<GridColumn, string> _autoFilter = new Dictionary<GridColumn, string>();
+        internal virtual bool ShowsAutoFilterRow => false;
+        internal bool HasAutoFilter => _autoFilter.Count > 0;
+        internal string GetAutoFilterText(GridColumn column) => column != null && _autoFilter.TryGetValue(column, out var t) ? t : "";
+        internal void SetAutoFilterText(GridColumn column, string text)
+        {
+            if (column == null) return;
+            if (string.IsNullOrEmpty(text)) _autoFilter.Remove(column); else _autoFilter[column] = text;
+            RefreshData();
+            ColumnFilterChanged?.Invoke(this, EventArgs.Empty);
+        }
+
+        bool FitsAutoFilter(int sourceIndex)
+        {
+            foreach (var f in _autoFilter)
+            {
+                var text = f.Key.FormatValue(GetCellValueBySource(sourceIndex, f.Key)) ?? "";
+                switch (f.Key.OptionsFilter.AutoFilterCondition)
+                {
+                    case AutoFilterCondition.Contains:
+                        if (text.IndexOf(f.Value, StringComparison.CurrentCultureIgnoreCase) < 0) return false; break;
+                    case AutoFilterCondition.Equals:
+                        if (!string.Equals(text, f.Value, StringComparison.CurrentCultureIgnoreCase)) return false; break;
+                    default:
+                        if (!text.StartsWith(f.Value, StringComparison.CurrentCultureIgnoreCase)) return false; break;
+                }
+            }
+            return true;
         }
 
         // ---- rows and cells ----
@@ -573,7 +605,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public bool ActiveFilterEnabled { get; set; } = true;
         public string FindFilterText { get { return _findText; } set { ApplyFindFilter(value); } }
         public void ApplyFindFilter(string text) { _findText = text ?? ""; RefreshData(); }
-        public void ClearColumnsFilter() { ActiveFilterCriteria = null; }
+        public void ClearColumnsFilter() { _autoFilter.Clear(); ActiveFilterCriteria = null; }
 
         protected virtual IEnumerable<GridColumn> FindColumns
         {
@@ -584,6 +616,7 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             var row = _list[sourceIndex];
             if (ActiveFilterEnabled && !ReferenceEquals(_filter, null) && !GridFilter.Fit(_props, _filter, row)) return false;
+            if (_autoFilter.Count > 0 && !FitsAutoFilter(sourceIndex)) return false;
             if (!string.IsNullOrEmpty(_findText))
             {
                 var words = _findText.Split(new[] { ' ' }, StringSplitOptions.RemoveEmptyEntries);
@@ -900,9 +933,9 @@ namespace DevExpress.XtraGrid.Views.Base
     {
         readonly ColumnView _view;
         internal ViewFilter(ColumnView view) { _view = view; }
-        public void Clear() { _view.ActiveFilterCriteria = null; }
+        public void Clear() { _view.ClearColumnsFilter(); }
         public CriteriaOperator Criterion => _view.ActiveFilterCriteria;
-        public bool IsEmpty => ReferenceEquals(_view.ActiveFilterCriteria, null);
+        public bool IsEmpty => ReferenceEquals(_view.ActiveFilterCriteria, null) && !_view.HasAutoFilter;
         public override string ToString() => _view.ActiveFilterString;
     }
 }

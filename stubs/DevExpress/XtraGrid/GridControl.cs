@@ -166,12 +166,13 @@ namespace DevExpress.XtraGrid
                     col.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
                     col.HeaderText = c.GetCaption();
                     col.Width = Math.Max(c.Width, 5);
-                    col.ReadOnly = !c.CanEdit;
+                    // With an auto filter row the cells of every column take text; data cells are kept from editing on BeginEdit.
+                    col.ReadOnly = !c.CanEdit && !view.ShowsAutoFilterRow;
                     col.Tag = c;
                     col.SortMode = DataGridViewColumnSortMode.Programmatic;
                     Columns.Add(col);
                 }
-                ReadOnly = !view.IsEditable;
+                ReadOnly = !view.IsEditable && !view.ShowsAutoFilterRow;
                 MultiSelect = view.IsMultiSelect;
             }
             finally { _syncing = false; }
@@ -195,7 +196,8 @@ namespace DevExpress.XtraGrid
                 {
                     rows[r] = new DataGridViewRow();
                     rows[r].CreateCells(this, CellValues(view, DisplayHandles[r]));
-                    view.StyleRow(DisplayHandles[r], rows[r], Columns);
+                    if (DisplayHandles[r] == AutoFilterRowHandle) rows[r].DefaultCellStyle.BackColor = System.Drawing.Color.LightYellow;
+                    else view.StyleRow(DisplayHandles[r], rows[r], Columns);
                 }
                 Rows.AddRange(rows);
                 SyncCurrentCell(view);
@@ -209,6 +211,7 @@ namespace DevExpress.XtraGrid
             for (int i = 0; i < Columns.Count; i++)
             {
                 var c = (GridColumn)Columns[i].Tag;
+                if (handle == AutoFilterRowHandle) { values[i] = HoldsValue(Columns[i]) ? null : view.GetAutoFilterText(c); continue; }
                 values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
             }
             return values;
@@ -271,6 +274,7 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null || CurrentCell == null) return;
             view.FocusedColumn = ColumnOf(CurrentCell.ColumnIndex);
+            if (HandleOfRow(CurrentCell.RowIndex) == AutoFilterRowHandle) return;
             view.FocusedRowHandle = HandleOfRow(CurrentCell.RowIndex);
         }
 
@@ -278,6 +282,7 @@ namespace DevExpress.XtraGrid
         {
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
+            if (HandleOfRow(e.RowIndex) == AutoFilterRowHandle) return;
             if (!view.RaiseShowingEditor()) { e.Cancel = true; return; }
             // The cell's editor (CustomRowCellEdit may give another one) can be read-only.
             var editor = (view as GridView)?.GetRowCellRepositoryItem(HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex));
@@ -291,6 +296,14 @@ namespace DevExpress.XtraGrid
             var handle = HandleOfRow(e.RowIndex);
             var column = ColumnOf(e.ColumnIndex);
             if (handle == InvalidRowHandle || column == null) return;
+            if (handle == AutoFilterRowHandle)
+            {
+                var text = Convert.ToString(Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+                // The rows are filtered again once the edit of the filter cell has ended.
+                if (IsHandleCreated) BeginInvoke(new Action(() => view.SetAutoFilterText(column, text)));
+                else view.SetAutoFilterText(column, text);
+                return;
+            }
             try
             {
                 var value = Rows[e.RowIndex].Cells[e.ColumnIndex].Value;

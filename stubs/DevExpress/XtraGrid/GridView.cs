@@ -35,7 +35,8 @@ namespace DevExpress.XtraGrid.Views.Grid
             OptionsMenu = new GridOptionsMenu();
             OptionsPrint = new GridOptionsPrint();
             OptionsSelection = new GridOptionsSelection();
-            OptionsView = new GridOptionsView();
+            OptionsView = CreateOptionsView();
+            OptionsView.Changed = () => { if (GridControl != null) { GridControl.RebuildColumns(this); GridControl.RebuildRows(this); } };
             Appearance = new GridViewAppearances();
             AppearancePrint = new GridViewAppearances();
             GroupSummary = new GridGroupSummaryItemCollection();
@@ -53,6 +54,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridOptionsPrint OptionsPrint { get; private set; }
         public GridOptionsSelection OptionsSelection { get; private set; }
         public GridOptionsView OptionsView { get; private set; }
+        protected virtual GridOptionsView CreateOptionsView() => new GridOptionsView();
         public GridViewAppearances Appearance { get; private set; }
         public GridViewAppearances AppearancePrint { get; private set; }
         public GridGroupSummaryItemCollection GroupSummary { get; private set; }
@@ -77,6 +79,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         public override bool IsEditable => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
         internal override bool IsMultiSelect => OptionsSelection.MultiSelect;
+        internal override bool ShowsAutoFilterRow => OptionsView.ShowAutoFilterRow;
         internal override bool NewRowOnTop => OptionsView.NewItemRowPosition != NewItemRowPosition.Bottom;
         protected override string LayoutVersion => OptionsLayout.LayoutVersion;
         protected override IEnumerable<GridColumn> FindColumns
@@ -545,7 +548,9 @@ namespace DevExpress.XtraGrid.Views.Base
     }
     public partial class ColumnViewOptionsView
     {
-        public bool ShowAutoFilterRow { get; set; }
+        bool _showAutoFilterRow;
+        public bool ShowAutoFilterRow { get { return _showAutoFilterRow; } set { if (_showAutoFilterRow == value) return; _showAutoFilterRow = value; Changed?.Invoke(); } }
+        internal Action Changed;
         public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
         public ShowButtonModeEnum ShowButtonMode { get; set; }
         public bool ShowViewCaption { get; set; }
