@@ -7,23 +7,14 @@ Namespace vellaLix.Data
     <Persistent("AppointmentStatus")>
     Partial Public Class AppointmentStatus
         Inherits MPBaseObject
-        Private fAppointmentStatusGUID As Guid
-        <Key(False)>
-        Public Property AppointmentStatusGUID() As Guid
+        Private fId As Integer
+        <Key(True)>
+        Public Property Id() As Integer
             Get
-                Return fAppointmentStatusGUID
-            End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("AppointmentStatusGUID", fAppointmentStatusGUID, value)
-            End Set
-        End Property
-        Private fStatusID As Integer
-        Public Property StatusID() As Integer
-            Get
-                Return fStatusID
+                Return fId
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("StatusID", fStatusID, value)
+                SetPropertyValue("Id", fId, value)
             End Set
         End Property
         Private fDisplayName As String
@@ -36,13 +27,13 @@ Namespace vellaLix.Data
                 SetPropertyValue("DisplayName", fDisplayName, value)
             End Set
         End Property
-        Private fColour As Integer
-        Public Property Colour() As Integer
+        Private fColor As Integer
+        Public Property Color() As Integer
             Get
-                Return fColour
+                Return fColor
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("Colour", fColour, value)
+                SetPropertyValue("Color", fColor, value)
             End Set
         End Property
         Private fInactive As Boolean
@@ -54,6 +45,15 @@ Namespace vellaLix.Data
                 SetPropertyValue("Inactive", fInactive, value)
             End Set
         End Property
+        Private fSystem As Boolean
+        Public Property System() As Boolean
+            Get
+                Return fSystem
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("System", fSystem, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -62,8 +62,6 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
-            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
-            AppointmentStatusGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -74,25 +72,20 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const AppointmentStatusGUIDFieldName As String = "AppointmentStatusGUID"
-            Public Const StatusIDFieldName As String = "StatusID"
+            Public Const IdFieldName As String = "Id"
             Public Const DisplayNameFieldName As String = "DisplayName"
-            Public Const ColourFieldName As String = "Colour"
+            Public Const ColorFieldName As String = "Color"
             Public Const InactiveFieldName As String = "Inactive"
+            Public Const SystemFieldName As String = "System"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property AppointmentStatusGUID() As OperandProperty
+            Public ReadOnly Property Id() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AppointmentStatusGUIDFieldName))
-                End Get
-            End Property
-            Public ReadOnly Property StatusID() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(StatusIDFieldName))
+                    Return New OperandProperty(GetNestedName(IdFieldName))
                 End Get
             End Property
             Public ReadOnly Property DisplayName() As OperandProperty
@@ -100,14 +93,19 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(DisplayNameFieldName))
                 End Get
             End Property
-            Public ReadOnly Property Colour() As OperandProperty
+            Public ReadOnly Property Color() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ColourFieldName))
+                    Return New OperandProperty(GetNestedName(ColorFieldName))
                 End Get
             End Property
             Public ReadOnly Property Inactive() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(InactiveFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property System() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SystemFieldName))
                 End Get
             End Property
         End Class

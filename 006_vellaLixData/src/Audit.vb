@@ -7,14 +7,14 @@ Namespace vellaLix.Data
     <Persistent("Audit")>
     Partial Public Class Audit
         Inherits MPBaseObject
-        Private fAuditGUID As Guid
-        <Key(False)>
-        Public Property AuditGUID() As Guid
+        Private fAuditID As Integer
+        <Key(True)>
+        Public Property AuditID() As Integer
             Get
-                Return fAuditGUID
+                Return fAuditID
             End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("AuditGUID", fAuditGUID, value)
+            Set(ByVal value As Integer)
+                SetPropertyValue("AuditID", fAuditID, value)
             End Set
         End Property
         Private fUserID As Integer
@@ -26,23 +26,82 @@ Namespace vellaLix.Data
                 SetPropertyValue("UserID", fUserID, value)
             End Set
         End Property
-        Private fAuditDateTime As DateTime
-        Public Property AuditDateTime() As DateTime
+        Private fAuditDate As DateTime
+        Public Property AuditDate() As DateTime
             Get
-                Return fAuditDateTime
+                Return fAuditDate
             End Get
             Set(ByVal value As DateTime)
-                SetPropertyValue("AuditDateTime", fAuditDateTime, value)
+                SetPropertyValue("AuditDate", fAuditDate, value)
             End Set
         End Property
-        Private fAuditDetail As String
-        <Size(SizeAttribute.Unlimited)>
-        Public Property AuditDetail() As String
+        Private fAction As String
+        <Size(50)>
+        Public Property Action() As String
             Get
-                Return fAuditDetail
+                Return fAction
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("AuditDetail", fAuditDetail, value)
+                SetPropertyValue("Action", fAction, value)
+            End Set
+        End Property
+        Private fAuditedRecord As String
+        <Size(100)>
+        Public Property AuditedRecord() As String
+            Get
+                Return fAuditedRecord
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("AuditedRecord", fAuditedRecord, value)
+            End Set
+        End Property
+        Private fRecordKey As String
+        <Size(100)>
+        Public Property RecordKey() As String
+            Get
+                Return fRecordKey
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("RecordKey", fRecordKey, value)
+            End Set
+        End Property
+        Private fPropertyName As String
+        <Size(100)>
+        Public Property PropertyName() As String
+            Get
+                Return fPropertyName
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("PropertyName", fPropertyName, value)
+            End Set
+        End Property
+        Private fOldValue As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property OldValue() As String
+            Get
+                Return fOldValue
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("OldValue", fOldValue, value)
+            End Set
+        End Property
+        Private fNewValue As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property NewValue() As String
+            Get
+                Return fNewValue
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("NewValue", fNewValue, value)
+            End Set
+        End Property
+        Private fClientGUID As Guid
+        Public Property ClientGUID() As Guid
+            Get
+                Return fClientGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("ClientGUID", fClientGUID, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -53,8 +112,6 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
-            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
-            AuditGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -65,19 +122,25 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const AuditGUIDFieldName As String = "AuditGUID"
+            Public Const AuditIDFieldName As String = "AuditID"
             Public Const UserIDFieldName As String = "UserID"
-            Public Const AuditDateTimeFieldName As String = "AuditDateTime"
-            Public Const AuditDetailFieldName As String = "AuditDetail"
+            Public Const AuditDateFieldName As String = "AuditDate"
+            Public Const ActionFieldName As String = "Action"
+            Public Const AuditedRecordFieldName As String = "AuditedRecord"
+            Public Const RecordKeyFieldName As String = "RecordKey"
+            Public Const PropertyNameFieldName As String = "PropertyName"
+            Public Const OldValueFieldName As String = "OldValue"
+            Public Const NewValueFieldName As String = "NewValue"
+            Public Const ClientGUIDFieldName As String = "ClientGUID"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property AuditGUID() As OperandProperty
+            Public ReadOnly Property AuditID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AuditGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(AuditIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property UserID() As OperandProperty
@@ -85,14 +148,44 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(UserIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property AuditDateTime() As OperandProperty
+            Public ReadOnly Property AuditDate() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AuditDateTimeFieldName))
+                    Return New OperandProperty(GetNestedName(AuditDateFieldName))
                 End Get
             End Property
-            Public ReadOnly Property AuditDetail() As OperandProperty
+            Public ReadOnly Property Action() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AuditDetailFieldName))
+                    Return New OperandProperty(GetNestedName(ActionFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property AuditedRecord() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(AuditedRecordFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property RecordKey() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(RecordKeyFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property PropertyName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(PropertyNameFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property OldValue() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(OldValueFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property NewValue() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(NewValueFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ClientGUID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
                 End Get
             End Property
         End Class

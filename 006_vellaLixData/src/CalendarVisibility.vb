@@ -7,14 +7,14 @@ Namespace vellaLix.Data
     <Persistent("CalendarVisibility")>
     Partial Public Class CalendarVisibility
         Inherits MPBaseObject
-        Private fCalendarVisibilityGUID As Guid
+        Private fUserCalendarViewGUID As Guid
         <Key(False)>
-        Public Property CalendarVisibilityGUID() As Guid
+        Public Property UserCalendarViewGUID() As Guid
             Get
-                Return fCalendarVisibilityGUID
+                Return fUserCalendarViewGUID
             End Get
             Set(ByVal value As Guid)
-                SetPropertyValue("CalendarVisibilityGUID", fCalendarVisibilityGUID, value)
+                SetPropertyValue("UserCalendarViewGUID", fUserCalendarViewGUID, value)
             End Set
         End Property
         Private fUser As Users
@@ -64,6 +64,15 @@ Namespace vellaLix.Data
                 SetPropertyValue("CalendarReadOnly", fCalendarReadOnly, value)
             End Set
         End Property
+        Private fCalendarOrder As Integer
+        Public Property CalendarOrder() As Integer
+            Get
+                Return fCalendarOrder
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("CalendarOrder", fCalendarOrder, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -73,7 +82,7 @@ Namespace vellaLix.Data
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
             ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
-            CalendarVisibilityGUID = Guid.NewGuid()
+            UserCalendarViewGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -84,21 +93,22 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const CalendarVisibilityGUIDFieldName As String = "CalendarVisibilityGUID"
+            Public Const UserCalendarViewGUIDFieldName As String = "UserCalendarViewGUID"
             Public Const UserFieldName As String = "User"
             Public Const PractitionerFieldName As String = "Practitioner"
             Public Const ShowCalendarFieldName As String = "ShowCalendar"
             Public Const CalendarBackColourFieldName As String = "CalendarBackColour"
             Public Const CalendarReadOnlyFieldName As String = "CalendarReadOnly"
+            Public Const CalendarOrderFieldName As String = "CalendarOrder"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property CalendarVisibilityGUID() As OperandProperty
+            Public ReadOnly Property UserCalendarViewGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(CalendarVisibilityGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(UserCalendarViewGUIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property User() As Global.vellaLix.Data.Users.FieldsClass
@@ -124,6 +134,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property CalendarReadOnly() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(CalendarReadOnlyFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property CalendarOrder() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(CalendarOrderFieldName))
                 End Get
             End Property
         End Class

@@ -7,24 +7,33 @@ Namespace vellaLix.Data
     <Persistent("CategoryExpenses")>
     Partial Public Class CategoryExpenses
         Inherits MPBaseObject
-        Private fCategoryExpensesGUID As Guid
+        Private fCategoryExpenseGUID As Guid
         <Key(False)>
-        Public Property CategoryExpensesGUID() As Guid
+        Public Property CategoryExpenseGUID() As Guid
             Get
-                Return fCategoryExpensesGUID
+                Return fCategoryExpenseGUID
             End Get
             Set(ByVal value As Guid)
-                SetPropertyValue("CategoryExpensesGUID", fCategoryExpensesGUID, value)
+                SetPropertyValue("CategoryExpenseGUID", fCategoryExpenseGUID, value)
             End Set
         End Property
-        Private fCategoryExpenses_ As String
-        <Size(100), Persistent("CategoryExpenses")>
-        Public Property CategoryExpenses_() As String
+        Private fCategoryExpense As String
+        <Size(100)>
+        Public Property CategoryExpense() As String
             Get
-                Return fCategoryExpenses_
+                Return fCategoryExpense
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("CategoryExpenses_", fCategoryExpenses_, value)
+                SetPropertyValue("CategoryExpense", fCategoryExpense, value)
+            End Set
+        End Property
+        Private fIsCapital As Boolean
+        Public Property IsCapital() As Boolean
+            Get
+                Return fIsCapital
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsCapital", fIsCapital, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -36,7 +45,7 @@ Namespace vellaLix.Data
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
             ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
-            CategoryExpensesGUID = Guid.NewGuid()
+            CategoryExpenseGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -47,22 +56,28 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const CategoryExpensesGUIDFieldName As String = "CategoryExpensesGUID"
-            Public Const CategoryExpenses_FieldName As String = "CategoryExpenses_"
+            Public Const CategoryExpenseGUIDFieldName As String = "CategoryExpenseGUID"
+            Public Const CategoryExpenseFieldName As String = "CategoryExpense"
+            Public Const IsCapitalFieldName As String = "IsCapital"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property CategoryExpensesGUID() As OperandProperty
+            Public ReadOnly Property CategoryExpenseGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(CategoryExpensesGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(CategoryExpenseGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property CategoryExpenses_() As OperandProperty
+            Public ReadOnly Property CategoryExpense() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(CategoryExpenses_FieldName))
+                    Return New OperandProperty(GetNestedName(CategoryExpenseFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsCapital() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsCapitalFieldName))
                 End Get
             End Property
         End Class

@@ -104,6 +104,25 @@ Namespace vellaLix.Data
                 SetPropertyValue("SMSResult", fSMSResult, value)
             End Set
         End Property
+        Private fSMSSessionID As String
+        <Size(50)>
+        Public Property SMSSessionID() As String
+            Get
+                Return fSMSSessionID
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("SMSSessionID", fSMSSessionID, value)
+            End Set
+        End Property
+        Private fReminderAppointmentDate As DateTime
+        Public Property ReminderAppointmentDate() As DateTime
+            Get
+                Return fReminderAppointmentDate
+            End Get
+            Set(ByVal value As DateTime)
+                SetPropertyValue("ReminderAppointmentDate", fReminderAppointmentDate, value)
+            End Set
+        End Property
         Private fCompleted As Boolean
         Public Property Completed() As Boolean
             Get
@@ -170,6 +189,8 @@ Namespace vellaLix.Data
             Public Const CRCFieldName As String = "CRC"
             Public Const SMSMsgIDFieldName As String = "SMSMsgID"
             Public Const SMSResultFieldName As String = "SMSResult"
+            Public Const SMSSessionIDFieldName As String = "SMSSessionID"
+            Public Const ReminderAppointmentDateFieldName As String = "ReminderAppointmentDate"
             Public Const CompletedFieldName As String = "Completed"
             Public Const ReferralGUIDFieldName As String = "ReferralGUID"
             Public Const IsCurrentReferralFieldName As String = "IsCurrentReferral"
@@ -228,6 +249,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property SMSResult() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(SMSResultFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property SMSSessionID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SMSSessionIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReminderAppointmentDate() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReminderAppointmentDateFieldName))
                 End Get
             End Property
             Public ReadOnly Property Completed() As OperandProperty

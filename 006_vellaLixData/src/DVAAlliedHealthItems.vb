@@ -65,6 +65,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("Benefit85", fBenefit85, value)
             End Set
         End Property
+        Private fItemGroup As String
+        <Size(50)>
+        Public Property ItemGroup() As String
+            Get
+                Return fItemGroup
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ItemGroup", fItemGroup, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -91,6 +101,7 @@ Namespace vellaLix.Data
             Public Const ItemDescriptionFieldName As String = "ItemDescription"
             Public Const FeeFieldName As String = "Fee"
             Public Const Benefit85FieldName As String = "Benefit85"
+            Public Const ItemGroupFieldName As String = "ItemGroup"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -125,6 +136,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property Benefit85() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(Benefit85FieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ItemGroup() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ItemGroupFieldName))
                 End Get
             End Property
         End Class

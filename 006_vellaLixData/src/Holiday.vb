@@ -46,23 +46,32 @@ Namespace vellaLix.Data
                 SetPropertyValue("Date", fDate, value)
             End Set
         End Property
-        Private fOccursOn As Integer
-        Public Property OccursOn() As Integer
+        Private fOccursOn As DateTime
+        Public Property OccursOn() As DateTime
             Get
                 Return fOccursOn
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As DateTime)
                 SetPropertyValue("OccursOn", fOccursOn, value)
             End Set
         End Property
-        Private fLocation As Locations
-        <Persistent("LocationID")>
-        Public Property Location() As Locations
+        Private fLocation As String
+        <Size(100)>
+        Public Property Location() As String
             Get
                 Return fLocation
             End Get
-            Set(ByVal value As Locations)
+            Set(ByVal value As String)
                 SetPropertyValue("Location", fLocation, value)
+            End Set
+        End Property
+        Private fIsActive As Boolean
+        Public Property IsActive() As Boolean
+            Get
+                Return fIsActive
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsActive", fIsActive, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -91,6 +100,7 @@ Namespace vellaLix.Data
             Public Const DateFieldName As String = "Date"
             Public Const OccursOnFieldName As String = "OccursOn"
             Public Const LocationFieldName As String = "Location"
+            Public Const IsActiveFieldName As String = "IsActive"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -122,9 +132,14 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(OccursOnFieldName))
                 End Get
             End Property
-            Public ReadOnly Property Location() As Global.vellaLix.Data.Locations.FieldsClass
+            Public ReadOnly Property Location() As OperandProperty
                 Get
-                    Return New Global.vellaLix.Data.Locations.FieldsClass(GetNestedName(LocationFieldName))
+                    Return New OperandProperty(GetNestedName(LocationFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsActive() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsActiveFieldName))
                 End Get
             End Property
         End Class

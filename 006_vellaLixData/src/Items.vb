@@ -92,22 +92,123 @@ Namespace vellaLix.Data
                 SetPropertyValue("ItemInactive", fItemInactive, value)
             End Set
         End Property
-        Private fItemColour As Integer
-        Public Property ItemColour() As Integer
+        Private fItemLongDescription As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property ItemLongDescription() As String
             Get
-                Return fItemColour
+                Return fItemLongDescription
             End Get
-            Set(ByVal value As Integer)
-                SetPropertyValue("ItemColour", fItemColour, value)
+            Set(ByVal value As String)
+                SetPropertyValue("ItemLongDescription", fItemLongDescription, value)
             End Set
         End Property
-        Private fIsConsultation As Boolean
-        Public Property IsConsultation() As Boolean
+        Private fAccountGUID As Guid
+        Public Property AccountGUID() As Guid
             Get
-                Return fIsConsultation
+                Return fAccountGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("AccountGUID", fAccountGUID, value)
+            End Set
+        End Property
+        Private fGSTCodeGUID As Guid
+        Public Property GSTCodeGUID() As Guid
+            Get
+                Return fGSTCodeGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("GSTCodeGUID", fGSTCodeGUID, value)
+            End Set
+        End Property
+        Private fGSTApplicable As Boolean
+        Public Property GSTApplicable() As Boolean
+            Get
+                Return fGSTApplicable
             End Get
             Set(ByVal value As Boolean)
-                SetPropertyValue("IsConsultation", fIsConsultation, value)
+                SetPropertyValue("GSTApplicable", fGSTApplicable, value)
+            End Set
+        End Property
+        Private fSellPriceIncludesGST As Boolean
+        Public Property SellPriceIncludesGST() As Boolean
+            Get
+                Return fSellPriceIncludesGST
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("SellPriceIncludesGST", fSellPriceIncludesGST, value)
+            End Set
+        End Property
+        Private fIsSaleable As Boolean
+        Public Property IsSaleable() As Boolean
+            Get
+                Return fIsSaleable
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsSaleable", fIsSaleable, value)
+            End Set
+        End Property
+        Private fIsPerHour As Boolean
+        Public Property IsPerHour() As Boolean
+            Get
+                Return fIsPerHour
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsPerHour", fIsPerHour, value)
+            End Set
+        End Property
+        Private fIsConsultationType As Boolean
+        Public Property IsConsultationType() As Boolean
+            Get
+                Return fIsConsultationType
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsConsultationType", fIsConsultationType, value)
+            End Set
+        End Property
+        Private fGroupConsultation As Boolean
+        Public Property GroupConsultation() As Boolean
+            Get
+                Return fGroupConsultation
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("GroupConsultation", fGroupConsultation, value)
+            End Set
+        End Property
+        Private fConsultationTypeColour As Integer
+        Public Property ConsultationTypeColour() As Integer
+            Get
+                Return fConsultationTypeColour
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ConsultationTypeColour", fConsultationTypeColour, value)
+            End Set
+        End Property
+        Private fDefaultConsultationDuration As Integer
+        Public Property DefaultConsultationDuration() As Integer
+            Get
+                Return fDefaultConsultationDuration
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("DefaultConsultationDuration", fDefaultConsultationDuration, value)
+            End Set
+        End Property
+        Private fMBSBenefit85 As Decimal
+        Public Property MBSBenefit85() As Decimal
+            Get
+                Return fMBSBenefit85
+            End Get
+            Set(ByVal value As Decimal)
+                SetPropertyValue("MBSBenefit85", fMBSBenefit85, value)
+            End Set
+        End Property
+        Private fServiceType As ServiceType
+        <Persistent("ServiceTypeGUID")>
+        Public Property ServiceType() As ServiceType
+            Get
+                Return fServiceType
+            End Get
+            Set(ByVal value As ServiceType)
+                SetPropertyValue("ServiceType", fServiceType, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -139,8 +240,19 @@ Namespace vellaLix.Data
             Public Const MBSScheduleFeeFieldName As String = "MBSScheduleFee"
             Public Const DVAFeeFieldName As String = "DVAFee"
             Public Const ItemInactiveFieldName As String = "ItemInactive"
-            Public Const ItemColourFieldName As String = "ItemColour"
-            Public Const IsConsultationFieldName As String = "IsConsultation"
+            Public Const ItemLongDescriptionFieldName As String = "ItemLongDescription"
+            Public Const AccountGUIDFieldName As String = "AccountGUID"
+            Public Const GSTCodeGUIDFieldName As String = "GSTCodeGUID"
+            Public Const GSTApplicableFieldName As String = "GSTApplicable"
+            Public Const SellPriceIncludesGSTFieldName As String = "SellPriceIncludesGST"
+            Public Const IsSaleableFieldName As String = "IsSaleable"
+            Public Const IsPerHourFieldName As String = "IsPerHour"
+            Public Const IsConsultationTypeFieldName As String = "IsConsultationType"
+            Public Const GroupConsultationFieldName As String = "GroupConsultation"
+            Public Const ConsultationTypeColourFieldName As String = "ConsultationTypeColour"
+            Public Const DefaultConsultationDurationFieldName As String = "DefaultConsultationDuration"
+            Public Const MBSBenefit85FieldName As String = "MBSBenefit85"
+            Public Const ServiceTypeFieldName As String = "ServiceType"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -192,14 +304,69 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ItemInactiveFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ItemColour() As OperandProperty
+            Public ReadOnly Property ItemLongDescription() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ItemColourFieldName))
+                    Return New OperandProperty(GetNestedName(ItemLongDescriptionFieldName))
                 End Get
             End Property
-            Public ReadOnly Property IsConsultation() As OperandProperty
+            Public ReadOnly Property AccountGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(IsConsultationFieldName))
+                    Return New OperandProperty(GetNestedName(AccountGUIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property GSTCodeGUID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GSTCodeGUIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property GSTApplicable() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GSTApplicableFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property SellPriceIncludesGST() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SellPriceIncludesGSTFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsSaleable() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsSaleableFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsPerHour() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsPerHourFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsConsultationType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsConsultationTypeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property GroupConsultation() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GroupConsultationFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ConsultationTypeColour() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ConsultationTypeColourFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property DefaultConsultationDuration() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(DefaultConsultationDurationFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property MBSBenefit85() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(MBSBenefit85FieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ServiceType() As Global.vellaLix.Data.ServiceType.FieldsClass
+                Get
+                    Return New Global.vellaLix.Data.ServiceType.FieldsClass(GetNestedName(ServiceTypeFieldName))
                 End Get
             End Property
         End Class

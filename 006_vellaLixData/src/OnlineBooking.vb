@@ -36,6 +36,15 @@ Namespace vellaLix.Data
                 SetPropertyValue("BookingDateTime", fBookingDateTime, value)
             End Set
         End Property
+        Private fOnlineBookingStatusID As Integer
+        Public Property OnlineBookingStatusID() As Integer
+            Get
+                Return fOnlineBookingStatusID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("OnlineBookingStatusID", fOnlineBookingStatusID, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -59,6 +68,7 @@ Namespace vellaLix.Data
             Public Const OnlineBookingGUIDFieldName As String = "OnlineBookingGUID"
             Public Const AppointmentFieldName As String = "Appointment"
             Public Const BookingDateTimeFieldName As String = "BookingDateTime"
+            Public Const OnlineBookingStatusIDFieldName As String = "OnlineBookingStatusID"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -78,6 +88,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property BookingDateTime() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(BookingDateTimeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property OnlineBookingStatusID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(OnlineBookingStatusIDFieldName))
                 End Get
             End Property
         End Class

@@ -42,5 +42,23 @@ Namespace vellaLix.Data
                 Return Client.JoinNames(ReferrerTitleDescription, ReferrerFirstLastName, " ")
             End Get
         End Property
+
+        <NonPersistent()>
+        Public ReadOnly Property ReferrerTitleText() As String
+            Get
+                Return ReferrerTitleDescription
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The state of the referrer's postcode, empty when none is set.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property ReferrerStateRegion() As String
+            Get
+                If Postcode Is Nothing Then Return ""
+                Return Postcode.StateText
+            End Get
+        End Property
     End Class
 End Namespace

@@ -77,7 +77,7 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fPostcode As Postcode
-        <Persistent("PostcodeGUID")>
+        <Persistent("ReferrerPostcodeGUID")>
         Public Property Postcode() As Postcode
             Get
                 Return fPostcode
@@ -175,6 +175,73 @@ Namespace vellaLix.Data
                 SetPropertyValue("ReferrerInactive", fReferrerInactive, value)
             End Set
         End Property
+        Private fReferrerOrganisation As String
+        <Size(100)>
+        Public Property ReferrerOrganisation() As String
+            Get
+                Return fReferrerOrganisation
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReferrerOrganisation", fReferrerOrganisation, value)
+            End Set
+        End Property
+        Private fReferralSourceGUID As Guid
+        Public Property ReferralSourceGUID() As Guid
+            Get
+                Return fReferralSourceGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("ReferralSourceGUID", fReferralSourceGUID, value)
+            End Set
+        End Property
+        Private fReferralNetUserID As String
+        <Size(50)>
+        Public Property ReferralNetUserID() As String
+            Get
+                Return fReferralNetUserID
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReferralNetUserID", fReferralNetUserID, value)
+            End Set
+        End Property
+        Private fReferrerSecureMessagingProvider As Integer
+        Public Property ReferrerSecureMessagingProvider() As Integer
+            Get
+                Return fReferrerSecureMessagingProvider
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("ReferrerSecureMessagingProvider", fReferrerSecureMessagingProvider, value)
+            End Set
+        End Property
+        Private fReferrerATAPSCode As String
+        <Size(20)>
+        Public Property ReferrerATAPSCode() As String
+            Get
+                Return fReferrerATAPSCode
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReferrerATAPSCode", fReferrerATAPSCode, value)
+            End Set
+        End Property
+        Private fReferrerATAPSType As String
+        <Size(20)>
+        Public Property ReferrerATAPSType() As String
+            Get
+                Return fReferrerATAPSType
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReferrerATAPSType", fReferrerATAPSType, value)
+            End Set
+        End Property
+        Private fReferrerCreated As DateTime
+        Public Property ReferrerCreated() As DateTime
+            Get
+                Return fReferrerCreated
+            End Get
+            Set(ByVal value As DateTime)
+                SetPropertyValue("ReferrerCreated", fReferrerCreated, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -212,6 +279,13 @@ Namespace vellaLix.Data
             Public Const ArgusEmailAddressFieldName As String = "ArgusEmailAddress"
             Public Const VelviTiaUserIDFieldName As String = "VelviTiaUserID"
             Public Const ReferrerInactiveFieldName As String = "ReferrerInactive"
+            Public Const ReferrerOrganisationFieldName As String = "ReferrerOrganisation"
+            Public Const ReferralSourceGUIDFieldName As String = "ReferralSourceGUID"
+            Public Const ReferralNetUserIDFieldName As String = "ReferralNetUserID"
+            Public Const ReferrerSecureMessagingProviderFieldName As String = "ReferrerSecureMessagingProvider"
+            Public Const ReferrerATAPSCodeFieldName As String = "ReferrerATAPSCode"
+            Public Const ReferrerATAPSTypeFieldName As String = "ReferrerATAPSType"
+            Public Const ReferrerCreatedFieldName As String = "ReferrerCreated"
             Public Const ReferrerFirstLastNameFieldName As String = "ReferrerFirstLastName"
             Public Const ReferrerLastFirstNameFieldName As String = "ReferrerLastFirstName"
             Public Sub New()
@@ -303,6 +377,41 @@ Namespace vellaLix.Data
             Public ReadOnly Property ReferrerInactive() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ReferrerInactiveFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerOrganisation() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerOrganisationFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferralSourceGUID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferralSourceGUIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferralNetUserID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferralNetUserIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerSecureMessagingProvider() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerSecureMessagingProviderFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerATAPSCode() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerATAPSCodeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerATAPSType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerATAPSTypeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferrerCreated() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferrerCreatedFieldName))
                 End Get
             End Property
             Public ReadOnly Property ReferrerFirstLastName() As OperandProperty

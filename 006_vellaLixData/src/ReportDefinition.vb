@@ -37,6 +37,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("ReportQueryString", fReportQueryString, value)
             End Set
         End Property
+        Private fReportDescription As String
+        <Size(255)>
+        Public Property ReportDescription() As String
+            Get
+                Return fReportDescription
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReportDescription", fReportDescription, value)
+            End Set
+        End Property
         Private fReportLayout As String
         <Size(SizeAttribute.Unlimited)>
         Public Property ReportLayout() As String
@@ -70,6 +80,7 @@ Namespace vellaLix.Data
             Public Const IDFieldName As String = "ID"
             Public Const ReportNameFieldName As String = "ReportName"
             Public Const ReportQueryStringFieldName As String = "ReportQueryString"
+            Public Const ReportDescriptionFieldName As String = "ReportDescription"
             Public Const ReportLayoutFieldName As String = "ReportLayout"
             Public Sub New()
                 MyBase.New()
@@ -90,6 +101,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property ReportQueryString() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ReportQueryStringFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReportDescription() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReportDescriptionFieldName))
                 End Get
             End Property
             Public ReadOnly Property ReportLayout() As OperandProperty

@@ -27,6 +27,15 @@ Namespace vellaLix.Data
                 SetPropertyValue("Role", fRole, value)
             End Set
         End Property
+        Private fIncludeInPractitionerList As Boolean
+        Public Property IncludeInPractitionerList() As Boolean
+            Get
+                Return fIncludeInPractitionerList
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IncludeInPractitionerList", fIncludeInPractitionerList, value)
+            End Set
+        End Property
         <Association("Role-RolePermissions")>
         Public ReadOnly Property RolePermissions() As XPCollection(Of RolePermissions)
             Get
@@ -53,6 +62,7 @@ Namespace vellaLix.Data
             Inherits MPBaseObject.FieldsClass
             Public Const RoleIDFieldName As String = "RoleID"
             Public Const RoleFieldName As String = "Role"
+            Public Const IncludeInPractitionerListFieldName As String = "IncludeInPractitionerList"
             Public Const RolePermissionsFieldName As String = "RolePermissions"
             Public Sub New()
                 MyBase.New()
@@ -68,6 +78,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property Role() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(RoleFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IncludeInPractitionerList() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IncludeInPractitionerListFieldName))
                 End Get
             End Property
             Public ReadOnly Property RolePermissions() As OperandProperty

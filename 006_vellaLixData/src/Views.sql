@@ -9,7 +9,7 @@ FROM Users u
 GO
 
 CREATE VIEW [dbo].[vwAvailableCalendars] AS
-SELECT cv.CalendarVisibilityGUID, cv.UserID, cv.PractitionerID,
+SELECT cv.UserCalendarViewGUID, cv.UserID, cv.PractitionerID,
 	ISNULL(p.UserFirstName, '') + ' ' + ISNULL(p.UserLastName, '') AS UserFirstLastName,
 	cv.CalendarBackColour, cv.ShowCalendar
 FROM CalendarVisibility cv INNER JOIN Users p ON p.UserID = cv.PractitionerID
@@ -67,9 +67,9 @@ FROM Contacts ct
 GO
 
 CREATE VIEW [dbo].[vwConsultationItems] AS
-SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.ItemSellPrice, i.ItemGST, i.ItemColour
+SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.ItemSellPrice, i.ItemGST, i.ConsultationTypeColour
 FROM Items i
-WHERE i.IsConsultation = 1
+WHERE i.IsConsultationType = 1
 GO
 
 CREATE VIEW [dbo].[vwDASSChartData] AS

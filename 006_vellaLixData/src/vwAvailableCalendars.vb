@@ -10,14 +10,14 @@ Namespace vellaLix.Data
     <Persistent("vwAvailableCalendars")>
     Partial Public Class vwAvailableCalendars
         Inherits MPBaseObject
-        Private fCalendarVisibilityGUID As Guid
+        Private fUserCalendarViewGUID As Guid
         <Key(False)>
-        Public Property CalendarVisibilityGUID() As Guid
+        Public Property UserCalendarViewGUID() As Guid
             Get
-                Return fCalendarVisibilityGUID
+                Return fUserCalendarViewGUID
             End Get
             Set(ByVal value As Guid)
-                SetPropertyValue("CalendarVisibilityGUID", fCalendarVisibilityGUID, value)
+                SetPropertyValue("UserCalendarViewGUID", fUserCalendarViewGUID, value)
             End Set
         End Property
         Private fUserID As Integer
@@ -90,7 +90,7 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const CalendarVisibilityGUIDFieldName As String = "CalendarVisibilityGUID"
+            Public Const UserCalendarViewGUIDFieldName As String = "UserCalendarViewGUID"
             Public Const UserIDFieldName As String = "UserID"
             Public Const PractitionerIDFieldName As String = "PractitionerID"
             Public Const UserFirstLastNameFieldName As String = "UserFirstLastName"
@@ -102,9 +102,9 @@ Namespace vellaLix.Data
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property CalendarVisibilityGUID() As OperandProperty
+            Public ReadOnly Property UserCalendarViewGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(CalendarVisibilityGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(UserCalendarViewGUIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property UserID() As OperandProperty

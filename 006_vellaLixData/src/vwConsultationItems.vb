@@ -58,13 +58,13 @@ Namespace vellaLix.Data
                 SetPropertyValue("ItemGST", fItemGST, value)
             End Set
         End Property
-        Private fItemColour As Integer
-        Public Property ItemColour() As Integer
+        Private fConsultationTypeColour As Integer
+        Public Property ConsultationTypeColour() As Integer
             Get
-                Return fItemColour
+                Return fConsultationTypeColour
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("ItemColour", fItemColour, value)
+                SetPropertyValue("ConsultationTypeColour", fConsultationTypeColour, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -93,7 +93,7 @@ Namespace vellaLix.Data
             Public Const ItemDescriptionFieldName As String = "ItemDescription"
             Public Const ItemSellPriceFieldName As String = "ItemSellPrice"
             Public Const ItemGSTFieldName As String = "ItemGST"
-            Public Const ItemColourFieldName As String = "ItemColour"
+            Public Const ConsultationTypeColourFieldName As String = "ConsultationTypeColour"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -125,9 +125,9 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ItemGSTFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ItemColour() As OperandProperty
+            Public ReadOnly Property ConsultationTypeColour() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ItemColourFieldName))
+                    Return New OperandProperty(GetNestedName(ConsultationTypeColourFieldName))
                 End Get
             End Property
         End Class
