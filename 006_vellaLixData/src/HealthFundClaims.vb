@@ -64,6 +64,25 @@ Namespace vellaLix.Data
                 SetPropertyValue("LoyaltyAmount", fLoyaltyAmount, value)
             End Set
         End Property
+        Private fBenefitAmount As Decimal
+        Public Property BenefitAmount() As Decimal
+            Get
+                Return fBenefitAmount
+            End Get
+            Set(ByVal value As Decimal)
+                SetPropertyValue("BenefitAmount", fBenefitAmount, value)
+            End Set
+        End Property
+        Private fReconciliationClaimStatus As String
+        <Size(50)>
+        Public Property ReconciliationClaimStatus() As String
+            Get
+                Return fReconciliationClaimStatus
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReconciliationClaimStatus", fReconciliationClaimStatus, value)
+            End Set
+        End Property
         Private fClaimDateTime As DateTime
         Public Property ClaimDateTime() As DateTime
             Get
@@ -137,6 +156,8 @@ Namespace vellaLix.Data
             Public Const ClaimAmountFieldName As String = "ClaimAmount"
             Public Const RebateAmountFieldName As String = "RebateAmount"
             Public Const LoyaltyAmountFieldName As String = "LoyaltyAmount"
+            Public Const BenefitAmountFieldName As String = "BenefitAmount"
+            Public Const ReconciliationClaimStatusFieldName As String = "ReconciliationClaimStatus"
             Public Const ClaimDateTimeFieldName As String = "ClaimDateTime"
             Public Const TransactionIDFieldName As String = "TransactionID"
             Public Const TransactionDateTimeFieldName As String = "TransactionDateTime"
@@ -176,6 +197,16 @@ Namespace vellaLix.Data
             Public ReadOnly Property LoyaltyAmount() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(LoyaltyAmountFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property BenefitAmount() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(BenefitAmountFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReconciliationClaimStatus() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReconciliationClaimStatusFieldName))
                 End Get
             End Property
             Public ReadOnly Property ClaimDateTime() As OperandProperty

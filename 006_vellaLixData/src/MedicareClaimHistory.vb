@@ -27,6 +27,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("InvoiceItem", fInvoiceItem, value)
             End Set
         End Property
+        Private fClient As Client
+        <Persistent("Client")>
+        Public Property Client() As Client
+            Get
+                Return fClient
+            End Get
+            Set(ByVal value As Client)
+                SetPropertyValue("Client", fClient, value)
+            End Set
+        End Property
         Private fClaimTransactionID As String
         <Size(100)>
         Public Property ClaimTransactionID() As String
@@ -175,6 +185,7 @@ Namespace vellaLix.Data
             Inherits MPBaseObject.FieldsClass
             Public Const MedicareClaimHistoryGUIDFieldName As String = "MedicareClaimHistoryGUID"
             Public Const InvoiceItemFieldName As String = "InvoiceItem"
+            Public Const ClientFieldName As String = "Client"
             Public Const ClaimTransactionIDFieldName As String = "ClaimTransactionID"
             Public Const ClaimIDFieldName As String = "ClaimID"
             Public Const AuthGroupIDFieldName As String = "AuthGroupID"
@@ -202,6 +213,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property InvoiceItem() As Global.vellaLix.Data.InvoicesItems.FieldsClass
                 Get
                     Return New Global.vellaLix.Data.InvoicesItems.FieldsClass(GetNestedName(InvoiceItemFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Client() As Global.vellaLix.Data.Client.FieldsClass
+                Get
+                    Return New Global.vellaLix.Data.Client.FieldsClass(GetNestedName(ClientFieldName))
                 End Get
             End Property
             Public ReadOnly Property ClaimTransactionID() As OperandProperty

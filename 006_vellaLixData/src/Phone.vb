@@ -47,6 +47,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("PhoneNo", fPhoneNo, value)
             End Set
         End Property
+        Private fPhoneExtension As String
+        <Size(20)>
+        Public Property PhoneExtension() As String
+            Get
+                Return fPhoneExtension
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("PhoneExtension", fPhoneExtension, value)
+            End Set
+        End Property
         Private fPrimaryPhone As Boolean
         Public Property PrimaryPhone() As Boolean
             Get
@@ -80,6 +90,7 @@ Namespace vellaLix.Data
             Public Const ClientFieldName As String = "Client"
             Public Const PhoneTypeFieldName As String = "PhoneType"
             Public Const PhoneNoFieldName As String = "PhoneNo"
+            Public Const PhoneExtensionFieldName As String = "PhoneExtension"
             Public Const PrimaryPhoneFieldName As String = "PrimaryPhone"
             Public Sub New()
                 MyBase.New()
@@ -105,6 +116,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property PhoneNo() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(PhoneNoFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property PhoneExtension() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(PhoneExtensionFieldName))
                 End Get
             End Property
             Public ReadOnly Property PrimaryPhone() As OperandProperty

@@ -56,31 +56,42 @@ Namespace vellaLix.Data
                 SetPropertyValue("ReferralDate", fReferralDate, value)
             End Set
         End Property
-        Private fReferralExpiry As DateTime
-        Public Property ReferralExpiry() As DateTime
+        Private fReferralDetails As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property ReferralDetails() As String
             Get
-                Return fReferralExpiry
+                Return fReferralDetails
             End Get
-            Set(ByVal value As DateTime)
-                SetPropertyValue("ReferralExpiry", fReferralExpiry, value)
+            Set(ByVal value As String)
+                SetPropertyValue("ReferralDetails", fReferralDetails, value)
             End Set
         End Property
-        Private fReferralPeriod As Integer
-        Public Property ReferralPeriod() As Integer
+        Private fReferralDurationMonths As Integer
+        Public Property ReferralDurationMonths() As Integer
             Get
-                Return fReferralPeriod
+                Return fReferralDurationMonths
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("ReferralPeriod", fReferralPeriod, value)
+                SetPropertyValue("ReferralDurationMonths", fReferralDurationMonths, value)
             End Set
         End Property
-        Private fReferralQty As Integer
-        Public Property ReferralQty() As Integer
+        Private fReferralDurationNoOfVisits As Integer
+        Public Property ReferralDurationNoOfVisits() As Integer
             Get
-                Return fReferralQty
+                Return fReferralDurationNoOfVisits
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("ReferralQty", fReferralQty, value)
+                SetPropertyValue("ReferralDurationNoOfVisits", fReferralDurationNoOfVisits, value)
+            End Set
+        End Property
+        Private fReferralATAPSNo As String
+        <Size(50)>
+        Public Property ReferralATAPSNo() As String
+            Get
+                Return fReferralATAPSNo
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("ReferralATAPSNo", fReferralATAPSNo, value)
             End Set
         End Property
         Private fIsCurrentReferral As Boolean
@@ -155,9 +166,10 @@ Namespace vellaLix.Data
             Public Const ReferrersFieldName As String = "Referrers"
             Public Const ReferralReasonFieldName As String = "ReferralReason"
             Public Const ReferralDateFieldName As String = "ReferralDate"
-            Public Const ReferralExpiryFieldName As String = "ReferralExpiry"
-            Public Const ReferralPeriodFieldName As String = "ReferralPeriod"
-            Public Const ReferralQtyFieldName As String = "ReferralQty"
+            Public Const ReferralDetailsFieldName As String = "ReferralDetails"
+            Public Const ReferralDurationMonthsFieldName As String = "ReferralDurationMonths"
+            Public Const ReferralDurationNoOfVisitsFieldName As String = "ReferralDurationNoOfVisits"
+            Public Const ReferralATAPSNoFieldName As String = "ReferralATAPSNo"
             Public Const IsCurrentReferralFieldName As String = "IsCurrentReferral"
             Public Const ReferralOrderNoFieldName As String = "ReferralOrderNo"
             Public Const EAPReferralNumberFieldName As String = "EAPReferralNumber"
@@ -194,19 +206,24 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ReferralDateFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ReferralExpiry() As OperandProperty
+            Public ReadOnly Property ReferralDetails() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ReferralExpiryFieldName))
+                    Return New OperandProperty(GetNestedName(ReferralDetailsFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ReferralPeriod() As OperandProperty
+            Public ReadOnly Property ReferralDurationMonths() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ReferralPeriodFieldName))
+                    Return New OperandProperty(GetNestedName(ReferralDurationMonthsFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ReferralQty() As OperandProperty
+            Public ReadOnly Property ReferralDurationNoOfVisits() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ReferralQtyFieldName))
+                    Return New OperandProperty(GetNestedName(ReferralDurationNoOfVisitsFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property ReferralATAPSNo() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReferralATAPSNoFieldName))
                 End Get
             End Property
             Public ReadOnly Property IsCurrentReferral() As OperandProperty
