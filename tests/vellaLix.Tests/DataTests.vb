@@ -85,6 +85,30 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub OutstandingBalanceViewGivesWhatTheClientOwes()
+        UseNewDatabase("vellaLixTestDataOutstanding")
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim c = NewClient(uow, "Jo", "Ma")
+            Dim inv As New GeneralLedger(uow) With {.Client = c, .GLTransactionTypeID = TransactionType.Invoice}
+            inv.InvoicesItems.Add(New InvoicesItems(uow) With {.InvoiceItemSellPrice = 80, .ItemQuantity = 1})
+            Dim pay As New GeneralLedger(uow) With {.Client = c, .GLTransactionTypeID = TransactionType.Payment}
+            Dim alloc As New GeneralLedgerPayment(uow) With {.GLGUID = pay, .GLPaymentForGLGUID = inv, .AmountPaid = 30}
+            id = c.ClientGUID
+            uow.CommitChanges()
+        End Using
+        Dim scriptFile = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(scriptFile), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+            Next
+            ' As AppointmentBookPresenter reads it.
+            Dim rows = uow.GetObjectsFromQuery(Of vwOutstandingBalance)("SELECT * FROM vwOutstandingBalance")
+            Assert.Equal(50D, rows.Single(Function(r) r.ClientGUID = id).Outstanding)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HasPermissionAnswersFromTheUsersRole()
         UseNewDatabase("vellaLixTestDataPermission")
         Using uow As New UOWBPA(XpoDefault.DataLayer)
