@@ -65,7 +65,7 @@ Public Class Knee
     End Property
     Private _layoutItemName As String
 
-    Public Sub LoadControl(ByVal ClientLayoutControl As DevExpress.XtraLayout.LayoutControl, ByRef uOW As vellaLix.Data.UnitOfWork.UOWBPA) Implements IPracticeControl.LoadControl
+    Public Sub LoadControl(ByVal ClientLayoutControl As DevExpress.XtraLayout.LayoutControl, ByRef uOW As vellaLix.Data.UOWBPA) Implements IPracticeControl.LoadControl
         hostLayout = ClientLayoutControl
 
         Dim LI As DevExpress.XtraLayout.LayoutControlItem
