@@ -444,7 +444,7 @@ sealed class Executor
             object v = eq > 0 ? Scalar("SELECT " + _tr.Sql(d.Skip(eq + 1).Where(x => !x.Is("OUTPUT") && !x.Is("OUT")).ToList())) : null;
             var given = pars.FindIndex(p => p.name.TrimStart('@').Equals(pn, StringComparison.OrdinalIgnoreCase));
             if (given >= 0) v = pars[given].value;
-            else if (i < pars.Count && string.IsNullOrEmpty(pars[i].name)) v = pars[i].value;
+            else if (i < pars.Count && !declared.Any(x => x[0].Text.TrimStart('@').Equals(pars[i].name.TrimStart('@'), StringComparison.OrdinalIgnoreCase))) v = pars[i].value;
             else if (eq < 0) throw new SqlError(201, $"Procedure or function '{name}' expects parameter '@{pn}', which was not supplied.");
             inner[pn] = v;
         }

@@ -26,6 +26,7 @@ static class Functions
         Add(c, "tsql_getutcdate", a => DateTime.UtcNow.ToString(Values.DateFormat, Inv), false);
         Add(c, "tsql_newid", a => Guid.NewGuid().ToString("D").ToUpperInvariant(), false);
         Add(c, "tsql_len", a => IsNull(a[0]) ? null : (object)(long)Values.ToText(a[0]).TrimEnd(' ').Length);
+        Add(c, "tsql_datalength", a => IsNull(a[0]) ? null : (object)(long)(a[0] is byte[] b ? b.Length : a[0] is string t ? t.Length * 2 : 8));
         Add(c, "tsql_charindex", a =>
         {
             if (IsNull(a[0]) || IsNull(a[1])) return null;

@@ -444,7 +444,7 @@ sealed class Translator
         ["isnumeric"] = "tsql_isnumeric", ["ceiling"] = "tsql_ceiling", ["floor"] = "tsql_floor", ["space"] = "tsql_space",
         ["replicate"] = "tsql_replicate", ["str"] = "tsql_str", ["datefromparts"] = "tsql_datefromparts", ["eomonth"] = "tsql_eomonth",
         ["getdate"] = "tsql_getdate", ["sysdatetime"] = "tsql_getdate", ["getutcdate"] = "tsql_getutcdate", ["sysutcdatetime"] = "tsql_getutcdate",
-        ["scope_identity"] = "last_insert_rowid", ["square"] = "tsql_square", ["power"] = "tsql_power", ["sign"] = "sign", ["round"] = "tsql_round",
+        ["scope_identity"] = "last_insert_rowid", ["square"] = "tsql_square", ["datalength"] = "tsql_datalength", ["power"] = "tsql_power", ["sign"] = "sign", ["round"] = "tsql_round",
     };
 
     void Functions(List<Tok> t)
