@@ -153,10 +153,12 @@ static class Functions
         string t = BaseType(type);
         switch (t)
         {
-            case "int": case "bigint": case "smallint": case "tinyint":
+            case "int": case "integer": case "bigint": case "smallint": case "tinyint":
                 if (v is long) return v;
                 if (v is double d) return (long)Math.Truncate(d);
                 if (long.TryParse(Values.ToText(v).Trim(), NumberStyles.Integer, Inv, out var l)) return l;
+                if (t == "integer") // SQLite's own CAST: the leading digits
+                    return long.TryParse(new string(Values.ToText(v).Trim().TakeWhile(ch => char.IsDigit(ch) || ch == '-').ToArray()), NumberStyles.Integer, Inv, out l) ? l : 0L;
                 throw new InvalidOperationException($"Conversion failed when converting the varchar value '{Values.ToText(v)}' to data type {t}.");
             case "bit":
                 return IsNumber(v, out var b) ? (b != 0 ? 1L : 0L) : Values.ToBool(v) ? 1L : 0L;
