@@ -241,7 +241,7 @@ sealed class Executor
     {
         if (w0 == "BEGIN")
         {
-            if (!_s.InTran) { NonQuery("BEGIN"); _s.InTran = true; _s.TransactionChanged(_w, true); }
+            if (!_s.InTran) { NonQuery("BEGIN IMMEDIATE"); _s.InTran = true; _s.TransactionChanged(_w, true); }
         }
         else if (w0 == "COMMIT")
         {

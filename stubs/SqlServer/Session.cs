@@ -176,7 +176,7 @@ sealed partial class Session
         switch (type)
         {
             case 5: // begin
-                if (!InTran) { Exec("BEGIN"); InTran = true; }
+                if (!InTran) { Exec("BEGIN IMMEDIATE"); InTran = true; }
                 _tranId++;
                 w.EnvChangeBytes(8, BitConverter.GetBytes(_tranId), new byte[0]);
                 break;
