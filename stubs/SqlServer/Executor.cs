@@ -54,6 +54,7 @@ sealed class Executor
         if (m.Contains("UNIQUE constraint failed") || m.Contains("PRIMARY KEY")) return (2627, $"Violation of PRIMARY KEY or UNIQUE constraint: cannot insert duplicate key ({m}).");
         if ((x = Regex.Match(m, @"NOT NULL constraint failed: (\w+)\.(\w+)")).Success) return (515, $"Cannot insert the value NULL into column '{x.Groups[2].Value}', table '{x.Groups[1].Value}'; column does not allow nulls. INSERT fails.");
         if (m.Contains("values were supplied") || m.Contains("values for") && m.Contains("columns")) return (213, "Column name or number of supplied values does not match table definition.");
+        if ((x = Regex.Match(m, @"Must add values for the following parameters: (@\w+)")).Success) return (137, $"Must declare the scalar variable \"{x.Groups[1].Value}\".");
         if (m.Contains("syntax error")) return (102, "Incorrect syntax: " + m);
         if (m.Contains("no such function")) return (195, m + " is not a recognized built-in function name.");
         return (50000, m);
