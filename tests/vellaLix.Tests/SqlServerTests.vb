@@ -11,6 +11,16 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
+    Public Sub NewDatabaseHasTheDefaultUserWithItsRole()
+        TestDatabase.CreateDatabase("vellaLixTestFirstUser")
+        Using aCommand = Config.getDBCommand()
+            aCommand.CommandText = "select u.UserFirstName + ' ' + u.UserLastName from Users u inner join Role r on r.RoleID = u.RoleID where u.UserID = 1"
+            aCommand.Connection.Open()
+            Assert.Equal("Default User", CStr(aCommand.ExecuteScalar()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OptionValueIsStoredAndAbsentOptionGivesTheDefault()
         TestDatabase.CreateDatabase("vellaLixTestOptions")
         Assert.Equal(0, Config.setDBOptionValue("PracticeName", "Harbour Clinic"))

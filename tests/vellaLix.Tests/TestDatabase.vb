@@ -1,9 +1,11 @@
 Imports System.IO
 Imports System.Text.RegularExpressions
 Imports CalteBex
+Imports DevExpress.Xpo
 
 ' Points the registry values that CalteBex.Config reads at the SQL Server stand-in on this machine
-' (stubs/SqlServer/start.sh) and makes a test database from the schema script shipped with CalteBex.
+' (stubs/SqlServer/start.sh) and makes a test database from the schema script shipped with CalteBex,
+' with the first user that a new system has.
 Public Module TestDatabase
 
     ' 127.0.0.1 (port 1433) unless VELLALIX_SQLSERVER names another, e.g. "127.0.0.1,14330".
@@ -34,6 +36,14 @@ Public Module TestDatabase
                 End If
             Next
         End Using
+        ' The data layer as MyApplication.SetXPODefaults sets it, and the user that LoginForm takes
+        ' for a system nobody has registered on yet (UserID 1, "Default User"), with a role.
+        XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DB.AutoCreateOption.SchemaOnly)
+        Dim uow As New UnitOfWork(XpoDefault.DataLayer)
+        Dim firstRole As New vellaLix.Data.Role(uow) With {.Role = "Administrator"}
+        uow.CommitChanges()
+        Dim firstUser As New vellaLix.Data.Users(uow) With {.UserFirstName = "Default", .UserLastName = "User", .UserEnabled = True, .RoleID = firstRole.RoleID}
+        uow.CommitChanges()
     End Sub
 
 End Module
