@@ -31,7 +31,8 @@ sealed partial class Session
             _tds = new TdsStream(_client.GetStream());
             while (true)
             {
-                var m = _tds.Read();
+                var m = _pending ?? _tds.Read();
+                _pending = null;
                 if (m == null) break;
                 switch (m.Type)
                 {
@@ -134,9 +135,65 @@ sealed partial class Session
 
     public string CanonicalName(string db) => db;
 
+    // ---- attention: a request that runs long is watched for the client's attention (cancel or
+    // timeout), which interrupts SQLite and is acknowledged with DONE_ATTN ----
+
+    volatile bool _attention, _requestDone;
+    volatile TdsMessage _pending;
+    readonly object _watchLock = new object();
+    readonly ManualResetEventSlim _watchEnded = new ManualResetEventSlim(true);
+
+    void WatchAttention()
+    {
+        lock (_watchLock)
+        {
+            if (_requestDone) return;
+            _watchEnded.Reset();
+        }
+        try
+        {
+            var sock = _client.Client;
+            while (!_requestDone)
+            {
+                if (!sock.Poll(20000, SelectMode.SelectRead)) continue;
+                if (sock.Available == 0) return;
+                var m = _tds.Read();
+                if (m == null) return;
+                if (m.Type != 6) { _pending = m; return; }
+                _attention = true;
+                var c = _conn;
+                if (c != null) SQLitePCL.raw.sqlite3_interrupt(c.Handle);
+            }
+        }
+        catch (Exception) { }
+        finally { _watchEnded.Set(); }
+    }
+
     void Request(TdsMessage m)
     {
         var w = new TokenWriter();
+        _attention = false;
+        _requestDone = false;
+        using (new Timer(_ => WatchAttention(), null, 200, Timeout.Infinite))
+        {
+            try { Execute(m, w); }
+            finally
+            {
+                lock (_watchLock) _requestDone = true;
+                _watchEnded.Wait();
+            }
+        }
+        if (_attention)
+        {
+            // the client drops what the cancelled request produced and waits for this acknowledgement
+            w = new TokenWriter();
+            w.Done(0xFD, TokenWriter.DoneAttn, 0, 0);
+        }
+        _tds.Write(4, w.ToArray());
+    }
+
+    void Execute(TdsMessage m, TokenWriter w)
+    {
         if ((m.Status & 0x18) != 0) ResetSession(w);
         var r = new TdsReader(m.Data);
         try
@@ -154,7 +211,6 @@ sealed partial class Session
             w.Message(true, e is SqlError se ? se.Number : 50000, 16, e.Message, ServerName);
             w.Done(m.Type == 3 ? (byte)0xFE : (byte)0xFD, TokenWriter.DoneError, 0, 0);
         }
-        _tds.Write(4, w.ToArray());
     }
 
     void ResetSession(TokenWriter w)
@@ -217,12 +273,12 @@ sealed partial class Session
             CloseConnection();
             if (!Server.Exists(CurrentDb))
                 throw new SqlError(4060, $"Cannot open database \"{CurrentDb}\" requested by the login. The login failed.");
-            var c = new SqliteConnection($"Data Source={Server.PathOf(CurrentDb)};Mode=ReadWrite;Pooling=False;Default Timeout=30");
+            var c = new SqliteConnection($"Data Source={Server.PathOf(CurrentDb)};Mode=ReadWrite;Pooling=False;Default Timeout=20");
             c.Open();
             Functions.Register(c);
             using (var cmd = c.CreateCommand())
             {
-                cmd.CommandText = "PRAGMA busy_timeout = 30000; PRAGMA case_sensitive_like = OFF;";
+                cmd.CommandText = "PRAGMA busy_timeout = 20000; PRAGMA case_sensitive_like = OFF;";
                 cmd.ExecuteNonQuery();
             }
             _conn = c;

@@ -228,6 +228,7 @@ sealed class Parser
         var first = condition ? "" : cur[0].Upper;
         var prev = cur[^1];
         string p = prev.Kind == TokKind.Word ? prev.Upper : prev.Text;
+        if (first == "WITH" && tok.Upper is "SELECT" or "INSERT" or "UPDATE" or "DELETE") return false; // WITH cte AS (...) SELECT
         switch (tok.Upper)
         {
             case "SELECT":
