@@ -117,7 +117,7 @@ sealed partial class Session
             });
             return false;
         }
-        LoginDb = CurrentDb = CanonicalName(db);
+        LoginDb = CurrentDb = db;
         if (packetSize < 512 || packetSize > 32767) packetSize = 4096;
         Reply(w =>
         {
@@ -132,8 +132,6 @@ sealed partial class Session
         _tds.PacketSize = packetSize;
         return true;
     }
-
-    public string CanonicalName(string db) => db;
 
     // ---- attention: a request that runs long is watched for the client's attention (cancel or
     // timeout), which interrupts SQLite and is acknowledged with DONE_ATTN ----
