@@ -285,8 +285,26 @@ sealed partial class Session
         }
     }
 
+    readonly HashSet<string> _attached = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+
+    // Another database named as db.dbo.object is attached to this connection under its own name.
+    public string Attach(string db)
+    {
+        if (_attached.Contains(db)) return db.ToLowerInvariant();
+        if (!Server.Exists(db)) throw new SqlError(911, $"Database '{db}' does not exist. Make sure that the name is entered correctly.");
+        using (var cmd = Connection.CreateCommand())
+        {
+            cmd.CommandText = "ATTACH DATABASE @path AS \"" + db.ToLowerInvariant().Replace("\"", "\"\"") + "\"";
+            cmd.Parameters.AddWithValue("@path", Server.PathOf(db));
+            cmd.ExecuteNonQuery();
+        }
+        _attached.Add(db);
+        return db.ToLowerInvariant();
+    }
+
     public void CloseConnection()
     {
+        _attached.Clear();
         if (_conn == null) return;
         try { _conn.Close(); _conn.Dispose(); } catch { }
         _conn = null;
@@ -298,7 +316,7 @@ sealed partial class Session
         if (!Monitor.TryEnter(_sync, 5000)) return;
         try
         {
-            if (_connDb != null && _connDb.Equals(db, StringComparison.OrdinalIgnoreCase))
+            if (_connDb != null && (_connDb.Equals(db, StringComparison.OrdinalIgnoreCase) || _attached.Contains(db)))
             {
                 if (InTran) TryExec("ROLLBACK");
                 InTran = false;

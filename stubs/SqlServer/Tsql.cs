@@ -393,16 +393,22 @@ sealed class Translator
         for (int k = 0; k + 2 < t.Count; k++)
         {
             if (!t[k].IsName || !(t[k + 1].IsOp(".")) || k > 0 && t[k - 1].IsOp(".")) continue;
-            // db.schema.object or db..object
-            if (k + 4 < t.Count && t[k + 2].IsName && t[k + 3].IsOp(".") && t[k + 4].IsName &&
-                (t[k + 2].Text.Equals("dbo", StringComparison.OrdinalIgnoreCase)) && _s.Server.Exists(t[k].Text))
+            // db.dbo.object or db..object: the current database's object, or one of another database attached to the connection
+            int objAt = -1;
+            if (k + 4 < t.Count && t[k + 2].Is("dbo") && t[k + 3].IsOp(".") && t[k + 4].IsName) objAt = k + 4;
+            else if (t[k + 2].IsOp(".") && k + 3 < t.Count && t[k + 3].IsName) objAt = k + 3;
+            if (objAt > 0)
             {
-                t.RemoveRange(k, 4);
-                continue;
-            }
-            if (t[k + 2].IsOp(".") && k + 3 < t.Count && t[k + 3].IsName)
-            {
-                t.RemoveRange(k, 3);
+                var db = t[k].Text;
+                var obj = t[objAt];
+                var repl = new List<Tok>();
+                if (!db.Equals(_s.CurrentDb, StringComparison.OrdinalIgnoreCase))
+                {
+                    repl.Add(new Tok(TokKind.QId, _s.Attach(db)));
+                    repl.Add(Tok.O("."));
+                }
+                repl.Add(obj);
+                t.Splice(k, objAt - k + 1, repl);
                 continue;
             }
             if (!t[k + 2].IsName) continue;
