@@ -553,41 +553,110 @@ sealed class Executor
 
     void Query(string sql)
     {
-        using var cmd = Command(sql);
-        using var rd = cmd.ExecuteReader();
-        bool any = false;
-        do
+        var sets = new List<(string[] names, string[] decl, List<object[]> rows)>();
+        int affected;
+        using (var cmd = Command(sql))
+        using (var rd = cmd.ExecuteReader())
         {
-            if (rd.FieldCount == 0) continue;
-            any = true;
-            var decl = new string[rd.FieldCount];
-            for (int i = 0; i < rd.FieldCount; i++)
+            do
             {
-                try { decl[i] = rd.GetDataTypeName(i); } catch { decl[i] = null; }
-            }
-            var rows = new List<object[]>();
-            while (rd.Read())
-            {
-                var v = new object[rd.FieldCount];
-                rd.GetValues(v);
-                rows.Add(v);
-            }
+                if (rd.FieldCount == 0) continue;
+                var decl = new string[rd.FieldCount];
+                var names = new string[rd.FieldCount];
+                for (int i = 0; i < rd.FieldCount; i++)
+                {
+                    try { decl[i] = rd.GetDataTypeName(i); } catch { decl[i] = null; }
+                    names[i] = rd.GetName(i);
+                }
+                var rows = new List<object[]>();
+                while (rd.Read())
+                {
+                    var v = new object[rd.FieldCount];
+                    rd.GetValues(v);
+                    rows.Add(v);
+                }
+                sets.Add((names, decl, rows));
+            } while (rd.NextResult());
+            affected = rd.RecordsAffected;
+        }
+        foreach (var (names, decl, rows) in sets)
+        {
+            if (decl.Any(d => d is null or "INTEGER" or "REAL" or "TEXT" or "BLOB")) ExpressionTypes(sql, decl);
             var cols = new List<Column>();
-            for (int i = 0; i < rd.FieldCount; i++)
+            for (int i = 0; i < names.Length; i++)
             {
-                var n = rd.GetName(i);
+                var n = names[i];
                 if (!Regex.IsMatch(n, @"^[A-Za-z_#][\w#$]*$") || n.Equals("NULL", StringComparison.OrdinalIgnoreCase)) n = ""; // unnamed expression, as SQL Server leaves it
                 cols.Add(new Column { Name = n, Kind = Values.KindOf(decl[i], rows, i) });
             }
             _w.ColMetadata(cols);
             foreach (var r in rows) _w.Row(cols, r);
             Done(TokenWriter.DoneCount, 0xC1, rows.Count);
-        } while (rd.NextResult());
-        if (any) return;
+        }
+        if (sets.Count > 0) return;
         var first = sql.TrimStart().Split(' ', 2)[0].ToUpperInvariant();
         ushort cur = first switch { "INSERT" => 0xC3, "DELETE" => 0xC4, "UPDATE" => 0xC5, _ => 0 };
-        if (cur != 0) Done(TokenWriter.DoneCount, cur, rd.RecordsAffected);
+        if (cur != 0) Done(TokenWriter.DoneCount, cur, affected);
         else Done(0);
+    }
+
+    // SQL Server's type precedence, highest first, by family of declared type.
+    static readonly string[][] Precedence =
+    {
+        new[] { "datetime", "datetime2", "smalldatetime", "date" }, new[] { "float" }, new[] { "real" },
+        new[] { "decimal", "numeric", "money", "smallmoney" }, new[] { "bigint" }, new[] { "int", "integer" },
+        new[] { "smallint" }, new[] { "tinyint" }, new[] { "bit" }, new[] { "uniqueidentifier" },
+    };
+
+    static readonly Regex NoInference = new Regex(@"^(count|tsql_len|length|tsql_datediff|tsql_datepart|tsql_charindex|instr|tsql_isnumeric|case)$", RegexOptions.IgnoreCase);
+
+    // An expression column takes the type of the columns it is computed from (SUM of money is
+    // money, ISNULL of a bit is a bit), by SQL Server's precedence; the values must still fit it.
+    void ExpressionTypes(string sql, string[] decl)
+    {
+        var t = Lexer.Lex(sql);
+        int sel = 0;
+        if (t.Count == 0 || !t[0].Is("SELECT")) return;
+        int start = sel + 1;
+        if (start < t.Count && (t[start].Is("DISTINCT") || t[start].Is("ALL"))) start++;
+        int d = 0, end = start;
+        for (; end < t.Count; end++)
+        {
+            if (t[end].IsOp("(")) d++;
+            else if (t[end].IsOp(")")) d--;
+            else if (d == 0 && (t[end].Is("FROM") || t[end].Is("LIMIT") || t[end].Is("ORDER") || t[end].Is("UNION"))) break;
+        }
+        var items = Translator.Split(t, start, end);
+        if (items.Count != decl.Length || items.Any(i => i.Count == 0 || i[^1].IsOp("*"))) return;
+        var tables = new HashSet<string>(t.Where(x => x.IsName).Select(x => x.Text), StringComparer.OrdinalIgnoreCase);
+        var types = new Dictionary<string, HashSet<string>>(StringComparer.OrdinalIgnoreCase);
+        using (var cmd = Command("SELECT m.name, p.name, p.type FROM sqlite_master m JOIN pragma_table_info(m.name) p WHERE m.type IN ('table', 'view')"))
+        using (var rd = cmd.ExecuteReader())
+            while (rd.Read())
+            {
+                if (!tables.Contains(rd.GetString(0))) continue;
+                var ty = rd.GetString(2).ToLowerInvariant();
+                if (ty.Contains('(')) ty = ty.Substring(0, ty.IndexOf('('));
+                if (!types.TryGetValue(rd.GetString(1), out var set)) types[rd.GetString(1)] = set = new HashSet<string>();
+                set.Add(ty.Trim());
+            }
+        for (int i = 0; i < decl.Length; i++)
+        {
+            if (decl[i] is not (null or "INTEGER" or "REAL" or "TEXT" or "BLOB")) continue;
+            var item = items[i];
+            int asAt = item.FindLastIndex(x => x.Is("AS"));
+            if (asAt > 0) item = item.Take(asAt).ToList();
+            if (item.Count < 2) continue;
+            if (item.Any(x => x.Kind == TokKind.Word && NoInference.IsMatch(x.Text))) continue;
+            var refs = new HashSet<string>();
+            for (int k = 0; k < item.Count; k++)
+            {
+                if (!item[k].IsName || (k + 1 < item.Count && (item[k + 1].IsOp("(") || item[k + 1].IsOp(".")))) continue;
+                if (types.TryGetValue(item[k].Text, out var set)) refs.UnionWith(set);
+            }
+            foreach (var family in Precedence)
+                if (family.Any(refs.Contains)) { decl[i] = family[0] == "int" ? "int" : family.First(refs.Contains); break; }
+        }
     }
 }
 
