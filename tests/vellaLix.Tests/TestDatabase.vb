@@ -3,6 +3,9 @@ Imports System.Text.RegularExpressions
 Imports CalteBex
 Imports DevExpress.Xpo
 
+' The tests share the registry and the database server, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Points the registry values that CalteBex.Config reads at the SQL Server stand-in on this machine
 ' (stubs/SqlServer/start.sh) and makes a test database from the schema script shipped with CalteBex,
 ' with the first user that a new system has.
