@@ -13,6 +13,14 @@ Public Class DataTests
         PermissionsManager.CurrentUser = Nothing
     End Sub
 
+    ' Runs one of the scripts shipped beside vellaLix.Data (GO separates batches).
+    Private Shared Sub ApplyScript(uow As Session, fileName As String)
+        Dim scriptFile = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), fileName)
+        For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(scriptFile), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+            If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+        Next
+    End Sub
+
     Private Shared Function NewClient(uow As UnitOfWork, first As String, last As String) As Client
         Return New Client(uow) With {.FirstName = first, .LastName = last, .ClientEntryTypeID = CEntryType.CurrentClient}
     End Function
@@ -97,11 +105,8 @@ Public Class DataTests
             id = c.ClientGUID
             uow.CommitChanges()
         End Using
-        Dim scriptFile = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
         Using uow As New UOWBPA(XpoDefault.DataLayer)
-            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(scriptFile), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
-                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
-            Next
+            ApplyScript(uow, "Views.sql")
             ' As AppointmentBookPresenter reads it.
             Dim rows = uow.GetObjectsFromQuery(Of vwOutstandingBalance)("SELECT * FROM vwOutstandingBalance")
             Assert.Equal(50D, rows.Single(Function(r) r.ClientGUID = id).Outstanding)
@@ -112,9 +117,10 @@ Public Class DataTests
     Public Sub HasPermissionAnswersFromTheUsersRole()
         UseNewDatabase("vellaLixTestDataPermission")
         Using uow As New UOWBPA(XpoDefault.DataLayer)
+            ApplyScript(uow, "Permissions.sql")
             Dim reception As New Role(uow) With {.Role = "Reception"}
-            Dim refunds As New Permissions(uow) With {.ID = Permission.CanIssueRefunds, .PermissionName = "Issue refunds"}
-            Dim invoices As New Permissions(uow) With {.ID = Permission.EditInvoices, .PermissionName = "Edit invoices"}
+            Dim refunds = uow.GetObjectByKey(Of Permissions)(CInt(Permission.CanIssueRefunds))
+            Dim invoices = uow.GetObjectByKey(Of Permissions)(CInt(Permission.EditInvoices))
             reception.RolePermissions.Add(New RolePermissions(uow) With {.Permissions = refunds, .Permitted = True})
             reception.RolePermissions.Add(New RolePermissions(uow) With {.Permissions = invoices, .Permitted = False})
             uow.CommitChanges()
