@@ -13,6 +13,7 @@ Public Class SqlServerTests
     <Fact>
     Public Sub NewDatabaseHasTheDefaultUserWithItsRole()
         TestDatabase.CreateDatabase("vellaLixTestFirstUser")
+        TestDatabase.CreateFirstUser()
         Using aCommand = Config.getDBCommand()
             aCommand.CommandText = "select u.UserFirstName + ' ' + u.UserLastName from Users u inner join Role r on r.RoleID = u.RoleID where u.UserID = 1"
             aCommand.Connection.Open()

@@ -3,6 +3,9 @@ Imports System.Text.RegularExpressions
 Imports CalteBex
 Imports DevExpress.Xpo
 
+' The tests share the registry and the database server, so they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Points the registry values that CalteBex.Config reads at the SQL Server stand-in on this machine
 ' (stubs/SqlServer/start.sh) and makes a test database from the schema script shipped with CalteBex,
 ' with the first user that a new system has.
@@ -36,8 +39,11 @@ Public Module TestDatabase
                 End If
             Next
         End Using
-        ' The data layer as MyApplication.SetXPODefaults sets it, and the user that LoginForm takes
-        ' for a system nobody has registered on yet (UserID 1, "Default User"), with a role.
+    End Sub
+
+    ' The data layer as MyApplication.SetXPODefaults sets it, and the user that LoginForm takes for
+    ' a system nobody has registered on yet (UserID 1, "Default User"), with a role.
+    Public Sub CreateFirstUser()
         XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DB.AutoCreateOption.SchemaOnly)
         Dim uow As New UnitOfWork(XpoDefault.DataLayer)
         Dim firstRole As New vellaLix.Data.Role(uow) With {.Role = "Administrator"}
