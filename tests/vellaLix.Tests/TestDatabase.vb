@@ -39,8 +39,11 @@ Public Module TestDatabase
                 End If
             Next
         End Using
-        ' The data layer as MyApplication.SetXPODefaults sets it, and the user that LoginForm takes
-        ' for a system nobody has registered on yet (UserID 1, "Default User"), with a role.
+    End Sub
+
+    ' The data layer as MyApplication.SetXPODefaults sets it, and the user that LoginForm takes for
+    ' a system nobody has registered on yet (UserID 1, "Default User"), with a role.
+    Public Sub CreateFirstUser()
         XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DB.AutoCreateOption.SchemaOnly)
         Dim uow As New UnitOfWork(XpoDefault.DataLayer)
         Dim firstRole As New vellaLix.Data.Role(uow) With {.Role = "Administrator"}
