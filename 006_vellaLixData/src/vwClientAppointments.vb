@@ -5,21 +5,11 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' Appointments with practitioner and item names, for a client's appointment list.
+    ''' Appointments with practitioner and item names, for a client's appointment list. The column order is the one ConsultationOutput reads: 1 the appointment, 2 its start, 7 the item's description.
     ''' </summary>
     <Persistent("vwClientAppointments")>
     Partial Public Class vwClientAppointments
         Inherits MPBaseObject
-        Private fAppointmentGUID As Guid
-        <Key(False)>
-        Public Property AppointmentGUID() As Guid
-            Get
-                Return fAppointmentGUID
-            End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("AppointmentGUID", fAppointmentGUID, value)
-            End Set
-        End Property
         Private fClientGUID As Guid
         Public Property ClientGUID() As Guid
             Get
@@ -29,13 +19,14 @@ Namespace vellaLix.Data
                 SetPropertyValue("ClientGUID", fClientGUID, value)
             End Set
         End Property
-        Private fAppointmentDate As DateTime
-        Public Property AppointmentDate() As DateTime
+        Private fAppointmentGUID As Guid
+        <Key(False)>
+        Public Property AppointmentGUID() As Guid
             Get
-                Return fAppointmentDate
+                Return fAppointmentGUID
             End Get
-            Set(ByVal value As DateTime)
-                SetPropertyValue("AppointmentDate", fAppointmentDate, value)
+            Set(ByVal value As Guid)
+                SetPropertyValue("AppointmentGUID", fAppointmentGUID, value)
             End Set
         End Property
         Private fAppointmentStartTime As DateTime
@@ -54,6 +45,15 @@ Namespace vellaLix.Data
             End Get
             Set(ByVal value As DateTime)
                 SetPropertyValue("AppointmentEndTime", fAppointmentEndTime, value)
+            End Set
+        End Property
+        Private fAppointmentDate As DateTime
+        Public Property AppointmentDate() As DateTime
+            Get
+                Return fAppointmentDate
+            End Get
+            Set(ByVal value As DateTime)
+                SetPropertyValue("AppointmentDate", fAppointmentDate, value)
             End Set
         End Property
         Private fPractitionerID As Integer
@@ -104,10 +104,11 @@ Namespace vellaLix.Data
             MyBase.AfterConstruction()
         End Sub
         ''' <summary>
-        ''' The rows selected by the caller's WHERE clause (the view is aliased TM1).
+        ''' The rows selected by the caller's WHERE clause (the view is aliased TM1), in the caller's
+        ''' order.
         ''' </summary>
-        Public Shared Function GetSelectedData(ByVal whereClause As String) As SelectedData
-            Return ViewData.Data(GetType(vwClientAppointments), whereClause)
+        Public Shared Function GetSelectedData(ByVal whereClause As String, ByVal orderBy As String) As SelectedData
+            Return ViewData.Data(GetType(vwClientAppointments), whereClause & " " & orderBy)
         End Function
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -118,11 +119,11 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const AppointmentGUIDFieldName As String = "AppointmentGUID"
             Public Const ClientGUIDFieldName As String = "ClientGUID"
-            Public Const AppointmentDateFieldName As String = "AppointmentDate"
+            Public Const AppointmentGUIDFieldName As String = "AppointmentGUID"
             Public Const AppointmentStartTimeFieldName As String = "AppointmentStartTime"
             Public Const AppointmentEndTimeFieldName As String = "AppointmentEndTime"
+            Public Const AppointmentDateFieldName As String = "AppointmentDate"
             Public Const PractitionerIDFieldName As String = "PractitionerID"
             Public Const UserFirstLastNameFieldName As String = "UserFirstLastName"
             Public Const ItemDescriptionFieldName As String = "ItemDescription"
@@ -133,19 +134,14 @@ Namespace vellaLix.Data
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property AppointmentGUID() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(AppointmentGUIDFieldName))
-                End Get
-            End Property
             Public ReadOnly Property ClientGUID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property AppointmentDate() As OperandProperty
+            Public ReadOnly Property AppointmentGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AppointmentDateFieldName))
+                    Return New OperandProperty(GetNestedName(AppointmentGUIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property AppointmentStartTime() As OperandProperty
@@ -156,6 +152,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property AppointmentEndTime() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(AppointmentEndTimeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property AppointmentDate() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(AppointmentDateFieldName))
                 End Get
             End Property
             Public ReadOnly Property PractitionerID() As OperandProperty
