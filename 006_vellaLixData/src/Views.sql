@@ -9,9 +9,9 @@ FROM Users u
 GO
 
 CREATE VIEW [dbo].[vwAvailableCalendars] AS
-SELECT cv.UserCalendarViewGUID, cv.UserID, cv.PractitionerID,
-	ISNULL(p.UserFirstName, '') + ' ' + ISNULL(p.UserLastName, '') AS UserFirstLastName,
-	cv.CalendarBackColour, cv.ShowCalendar
+SELECT cv.UserCalendarViewGUID, cv.UserID, cv.PractitionerID AS CalendarVisibilityPractitionerID,
+	ISNULL(p.UserFirstName, '') + ' ' + ISNULL(p.UserLastName, '') AS CalendarPractitionerFullName,
+	cv.CalendarBackColour, cv.ShowCalendar, cv.CalendarOrder
 FROM CalendarVisibility cv INNER JOIN Users p ON p.UserID = cv.PractitionerID
 WHERE p.UserEnabled = 1
 GO
@@ -106,14 +106,12 @@ FROM EFTPOSData e LEFT OUTER JOIN Client c ON c.ClientGUID = e.ClientGUID
 GO
 
 CREATE VIEW [dbo].[vwPaymentPrint_PayOnly] AS
-SELECT glp.GeneralLedgerPaymentGUID, pay.GLGUID, pay.GLID, pay.GLTransactionDateTime, pay.GLAmount, glp.AmountPaid,
-	inv.GLGUID AS InvoiceGLGUID, inv.GLID AS InvoiceGLID, pay.ClientGUID,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName, pt.PaymentType
-FROM GeneralLedgerPayment glp
-	INNER JOIN GeneralLedger pay ON pay.GLGUID = glp.GLGUID
-	LEFT OUTER JOIN GeneralLedger inv ON inv.GLGUID = glp.GLPaymentForGLGUID
+SELECT pay.GLGUID, pay.GLID, pay.GLTransactionDateTime, pay.GLAmount, pay.GLEntryCreatedBy, pay.GLPaymentTypeGUID, pt.PaymentType,
+	pay.ClientGUID, c.FirstName, c.LastName
+FROM GeneralLedger pay
 	LEFT OUTER JOIN Client c ON c.ClientGUID = pay.ClientGUID
 	LEFT OUTER JOIN PaymentTypes pt ON pt.PaymentTypeGUID = pay.GLPaymentTypeGUID
+WHERE pay.GLTransactionTypeID = 1
 GO
 
 CREATE VIEW [dbo].[vwAccountItems] AS

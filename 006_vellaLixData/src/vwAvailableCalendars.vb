@@ -5,7 +5,7 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' The practitioners' calendars each user has chosen to see (CalendarVisibility with the practitioner's name).
+    ''' The practitioners' calendars each user has chosen to see (CalendarVisibility with the practitioner's name), as the appointment book's resources read them.
     ''' </summary>
     <Persistent("vwAvailableCalendars")>
     Partial Public Class vwAvailableCalendars
@@ -29,23 +29,23 @@ Namespace vellaLix.Data
                 SetPropertyValue("UserID", fUserID, value)
             End Set
         End Property
-        Private fPractitionerID As Integer
-        Public Property PractitionerID() As Integer
+        Private fCalendarVisibilityPractitionerID As Integer
+        Public Property CalendarVisibilityPractitionerID() As Integer
             Get
-                Return fPractitionerID
+                Return fCalendarVisibilityPractitionerID
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("PractitionerID", fPractitionerID, value)
+                SetPropertyValue("CalendarVisibilityPractitionerID", fCalendarVisibilityPractitionerID, value)
             End Set
         End Property
-        Private fUserFirstLastName As String
+        Private fCalendarPractitionerFullName As String
         <Size(200)>
-        Public Property UserFirstLastName() As String
+        Public Property CalendarPractitionerFullName() As String
             Get
-                Return fUserFirstLastName
+                Return fCalendarPractitionerFullName
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("UserFirstLastName", fUserFirstLastName, value)
+                SetPropertyValue("CalendarPractitionerFullName", fCalendarPractitionerFullName, value)
             End Set
         End Property
         Private fCalendarBackColour As Integer
@@ -66,6 +66,15 @@ Namespace vellaLix.Data
                 SetPropertyValue("ShowCalendar", fShowCalendar, value)
             End Set
         End Property
+        Private fCalendarOrder As Integer
+        Public Property CalendarOrder() As Integer
+            Get
+                Return fCalendarOrder
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("CalendarOrder", fCalendarOrder, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub
@@ -76,10 +85,10 @@ Namespace vellaLix.Data
             MyBase.AfterConstruction()
         End Sub
         ''' <summary>
-        ''' The calendars the user shows, sorted by practitioner name.
+        ''' The calendars the user shows, in the user's calendar order.
         ''' </summary>
         Public Shared Function GetList(ByVal userID As Integer) As XPView
-            Return ViewData.View(GetType(vwAvailableCalendars), CriteriaOperator.Parse("[UserID] = ? And [ShowCalendar] = True", userID), "UserFirstLastName")
+            Return ViewData.View(GetType(vwAvailableCalendars), CriteriaOperator.Parse("[UserID] = ? And [ShowCalendar] = True", userID), "CalendarOrder")
         End Function
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -92,10 +101,11 @@ Namespace vellaLix.Data
             Inherits MPBaseObject.FieldsClass
             Public Const UserCalendarViewGUIDFieldName As String = "UserCalendarViewGUID"
             Public Const UserIDFieldName As String = "UserID"
-            Public Const PractitionerIDFieldName As String = "PractitionerID"
-            Public Const UserFirstLastNameFieldName As String = "UserFirstLastName"
+            Public Const CalendarVisibilityPractitionerIDFieldName As String = "CalendarVisibilityPractitionerID"
+            Public Const CalendarPractitionerFullNameFieldName As String = "CalendarPractitionerFullName"
             Public Const CalendarBackColourFieldName As String = "CalendarBackColour"
             Public Const ShowCalendarFieldName As String = "ShowCalendar"
+            Public Const CalendarOrderFieldName As String = "CalendarOrder"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -112,14 +122,14 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(UserIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property PractitionerID() As OperandProperty
+            Public ReadOnly Property CalendarVisibilityPractitionerID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(PractitionerIDFieldName))
+                    Return New OperandProperty(GetNestedName(CalendarVisibilityPractitionerIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property UserFirstLastName() As OperandProperty
+            Public ReadOnly Property CalendarPractitionerFullName() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(UserFirstLastNameFieldName))
+                    Return New OperandProperty(GetNestedName(CalendarPractitionerFullNameFieldName))
                 End Get
             End Property
             Public ReadOnly Property CalendarBackColour() As OperandProperty
@@ -130,6 +140,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property ShowCalendar() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ShowCalendarFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property CalendarOrder() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(CalendarOrderFieldName))
                 End Get
             End Property
         End Class

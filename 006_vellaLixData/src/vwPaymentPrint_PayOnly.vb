@@ -5,22 +5,13 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' A payment's allocations to invoices, for printing the payment receipt.
+    ''' One payment (a ledger entry) with its client and payment type, for printing the payment receipt.
     ''' </summary>
     <Persistent("vwPaymentPrint_PayOnly")>
     Partial Public Class vwPaymentPrint_PayOnly
         Inherits MPBaseObject
-        Private fGeneralLedgerPaymentGUID As Guid
-        <Key(False)>
-        Public Property GeneralLedgerPaymentGUID() As Guid
-            Get
-                Return fGeneralLedgerPaymentGUID
-            End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("GeneralLedgerPaymentGUID", fGeneralLedgerPaymentGUID, value)
-            End Set
-        End Property
         Private fGLGUID As Guid
+        <Key(False)>
         Public Property GLGUID() As Guid
             Get
                 Return fGLGUID
@@ -56,31 +47,32 @@ Namespace vellaLix.Data
                 SetPropertyValue("GLAmount", fGLAmount, value)
             End Set
         End Property
-        Private fAmountPaid As Decimal
-        Public Property AmountPaid() As Decimal
+        Private fGLEntryCreatedBy As Integer
+        Public Property GLEntryCreatedBy() As Integer
             Get
-                Return fAmountPaid
-            End Get
-            Set(ByVal value As Decimal)
-                SetPropertyValue("AmountPaid", fAmountPaid, value)
-            End Set
-        End Property
-        Private fInvoiceGLGUID As Guid
-        Public Property InvoiceGLGUID() As Guid
-            Get
-                Return fInvoiceGLGUID
-            End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("InvoiceGLGUID", fInvoiceGLGUID, value)
-            End Set
-        End Property
-        Private fInvoiceGLID As Integer
-        Public Property InvoiceGLID() As Integer
-            Get
-                Return fInvoiceGLID
+                Return fGLEntryCreatedBy
             End Get
             Set(ByVal value As Integer)
-                SetPropertyValue("InvoiceGLID", fInvoiceGLID, value)
+                SetPropertyValue("GLEntryCreatedBy", fGLEntryCreatedBy, value)
+            End Set
+        End Property
+        Private fGLPaymentTypeGUID As Guid
+        Public Property GLPaymentTypeGUID() As Guid
+            Get
+                Return fGLPaymentTypeGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("GLPaymentTypeGUID", fGLPaymentTypeGUID, value)
+            End Set
+        End Property
+        Private fPaymentType As String
+        <Size(50)>
+        Public Property PaymentType() As String
+            Get
+                Return fPaymentType
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("PaymentType", fPaymentType, value)
             End Set
         End Property
         Private fClientGUID As Guid
@@ -92,24 +84,24 @@ Namespace vellaLix.Data
                 SetPropertyValue("ClientGUID", fClientGUID, value)
             End Set
         End Property
-        Private fClientFirstLastName As String
-        <Size(200)>
-        Public Property ClientFirstLastName() As String
+        Private fFirstName As String
+        <Size(100)>
+        Public Property FirstName() As String
             Get
-                Return fClientFirstLastName
+                Return fFirstName
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("ClientFirstLastName", fClientFirstLastName, value)
+                SetPropertyValue("FirstName", fFirstName, value)
             End Set
         End Property
-        Private fPaymentType As String
-        <Size(50)>
-        Public Property PaymentType() As String
+        Private fLastName As String
+        <Size(100)>
+        Public Property LastName() As String
             Get
-                Return fPaymentType
+                Return fLastName
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("PaymentType", fPaymentType, value)
+                SetPropertyValue("LastName", fLastName, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -136,28 +128,22 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const GeneralLedgerPaymentGUIDFieldName As String = "GeneralLedgerPaymentGUID"
             Public Const GLGUIDFieldName As String = "GLGUID"
             Public Const GLIDFieldName As String = "GLID"
             Public Const GLTransactionDateTimeFieldName As String = "GLTransactionDateTime"
             Public Const GLAmountFieldName As String = "GLAmount"
-            Public Const AmountPaidFieldName As String = "AmountPaid"
-            Public Const InvoiceGLGUIDFieldName As String = "InvoiceGLGUID"
-            Public Const InvoiceGLIDFieldName As String = "InvoiceGLID"
-            Public Const ClientGUIDFieldName As String = "ClientGUID"
-            Public Const ClientFirstLastNameFieldName As String = "ClientFirstLastName"
+            Public Const GLEntryCreatedByFieldName As String = "GLEntryCreatedBy"
+            Public Const GLPaymentTypeGUIDFieldName As String = "GLPaymentTypeGUID"
             Public Const PaymentTypeFieldName As String = "PaymentType"
+            Public Const ClientGUIDFieldName As String = "ClientGUID"
+            Public Const FirstNameFieldName As String = "FirstName"
+            Public Const LastNameFieldName As String = "LastName"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property GeneralLedgerPaymentGUID() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(GeneralLedgerPaymentGUIDFieldName))
-                End Get
-            End Property
             Public ReadOnly Property GLGUID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(GLGUIDFieldName))
@@ -178,19 +164,19 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(GLAmountFieldName))
                 End Get
             End Property
-            Public ReadOnly Property AmountPaid() As OperandProperty
+            Public ReadOnly Property GLEntryCreatedBy() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AmountPaidFieldName))
+                    Return New OperandProperty(GetNestedName(GLEntryCreatedByFieldName))
                 End Get
             End Property
-            Public ReadOnly Property InvoiceGLGUID() As OperandProperty
+            Public ReadOnly Property GLPaymentTypeGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(InvoiceGLGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(GLPaymentTypeGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property InvoiceGLID() As OperandProperty
+            Public ReadOnly Property PaymentType() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(InvoiceGLIDFieldName))
+                    Return New OperandProperty(GetNestedName(PaymentTypeFieldName))
                 End Get
             End Property
             Public ReadOnly Property ClientGUID() As OperandProperty
@@ -198,14 +184,14 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientFirstLastName() As OperandProperty
+            Public ReadOnly Property FirstName() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientFirstLastNameFieldName))
+                    Return New OperandProperty(GetNestedName(FirstNameFieldName))
                 End Get
             End Property
-            Public ReadOnly Property PaymentType() As OperandProperty
+            Public ReadOnly Property LastName() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(PaymentTypeFieldName))
+                    Return New OperandProperty(GetNestedName(LastNameFieldName))
                 End Get
             End Property
         End Class
