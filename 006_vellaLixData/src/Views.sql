@@ -23,9 +23,11 @@ WHERE ii.InvoiceItemAppointmentGUID IS NOT NULL
 GO
 
 CREATE VIEW [dbo].[vwThirdPartyInvoiceClients] AS
-SELECT ii.InvoiceItemGUID, ii.GLGUID, c.ClientGUID,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName, ii.InvoiceItemDescription
-FROM InvoicesItems ii INNER JOIN Client c ON c.ClientGUID = ii.InvoiceItemReferencedClientGUID
+SELECT MIN(ii.InvoiceItemGUID) AS InvoiceItemGUID, gl.GLGUID, gl.GLID, gl.ClientGUID AS ThirdPartyGUID, gl.InvoiceStatus,
+	gl.GLTransactionDateTime AS InvoiceDate, ii.InvoiceItemReferencedClientGUID
+FROM InvoicesItems ii INNER JOIN GeneralLedger gl ON gl.GLGUID = ii.GLGUID
+WHERE ii.InvoiceItemReferencedClientGUID IS NOT NULL
+GROUP BY gl.GLGUID, gl.GLID, gl.ClientGUID, gl.InvoiceStatus, gl.GLTransactionDateTime, ii.InvoiceItemReferencedClientGUID
 GO
 
 CREATE VIEW [dbo].[vwGLInvoicesItemsByReferencedGLGUID_ClientGUID] AS
@@ -52,8 +54,12 @@ FROM Email e
 GO
 
 CREATE VIEW [dbo].[vwClientEmails] AS
-SELECT e.EmailGUID, c.ClientGUID, c.FirstName, c.LastName, e.EmailAddress, c.MailingList, e.Unsubscribed
-FROM Email e INNER JOIN Client c ON c.ClientGUID = e.ClientGUID
+SELECT c.ClientGUID AS ID, c.FriendlyClientID AS ClientID,
+	(SELECT TOP 1 e.EmailAddress FROM Email e WHERE e.ClientGUID = c.ClientGUID ORDER BY e.PrimaryEmail DESC) AS Email,
+	c.FirstName, c.LastName, c.MailingList,
+	CASE WHEN EXISTS (SELECT 1 FROM Email e WHERE e.ClientGUID = c.ClientGUID AND e.Unsubscribed = 1) THEN 1 ELSE 0 END AS Unsubscribed
+FROM Client c
+WHERE EXISTS (SELECT 1 FROM Email e WHERE e.ClientGUID = c.ClientGUID)
 GO
 
 CREATE VIEW [dbo].[vwClientPhonePrint] AS

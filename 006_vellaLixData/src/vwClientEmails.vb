@@ -5,28 +5,39 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' Client email addresses with the client's mailing list choice, for the mailing list.
+    ''' Clients with an email address (the primary one first) and their mailing list choice, as the MailChimp sync reads them: ID is the client, ClientID its client ID.
     ''' </summary>
     <Persistent("vwClientEmails")>
     Partial Public Class vwClientEmails
         Inherits MPBaseObject
-        Private fEmailGUID As Guid
+        Private fID As Guid
         <Key(False)>
-        Public Property EmailGUID() As Guid
+        Public Property ID() As Guid
             Get
-                Return fEmailGUID
+                Return fID
             End Get
             Set(ByVal value As Guid)
-                SetPropertyValue("EmailGUID", fEmailGUID, value)
+                SetPropertyValue("ID", fID, value)
             End Set
         End Property
-        Private fClientGUID As Guid
-        Public Property ClientGUID() As Guid
+        Private fClientID As String
+        <Size(50)>
+        Public Property ClientID() As String
             Get
-                Return fClientGUID
+                Return fClientID
             End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("ClientGUID", fClientGUID, value)
+            Set(ByVal value As String)
+                SetPropertyValue("ClientID", fClientID, value)
+            End Set
+        End Property
+        Private fEmail As String
+        <Size(255)>
+        Public Property Email() As String
+            Get
+                Return fEmail
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("Email", fEmail, value)
             End Set
         End Property
         Private fFirstName As String
@@ -47,16 +58,6 @@ Namespace vellaLix.Data
             End Get
             Set(ByVal value As String)
                 SetPropertyValue("LastName", fLastName, value)
-            End Set
-        End Property
-        Private fEmailAddress As String
-        <Size(255)>
-        Public Property EmailAddress() As String
-            Get
-                Return fEmailAddress
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("EmailAddress", fEmailAddress, value)
             End Set
         End Property
         Private fMailingList As Boolean
@@ -87,10 +88,10 @@ Namespace vellaLix.Data
             MyBase.AfterConstruction()
         End Sub
         ''' <summary>
-        ''' The addresses of clients on the mailing list that have not unsubscribed.
+        ''' The clients on the mailing list that have not unsubscribed.
         ''' </summary>
         Public Shared Function GetClientEmails() As XPView
-            Return ViewData.View(GetType(vwClientEmails), CriteriaOperator.Parse("[MailingList] = True And [Unsubscribed] = False And Not IsNullOrEmpty([EmailAddress])"), "LastName")
+            Return ViewData.View(GetType(vwClientEmails), CriteriaOperator.Parse("[MailingList] = True And [Unsubscribed] = False And Not IsNullOrEmpty([Email])"), "LastName")
         End Function
         Public Shared Function GetClientUnSubscribed() As XPView
             Return ViewData.View(GetType(vwClientEmails), CriteriaOperator.Parse("[Unsubscribed] = True"), "LastName")
@@ -104,11 +105,11 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const EmailGUIDFieldName As String = "EmailGUID"
-            Public Const ClientGUIDFieldName As String = "ClientGUID"
+            Public Const IDFieldName As String = "ID"
+            Public Const ClientIDFieldName As String = "ClientID"
+            Public Const EmailFieldName As String = "Email"
             Public Const FirstNameFieldName As String = "FirstName"
             Public Const LastNameFieldName As String = "LastName"
-            Public Const EmailAddressFieldName As String = "EmailAddress"
             Public Const MailingListFieldName As String = "MailingList"
             Public Const UnsubscribedFieldName As String = "Unsubscribed"
             Public Sub New()
@@ -117,14 +118,19 @@ Namespace vellaLix.Data
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property EmailGUID() As OperandProperty
+            Public ReadOnly Property ID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(EmailGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(IDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientGUID() As OperandProperty
+            Public ReadOnly Property ClientID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(ClientIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Email() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(EmailFieldName))
                 End Get
             End Property
             Public ReadOnly Property FirstName() As OperandProperty
@@ -135,11 +141,6 @@ Namespace vellaLix.Data
             Public ReadOnly Property LastName() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(LastNameFieldName))
-                End Get
-            End Property
-            Public ReadOnly Property EmailAddress() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(EmailAddressFieldName))
                 End Get
             End Property
             Public ReadOnly Property MailingList() As OperandProperty

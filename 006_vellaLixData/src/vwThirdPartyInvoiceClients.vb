@@ -5,7 +5,7 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' The clients an invoice's items refer to (InvoiceItemReferencedClientGUID), for third-party invoices.
+    ''' Invoices with each client their items refer to (InvoiceItemReferencedClientGUID); ThirdPartyGUID is the invoice's own client, the third party billed.
     ''' </summary>
     <Persistent("vwThirdPartyInvoiceClients")>
     Partial Public Class vwThirdPartyInvoiceClients
@@ -29,33 +29,49 @@ Namespace vellaLix.Data
                 SetPropertyValue("GLGUID", fGLGUID, value)
             End Set
         End Property
-        Private fClientGUID As Guid
-        Public Property ClientGUID() As Guid
+        Private fGLID As Integer
+        Public Property GLID() As Integer
             Get
-                Return fClientGUID
+                Return fGLID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("GLID", fGLID, value)
+            End Set
+        End Property
+        Private fThirdPartyGUID As Guid
+        Public Property ThirdPartyGUID() As Guid
+            Get
+                Return fThirdPartyGUID
             End Get
             Set(ByVal value As Guid)
-                SetPropertyValue("ClientGUID", fClientGUID, value)
+                SetPropertyValue("ThirdPartyGUID", fThirdPartyGUID, value)
             End Set
         End Property
-        Private fClientFirstLastName As String
-        <Size(200)>
-        Public Property ClientFirstLastName() As String
+        Private fInvoiceStatus As Integer
+        Public Property InvoiceStatus() As Integer
             Get
-                Return fClientFirstLastName
+                Return fInvoiceStatus
             End Get
-            Set(ByVal value As String)
-                SetPropertyValue("ClientFirstLastName", fClientFirstLastName, value)
+            Set(ByVal value As Integer)
+                SetPropertyValue("InvoiceStatus", fInvoiceStatus, value)
             End Set
         End Property
-        Private fInvoiceItemDescription As String
-        <Size(250)>
-        Public Property InvoiceItemDescription() As String
+        Private fInvoiceDate As DateTime
+        Public Property InvoiceDate() As DateTime
             Get
-                Return fInvoiceItemDescription
+                Return fInvoiceDate
             End Get
-            Set(ByVal value As String)
-                SetPropertyValue("InvoiceItemDescription", fInvoiceItemDescription, value)
+            Set(ByVal value As DateTime)
+                SetPropertyValue("InvoiceDate", fInvoiceDate, value)
+            End Set
+        End Property
+        Private fInvoiceItemReferencedClientGUID As Guid
+        Public Property InvoiceItemReferencedClientGUID() As Guid
+            Get
+                Return fInvoiceItemReferencedClientGUID
+            End Get
+            Set(ByVal value As Guid)
+                SetPropertyValue("InvoiceItemReferencedClientGUID", fInvoiceItemReferencedClientGUID, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -67,8 +83,11 @@ Namespace vellaLix.Data
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
         End Sub
+        ''' <summary>
+        ''' The clients the invoice's items refer to, one row each.
+        ''' </summary>
         Public Shared Function GetList(ByVal glGUID As Guid) As XPView
-            Return ViewData.View(GetType(vwThirdPartyInvoiceClients), CriteriaOperator.Parse("[GLGUID] = ?", glGUID), "ClientFirstLastName")
+            Return ViewData.View(GetType(vwThirdPartyInvoiceClients), CriteriaOperator.Parse("[GLGUID] = ?", glGUID), Nothing)
         End Function
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -81,9 +100,11 @@ Namespace vellaLix.Data
             Inherits MPBaseObject.FieldsClass
             Public Const InvoiceItemGUIDFieldName As String = "InvoiceItemGUID"
             Public Const GLGUIDFieldName As String = "GLGUID"
-            Public Const ClientGUIDFieldName As String = "ClientGUID"
-            Public Const ClientFirstLastNameFieldName As String = "ClientFirstLastName"
-            Public Const InvoiceItemDescriptionFieldName As String = "InvoiceItemDescription"
+            Public Const GLIDFieldName As String = "GLID"
+            Public Const ThirdPartyGUIDFieldName As String = "ThirdPartyGUID"
+            Public Const InvoiceStatusFieldName As String = "InvoiceStatus"
+            Public Const InvoiceDateFieldName As String = "InvoiceDate"
+            Public Const InvoiceItemReferencedClientGUIDFieldName As String = "InvoiceItemReferencedClientGUID"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -100,19 +121,29 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(GLGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientGUID() As OperandProperty
+            Public ReadOnly Property GLID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(GLIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientFirstLastName() As OperandProperty
+            Public ReadOnly Property ThirdPartyGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientFirstLastNameFieldName))
+                    Return New OperandProperty(GetNestedName(ThirdPartyGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property InvoiceItemDescription() As OperandProperty
+            Public ReadOnly Property InvoiceStatus() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(InvoiceItemDescriptionFieldName))
+                    Return New OperandProperty(GetNestedName(InvoiceStatusFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property InvoiceDate() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(InvoiceDateFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property InvoiceItemReferencedClientGUID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(InvoiceItemReferencedClientGUIDFieldName))
                 End Get
             End Property
         End Class
