@@ -45,6 +45,16 @@ Namespace vellaLix.Data
         End Function
 
         ''' <summary>
+        ''' An XPDataView with the view class's columns, filled by a query of the caller whose
+        ''' columns come in the class's order (for totals over a view).
+        ''' </summary>
+        Friend Shared Function DataViewFromSql(ByVal type As Type, ByVal sql As String, ByVal ParamArray values() As Object) As XPDataView
+            Dim uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim data As SelectedData = uow.ExecuteQuery(sql, New QueryParameterCollection(values.Select(Function(v) New OperandValue(v)).ToArray()))
+            Return New XPDataView(New ReflectionDictionary(), uow.GetClassInfo(type), data)
+        End Function
+
+        ''' <summary>
         ''' A filter given as "Column = 'x'" or "WHERE Column = 'x'" (or empty) as a WHERE clause.
         ''' </summary>
         Friend Shared Function Where(ByVal filter As String) As String

@@ -97,18 +97,17 @@ WHERE cn.CNumeric20 IS NOT NULL
 GO
 
 CREATE VIEW [dbo].[vwDailyTransactionSummary] AS
-SELECT gl.GLGUID, gl.GLTransactionDateTime, gl.GLTransactionTypeID, gl.GLLocationID, pt.PaymentType, gl.GLAmount,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName
+SELECT gl.GLGUID, gl.GLTransactionDateTime, e.MerchantID, pt.PaymentType, gl.GLAmount AS Amount, ISNULL(e.Amount, 0) AS TyroAmount
 FROM GeneralLedger gl
 	LEFT OUTER JOIN PaymentTypes pt ON pt.PaymentTypeGUID = gl.GLPaymentTypeGUID
-	LEFT OUTER JOIN Client c ON c.ClientGUID = gl.ClientGUID
+	LEFT OUTER JOIN EFTPOSData e ON e.GLGUID = gl.GLGUID
+WHERE gl.GLTransactionTypeID = 1
 GO
 
 CREATE VIEW [dbo].[vwEFTPOSReconciliation] AS
-SELECT e.ID, e.TransactionDateTime, e.MerchantID, e.TerminalID, e.CardType, e.Amount, e.CashOut, e.AuthorisationCode,
-	e.ReferenceNumber, e.Result, e.GLGUID, e.ClientGUID,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName
-FROM EFTPOSData e LEFT OUTER JOIN Client c ON c.ClientGUID = e.ClientGUID
+SELECT e.ID, e.TransactionDateTime, e.MerchantID, e.TerminalID, e.TransactionType, e.Status, e.Result, e.CardType, e.Amount, e.CashOut,
+	e.AuthorisationCode, e.ReferenceNumber, e.ClientGUID, e.GLGUID, gl.GLAmount, gl.GLLocationID, gl.GLPractitionerID, gl.Reconciled
+FROM EFTPOSData e LEFT OUTER JOIN GeneralLedger gl ON gl.GLGUID = e.GLGUID
 GO
 
 CREATE VIEW [dbo].[vwPaymentPrint_PayOnly] AS
@@ -121,9 +120,10 @@ WHERE pay.GLTransactionTypeID = 1
 GO
 
 CREATE VIEW [dbo].[vwAccountItems] AS
-SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.AccountingItemCode, i.ItemSellPrice
-FROM Items i
-WHERE i.AccountingItemCode IS NOT NULL AND i.AccountingItemCode <> ''
+SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.ItemLongDescription, i.ItemSellPrice, i.SellPriceIncludesGST, i.GSTApplicable,
+	i.IsConsultationType, i.IsSaleable, a.AccountName
+FROM Items i LEFT OUTER JOIN Account a ON a.AccountGUID = i.AccountGUID
+WHERE ISNULL(i.ItemInactive, 0) = 0
 GO
 
 CREATE VIEW [dbo].[vwClientAppointments] AS

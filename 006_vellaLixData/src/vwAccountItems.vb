@@ -5,7 +5,7 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' The items that have an accounting code, for account invoices.
+    ''' The items that can be invoiced, with the name of the account each is posted to.
     ''' </summary>
     <Persistent("vwAccountItems")>
     Partial Public Class vwAccountItems
@@ -40,14 +40,14 @@ Namespace vellaLix.Data
                 SetPropertyValue("ItemDescription", fItemDescription, value)
             End Set
         End Property
-        Private fAccountingItemCode As String
-        <Size(50)>
-        Public Property AccountingItemCode() As String
+        Private fItemLongDescription As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property ItemLongDescription() As String
             Get
-                Return fAccountingItemCode
+                Return fItemLongDescription
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("AccountingItemCode", fAccountingItemCode, value)
+                SetPropertyValue("ItemLongDescription", fItemLongDescription, value)
             End Set
         End Property
         Private fItemSellPrice As Decimal
@@ -57,6 +57,52 @@ Namespace vellaLix.Data
             End Get
             Set(ByVal value As Decimal)
                 SetPropertyValue("ItemSellPrice", fItemSellPrice, value)
+            End Set
+        End Property
+        Private fSellPriceIncludesGST As Boolean
+        Public Property SellPriceIncludesGST() As Boolean
+            Get
+                Return fSellPriceIncludesGST
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("SellPriceIncludesGST", fSellPriceIncludesGST, value)
+            End Set
+        End Property
+        Private fGSTApplicable As Boolean
+        Public Property GSTApplicable() As Boolean
+            Get
+                Return fGSTApplicable
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("GSTApplicable", fGSTApplicable, value)
+            End Set
+        End Property
+        Private fIsConsultationType As Boolean
+        Public Property IsConsultationType() As Boolean
+            Get
+                Return fIsConsultationType
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsConsultationType", fIsConsultationType, value)
+            End Set
+        End Property
+        Private fIsSaleable As Boolean
+        Public Property IsSaleable() As Boolean
+            Get
+                Return fIsSaleable
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("IsSaleable", fIsSaleable, value)
+            End Set
+        End Property
+        Private fAccountName As String
+        <Size(100)>
+        Public Property AccountName() As String
+            Get
+                Return fAccountName
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("AccountName", fAccountName, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -83,8 +129,13 @@ Namespace vellaLix.Data
             Public Const ItemGUIDFieldName As String = "ItemGUID"
             Public Const ItemCodeFieldName As String = "ItemCode"
             Public Const ItemDescriptionFieldName As String = "ItemDescription"
-            Public Const AccountingItemCodeFieldName As String = "AccountingItemCode"
+            Public Const ItemLongDescriptionFieldName As String = "ItemLongDescription"
             Public Const ItemSellPriceFieldName As String = "ItemSellPrice"
+            Public Const SellPriceIncludesGSTFieldName As String = "SellPriceIncludesGST"
+            Public Const GSTApplicableFieldName As String = "GSTApplicable"
+            Public Const IsConsultationTypeFieldName As String = "IsConsultationType"
+            Public Const IsSaleableFieldName As String = "IsSaleable"
+            Public Const AccountNameFieldName As String = "AccountName"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -106,14 +157,39 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ItemDescriptionFieldName))
                 End Get
             End Property
-            Public ReadOnly Property AccountingItemCode() As OperandProperty
+            Public ReadOnly Property ItemLongDescription() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(AccountingItemCodeFieldName))
+                    Return New OperandProperty(GetNestedName(ItemLongDescriptionFieldName))
                 End Get
             End Property
             Public ReadOnly Property ItemSellPrice() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(ItemSellPriceFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property SellPriceIncludesGST() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SellPriceIncludesGSTFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property GSTApplicable() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GSTApplicableFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsConsultationType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsConsultationTypeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property IsSaleable() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(IsSaleableFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property AccountName() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(AccountNameFieldName))
                 End Get
             End Property
         End Class

@@ -5,46 +5,19 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' Ledger entries with their payment type and client, for the daily summary.
+    ''' Payments with their payment type and, for EFTPOS payments, the terminal's merchant and amount; GetData totals them per merchant and payment type.
     ''' </summary>
-    <Persistent("vwDailyTransactionSummary")>
+    <NonPersistent()>
     Partial Public Class vwDailyTransactionSummary
         Inherits MPBaseObject
-        Private fGLGUID As Guid
-        <Key(False)>
-        Public Property GLGUID() As Guid
+        Private fMerchantID As String
+        <Size(50)>
+        Public Property MerchantID() As String
             Get
-                Return fGLGUID
+                Return fMerchantID
             End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("GLGUID", fGLGUID, value)
-            End Set
-        End Property
-        Private fGLTransactionDateTime As DateTime
-        Public Property GLTransactionDateTime() As DateTime
-            Get
-                Return fGLTransactionDateTime
-            End Get
-            Set(ByVal value As DateTime)
-                SetPropertyValue("GLTransactionDateTime", fGLTransactionDateTime, value)
-            End Set
-        End Property
-        Private fGLTransactionTypeID As Integer
-        Public Property GLTransactionTypeID() As Integer
-            Get
-                Return fGLTransactionTypeID
-            End Get
-            Set(ByVal value As Integer)
-                SetPropertyValue("GLTransactionTypeID", fGLTransactionTypeID, value)
-            End Set
-        End Property
-        Private fGLLocationID As Integer
-        Public Property GLLocationID() As Integer
-            Get
-                Return fGLLocationID
-            End Get
-            Set(ByVal value As Integer)
-                SetPropertyValue("GLLocationID", fGLLocationID, value)
+            Set(ByVal value As String)
+                SetPropertyValue("MerchantID", fMerchantID, value)
             End Set
         End Property
         Private fPaymentType As String
@@ -57,23 +30,22 @@ Namespace vellaLix.Data
                 SetPropertyValue("PaymentType", fPaymentType, value)
             End Set
         End Property
-        Private fGLAmount As Decimal
-        Public Property GLAmount() As Decimal
+        Private fAmount As Decimal
+        Public Property Amount() As Decimal
             Get
-                Return fGLAmount
+                Return fAmount
             End Get
             Set(ByVal value As Decimal)
-                SetPropertyValue("GLAmount", fGLAmount, value)
+                SetPropertyValue("Amount", fAmount, value)
             End Set
         End Property
-        Private fClientFirstLastName As String
-        <Size(200)>
-        Public Property ClientFirstLastName() As String
+        Private fTyroAmount As Decimal
+        Public Property TyroAmount() As Decimal
             Get
-                Return fClientFirstLastName
+                Return fTyroAmount
             End Get
-            Set(ByVal value As String)
-                SetPropertyValue("ClientFirstLastName", fClientFirstLastName, value)
+            Set(ByVal value As Decimal)
+                SetPropertyValue("TyroAmount", fTyroAmount, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -86,10 +58,13 @@ Namespace vellaLix.Data
             MyBase.AfterConstruction()
         End Sub
         ''' <summary>
-        ''' The entries from fromDate up to (not including) toDate.
+        ''' The totals of the payments from fromDate up to (not including) toDate, per merchant and
+        ''' payment type: the ledger amount and the amount the EFTPOS terminal took.
         ''' </summary>
         Public Shared Function GetData(ByVal fromDate As Date, ByVal toDate As Date) As XPDataView
-            Return ViewData.DataView(GetType(vwDailyTransactionSummary), "WHERE GLTransactionDateTime >= @p0 AND GLTransactionDateTime < @p1 ORDER BY GLTransactionDateTime", fromDate, toDate)
+            Return ViewData.DataViewFromSql(GetType(vwDailyTransactionSummary),
+                "SELECT MerchantID, PaymentType, SUM(Amount), SUM(TyroAmount) FROM vwDailyTransactionSummary " &
+                "WHERE GLTransactionDateTime >= @p0 AND GLTransactionDateTime < @p1 GROUP BY MerchantID, PaymentType ORDER BY MerchantID, PaymentType", fromDate, toDate)
         End Function
         Private Shared _Fields As FieldsClass
         Public Shared Shadows ReadOnly Property Fields() As FieldsClass
@@ -100,37 +75,19 @@ Namespace vellaLix.Data
         End Property
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
-            Public Const GLGUIDFieldName As String = "GLGUID"
-            Public Const GLTransactionDateTimeFieldName As String = "GLTransactionDateTime"
-            Public Const GLTransactionTypeIDFieldName As String = "GLTransactionTypeID"
-            Public Const GLLocationIDFieldName As String = "GLLocationID"
+            Public Const MerchantIDFieldName As String = "MerchantID"
             Public Const PaymentTypeFieldName As String = "PaymentType"
-            Public Const GLAmountFieldName As String = "GLAmount"
-            Public Const ClientFirstLastNameFieldName As String = "ClientFirstLastName"
+            Public Const AmountFieldName As String = "Amount"
+            Public Const TyroAmountFieldName As String = "TyroAmount"
             Public Sub New()
                 MyBase.New()
             End Sub
             Public Sub New(ByVal propertyName As String)
                 MyBase.New(propertyName)
             End Sub
-            Public ReadOnly Property GLGUID() As OperandProperty
+            Public ReadOnly Property MerchantID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(GLGUIDFieldName))
-                End Get
-            End Property
-            Public ReadOnly Property GLTransactionDateTime() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(GLTransactionDateTimeFieldName))
-                End Get
-            End Property
-            Public ReadOnly Property GLTransactionTypeID() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(GLTransactionTypeIDFieldName))
-                End Get
-            End Property
-            Public ReadOnly Property GLLocationID() As OperandProperty
-                Get
-                    Return New OperandProperty(GetNestedName(GLLocationIDFieldName))
+                    Return New OperandProperty(GetNestedName(MerchantIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property PaymentType() As OperandProperty
@@ -138,14 +95,14 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(PaymentTypeFieldName))
                 End Get
             End Property
-            Public ReadOnly Property GLAmount() As OperandProperty
+            Public ReadOnly Property Amount() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(GLAmountFieldName))
+                    Return New OperandProperty(GetNestedName(AmountFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientFirstLastName() As OperandProperty
+            Public ReadOnly Property TyroAmount() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientFirstLastNameFieldName))
+                    Return New OperandProperty(GetNestedName(TyroAmountFieldName))
                 End Get
             End Property
         End Class

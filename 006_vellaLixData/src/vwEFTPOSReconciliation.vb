@@ -5,7 +5,7 @@ Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' EFTPOS transactions with the client's name, for reconciling a terminal's day.
+    ''' EFTPOS transactions with the ledger entry they paid, for reconciling a terminal's day.
     ''' </summary>
     <Persistent("vwEFTPOSReconciliation")>
     Partial Public Class vwEFTPOSReconciliation
@@ -47,6 +47,36 @@ Namespace vellaLix.Data
             End Get
             Set(ByVal value As String)
                 SetPropertyValue("TerminalID", fTerminalID, value)
+            End Set
+        End Property
+        Private fTransactionType As String
+        <Size(50)>
+        Public Property TransactionType() As String
+            Get
+                Return fTransactionType
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("TransactionType", fTransactionType, value)
+            End Set
+        End Property
+        Private fStatus As String
+        <Size(50)>
+        Public Property Status() As String
+            Get
+                Return fStatus
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("Status", fStatus, value)
+            End Set
+        End Property
+        Private fResult As String
+        <Size(50)>
+        Public Property Result() As String
+            Get
+                Return fResult
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("Result", fResult, value)
             End Set
         End Property
         Private fCardType As String
@@ -97,14 +127,13 @@ Namespace vellaLix.Data
                 SetPropertyValue("ReferenceNumber", fReferenceNumber, value)
             End Set
         End Property
-        Private fResult As String
-        <Size(50)>
-        Public Property Result() As String
+        Private fClientGUID As Guid
+        Public Property ClientGUID() As Guid
             Get
-                Return fResult
+                Return fClientGUID
             End Get
-            Set(ByVal value As String)
-                SetPropertyValue("Result", fResult, value)
+            Set(ByVal value As Guid)
+                SetPropertyValue("ClientGUID", fClientGUID, value)
             End Set
         End Property
         Private fGLGUID As Guid
@@ -116,23 +145,40 @@ Namespace vellaLix.Data
                 SetPropertyValue("GLGUID", fGLGUID, value)
             End Set
         End Property
-        Private fClientGUID As Guid
-        Public Property ClientGUID() As Guid
+        Private fGLAmount As Decimal
+        Public Property GLAmount() As Decimal
             Get
-                Return fClientGUID
+                Return fGLAmount
             End Get
-            Set(ByVal value As Guid)
-                SetPropertyValue("ClientGUID", fClientGUID, value)
+            Set(ByVal value As Decimal)
+                SetPropertyValue("GLAmount", fGLAmount, value)
             End Set
         End Property
-        Private fClientFirstLastName As String
-        <Size(200)>
-        Public Property ClientFirstLastName() As String
+        Private fGLLocationID As Integer
+        Public Property GLLocationID() As Integer
             Get
-                Return fClientFirstLastName
+                Return fGLLocationID
             End Get
-            Set(ByVal value As String)
-                SetPropertyValue("ClientFirstLastName", fClientFirstLastName, value)
+            Set(ByVal value As Integer)
+                SetPropertyValue("GLLocationID", fGLLocationID, value)
+            End Set
+        End Property
+        Private fGLPractitionerID As Integer
+        Public Property GLPractitionerID() As Integer
+            Get
+                Return fGLPractitionerID
+            End Get
+            Set(ByVal value As Integer)
+                SetPropertyValue("GLPractitionerID", fGLPractitionerID, value)
+            End Set
+        End Property
+        Private fReconciled As Boolean
+        Public Property Reconciled() As Boolean
+            Get
+                Return fReconciled
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("Reconciled", fReconciled, value)
             End Set
         End Property
         Public Sub New(ByVal session As Session)
@@ -163,15 +209,20 @@ Namespace vellaLix.Data
             Public Const TransactionDateTimeFieldName As String = "TransactionDateTime"
             Public Const MerchantIDFieldName As String = "MerchantID"
             Public Const TerminalIDFieldName As String = "TerminalID"
+            Public Const TransactionTypeFieldName As String = "TransactionType"
+            Public Const StatusFieldName As String = "Status"
+            Public Const ResultFieldName As String = "Result"
             Public Const CardTypeFieldName As String = "CardType"
             Public Const AmountFieldName As String = "Amount"
             Public Const CashOutFieldName As String = "CashOut"
             Public Const AuthorisationCodeFieldName As String = "AuthorisationCode"
             Public Const ReferenceNumberFieldName As String = "ReferenceNumber"
-            Public Const ResultFieldName As String = "Result"
-            Public Const GLGUIDFieldName As String = "GLGUID"
             Public Const ClientGUIDFieldName As String = "ClientGUID"
-            Public Const ClientFirstLastNameFieldName As String = "ClientFirstLastName"
+            Public Const GLGUIDFieldName As String = "GLGUID"
+            Public Const GLAmountFieldName As String = "GLAmount"
+            Public Const GLLocationIDFieldName As String = "GLLocationID"
+            Public Const GLPractitionerIDFieldName As String = "GLPractitionerID"
+            Public Const ReconciledFieldName As String = "Reconciled"
             Public Sub New()
                 MyBase.New()
             End Sub
@@ -196,6 +247,21 @@ Namespace vellaLix.Data
             Public ReadOnly Property TerminalID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(TerminalIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property TransactionType() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(TransactionTypeFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Status() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(StatusFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Result() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ResultFieldName))
                 End Get
             End Property
             Public ReadOnly Property CardType() As OperandProperty
@@ -223,9 +289,9 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ReferenceNumberFieldName))
                 End Get
             End Property
-            Public ReadOnly Property Result() As OperandProperty
+            Public ReadOnly Property ClientGUID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ResultFieldName))
+                    Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
                 End Get
             End Property
             Public ReadOnly Property GLGUID() As OperandProperty
@@ -233,14 +299,24 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(GLGUIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientGUID() As OperandProperty
+            Public ReadOnly Property GLAmount() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientGUIDFieldName))
+                    Return New OperandProperty(GetNestedName(GLAmountFieldName))
                 End Get
             End Property
-            Public ReadOnly Property ClientFirstLastName() As OperandProperty
+            Public ReadOnly Property GLLocationID() As OperandProperty
                 Get
-                    Return New OperandProperty(GetNestedName(ClientFirstLastNameFieldName))
+                    Return New OperandProperty(GetNestedName(GLLocationIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property GLPractitionerID() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(GLPractitionerIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Reconciled() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(ReconciledFieldName))
                 End Get
             End Property
         End Class
