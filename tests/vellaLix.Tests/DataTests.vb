@@ -69,6 +69,31 @@ Public Class DataTests
         Assert.Equal(day, Utils.GetAppointmentDate(id))
     End Sub
 
+    ' AppointmentBookView reads Changes after an edit: one entry per property, with the value
+    ' loaded and the latest one; a save clears them.
+    <Fact>
+    Public Sub ChangesKeepTheLoadedValueUntilSaved()
+        UseNewDatabase("vellaLixTestDataChanges")
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim a As New Appointments(uow) With {.PractitionerID = 1}
+            id = a.AppointmentGUID
+            uow.CommitChanges()
+        End Using
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim a = uow.GetObjectByKey(Of Appointments)(id)
+            Assert.False(a.HasChanges())
+            a.PractitionerID = 2
+            a.PractitionerID = 3
+            Dim chg = Assert.Single(a.Changes)
+            Assert.Equal("PractitionerID", chg.PropertyName)
+            Assert.Equal(1, CInt(chg.PrevValue))
+            Assert.Equal(3, CInt(chg.Value))
+            uow.CommitChanges()
+            Assert.False(a.HasChanges())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub InvoiceTotalsComeFromItemsAndPayments()
         UseNewDatabase("vellaLixTestDataInvoice")
