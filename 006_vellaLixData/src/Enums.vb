@@ -77,14 +77,23 @@ Namespace vellaLix.Data
 
     Public Class Practice
         ''' <summary>
-        ''' The kind of practice the program is set up for (MPSettings.PracticeType).
+        ''' The kind of practice the program is set up for (MPSettings.PracticeType); the numbers
+        ''' are the ones ClientView and BelteZa.ControlBase choose the practice's controls by.
         ''' </summary>
         Public Enum PracticeTypes
-            General = 0
-            PodiatrySA = 1
-            PodiatryOther = 2
-            CaseLoadAccountingMedical = 3
-            CaseLoadAccountingLegal = 4
+            GeneralPractice = 1
+            GeneralPlus = 2
+            Counselling = 3
+            WSAustralia = 5
+            MensHealth = 6
+            PodiatrySA = 7
+            PodiatryOther = 8
+            Psychology = 9
+            Radiology = 11
+            CustomWSAustralia = 12
+            CaseLoadAccountingMedical = 13
+            CaseLoadAccountingLegal = 14
+            Dentists = 15
         End Enum
     End Class
 
