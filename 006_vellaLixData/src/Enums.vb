@@ -53,14 +53,16 @@ Namespace vellaLix.Data
     End Class
 
     ''' <summary>
-    ''' Client entry types (Client.ClientEntryTypeID): a current client, a prospect, a third party
-    ''' that invoices can be billed to, and an archived client.
+    ''' Client entry types (Client.ClientEntryTypeID) as the screens set and filter them: a
+    ''' current client, a third party that invoices are billed to, a WorkCover client, a deleted
+    ''' (archived) client and a claimant of a patient (ClaimantDetails).
     ''' </summary>
     Public Enum CEntryType
         CurrentClient = 1
-        Prospect = 2
-        ThirdParty = 3
-        Archived = 4
+        ThirdParty = 2
+        WorkCover = 3
+        Archived = 5
+        Claimant = 7
     End Enum
 
     ''' <summary>
@@ -69,9 +71,10 @@ Namespace vellaLix.Data
     Public Class clsEnums
         Public Enum ClientEntryType
             CurrentClient = CEntryType.CurrentClient
-            Prospect = CEntryType.Prospect
             ThirdParty = CEntryType.ThirdParty
+            WorkCover = CEntryType.WorkCover
             Archived = CEntryType.Archived
+            Claimant = CEntryType.Claimant
         End Enum
     End Class
 

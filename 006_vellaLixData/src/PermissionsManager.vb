@@ -112,9 +112,9 @@ Namespace vellaLix.Data
         ''' The clients the current user may see (see UserVisibleClientList.GetList for the
         ''' arguments).
         ''' </summary>
-        Public Shared Function ClientList(ByVal includeArchived As Boolean, ByVal includeProspects As Boolean, ByVal includeThirdParty As Boolean,
+        Public Shared Function ClientList(ByVal includeArchived As Boolean, ByVal includeClaimants As Boolean, ByVal includeThirdParty As Boolean,
                                           ByVal includeAllUsersClients As Boolean, ByVal redFlagOnly As Boolean) As ICollection(Of UserVisibleClientList)
-            Return UserVisibleClientList.GetList(includeArchived, includeProspects, includeThirdParty, includeAllUsersClients, redFlagOnly, -1)
+            Return UserVisibleClientList.GetList(includeArchived, includeClaimants, includeThirdParty, includeAllUsersClients, redFlagOnly, -1)
         End Function
     End Class
 End Namespace

@@ -21,17 +21,17 @@ Namespace vellaLix.Data
         Public Property RedFlagNotes As String
 
         ''' <summary>
-        ''' The clients visible to the current user. Current clients always; archived clients,
-        ''' prospects and third parties when asked for. Unless includeAllUsersClients is set (or
+        ''' The clients visible to the current user. Current and WorkCover clients always; archived
+        ''' clients, claimants and third parties when asked for. Unless includeAllUsersClients is set (or
         ''' the user may see all clients) only clients with a ClientAccess row for the user with
         ''' demographics access are listed; redFlagOnly keeps red-flagged clients; a
         ''' practitionerID other than -1 keeps that practitioner's clients.
         ''' </summary>
-        Public Shared Function GetList(ByVal includeArchived As Boolean, ByVal includeProspects As Boolean, ByVal includeThirdParty As Boolean,
+        Public Shared Function GetList(ByVal includeArchived As Boolean, ByVal includeClaimants As Boolean, ByVal includeThirdParty As Boolean,
                                        ByVal includeAllUsersClients As Boolean, ByVal redFlagOnly As Boolean, ByVal practitionerID As Integer) As ICollection(Of UserVisibleClientList)
-            Dim types As New List(Of Object) From {CInt(CEntryType.CurrentClient)}
+            Dim types As New List(Of Object) From {CInt(CEntryType.CurrentClient), CInt(CEntryType.WorkCover)}
             If includeArchived Then types.Add(CInt(CEntryType.Archived))
-            If includeProspects Then types.Add(CInt(CEntryType.Prospect))
+            If includeClaimants Then types.Add(CInt(CEntryType.Claimant))
             If includeThirdParty Then types.Add(CInt(CEntryType.ThirdParty))
             Dim criteria As CriteriaOperator = New InOperator("ClientEntryTypeID", types)
             If redFlagOnly Then criteria = CriteriaOperator.And(criteria, New BinaryOperator("RedFlag", True))

@@ -19,9 +19,9 @@ Namespace vellaLix.Data
         ''' <summary>
         ''' See UserVisibleClientList.GetList.
         ''' </summary>
-        Public Shared Function GetUserVisibleClientList(ByVal includeArchived As Boolean, ByVal includeProspects As Boolean, ByVal includeThirdParty As Boolean,
+        Public Shared Function GetUserVisibleClientList(ByVal includeArchived As Boolean, ByVal includeClaimants As Boolean, ByVal includeThirdParty As Boolean,
                                                         ByVal includeAllUsersClients As Boolean, ByVal redFlagOnly As Boolean, ByVal practitionerID As Integer) As ICollection(Of UserVisibleClientList)
-            Return UserVisibleClientList.GetList(includeArchived, includeProspects, includeThirdParty, includeAllUsersClients, redFlagOnly, practitionerID)
+            Return UserVisibleClientList.GetList(includeArchived, includeClaimants, includeThirdParty, includeAllUsersClients, redFlagOnly, practitionerID)
         End Function
     End Class
 End Namespace
