@@ -1,6 +1,7 @@
 Imports DevExpress.Xpo
 Imports System
 Imports System.Collections
+Imports System.Collections.Generic
 Imports System.Linq
 
 Namespace vellaLix.Data
@@ -92,6 +93,64 @@ Namespace vellaLix.Data
         Public ReadOnly Property HomeAddress_SingleLine() As String
             Get
                 Return String.Join(", ", GetHomeAddress().Cast(Of String)())
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The number of the primary phone (else the first one), empty when the client has none.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property PrimaryPhone() As String
+            Get
+                Dim p As Phone = Phones.Where(Function(x) Not String.IsNullOrEmpty(x.PhoneNo)).OrderByDescending(Function(x) x.PrimaryPhone).FirstOrDefault()
+                If p Is Nothing Then Return ""
+                Return p.PhoneNo
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Age in whole years today; 0 when no date of birth is recorded.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property ClientAge() As Integer
+            Get
+                If DateOfBirth = Date.MinValue Then Return 0
+                Dim age As Integer = Today.Year - DateOfBirth.Year
+                If DateOfBirth.Date > Today.AddYears(-age) Then age -= 1
+                Return age
+            End Get
+        End Property
+
+        Private Function Attended() As IEnumerable(Of Appointments)
+            Return Appointments.Where(Function(a) Not a.AppointmentCancelled AndAlso a.AppointmentDate <= Today)
+        End Function
+
+        ''' <summary>
+        ''' Appointments up to today that were not cancelled.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property AppointmentsAttended() As Integer
+            Get
+                Return Attended().Count()
+            End Get
+        End Property
+
+        <NonPersistent()>
+        Public ReadOnly Property AppointmentsAttendedThisYear() As Integer
+            Get
+                Return Attended().Count(Function(a) a.AppointmentDate.Year = Today.Year)
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The date of the first appointment not cancelled, or Date.MinValue when there is none.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property FirstAppointmentDate() As Date
+            Get
+                Dim dates = Appointments.Where(Function(a) Not a.AppointmentCancelled).Select(Function(a) a.AppointmentDate)
+                If Not dates.Any() Then Return Date.MinValue
+                Return dates.Min()
             End Get
         End Property
 

@@ -1,4 +1,5 @@
 Imports DevExpress.Xpo
+Imports DevExpress.Data.Filtering
 
 Namespace vellaLix.Data
     Partial Public Class Referral
@@ -10,6 +11,27 @@ Namespace vellaLix.Data
             Get
                 If Referrers Is Nothing Then Return ""
                 Return Referrers.ReferrerFullName
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Visits left on the referral: the visits it allows less those used.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property EAPReferralQtyRemaining() As Integer
+            Get
+                Return ReferralDurationNoOfVisits - EAPReferralQtyUsed
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Appointments this year under this referral that were not cancelled.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property AppointmentsThisYear() As Integer
+            Get
+                Return CInt(Session.Evaluate(Of Appointments)(CriteriaOperator.Parse("Count()"),
+                    CriteriaOperator.Parse("[AppointmentReferralGUID.ReferralGUID] = ? And [AppointmentCancelled] = False And GetYear([AppointmentDate]) = ?", ReferralGUID, Today.Year)))
             End Get
         End Property
     End Class

@@ -17,6 +17,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("TaskTemplateGUID", fTaskTemplateGUID, value)
             End Set
         End Property
+        Private fName As String
+        <Size(100)>
+        Public Property Name() As String
+            Get
+                Return fName
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("Name", fName, value)
+            End Set
+        End Property
         Private fDefaultMessage As String
         <Size(SizeAttribute.Unlimited)>
         Public Property DefaultMessage() As String
@@ -67,6 +77,7 @@ Namespace vellaLix.Data
         Public Shadows Class FieldsClass
             Inherits MPBaseObject.FieldsClass
             Public Const TaskTemplateGUIDFieldName As String = "TaskTemplateGUID"
+            Public Const NameFieldName As String = "Name"
             Public Const DefaultMessageFieldName As String = "DefaultMessage"
             Public Const DefaultDelayFieldName As String = "DefaultDelay"
             Public Const FileNameFieldName As String = "FileName"
@@ -79,6 +90,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property TaskTemplateGUID() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(TaskTemplateGUIDFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property Name() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(NameFieldName))
                 End Get
             End Property
             Public ReadOnly Property DefaultMessage() As OperandProperty
