@@ -37,6 +37,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("SnippetDescription", fSnippetDescription, value)
             End Set
         End Property
+        Private fSnippetText As String
+        <Size(SizeAttribute.Unlimited)>
+        Public Property SnippetText() As String
+            Get
+                Return fSnippetText
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("SnippetText", fSnippetText, value)
+            End Set
+        End Property
         Private fSnippetRichText As String
         <Size(SizeAttribute.Unlimited)>
         Public Property SnippetRichText() As String
@@ -70,6 +80,7 @@ Namespace vellaLix.Data
             Public Const SnippetGUIDFieldName As String = "SnippetGUID"
             Public Const SnippetCategoryFieldName As String = "SnippetCategory"
             Public Const SnippetDescriptionFieldName As String = "SnippetDescription"
+            Public Const SnippetTextFieldName As String = "SnippetText"
             Public Const SnippetRichTextFieldName As String = "SnippetRichText"
             Public Sub New()
                 MyBase.New()
@@ -90,6 +101,11 @@ Namespace vellaLix.Data
             Public ReadOnly Property SnippetDescription() As OperandProperty
                 Get
                     Return New OperandProperty(GetNestedName(SnippetDescriptionFieldName))
+                End Get
+            End Property
+            Public ReadOnly Property SnippetText() As OperandProperty
+                Get
+                    Return New OperandProperty(GetNestedName(SnippetTextFieldName))
                 End Get
             End Property
             Public ReadOnly Property SnippetRichText() As OperandProperty
