@@ -10,30 +10,44 @@ using System.Windows.Forms;
 
 namespace DevExpress.XtraScheduler
 {
-    public partial class AppointmentMappingInfo
+    /// <summary>Mapping members by name; a change makes the storage read its data source again.</summary>
+    public abstract partial class MappingInfoBase
     {
-        public string AllDay { get; set; }
-        public string AppointmentId { get; set; }
-        public string Description { get; set; }
-        public string End { get; set; }
-        public string Label { get; set; }
-        public string Location { get; set; }
-        public string RecurrenceInfo { get; set; }
-        public string ReminderInfo { get; set; }
-        public string ResourceId { get; set; }
-        public string Start { get; set; }
-        public string Status { get; set; }
-        public string Subject { get; set; }
-        public string Type { get; set; }
+        readonly System.Collections.Generic.Dictionary<string, string> members = new System.Collections.Generic.Dictionary<string, string>();
+        internal Action Changed;
+        protected string Get(string key) { string v; return members.TryGetValue(key, out v) ? v : null; }
+        protected void Set(string key, string value)
+        {
+            if (Get(key) == value) return;
+            members[key] = value;
+            if (Changed != null) Changed();
+        }
     }
 
-    public partial class ResourceMappingInfo
+    public partial class AppointmentMappingInfo : MappingInfoBase
     {
-        public string Id { get; set; }
-        public string Caption { get; set; }
-        public string Color { get; set; }
-        public string Image { get; set; }
-        public string ParentId { get; set; }
+        public string AllDay { get { return Get("AllDay"); } set { Set("AllDay", value); } }
+        public string AppointmentId { get { return Get("AppointmentId"); } set { Set("AppointmentId", value); } }
+        public string Description { get { return Get("Description"); } set { Set("Description", value); } }
+        public string End { get { return Get("End"); } set { Set("End", value); } }
+        public string Label { get { return Get("Label"); } set { Set("Label", value); } }
+        public string Location { get { return Get("Location"); } set { Set("Location", value); } }
+        public string RecurrenceInfo { get { return Get("RecurrenceInfo"); } set { Set("RecurrenceInfo", value); } }
+        public string ReminderInfo { get { return Get("ReminderInfo"); } set { Set("ReminderInfo", value); } }
+        public string ResourceId { get { return Get("ResourceId"); } set { Set("ResourceId", value); } }
+        public string Start { get { return Get("Start"); } set { Set("Start", value); } }
+        public string Status { get { return Get("Status"); } set { Set("Status", value); } }
+        public string Subject { get { return Get("Subject"); } set { Set("Subject", value); } }
+        public string Type { get { return Get("Type"); } set { Set("Type", value); } }
+    }
+
+    public partial class ResourceMappingInfo : MappingInfoBase
+    {
+        public string Id { get { return Get("Id"); } set { Set("Id", value); } }
+        public string Caption { get { return Get("Caption"); } set { Set("Caption", value); } }
+        public string Color { get { return Get("Color"); } set { Set("Color", value); } }
+        public string Image { get { return Get("Image"); } set { Set("Image", value); } }
+        public string ParentId { get { return Get("ParentId"); } set { Set("ParentId", value); } }
     }
 
     public partial class CustomFieldMapping
@@ -61,10 +75,17 @@ namespace DevExpress.XtraScheduler
 
     public partial class AppointmentCustomFieldMappingCollection : List<AppointmentCustomFieldMapping>
     {
+        internal Action Changed;
+        /// <summary>Adds a mapping; the storage reads its data source again.</summary>
+        public new void Add(AppointmentCustomFieldMapping mapping) { base.Add(mapping); if (Changed != null) Changed(); }
         public AppointmentCustomFieldMapping this[string name] { get { return this.FirstOrDefault(m => m.Name == name); } }
     }
 
-    public partial class ResourceCustomFieldMappingCollection : List<ResourceCustomFieldMapping> { }
+    public partial class ResourceCustomFieldMappingCollection : List<ResourceCustomFieldMapping>
+    {
+        internal Action Changed;
+        public new void Add(ResourceCustomFieldMapping mapping) { base.Add(mapping); if (Changed != null) Changed(); }
+    }
 
     /// <summary>Reads and writes a row's members by name (nested "A.B"; a trailing "!" means the object itself).</summary>
     static class RowAccess
@@ -143,8 +164,8 @@ namespace DevExpress.XtraScheduler
         internal AppointmentStorage(SchedulerStorage owner)
         {
             this.owner = owner;
-            Mappings = new AppointmentMappingInfo();
-            CustomFieldMappings = new AppointmentCustomFieldMappingCollection();
+            Mappings = new AppointmentMappingInfo { Changed = MappingsChanged };
+            CustomFieldMappings = new AppointmentCustomFieldMappingCollection { Changed = MappingsChanged };
             Labels = AppointmentLabelCollection.CreateDefault();
             Statuses = AppointmentStatusCollection.CreateDefault();
         }
@@ -181,6 +202,8 @@ namespace DevExpress.XtraScheduler
             if (bl != null) bl.ListChanged += OnListChanged;
             Reload();
         }
+
+        void MappingsChanged() { if (list != null) owner.ReloadWhenReady(Reload); }
 
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
@@ -481,8 +504,8 @@ namespace DevExpress.XtraScheduler
         internal ResourceStorage(SchedulerStorage owner)
         {
             this.owner = owner;
-            Mappings = new ResourceMappingInfo();
-            CustomFieldMappings = new ResourceCustomFieldMappingCollection();
+            Mappings = new ResourceMappingInfo { Changed = MappingsChanged };
+            CustomFieldMappings = new ResourceCustomFieldMappingCollection { Changed = MappingsChanged };
         }
 
         public ResourceMappingInfo Mappings { get; private set; }
@@ -503,6 +526,7 @@ namespace DevExpress.XtraScheduler
             Reload();
         }
         void OnListChanged(object sender, ListChangedEventArgs e) { if (e.ListChangedType != ListChangedType.ItemChanged) Reload(); }
+        void MappingsChanged() { if (list != null) owner.ReloadWhenReady(Reload); }
 
         internal void Reload()
         {
@@ -599,8 +623,25 @@ namespace DevExpress.XtraScheduler
         {
             if (updateCount > 0 && --updateCount == 0 && changedInUpdate) { changedInUpdate = false; OnDataChanged(); }
         }
-        public void BeginInit() { BeginUpdate(); }
-        public void EndInit() { EndUpdate(); }
+        int initCount;
+        readonly List<Action> pendingReloads = new List<Action>();
+        public void BeginInit() { initCount++; BeginUpdate(); }
+        public void EndInit()
+        {
+            if (initCount > 0 && --initCount == 0)
+            {
+                var reloads = pendingReloads.Distinct().ToList();
+                pendingReloads.Clear();
+                foreach (var r in reloads) r();
+            }
+            EndUpdate();
+        }
+        /// <summary>Reads a data source again now, or at EndInit while the designer code runs.</summary>
+        internal void ReloadWhenReady(Action reload)
+        {
+            if (initCount > 0) { if (!pendingReloads.Contains(reload)) pendingReloads.Add(reload); return; }
+            reload();
+        }
 
         public void RefreshData() { Appointments.Reload(); Resources.Reload(); }
 
