@@ -275,6 +275,8 @@ namespace DevExpress.XtraScheduler
         {
             var r = (RecurrenceInfo)MemberwiseClone();
             r.Owner = null;
+            r.cacheKey = null;
+            r.cache = null;
             if (newId) r.Id = Guid.NewGuid();
             return r;
         }
@@ -365,33 +367,49 @@ namespace DevExpress.XtraScheduler
             return WeekOfMonth == 5 ? day.AddDays(7).Month != day.Month : nth == WeekOfMonth;
         }
 
-        /// <summary>Start times of the occurrences, in order, with their indexes, up to (not including) 'until'.</summary>
-        internal IEnumerable<KeyValuePair<int, DateTime>> Occurrences(TimeSpan timeOfDay, DateTime until)
+        // occurrence starts worked out so far (index = position), for the settings they were worked out with
+        string cacheKey;
+        List<DateTime> cache;
+        DateTime cacheNextDay;
+        bool cacheComplete;
+
+        /// <summary>Occurrence starts (with their indexes) from 'from' up to (not including) 'until', in order.</summary>
+        internal IEnumerable<KeyValuePair<int, DateTime>> Occurrences(TimeSpan timeOfDay, DateTime from, DateTime until)
         {
+            var key = ToXml() + "|" + timeOfDay.Ticks;
+            if (key != cacheKey) { cacheKey = key; cache = new List<DateTime>(); cacheNextDay = Start.Date; cacheComplete = false; }
+            Extend(timeOfDay, until);
+            int lo = 0, hi = cache.Count;
+            while (lo < hi) { int mid = (lo + hi) / 2; if (cache[mid] < from) lo = mid + 1; else hi = mid; }
+            for (int i = lo; i < cache.Count && cache[i] < until; i++) yield return new KeyValuePair<int, DateTime>(i, cache[i]);
+        }
+
+        void Extend(TimeSpan timeOfDay, DateTime until)
+        {
+            var endDate = Range == RecurrenceRange.EndByDate ? End.Date : DateTime.MaxValue.Date.AddDays(-2);
             var first = Start.Date;
-            int index = 0;
-            var endDate = Range == RecurrenceRange.EndByDate ? End : DateTime.MaxValue;
-            for (var day = first; day < until && day <= endDate; day = day.AddDays(1))
+            while (!cacheComplete && cacheNextDay < until)
             {
-                if (Range == RecurrenceRange.OccurrenceCount && index >= OccurrenceCount) yield break;
+                var day = cacheNextDay;
+                if (day > endDate || (Range == RecurrenceRange.OccurrenceCount && cache.Count >= OccurrenceCount)) { cacheComplete = true; break; }
+                cacheNextDay = day.AddDays(1);
                 if (!Matches(day, Start)) continue;
                 var s = day + timeOfDay;
                 if (s < Start && day == first) continue;
-                if (Range == RecurrenceRange.EndByDate && s.Date > End.Date) yield break;
-                yield return new KeyValuePair<int, DateTime>(index, s);
-                index++;
-                if (day >= DateTime.MaxValue.AddDays(-2)) yield break;
+                cache.Add(s);
             }
         }
 
         internal DateTime? OccurrenceStart(int index)
         {
-            foreach (var kv in Occurrences(Start.TimeOfDay, DateTime.MaxValue.AddDays(-1)))
+            if (index < 0) return null;
+            var horizon = Start.Date.AddYears(1);
+            while (true)
             {
-                if (kv.Key == index) return kv.Value;
-                if (kv.Key > index || kv.Value.Year > Start.Year + 100) break;
+                var found = Occurrences(Start.TimeOfDay, DateTime.MinValue, horizon).FirstOrDefault(kv => kv.Key == index);
+                if (found.Value != default(DateTime) || cacheComplete || horizon.Year > Start.Year + 100) return found.Value == default(DateTime) ? (DateTime?)null : found.Value;
+                horizon = horizon.AddYears(5);
             }
-            return null;
         }
     }
 
@@ -406,7 +424,7 @@ namespace DevExpress.XtraScheduler
         {
             var result = new AppointmentBaseCollection();
             if (info == null || pattern == null) return result;
-            foreach (var kv in info.Occurrences(pattern.Start.TimeOfDay, interval.End))
+            foreach (var kv in info.Occurrences(pattern.Start.TimeOfDay, interval.Start - pattern.Duration, interval.End))
             {
                 var occ = new TimeInterval(kv.Value, pattern.Duration);
                 if (occ.IntersectsWith(interval)) result.Add(pattern.CreateOccurrence(kv.Key, kv.Value));
