@@ -94,9 +94,7 @@ namespace DevExpress.XtraScheduler
         public string Description { get { return description; } set { if (description != value) { description = value ?? string.Empty; OnChanged(); } } }
         public string Location { get { return location; } set { if (location != value) { location = value ?? string.Empty; OnChanged(); } } }
         public object LabelKey { get { return labelKey; } set { if (!Equals(labelKey, value)) { labelKey = value; OnChanged(); } } }
-        public object LabelId { get { return LabelKey; } set { LabelKey = value; } }
         public object StatusKey { get { return statusKey; } set { if (!Equals(statusKey, value)) { statusKey = value; OnChanged(); } } }
-        public object StatusId { get { return StatusKey; } set { StatusKey = value; } }
         public object ResourceId { get { return resourceId; } set { var v = value ?? EmptyResourceId.Id; if (!Equals(resourceId, v)) { resourceId = v; OnChanged(); } } }
         public CustomFieldCollection CustomFields { get { return customFields; } }
         public TimeInterval Interval { get { return new TimeInterval(start, duration); } }
@@ -113,7 +111,6 @@ namespace DevExpress.XtraScheduler
         public bool IsRecurring { get { return Type != AppointmentType.Normal; } }
         public bool IsOccurrence { get { return Type == AppointmentType.Occurrence; } }
         public bool IsException { get { return Type == AppointmentType.ChangedOccurrence || Type == AppointmentType.DeletedOccurrence; } }
-        public bool IsBase { get { return Type == AppointmentType.Normal || Type == AppointmentType.Pattern; } }
 
         public ReminderCollection Reminders { get { return reminders; } }
         public Reminder Reminder { get { return reminders.Count > 0 ? reminders[0] : null; } }
@@ -122,18 +119,14 @@ namespace DevExpress.XtraScheduler
             get { return reminders.Count > 0; }
             set { if (value && reminders.Count == 0) reminders.Add(new Reminder(this)); else if (!value && reminders.Count > 0) reminders.Clear(); }
         }
-        public Reminder CreateNewReminder() { var r = new Reminder(this); reminders.Add(r); return r; }
 
         public object GetRow(ISchedulerStorageBase storage) { var a = BaseOf(); return a.row; }
         public object GetSourceObject(ISchedulerStorageBase storage) { return GetRow(storage); }
         Appointment BaseOf() { return Type == AppointmentType.Occurrence && pattern != null ? pattern : this; }
 
-        public object GetValue(ISchedulerStorageBase storage, string columnName) { var a = BaseOf(); return a.storage == null ? null : a.storage.ReadMember(a.row, columnName); }
-        public void SetValue(ISchedulerStorageBase storage, string columnName, object value) { var a = BaseOf(); if (a.storage != null) a.storage.WriteMember(a.row, columnName, value); }
 
         public void BeginUpdate() { updateCount++; }
         public void EndUpdate() { if (updateCount > 0 && --updateCount == 0 && dirty) { dirty = false; Notify(); } }
-        public void CancelUpdate() { if (updateCount > 0) updateCount--; dirty = false; if (storage != null) storage.Reload(this); }
 
         void OnChanged()
         {
@@ -191,13 +184,6 @@ namespace DevExpress.XtraScheduler
             return list;
         }
 
-        public Appointment GetOccurrence(int index)
-        {
-            if (Type != AppointmentType.Pattern || recurrenceInfo == null) return null;
-            var s = recurrenceInfo.OccurrenceStart(index);
-            return s.HasValue ? CreateOccurrence(index, s.Value) : null;
-        }
-
         internal Appointment CreateOccurrence(int index, DateTime occStart)
         {
             var o = new Appointment(AppointmentType.Occurrence, occStart, duration);
@@ -229,7 +215,6 @@ namespace DevExpress.XtraScheduler
         /// <summary>Marks a batch of changes to the list (it raises no notifications of its own).</summary>
         public void BeginUpdate() { updateCount++; }
         public void EndUpdate() { if (updateCount > 0) updateCount--; }
-        public bool IsUpdateLocked { get { return updateCount > 0; } }
     }
 
     public partial class AppointmentCollection : AppointmentBaseCollection { }
@@ -400,17 +385,6 @@ namespace DevExpress.XtraScheduler
             }
         }
 
-        internal DateTime? OccurrenceStart(int index)
-        {
-            if (index < 0) return null;
-            var horizon = Start.Date.AddYears(1);
-            while (true)
-            {
-                var found = Occurrences(Start.TimeOfDay, DateTime.MinValue, horizon).FirstOrDefault(kv => kv.Key == index);
-                if (found.Value != default(DateTime) || cacheComplete || horizon.Year > Start.Year + 100) return found.Value == default(DateTime) ? (DateTime?)null : found.Value;
-                horizon = horizon.AddYears(5);
-            }
-        }
     }
 
     /// <summary>Works out the occurrences of a recurring appointment in an interval.</summary>

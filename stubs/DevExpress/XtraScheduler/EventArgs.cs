@@ -55,7 +55,6 @@ namespace DevExpress.XtraScheduler
     public partial class FetchAppointmentsEventArgs : TimeIntervalEventArgs
     {
         public FetchAppointmentsEventArgs(TimeInterval interval) : base(interval) { }
-        public bool ForceReloadAppointments { get; set; }
     }
 
     public partial class ReminderAlertNotification

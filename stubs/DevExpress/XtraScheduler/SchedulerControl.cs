@@ -95,7 +95,6 @@ namespace DevExpress.XtraScheduler
         public DevExpress.Utils.ToolTipController ToolTipController { get; set; }
         public object MenuManager { get; set; }
         public bool SupportsRecurrence { get { return storage != null && storage.SupportsRecurrence; } }
-        public bool SupportsReminders { get { return storage != null && storage.SupportsReminders; } }
 
         public SchedulerViewType ActiveViewType
         {

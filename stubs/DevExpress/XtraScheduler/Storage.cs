@@ -179,8 +179,6 @@ namespace DevExpress.XtraScheduler
         public int Count { get { return items.Count; } }
         public Appointment this[int index] { get { return items[index]; } }
         public string Filter { get; set; }
-        public bool AutoReload { get; set; } = true;
-        public bool CommitIdToDataSource { get; set; } = true;
 
         public object DataSource
         {
@@ -207,7 +205,7 @@ namespace DevExpress.XtraScheduler
 
         void OnListChanged(object sender, ListChangedEventArgs e)
         {
-            if (suppressListChanged || !AutoReload) return;
+            if (suppressListChanged) return;
             if (e.ListChangedType == ListChangedType.ItemChanged) return;
             Reload();
         }
@@ -255,12 +253,6 @@ namespace DevExpress.XtraScheduler
             owner.OnDataChanged();
         }
 
-        internal object ReadMember(object row, string member) { return RowAccess.Read(row, member); }
-        internal void WriteMember(object row, string member, object value)
-        {
-            suppressListChanged = true;
-            try { RowAccess.Write(row, member, value); } finally { suppressListChanged = false; }
-        }
 
         int ReadRow(Appointment apt, object row)
         {
@@ -370,7 +362,6 @@ namespace DevExpress.XtraScheduler
             return a.storage != this;
         }
 
-        public Appointment GetAppointmentById(object id) { return items.FirstOrDefault(a => Equals(a.Id, id)); }
 
         /// <summary>Adds an appointment: AppointmentInserting may refuse it; the row is created in the data source; AppointmentsInserted follows.</summary>
         public int Add(Appointment apt)
@@ -574,7 +565,6 @@ namespace DevExpress.XtraScheduler
         public ResourceStorage Resources { get; private set; }
         public bool EnableSmartFetch { get; set; }
         public bool SupportsRecurrence { get { return !string.IsNullOrEmpty(Appointments.Mappings.RecurrenceInfo) || Appointments.Mappings.Start == null; } }
-        public bool SupportsReminders { get { return !string.IsNullOrEmpty(Appointments.Mappings.ReminderInfo) || Appointments.Mappings.Start == null; } }
         public DstBehaviorType ReminderDstBehaviorType { get; set; }
         public int RemindersCheckInterval { get { return reminderTimer.Interval; } set { reminderTimer.Interval = Math.Max(1, value); } }
         public bool EnableReminders
@@ -582,7 +572,6 @@ namespace DevExpress.XtraScheduler
             get { return reminderTimer.Enabled; }
             set { reminderTimer.Enabled = value; }
         }
-        public string TimeZoneId { get; set; }
 
         // events
         internal PersistentObjectsEventHandler appointmentsInserted, appointmentsChanged, appointmentsDeleted;

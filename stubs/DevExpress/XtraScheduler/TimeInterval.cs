@@ -109,11 +109,8 @@ namespace DevExpress.XtraScheduler
         public string Caption { get; set; }
         public TimeMarkerVisibility TimeMarkerVisibility { get; set; }
         public bool Visible { get; set; } = true;
-        public bool AlwaysShowTopRowTime { get; set; }
         public bool AdjustForDaylightSavingTime { get; set; } = true;
         public bool ShowMinutes { get; set; }
-        public bool UseClientTimeZone { get; set; } = true;
-        public string TimeZoneId { get; set; }
     }
 
     public partial class TimeRulerCollection : List<TimeRuler> { }

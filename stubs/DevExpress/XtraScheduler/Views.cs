@@ -10,9 +10,7 @@ namespace DevExpress.XtraScheduler
     public partial class TimeIndicatorDisplayOptions
     {
         public bool ShowOverAppointment { get; set; }
-        public TimeIndicatorVisibility Visibility { get; set; }
     }
-    public enum TimeIndicatorVisibility { TodayView, CurrentDate, Always, Never }
 
     public abstract partial class SchedulerViewBase
     {
@@ -26,10 +24,8 @@ namespace DevExpress.XtraScheduler
         public string DisplayName { get; set; }
         public string MenuCaption { get; set; }
         public bool Enabled { get; set; }
-        public SchedulerGroupType GroupType { get { return Control.GroupType; } set { Control.GroupType = value; } }
         public SchedulerViewInfoBase ViewInfo { get; private set; }
         public TimeIndicatorDisplayOptions TimeIndicatorDisplayOptions { get; } = new TimeIndicatorDisplayOptions();
-        public bool ShowMoreButtons { get; set; } = true;
 
         int resourcesPerPage;
         int firstVisibleResourceIndex;
@@ -38,7 +34,6 @@ namespace DevExpress.XtraScheduler
         public int FirstVisibleResourceIndex { get { return firstVisibleResourceIndex; } set { firstVisibleResourceIndex = Math.Max(0, value); Control.LayoutChangedInternal(); } }
 
         public Resource SelectedResource { get { return Control.SelectedResource; } }
-        public TimeInterval SelectedInterval { get { return Control.SelectedInterval; } }
 
         /// <summary>The days this view shows, from the scheduler's Start.</summary>
         public virtual TimeIntervalCollection GetVisibleIntervals()
@@ -61,10 +56,8 @@ namespace DevExpress.XtraScheduler
         public ResourceBaseCollection GetFilteredResources() { return new ResourceBaseCollection(Control.FilteredResources()); }
 
         public void LayoutChanged() { Control.LayoutChangedInternal(); }
-        public void Refresh() { Control.LayoutChangedInternal(); }
         public void GotoTimeInterval(TimeInterval interval) { if (interval != null) Control.GoToDate(interval.Start); }
         public void SelectAppointment(Appointment apt) { Control.SelectAppointment(apt); }
-        public void SetSelection(TimeInterval interval, Resource resource) { Control.SetSelection(interval, resource); }
         internal virtual TimeSpan Scale { get { return TimeSpan.FromMinutes(30); } }
         internal virtual TimeOfDayInterval ShownTime { get { return new TimeOfDayInterval(TimeSpan.FromHours(8), TimeSpan.FromHours(18)); } }
         internal virtual TimeOfDayInterval WorkTimeOfDay { get { return new WorkTimeInterval(); } }
@@ -91,7 +84,6 @@ namespace DevExpress.XtraScheduler
         public bool ShowWorkTimeOnly { get { return showWorkTimeOnly; } set { showWorkTimeOnly = value; Control.LayoutChangedInternal(); } }
         public bool ShowAllDayArea { get; set; }
         public bool ShowAllAppointmentsAtTimeCells { get; set; }
-        public bool ShowDayHeaders { get; set; } = true;
         public int DayCount { get; set; }
         /// <summary>The time of the first row shown.</summary>
         public TimeSpan TopRowTime { get { return Control.TopRowTime(this); } set { Control.ScrollToTime(this, value); } }
@@ -139,7 +131,6 @@ namespace DevExpress.XtraScheduler
     {
         internal WeekView(SchedulerControl control, SchedulerViewType type, string name) : base(control, type, name) { }
         public WeekView(SchedulerControl control) : this(control, SchedulerViewType.Week, "Week Calendar") { }
-        public bool ShowWeekend { get; set; } = true;
         internal override IEnumerable<DateTime> VisibleDays()
         {
             var s = WeekStart(Control.Start);
@@ -230,14 +221,11 @@ namespace DevExpress.XtraScheduler
         public ToolTipVisibility ToolTipVisibility { get; set; }
         public bool EnableAnimation { get; set; }
         public NavigationButtonOptions NavigationButtons { get; } = new NavigationButtonOptions();
-        public bool ShowOnlyResourceAppointments { get; set; }
-        public bool HideSelection { get; set; }
     }
 
     public partial class SchedulerOptionsBehavior
     {
         public RecurrentAppointmentAction RecurrentAppointmentEditAction { get; set; }
-        public RecurrentAppointmentAction RecurrentAppointmentDeleteAction { get; set; }
         public bool SelectOnRightClick { get; set; }
         public bool UseAsyncMode { get; set; }
         public bool ShowRemindersForm { get; set; } = true;

@@ -31,7 +31,6 @@ namespace DevExpress.XtraScheduler.UI
 
         public SchedulerControl Control { get { return control; } }
         public SchedulerStorage Storage { get { return control == null ? null : control.Storage; } }
-        public Appointment SourceAppointment { get { return source; } }
         public Appointment EditedAppointmentCopy { get { return editedCopy; } }
         /// <summary>The series being edited (the source's pattern for an occurrence), or Nothing.</summary>
         public Appointment EditedPattern
@@ -39,16 +38,12 @@ namespace DevExpress.XtraScheduler.UI
             get { return source.Type == AppointmentType.Pattern ? source : source.RecurrencePattern; }
         }
         public bool IsNewAppointment { get; private set; }
-        public bool ReadOnly { get; set; }
 
         public virtual DateTime Start { get { return editedCopy.Start; } set { editedCopy.Start = value; } }
         public virtual DateTime End { get { return editedCopy.End; } set { editedCopy.End = value; } }
-        public virtual DateTime DisplayStart { get { return Start; } set { Start = value; } }
-        public virtual DateTime DisplayEnd { get { return End; } set { End = value; } }
         public virtual bool AllDay { get { return editedCopy.AllDay; } set { editedCopy.AllDay = value; } }
         public virtual string Subject { get { return editedCopy.Subject; } set { editedCopy.Subject = value; } }
         public virtual string Description { get { return editedCopy.Description; } set { editedCopy.Description = value; } }
-        public virtual string Location { get { return editedCopy.Location; } set { editedCopy.Location = value; } }
         public virtual object ResourceId { get { return editedCopy.ResourceId; } set { editedCopy.ResourceId = value; } }
         public virtual object LabelKey { get { return editedCopy.LabelKey; } set { editedCopy.LabelKey = value; } }
         public virtual object StatusKey { get { return editedCopy.StatusKey; } set { editedCopy.StatusKey = value; } }
@@ -58,12 +53,9 @@ namespace DevExpress.XtraScheduler.UI
             get { return editedCopy.Reminder == null ? TimeSpan.FromMinutes(15) : editedCopy.Reminder.TimeBeforeStart; }
             set { if (editedCopy.Reminder == null) editedCopy.HasReminder = true; editedCopy.Reminder.TimeBeforeStart = value; }
         }
-        public virtual bool IsRecurring { get { return editedCopy.Type == AppointmentType.Pattern; } }
 
         public void SetLabel(AppointmentLabel label) { if (label != null) LabelKey = label.Id; }
         public void SetStatus(AppointmentStatus status) { if (status != null) StatusKey = status.Id; }
-        public AppointmentLabel GetLabel() { return Storage == null ? null : Storage.Appointments.Labels.GetById(LabelKey); }
-        public AppointmentStatus GetStatus() { return Storage == null ? null : Storage.Appointments.Statuses.GetById(StatusKey); }
 
         /// <summary>A pattern to edit in the recurrence form: a copy of the edited series, or a new weekly one from the edited times.</summary>
         public virtual Appointment PrepareToRecurrenceEdit()
@@ -162,8 +154,5 @@ namespace DevExpress.XtraScheduler.UI
                 IsNewAppointment = Storage.Appointments.IsNewAppointment(target);
             }
         }
-
-        public virtual bool CanDeleteAppointment { get { return !IsNewAppointment; } }
-        public virtual void DeleteAppointment() { if (!IsNewAppointment) source.Delete(); }
     }
 }
