@@ -1,5 +1,5 @@
 // Stand-in for DevExpress.XtraScheduler resources, labels and statuses (Resource, EmptyResourceId, ResourceEmpty,
-// AppointmentLabel, AppointmentStatus and their collections), written from the program's calls.
+// AppointmentLabel, IAppointmentStatus and their collections), written from the program's calls.
 using System;
 using System.Collections.Generic;
 using System.Drawing;
@@ -75,17 +75,24 @@ namespace DevExpress.XtraScheduler
         public override string ToString() { return DisplayName; }
     }
 
-    public partial class AppointmentStatus
+    /// <summary>An appointment status (the storage's Statuses hold these).</summary>
+    public partial interface IAppointmentStatus
     {
-        public AppointmentStatus() : this(0, AppointmentStatusType.Custom, Color.Empty, string.Empty, string.Empty) { }
-        public AppointmentStatus(AppointmentStatusType type, string displayName) : this((int)type, type, Color.Empty, displayName, displayName) { }
-        public AppointmentStatus(AppointmentStatusType type, Color color, string displayName, string menuCaption) : this((int)type, type, color, displayName, menuCaption) { }
-        public AppointmentStatus(object id, AppointmentStatusType type, Color color, string displayName, string menuCaption)
+        object Id { get; }
+        AppointmentStatusType Type { get; }
+        Color Color { get; set; }
+        string DisplayName { get; set; }
+        string MenuCaption { get; set; }
+    }
+
+    sealed class AppointmentStatusItem : IAppointmentStatus
+    {
+        public AppointmentStatusItem(object id, AppointmentStatusType type, Color color, string displayName, string menuCaption)
         {
             Id = id; Type = type; Color = color; DisplayName = displayName; MenuCaption = menuCaption;
         }
-        public object Id { get; set; }
-        public AppointmentStatusType Type { get; set; }
+        public object Id { get; private set; }
+        public AppointmentStatusType Type { get; private set; }
         public Color Color { get; set; }
         public string DisplayName { get; set; }
         public string MenuCaption { get; set; }
@@ -112,18 +119,18 @@ namespace DevExpress.XtraScheduler
         }
     }
 
-    public partial class AppointmentStatusCollection : ItemCollectionBase<AppointmentStatus>
+    public partial class AppointmentStatusCollection : ItemCollectionBase<IAppointmentStatus>
     {
-        protected override object KeyOf(AppointmentStatus item) { return item.Id; }
-        public AppointmentStatus Add(object id, string displayName, string menuCaption, Color color) { var s = new AppointmentStatus(id, AppointmentStatusType.Custom, color, displayName, menuCaption); Add(s); return s; }
+        protected override object KeyOf(IAppointmentStatus item) { return item.Id; }
+        public IAppointmentStatus Add(object id, string displayName, string menuCaption, Color color) { var s = new AppointmentStatusItem(id, AppointmentStatusType.Custom, color, displayName, menuCaption); Add(s); return s; }
         internal static AppointmentStatusCollection CreateDefault()
         {
             var c = new AppointmentStatusCollection();
-            c.Add(new AppointmentStatus(AppointmentStatusType.Free, Color.White, "Free", "&Free"));
-            c.Add(new AppointmentStatus(AppointmentStatusType.Tentative, Color.LightBlue, "Tentative", "&Tentative"));
-            c.Add(new AppointmentStatus(AppointmentStatusType.Busy, Color.Blue, "Busy", "&Busy"));
-            c.Add(new AppointmentStatus(AppointmentStatusType.OutOfOffice, Color.Purple, "Out Of Office", "&Out Of Office"));
-            c.Add(new AppointmentStatus(AppointmentStatusType.WorkingElsewhere, Color.Gray, "Working Elsewhere", "&Working Elsewhere"));
+            c.Add(new AppointmentStatusItem((int)AppointmentStatusType.Free, AppointmentStatusType.Free, Color.White, "Free", "&Free"));
+            c.Add(new AppointmentStatusItem((int)AppointmentStatusType.Tentative, AppointmentStatusType.Tentative, Color.LightBlue, "Tentative", "&Tentative"));
+            c.Add(new AppointmentStatusItem((int)AppointmentStatusType.Busy, AppointmentStatusType.Busy, Color.Blue, "Busy", "&Busy"));
+            c.Add(new AppointmentStatusItem((int)AppointmentStatusType.OutOfOffice, AppointmentStatusType.OutOfOffice, Color.Purple, "Out Of Office", "&Out Of Office"));
+            c.Add(new AppointmentStatusItem((int)AppointmentStatusType.WorkingElsewhere, AppointmentStatusType.WorkingElsewhere, Color.Gray, "Working Elsewhere", "&Working Elsewhere"));
             return c;
         }
     }

@@ -55,7 +55,7 @@ namespace DevExpress.XtraScheduler.UI
         }
 
         public void SetLabel(AppointmentLabel label) { if (label != null) LabelKey = label.Id; }
-        public void SetStatus(AppointmentStatus status) { if (status != null) StatusKey = status.Id; }
+        public void SetStatus(IAppointmentStatus status) { if (status != null) StatusKey = status.Id; }
 
         /// <summary>A pattern to edit in the recurrence form: a copy of the edited series, or a new weekly one from the edited times.</summary>
         public virtual Appointment PrepareToRecurrenceEdit()

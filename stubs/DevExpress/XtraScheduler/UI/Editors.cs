@@ -27,7 +27,7 @@ namespace DevExpress.XtraScheduler.UI
         public AppointmentLabel AppointmentLabel { get { return EditValue as AppointmentLabel; } set { EditValue = value; } }
     }
 
-    /// <summary>Picks one of a storage's appointment statuses; EditValue is the AppointmentStatus.</summary>
+    /// <summary>Picks one of a storage's appointment statuses; EditValue is the status.</summary>
     public partial class AppointmentStatusEdit : ImageComboBoxEdit
     {
         SchedulerStorage storage;
@@ -40,10 +40,10 @@ namespace DevExpress.XtraScheduler.UI
                 var keep = EditValue;
                 Properties.Items.Clear();
                 if (storage != null) foreach (var s in storage.Appointments.Statuses) Properties.Items.Add(new ImageComboBoxItem(s.DisplayName, s));
-                EditValue = storage != null && storage.Appointments.Statuses.Contains(keep as AppointmentStatus) ? keep : null;
+                EditValue = storage != null && storage.Appointments.Statuses.Contains(keep as IAppointmentStatus) ? keep : null;
             }
         }
-        public AppointmentStatus AppointmentStatus { get { return EditValue as AppointmentStatus; } set { EditValue = value; } }
+        public IAppointmentStatus AppointmentStatus { get { return EditValue as IAppointmentStatus; } set { EditValue = value; } }
     }
 
     /// <summary>Picks a storage's resource ("(Any)" first); EditValue is the resource's Id.</summary>
