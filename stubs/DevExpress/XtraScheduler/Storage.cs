@@ -198,7 +198,7 @@ namespace DevExpress.XtraScheduler
             list = dataSource == null ? null : ListBindingHelper.GetList(dataSource, dataMember) as IList;
             var bl = list as IBindingList;
             if (bl != null) bl.ListChanged += OnListChanged;
-            Reload();
+            owner.ReloadWhenReady(Reload);
         }
 
         void MappingsChanged() { if (list != null) owner.ReloadWhenReady(Reload); }
@@ -514,7 +514,7 @@ namespace DevExpress.XtraScheduler
             list = dataSource == null ? null : ListBindingHelper.GetList(dataSource, dataMember) as IList;
             var bl = list as IBindingList;
             if (bl != null) bl.ListChanged += OnListChanged;
-            Reload();
+            owner.ReloadWhenReady(Reload);
         }
         void OnListChanged(object sender, ListChangedEventArgs e) { if (e.ListChangedType != ListChangedType.ItemChanged) Reload(); }
         void MappingsChanged() { if (list != null) owner.ReloadWhenReady(Reload); }
