@@ -698,7 +698,7 @@ namespace DevExpress.XtraScheduler
             if (e.Menu == null || e.Menu.Items.Count == 0) return;
             state.IsPopupMenuOpened = true;
             var strip = e.Menu.ToContextMenuStrip();
-            strip.Closed += (s, a) => state.IsPopupMenuOpened = false;
+            strip.Closed += (s, a) => { state.IsPopupMenuOpened = false; strip.BeginInvoke(new Action(strip.Dispose)); };
             strip.Show(this, pt);
         }
 
