@@ -70,7 +70,6 @@ namespace DevExpress.XtraScheduler
     {
         public ReminderAlertNotificationCollection() { }
         public ReminderAlertNotificationCollection(IEnumerable<ReminderAlertNotification> items) : base(items) { }
-        public ReminderAlertNotification Item(int index) { return this[index]; }
     }
 
     public partial class ReminderEventArgs : EventArgs
