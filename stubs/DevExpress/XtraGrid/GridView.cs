@@ -287,10 +287,23 @@ namespace DevExpress.XtraGrid.Views.Grid
                 var target = r.ColumnApplyTo ?? r.Column;
                 if (!(r.ApplyToRow || (column != null && target == column))) continue;
                 if (!FormatRuleHolds(r, rowHandle)) continue;
-                var look = (r.Rule as DevExpress.XtraEditors.FormatConditionRuleAppearanceBase)?.Appearance;
-                if (look != null) Merge(appearance, look);
+                Merge(appearance, r.Rule.Appearance);
+                ApplyPredefined(appearance, r.Rule.PredefinedName);
                 if (r.StopIfTrue) break;
             }
+        }
+
+        /// <summary>The looks a rule can name instead of its own appearance ("Red Fill", "Green Fill, Green Text", "Green Bold Text" ...).</summary>
+        static void ApplyPredefined(AppearanceObject target, string name)
+        {
+            if (string.IsNullOrEmpty(name)) return;
+            if (name.StartsWith("Red Fill")) target.BackColor = Color.FromArgb(255, 199, 206);
+            else if (name.StartsWith("Green Fill")) target.BackColor = Color.FromArgb(198, 239, 206);
+            else if (name.StartsWith("Yellow Fill")) target.BackColor = Color.FromArgb(255, 235, 156);
+            if (name.Contains("Red Text")) target.ForeColor = Color.FromArgb(156, 0, 6);
+            else if (name.Contains("Green Text") || name.StartsWith("Green Bold Text")) target.ForeColor = Color.FromArgb(0, 97, 0);
+            else if (name.Contains("Yellow Text")) target.ForeColor = Color.FromArgb(156, 101, 0);
+            if (name.Contains("Bold")) { target.Font = new Font(target.Font, FontStyle.Bold); target.Options.UseFont = true; }
         }
 
         static void Merge(AppearanceObject target, AppearanceObject source)
