@@ -76,17 +76,22 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void OnGridDataSourceChanged()
         {
             if (_bindingList != null) _bindingList.ListChanged -= OnListChanged;
-            if (GridControl != null && GridControl.CurrencySource != null) GridControl.CurrencySource.PositionChanged -= OnCurrencyPositionChanged;
+            if (_currency != null) { _currency.PositionChanged -= OnCurrencyPositionChanged; _currency = null; }
             _list = null; _bindingList = null; _props = null;
             var ds = GridControl?.DataSource;
             if (ds != null)
             {
-                _list = ds is IList l && string.IsNullOrEmpty(GridControl.DataMember) ? l : ListBindingHelper.GetList(ds, GridControl.DataMember) as IList;
+                try { _list = ds is IList l && string.IsNullOrEmpty(GridControl.DataMember) ? l : ListBindingHelper.GetList(ds, GridControl.DataMember) as IList; }
+                catch (ArgumentException) { _list = null; ds = null; } // a data member the source does not have (yet) shows no rows
+            }
+            if (ds != null)
+            {
                 if (_list == null && ds is IEnumerable en) _list = en.Cast<object>().ToList();
-                _props = ItemProperties(_list);
+                _props = _list == null ? null : ItemProperties(_list);
                 _bindingList = _list as IBindingList;
                 if (_bindingList != null) _bindingList.ListChanged += OnListChanged;
-                if (GridControl.CurrencySource != null) GridControl.CurrencySource.PositionChanged += OnCurrencyPositionChanged;
+                _currency = GridControl.CurrencySource;
+                if (_currency != null) _currency.PositionChanged += OnCurrencyPositionChanged;
             }
             _selected.Clear();
             _newItemIndex = -1;
@@ -133,6 +138,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (pos >= 0) FocusedRowHandle = GetRowHandle(pos);
         }
         bool _syncPosition;
+        BindingSource _currency;
 
         /// <summary>The properties of a list's rows: a typed list's own, else those of its item type (or first item).</summary>
         internal static PropertyDescriptorCollection ItemProperties(IList list)
