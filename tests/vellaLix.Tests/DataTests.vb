@@ -13,6 +13,14 @@ Public Class DataTests
         PermissionsManager.CurrentUser = Nothing
     End Sub
 
+    ' Runs one of the scripts shipped beside vellaLix.Data (GO separates batches).
+    Private Shared Sub ApplyScript(uow As Session, fileName As String)
+        Dim scriptFile = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), fileName)
+        For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(scriptFile), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+            If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+        Next
+    End Sub
+
     Private Shared Function NewClient(uow As UnitOfWork, first As String, last As String) As Client
         Return New Client(uow) With {.FirstName = first, .LastName = last, .ClientEntryTypeID = CEntryType.CurrentClient}
     End Function
@@ -61,6 +69,31 @@ Public Class DataTests
         Assert.Equal(day, Utils.GetAppointmentDate(id))
     End Sub
 
+    ' AppointmentBookView reads Changes after an edit: one entry per property, with the value
+    ' loaded and the latest one; a save clears them.
+    <Fact>
+    Public Sub ChangesKeepTheLoadedValueUntilSaved()
+        UseNewDatabase("vellaLixTestDataChanges")
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim a As New Appointments(uow) With {.PractitionerID = 1}
+            id = a.AppointmentGUID
+            uow.CommitChanges()
+        End Using
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim a = uow.GetObjectByKey(Of Appointments)(id)
+            Assert.False(a.HasChanges())
+            a.PractitionerID = 2
+            a.PractitionerID = 3
+            Dim chg = Assert.Single(a.Changes)
+            Assert.Equal("PractitionerID", chg.PropertyName)
+            Assert.Equal(1, CInt(chg.PrevValue))
+            Assert.Equal(3, CInt(chg.Value))
+            uow.CommitChanges()
+            Assert.False(a.HasChanges())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub InvoiceTotalsComeFromItemsAndPayments()
         UseNewDatabase("vellaLixTestDataInvoice")
@@ -85,12 +118,34 @@ Public Class DataTests
     End Sub
 
     <Fact>
+    Public Sub OutstandingBalanceViewGivesWhatTheClientOwes()
+        UseNewDatabase("vellaLixTestDataOutstanding")
+        Dim id As Guid
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            Dim c = NewClient(uow, "Jo", "Ma")
+            Dim inv As New GeneralLedger(uow) With {.Client = c, .GLTransactionTypeID = TransactionType.Invoice}
+            inv.InvoicesItems.Add(New InvoicesItems(uow) With {.InvoiceItemSellPrice = 80, .ItemQuantity = 1})
+            Dim pay As New GeneralLedger(uow) With {.Client = c, .GLTransactionTypeID = TransactionType.Payment}
+            Dim alloc As New GeneralLedgerPayment(uow) With {.GLGUID = pay, .GLPaymentForGLGUID = inv, .AmountPaid = 30}
+            id = c.ClientGUID
+            uow.CommitChanges()
+        End Using
+        Using uow As New UOWBPA(XpoDefault.DataLayer)
+            ApplyScript(uow, "Views.sql")
+            ' As AppointmentBookPresenter reads it.
+            Dim rows = uow.GetObjectsFromQuery(Of vwOutstandingBalance)("SELECT * FROM vwOutstandingBalance")
+            Assert.Equal(50D, rows.Single(Function(r) r.ClientGUID = id).Outstanding)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HasPermissionAnswersFromTheUsersRole()
         UseNewDatabase("vellaLixTestDataPermission")
         Using uow As New UOWBPA(XpoDefault.DataLayer)
+            ApplyScript(uow, "Permissions.sql")
             Dim reception As New Role(uow) With {.Role = "Reception"}
-            Dim refunds As New Permissions(uow) With {.ID = Permission.CanIssueRefunds, .PermissionName = "Issue refunds"}
-            Dim invoices As New Permissions(uow) With {.ID = Permission.EditInvoices, .PermissionName = "Edit invoices"}
+            Dim refunds = uow.GetObjectByKey(Of Permissions)(CInt(Permission.CanIssueRefunds))
+            Dim invoices = uow.GetObjectByKey(Of Permissions)(CInt(Permission.EditInvoices))
             reception.RolePermissions.Add(New RolePermissions(uow) With {.Permissions = refunds, .Permitted = True})
             reception.RolePermissions.Add(New RolePermissions(uow) With {.Permissions = invoices, .Permitted = False})
             uow.CommitChanges()
