@@ -225,7 +225,8 @@ namespace DevExpress.XtraRichEdit
 
         public RichEditControl()
         {
-            Box = new RichTextBox { Dock = DockStyle.Fill, BorderStyle = BorderStyle.None, HideSelection = false, AcceptsTab = true };
+            var box = new EditorTextBox(this) { Dock = DockStyle.Fill, BorderStyle = BorderStyle.None, HideSelection = false, AcceptsTab = true };
+            Box = box;
             Controls.Add(Box);
             _core = new RichEditControlCore(Box, OnContentChanged);
             Views = new RichEditViewRepository(_core);
@@ -234,6 +235,7 @@ namespace DevExpress.XtraRichEdit
             Box.KeyDown += (s, e) => OnKeyDown(e);
             Box.MouseUp += (s, e) => { if (e.Button == MouseButtons.Right) ShowPopupMenu(e.Location); };
             _services.AddService(typeof(IRichEditCommandFactoryService), new RichEditCommandFactoryService(this));
+            _services.AddService(typeof(DevExpress.Services.IMouseHandlerService), box.DefaultService);
         }
 
         /// <summary>The rich text box that holds and shows the document.</summary>
