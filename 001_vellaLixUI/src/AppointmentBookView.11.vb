@@ -29,8 +29,6 @@ Namespace vellaLix.UI
         Inherits DevExpress.XtraBars.Ribbon.RibbonForm
         Implements IAppointmentBook, IAppointmentsReminders, IPractitionerSchedule
 
-        Public Property SuspendNotesUpdate As Boolean
-        Public ReadOnly Property StateSvc As DevExpress.XtraScheduler.Services.ISchedulerStateService
 
         Private Sub ClientHasArrived_Click(sender As Object, e As System.EventArgs) Handles mnuItmClientHasArrived.Click
             If _aptSelected IsNot Nothing Then

@@ -38,8 +38,6 @@ Namespace vellaLix.UI
 
 #End Region
 
-        Public Property Client As vellaLix.Data.Client
-        Public Property InFindAppointment As Boolean
 
 
 #Region "Appointment Contexts"

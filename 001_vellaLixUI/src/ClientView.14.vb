@@ -29,10 +29,6 @@ Partial Public Class ClientView
     ''' Used only as extra pixels of height in the practitioner popup.
     ''' </summary>
     Private Const _historyDateEditQty As Integer = 40
-    Friend Enum ClientRecordLock
-        Unlock
-        Lock
-    End Enum
     Public Delegate Sub ClientSaveSuccessfulEventHandler()
     Public Delegate Sub RefreshAllContactsEventHandler()
 
@@ -268,14 +264,6 @@ Partial Public Class ClientView
 
     Public Property NotPermittedUsers() As DevExpress.Xpo.XPCollection(Of vellaLix.Data.ClientAccess) Implements MPPresenter.IClientAccess.NotPermittedUsers
 
-    Private Property PractitionerList As DevExpress.Xpo.XPCollection(Of vellaLix.Data.Users) Implements MPPresenter.IClientAccess.PractitionerList
-        Get
-            Return My.MyApplication.PractitionerList
-        End Get
-        Set(value As DevExpress.Xpo.XPCollection(Of vellaLix.Data.Users))
-            PractitionerList = value
-        End Set
-    End Property
 
     Private Sub ddUserList_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles ddUserList.ButtonClick
         ' The popup is closed before the value is cleared, so a value chosen in the popup cannot

@@ -665,7 +665,10 @@ Partial Public Class ClientView
 
     End Property
 
-    Public WriteOnly Property PractitionerList() As DevExpress.Xpo.XPCollection(Of Users)
+    Public Property PractitionerList() As DevExpress.Xpo.XPCollection(Of Users) Implements MPPresenter.IClientAccess.PractitionerList
+        Get
+            Return My.MyApplication.PractitionerList
+        End Get
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of Users))
             ' The same collection feeds three editors. All display UserFirstLastName and store
             ' UserID.
@@ -740,12 +743,6 @@ Partial Public Class ClientView
 
 
 
-    Public ReadOnly Property TitleList() As DevExpress.Xpo.XPCollection(Of Titles)
-        Get
-            Return _titleList
-        End Get
-
-    End Property
 
 #End Region
 

@@ -14,7 +14,10 @@ Partial Public Class ClientView
 
 #Region "Declarations"
 
-    Public WriteOnly Property TitleList() As XPCollection(Of Titles) Implements IClient.TitleList
+    Public Property TitleList() As XPCollection(Of Titles) Implements IClient.TitleList
+        Get
+            Return _titleList
+        End Get
         Set(ByVal value As XPCollection(Of Titles))
             _titleList = value
             ' Shows Title but stores TitleGUID, with no column header in the dropdown.

@@ -10,7 +10,7 @@ Imports vellaLix.UI.Presenters
 
 Namespace vellaLix.UI
 Public Class HIServiceAuditLogReport
-    Implements MPPresenter.IClientReports
+    Implements MPPresenter.IClientReports, MPPresenter.IReport
 
     Public Sub New()
         ' This call is required by the Windows Form Designer.

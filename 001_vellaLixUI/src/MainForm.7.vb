@@ -538,7 +538,6 @@ Partial Public Class MainForm
         SyncAll()
     End Sub
 
-    Private Delegate Sub ShowFileSyncCompletedAlert(message As String, success As Boolean)
     ''' <summary>
     ''' Invoke runs the alert on the form's UI thread and blocks the caller until it returns. This
     ''' lets the callback be raised from a worker thread.
@@ -780,11 +779,6 @@ Partial Public Class MainForm
         _alertFormShowing = False
     End Sub
 
-    Public ReadOnly Property AlertFormShowing() As Boolean Implements IMain.AlertFormShowing
-        Get
-            Return _alertFormShowing
-        End Get
-    End Property
 
 #End Region
 

@@ -27,7 +27,6 @@ Partial Public Class MedicareClaimReport
     Dim regKeyMedicareClaimReport_Complete As String = "Software\symeLin\vellaLix\layouts\MedicareClaimReport_Complete"
     Dim regKeyMedicareClaimReport_Failed As String = "Software\symeLin\vellaLix\layouts\MedicareClaimReport_Failed"
     Dim regKeyMedicareClaimReport_Pending As String = "Software\symeLin\vellaLix\layouts\MedicareClaimReport_Pending"
-    Property ShowingInvalid As Boolean = True
 
     Public Sub New()
         InitializeComponent()

@@ -147,11 +147,6 @@ Partial Public Class SelectRecipient
 #End Region
 
 #Region " Xpo "
-    Public ReadOnly Property ReferrerList() As DevExpress.Xpo.XPCollection(Of Referrers) Implements MPPresenter.ISelectRecipient.ReferrerList
-        Get
-            Return _referrerList
-        End Get
-    End Property
 
 
 #End Region
