@@ -20,7 +20,6 @@ namespace DevExpress.XtraEditors
         public bool Handled { get; set; }
     }
     public delegate void NavigatorButtonClickEventHandler(object sender, NavigatorButtonClickEventArgs e);
-    public partial class DXErrorProvider { public enum ErrorType { None, Default, Information, Warning, Critical, User1 } }
 }
 namespace DevExpress.XtraEditors
 {
