@@ -55,7 +55,6 @@ namespace DevExpress.XtraScheduler
     public partial class FetchAppointmentsEventArgs : TimeIntervalEventArgs
     {
         public FetchAppointmentsEventArgs(TimeInterval interval) : base(interval) { }
-        public bool ForceReloadAppointments { get; set; }
     }
 
     public partial class ReminderAlertNotification
@@ -71,7 +70,6 @@ namespace DevExpress.XtraScheduler
     {
         public ReminderAlertNotificationCollection() { }
         public ReminderAlertNotificationCollection(IEnumerable<ReminderAlertNotification> items) : base(items) { }
-        public ReminderAlertNotification Item(int index) { return this[index]; }
     }
 
     public partial class ReminderEventArgs : EventArgs
