@@ -53,14 +53,16 @@ Namespace vellaLix.Data
     End Class
 
     ''' <summary>
-    ''' Client entry types (Client.ClientEntryTypeID): a current client, a prospect, a third party
-    ''' that invoices can be billed to, and an archived client.
+    ''' Client entry types (Client.ClientEntryTypeID) as the screens set and filter them: a
+    ''' current client, a third party that invoices are billed to, a WorkCover client, a deleted
+    ''' (archived) client and a claimant of a patient (ClaimantDetails).
     ''' </summary>
     Public Enum CEntryType
         CurrentClient = 1
-        Prospect = 2
-        ThirdParty = 3
-        Archived = 4
+        ThirdParty = 2
+        WorkCover = 3
+        Archived = 5
+        Claimant = 7
     End Enum
 
     ''' <summary>
@@ -69,22 +71,32 @@ Namespace vellaLix.Data
     Public Class clsEnums
         Public Enum ClientEntryType
             CurrentClient = CEntryType.CurrentClient
-            Prospect = CEntryType.Prospect
             ThirdParty = CEntryType.ThirdParty
+            WorkCover = CEntryType.WorkCover
             Archived = CEntryType.Archived
+            Claimant = CEntryType.Claimant
         End Enum
     End Class
 
     Public Class Practice
         ''' <summary>
-        ''' The kind of practice the program is set up for (MPSettings.PracticeType).
+        ''' The kind of practice the program is set up for (MPSettings.PracticeType); the numbers
+        ''' are the ones ClientView and BelteZa.ControlBase choose the practice's controls by.
         ''' </summary>
         Public Enum PracticeTypes
-            General = 0
-            PodiatrySA = 1
-            PodiatryOther = 2
-            CaseLoadAccountingMedical = 3
-            CaseLoadAccountingLegal = 4
+            GeneralPractice = 1
+            GeneralPlus = 2
+            Counselling = 3
+            WSAustralia = 5
+            MensHealth = 6
+            PodiatrySA = 7
+            PodiatryOther = 8
+            Psychology = 9
+            Radiology = 11
+            CustomWSAustralia = 12
+            CaseLoadAccountingMedical = 13
+            CaseLoadAccountingLegal = 14
+            Dentists = 15
         End Enum
     End Class
 
