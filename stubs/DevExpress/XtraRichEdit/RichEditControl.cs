@@ -276,7 +276,19 @@ namespace DevExpress.XtraRichEdit
         void ShowPopupMenu(Point at)
         {
             var menu = new DevExpress.Utils.Menu.DXPopupMenu();
-            PopupMenuShowing?.Invoke(this, new PopupMenuShowingEventArgs(menu));
+            AddEditItem(menu, "Cut", Box.Cut, Box.SelectionLength > 0 && !Box.ReadOnly);
+            AddEditItem(menu, "Copy", Box.Copy, Box.SelectionLength > 0);
+            AddEditItem(menu, "Paste", Box.Paste, !Box.ReadOnly);
+            var e = new PopupMenuShowingEventArgs(menu);
+            PopupMenuShowing?.Invoke(this, e);
+            if (e.Menu != null && e.Menu.Items.Count > 0) e.Menu.ShowPopup(Box, at);
+        }
+
+        static void AddEditItem(DevExpress.Utils.Menu.DXPopupMenu menu, string caption, Action action, bool enabled)
+        {
+            var item = new DevExpress.Utils.Menu.DXMenuItem(caption) { Enabled = enabled };
+            item.Click += (s, e) => action();
+            menu.Items.Add(item);
         }
 
         public void BeginUpdate() { _updates++; Box.SuspendLayout(); }
