@@ -119,9 +119,9 @@ namespace DevExpress.XtraPrinting
             SizeF s;
             switch (kind)
             {
-                case PaperKind.A4: s = new SizeF(827, 1169); break;
-                case PaperKind.A5: s = new SizeF(583, 827); break;
-                case PaperKind.A3: s = new SizeF(1169, 1654); break;
+                case PaperKind.A4: s = new SizeF(826.77f, 1169.29f); break;
+                case PaperKind.A5: s = new SizeF(583.07f, 826.77f); break;
+                case PaperKind.A3: s = new SizeF(1169.29f, 1653.54f); break;
                 case PaperKind.Legal: s = new SizeF(850, 1400); break;
                 case PaperKind.Executive: s = new SizeF(725, 1050); break;
                 default: s = new SizeF(850, 1100); break;
