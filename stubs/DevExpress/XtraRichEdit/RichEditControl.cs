@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraRichEdit.RichEditControl and RichEditDocumentServer (DevExpress Rich Text Editor):
 // a RichTextBox with the document API, loading and saving .rtf, plain text, HTML (as text) and .doc/.docx
-// (plain text fallback), printing through the printing system stand-in and exporting PDF.
+// (plain text fallback: saved as text; loaded as RTF, the text of a .docx package, or text), printing through the
+// printing system stand-in and exporting PDF.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -128,17 +129,17 @@ namespace DevExpress.XtraRichEdit
             Box.Text = text;
         }
 
-        /// <summary>Saves RTF for .rtf, .doc and .docx (word processors open RTF under these names); text for plain text; a simple page for HTML.</summary>
+        /// <summary>Saves RTF as RTF, HTML as a simple page, and everything else (plain text, .doc, .docx) as plain text.</summary>
         public void Save(Stream stream, DocumentFormat format)
         {
             string content;
             switch (format)
             {
-                case DocumentFormat.PlainText: content = Box.Text; break;
+                case DocumentFormat.Rtf: content = Box.Rtf; break;
                 case DocumentFormat.Html: content = Html; break;
-                default: content = Box.Rtf; break;
+                default: content = Box.Text; break;
             }
-            var bytes = (format == DocumentFormat.PlainText || format == DocumentFormat.Html ? Encoding.UTF8 : Encoding.Default).GetBytes(content);
+            var bytes = (format == DocumentFormat.Rtf ? Encoding.Default : Encoding.UTF8).GetBytes(content);
             stream.Write(bytes, 0, bytes.Length);
         }
 
