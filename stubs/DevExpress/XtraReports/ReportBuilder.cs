@@ -173,7 +173,7 @@ namespace DevExpress.XtraReports.UI
             var e = new PrintEventArgs();
             c.RaiseBeforePrint(e);
             if (e.Cancel || !c.Visible) return 0;
-            var font = c.Font ?? inherited;
+            var font = FontOf(c) ?? inherited;
             var at = new PointF(offset.X + c.LeftF, offset.Y + c.TopF);
             float bottom = at.Y + c.HeightF;
             var table = c as XRTable;
@@ -197,7 +197,7 @@ namespace DevExpress.XtraReports.UI
                         cell.RaiseBeforePrint(ce);
                         if (!ce.Cancel && cell.Visible)
                         {
-                            var cf = cell.Font ?? row.Font ?? font;
+                            var cf = FontOf(cell) ?? FontOf(row) ?? font;
                             if (cell.Controls.Count == 0) rowBottom = Math.Max(rowBottom, AddText(block, cell, CellText(cell, data, scope), new RectangleF(x0, y, w, h), cf));
                             foreach (var inner in cell.Controls) rowBottom = Math.Max(rowBottom, RenderControl(inner, data, scope, new PointF(x0, y), block, cf));
                             cell.RaiseAfterPrint();
@@ -252,6 +252,15 @@ namespace DevExpress.XtraReports.UI
         }
 
         static readonly Font DefaultFont = new Font("Times New Roman", 9.75f);
+
+        /// <summary>The control's own font, else its style's (set directly or named in the report's style sheet).</summary>
+        Font FontOf(XRControl c)
+        {
+            if (c.Font != null) return c.Font;
+            if (c.Styles.Style != null && c.Styles.Style.Font != null) return c.Styles.Style.Font;
+            var named = string.IsNullOrEmpty(c.StyleName) ? null : _report.StyleSheet[c.StyleName];
+            return named != null ? named.Font : null;
+        }
 
         float AddText(BandBlock block, XRControl c, string text, RectangleF rect, Font font)
         {
