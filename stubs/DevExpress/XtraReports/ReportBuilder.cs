@@ -160,7 +160,7 @@ namespace DevExpress.XtraReports.UI
             if (!beforePrintDone) band.RaiseBeforePrint(new PrintEventArgs());
             var block = new BandBlock();
             float bottom = band.HeightF;
-            foreach (var c in band.Controls) bottom = Math.Max(bottom, RenderControl(c, data, scope, PointF.Empty, block, band.Font));
+            foreach (var c in band.Controls) bottom = Math.Max(bottom, RenderControl(c, data, scope, PointF.Empty, block, FontOf(band) ?? FontOf(_report)));
             block.Height = bottom * _k;
             band.RaiseAfterPrint();
             return block;
