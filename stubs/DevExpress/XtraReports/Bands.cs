@@ -77,6 +77,16 @@ namespace DevExpress.XtraReports.UI
         public object DataAdapter { get; set; }
         public string FilterString { get; set; }
         public ReportPrintOptions ReportPrintOptions { get; } = new ReportPrintOptions();
+
+        /// <summary>The rows being printed at this level (set while the document is built).</summary>
+        internal DataLevel CurrentData { get; set; }
+
+        /// <summary>A value of the row being printed (a column, property or relation path), or Nothing outside printing.</summary>
+        public object GetCurrentColumnValue(string columnName) { return CurrentData == null ? null : ReportData.Value(CurrentData, columnName); }
+        public T GetCurrentColumnValue<T>(string columnName) { var v = GetCurrentColumnValue(columnName); return v == null || v is System.DBNull ? default(T) : (T)System.Convert.ChangeType(v, typeof(T)); }
+        public object GetCurrentRow() { return CurrentData?.Row; }
+        public int CurrentRowIndex { get { return CurrentData == null || CurrentData.Row == null ? -1 : CurrentData.Rows.IndexOf(CurrentData.Row); } }
+        public int RowCount { get { return CurrentData == null ? 0 : CurrentData.Rows.Count; } }
     }
 
     public partial class DetailReportBand : XtraReportBase

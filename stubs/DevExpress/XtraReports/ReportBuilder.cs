@@ -59,6 +59,7 @@ namespace DevExpress.XtraReports.UI
             var footers = level.Bands.OfType<GroupFooterBand>().ToList();
             var details = level.Bands.OfType<DetailReportBand>().OrderBy(d => d.Level).ToList();
             var rows = data.Rows;
+            level.CurrentData = data;
             bool empty = rows.Count == 0;
             if (empty && !level.ReportPrintOptions.PrintOnEmptyDataSource) return;
             if (empty) rows = new List<object> { null };

@@ -27,6 +27,11 @@ namespace DevExpress.XtraReports.UI
 
     public partial class XtraReportScripts : XRControlScripts { }
 
+    public partial class ComponentStorage : List<IComponent>
+    {
+        public void AddRange(IComponent[] components) { base.AddRange(components); }
+    }
+
     public partial class XtraReport : XtraReportBase, IEnumerable
     {
         PrintingSystemBase _ps;
@@ -50,6 +55,9 @@ namespace DevExpress.XtraReports.UI
         public string DisplayName { get; set; }
         public bool RequestParameters { get; set; } = true;
         public Watermark Watermark { get; } = new Watermark();
+        public float SnapGridSize { get; set; }
+        /// <summary>Components the report keeps with its layout (data sources and the like).</summary>
+        public ComponentStorage ComponentStorage { get; } = new ComponentStorage();
 
         /// <summary>Every control of the report, band by band.</summary>
         public IEnumerator GetEnumerator() { return AllControls().Where(c => !(c is Band)).GetEnumerator(); }
