@@ -195,9 +195,19 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         // ---- grouping ----
         public void ClearGrouping() { BeginUpdate(); foreach (GridColumn c in Columns) c.GroupIndex = -1; EndUpdate(); EndGrouping?.Invoke(this, EventArgs.Empty); }
-        public void CollapseAllDetails() { }
-        public void ExpandMasterRow(int rowHandle) { }
-        public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
+        public void CollapseAllDetails() => _expandedMasters.Clear();
+        // Master rows open their detail levels only as a state: details are not drawn by this grid.
+        readonly HashSet<Tuple<int, string>> _expandedMasters = new HashSet<Tuple<int, string>>();
+        public void ExpandMasterRow(int rowHandle) => SetMasterRowExpanded(rowHandle, true);
+        public void CollapseMasterRow(int rowHandle) => SetMasterRowExpanded(rowHandle, false);
+        public void SetMasterRowExpanded(int rowHandle, bool expanded) => SetMasterRowExpanded(rowHandle, "", expanded);
+        public void SetMasterRowExpanded(int rowHandle, int relationIndex, bool expanded) => SetMasterRowExpanded(rowHandle, relationIndex.ToString(), expanded);
+        public void SetMasterRowExpanded(int rowHandle, string levelName, bool expanded)
+        {
+            var key = Tuple.Create(GetDataSourceRowIndex(rowHandle), levelName ?? "");
+            if (expanded) _expandedMasters.Add(key); else _expandedMasters.Remove(key);
+        }
+        public bool GetMasterRowExpanded(int rowHandle) => _expandedMasters.Any(k => k.Item1 == GetDataSourceRowIndex(rowHandle));
         public BaseView GetDetailView(int rowHandle, int relationIndex) => null;
         /// <summary>The group summaries of a group row, computed from its rows: "(a, b)".</summary>
         public string GetGroupSummaryText(int rowHandle)
