@@ -879,6 +879,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal virtual void RaiseCustomSummary(CustomSummaryEventArgs e) { }
         internal virtual void StyleRow(int rowHandle, DataGridViewRow row, DataGridViewColumnCollection columns) { }
         internal virtual void RaiseEmptyForeground(PaintEventArgs e) { }
+        internal virtual void CustomPaintCell(DataGridViewCellPaintingEventArgs e, int rowHandle, GridColumn column) { }
         internal IEnumerable<int> VisibleSourceRows => _visible;
 
         // ---- layout text: the columns' order, width, visibility, sort and grouping ----

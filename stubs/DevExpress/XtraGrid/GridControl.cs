@@ -56,6 +56,7 @@ namespace DevExpress.XtraGrid
             };
             DataError += (s, e) => { e.ThrowException = false; };
             ColumnHeaderMouseClick += OnGridColumnHeaderClick;
+            CellPainting += (s, e) => { if (MainView is ColumnView v && e.ColumnIndex >= 0) v.CustomPaintCell(e, e.RowIndex < 0 ? InvalidRowHandle : HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex)); };
         }
 
         [DefaultValue(null), AttributeProvider(typeof(IListSource))]

@@ -169,6 +169,27 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (a.Options.UseFont || !ReferenceEquals(a.Font, Control.DefaultFont)) style.Font = a.Font;
         }
 
+        /// <summary>Lets CustomDrawCell / CustomDrawColumnHeader handlers draw a cell (or change its colours) as the grid paints it.</summary>
+        internal override void CustomPaintCell(DataGridViewCellPaintingEventArgs e, int rowHandle, GridColumn column)
+        {
+            if (column == null) return;
+            if (e.RowIndex < 0)
+            {
+                if (CustomDrawColumnHeader == null) return;
+                var h = new ColumnHeaderCustomDrawEventArgs(e.Graphics, e.CellBounds, new AppearanceObject(), column);
+                CustomDrawColumnHeader(this, h);
+                if (h.Handled) e.Handled = true;
+                return;
+            }
+            if (CustomDrawCell == null || rowHandle == GridControl.AutoFilterRowHandle) return;
+            var a = new AppearanceObject { BackColor = e.CellStyle.BackColor, ForeColor = e.CellStyle.ForeColor, Font = e.CellStyle.Font };
+            var args = new RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, a, rowHandle, column, GetRowCellValue(rowHandle, column), Convert.ToString(e.FormattedValue));
+            CustomDrawCell(this, args);
+            if (args.Handled) { e.Handled = true; return; }
+            e.CellStyle.BackColor = a.BackColor;
+            e.CellStyle.ForeColor = a.ForeColor;
+        }
+
         internal override void RaiseEmptyForeground(PaintEventArgs e)
         {
             if (CustomDrawEmptyForeground == null || DataRowCount > 0) return;
