@@ -70,6 +70,8 @@ namespace DevExpress.XtraGrid.Columns
             get { return _width; }
             set { _width = Math.Max(value, 0); View?.OnColumnsChanged(); }
         }
+        /// <summary>The user sized or moved the column in the grid: kept without redrawing.</summary>
+        internal void SetFromGrid(int width, int visibleIndex) { _width = width; _visibleIndex = visibleIndex; }
 
         public bool Visible
         {

@@ -56,6 +56,8 @@ namespace DevExpress.XtraGrid
             };
             DataError += (s, e) => { e.ThrowException = false; };
             ColumnHeaderMouseClick += OnGridColumnHeaderClick;
+            ColumnWidthChanged += (s, e) => KeepUserLayout();
+            ColumnDisplayIndexChanged += (s, e) => KeepUserLayout();
             CellPainting += (s, e) => { if (MainView is ColumnView v && e.ColumnIndex >= 0) v.CustomPaintCell(e, e.RowIndex < 0 ? InvalidRowHandle : HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex)); };
         }
 
@@ -174,6 +176,7 @@ namespace DevExpress.XtraGrid
                     Columns.Add(col);
                 }
                 ReadOnly = !view.IsEditable && !view.ShowsAutoFilterRow;
+                AllowUserToOrderColumns = !(view is GridView gv) || gv.OptionsCustomization.AllowColumnMoving;
                 MultiSelect = view.IsMultiSelect;
             }
             finally { _syncing = false; }
@@ -342,6 +345,14 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
             view.AddNewRow();
+        }
+
+        /// <summary>Widths and order the user gave the columns go to the view's columns (so saved layouts keep them).</summary>
+        void KeepUserLayout()
+        {
+            if (_syncing || !(MainView is ColumnView)) return;
+            var shown = Columns.Cast<DataGridViewColumn>().OrderBy(c => c.DisplayIndex).ToList();
+            for (int i = 0; i < shown.Count; i++) (shown[i].Tag as GridColumn)?.SetFromGrid(shown[i].Width, i);
         }
 
         /// <summary>A click on a column header sorts by the column (again: the other way); without Shift the other sorts go.</summary>
