@@ -20,9 +20,6 @@ namespace DevExpress.Data
         public object Item { get; set; }
         public CustomSummaryProcess SummaryProcess { get; set; }
         public object TotalValue { get; set; }
-        public bool TotalValueReady { get; set; }
-        public bool IsTotalSummary { get; set; } = true;
-        public bool IsGroupSummary => !IsTotalSummary;
     }
     public delegate void CustomSummaryEventHandler(object sender, CustomSummaryEventArgs e);
 

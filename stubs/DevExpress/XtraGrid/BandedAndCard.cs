@@ -34,9 +34,7 @@ namespace DevExpress.XtraGrid.Views.BandedGrid
     public partial class BandedGridColumn : GridColumn
     {
         public int RowIndex { get; set; }
-        public int ColVIndex { get; set; }
-        public GridBand OwnerBand { get; internal set; }
-        public bool AutoFillDown { get; set; }
+        internal GridBand OwnerBand { get; set; }
     }
 
     public partial class GridBand

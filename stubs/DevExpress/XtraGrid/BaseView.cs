@@ -26,9 +26,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 if (value != null && !value.ViewCollection.Contains(this)) value.ViewCollection.Add(this);
             }
         }
-        public bool IsDetailView => false;
         public BaseView ParentView => null;
-        public virtual bool IsEditing => false;
 
         public event EventHandler Click;
         public event EventHandler DoubleClick;
@@ -57,8 +55,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public virtual void BeginUpdate() { _updateLock++; }
         public virtual void EndUpdate() { if (_updateLock > 0 && --_updateLock == 0) OnEndUpdate(); }
         internal virtual void OnEndUpdate() => RefreshData();
-        public void BeginDataUpdate() => BeginUpdate();
-        public void EndDataUpdate() => EndUpdate();
         public void BeginInit() { _updateLock++; }
         public void EndInit() => EndUpdate();
         protected bool IsUpdateLocked => _updateLock > 0 || (_grid != null && _grid.IsUpdateLocked);
@@ -115,8 +111,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public virtual void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options) => GridExporter.Link(this).ExportToXlsx(filePath, options ?? new DevExpress.XtraPrinting.XlsxExportOptions());
         public virtual void ExportToCsv(string filePath) => GridExporter.Link(this).ExportToCsv(filePath);
         public virtual void ExportToCsv(string filePath, DevExpress.XtraPrinting.CsvExportOptions options) => GridExporter.Link(this).ExportToCsv(filePath, options ?? new DevExpress.XtraPrinting.CsvExportOptions());
-        public virtual void ExportToText(string filePath) => GridExporter.Document(this).ExportToText(filePath);
-        public virtual void ExportToHtml(string filePath) => GridExporter.Document(this).ExportToHtml(filePath);
         public virtual void ExportToPdf(string filePath) => GridExporter.Link(this).ExportToPdf(filePath);
         public virtual void Print() => GridExporter.Link(this).Print();
         public virtual void ShowPrintPreview() => GridExporter.Link(this).ShowPreview();

@@ -219,12 +219,9 @@ namespace DevExpress.XtraGrid.Views.Base
         public int GetVisibleRowHandle(int rowVisibleIndex) => rowVisibleIndex >= 0 && rowVisibleIndex < _visible.Count ? rowVisibleIndex : GridControl.InvalidRowHandle;
         public int GetVisibleIndex(int rowHandle) => IsValidRowHandle(rowHandle) && rowHandle >= 0 ? rowHandle : -1;
         public int GetNextVisibleRow(int rowVisibleIndex) => rowVisibleIndex + 1 < _visible.Count ? rowVisibleIndex + 1 : GridControl.InvalidRowHandle;
-        public int GetPrevVisibleRow(int rowVisibleIndex) => rowVisibleIndex - 1 >= 0 && rowVisibleIndex - 1 < _visible.Count ? rowVisibleIndex - 1 : GridControl.InvalidRowHandle;
         public bool IsValidRowHandle(int rowHandle) => SourceIndex(rowHandle) >= 0;
         public bool IsDataRow(int rowHandle) => rowHandle >= 0 && rowHandle < _visible.Count;
         public bool IsNewItemRow(int rowHandle) => rowHandle == GridControl.NewItemRowHandle;
-        public bool IsFirstRow => FocusedRowHandle == 0;
-        public bool IsLastRow => FocusedRowHandle == _visible.Count - 1;
 
         internal List<int> GetDisplayHandles()
         {
@@ -306,7 +303,6 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         public object GetFocusedRowCellValue(GridColumn column) => GetRowCellValue(FocusedRowHandle, column);
         public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(FocusedRowHandle, fieldName);
-        public object GetFocusedValue() => FocusedColumn == null ? null : GetFocusedRowCellValue(FocusedColumn);
 
         public string GetRowCellDisplayText(int rowHandle, GridColumn column)
         {
@@ -357,7 +353,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public void SetRowCellValue(int rowHandle, string fieldName, object value) => SetRowCellValue(rowHandle, Columns.ColumnByFieldName(fieldName), value);
         public void SetFocusedRowCellValue(GridColumn column, object value) => SetRowCellValue(FocusedRowHandle, column, value);
         public void SetFocusedRowCellValue(string fieldName, object value) => SetRowCellValue(FocusedRowHandle, fieldName, value);
-        public void SetFocusedValue(object value) { if (FocusedColumn != null) SetFocusedRowCellValue(FocusedColumn, value); }
 
         static object ConvertTo(object value, Type type)
         {
@@ -381,8 +376,6 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         static readonly GridColumn NoColumn = new GridColumn();
         public string GetColumnError(GridColumn column) => _columnErrors.TryGetValue(column ?? NoColumn, out var t) ? t : "";
-        public bool HasColumnErrors => _columnErrors.Count > 0;
-        public void ClearColumnErrors() => _columnErrors.Clear();
 
         // ---- focus ----
         public int FocusedRowHandle
@@ -429,8 +422,8 @@ namespace DevExpress.XtraGrid.Views.Base
         public void MoveLast() { if (_visible.Count > 0) FocusedRowHandle = _visible.Count - 1; }
         public void MoveNext() { if (FocusedRowHandle >= 0 && FocusedRowHandle + 1 < _visible.Count) FocusedRowHandle++; }
         public void MovePrev() { if (FocusedRowHandle > 0) FocusedRowHandle--; }
-        public void MoveNextPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Min(_visible.Count - 1, Math.Max(0, FocusedRowHandle) + 20); }
-        public void MovePrevPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - 20); }
+        internal void MoveNextPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Min(_visible.Count - 1, Math.Max(0, FocusedRowHandle) + 20); }
+        internal void MovePrevPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - 20); }
         public int TopRowIndex { get; set; }
 
         // ---- selection ----
@@ -453,11 +446,6 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             int i = SourceIndex(rowHandle);
             if (i >= 0 && _selected.Remove(i)) OnSelectionChanged(CollectionChangeAction.Remove, rowHandle);
-        }
-        public void SelectRange(int startRowHandle, int endRowHandle)
-        {
-            for (int h = Math.Min(startRowHandle, endRowHandle); h <= Math.Max(startRowHandle, endRowHandle); h++) { int i = SourceIndex(h); if (i >= 0) _selected.Add(i); }
-            OnSelectionChanged(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle);
         }
         public void SelectAll()
         {
@@ -482,15 +470,14 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         // ---- editing ----
-        public bool RaiseShowingEditor()
+        internal bool RaiseShowingEditor()
         {
             if (!IsEditable || (FocusedColumn != null && !FocusedColumn.CanEdit)) return false;
             var e = new CancelEventArgs();
             ShowingEditor?.Invoke(this, e);
             return !e.Cancel;
         }
-        public void ShowEditor() { if (RaiseShowingEditor()) GridControl?.BeginEdit(true); }
-        public void HideEditor() { CloseEditor(); }
+        internal void ShowEditor() { if (RaiseShowingEditor()) GridControl?.BeginEdit(true); }
         public void CloseEditor()
         {
             if (GridControl != null && GridControl.IsCurrentCellInEditMode) GridControl.EndEdit();
@@ -502,8 +489,6 @@ namespace DevExpress.XtraGrid.Views.Base
             return true;
         }
         public void RefreshEditor(bool updateEditorValue) { }
-        public object EditingValue { get; set; }
-        public DevExpress.XtraEditors.BaseEdit ActiveEditor => null;
 
         public void AddNewRow()
         {
@@ -762,14 +747,6 @@ namespace DevExpress.XtraGrid.Views.Base
             var g = GroupOf(rowHandle);
             return g != null && childIndex >= 0 && childIndex < g.Children.Count ? g.Children[childIndex] : GridControl.InvalidRowHandle;
         }
-        public int GetParentRowHandle(int rowHandle)
-        {
-            var g = GroupOf(rowHandle);
-            if (g != null) return g.Parent;
-            foreach (var grp in _groups) if (grp.Level == _groups.Max(x => x.Level) && grp.Children.Contains(rowHandle)) return grp.Handle;
-            return GridControl.InvalidRowHandle;
-        }
-        public int GetRowLevel(int rowHandle) => GroupOf(rowHandle)?.Level ?? GroupedColumns.Count;
         public object GetGroupRowValue(int rowHandle) => GroupOf(rowHandle)?.Value;
         public object GetGroupRowValue(int rowHandle, GridColumn column)
         {
@@ -777,7 +754,6 @@ namespace DevExpress.XtraGrid.Views.Base
             while (g != null && g.Column != column) g = GroupOf(g.Parent);
             return g?.Value;
         }
-        public bool GetRowExpanded(int rowHandle) => GroupOf(rowHandle)?.Expanded ?? false;
         public void SetRowExpanded(int rowHandle, bool expanded) => SetRowExpanded(rowHandle, expanded, false);
         public void SetRowExpanded(int rowHandle, bool expanded, bool recursive)
         {
@@ -787,7 +763,6 @@ namespace DevExpress.XtraGrid.Views.Base
             if (recursive) foreach (var c in g.Children) SetRowExpanded(c, expanded, true);
         }
         public void ExpandAllGroups() { foreach (var g in _groups) g.Expanded = true; }
-        public void CollapseAllGroups() { foreach (var g in _groups) g.Expanded = false; }
         /// <summary>The source rows under a group row (all levels).</summary>
         internal List<int> GroupSourceRows(int rowHandle)
         {
@@ -942,7 +917,6 @@ namespace DevExpress.XtraGrid.Views.Base
         internal ViewFilter(ColumnView view) { _view = view; }
         public void Clear() { _view.ClearColumnsFilter(); }
         public CriteriaOperator Criterion => _view.ActiveFilterCriteria;
-        public bool IsEmpty => ReferenceEquals(_view.ActiveFilterCriteria, null) && !_view.HasAutoFilter;
         public override string ToString() => _view.ActiveFilterString;
     }
 }

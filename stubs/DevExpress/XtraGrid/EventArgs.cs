@@ -80,7 +80,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public object Row { get; private set; }
         public object Value { get; set; }
         public bool IsGetData { get; private set; }
-        public bool IsSetData => !IsGetData;
     }
     public delegate void CustomColumnDataEventHandler(object sender, CustomColumnDataEventArgs e);
 
@@ -98,13 +97,11 @@ namespace DevExpress.XtraGrid.Views.Base
     public partial class CustomColumnSortEventArgs : EventArgs
     {
         public CustomColumnSortEventArgs(GridColumn column, object value1, object value2, Data.ColumnSortOrder sortOrder, int listSourceRowIndex1, int listSourceRowIndex2)
-        { Column = column; Value1 = value1; Value2 = value2; SortOrder = sortOrder; ListSourceRowIndex1 = listSourceRowIndex1; ListSourceRowIndex2 = listSourceRowIndex2; }
+        { Column = column; Value1 = value1; Value2 = value2; SortOrder = sortOrder; }
         public GridColumn Column { get; private set; }
         public object Value1 { get; private set; }
         public object Value2 { get; private set; }
         public Data.ColumnSortOrder SortOrder { get; private set; }
-        public int ListSourceRowIndex1 { get; private set; }
-        public int ListSourceRowIndex2 { get; private set; }
         public int Result { get; set; }
         public bool Handled { get; set; }
     }
@@ -122,8 +119,6 @@ namespace DevExpress.XtraGrid.Views.Base
         DevExpress.Utils.Drawing.GraphicsCache _cache;
         public DevExpress.Utils.Drawing.ObjectInfoArgs Info { get; protected set; }
         public DevExpress.Utils.Drawing.ObjectPainter Painter { get; protected set; } = new DevExpress.Utils.Drawing.ObjectPainter();
-        /// <summary>Draws the element's default look.</summary>
-        public void DefaultDraw() { if (Info != null) { Info.Cache = Cache; Painter.DrawObject(Info); } Handled = true; }
     }
     public delegate void CustomDrawEventHandler(object sender, CustomDrawEventArgs e);
 

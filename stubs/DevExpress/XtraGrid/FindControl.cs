@@ -47,7 +47,6 @@ namespace DevExpress.XtraGrid.Controls
         }
 
         public ColumnView View { get; private set; }
-        public string FindText => teFind.Text;
         public void ApplyFindFilter() { View?.ApplyFindFilter(teFind.Text); }
     }
 }

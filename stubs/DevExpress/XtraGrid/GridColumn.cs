@@ -110,18 +110,6 @@ namespace DevExpress.XtraGrid.Columns
                 View.RefreshData();
             }
         }
-        public int SortIndex
-        {
-            get { return View == null ? -1 : View.SortInfo.IndexOfColumn(this); }
-            set
-            {
-                if (View == null) return;
-                View.SortInfo.RemoveColumn(this);
-                if (value >= 0) { if (_sortOrder == ColumnSortOrder.None) _sortOrder = ColumnSortOrder.Ascending; View.SortInfo.InsertColumn(value, this); }
-                else _sortOrder = ColumnSortOrder.None;
-                View.RefreshData();
-            }
-        }
 
         public int GroupIndex
         {
@@ -130,7 +118,6 @@ namespace DevExpress.XtraGrid.Columns
         }
 
         public string GetCaption() => string.IsNullOrEmpty(Caption) ? SplitName(FieldName) : Caption;
-        public string GetTextCaption() => GetCaption();
         static string SplitName(string field)
         {
             if (string.IsNullOrEmpty(field)) return "";
@@ -169,14 +156,13 @@ namespace DevExpress.XtraGrid.Columns
         public GridColumn this[string fieldName] => ColumnByFieldName(fieldName);
         public GridColumn ColumnByFieldName(string fieldName) => InnerList.Cast<GridColumn>().FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.Ordinal))
             ?? InnerList.Cast<GridColumn>().FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase));
-        public GridColumn ColumnByName(string columnName) => InnerList.Cast<GridColumn>().FirstOrDefault(c => c.Name == columnName);
         public virtual GridColumn Add() { var c = CreateColumn(); Add(c); return c; }
         public virtual void Add(GridColumn column)
         {
             if (List.Contains(column)) return;
             List.Add(column);
         }
-        public GridColumn AddField(string fieldName) { var c = CreateColumn(); c.FieldName = fieldName; Add(c); return c; }
+        GridColumn AddField(string fieldName) { var c = CreateColumn(); c.FieldName = fieldName; Add(c); return c; }
         public GridColumn AddVisible(string fieldName) { var c = AddField(fieldName); c.Visible = true; return c; }
         public GridColumn AddVisible(string fieldName, string caption) { var c = AddVisible(fieldName); c.Caption = caption; return c; }
         public void AddRange(GridColumn[] columns) { foreach (var c in columns) Add(c); }
@@ -239,7 +225,6 @@ namespace DevExpress.XtraGrid.Columns
             if (_groupCount > 0) ApplyGroupCount();
             _view.RefreshData();
         }
-        public void ClearAndAddRange(GridColumnSortInfo[] infos) { ClearSorting(); AddRange(infos); }
 
         int _groupCount;
         /// <summary>The first GroupCount sorted columns group the rows.</summary>
@@ -252,11 +237,6 @@ namespace DevExpress.XtraGrid.Columns
         {
             var infos = InnerList.Cast<GridColumnSortInfo>().ToList();
             for (int i = 0; i < infos.Count; i++) infos[i].Column.GroupIndex = i < _groupCount ? i : -1;
-        }
-        public void ClearSorting()
-        {
-            foreach (var s in InnerList.Cast<GridColumnSortInfo>().ToList()) s.Column.SortOrder = ColumnSortOrder.None;
-            InnerList.Clear();
         }
     }
 
@@ -295,7 +275,6 @@ namespace DevExpress.XtraGrid.Columns
     public partial class OptionsColumnEditForm
     {
         public int RowSpan { get; set; } = 1;
-        public int ColumnSpan { get; set; } = 1;
         public bool Visible { get; set; } = true;
     }
 }

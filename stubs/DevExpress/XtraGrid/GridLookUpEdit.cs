@@ -10,10 +10,8 @@ namespace DevExpress.XtraEditors.Repository
     public partial class RepositoryItemGridLookUpEditBase : RepositoryItemLookUpEditBase
     {
         GridView _view;
-        public override string EditorTypeName { get { return "GridLookUpEditBase"; } }
         /// <summary>The grid view shown in the popup; its columns describe the lookup rows.</summary>
         public GridView View { get { return _view ?? (_view = CreateViewInstance()); } set { _view = value; } }
-        public GridView PopupView => View;
         protected virtual GridView CreateViewInstance() => new GridView();
         public int PopupWidth { get; set; }
         public int BestFitRowCount { get; set; }
@@ -34,15 +32,12 @@ namespace DevExpress.XtraEditors.Repository
 
     public partial class RepositoryItemGridLookUpEdit : RepositoryItemGridLookUpEditBase
     {
-        public override string EditorTypeName { get { return "GridLookUpEdit"; } }
         public override BaseEdit CreateEditor() { var e = new GridLookUpEdit(); e.Properties.Assign(this); return e; }
     }
 
     public partial class RepositoryItemSearchLookUpEdit : RepositoryItemGridLookUpEditBase
     {
-        public override string EditorTypeName { get { return "SearchLookUpEdit"; } }
         public bool ShowClearButton { get; set; } = true;
-        public bool ShowAddNewButton { get; set; }
         public override BaseEdit CreateEditor() { var e = new SearchLookUpEdit(); e.Properties.Assign(this); return e; }
     }
 

@@ -207,7 +207,6 @@ namespace DevExpress.XtraGrid.Views.Grid
                     s.SetValue(ComputeSummary(s, VisibleSourceRows.ToList(), OptionsBehavior.SummariesIgnoreNullValues));
                 }
         }
-        public void UpdateSummary() => UpdateTotalSummary();
         public override void RefreshData()
         {
             base.RefreshData();
@@ -220,7 +219,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         // Master rows open their detail levels only as a state: details are not drawn by this grid.
         readonly HashSet<Tuple<int, string>> _expandedMasters = new HashSet<Tuple<int, string>>();
         public void ExpandMasterRow(int rowHandle) => SetMasterRowExpanded(rowHandle, true);
-        public void CollapseMasterRow(int rowHandle) => SetMasterRowExpanded(rowHandle, false);
         public void SetMasterRowExpanded(int rowHandle, bool expanded) => SetMasterRowExpanded(rowHandle, "", expanded);
         public void SetMasterRowExpanded(int rowHandle, int relationIndex, bool expanded) => SetMasterRowExpanded(rowHandle, relationIndex.ToString(), expanded);
         public void SetMasterRowExpanded(int rowHandle, string levelName, bool expanded)
@@ -228,7 +226,6 @@ namespace DevExpress.XtraGrid.Views.Grid
             var key = Tuple.Create(GetDataSourceRowIndex(rowHandle), levelName ?? "");
             if (expanded) _expandedMasters.Add(key); else _expandedMasters.Remove(key);
         }
-        public bool GetMasterRowExpanded(int rowHandle) => _expandedMasters.Any(k => k.Item1 == GetDataSourceRowIndex(rowHandle));
         public BaseView GetDetailView(int rowHandle, int relationIndex) => null;
         /// <summary>The group summaries of a group row, computed from its rows: "(a, b)".</summary>
         public string GetGroupSummaryText(int rowHandle)
@@ -237,7 +234,6 @@ namespace DevExpress.XtraGrid.Views.Grid
             var rows = GroupSourceRows(rowHandle);
             return "(" + string.Join(", ", GroupSummary.Cast<GridGroupSummaryItem>().Select(s => s.GetDisplayText(ComputeSummary(s, rows, OptionsBehavior.SummariesIgnoreNullValues)))) + ")";
         }
-        public object GetGroupSummaryValue(int rowHandle, GridGroupSummaryItem item) => IsGroupRow(rowHandle) ? ComputeSummary(item, GroupSourceRows(rowHandle), OptionsBehavior.SummariesIgnoreNullValues) : null;
         public void BeginSort() => BeginUpdate();
         public void EndSort() => EndUpdate();
         public AppearanceObject PaintAppearance => Appearance.Row;
@@ -245,8 +241,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         // ---- find panel ----
         DevExpress.XtraGrid.Controls.FindControl _findPanel;
         bool _findShown;
-        public bool IsFindPanelVisible => _findShown;
-        public void ShowFindPanel() { _findShown = true; UpdateFindPanel(); }
         public void HideFindPanel()
         {
             _findShown = false;
@@ -545,8 +539,6 @@ namespace DevExpress.Utils
         public OptionsColumnLayout Columns { get; private set; }
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
-        public bool StoreDataSettings { get; set; } = true;
-        public bool StoreVisualOptions { get; set; } = true;
     }
     public partial class OptionsColumnLayout
     {
@@ -554,7 +546,6 @@ namespace DevExpress.Utils
         public bool RemoveOldColumns { get; set; } = true;
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
-        public bool StoreLayout { get; set; } = true;
     }
 }
 
@@ -573,7 +564,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public EditorShowMode EditorShowMode { get; set; }
         public CacheRowValuesMode CacheValuesOnRowUpdating { get; set; }
         public bool SummariesIgnoreNullValues { get; set; }
-        public bool AutoFocusNewRow { get; set; }
     }
     public partial class ColumnViewOptionsFind
     {

@@ -26,7 +26,6 @@ namespace DevExpress.XtraGrid
             if (string.IsNullOrEmpty(DisplayFormat)) return Convert.ToString(value, CultureInfo.CurrentCulture);
             return DisplayFormat.Contains("{0") ? string.Format(CultureInfo.CurrentCulture, DisplayFormat, value) : DisplayFormat;
         }
-        public string SummaryText => GetDisplayText(SummaryValue);
     }
 
     public partial class GridColumnSummaryItem : GridSummaryItem

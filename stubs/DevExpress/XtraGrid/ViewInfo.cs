@@ -30,10 +30,7 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         public bool InRow => HitTest == GridHitTest.Row || HitTest == GridHitTest.RowCell;
         public bool InRowCell => HitTest == GridHitTest.RowCell;
         public bool InDataRow => InRow && RowHandle >= 0;
-        public bool InGroupRow => InRow && RowHandle < 0 && RowHandle != GridControl.InvalidRowHandle;
         public bool InColumn => HitTest == GridHitTest.Column;
-        public bool InColumnPanel => HitTest == GridHitTest.Column;
-        public bool InGroupPanel => HitTest == GridHitTest.GroupPanel;
         public bool IsValid => HitTest != GridHitTest.None;
     }
 
@@ -103,7 +100,6 @@ namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
         public string GroupText { get; set; }
         public object EditValue { get; set; }
         public Rectangle ButtonBounds { get; set; }
-        public bool GroupExpanded { get; set; } = true;
     }
 
     public partial class GridCellInfo

@@ -109,7 +109,6 @@ namespace DevExpress.XtraTreeList
 
         public void ClearNodes() { Nodes.Clear(); _nextId = 0; }
         public void ExpandAll() { base.ExpandAll(); }
-        public void CollapseAll() { base.CollapseAll(); }
 
         IEnumerable<TreeListNode> AllNodes(TreeListNodes nodes)
         {
@@ -122,7 +121,6 @@ namespace DevExpress.XtraTreeList
         public TreeListNode FindNodeByID(int nodeId) => AllNodes(Nodes).FirstOrDefault(n => n.Id == nodeId);
         public TreeListNode FindNodeByFieldValue(string fieldName, object cellValue) =>
             AllNodes(Nodes).FirstOrDefault(n => Equals(n.GetValue(fieldName), cellValue) || (n.GetValue(fieldName) != null && cellValue != null && n.GetValue(fieldName).ToString() == cellValue.ToString()));
-        public TreeListNode FindNodeByKeyID(object keyId) => FindNodeByFieldValue(KeyFieldName, keyId);
 
         internal void RaiseSelectImage(TreeListNode node, bool focused)
         {
@@ -268,7 +266,6 @@ namespace DevExpress.XtraTreeList.Nodes
         public TreeListNode ParentNode { get; internal set; }
         public TreeListNode RootNode { get { var n = this; while (n.ParentNode != null) n = n.ParentNode; return n; } }
         public int Level => ParentNode == null ? 0 : ParentNode.Level + 1;
-        public bool HasChildren => Nodes.Count > 0;
         public object Tag { get; set; }
         public int ImageIndex { get; set; } = -1;
         public int SelectImageIndex { get; set; } = -1;
@@ -312,9 +309,6 @@ namespace DevExpress.XtraTreeList.Nodes
         TreeNodeCollection ViewNodes => _parent == null ? ((TreeView)_owner).Nodes : _parent.ViewNode.Nodes;
         public int Count => _nodes.Count;
         public TreeListNode this[int index] => _nodes[index];
-        public TreeListNode FirstNode => _nodes.FirstOrDefault();
-        public TreeListNode LastNode => _nodes.LastOrDefault();
-        public TreeListNode ParentNode => _parent;
         internal void Add(TreeListNode node) { node.ParentNode = _parent; _nodes.Add(node); ViewNodes.Add(node.ViewNode); }
         public void Remove(TreeListNode node)
         {
@@ -346,7 +340,6 @@ namespace DevExpress.XtraTreeList.Columns
         public AppearanceObjectEx AppearanceCell { get; private set; }
         public AppearanceObjectEx AppearanceHeader { get; private set; }
         public FormatInfo Format { get; } = new FormatInfo();
-        public int AbsoluteIndex => TreeList == null ? -1 : TreeList.Columns.IndexOf(this);
         public int VisibleIndex { get { return _visibleIndex; } set { _visibleIndex = value; if (TreeList != null) TreeList.RefreshTexts(TreeList.Nodes); } }
         public bool Visible { get { return _visibleIndex >= 0; } set { if (value != Visible) VisibleIndex = value ? 0 : -1; } }
     }
@@ -368,7 +361,6 @@ namespace DevExpress.XtraTreeList.Columns
         public TreeListColumn this[int index] => (TreeListColumn)List[index];
         public TreeListColumn this[string fieldName] => ColumnByFieldName(fieldName);
         public TreeListColumn ColumnByFieldName(string fieldName) => InnerList.Cast<TreeListColumn>().FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase));
-        public TreeListColumn ColumnByName(string name) => InnerList.Cast<TreeListColumn>().FirstOrDefault(c => c.Name == name);
         public TreeListColumn Add() { var c = new TreeListColumn(); Add(c); return c; }
         public void Add(TreeListColumn column) { List.Add(column); column.TreeList = _owner; }
         public void AddRange(TreeListColumn[] columns) { foreach (var c in columns) Add(c); }

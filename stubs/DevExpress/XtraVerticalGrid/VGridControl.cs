@@ -44,15 +44,14 @@ namespace DevExpress.XtraVerticalGrid
         public new string DataMember { get { return _dataMember; } set { _dataMember = value ?? ""; Fill(); } }
 
         protected internal virtual IList Records => _dataSource == null ? null : ListBindingHelper.GetList(_dataSource, _dataMember) as IList;
-        public int RecordCount => Records?.Count ?? 0;
+        internal int RecordCount => Records?.Count ?? 0;
 
         public void BeginInit() { }
         public void EndInit() { Fill(); }
         public void UpdateFocusedRecord() { if (IsCurrentCellInEditMode) EndEdit(); }
-        public void RetrieveFields() { }
 
         /// <summary>The value of a row's field in a record.</summary>
-        public object GetCellValue(BaseRow row, int recordIndex)
+        internal object GetCellValue(BaseRow row, int recordIndex)
         {
             var records = Records;
             var field = row?.Properties.FieldName;
@@ -68,7 +67,7 @@ namespace DevExpress.XtraVerticalGrid
             return value;
         }
 
-        public void SetCellValue(BaseRow row, int recordIndex, object value)
+        internal void SetCellValue(BaseRow row, int recordIndex, object value)
         {
             var records = Records;
             var field = row?.Properties.FieldName;
@@ -173,7 +172,6 @@ namespace DevExpress.XtraVerticalGrid
         public BaseRow this[int index] => (BaseRow)List[index];
         public void Add(BaseRow row) { List.Add(row); }
         public void AddRange(BaseRow[] rows) { foreach (var r in rows) List.Add(r); _grid?.Fill(); }
-        public BaseRow GetRowByFieldName(string fieldName) => InnerList.Cast<BaseRow>().FirstOrDefault(r => r.Properties.FieldName == fieldName);
     }
 }
 

@@ -8,7 +8,6 @@ namespace DevExpress.Utils.Paint
     {
         public static XPaint Graphics { get; } = new XPaint();
         public void FillRectangle(System.Drawing.Graphics g, Brush brush, Rectangle r) { g.FillRectangle(brush, r); }
-        public void DrawRectangle(System.Drawing.Graphics g, Pen pen, Rectangle r) { g.DrawRectangle(pen, r); }
     }
 }
 
