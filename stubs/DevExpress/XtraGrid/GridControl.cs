@@ -138,7 +138,7 @@ namespace DevExpress.XtraGrid
             EmbeddedNavigator.Show(_useNavigator && EmbeddedNavigator.Visible);
             EndUpdate();
         }
-        public void ForceInitialize() { if (MainView != null) MainView.OnGridDataSourceChanged(); }
+        public void ForceInitialize() { if (MainView == null) MainView = CreateDefaultView(); else RefreshDataSource(); }
         public void RefreshDataSource() { if (MainView != null) MainView.RefreshData(); }
 
         public bool IsPrintingAvailable => true;
