@@ -349,6 +349,7 @@ namespace DevExpress.XtraGrid.Views.Base
             _rowModified = true;
             CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
             GridControl?.RefreshRowCells(this, rowHandle);
+            OnValuesChanged();
         }
         public void SetRowCellValue(int rowHandle, string fieldName, object value) => SetRowCellValue(rowHandle, Columns.ColumnByFieldName(fieldName), value);
         public void SetFocusedRowCellValue(GridColumn column, object value) => SetRowCellValue(FocusedRowHandle, column, value);
@@ -852,6 +853,8 @@ namespace DevExpress.XtraGrid.Views.Base
             return null;
         }
         internal virtual void RaiseCustomSummary(CustomSummaryEventArgs e) { }
+        /// <summary>A cell value changed: summaries follow.</summary>
+        internal virtual void OnValuesChanged() { }
         internal virtual void StyleRow(int rowHandle, DataGridViewRow row, DataGridViewColumnCollection columns) { }
         internal virtual void RaiseEmptyForeground(PaintEventArgs e) { }
         internal virtual void CustomPaintCell(DataGridViewCellPaintingEventArgs e, int rowHandle, GridColumn column) { }

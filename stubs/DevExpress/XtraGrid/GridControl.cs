@@ -258,6 +258,20 @@ namespace DevExpress.XtraGrid
             finally { _syncing = old; }
         }
 
+        Label _footer;
+        /// <summary>Shows the view's footer text at the bottom of the grid (none when empty).</summary>
+        internal void ShowFooter(string text)
+        {
+            if (string.IsNullOrEmpty(text)) { if (_footer != null) _footer.Visible = false; return; }
+            if (_footer == null)
+            {
+                _footer = new Label { Dock = DockStyle.Bottom, AutoSize = false, Height = 20, TextAlign = System.Drawing.ContentAlignment.MiddleRight, BackColor = System.Drawing.SystemColors.Control };
+                Controls.Add(_footer);
+            }
+            _footer.Text = text;
+            _footer.Visible = true;
+        }
+
         protected override void OnParentChanged(EventArgs e)
         {
             base.OnParentChanged(e);

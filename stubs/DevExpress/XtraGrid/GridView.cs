@@ -206,7 +206,17 @@ namespace DevExpress.XtraGrid.Views.Grid
                     if (string.IsNullOrEmpty(s.FieldName)) s.FieldName = c.FieldName;
                     s.SetValue(ComputeSummary(s, VisibleSourceRows.ToList(), OptionsBehavior.SummariesIgnoreNullValues));
                 }
+            // The footer: each column's total summaries under the grid.
+            if (GridControl != null && GridControl.MainView == this)
+            {
+                var texts = OptionsView.ShowFooter
+                    ? VisibleColumns.SelectMany(c => c.Summary.Cast<GridColumnSummaryItem>().Where(x => x.SummaryType != SummaryItemType.None)
+                        .Select(x => c.GetCaption() + ": " + x.GetDisplayText(x.SummaryValue))).ToList()
+                    : new List<string>();
+                GridControl.ShowFooter(string.Join("    ", texts));
+            }
         }
+        internal override void OnValuesChanged() => UpdateTotalSummary();
         public override void RefreshData()
         {
             base.RefreshData();
