@@ -541,6 +541,7 @@ namespace DevExpress.XtraGrid.Views.Base
             RebuildVisible();
             _focused = GetRowHandle(source);
             GridControl?.RebuildRows(this);
+            OnValuesChanged();
             RowUpdated?.Invoke(this, new RowObjectEventArgs(_focused, row));
             return true;
         }
