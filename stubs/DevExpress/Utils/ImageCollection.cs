@@ -28,6 +28,9 @@ namespace DevExpress.Utils
         public ImageCollection() { }
         public ImageCollection(IContainer container) { container?.Add(this); }
         public Images Images { get; } = new Images();
+        /// <summary>The collection that holds the images (a plain collection holds its own).</summary>
+        public virtual ImageCollection ImageSource { get { return this; } }
+        public System.Windows.Forms.Control ParentControl { get; set; }
         public Size ImageSize { get; set; } = new Size(16, 16);
         public Color TransparentColor { get; set; }
         public ImageCollectionStreamer ImageStream

@@ -8,15 +8,10 @@ using System.Windows.Forms;
 namespace DevExpress.Utils
 {
     /// <summary>An image collection shared by the controls of a form.</summary>
-    public partial class SharedImageCollection : Component, ISupportInitialize
+    public partial class SharedImageCollection : ImageCollection
     {
         public SharedImageCollection() { }
-        public SharedImageCollection(IContainer container) { container?.Add(this); }
-        public ImageCollection ImageSource { get; } = new ImageCollection();
-        public Control ParentControl { get; set; }
-        public Images Images { get { return ImageSource.Images; } }
-        public void BeginInit() { }
-        public void EndInit() { }
+        public SharedImageCollection(IContainer container) : base(container) { }
     }
 
     /// <summary>A component that gives the form's controls one ToolTipController.</summary>
@@ -69,8 +64,15 @@ namespace DevExpress.Utils.Controls
 
 namespace DevExpress.Utils.Animation
 {
-    public partial class Transition { }
-    public partial class PushTransition : Transition { }
+    public partial class Transition
+    {
+        public BaseTransition TransitionType { get; set; }
+        public DevExpress.Data.Utils.EasingMode EasingMode { get; set; }
+        public DefaultBoolean AllowTransition { get; set; }
+    }
+    public partial class BaseTransition { }
+    public partial class PushTransition : BaseTransition { }
+
 }
 
 namespace DevExpress.Utils.Drawing
@@ -83,7 +85,11 @@ namespace DevExpress.Utils.Drawing
         static readonly GraphicsInfo _default = new GraphicsInfo();
         readonly Bitmap _bmp = new Bitmap(1, 1);
         public static GraphicsInfo Default { get { return _default; } }
-        public Graphics Graphics { get { return Graphics.FromImage(_bmp); } }
+        Graphics _g;
+        int _count;
+        public Graphics Graphics { get { return _g ?? (_g = Graphics.FromImage(_bmp)); } }
+        public Graphics AddGraphics(Graphics g) { _count++; return Graphics; }
+        public void ReleaseGraphics() { if (_count > 0 && --_count == 0 && _g != null) { _g.Dispose(); _g = null; } }
     }
 }
 

@@ -104,6 +104,7 @@ namespace DevExpress.XtraEditors.Drawing
 
 namespace DevExpress.XtraEditors.ButtonPanel
 {
+    public enum ImageLocation { Default, BeforeText, AfterText, AboveText, BelowText }
     public partial interface IBaseButton { }
 }
 
@@ -112,7 +113,8 @@ namespace DevExpress.XtraEditors.ButtonsPanelControl
     public partial class GroupBoxButton : DevExpress.XtraEditors.ButtonPanel.IBaseButton
     {
         public GroupBoxButton() { }
-        public GroupBoxButton(string caption, Image image, int imageIndex, DevExpress.XtraBars.Docking2010.ButtonStyle style, int groupIndex) { Caption = caption; Image = image; }
+        public GroupBoxButton(string caption, string imageUri, DevExpress.XtraEditors.ButtonPanel.ImageLocation imageLocation, DevExpress.XtraBars.Docking2010.ButtonStyle style, string toolTip, bool useCaption, int visibleIndex, bool enabled, Image image, bool visible, bool isChecked, bool useImage, SuperToolTip superTip, object tag, int groupIndex)
+        { Caption = caption; Image = image; Visible = visible; Tag = tag; }
         public string Caption { get; set; }
         public Image Image { get; set; }
         public object Tag { get; set; }

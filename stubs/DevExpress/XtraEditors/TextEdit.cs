@@ -254,6 +254,7 @@ namespace DevExpress.XtraEditors
             var tb = TextBox;
             if (tb != null) { tb.ScrollBars = Properties.ScrollBars; tb.WordWrap = Properties.WordWrap; tb.AcceptsTab = Properties.AcceptsTab; }
         }
+        public bool UseOptimizedRendering { get; set; }
         public string[] Lines { get { return TextBox.Lines; } set { TextBox.Lines = value; } }
     }
 }

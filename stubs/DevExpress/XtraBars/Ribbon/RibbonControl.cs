@@ -46,6 +46,14 @@ namespace DevExpress.XtraBars.Ribbon
         public RibbonPage Page { get; internal set; }
         public RibbonControl Ribbon { get { return Page?.Ribbon; } }
         public event RibbonPageGroupEventHandler CaptionButtonClick;
+
+        /// <summary>A new group with this group's text, settings and item links.</summary>
+        public object Clone()
+        {
+            var g = new RibbonPageGroup(_text) { Name = Name, ShowCaptionButton = ShowCaptionButton, AllowTextClipping = AllowTextClipping, Glyph = Glyph, KeyTip = KeyTip, MergeOrder = MergeOrder };
+            foreach (BarItemLink l in ItemLinks) g.ItemLinks.Add(l.Item, l.BeginGroup);
+            return g;
+        }
         public void PerformCaptionButtonClick() { CaptionButtonClick?.Invoke(this, new RibbonPageGroupEventArgs(this)); }
         void Changed() { Ribbon?.Rebuild(); }
     }
@@ -112,6 +120,7 @@ namespace DevExpress.XtraBars.Ribbon
         public bool Contains(RibbonPage page) { return List.Contains(page); }
         public int IndexOf(RibbonPage page) { return List.IndexOf(page); }
         public RibbonPage GetPageByText(string text) { foreach (RibbonPage p in List) if (p.Text == text) return p; return null; }
+        internal void AddQuiet(RibbonPage page) { InnerList.Add(page); }
         public RibbonPage GetPageByName(string name) { foreach (RibbonPage p in List) if (p.Name == name) return p; return null; }
         protected override void OnInsertComplete(int index, object value)
         {
@@ -132,6 +141,7 @@ namespace DevExpress.XtraBars.Ribbon
         public string Name { get; set; }
         public string Text { get { return _text; } set { _text = value ?? ""; Ribbon?.Rebuild(); } }
         public Color Color { get; set; }
+        public int MergeOrder { get; set; }
         public bool Visible { get { return _visible; } set { _visible = value; Ribbon?.Rebuild(); } }
         public RibbonPageCollection Pages { get; }
         public RibbonControl Ribbon { get; internal set; }
@@ -262,6 +272,16 @@ namespace DevExpress.XtraBars.Ribbon
             }
         }
 
+        /// <summary>Every page by its text, the ribbon's own and its categories' (what a merge shows).</summary>
+        public RibbonPageCollection MergedPages
+        {
+            get { var all = new RibbonPageCollection((RibbonControl)null); foreach (var p in AllPages) all.AddQuiet(p); return all; }
+        }
+        public RibbonPageGroup GetGroupByName(string name)
+        {
+            foreach (var p in AllPages) { var g = p.GetGroupByName(name); if (g != null) return g; }
+            return null;
+        }
         public void BeginInit() { _init++; }
         public void EndInit() { if (_init > 0) _init--; Rebuild(); }
         public void ForceInitialize() { Rebuild(); }
