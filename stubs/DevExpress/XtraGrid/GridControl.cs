@@ -57,6 +57,8 @@ namespace DevExpress.XtraGrid
             DataError += (s, e) => { e.ThrowException = false; };
             ColumnHeaderMouseClick += OnGridColumnHeaderClick;
             ColumnWidthChanged += (s, e) => KeepUserLayout();
+            // A check box cell takes its new value at once, as the grid's check editor does.
+            CurrentCellDirtyStateChanged += (s, e) => { if (!_syncing && CurrentCell is DataGridViewCheckBoxCell && IsCurrentCellDirty) CommitEdit(DataGridViewDataErrorContexts.Commit); };
             ColumnDisplayIndexChanged += (s, e) => KeepUserLayout();
             CellPainting += (s, e) => { if (MainView is ColumnView v && e.ColumnIndex >= 0) v.CustomPaintCell(e, e.RowIndex < 0 ? InvalidRowHandle : HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex)); };
         }
