@@ -397,16 +397,20 @@ namespace DevExpress.XtraGrid.Views.Base
                 }
                 int prev = _focused;
                 _focused = value;
+                bool selectionMoved = false;
                 if (!IsMultiSelect)
                 {
                     _selected.Clear();
                     int si = SourceIndex(value);
                     if (si >= 0) _selected.Add(si);
+                    selectionMoved = true;
                 }
                 SyncCurrencyPosition();
                 GridControl?.SyncCurrentCell(this);
                 FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, value));
                 FocusedRowObjectChanged?.Invoke(this, new FocusedRowObjectChangedEventArgs(value, GetRow(value)));
+                // Without multi-select the selection is the focused row, so it moves with it.
+                if (selectionMoved) OnSelectionChanged(CollectionChangeAction.Refresh, value);
             }
         }
 
