@@ -141,6 +141,8 @@ namespace DevExpress.XtraGrid.Columns
         internal string FormatValue(object value)
         {
             if (ColumnEdit != null) return ColumnEdit.GetDisplayText(DisplayFormat.IsEmpty ? ColumnEdit.DisplayFormat : DisplayFormat, value) ?? "";
+            // Dates without a format show as short dates, as the grid's date editor does.
+            if (DisplayFormat.IsEmpty && value is DateTime d) return d.ToString("d", CultureInfo.CurrentCulture);
             return DisplayFormat.GetDisplayText(value);
         }
 
