@@ -330,11 +330,16 @@ namespace DevExpress.XtraGrid
                 // A lookup cell shows the display member: the typed text is turned back into the row's value member.
                 var lookup = column.ColumnEdit as RepositoryItemLookUpEditBase;
                 if (lookup != null && lookup.DataSource != null && value is string text)
+                {
                     value = string.IsNullOrEmpty(text) ? null : lookup.GetKeyValueByDisplayText(text) ?? value;
+                    // A column that holds the looked-up object itself (a reference) takes the lookup's row.
+                    var row = value == null ? null : lookup.GetDataSourceRowByKeyValue(value);
+                    if (row != null && !(value is string) && column.ColumnType.IsInstanceOfType(row) && !column.ColumnType.IsInstanceOfType(value)) value = row;
+                }
                 view.SetRowCellValue(handle, column, value);
                 view.SetColumnError(column, null);
             }
-            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
+            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException || ex is NotSupportedException)
             {
                 // The typed text is no value of the column's type: the cell shows the old value again.
                 view.SetColumnError(column, "Invalid value: " + ex.Message);
