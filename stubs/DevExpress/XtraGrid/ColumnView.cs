@@ -362,6 +362,7 @@ namespace DevExpress.XtraGrid.Views.Base
             var t = Nullable.GetUnderlyingType(type) ?? type;
             if (t.IsInstanceOfType(value)) return value;
             if (t == typeof(Guid)) return value is string s ? new Guid(s) : value;
+            if (t.IsEnum && !(value is string)) return Enum.ToObject(t, value);
             var conv = TypeDescriptor.GetConverter(t);
             if (value is string str && conv.CanConvertFrom(typeof(string))) return conv.ConvertFromString(null, CultureInfo.CurrentCulture, str);
             return value is IConvertible ? Convert.ChangeType(value, t, CultureInfo.CurrentCulture) : value;
