@@ -56,6 +56,11 @@ namespace DevExpress.XtraGrid
             };
             DataError += (s, e) => { e.ThrowException = false; };
             ColumnHeaderMouseClick += OnGridColumnHeaderClick;
+            ColumnWidthChanged += (s, e) => KeepUserLayout();
+            // A check box cell takes its new value at once, as the grid's check editor does.
+            CurrentCellDirtyStateChanged += (s, e) => { if (!_syncing && CurrentCell is DataGridViewCheckBoxCell && IsCurrentCellDirty) CommitEdit(DataGridViewDataErrorContexts.Commit); };
+            ColumnDisplayIndexChanged += (s, e) => KeepUserLayout();
+            CellPainting += (s, e) => { if (MainView is ColumnView v && e.ColumnIndex >= 0) v.CustomPaintCell(e, e.RowIndex < 0 ? InvalidRowHandle : HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex)); };
         }
 
         [DefaultValue(null), AttributeProvider(typeof(IListSource))]
@@ -135,7 +140,7 @@ namespace DevExpress.XtraGrid
             EmbeddedNavigator.Show(_useNavigator && EmbeddedNavigator.Visible);
             EndUpdate();
         }
-        public void ForceInitialize() { if (MainView != null) MainView.OnGridDataSourceChanged(); }
+        public void ForceInitialize() { if (MainView == null) MainView = CreateDefaultView(); else RefreshDataSource(); }
         public void RefreshDataSource() { if (MainView != null) MainView.RefreshData(); }
 
         public bool IsPrintingAvailable => true;
@@ -173,6 +178,7 @@ namespace DevExpress.XtraGrid
                     Columns.Add(col);
                 }
                 ReadOnly = !view.IsEditable && !view.ShowsAutoFilterRow;
+                AllowUserToOrderColumns = !(view is GridView gv) || gv.OptionsCustomization.AllowColumnMoving;
                 MultiSelect = view.IsMultiSelect;
             }
             finally { _syncing = false; }
@@ -254,6 +260,20 @@ namespace DevExpress.XtraGrid
             finally { _syncing = old; }
         }
 
+        Label _footer;
+        /// <summary>Shows the view's footer text at the bottom of the grid (none when empty).</summary>
+        internal void ShowFooter(string text)
+        {
+            if (string.IsNullOrEmpty(text)) { if (_footer != null) _footer.Visible = false; return; }
+            if (_footer == null)
+            {
+                _footer = new Label { Dock = DockStyle.Bottom, AutoSize = false, Height = 20, TextAlign = System.Drawing.ContentAlignment.MiddleRight, BackColor = System.Drawing.SystemColors.Control };
+                Controls.Add(_footer);
+            }
+            _footer.Text = text;
+            _footer.Visible = true;
+        }
+
         protected override void OnParentChanged(EventArgs e)
         {
             base.OnParentChanged(e);
@@ -310,11 +330,16 @@ namespace DevExpress.XtraGrid
                 // A lookup cell shows the display member: the typed text is turned back into the row's value member.
                 var lookup = column.ColumnEdit as RepositoryItemLookUpEditBase;
                 if (lookup != null && lookup.DataSource != null && value is string text)
+                {
                     value = string.IsNullOrEmpty(text) ? null : lookup.GetKeyValueByDisplayText(text) ?? value;
+                    // A column that holds the looked-up object itself (a reference) takes the lookup's row.
+                    var row = value == null ? null : lookup.GetDataSourceRowByKeyValue(value);
+                    if (row != null && !(value is string) && column.ColumnType.IsInstanceOfType(row) && !column.ColumnType.IsInstanceOfType(value)) value = row;
+                }
                 view.SetRowCellValue(handle, column, value);
                 view.SetColumnError(column, null);
             }
-            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
+            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException || ex is NotSupportedException)
             {
                 // The typed text is no value of the column's type: the cell shows the old value again.
                 view.SetColumnError(column, "Invalid value: " + ex.Message);
@@ -341,6 +366,14 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
             view.AddNewRow();
+        }
+
+        /// <summary>Widths and order the user gave the columns go to the view's columns (so saved layouts keep them).</summary>
+        void KeepUserLayout()
+        {
+            if (_syncing || !(MainView is ColumnView)) return;
+            var shown = Columns.Cast<DataGridViewColumn>().OrderBy(c => c.DisplayIndex).ToList();
+            for (int i = 0; i < shown.Count; i++) (shown[i].Tag as GridColumn)?.SetFromGrid(shown[i].Width, i);
         }
 
         /// <summary>A click on a column header sorts by the column (again: the other way); without Shift the other sorts go.</summary>

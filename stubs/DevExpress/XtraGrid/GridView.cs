@@ -169,6 +169,27 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (a.Options.UseFont || !ReferenceEquals(a.Font, Control.DefaultFont)) style.Font = a.Font;
         }
 
+        /// <summary>Lets CustomDrawCell / CustomDrawColumnHeader handlers draw a cell (or change its colours) as the grid paints it.</summary>
+        internal override void CustomPaintCell(DataGridViewCellPaintingEventArgs e, int rowHandle, GridColumn column)
+        {
+            if (column == null) return;
+            if (e.RowIndex < 0)
+            {
+                if (CustomDrawColumnHeader == null) return;
+                var h = new ColumnHeaderCustomDrawEventArgs(e.Graphics, e.CellBounds, new AppearanceObject(), column);
+                CustomDrawColumnHeader(this, h);
+                if (h.Handled) e.Handled = true;
+                return;
+            }
+            if (CustomDrawCell == null || rowHandle == GridControl.AutoFilterRowHandle) return;
+            var a = new AppearanceObject { BackColor = e.CellStyle.BackColor, ForeColor = e.CellStyle.ForeColor, Font = e.CellStyle.Font };
+            var args = new RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, a, rowHandle, column, GetRowCellValue(rowHandle, column), Convert.ToString(e.FormattedValue));
+            CustomDrawCell(this, args);
+            if (args.Handled) { e.Handled = true; return; }
+            e.CellStyle.BackColor = a.BackColor;
+            e.CellStyle.ForeColor = a.ForeColor;
+        }
+
         internal override void RaiseEmptyForeground(PaintEventArgs e)
         {
             if (CustomDrawEmptyForeground == null || DataRowCount > 0) return;
@@ -185,8 +206,17 @@ namespace DevExpress.XtraGrid.Views.Grid
                     if (string.IsNullOrEmpty(s.FieldName)) s.FieldName = c.FieldName;
                     s.SetValue(ComputeSummary(s, VisibleSourceRows.ToList(), OptionsBehavior.SummariesIgnoreNullValues));
                 }
+            // The footer: each column's total summaries under the grid.
+            if (GridControl != null && GridControl.MainView == this)
+            {
+                var texts = OptionsView.ShowFooter
+                    ? VisibleColumns.SelectMany(c => c.Summary.Cast<GridColumnSummaryItem>().Where(x => x.SummaryType != SummaryItemType.None)
+                        .Select(x => c.GetCaption() + ": " + x.GetDisplayText(x.SummaryValue))).ToList()
+                    : new List<string>();
+                GridControl.ShowFooter(string.Join("    ", texts));
+            }
         }
-        public void UpdateSummary() => UpdateTotalSummary();
+        internal override void OnValuesChanged() => UpdateTotalSummary();
         public override void RefreshData()
         {
             base.RefreshData();
@@ -195,9 +225,17 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         // ---- grouping ----
         public void ClearGrouping() { BeginUpdate(); foreach (GridColumn c in Columns) c.GroupIndex = -1; EndUpdate(); EndGrouping?.Invoke(this, EventArgs.Empty); }
-        public void CollapseAllDetails() { }
-        public void ExpandMasterRow(int rowHandle) { }
-        public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
+        public void CollapseAllDetails() => _expandedMasters.Clear();
+        // Master rows open their detail levels only as a state: details are not drawn by this grid.
+        readonly HashSet<Tuple<int, string>> _expandedMasters = new HashSet<Tuple<int, string>>();
+        public void ExpandMasterRow(int rowHandle) => SetMasterRowExpanded(rowHandle, true);
+        public void SetMasterRowExpanded(int rowHandle, bool expanded) => SetMasterRowExpanded(rowHandle, "", expanded);
+        public void SetMasterRowExpanded(int rowHandle, int relationIndex, bool expanded) => SetMasterRowExpanded(rowHandle, relationIndex.ToString(), expanded);
+        public void SetMasterRowExpanded(int rowHandle, string levelName, bool expanded)
+        {
+            var key = Tuple.Create(GetDataSourceRowIndex(rowHandle), levelName ?? "");
+            if (expanded) _expandedMasters.Add(key); else _expandedMasters.Remove(key);
+        }
         public BaseView GetDetailView(int rowHandle, int relationIndex) => null;
         /// <summary>The group summaries of a group row, computed from its rows: "(a, b)".</summary>
         public string GetGroupSummaryText(int rowHandle)
@@ -206,7 +244,6 @@ namespace DevExpress.XtraGrid.Views.Grid
             var rows = GroupSourceRows(rowHandle);
             return "(" + string.Join(", ", GroupSummary.Cast<GridGroupSummaryItem>().Select(s => s.GetDisplayText(ComputeSummary(s, rows, OptionsBehavior.SummariesIgnoreNullValues)))) + ")";
         }
-        public object GetGroupSummaryValue(int rowHandle, GridGroupSummaryItem item) => IsGroupRow(rowHandle) ? ComputeSummary(item, GroupSourceRows(rowHandle), OptionsBehavior.SummariesIgnoreNullValues) : null;
         public void BeginSort() => BeginUpdate();
         public void EndSort() => EndUpdate();
         public AppearanceObject PaintAppearance => Appearance.Row;
@@ -214,8 +251,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         // ---- find panel ----
         DevExpress.XtraGrid.Controls.FindControl _findPanel;
         bool _findShown;
-        public bool IsFindPanelVisible => _findShown;
-        public void ShowFindPanel() { _findShown = true; UpdateFindPanel(); }
         public void HideFindPanel()
         {
             _findShown = false;
@@ -514,8 +549,6 @@ namespace DevExpress.Utils
         public OptionsColumnLayout Columns { get; private set; }
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
-        public bool StoreDataSettings { get; set; } = true;
-        public bool StoreVisualOptions { get; set; } = true;
     }
     public partial class OptionsColumnLayout
     {
@@ -523,7 +556,6 @@ namespace DevExpress.Utils
         public bool RemoveOldColumns { get; set; } = true;
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
-        public bool StoreLayout { get; set; } = true;
     }
 }
 
@@ -542,7 +574,6 @@ namespace DevExpress.XtraGrid.Views.Base
         public EditorShowMode EditorShowMode { get; set; }
         public CacheRowValuesMode CacheValuesOnRowUpdating { get; set; }
         public bool SummariesIgnoreNullValues { get; set; }
-        public bool AutoFocusNewRow { get; set; }
     }
     public partial class ColumnViewOptionsFind
     {
