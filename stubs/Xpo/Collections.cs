@@ -110,7 +110,7 @@ namespace DevExpress.Xpo
         }
     }
 
-    public abstract class XPBaseCollection : Component, IBindingList, ITypedList, ISupportInitialize
+    public abstract class XPBaseCollection : Component, IBindingList, ITypedList, ISupportInitialize, ICancelAddNew
     {
         readonly List<object> items = new List<object>();
         bool loaded;
@@ -204,6 +204,7 @@ namespace DevExpress.Xpo
             if (loaded) return;
             loaded = true;
             items.Clear();
+            Session.RegisterCollection(this);
             if (classInfo == null || !LoadingEnabled) return;
             var ev = new ExpressionEvaluator(Session);
             IEnumerable<object> found;
@@ -278,6 +279,9 @@ namespace DevExpress.Xpo
             return true;
         }
 
+        /// <summary>The object at the index of the loaded list.</summary>
+        public object Object(int index) { return Items[index]; }
+
         public object Lookup(object key)
         {
             var k = Session.NormalizeKey(classInfo, key);
@@ -314,8 +318,23 @@ namespace DevExpress.Xpo
         {
             var obj = classInfo.CreateNewObject(Session);
             BaseAdd(obj);
+            pendingNew = obj;
             return obj;
         }
+
+        object pendingNew;
+
+        /// <summary>A row added through the binding and then cancelled is dropped from the list and the session.</summary>
+        public void CancelNew(int itemIndex)
+        {
+            if (pendingNew == null || itemIndex < 0 || itemIndex >= Items.Count || !ReferenceEquals(Items[itemIndex], pendingNew)) return;
+            var obj = pendingNew;
+            pendingNew = null;
+            BaseRemove(obj);
+            if (Session.IsNewObject(obj)) Session.Delete(obj);
+        }
+
+        public void EndNew(int itemIndex) { pendingNew = null; }
 
         public void ApplySort(PropertyDescriptor property, ListSortDirection direction)
         {
@@ -419,6 +438,7 @@ namespace DevExpress.Xpo
         public void Clear() { foreach (var o in Items.ToList()) BaseRemove(o); }
         public void CopyTo(T[] array, int arrayIndex) { Items.Cast<T>().ToList().CopyTo(array, arrayIndex); }
         public new T Lookup(object key) { return (T)base.Lookup(key); }
+        public new T Object(int index) { return (T)Items[index]; }
         bool ICollection<T>.IsReadOnly { get { return false; } }
         public new IEnumerator<T> GetEnumerator() { return Items.Cast<T>().ToList().GetEnumerator(); }
         IEnumerator<T> IEnumerable<T>.GetEnumerator() { return GetEnumerator(); }
