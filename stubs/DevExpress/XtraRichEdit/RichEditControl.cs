@@ -1,6 +1,7 @@
 // Stand-in for DevExpress.XtraRichEdit.RichEditControl and RichEditDocumentServer (DevExpress Rich Text Editor):
 // a RichTextBox with the document API, loading and saving .rtf, plain text, HTML (as text) and .doc/.docx
-// (plain text fallback), printing through the printing system stand-in and exporting PDF.
+// (plain text fallback: saved as text; loaded as RTF, the text of a .docx package, or text), printing through the
+// printing system stand-in and exporting PDF.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -55,6 +56,8 @@ namespace DevExpress.XtraRichEdit
     }
 
     public partial class RichEditView { public Padding Padding { get; set; } }
+
+    public partial class RichEditAppearanceCollection { public DevExpress.Utils.AppearanceObject Text { get; } = new DevExpress.Utils.AppearanceObject(); }
 
     /// <summary>A page view: page count from the text and the page height of the first section.</summary>
     public partial class PageBasedRichEditView : RichEditView
@@ -126,17 +129,17 @@ namespace DevExpress.XtraRichEdit
             Box.Text = text;
         }
 
-        /// <summary>Saves RTF for .rtf, .doc and .docx (word processors open RTF under these names); text for plain text; a simple page for HTML.</summary>
+        /// <summary>Saves RTF as RTF, HTML as a simple page, and everything else (plain text, .doc, .docx) as plain text.</summary>
         public void Save(Stream stream, DocumentFormat format)
         {
             string content;
             switch (format)
             {
-                case DocumentFormat.PlainText: content = Box.Text; break;
+                case DocumentFormat.Rtf: content = Box.Rtf; break;
                 case DocumentFormat.Html: content = Html; break;
-                default: content = Box.Rtf; break;
+                default: content = Box.Text; break;
             }
-            var bytes = (format == DocumentFormat.PlainText || format == DocumentFormat.Html ? Encoding.UTF8 : Encoding.Default).GetBytes(content);
+            var bytes = (format == DocumentFormat.Rtf ? Encoding.Default : Encoding.UTF8).GetBytes(content);
             stream.Write(bytes, 0, bytes.Length);
         }
 
@@ -207,6 +210,13 @@ namespace DevExpress.XtraRichEdit
 
     public delegate void PopupMenuShowingEventHandler(object sender, PopupMenuShowingEventArgs e);
 
+    public partial class HeaderFooterEditingEventArgs : EventArgs
+    {
+        public HeaderFooterEditingEventArgs(API.Native.SubDocument document) { Document = document; }
+        public API.Native.SubDocument Document { get; private set; }
+    }
+    public delegate void HeaderFooterEditingEventHandler(object sender, HeaderFooterEditingEventArgs e);
+
     public partial class RichEditControl : UserControl, IRichEditControl, IServiceProvider
     {
         readonly RichEditControlCore _core;
@@ -216,7 +226,8 @@ namespace DevExpress.XtraRichEdit
 
         public RichEditControl()
         {
-            Box = new RichTextBox { Dock = DockStyle.Fill, BorderStyle = BorderStyle.None, HideSelection = false, AcceptsTab = true };
+            var box = new EditorTextBox(this) { Dock = DockStyle.Fill, BorderStyle = BorderStyle.None, HideSelection = false, AcceptsTab = true };
+            Box = box;
             Controls.Add(Box);
             _core = new RichEditControlCore(Box, OnContentChanged);
             Views = new RichEditViewRepository(_core);
@@ -225,12 +236,14 @@ namespace DevExpress.XtraRichEdit
             Box.KeyDown += (s, e) => OnKeyDown(e);
             Box.MouseUp += (s, e) => { if (e.Button == MouseButtons.Right) ShowPopupMenu(e.Location); };
             _services.AddService(typeof(IRichEditCommandFactoryService), new RichEditCommandFactoryService(this));
+            _services.AddService(typeof(DevExpress.Services.IMouseHandlerService), box.DefaultService);
         }
 
         /// <summary>The rich text box that holds and shows the document.</summary>
         internal RichTextBox Box { get; private set; }
         public Document Document { get { return _core.Document; } }
         public RichEditControlOptions Options { get; } = new RichEditControlOptions();
+        public RichEditAppearanceCollection Appearance { get; } = new RichEditAppearanceCollection();
         public RichEditViewRepository Views { get; private set; }
         public RichEditViewType ActiveViewType { get; set; } = RichEditViewType.PrintLayout;
         public DocumentUnit Unit { get { return Document.Unit; } set { Document.Unit = value; } }
@@ -264,7 +277,19 @@ namespace DevExpress.XtraRichEdit
         void ShowPopupMenu(Point at)
         {
             var menu = new DevExpress.Utils.Menu.DXPopupMenu();
-            PopupMenuShowing?.Invoke(this, new PopupMenuShowingEventArgs(menu));
+            AddEditItem(menu, "Cut", Box.Cut, Box.SelectionLength > 0 && !Box.ReadOnly);
+            AddEditItem(menu, "Copy", Box.Copy, Box.SelectionLength > 0);
+            AddEditItem(menu, "Paste", Box.Paste, !Box.ReadOnly);
+            var e = new PopupMenuShowingEventArgs(menu);
+            PopupMenuShowing?.Invoke(this, e);
+            if (e.Menu != null && e.Menu.Items.Count > 0) e.Menu.ShowPopup(Box, at);
+        }
+
+        static void AddEditItem(DevExpress.Utils.Menu.DXPopupMenu menu, string caption, Action action, bool enabled)
+        {
+            var item = new DevExpress.Utils.Menu.DXMenuItem(caption) { Enabled = enabled };
+            item.Click += (s, e) => action();
+            menu.Items.Add(item);
         }
 
         public void BeginUpdate() { _updates++; Box.SuspendLayout(); }
@@ -364,9 +389,17 @@ namespace DevExpress.XtraRichEdit
         public void AddService(Type serviceType, object serviceInstance) { _services.AddService(serviceType, serviceInstance); }
         public void RemoveService(Type serviceType) { _services.RemoveService(serviceType); }
 
-        /// <summary>Header/footer editing is kept in the section's own documents; the control stays on the main text.</summary>
-        public void StartHeaderFooterEditing() { }
-        public void FinishHeaderFooterEditing() { }
+        /// <summary>Raised when header/footer editing starts or ends (the stand-in keeps headers and footers in the section's own documents).</summary>
+        public event HeaderFooterEditingEventHandler StartHeaderFooterEditing;
+        public event HeaderFooterEditingEventHandler FinishHeaderFooterEditing;
+
+        /// <summary>Edits a section's header: raises StartHeaderFooterEditing, and FinishHeaderFooterEditing when done.</summary>
+        internal void EditHeaderFooter(API.Native.SubDocument part, Action<API.Native.SubDocument> edit)
+        {
+            StartHeaderFooterEditing?.Invoke(this, new HeaderFooterEditingEventArgs(part));
+            edit(part);
+            FinishHeaderFooterEditing?.Invoke(this, new HeaderFooterEditingEventArgs(part));
+        }
     }
 
     /// <summary>The document API without a window.</summary>
