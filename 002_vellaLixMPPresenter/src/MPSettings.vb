@@ -57,6 +57,7 @@ Partial Public Class MPSettings
     Public Property ClientSearchPreference As Integer
     Public Property ComputerSyncs As Boolean
     Public Property CountryCode As Integer
+    Public Property DailyDocSync As Boolean
     Public Property DailyDocSyncTime As String
     Public Property DatabaseBackupLocation As String
     Public Property DefaultBodyChart As String
@@ -95,9 +96,17 @@ Partial Public Class MPSettings
     Public Property MedicareCertificateThumbprint As String
     Public Property MessageMediaAppointmentBookCreditWarning As Boolean
     Public Property MessageMediaCheckReplies As Boolean
+    Public Property MessageMediaCreditWarning As Boolean
     Public Property MessageMediaCreditWarningCredits As Integer
     Public Property MessageMediaUsername As String
+    Public Property MyHealthRecordServiceCertificateThumbprint As String
+    Public Property MYOBCloud As Boolean
     Public Property MYOBExportDateFormat As String
+    Public Property MYOBFileID As String
+    Public Property MYOBFileName As String
+    Public Property MYOBPassword As String
+    Public Property MYOBUri As String
+    Public Property MYOBUsername As String
     Public Property NetworkDBName As String
     Public Property NetworkDBPassword As String
     Public Property NetworkDBUsername As String
@@ -180,7 +189,9 @@ Partial Public Class MPSettings
     Public Property UserEmailAddress As String
     Public Property UserFiles As String
     Public Property VelviTiaActive As Boolean
+    Public Property VelviTiaCertificateThumbprint As String
     Public Property VelviTiaDropFolder As String
+    Public Property VelviTiaNameSpaceID As String
     Public Property VelviTiaUniversalID As String
     Public Property VerboseLogging As Boolean
     Public Property WatermarkText As String
@@ -249,6 +260,8 @@ Partial Public Class MPSettings
             _ComputerSyncs = ReadBoolean("computersyncs", False)
             current = "CountryCode"
             _CountryCode = CountryCodeFromOption(Config.getDBOptionValue("CountryCode", "au"))
+            current = "DailyDocSync"
+            _DailyDocSync = ReadBoolean("DailyDocSync", False)
             current = "DailyDocSyncTime"
             _DailyDocSyncTime = ReadString("DailyDocSyncTime", "")
             current = "DatabaseBackupLocation"
@@ -329,12 +342,28 @@ Partial Public Class MPSettings
             _MessageMediaAppointmentBookCreditWarning = ReadBoolean("MessageMediaAppointmentBookCreditWarning", False)
             current = "MessageMediaCheckReplies"
             _MessageMediaCheckReplies = ReadBoolean("MessageMediaCheckReplies", False)
+            current = "MessageMediaCreditWarning"
+            _MessageMediaCreditWarning = ReadBoolean("MessageMediaCreditWarning", False)
             current = "MessageMediaCreditWarningCredits"
             _MessageMediaCreditWarningCredits = ReadInteger("MessageMediaCreditWarningCredits", 50)
             current = "MessageMediaUsername"
             _MessageMediaUsername = ReadString("MessageMediaUsername", "")
+            current = "MyHealthRecordServiceCertificateThumbprint"
+            _MyHealthRecordServiceCertificateThumbprint = ReadString("MyHealthRecordServiceCertificateThumbprint", "")
+            current = "MYOBCloud"
+            _MYOBCloud = ReadBoolean("MYOBCloud", False)
             current = "MYOBExportDateFormat"
             _MYOBExportDateFormat = ReadString("MYOBExportDateFormat", "dd/MM/yyyy")
+            current = "MYOBFileID"
+            _MYOBFileID = ReadString("MYOBFileID", "")
+            current = "MYOBFileName"
+            _MYOBFileName = ReadString("MYOBFileName", "")
+            current = "MYOBPassword"
+            _MYOBPassword = ReadString("MYOBPassword", "")
+            current = "MYOBUri"
+            _MYOBUri = ReadString("MYOBUri", "")
+            current = "MYOBUsername"
+            _MYOBUsername = ReadString("MYOBUsername", "")
             current = "NetworkDBName"
             _NetworkDBName = Config.getNetworkDBName()
             current = "NetworkDBPassword"
@@ -500,8 +529,12 @@ Partial Public Class MPSettings
             _UserEmailAddress = ReadString("UserEmailAddress", "")
             current = "VelviTiaActive"
             _VelviTiaActive = ReadBoolean("VelviTiaActive", False)
+            current = "VelviTiaCertificateThumbprint"
+            _VelviTiaCertificateThumbprint = ReadString("VelviTiaCertificateThumbprint", "")
             current = "VelviTiaDropFolder"
             _VelviTiaDropFolder = ReadString("VelviTiaDropFolder", "")
+            current = "VelviTiaNameSpaceID"
+            _VelviTiaNameSpaceID = ReadString("VelviTiaNameSpaceID", "")
             current = "VelviTiaUniversalID"
             _VelviTiaUniversalID = ReadString("VelviTiaUniversalID", "")
             current = "VerboseLogging"
@@ -554,6 +587,7 @@ Partial Public Class MPSettings
         SetRegistryValue("ClientSearchPreference", ToStored(_ClientSearchPreference))
         SetRegistryValue("computersyncs", ToStored(_ComputerSyncs))
         Config.setDBOptionValue("CountryCode", CountryCodeToOption(_CountryCode))
+        SetRegistryValue("DailyDocSync", ToStored(_DailyDocSync))
         SetRegistryValue("DailyDocSyncTime", ToStored(_DailyDocSyncTime))
         SetRegistryValue("DatabaseBackupLocation", ToStored(_DatabaseBackupLocation))
         SetRegistryValue("DefaultBodyChart", ToStored(_DefaultBodyChart))
@@ -590,9 +624,17 @@ Partial Public Class MPSettings
         SetRegistryValue("MedicareCertificateThumbPrint", ToStored(_MedicareCertificateThumbprint))
         SetRegistryValue("MessageMediaAppointmentBookCreditWarning", ToStored(_MessageMediaAppointmentBookCreditWarning))
         SetRegistryValue("MessageMediaCheckReplies", ToStored(_MessageMediaCheckReplies))
+        SetRegistryValue("MessageMediaCreditWarning", ToStored(_MessageMediaCreditWarning))
         SetRegistryValue("MessageMediaCreditWarningCredits", ToStored(_MessageMediaCreditWarningCredits))
         SetRegistryValue("MessageMediaUsername", ToStored(_MessageMediaUsername))
+        SetRegistryValue("MyHealthRecordServiceCertificateThumbprint", ToStored(_MyHealthRecordServiceCertificateThumbprint))
+        SetRegistryValue("MYOBCloud", ToStored(_MYOBCloud))
         SetRegistryValue("MYOBExportDateFormat", ToStored(_MYOBExportDateFormat))
+        SetRegistryValue("MYOBFileID", ToStored(_MYOBFileID))
+        SetRegistryValue("MYOBFileName", ToStored(_MYOBFileName))
+        SetRegistryValue("MYOBPassword", ToStored(_MYOBPassword))
+        SetRegistryValue("MYOBUri", ToStored(_MYOBUri))
+        SetRegistryValue("MYOBUsername", ToStored(_MYOBUsername))
         SetRegistryValue("networkdbname", ToStored(_NetworkDBName))
         SetRegistryValue("networksqlserver", ToStored(_NetworkSQLServer))
         SetRegistryValue("NotificationSound", ToStored(_NotificationSound))
@@ -673,7 +715,9 @@ Partial Public Class MPSettings
         SetRegistryValue("UserEmailAddress", ToStored(_UserEmailAddress))
         SetRegistryValue("UserFilesLocation", ToStored(_UserFiles))
         SetRegistryValue("VelviTiaActive", ToStored(_VelviTiaActive))
+        SetRegistryValue("VelviTiaCertificateThumbprint", ToStored(_VelviTiaCertificateThumbprint))
         SetRegistryValue("VelviTiaDropFolder", ToStored(_VelviTiaDropFolder))
+        SetRegistryValue("VelviTiaNameSpaceID", ToStored(_VelviTiaNameSpaceID))
         SetRegistryValue("VelviTiaUniversalID", ToStored(_VelviTiaUniversalID))
         SetRegistryValue("VerboseLogging", ToStored(_VerboseLogging))
         SetRegistryValue("WatermarkText", ToStored(_WatermarkText))
