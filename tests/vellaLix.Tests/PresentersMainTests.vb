@@ -1,0 +1,124 @@
+Imports CalteBex
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.MPPresenter
+
+' Part 1 of the presenters: settings, logon, the Practice Information options page and the check
+' before a lookup row is deleted, run as the views call them against the SQL Server stand-in.
+Public Class PresentersMainTests
+
+    Private Shared Sub UseNewDatabase(dbName As String)
+        TestDatabase.CreateDatabase(dbName)
+        XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DevExpress.Xpo.DB.AutoCreateOption.SchemaOnly)
+    End Sub
+
+    <Fact>
+    Public Sub SettingsSavedAreLoadedByANewSettingsObject()
+        UseNewDatabase("vellaLixTestPresMainSettings")
+        Dim saved As New MPSettings()
+        Assert.True(saved.LoadSettings())
+        saved.SMTPServer = "localhost"
+        saved.AppointmentDefaultDuration = 45
+        saved.ShowAppointmentBookOnStartup = False
+        saved.GSTRate = 15
+        saved.SaveSettings()
+
+        Dim loaded As New MPSettings()
+        Assert.True(loaded.LoadSettings())
+        Assert.Equal("localhost", loaded.SMTPServer)
+        Assert.Equal(45, loaded.AppointmentDefaultDuration)
+        Assert.False(loaded.ShowAppointmentBookOnStartup)
+        Assert.Equal(15.0R, loaded.GSTRate)
+        Assert.Equal("15", Config.getDBOptionValue("GSTRate"))
+    End Sub
+
+    Private Class LoginView
+        Implements ILogin
+        Public Property UserList As XPCollection(Of Users) Implements ILogin.UserList
+        Public Property UserSelected As Users Implements ILogin.UserSelected
+        Public Property Password As String Implements ILogin.Password
+        Public Property Authenticated As Boolean Implements ILogin.Authenticated
+        Public ReadOnly Property SecurityKey As String Implements ILogin.SecurityKey
+        Public Function AuthenticateMe(User As Users, Password As String) As Boolean Implements ILogin.AuthenticateMe
+            Return Authenticated
+        End Function
+        Public Sub ResetPassword(_ResetType As ILogin.ResetType, User As Users, Optional _strPassword As String = "") Implements ILogin.ResetPassword
+            Password = _strPassword
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub LoginAcceptsTheStoredPasswordOnly()
+        UseNewDatabase("vellaLixTestPresMainLogin")
+        Using uow As New UnitOfWork
+            ' Stored as PasswordUpdateForm.SetPassword stores it.
+            Dim u As New Users(uow) With {.UserID = 7, .UserFirstName = "Kim", .UserLastName = "Roe", .UserEnabled = True,
+                .UserPassword = Config.Encrypt("s3cret", True)}
+            uow.CommitChanges()
+        End Using
+        Dim view As New LoginView()
+        Dim presenter As New LoginPresenter(view)
+        Assert.Equal(1, view.UserList.Count)
+        Dim user = view.UserList(0)
+        Assert.True(presenter.Authenticate(user, "s3cret"))
+        Assert.True(view.Authenticated)
+        Assert.False(presenter.Authenticate(user, "S3cret"))
+        Assert.False(view.Authenticated)
+        Assert.False(presenter.Authenticate(user, ""))
+    End Sub
+
+    Private Class PracticeInformationPage
+        Implements IOptions_PracticeInformation
+        Public Property DivisionOfGeneralPractice As String Implements IOptions_PracticeInformation.DivisionOfGeneralPractice
+        Public Postcodes As XPCollection(Of Postcode)
+        Public WriteOnly Property PostcodeList As XPCollection(Of Postcode) Implements IOptions_PracticeInformation.PostcodeList
+            Set(value As XPCollection(Of Postcode))
+                Postcodes = value
+            End Set
+        End Property
+    End Class
+
+    <Fact>
+    Public Sub PracticeInformationPageAppliesAChangedPracticeName()
+        UseNewDatabase("vellaLixTestPresMainPractice")
+        Using uow As New UnitOfWork
+            Dim l As New Locations(uow) With {.Location = "Main St", .LocationTypeCode = "R"}
+            uow.CommitChanges()
+        End Using
+        Dim page As New PracticeInformationPage()
+        Dim presenter As New Options_PracticeInformationPresenter(page)
+        ' As the page's LoadSettings, then its ApplyChanges (presenter, division, SaveSettings).
+        page.PostcodeList = presenter.ModelPostcodes
+        Assert.Equal("R", presenter.ModelLocationTypes.Rows(0)(0))
+        presenter.ModelLocations(0).Location = "High St"
+        page.DivisionOfGeneralPractice = "North"
+        presenter.ApplyChanges()
+        presenter.Update_DivisionOfGP()
+        Config.setDBOptionValue("PracticeName", "Bay Physio")
+
+        Dim settings As New MPSettings()
+        Assert.True(settings.LoadSettings())
+        Assert.Equal("Bay Physio", settings.PracticeName)
+        Dim again As New Options_PracticeInformationPresenter(New PracticeInformationPage())
+        Assert.Equal("North", again.GetDivisionOfGeneralPractice())
+        Assert.Equal("High St", again.ModelLocations(0).Location)
+    End Sub
+
+    <Fact>
+    Public Sub TitleInUseByAClientCannotBeDeleted()
+        UseNewDatabase("vellaLixTestPresMainTitles")
+        Dim used, unused As Guid
+        Using uow As New UnitOfWork
+            Dim mr As New Titles(uow) With {.Title = "Mr"}
+            Dim dr As New Titles(uow) With {.Title = "Dr"}
+            Dim c As New Client(uow) With {.FirstName = "Al", .LastName = "Fox", .ClientEntryTypeID = CEntryType.CurrentClient, .ClientTitleGUID = mr.TitleGUID}
+            used = mr.TitleGUID
+            unused = dr.TitleGUID
+            uow.CommitChanges()
+        End Using
+        Dim ri As New MaintenanceReferentialIntegrity()
+        Assert.False(ri.OKToDelete(ApplicationEnums.MaintenanceTables.Titles, used))
+        Assert.True(ri.OKToDelete(ApplicationEnums.MaintenanceTables.Titles, unused))
+    End Sub
+
+End Class
