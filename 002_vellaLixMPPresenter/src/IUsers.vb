@@ -25,4 +25,6 @@ Public Interface IUsers
 
     WriteOnly Property MedicareAuthGroupList As XPCollection(Of MedicareAuthGroup)
 
+    Property UsersPresenter() As UsersPresenter
+
 End Interface
