@@ -30,11 +30,9 @@ Public Class LoginPresenter
         _view.Authenticated = False
         If User Is Nothing OrElse String.IsNullOrEmpty(Password) Then Return False
 
-        Dim stored As Users
         Using uow As New UnitOfWork
-            stored = uow.GetObjectByKey(Of Users)(User.UserID, True)
-            If stored Is Nothing OrElse String.IsNullOrEmpty(stored.UserPassword) Then Return False
-            If Not String.Equals(Config.Encrypt(Password, True), stored.UserPassword, StringComparison.Ordinal) Then Return False
+            Dim stored As Users = uow.GetObjectByKey(Of Users)(User.UserID, True)
+            If Not PasswordMatches(stored, Password) Then Return False
 
             _view.Authenticated = True
             If stored.MustChangePasswordAtLogin Then
@@ -42,6 +40,15 @@ Public Class LoginPresenter
             End If
         End Using
         Return True
+    End Function
+
+    ''' <summary>
+    ''' The password check shared with the administrator authorisation dialog: the password, stored
+    ''' as PasswordUpdateForm stores it, equals the user's stored password.
+    ''' </summary>
+    Friend Shared Function PasswordMatches(ByVal user As Users, ByVal password As String) As Boolean
+        If user Is Nothing OrElse String.IsNullOrEmpty(user.UserPassword) OrElse String.IsNullOrEmpty(password) Then Return False
+        Return String.Equals(Config.Encrypt(password, True), user.UserPassword, StringComparison.Ordinal)
     End Function
 
 End Class
