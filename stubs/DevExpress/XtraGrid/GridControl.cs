@@ -101,16 +101,35 @@ namespace DevExpress.XtraGrid
         public RepositoryItemCollection RepositoryItems { get; private set; }
         public PersistentRepository ExternalRepository { get; set; }
         public GridControlNavigator EmbeddedNavigator { get; private set; }
-        public bool UseEmbeddedNavigator { get; set; }
+        bool _useNavigator;
+        public bool UseEmbeddedNavigator
+        {
+            get { return _useNavigator; }
+            set { _useNavigator = value; if (!_initializing) EmbeddedNavigator.Show(value && EmbeddedNavigator.Visible); }
+        }
+        bool _initializing;
         public bool ShowOnlyPredefinedDetails { get; set; }
         public object MenuManager { get; set; }
         public DevExpress.Utils.ToolTipController ToolTipController { get; set; }
 
         public void BeginUpdate() { _updateLock++; }
-        public void EndUpdate() { if (_updateLock > 0 && --_updateLock == 0) RefreshDataSource(); }
+        public void EndUpdate()
+        {
+            if (_updateLock > 0 && --_updateLock == 0)
+            {
+                if (MainView is ColumnView cv) RebuildColumns(cv);
+                RefreshDataSource();
+            }
+        }
         internal bool IsUpdateLocked => _updateLock > 0;
-        public void BeginInit() { _updateLock++; }
-        public void EndInit() { EndUpdate(); }
+        public void BeginInit() { _updateLock++; _initializing = true; }
+        public void EndInit()
+        {
+            _initializing = false;
+            if (MainView == null) MainView = CreateDefaultView();
+            EmbeddedNavigator.Show(_useNavigator && EmbeddedNavigator.Visible);
+            EndUpdate();
+        }
         public void ForceInitialize() { if (MainView != null) MainView.OnGridDataSourceChanged(); }
         public void RefreshDataSource() { if (MainView != null) MainView.RefreshData(); }
 
@@ -153,6 +172,8 @@ namespace DevExpress.XtraGrid
             finally { _syncing = false; }
         }
 
+        static bool HoldsValue(DataGridViewColumn c) => c is DataGridViewCheckBoxColumn;
+
         internal void RebuildRows(ColumnView view)
         {
             if (view != MainView || IsUpdateLocked) return;
@@ -168,7 +189,7 @@ namespace DevExpress.XtraGrid
                     for (int i = 0; i < Columns.Count; i++)
                     {
                         var c = (GridColumn)Columns[i].Tag;
-                        values[i] = Columns[i] is DataGridViewCheckBoxColumn ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
+                        values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
                     }
                     int r = Rows.Add(values);
                     view.StyleRow(handle, Rows[r]);
@@ -228,7 +249,22 @@ namespace DevExpress.XtraGrid
             var handle = HandleOfRow(e.RowIndex);
             var column = ColumnOf(e.ColumnIndex);
             if (handle == InvalidRowHandle || column == null) return;
-            view.SetRowCellValue(handle, column, Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+            try
+            {
+                var value = Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
+                // A lookup cell shows the display member: the typed text is turned back into the row's value member.
+                var lookup = column.ColumnEdit as RepositoryItemLookUpEditBase;
+                if (lookup != null && lookup.DataSource != null && value is string text)
+                    value = string.IsNullOrEmpty(text) ? null : lookup.GetKeyValueByDisplayText(text) ?? value;
+                view.SetRowCellValue(handle, column, value);
+                view.SetColumnError(column, null);
+            }
+            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
+            {
+                // The typed text is no value of the column's type: the cell shows the old value again.
+                view.SetColumnError(column, "Invalid value: " + ex.Message);
+                RebuildRows(view);
+            }
         }
 
         void OnGridCellClick(object sender, DataGridViewCellEventArgs e)
