@@ -83,15 +83,18 @@ Public Module ApplicationEnums
         WorkCover = 6
     End Enum
 
+    ''' <summary>
+    ''' The kind of message a template is for (Templates.ContactTypeID holds the value).
+    ''' </summary>
     Public Enum ReminderType
         All = 0
         AppointmentReminder = 1
+        SMS = AppointmentReminder
         ConfirmationMessage = 2
         SMSConfirmation = ConfirmationMessage
         RecallSMS = 3
         ReceiptSMS = 4
-        SMS = 5
-        Email = 6
+        Email = 5
     End Enum
 
     Public Enum ContactType
