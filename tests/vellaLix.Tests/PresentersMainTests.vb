@@ -121,4 +121,32 @@ Public Class PresentersMainTests
         Assert.True(ri.OKToDelete(ApplicationEnums.MaintenanceTables.Titles, unused))
     End Sub
 
+    Private Class BackupPage
+        Implements IOptions_DatabaseBackup
+        Public Folder As String
+        Public ReadOnly Property BackupLocation As String Implements IOptions_DatabaseBackup.BackupLocation
+            Get
+                Return Folder
+            End Get
+        End Property
+        Public ReadOnly Property DocumentStorageLocal As String Implements IOptions_DatabaseBackup.DocumentStorageLocal
+        Public ReadOnly Property DocumentStorageNetwork As String Implements IOptions_DatabaseBackup.DocumentStorageNetwork
+        Public ReadOnly Property SettingsAndTemplatesLocation As String Implements IOptions_DatabaseBackup.SettingsAndTemplatesLocation
+    End Class
+
+    <Fact>
+    Public Sub DatabaseBackupIsRestored()
+        UseNewDatabase("vellaLixTestPresMainBackup")
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "vellaLixTestPresMainBackup")
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        Dim presenter As New Options_DatabaseBackupPresenter(New BackupPage With {.Folder = folder})
+        Config.setDBOptionValue("PracticeName", "Before")
+        Assert.True(presenter.DatabaseBackup(folder, False))
+        Dim backup = IO.Directory.GetFiles(folder, "mpdb_local_*.bak").Single()
+        Config.setDBOptionValue("PracticeName", "After")
+
+        Assert.True(presenter.RestoreFile(backup, "Databases", "Local"))
+        Assert.Equal("Before", Config.getDBOptionValue("PracticeName"))
+    End Sub
+
 End Class
