@@ -53,11 +53,15 @@ Public Class MaintenanceReferentialIntegrity
         End Try
     End Function
 
+    ''' <summary>
+    ''' The persistent classes of vellaLix.Data; those mapped to database views (vw…) are left
+    ''' out, as the rows they show are checked in their own tables.
+    ''' </summary>
     Private Shared Function PersistentClasses() As IEnumerable(Of XPClassInfo)
         Return GetType(Client).Assembly.GetTypes() _
             .Where(Function(t) t.IsClass AndAlso Not t.IsAbstract AndAlso GetType(PersistentBase).IsAssignableFrom(t)) _
             .Select(Function(t) XPClassInfo.Get(t)) _
-            .Where(Function(ci) ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing) _
+            .Where(Function(ci) ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw", StringComparison.OrdinalIgnoreCase)) _
             .ToList()
     End Function
 
