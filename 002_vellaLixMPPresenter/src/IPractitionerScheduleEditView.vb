@@ -1,0 +1,4 @@
+Public Interface IPractitionerScheduleEditView
+    Inherits IGenericApptEdit
+
+End Interface
