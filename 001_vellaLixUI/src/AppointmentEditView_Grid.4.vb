@@ -73,7 +73,7 @@ Partial Public Class AppointmentEditView_Grid
         End If
     End Sub
 
-    Friend Property ClientGUID As Guid
+    Friend Property ClientGUID As Guid Implements IAppointmentEdit.ClientGUID
 
     Private Sub EnableControls(Enable As Boolean)
         btnOK.Enabled = Enable

@@ -8,6 +8,10 @@ Public Interface IAppointmentEdit
     Property schedular As MPSchedulerControl
     ReadOnly Property practitionerSchedule As SchedulerStorage
 
+    ''' <summary>
+    ''' The client (or meeting type) chosen on the form.
+    ''' </summary>
+    Property ClientGUID As Guid
     ReadOnly Property QuoteStatus As Integer
     ReadOnly Property AllowAppointmentConflicts As Boolean
     Property ClientAdded As Boolean
