@@ -421,7 +421,7 @@ Partial Public Class AppointmentBookView
         SchedularVisibilityManager()
     End Sub
 
-    Public Property Appointments As XPCollection(Of Data.Appointments)
+    Public Property Appointments As XPCollection(Of Data.Appointments) Implements IAppointmentBook.AppointmentList
         Get
             Return Me._appointments
         End Get

@@ -292,9 +292,9 @@ Public Class AppointmentEditPresenter
         Return New XPCollection(Of CancellationReason)(_lparentUOW)
     End Function
 
-    Public Function GetItem(ByVal itemGUID As Object) As Items
-        If itemGUID Is Nothing Then Return Nothing
-        Return _lparentUOW.GetObjectByKey(Of Items)(CType(itemGUID, Guid))
+    Public Function GetItem(ByVal consultationItemGUID As Object) As Items
+        If consultationItemGUID Is Nothing Then Return Nothing
+        Return _lparentUOW.GetObjectByKey(Of Items)(CType(consultationItemGUID, Guid))
     End Function
 
     ''' <summary>
@@ -335,8 +335,8 @@ Public Class AppointmentEditPresenter
         Return Guid.Empty
     End Function
 
-    Public Sub SetDefaultConsultationType(ByVal itemGUID As Guid)
-        ItemGUID = GetItem(itemGUID)
+    Public Sub SetDefaultConsultationType(ByVal consultationItemGUID As Guid)
+        ItemGUID = GetItem(consultationItemGUID)
     End Sub
 
     ''' <summary>

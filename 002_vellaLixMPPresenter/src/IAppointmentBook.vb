@@ -6,6 +6,7 @@ Public Interface IAppointmentBook
     Inherits IAppointmentsReminders
 
     Property AppointmentGUID() As Guid
+    Property AppointmentList As XPCollection(Of Appointments)
     Property Client As Client
     Property ClientFirstLastName As String
     WriteOnly Property ClientList As ICollection(Of UserVisibleClientList)
