@@ -1,0 +1,250 @@
+Imports System.IO
+Imports CalteBex
+Imports DevExpress.Xpo
+Imports DevExpress.XtraScheduler
+Imports vellaLix.Data
+Imports vellaLix.MPPresenter
+
+' Part 3 of the presenters: booking an appointment through the edit form's presenter, the next
+' day's reminders and the iCalendar export, run as the views call them against the SQL Server
+' stand-in.
+Public Class AppointmentsTests
+
+    Private Const PractitionerID As Integer = 1
+
+    Private Shared Sub UseNewDatabase(dbName As String)
+        TestDatabase.CreateDatabase(dbName)
+        TestDatabase.CreateFirstUser()
+    End Sub
+
+    Private Shared Function NewClient(uow As UnitOfWork, first As String) As Client
+        Return New Client(uow) With {.ClientGUID = Guid.NewGuid, .FirstName = first, .LastName = "Roe", .ClientEntryTypeID = CEntryType.CurrentClient}
+    End Function
+
+    ' The appointment book's storage as AppointmentBookView maps it, bound to its appointments.
+    Private Shared Function BookStorage(uow As UnitOfWork) As SchedulerStorage
+        Dim s As New SchedulerStorage()
+        With s.Appointments.Mappings
+            .Start = "AppointmentStartTime"
+            .End = "AppointmentEndTime"
+            .ResourceId = "PractitionerID"
+            .Label = "LabelID"
+            .Status = "StatusID"
+            .Type = "TypeID"
+        End With
+        s.Appointments.DataSource = New XPCollection(Of Appointments)(uow)
+        Return s
+    End Function
+
+    ' The practitioner's working hours, as the book's AvailableHoursSchedulerStorage maps them.
+    Private Shared Function ScheduleStorage(uow As UnitOfWork) As SchedulerStorage
+        Dim s As New SchedulerStorage()
+        With s.Appointments.Mappings
+            .Start = "StartDate"
+            .End = "EndDate"
+            .ResourceId = "ResourceID"
+            .Type = "AppointmentType"
+        End With
+        s.Appointments.DataSource = New XPCollection(Of PractitionerSchedule)(uow)
+        Return s
+    End Function
+
+    Private Class EditView
+        Implements IAppointmentEdit
+        Public Schedule As SchedulerStorage
+        Public AskedAboutTime As Boolean
+        Public Property apt As Appointment Implements IAppointmentEdit.apt
+        Public Property aptReminder As AppointmentReminder Implements IAppointmentEdit.aptReminder
+        Public Property schedular As MPSchedulerControl Implements IAppointmentEdit.schedular
+        Public ReadOnly Property practitionerSchedule As SchedulerStorage Implements IAppointmentEdit.practitionerSchedule
+            Get
+                Return Schedule
+            End Get
+        End Property
+        Public Property ClientGUID As Guid Implements IAppointmentEdit.ClientGUID
+        Public ReadOnly Property QuoteStatus As Integer Implements IAppointmentEdit.QuoteStatus
+        Public ReadOnly Property AllowAppointmentConflicts As Boolean Implements IAppointmentEdit.AllowAppointmentConflicts
+        Public Property ClientAdded As Boolean Implements IAppointmentEdit.ClientAdded
+        Public Property SMSReminder As Boolean Implements IAppointmentEdit.SMSReminder
+        Public Property EmailReminder As Boolean Implements IAppointmentEdit.EmailReminder
+        Public Property PhoneReminder As Boolean Implements IAppointmentEdit.PhoneReminder
+        Public ReadOnly Property UserID As Integer Implements IGenericApptEdit.UserID
+            Get
+                Return PractitionerID
+            End Get
+        End Property
+        Public ReadOnly Property StatusIDDefault As Integer Implements IGenericApptEdit.StatusIDDefault
+        Public ReadOnly Property WorkHoursStartTime As TimeSpan Implements IGenericApptEdit.WorkHoursStartTime
+        Public ReadOnly Property WorkHoursEndTime As TimeSpan Implements IGenericApptEdit.WorkHoursEndTime
+        Public Function GetAppointment(a As Appointment) As Appointments Implements IAppointmentEdit.GetAppointment
+            Return CType(schedular.DataStorage.GetObjectRow(a), Appointments)
+        End Function
+        Public Function IsIntervalValid() As Boolean Implements IAppointmentEdit.IsIntervalValid
+            Return apt.Start < apt.End
+        End Function
+        ' The user declines times outside the working hours.
+        Public Function ContinueWithInvalidTime() As Boolean Implements IAppointmentEdit.ContinueWithInvalidTime
+            AskedAboutTime = True
+            Return False
+        End Function
+        Public Sub GetClients() Implements IAppointmentEdit.GetClients
+        End Sub
+        Public Sub GetClientReferrals() Implements IAppointmentEdit.GetClientReferrals
+        End Sub
+        Public Sub GetUsers() Implements IAppointmentEdit.GetUsers
+        End Sub
+        Public Sub UpdateForm() Implements IGenericApptEdit.UpdateForm
+        End Sub
+        Public Sub UpdateIntervalControls() Implements IGenericApptEdit.UpdateIntervalControls
+        End Sub
+    End Class
+
+    ' What AppointmentEditView_Grid's OK button does with a client appointment.
+    Private Shared Function Book(view As EditView, clientGuid As Guid) As Boolean
+        Dim presenter As New AppointmentEditPresenter(view, view.GetAppointment(view.apt), CType(view.schedular.Storage.Appointments.DataSource, XPCollection(Of Appointments)).Session)
+        view.ClientGUID = clientGuid
+        presenter.GetClient()
+        presenter.AppointmentTypeID = 1
+        presenter.Subject = presenter.Client.ClientFirstLastName
+        If Not presenter.IsAppointmentTimeValid() Then Return False
+        presenter.ApplyChanges()
+        presenter.AddAptReminder(view.GetAppointment(view.apt))
+        presenter.SMSReminder = True
+        presenter.lparentUOW.CommitChanges()
+        Return True
+    End Function
+
+    <Fact>
+    Public Sub BookingInsideTheScheduleIsSavedAndOutsideIsRefused()
+        UseNewDatabase("vellaLixTestAppointmentsBook")
+        Dim day = Today.AddDays(3)
+        Dim uow As New UnitOfWork(XpoDefault.DataLayer)
+        Dim client = NewClient(uow, "Kim")
+        Dim hours As New PractitionerSchedule(uow) With {.ResourceID = PractitionerID, .StartDate = day.AddHours(9), .EndDate = day.AddHours(17), .Subject = "Available"}
+        uow.CommitChanges()
+
+        Dim view As New EditView With {.schedular = New MPSchedulerControl() With {.DataStorage = BookStorage(uow)}, .Schedule = ScheduleStorage(uow)}
+        view.apt = view.schedular.Storage.CreateAppointment(AppointmentType.Normal, day.AddHours(10), day.AddHours(11))
+        view.apt.ResourceId = PractitionerID
+        Assert.True(Book(view, client.ClientGUID))
+
+        Using check As New UnitOfWork(XpoDefault.DataLayer)
+            Dim saved = New XPCollection(Of Appointments)(check).Single()
+            Assert.Equal(client.ClientGUID, saved.Client.ClientGUID)
+            Assert.Equal(PractitionerID, saved.PractitionerID)
+            Assert.Equal(day.AddHours(10), saved.AppointmentStartTime)
+            Assert.Equal(1, saved.AppointmentTypeID)
+            Assert.True(New XPCollection(Of AppointmentReminder)(check).Single().AppointmentSMSReminder)
+        End Using
+
+        Dim late As New EditView With {.schedular = view.schedular, .Schedule = view.Schedule}
+        late.apt = late.schedular.Storage.CreateAppointment(AppointmentType.Normal, day.AddHours(17), day.AddHours(18))
+        late.apt.ResourceId = PractitionerID
+        Assert.False(Book(late, client.ClientGUID))
+        Assert.True(late.AskedAboutTime)
+        Using check As New UnitOfWork(XpoDefault.DataLayer)
+            Assert.Equal(1, New XPCollection(Of Appointments)(check).Count)
+        End Using
+    End Sub
+
+    Private Class RemindersView
+        Implements IReminders
+        Public Table As DataTable
+        Public Property AppointmentList As DataTable Implements IReminders.AppointmentList
+            Get
+                Return Table
+            End Get
+            Set(value As DataTable)
+                Table = value
+            End Set
+        End Property
+        Public WriteOnly Property ClientList As ICollection(Of UserVisibleClientList) Implements IReminders.ClientList
+            Set(value As ICollection(Of UserVisibleClientList))
+            End Set
+        End Property
+        Public ReadOnly Property CountryCode As String Implements IReminders.CountryCode
+        Public ReadOnly Property MPS As MPSettings Implements IReminders.MPS
+        Public ReadOnly Property SMSHelper As ISMSHelper Implements IReminders.SMSHelper
+        Public Property SMSMessage As Contacts Implements IReminders.SMSMessage
+        Public Property SelectedRow As DataRow Implements IReminders.SelectedRow
+        Public ReadOnly Property UserID As Integer Implements IReminders.UserID
+        Public ReadOnly Property SMTPHostIDAddress As String Implements EmailAndSMS.ISendEmail.SMTPHostIDAddress
+        Public ReadOnly Property SendFromEmailAddress As String Implements EmailAndSMS.ISendEmail.SendFromEmailAddress
+        Public ReadOnly Property SMSHeader As String Implements EmailAndSMS.ISend.SMSHeader
+        Public ReadOnly Property SMSUsername As String Implements EmailAndSMS.ISend.SMSUsername
+        Public ReadOnly Property SMSPassword As String Implements EmailAndSMS.ISend.SMSPassword
+        Public Property SMSMessageList As XPCollection(Of Contacts) Implements EmailAndSMS.ISendSMS.SMSMessageList
+        Public WriteOnly Property SMSResultCodeList As DataTable Implements EmailAndSMS.ISendSMS.SMSResultCodeList
+            Set(value As DataTable)
+            End Set
+        End Property
+        Public ReadOnly Property UserName As String Implements EmailAndSMS.ISendSMS.UserName
+        Public Function GetEmailAddress() As String Implements IReminders.GetEmailAddress
+            Return ""
+        End Function
+        Public Function GetMobileNumber() As String Implements IReminders.GetMobileNumber
+            Return ""
+        End Function
+        Public Function SendEmailOverride() As Boolean Implements IReminders.SendEmailOverride
+            Return False
+        End Function
+        Public Function SendSMSOverride() As Boolean Implements IReminders.SendSMSOverride
+            Return False
+        End Function
+        Public Sub StartUpCheckCreditWarning() Implements IReminders.StartUpCheckCreditWarning
+        End Sub
+    End Class
+
+    <Fact>
+    Public Sub RemindersListTheNextDaysAppointmentsThatWantAnSMS()
+        UseNewDatabase("vellaLixTestAppointmentsReminders")
+        Dim tomorrow = Today.AddDays(1)
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim add = Sub(first As String, start As DateTime, sms As Boolean, cancelled As Boolean)
+                          Dim a As New Appointments(uow) With {.Client = NewClient(uow, first), .PractitionerID = PractitionerID, .AppointmentDate = start.Date,
+                                                              .AppointmentStartTime = start, .AppointmentEndTime = start.AddHours(1), .AppointmentTypeID = 1, .AppointmentCancelled = cancelled}
+                          Dim r As New AppointmentReminder(uow) With {.Appointment = a, .AppointmentSMSReminder = sms, .AppointmentEmailReminder = Not sms}
+                      End Sub
+            add("Ann", tomorrow.AddHours(14), True, False)
+            add("Bob", tomorrow.AddHours(9), True, False)
+            add("Cal", tomorrow.AddHours(10), False, False)
+            add("Dee", tomorrow.AddHours(11), True, True)
+            add("Eve", Today.AddDays(2).AddHours(9), True, False)
+            uow.CommitChanges()
+        End Using
+
+        Dim view As New RemindersView()
+        Dim presenter As New ReminderPresenter(view)
+        presenter.ActiveReminderType = ReminderPresenter.ReminderType.SMS
+        presenter.GetAppointments()
+
+        Assert.Equal({"Bob Roe", "Ann Roe"}, view.AppointmentList.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ClientFirstLastName"))).ToArray())
+        Assert.False(CBool(view.AppointmentList.Rows(0)("AppointmentSMSReminderSent")))
+    End Sub
+
+    <Fact>
+    Public Sub ICalExportWritesTheChosenPractitionersAppointments()
+        Dim storage As New SchedulerStorage()
+        Dim appointments As New AppointmentBaseCollection()
+        Dim start = New DateTime(2026, 3, 5, 14, 30, 0)
+        For Each spec In {(1, "Kim Roe"), (2, "Lee Fox"), (1, "Team, meeting")}
+            Dim a = storage.CreateAppointment(AppointmentType.Normal, start, start.AddMinutes(45), spec.Item2)
+            a.ResourceId = spec.Item1
+            appointments.Add(a)
+            start = start.AddDays(1)
+        Next
+        Dim file = Path.Combine(Path.GetTempPath(), "vellaLixTest-" & Guid.NewGuid.ToString() & ".ics")
+        Dim exporter As New iCalExporter(storage, appointments) With {.PractitionerID = 1}
+        exporter.Export(file)
+
+        Dim text = IO.File.ReadAllText(file)
+        IO.File.Delete(file)
+        Assert.Equal(2, exporter.thecount)
+        Assert.StartsWith("BEGIN:VCALENDAR", text)
+        Assert.Contains("DTSTART:20260305T143000" & vbCrLf & "DTEND:20260305T151500" & vbCrLf & "SUMMARY:Kim Roe", text)
+        Assert.Contains("SUMMARY:Team\, meeting", text)
+        Assert.DoesNotContain("Lee Fox", text)
+        Assert.EndsWith("END:VCALENDAR" & vbCrLf, text)
+    End Sub
+
+End Class
