@@ -40,6 +40,7 @@ Namespace vellaLix.UI
         Implements vellaLix.MPPresenter.IAppointmentBook
         Implements vellaLix.MPPresenter.IAppointmentsReminders
         Implements vellaLix.MPPresenter.IPractitionerSchedule
+        Implements vellaLix.MPPresenter.EmailAndSMS.ISendEmail, vellaLix.MPPresenter.EmailAndSMS.ISendSMS
 
 
 #Region "Message Center"

@@ -58,9 +58,9 @@ Public Class PractitionerScheduleEditView
     ''' </summary>
     Private suspendUpdateCount As Integer
     Private DisableClose As Boolean
-    Public Property apt As DevExpress.XtraScheduler.Appointment
+    Public Property apt As DevExpress.XtraScheduler.Appointment Implements IPractitionerScheduleEditView.apt
 
-    Public Property schedular As MPPresenter.MPSchedulerControl
+    Public Property schedular As MPPresenter.MPSchedulerControl Implements IPractitionerScheduleEditView.schedular
 
 #Region " PROPERTIES "
     Protected ReadOnly Property Appointments() As AppointmentStorage

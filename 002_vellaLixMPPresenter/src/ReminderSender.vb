@@ -98,15 +98,17 @@ Friend Class ReminderSender
     ''' gateway's message id ("ERR …" when the gateway refused it, and then nothing is marked sent).
     ''' </summary>
     Public Shared Function SendSMS(ByVal view As EmailAndSMS.ISendSMS, ByVal helper As ISMSHelper, ByVal mps As MPSettings, ByVal appointment As Appointments,
-                                   ByVal mobileNumber As String, ByVal userID As Integer) As String
-        Dim text = MergeText(TemplateText(appointment.Session, ApplicationEnums.ReminderType.SMS), appointment, mps.PracticeName)
+                                   ByVal mobileNumber As String, ByVal userID As Integer,
+                                   Optional ByVal messageType As ApplicationEnums.ReminderType = ApplicationEnums.ReminderType.SMS) As String
+        Dim text = MergeText(TemplateText(appointment.Session, messageType), appointment, mps.PracticeName)
         Dim gw = Gateway(helper)
         Dim msgID As String = gw.SendMsg(text, mobileNumber, view.SMSHeader, helper.ReplyOption)
         Dim c = RecordContact(appointment, ApplicationEnums.ReminderType.SMS, text, userID)
         c.SMSMsgID = msgID
         c.SMSSessionID = gw.UserInfo
         c.SMSResult = If(msgID.StartsWith("ERR"), 3, 1)
-        If Not msgID.StartsWith("ERR") Then
+        ' A confirmation of the booking is not the reminder, which is still to be sent.
+        If Not msgID.StartsWith("ERR") AndAlso messageType <> ApplicationEnums.ReminderType.ConfirmationMessage Then
             Dim r = Reminder(appointment)
             If r IsNot Nothing Then r.AppointmentSMSReminderSent = True
         End If
