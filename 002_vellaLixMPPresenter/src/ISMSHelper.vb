@@ -1,14 +1,13 @@
 ''' <summary>
-''' The SMS provider chosen in the settings, with its login and reply option (the program's
-''' SMSHelper), as uSMS sends through it.
+''' The SMS gateway a view sends through: provider, login, reply option and country.
 ''' </summary>
 Public Interface ISMSHelper
 
-    Property Provider() As ApplicationEnums.SMSProvider
-    Property ReplyOption() As Integer
-    Property CountryID() As String
-    ReadOnly Property SMSUsername() As String
-    ReadOnly Property SMSPassword() As String
+    Property CountryID As String
+    Property Provider As ApplicationEnums.SMSProvider
+    Property ReplyOption As Integer
+    ReadOnly Property SMSUsername As String
+    ReadOnly Property SMSPassword As String
     Function SMSDetailsEntered() As Boolean
 
 End Interface

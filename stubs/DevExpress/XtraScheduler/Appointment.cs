@@ -94,9 +94,7 @@ namespace DevExpress.XtraScheduler
         public string Description { get { return description; } set { if (description != value) { description = value ?? string.Empty; OnChanged(); } } }
         public string Location { get { return location; } set { if (location != value) { location = value ?? string.Empty; OnChanged(); } } }
         public object LabelKey { get { return labelKey; } set { if (!Equals(labelKey, value)) { labelKey = value; OnChanged(); } } }
-        public object LabelId { get { return LabelKey; } set { LabelKey = value; } }
         public object StatusKey { get { return statusKey; } set { if (!Equals(statusKey, value)) { statusKey = value; OnChanged(); } } }
-        public object StatusId { get { return StatusKey; } set { StatusKey = value; } }
         public object ResourceId { get { return resourceId; } set { var v = value ?? EmptyResourceId.Id; if (!Equals(resourceId, v)) { resourceId = v; OnChanged(); } } }
         public CustomFieldCollection CustomFields { get { return customFields; } }
         public TimeInterval Interval { get { return new TimeInterval(start, duration); } }
@@ -113,7 +111,6 @@ namespace DevExpress.XtraScheduler
         public bool IsRecurring { get { return Type != AppointmentType.Normal; } }
         public bool IsOccurrence { get { return Type == AppointmentType.Occurrence; } }
         public bool IsException { get { return Type == AppointmentType.ChangedOccurrence || Type == AppointmentType.DeletedOccurrence; } }
-        public bool IsBase { get { return Type == AppointmentType.Normal || Type == AppointmentType.Pattern; } }
 
         public ReminderCollection Reminders { get { return reminders; } }
         public Reminder Reminder { get { return reminders.Count > 0 ? reminders[0] : null; } }
@@ -122,18 +119,14 @@ namespace DevExpress.XtraScheduler
             get { return reminders.Count > 0; }
             set { if (value && reminders.Count == 0) reminders.Add(new Reminder(this)); else if (!value && reminders.Count > 0) reminders.Clear(); }
         }
-        public Reminder CreateNewReminder() { var r = new Reminder(this); reminders.Add(r); return r; }
 
         public object GetRow(ISchedulerStorageBase storage) { var a = BaseOf(); return a.row; }
         public object GetSourceObject(ISchedulerStorageBase storage) { return GetRow(storage); }
         Appointment BaseOf() { return Type == AppointmentType.Occurrence && pattern != null ? pattern : this; }
 
-        public object GetValue(ISchedulerStorageBase storage, string columnName) { var a = BaseOf(); return a.storage == null ? null : a.storage.ReadMember(a.row, columnName); }
-        public void SetValue(ISchedulerStorageBase storage, string columnName, object value) { var a = BaseOf(); if (a.storage != null) a.storage.WriteMember(a.row, columnName, value); }
 
         public void BeginUpdate() { updateCount++; }
         public void EndUpdate() { if (updateCount > 0 && --updateCount == 0 && dirty) { dirty = false; Notify(); } }
-        public void CancelUpdate() { if (updateCount > 0) updateCount--; dirty = false; if (storage != null) storage.Reload(this); }
 
         void OnChanged()
         {
@@ -191,13 +184,6 @@ namespace DevExpress.XtraScheduler
             return list;
         }
 
-        public Appointment GetOccurrence(int index)
-        {
-            if (Type != AppointmentType.Pattern || recurrenceInfo == null) return null;
-            var s = recurrenceInfo.OccurrenceStart(index);
-            return s.HasValue ? CreateOccurrence(index, s.Value) : null;
-        }
-
         internal Appointment CreateOccurrence(int index, DateTime occStart)
         {
             var o = new Appointment(AppointmentType.Occurrence, occStart, duration);
@@ -229,7 +215,6 @@ namespace DevExpress.XtraScheduler
         /// <summary>Marks a batch of changes to the list (it raises no notifications of its own).</summary>
         public void BeginUpdate() { updateCount++; }
         public void EndUpdate() { if (updateCount > 0) updateCount--; }
-        public bool IsUpdateLocked { get { return updateCount > 0; } }
     }
 
     public partial class AppointmentCollection : AppointmentBaseCollection { }
@@ -275,6 +260,8 @@ namespace DevExpress.XtraScheduler
         {
             var r = (RecurrenceInfo)MemberwiseClone();
             r.Owner = null;
+            r.cacheKey = null;
+            r.cache = null;
             if (newId) r.Id = Guid.NewGuid();
             return r;
         }
@@ -365,34 +352,39 @@ namespace DevExpress.XtraScheduler
             return WeekOfMonth == 5 ? day.AddDays(7).Month != day.Month : nth == WeekOfMonth;
         }
 
-        /// <summary>Start times of the occurrences, in order, with their indexes, up to (not including) 'until'.</summary>
-        internal IEnumerable<KeyValuePair<int, DateTime>> Occurrences(TimeSpan timeOfDay, DateTime until)
+        // occurrence starts worked out so far (index = position), for the settings they were worked out with
+        string cacheKey;
+        List<DateTime> cache;
+        DateTime cacheNextDay;
+        bool cacheComplete;
+
+        /// <summary>Occurrence starts (with their indexes) from 'from' up to (not including) 'until', in order.</summary>
+        internal IEnumerable<KeyValuePair<int, DateTime>> Occurrences(TimeSpan timeOfDay, DateTime from, DateTime until)
         {
+            var key = ToXml() + "|" + timeOfDay.Ticks;
+            if (key != cacheKey) { cacheKey = key; cache = new List<DateTime>(); cacheNextDay = Start.Date; cacheComplete = false; }
+            Extend(timeOfDay, until);
+            int lo = 0, hi = cache.Count;
+            while (lo < hi) { int mid = (lo + hi) / 2; if (cache[mid] < from) lo = mid + 1; else hi = mid; }
+            for (int i = lo; i < cache.Count && cache[i] < until; i++) yield return new KeyValuePair<int, DateTime>(i, cache[i]);
+        }
+
+        void Extend(TimeSpan timeOfDay, DateTime until)
+        {
+            var endDate = Range == RecurrenceRange.EndByDate ? End.Date : DateTime.MaxValue.Date.AddDays(-2);
             var first = Start.Date;
-            int index = 0;
-            var endDate = Range == RecurrenceRange.EndByDate ? End : DateTime.MaxValue;
-            for (var day = first; day < until && day <= endDate; day = day.AddDays(1))
+            while (!cacheComplete && cacheNextDay < until)
             {
-                if (Range == RecurrenceRange.OccurrenceCount && index >= OccurrenceCount) yield break;
+                var day = cacheNextDay;
+                if (day > endDate || (Range == RecurrenceRange.OccurrenceCount && cache.Count >= OccurrenceCount)) { cacheComplete = true; break; }
+                cacheNextDay = day.AddDays(1);
                 if (!Matches(day, Start)) continue;
                 var s = day + timeOfDay;
                 if (s < Start && day == first) continue;
-                if (Range == RecurrenceRange.EndByDate && s.Date > End.Date) yield break;
-                yield return new KeyValuePair<int, DateTime>(index, s);
-                index++;
-                if (day >= DateTime.MaxValue.AddDays(-2)) yield break;
+                cache.Add(s);
             }
         }
 
-        internal DateTime? OccurrenceStart(int index)
-        {
-            foreach (var kv in Occurrences(Start.TimeOfDay, DateTime.MaxValue.AddDays(-1)))
-            {
-                if (kv.Key == index) return kv.Value;
-                if (kv.Key > index || kv.Value.Year > Start.Year + 100) break;
-            }
-            return null;
-        }
     }
 
     /// <summary>Works out the occurrences of a recurring appointment in an interval.</summary>
@@ -406,7 +398,7 @@ namespace DevExpress.XtraScheduler
         {
             var result = new AppointmentBaseCollection();
             if (info == null || pattern == null) return result;
-            foreach (var kv in info.Occurrences(pattern.Start.TimeOfDay, interval.End))
+            foreach (var kv in info.Occurrences(pattern.Start.TimeOfDay, interval.Start - pattern.Duration, interval.End))
             {
                 var occ = new TimeInterval(kv.Value, pattern.Duration);
                 if (occ.IntersectsWith(interval)) result.Add(pattern.CreateOccurrence(kv.Key, kv.Value));
