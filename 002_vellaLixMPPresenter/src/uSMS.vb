@@ -37,6 +37,8 @@ Public Class uSMS
         Select Case _helper.Provider
             Case ApplicationEnums.SMSProvider.SMSCentral
                 Return New SMSInfoSMSCentral(Me)
+            Case ApplicationEnums.SMSProvider.MessageMedia
+                Return New SMSInfoMessageMedia(Me)
         End Select
         Throw New NotSupportedException(String.Format("Sending through {0} is not available.", _helper.Provider))
     End Function
