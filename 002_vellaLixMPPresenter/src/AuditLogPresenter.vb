@@ -24,14 +24,14 @@ Public Class AuditLogPresenter
         Dim fromDate As Date = Date.ParseExact(_view.FromDate, "yyyy-MM-dd", CultureInfo.InvariantCulture)
         Dim toDate As Date = Date.ParseExact(_view.ToDate, "yyyy-MM-dd", CultureInfo.InvariantCulture)
         Dim criteria As CriteriaOperator = CriteriaOperator.And(
-            New BinaryOperator(Audit.Fields.AuditDateTime.PropertyName, fromDate, BinaryOperatorType.GreaterOrEqual),
-            New BinaryOperator(Audit.Fields.AuditDateTime.PropertyName, toDate, BinaryOperatorType.Less))
+            New BinaryOperator(Audit.Fields.AuditDate.PropertyName, fromDate, BinaryOperatorType.GreaterOrEqual),
+            New BinaryOperator(Audit.Fields.AuditDate.PropertyName, toDate, BinaryOperatorType.Less))
 
         Dim classInfo As XPClassInfo = _uOW.GetClassInfo(Of Audit)()
         Dim members As List(Of XPMemberInfo) = classInfo.PersistentProperties.ToList()
         Dim rows As New List(Of SelectStatementResultRow)
         For Each entry As Audit In New XPCollection(Of Audit)(_uOW, criteria,
-                New SortProperty(Audit.Fields.AuditDateTime.PropertyName, SortingDirection.Ascending))
+                New SortProperty(Audit.Fields.AuditDate.PropertyName, SortingDirection.Ascending))
             rows.Add(New SelectStatementResultRow(members.Select(Function(m) m.GetValue(entry)).ToArray()))
         Next
         _view.AuditLogList = New XPDataView(_uOW.Dictionary, classInfo, members.Select(Function(m) m.Name),
