@@ -1,0 +1,6 @@
+Imports vellaLix.Data
+
+Public Interface IClientPhoneCall
+    WriteOnly Property ClientList() As ICollection(Of UserVisibleClientList)
+    Property PhoneCall() As PhoneCall
+End Interface

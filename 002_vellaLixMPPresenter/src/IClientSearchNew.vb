@@ -1,0 +1,3 @@
+Public Interface IClientSearchNew
+    Sub SearchClient()
+End Interface
