@@ -107,7 +107,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged)
             {
                 _props = _list == null ? null : ItemProperties(_list);
-                if (e.ListChangedType == ListChangedType.PropertyDescriptorChanged) GridControl?.RebuildColumns(this);
+                if (!IsUpdateLocked) GridControl?.RebuildColumns(this);
             }
             if (e.ListChangedType == ListChangedType.ItemAdded && GridControl?.CurrencySource != null && !_addingNew)
             {
@@ -127,7 +127,7 @@ namespace DevExpress.XtraGrid.Views.Base
 
         void OnCurrencyPositionChanged(object sender, EventArgs e)
         {
-            if (_syncPosition) return;
+            if (_syncPosition || _addingNew) return;
             var pos = GridControl.CurrencySource.Position;
             if (pos >= 0) FocusedRowHandle = GetRowHandle(pos);
         }
@@ -244,7 +244,10 @@ namespace DevExpress.XtraGrid.Views.Base
             var row = _list[sourceIndex];
             if (column.IsUnbound)
             {
-                _unboundValues.TryGetValue(UnboundKey(sourceIndex, column), out var stored);
+                object stored;
+                if (!_unboundValues.TryGetValue(UnboundKey(sourceIndex, column), out stored) && !string.IsNullOrEmpty(column.UnboundExpression))
+                    stored = new DevExpress.Data.Filtering.Helpers.ExpressionEvaluator((row as DevExpress.Xpo.PersistentBase)?.Session)
+                        .Evaluate(row, CriteriaOperator.Parse(column.UnboundExpression));
                 var e = new CustomColumnDataEventArgs(column, sourceIndex, row, stored, true);
                 CustomUnboundColumnData?.Invoke(this, e);
                 return e.Value;
@@ -567,7 +570,7 @@ namespace DevExpress.XtraGrid.Views.Base
             set { ActiveFilterCriteria = string.IsNullOrEmpty(value) ? null : CriteriaOperator.Parse(value); }
         }
         public bool ActiveFilterEnabled { get; set; } = true;
-        public string FindFilterText => _findText;
+        public string FindFilterText { get { return _findText; } set { ApplyFindFilter(value); } }
         public void ApplyFindFilter(string text) { _findText = text ?? ""; RefreshData(); }
         public void ClearColumnsFilter() { ActiveFilterCriteria = null; }
 

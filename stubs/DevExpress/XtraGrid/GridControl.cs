@@ -49,8 +49,13 @@ namespace DevExpress.XtraGrid
             KeyUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseKeyUp(e); };
             MouseDown += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseDown(e); };
             MouseMove += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseMove(e); };
-            MouseUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseUp(e); };
+            MouseUp += (s, e) =>
+            {
+                if (DefaultView != null) DefaultView.RaiseMouseUp(e);
+                if (e.Button == MouseButtons.Right) (DefaultView as GridView)?.RaisePopupMenu(e.Location);
+            };
             DataError += (s, e) => { e.ThrowException = false; };
+            ColumnHeaderMouseClick += OnGridColumnHeaderClick;
         }
 
         [DefaultValue(null), AttributeProvider(typeof(IListSource))]
@@ -183,6 +188,8 @@ namespace DevExpress.XtraGrid
             {
                 Rows.Clear();
                 DisplayHandles = view.GetDisplayHandles();
+                // A grid without columns shows no rows.
+                if (Columns.Count == 0) return;
                 foreach (int handle in DisplayHandles)
                 {
                     var values = new object[Columns.Count];
@@ -239,7 +246,10 @@ namespace DevExpress.XtraGrid
         {
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
-            if (!view.RaiseShowingEditor()) e.Cancel = true;
+            if (!view.RaiseShowingEditor()) { e.Cancel = true; return; }
+            // The cell's editor (CustomRowCellEdit may give another one) can be read-only.
+            var editor = (view as GridView)?.GetRowCellRepositoryItem(HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex));
+            if (editor != null && editor.ReadOnly) e.Cancel = true;
         }
 
         void OnGridCellValueChanged(object sender, DataGridViewCellEventArgs e)
@@ -286,6 +296,21 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
             view.AddNewRow();
+        }
+
+        /// <summary>A click on a column header sorts by the column (again: the other way); without Shift the other sorts go.</summary>
+        void OnGridColumnHeaderClick(object sender, DataGridViewCellMouseEventArgs e)
+        {
+            var view = MainView as GridView;
+            var column = ColumnOf(e.ColumnIndex);
+            if (_syncing || view == null || column == null || e.Button != MouseButtons.Left) return;
+            if (!view.OptionsCustomization.AllowSort || column.OptionsColumn.AllowSort == DevExpress.Utils.DefaultBoolean.False) return;
+            var order = column.SortOrder == DevExpress.Data.ColumnSortOrder.Ascending ? DevExpress.Data.ColumnSortOrder.Descending : DevExpress.Data.ColumnSortOrder.Ascending;
+            view.BeginUpdate();
+            if ((ModifierKeys & Keys.Shift) == 0)
+                foreach (GridColumn c in view.Columns) if (c != column && c.GroupIndex < 0) c.SortOrder = DevExpress.Data.ColumnSortOrder.None;
+            column.SortOrder = order;
+            view.EndUpdate();
         }
 
         void OnGridRowValidating(object sender, DataGridViewCellCancelEventArgs e)
