@@ -10,6 +10,11 @@ Imports vellaLix.Data
 ''' </summary>
 Public Class ClientDocumentSave
 
+    ''' <summary>
+    ''' The contact type of filed documents (the contact list opens these rows' files).
+    ''' </summary>
+    Public Const DocumentContactTypeID As Integer = 4
+
     Private _documentFolder As String
     Private _moveFile As Boolean
 
@@ -63,9 +68,11 @@ Public Class ClientDocumentSave
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim contact As New Contacts(uow)
             contact.Client = uow.GetObjectByKey(Of Client)(clientGUID)
-            contact.ContactTypes = GetContactType(uow, CInt(contactType), contactType.ToString)
+            contact.ContactTypes = GetContactType(uow, DocumentContactTypeID, "Document")
             contact.ContactDate = Today
             contact.ContactTime = Now
+            ' Invoices and vouchers filed as documents say so in their description.
+            If contactType = ApplicationEnums.ContactType.Invoice Then description = "Invoice - " & description
             contact.MessageDetail = description
             contact.DocumentLocation = location
             contact.UserID = userID
