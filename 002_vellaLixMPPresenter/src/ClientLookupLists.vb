@@ -18,4 +18,22 @@ Friend Module ClientLookupLists
         Return SortedList(Of Client)(session, "LastName", New BinaryOperator("ClientEntryTypeID", CInt(CEntryType.ThirdParty)))
     End Function
 
+    ''' <summary>
+    ''' The clients the user may see: Nothing when the user's role sees all clients, otherwise the
+    ''' clients of the user's ClientAccess rows with access to the demographics.
+    ''' </summary>
+    Friend Function VisibleClients(ByVal session As Session, ByVal userID As Integer) As HashSet(Of Guid)
+        Dim user As Users = session.GetObjectByKey(Of Users)(userID)
+        If user IsNot Nothing Then
+            Dim rp As RolePermissions = session.FindObject(Of RolePermissions)(CriteriaOperator.Parse("[Role.RoleID] = ? And [Permissions.ID] = ?",
+                user.RoleID, CInt(PermissionsManager.Permissions.CanSeeAllClients)))
+            If rp IsNot Nothing AndAlso rp.Permitted Then Return Nothing
+        End If
+        Dim allowed As New HashSet(Of Guid)
+        For Each ca As ClientAccess In New XPCollection(Of ClientAccess)(session, CriteriaOperator.Parse("[User.UserID] = ? And [Demographics] > 0", userID))
+            If ca.Client IsNot Nothing Then allowed.Add(ca.Client.ClientGUID)
+        Next
+        Return allowed
+    End Function
+
 End Module
