@@ -36,4 +36,20 @@ Friend Module ClientLookupLists
         Return allowed
     End Function
 
+    ''' <summary>
+    ''' The secure messaging providers as a lookup table: the provider's value, its name and the
+    ''' text shown.
+    ''' </summary>
+    Friend Function SecureMessagingProviders() As DataTable
+        Dim dt As New DataTable("SecureMessagingProvider")
+        dt.Columns.Add("ProviderID", GetType(Integer))
+        dt.Columns.Add("ProviderName", GetType(String))
+        dt.Columns.Add("Description", GetType(String))
+        For Each value As ApplicationEnums.SecureMessagingProvider In [Enum].GetValues(GetType(ApplicationEnums.SecureMessagingProvider)).Cast(Of ApplicationEnums.SecureMessagingProvider).Distinct
+            Dim name As String = value.ToString
+            dt.Rows.Add(CInt(value), name, If(value = ApplicationEnums.SecureMessagingProvider.None, "(None)", name))
+        Next
+        Return dt
+    End Function
+
 End Module
