@@ -13,7 +13,7 @@ Public Class ClientAccessView
     Private AccessPermittedGrid As ClientAccessGrid
     Private _permittedUsers As XPCollection(Of ClientAccess)
     Private _notPermittedUsers As XPCollection(Of ClientAccess)
-    Public Property ClientGUID As Guid
+    Public Property ClientGUID As Guid Implements IClientAccess.ClientGUID
     Dim presenter As ClientAccessPresenter
     Private _practitionerList As XPCollection(Of Users)
     Sub New(ByVal _clientGUID As Guid)
