@@ -95,7 +95,6 @@ namespace DevExpress.XtraScheduler
         public DevExpress.Utils.ToolTipController ToolTipController { get; set; }
         public object MenuManager { get; set; }
         public bool SupportsRecurrence { get { return storage != null && storage.SupportsRecurrence; } }
-        public bool SupportsReminders { get { return storage != null && storage.SupportsReminders; } }
 
         public SchedulerViewType ActiveViewType
         {
@@ -699,7 +698,7 @@ namespace DevExpress.XtraScheduler
             if (e.Menu == null || e.Menu.Items.Count == 0) return;
             state.IsPopupMenuOpened = true;
             var strip = e.Menu.ToContextMenuStrip();
-            strip.Closed += (s, a) => state.IsPopupMenuOpened = false;
+            strip.Closed += (s, a) => { state.IsPopupMenuOpened = false; strip.BeginInvoke(new Action(strip.Dispose)); };
             strip.Show(this, pt);
         }
 
