@@ -139,46 +139,50 @@ Public Class ReminderPresenter
         _smsUow = New UnitOfWork(XpoDefault.DataLayer)
         Dim field As String = If(dateMode = 1, "ContactDate", "ReminderAppointmentDate")
         _smsMessageList = New XPCollection(Of Contacts)(_smsUow,
-            CriteriaOperator.Parse(String.Format("[ContactTypes.ContactTypeID] = ? And [{0}] >= ? And [{0}] < ?", field),
-                                   CInt(ApplicationEnums.ReminderType.SMS), AppointmentDate.Date, AppointmentDate.Date.AddDays(1)))
+            CriteriaOperator.Parse(String.Format("[ContactTypes.ContactTypeID] = ? And [SMSResult] <> ? And [{0}] >= ? And [{0}] < ?", field),
+                                   CInt(ApplicationEnums.ReminderType.SMS), CInt(SMSResultCode.SMSReply), AppointmentDate.Date, AppointmentDate.Date.AddDays(1)))
         _view.SMSMessageList = _smsMessageList
         _view.SMSResultCodeList = SMSResultCodes()
     End Sub
 
     ''' <summary>
-    ''' The delivery result codes kept in Contacts.SMSResult and their meaning.
+    ''' The delivery result codes kept in Contacts.SMSResult (SMSResultCode) and their names.
     ''' </summary>
     Public Shared Function SMSResultCodes() As DataTable
         Dim t As New DataTable("SMSResultCodes")
         t.Columns.Add("SMSResult", GetType(Integer))
         t.Columns.Add("Description", GetType(String))
-        t.Rows.Add(0, "Unknown")
-        t.Rows.Add(1, "Sent")
-        t.Rows.Add(2, "Queued")
-        t.Rows.Add(3, "Failed")
-        t.Rows.Add(4, "Delivered")
-        t.Rows.Add(5, "Expired")
-        t.Rows.Add(6, "Rejected")
-        t.Rows.Add(7, "Undeliverable")
+        For Each code As SMSResultCode In [Enum].GetValues(GetType(SMSResultCode))
+            t.Rows.Add(CInt(code), Text.RegularExpressions.Regex.Replace(code.ToString(), "(?<=[a-z])(?=[A-Z])", " "))
+        Next
         Return t
     End Function
 
     ''' <summary>
-    ''' Asks the gateway for the delivery result of a message and gives its code (see SMSResultCodes).
+    ''' Asks the gateway for the delivery result of a message and gives its SMSResultCode.
     ''' </summary>
-    Public Function CheckSMSResultCode(ByVal smsMsgID As String) As Integer
-        Dim reply As String = ReminderSender.Gateway(_view.SMSHelper).QueryMsgResult(smsMsgID)
+    Public Function CheckSMSResultCode(ByVal smsMsgID As String) As SMSResultCode
+        Return ResultCode(ReminderSender.Gateway(_view.SMSHelper).QueryMsgResult(smsMsgID))
+    End Function
+
+    ''' <summary>
+    ''' A gateway's status reply as an SMSResultCode: a number is taken as the code, words by meaning.
+    ''' </summary>
+    Friend Shared Function ResultCode(ByVal reply As String) As SMSResultCode
         Dim code As Integer
-        If Integer.TryParse(reply, code) Then Return code
+        If Integer.TryParse(reply, code) Then Return CType(code, SMSResultCode)
         Dim text = If(reply, "").ToLowerInvariant()
-        If text.Contains("deliver") AndAlso Not text.Contains("undeliver") Then Return 4
-        If text.Contains("undeliver") Then Return 7
-        If text.Contains("expire") Then Return 5
-        If text.Contains("reject") Then Return 6
-        If text.Contains("fail") Then Return 3
-        If text.Contains("queue") OrElse text.Contains("pending") Then Return 2
-        If text.Contains("sent") OrElse text.Contains("submit") Then Return 1
-        Return 0
+        If text.Contains("undeliver") OrElse text.Contains("fail") Then Return SMSResultCode.ErrorDeliveringMessage
+        If text.Contains("deliver") Then Return SMSResultCode.Delivered
+        If text.Contains("expire") Then Return SMSResultCode.MessageExpired
+        If text.Contains("cancel") Then Return SMSResultCode.Cancelled
+        If text.Contains("later") OrElse text.Contains("schedul") Then Return SMSResultCode.MessageQueuedForLaterDelivery
+        If text.Contains("queue") OrElse text.Contains("pending") OrElse text.Contains("enroute") Then Return SMSResultCode.MessageQueued
+        If text.Contains("sent") OrElse text.Contains("submit") OrElse text.Contains("processed") Then Return SMSResultCode.AllOK
+        If text.Contains("rout") Then Return SMSResultCode.RoutingError
+        If text.Contains("error") OrElse text.Contains("reject") Then Return SMSResultCode.ErrorWithMessage
+        If text.Contains("unknown") Then Return SMSResultCode.MessageUnknown
+        Return SMSResultCode.Unknown
     End Function
 
     ''' <summary>

@@ -106,7 +106,7 @@ Friend Class ReminderSender
         Dim c = RecordContact(appointment, ApplicationEnums.ReminderType.SMS, text, userID)
         c.SMSMsgID = msgID
         c.SMSSessionID = gw.UserInfo
-        c.SMSResult = If(msgID.StartsWith("ERR"), 3, 1)
+        c.SMSResult = If(msgID.StartsWith("ERR"), SMSResultCode.ErrorWithMessage, SMSResultCode.MessageQueued)
         ' A confirmation of the booking is not the reminder, which is still to be sent.
         If Not msgID.StartsWith("ERR") AndAlso messageType <> ApplicationEnums.ReminderType.ConfirmationMessage Then
             Dim r = Reminder(appointment)
