@@ -155,7 +155,7 @@ Public Class RefundView
 
     Private _uow As UOWBPA
 
-    Public Property uow As UOWBPA
+    Public Property uow As UOWBPA Implements IRefundView.uow
         Get
             If IsNothing(_uow) Then
                 ' Created on first read from the default XPO data layer.
@@ -171,7 +171,7 @@ Public Class RefundView
     ''' <summary>
     ''' Sets the list of users available on screen
     ''' </summary>
-    Public Sub SetUserList()
+    Public Sub SetUserList() Implements IRefundView.SetUserList
         Me.UsersList = My.MyApplication.ActiveUserList
     End Sub
 

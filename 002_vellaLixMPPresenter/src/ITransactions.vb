@@ -13,6 +13,8 @@ Public Interface ITransactions
 
     WriteOnly Property LocationList() As XPCollection(Of Locations)
 
+    WriteOnly Property PractitionerList() As XPView
+
     ''' <summary>
     ''' Dates are plain strings here, so any parsing is left to the code that reads them.
     ''' </summary>

@@ -1,0 +1,20 @@
+Imports vellaLix.Data
+Imports DevExpress.Xpo
+Imports System.Collections.Generic
+
+Public Interface IInvoiceMaster
+
+    Property ReferencedClientGUID() As Guid
+    Property TransactionList() As ICollection(Of Transactions)
+    WriteOnly Property TransactionTypeList() As DataTable
+    Property AllowInvoiceItemPriceEdit() As Boolean
+    Property ClientEntryTypeID() As ApplicationEnums.ClientType
+    Property ClientThirdPartyInvoices() As XPView
+    Property ThirdPartyClients() As XPView
+    WriteOnly Property InvoiceStatusList() As XPCollection(Of InvoiceStatus)
+    Sub ReloadTransactionList()
+    Sub CalculateBalance()
+    ReadOnly Property ShowDeletedVoidedTransactions() As Boolean
+    Sub LinkToBooking()
+
+End Interface
