@@ -149,4 +149,35 @@ Public Class PresentersMainTests
         Assert.Equal("Before", Config.getDBOptionValue("PracticeName"))
     End Sub
 
+    Private Class AdminAuthoriseDialog
+        Implements IOptions_AdminAuthorise
+        Public Users As XPCollection(Of Users)
+        Public WriteOnly Property UserList As XPCollection(Of Users) Implements IOptions_AdminAuthorise.UserList
+            Set(value As XPCollection(Of Users))
+                Users = value
+            End Set
+        End Property
+    End Class
+
+    <Fact>
+    Public Sub AdminAuthorisationNeedsThePermissionAndThePassword()
+        UseNewDatabase("vellaLixTestPresMainAuthorise")
+        Using uow As New UnitOfWork
+            Dim admin As New Role(uow) With {.Role = "Admin"}
+            Dim staff As New Role(uow) With {.Role = "Staff"}
+            Dim backup As New Permissions(uow) With {.ID = 5007, .PermissionName = "Backup"}
+            Dim rp As New RolePermissions(uow) With {.Role = admin, .Permissions = backup, .Permitted = True}
+            uow.CommitChanges()
+            Dim a As New Users(uow) With {.UserID = 1, .UserFirstName = "Ann", .UserEnabled = True, .RoleID = admin.RoleID, .UserPassword = Config.Encrypt("pw", True)}
+            Dim b As New Users(uow) With {.UserID = 2, .UserFirstName = "Bob", .UserEnabled = True, .RoleID = staff.RoleID, .UserPassword = Config.Encrypt("pw", True)}
+            uow.CommitChanges()
+        End Using
+        Dim dialog As New AdminAuthoriseDialog()
+        Dim presenter As New Options_AdminAuthorisePresenter(dialog, 5007)
+        Assert.Equal(1, dialog.Users.Count)
+        Assert.True(presenter.Authenticate(1, "pw"))
+        Assert.False(presenter.Authenticate(1, "wrong"))
+        Assert.False(presenter.Authenticate(2, "pw"))
+    End Sub
+
 End Class
