@@ -415,15 +415,30 @@ namespace DevExpress.XtraCharts
             int i = 0;
             foreach (var t in all)
             {
-                var color = t.Item1.View.Color.IsEmpty ? Palette(i++) : t.Item1.View.Color;
+                int index = i++;
+                var color = t.Item1.View.Color.IsEmpty ? Palette(index) : t.Item1.View.Color;
                 var pts = t.Item2.Select(p => new { p, at = new PointF(X(p.Argument), Y(p.Value)) }).ToList();
                 using (var pen = new Pen(color, 2))
                 {
                     if (t.Item1.View.Kind == ViewType.Line && pts.Count > 1) g.DrawLines(pen, pts.Select(x => x.at).ToArray());
+                    float barWidth = Math.Max(4, area.Width / Math.Max(1, args.Count) / (all.Count + 1));
                     foreach (var x in pts)
                     {
-                        var r = new RectangleF(x.at.X - 4, x.at.Y - 4, 8, 8);
-                        using (var b = new SolidBrush(color)) g.FillEllipse(b, r);
+                        RectangleF r;
+                        using (var b = new SolidBrush(color))
+                        {
+                            if (t.Item1.View.Kind == ViewType.Bar)
+                            {
+                                float x0 = x.at.X - barWidth * all.Count / 2 + barWidth * index, y0 = Y(0);
+                                r = new RectangleF(x0, Math.Min(x.at.Y, y0), barWidth, Math.Abs(y0 - x.at.Y));
+                                g.FillRectangle(b, r);
+                            }
+                            else
+                            {
+                                r = new RectangleF(x.at.X - 4, x.at.Y - 4, 8, 8);
+                                g.FillEllipse(b, r);
+                            }
+                        }
                         _hits.Add(Tuple.Create(r, t.Item1, x.p));
                     }
                 }
