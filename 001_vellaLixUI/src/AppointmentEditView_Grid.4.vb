@@ -1,4 +1,3 @@
-Imports vellaLix.MPPresenter.IAppointmentEdit
 Imports DevExpress.XtraScheduler.UI
 Imports DevExpress.Data.Filtering
 Imports DevExpress.XtraEditors.Controls
@@ -6,7 +5,6 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraScheduler
 Imports vellaLix.MPPresenter
 Imports DevExpress.XtraEditors
-Imports vellaLix.MPPresenter.IGenericApptEdit
 Imports DevExpress.Xpo
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraGrid.Views.Base

@@ -38,8 +38,10 @@ Public Interface IAppointmentBook
     Function IsAppointmentInvoiced(apptmnt As Appointments) As Boolean
     Function IsAppointmentLinkedToQuote(apptmnt As Appointments) As Boolean
 
+    Sub CreateNewAppointment()
     Sub CreateNewAppointment(ClientGUID As Guid, CreatedRemotely As Boolean)
-    Sub Find(ByVal LocationID As Integer, ByVal PractitionerID As Integer, ByVal AppointmentDate As Date, ByVal CreateInvoice As Boolean, ByVal OpenApt As Boolean)
+    Sub FindSelectedAppointment(ByVal LocationID As Integer, ByVal PractitionerID As Integer, ByVal AppointmentDate As Date, ByVal CreateInvoice As Boolean, ByVal OpenApt As Boolean)
+    Sub FindSelectedAppointment(ByVal ClientGUID As Guid, ByVal AppointmentDate As Date, ByVal CreateInvoice As Boolean, ByVal OpenApt As Boolean)
     Sub GotoAppointment(ClientGuid As String, AppointmentDate As Date)
     Sub LinkedToQuote(apptmnt As Appointments)
     Sub UnLinkQuote(apptmnt As Appointments, Optional invoiceStatus As Integer = 0)

@@ -42,5 +42,6 @@ Public Interface ITemplateEditorTX
 
     Sub LoadFileMain(filename As String, IsTemplate As Boolean, RequireSavePrompt As Boolean, IsNewLabelTemplate As Boolean)
     Sub LoadTemplate(TemplateName As String, RequireSavePrompt As Boolean, IsReload As Boolean)
+    Sub LoadTemplate(TemplateName As String, RequireSavePrompt As Boolean, IsNewLabelTemplate As Boolean, IsReload As Boolean)
 
 End Interface
