@@ -13,7 +13,6 @@ namespace DevExpress.Xpo
 {
     public enum OptimisticLockingReadBehavior { Default, Ignore, ReloadObject, Mixed, ThrowException, MergeCollisionIgnore }
     public enum LockingOption { None, Optimistic }
-    public enum PersistentCriteriaEvaluationBehavior { BeforeTransaction, InTransaction }
 
     public interface IDataLayer : IDisposable
     {
@@ -158,8 +157,10 @@ namespace DevExpress.Xpo
                     }
                     else
                     {
+                        // A view (the vw* classes) cannot take new columns: what it lacks stays unmapped.
                         foreach (var m in cols.Where(m => !existing.Contains(m.MappingField, StringComparer.OrdinalIgnoreCase)))
-                            ExecuteNonQuery("ALTER TABLE [" + ci.TableName + "] ADD [" + m.MappingField + "] " + SqlType(m) + " NULL");
+                            try { ExecuteNonQuery("ALTER TABLE [" + ci.TableName + "] ADD [" + m.MappingField + "] " + SqlType(m) + " NULL"); }
+                            catch (SqlException) { }
                     }
                 }
                 ensured.Add(ci.FullName);
@@ -168,7 +169,6 @@ namespace DevExpress.Xpo
 
         internal static string SqlType(XPMemberInfo m)
         {
-            if (m.DbType != null) return m.DbType;
             var t = m.StorageType;
             if (t.IsEnum) t = Enum.GetUnderlyingType(t);
             if (t == typeof(string))
@@ -204,11 +204,6 @@ namespace DevExpress.Xpo
         public DataStore Store { get; private set; }
         public static bool SuppressReentrancyAndThreadSafetyCheck { get; set; }
         public void Dispose() { }
-    }
-
-    public class ThreadSafeDataLayer : SimpleDataLayer
-    {
-        public ThreadSafeDataLayer(string connectionString, AutoCreateOption autoCreateOption) : base(connectionString, autoCreateOption) { }
     }
 
     public static class XpoDefault
