@@ -31,8 +31,7 @@ Public Class iCalExporter
         ics.Append("METHOD:PUBLISH" & vbCrLf)
         Dim stamp As String = DateTime.UtcNow.ToString("yyyyMMdd'T'HHmmss'Z'")
         For Each apt As Appointment In _appointments
-            If PractitionerID <> 0 AndAlso Not Object.Equals(apt.ResourceId, PractitionerID) AndAlso
-               Not (apt.ResourceId IsNot Nothing AndAlso IsNumeric(apt.ResourceId) AndAlso CInt(apt.ResourceId) = PractitionerID) Then Continue For
+            If PractitionerID <> 0 AndAlso Not (IsNumeric(apt.ResourceId) AndAlso CInt(apt.ResourceId) = PractitionerID) Then Continue For
             ics.Append("BEGIN:VEVENT" & vbCrLf)
             ics.Append(Line("UID", String.Format("{0}-{1:yyyyMMddHHmm}@vellaLix", If(apt.Id, thecount), apt.Start)))
             ics.Append("DTSTAMP:" & stamp & vbCrLf)

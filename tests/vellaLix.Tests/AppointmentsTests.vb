@@ -247,4 +247,73 @@ Public Class AppointmentsTests
         Assert.EndsWith("END:VCALENDAR" & vbCrLf, text)
     End Sub
 
+    Private Class LetterView
+        Implements ITemplateEditorTX
+        Public Property UserID As Integer Implements ITemplateEditorTX.UserID
+        Public Property ClientGUID As Guid Implements ITemplateEditorTX.ClientGUID
+        Public Property AppointmentGUID As Guid Implements ITemplateEditorTX.AppointmentGUID
+        Public Property ClientList As ICollection(Of UserVisibleClientList) Implements ITemplateEditorTX.ClientList
+        Public Property ClientData As XPCollection(Of Client) Implements ITemplateEditorTX.ClientData
+        Public Property ClientHistory As XPCollection(Of ClientHistory) Implements ITemplateEditorTX.ClientHistory
+        Public Property ClientAppointmentList As XPDataView Implements ITemplateEditorTX.ClientAppointmentList
+        Public Property SnippetItems As XPCollection(Of SnippetCategory) Implements ITemplateEditorTX.SnippetItems
+        Public Property ClientItems As DataTable Implements ITemplateEditorTX.ClientItems
+        Public Property ClientTables As DataTable Implements ITemplateEditorTX.ClientTables
+        Public Property ClientAddressItems As DataTable Implements ITemplateEditorTX.ClientAddressItems
+        Public Property ClientAddressData As DataTable Implements ITemplateEditorTX.ClientAddressData
+        Public Property ClientEmailItems As DataTable Implements ITemplateEditorTX.ClientEmailItems
+        Public Property ClientEmailData As DataTable Implements ITemplateEditorTX.ClientEmailData
+        Public Property ClientPhoneItems As DataTable Implements ITemplateEditorTX.ClientPhoneItems
+        Public Property ClientPhoneData As DataTable Implements ITemplateEditorTX.ClientPhoneData
+        Public Property ClientHistoryItems As DataTable Implements ITemplateEditorTX.ClientHistoryItems
+        Public Property AppointmentItems As DataTable Implements ITemplateEditorTX.AppointmentItems
+        Public Property AppointmentData As DataTable Implements ITemplateEditorTX.AppointmentData
+        Public Property ConsultationItems As DataTable Implements ITemplateEditorTX.ConsultationItems
+        Public Property ConsultationData As DataTable Implements ITemplateEditorTX.ConsultationData
+        Public Property ReferrerItems As DataTable Implements ITemplateEditorTX.ReferrerItems
+        Public Property ReferrerData As DataTable Implements ITemplateEditorTX.ReferrerData
+        Public Property LetterTemplateList As DataTable Implements ITemplateEditorTX.LetterTemplateList
+        Public Property EmailSubject As String Implements ITemplateEditorTX.EmailSubject
+        Public Property FileAttachment As String Implements ITemplateEditorTX.FileAttachment
+        Public Property Recipients As String() Implements ITemplateEditorTX.Recipients
+        Public Property SelectedTemplate As String Implements ITemplateEditorTX.SelectedTemplate
+        Public Property TemplateLocation As String Implements ITemplateEditorTX.TemplateLocation
+        Public ReadOnly Property LayoutFilePath As String Implements ITemplateEditorTX.LayoutFilePath
+        Public Sub LoadFileMain(filename As String, IsTemplate As Boolean, RequireSavePrompt As Boolean, IsNewLabelTemplate As Boolean) Implements ITemplateEditorTX.LoadFileMain
+        End Sub
+        Public Sub LoadTemplate(TemplateName As String, RequireSavePrompt As Boolean, IsReload As Boolean) Implements ITemplateEditorTX.LoadTemplate
+        End Sub
+        Public Sub LoadTemplate(TemplateName As String, RequireSavePrompt As Boolean, IsNewLabelTemplate As Boolean, IsReload As Boolean) Implements ITemplateEditorTX.LoadTemplate
+        End Sub
+    End Class
+
+    ' As the letter editor merges a letter for a client's appointment and files it with the client.
+    <Fact>
+    Public Sub LetterMergeDataComesFromTheClientAppointmentAndConsultation()
+        UseNewDatabase("vellaLixTestAppointmentsLetter")
+        Dim view As New LetterView With {.UserID = PractitionerID}
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim c = NewClient(uow, "Kim")
+            Dim a As New Appointments(uow) With {.Client = c, .PractitionerID = PractitionerID, .AppointmentStartTime = Today.AddHours(9), .AppointmentDate = Today}
+            Dim cons As New Consultation(uow) With {.ConsultationGUID = Guid.NewGuid, .AppointmentGUID = a.AppointmentGUID, .ClientGUID = c.ClientGUID, .CText1 = "Knee reviewed"}
+            uow.CommitChanges()
+            view.ClientGUID = c.ClientGUID
+            view.AppointmentGUID = a.AppointmentGUID
+        End Using
+        Dim presenter As New TemplateEditorDXPresenter(view)
+        presenter.GetLetterData()
+
+        Assert.Contains(view.ClientItems.Rows.Cast(Of DataRow)(), Function(r) CStr(r("Description")) = "First Name" AndAlso CStr(r("DBFieldName")) = "FirstName")
+        Assert.Equal("Kim", view.ClientData(0).FirstName)
+        Assert.Equal("Default User", view.AppointmentData.Rows(0)("PractitionerName"))
+        Assert.Equal("Knee reviewed", view.ConsultationData.Rows(0)("CText1"))
+
+        presenter.RecordLetterSent(view.ClientGUID, "/letters/kim.docx", "Letter")
+        Using check As New UnitOfWork(XpoDefault.DataLayer)
+            Dim filed = New XPCollection(Of Contacts)(check).Single()
+            Assert.Equal(view.ClientGUID, filed.Client.ClientGUID)
+            Assert.Equal("/letters/kim.docx", filed.DocumentLocation)
+        End Using
+    End Sub
+
 End Class
