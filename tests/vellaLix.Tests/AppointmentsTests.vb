@@ -147,6 +147,15 @@ Public Class AppointmentsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnAppointmentFitsItsScheduleBlockUpToTheEdges()
+        Dim nine = Today.AddHours(9), five = Today.AddHours(17)
+        Assert.True(AppointmentTimeValidator.IsAppointmentTimeValid(nine, five, nine, five))
+        Assert.False(AppointmentTimeValidator.IsAppointmentTimeValid(nine.AddMinutes(-1), nine.AddHours(1), nine, five))
+        Assert.False(AppointmentTimeValidator.IsAppointmentTimeValid(five, five.AddMinutes(1), nine, five))
+        Assert.False(AppointmentTimeValidator.IsAppointmentTimeValid(nine.AddHours(2), nine.AddHours(1), nine, five))
+    End Sub
+
     Private Class RemindersView
         Implements IReminders
         Public Table As DataTable
