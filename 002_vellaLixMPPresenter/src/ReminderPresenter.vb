@@ -139,8 +139,8 @@ Public Class ReminderPresenter
         _smsUow = New UnitOfWork(XpoDefault.DataLayer)
         Dim field As String = If(dateMode = 1, "ContactDate", "ReminderAppointmentDate")
         _smsMessageList = New XPCollection(Of Contacts)(_smsUow,
-            CriteriaOperator.Parse(String.Format("[ContactTypes.ContactTypeID] = ? And [SMSResult] <> ? And [{0}] >= ? And [{0}] < ?", field),
-                                   CInt(ApplicationEnums.ReminderType.SMS), CInt(SMSResultCode.SMSReply), AppointmentDate.Date, AppointmentDate.Date.AddDays(1)))
+            CriteriaOperator.Parse(String.Format("([ContactTypes.ContactTypeID] = ? Or [ContactTypes.ContactType] = ?) And [SMSResult] <> ? And [{0}] >= ? And [{0}] < ?", field),
+                                   CInt(ApplicationEnums.ReminderType.SMS), ApplicationEnums.ReminderType.SMS.ToString(), CInt(SMSResultCode.SMSReply), AppointmentDate.Date, AppointmentDate.Date.AddDays(1)))
         _view.SMSMessageList = _smsMessageList
         _view.SMSResultCodeList = SMSResultCodes()
     End Sub

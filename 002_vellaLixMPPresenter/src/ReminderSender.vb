@@ -79,12 +79,21 @@ Friend Class ReminderSender
         Return appointment.Session.FindObject(Of AppointmentReminder)(CriteriaOperator.Parse("[Appointment.AppointmentGUID] = ?", appointment.AppointmentGUID))
     End Function
 
+    ''' <summary>
+    ''' The contact type of a kind of message: the one numbered as the kind (as the message
+    ''' templates are), else the one named as it ("SMS", "Email", as uSMS records by).
+    ''' </summary>
+    Public Shared Function ContactType(ByVal session As Session, ByVal kind As ApplicationEnums.ReminderType) As ContactTypes
+        Return If(session.GetObjectByKey(Of ContactTypes)(CInt(kind)),
+                  session.FindObject(Of ContactTypes)(CriteriaOperator.Parse("[ContactType] = ?", kind.ToString())))
+    End Function
+
     Private Shared Function RecordContact(ByVal appointment As Appointments, ByVal kind As ApplicationEnums.ReminderType, ByVal text As String, ByVal userID As Integer) As Contacts
         Dim session = appointment.Session
         Dim c As New Contacts(session)
         c.ContactGUID = Guid.NewGuid
         c.Client = appointment.Client
-        c.ContactTypes = session.GetObjectByKey(Of ContactTypes)(CInt(kind))
+        c.ContactTypes = ContactType(session, kind)
         c.ContactDate = Today
         c.ContactTime = Now
         c.MessageDetail = text
