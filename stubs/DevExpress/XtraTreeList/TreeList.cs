@@ -161,6 +161,8 @@ namespace DevExpress.XtraTreeList
                     (parentNode == null ? Nodes : parentNode.Nodes).Add(t.Item1);
                     RaiseSelectImage(t.Item1, false);
                 }
+                // The first node is focused once the data is loaded.
+                if (Nodes.Count > 0) FocusedNode = Nodes[0];
             }
             finally { EndUpdate(); }
         }
@@ -214,7 +216,7 @@ namespace DevExpress.XtraTreeList
         readonly List<TreeListNode> _nodes;
         internal TreeListMultiSelection(List<TreeListNode> nodes) { _nodes = nodes; }
         public int Count => _nodes.Count;
-        public TreeListNode this[int index] => _nodes[index];
+        public TreeListNode this[int index] => index >= 0 && index < _nodes.Count ? _nodes[index] : null;
         public IEnumerator GetEnumerator() => _nodes.GetEnumerator();
     }
 
