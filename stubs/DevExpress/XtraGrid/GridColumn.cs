@@ -131,6 +131,13 @@ namespace DevExpress.XtraGrid.Columns
         }
 
         public void BestFit() { }
+
+        /// <summary>A disposed column leaves its view.</summary>
+        protected override void Dispose(bool disposing)
+        {
+            if (disposing && View != null) View.Columns.Remove(this);
+            base.Dispose(disposing);
+        }
         public int VisibleWidth => Visible ? Width : 0;
         /// <summary>Groups the view by this column, after the columns already grouped.</summary>
         public void Group() { if (GroupIndex < 0 && View != null) GroupIndex = View.Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0); }
