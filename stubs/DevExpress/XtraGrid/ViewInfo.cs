@@ -19,7 +19,7 @@ namespace DevExpress.XtraGrid.Views.Base.ViewInfo
 
 namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
 {
-    public enum GridHitTest { None, Row, RowCell, Column, EmptyRow, GroupPanel, RowIndicator, Footer, ColumnButton }
+    public enum GridHitTest { None, Row, RowCell, Column, EmptyRow, GroupPanel, RowIndicator, Footer, ColumnButton, RowGroupButton }
 
     public partial class GridHitInfo
     {
