@@ -246,7 +246,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
         public void BeginSort() => BeginUpdate();
         public void EndSort() => EndUpdate();
-        public AppearanceObject PaintAppearance => Appearance.Row;
+        public GridViewAppearances PaintAppearance => Appearance;
 
         // ---- find panel ----
         DevExpress.XtraGrid.Controls.FindControl _findPanel;
