@@ -226,7 +226,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal List<int> GetDisplayHandles()
         {
             var handles = Enumerable.Range(0, _visible.Count).ToList();
-            if (_newItemIndex >= 0) { if (NewRowOnTop) handles.Insert(0, GridControl.NewItemRowHandle); else handles.Add(GridControl.NewItemRowHandle); }
+            if (_newItemIndex >= 0 || ShowsNewItemRow) { if (NewRowOnTop) handles.Insert(0, GridControl.NewItemRowHandle); else handles.Add(GridControl.NewItemRowHandle); }
             if (ShowsAutoFilterRow) handles.Insert(0, GridControl.AutoFilterRowHandle);
             return handles;
         }
@@ -234,6 +234,9 @@ namespace DevExpress.XtraGrid.Views.Base
         // ---- the auto filter row: a text per column that the rows' cell texts must match ----
         readonly Dictionary<GridColumn, string> _autoFilter = new Dictionary<GridColumn, string>();
         internal virtual bool ShowsAutoFilterRow => false;
+        /// <summary>An empty row the user types into to add a row (the new item row), shown while no row is being added.</summary>
+        internal virtual bool ShowsNewItemRow => false;
+        internal bool IsAddingRow => _newItemIndex >= 0;
         internal bool HasAutoFilter => _autoFilter.Count > 0;
         internal string GetAutoFilterText(GridColumn column) => column != null && _autoFilter.TryGetValue(column, out var t) ? t : "";
         internal void SetAutoFilterText(GridColumn column, string text)

@@ -203,6 +203,7 @@ namespace DevExpress.XtraGrid
                     rows[r] = new DataGridViewRow();
                     rows[r].CreateCells(this, CellValues(view, DisplayHandles[r]));
                     if (DisplayHandles[r] == AutoFilterRowHandle) rows[r].DefaultCellStyle.BackColor = System.Drawing.Color.LightYellow;
+                    else if (DisplayHandles[r] == NewItemRowHandle && !view.IsAddingRow) rows[r].DefaultCellStyle.BackColor = System.Drawing.Color.WhiteSmoke;
                     else view.StyleRow(DisplayHandles[r], rows[r], Columns);
                 }
                 Rows.AddRange(rows);
@@ -294,7 +295,8 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null || CurrentCell == null) return;
             view.FocusedColumn = ColumnOf(CurrentCell.ColumnIndex);
-            if (HandleOfRow(CurrentCell.RowIndex) == AutoFilterRowHandle) return;
+            var current = HandleOfRow(CurrentCell.RowIndex);
+            if (current == AutoFilterRowHandle || (current == NewItemRowHandle && !view.IsAddingRow)) return;
             view.FocusedRowHandle = HandleOfRow(CurrentCell.RowIndex);
         }
 
@@ -336,6 +338,8 @@ namespace DevExpress.XtraGrid
                     var row = value == null ? null : lookup.GetDataSourceRowByKeyValue(value);
                     if (row != null && !(value is string) && column.ColumnType.IsInstanceOfType(row) && !column.ColumnType.IsInstanceOfType(value)) value = row;
                 }
+                // Typing into the empty new item row starts a new row.
+                if (handle == NewItemRowHandle && !view.IsAddingRow) view.AddNewRow();
                 view.SetRowCellValue(handle, column, value);
                 view.SetColumnError(column, null);
             }

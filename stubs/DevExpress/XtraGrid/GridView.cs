@@ -80,6 +80,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         public override bool IsEditable => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
         internal override bool IsMultiSelect => OptionsSelection.MultiSelect;
         internal override bool ShowsAutoFilterRow => OptionsView.ShowAutoFilterRow;
+        internal override bool ShowsNewItemRow => OptionsView.NewItemRowPosition != NewItemRowPosition.None && IsEditable
+            && OptionsBehavior.AllowAddRows != DefaultBoolean.False && DataSource is System.Collections.IList list && (list is System.ComponentModel.IBindingList b ? b.AllowNew : !list.IsFixedSize);
         internal override bool NewRowOnTop => OptionsView.NewItemRowPosition != NewItemRowPosition.Bottom;
         protected override string LayoutVersion => OptionsLayout.LayoutVersion;
         protected override IEnumerable<GridColumn> FindColumns
@@ -488,7 +490,8 @@ namespace DevExpress.XtraGrid.Views.Grid
         public bool EnableAppearanceOddRow { get; set; }
         public GroupFooterShowMode GroupFooterShowMode { get; set; }
         public DevExpress.XtraEditors.Controls.FilterButtonShowMode HeaderFilterButtonShowMode { get; set; }
-        public NewItemRowPosition NewItemRowPosition { get; set; }
+        NewItemRowPosition _newItemRowPosition;
+        public NewItemRowPosition NewItemRowPosition { get { return _newItemRowPosition; } set { if (_newItemRowPosition == value) return; _newItemRowPosition = value; Changed?.Invoke(); } }
         public bool RowAutoHeight { get; set; }
         public bool ShowColumnHeaders { get; set; } = true;
         public bool ShowDetailButtons { get; set; } = true;
