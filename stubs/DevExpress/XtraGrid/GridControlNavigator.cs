@@ -61,6 +61,10 @@ namespace DevExpress.XtraGrid
             if (e.Handled || !button.Enabled) return;
             var view = _grid.MainView as ColumnView;
             if (view == null) return;
+            // The view's options can forbid adding or deleting rows.
+            var behavior = (view as DevExpress.XtraGrid.Views.Grid.GridView)?.OptionsBehavior;
+            if (button.ButtonType == NavigatorButtonType.Append && behavior?.AllowAddRows == DevExpress.Utils.DefaultBoolean.False) return;
+            if (button.ButtonType == NavigatorButtonType.Remove && behavior?.AllowDeleteRows == DevExpress.Utils.DefaultBoolean.False) return;
             switch (button.ButtonType)
             {
                 case NavigatorButtonType.Append: view.AddNewRow(); break;
