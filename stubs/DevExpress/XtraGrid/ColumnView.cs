@@ -76,7 +76,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void OnGridDataSourceChanged()
         {
             if (_bindingList != null) _bindingList.ListChanged -= OnListChanged;
-            if (_currency != null) { _currency.PositionChanged -= OnCurrencyPositionChanged; _currency = null; }
+            if (_currency != null) { _currency.PositionChanged -= OnCurrencyPositionChanged; _currency.AddingNew -= OnCurrencyAddingNew; _currency = null; }
             _list = null; _bindingList = null; _props = null;
             var ds = GridControl?.DataSource;
             if (ds != null)
@@ -91,7 +91,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 _bindingList = _list as IBindingList;
                 if (_bindingList != null) _bindingList.ListChanged += OnListChanged;
                 _currency = GridControl.CurrencySource;
-                if (_currency != null) _currency.PositionChanged += OnCurrencyPositionChanged;
+                if (_currency != null) { _currency.PositionChanged += OnCurrencyPositionChanged; _currency.AddingNew += OnCurrencyAddingNew; }
             }
             _selected.Clear();
             _newItemIndex = -1;
@@ -114,9 +114,10 @@ namespace DevExpress.XtraGrid.Views.Base
                 _props = _list == null ? null : ItemProperties(_list);
                 if (!IsUpdateLocked) GridControl?.RebuildColumns(this);
             }
-            if (e.ListChangedType == ListChangedType.ItemAdded && GridControl?.CurrencySource != null && !_addingNew)
+            if (e.ListChangedType == ListChangedType.ItemAdded && _currencyAddingNew)
             {
-                // BindingSource.AddNew made a row: it becomes the view's new row, focused.
+                // BindingSource.AddNew made the row: it is focused, as the grid follows its currency manager.
+                _currencyAddingNew = false;
                 RefreshData();
                 FocusedRowHandle = GetRowHandle(e.NewIndex);
                 return;
@@ -139,6 +140,8 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         bool _syncPosition;
         BindingSource _currency;
+        bool _currencyAddingNew;
+        void OnCurrencyAddingNew(object sender, AddingNewEventArgs e) { if (!_addingNew) _currencyAddingNew = true; }
 
         /// <summary>The properties of a list's rows: a typed list's own, else those of its item type (or first item).</summary>
         internal static PropertyDescriptorCollection ItemProperties(IList list)
