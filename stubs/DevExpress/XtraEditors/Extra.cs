@@ -28,6 +28,7 @@ namespace DevExpress.XtraEditors.Repository
         public string SelectAllItemCaption { get; set; }
         public int DropDownRows { get; set; } = 7;
         public bool ShowButtons { get; set; } = true;
+        public DefaultBoolean ForceUpdateEditValue { get; set; }
 
         /// <summary>Makes the items again from the data source rows.</summary>
         void LoadItems()
@@ -100,7 +101,6 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName { get { return "RichTextEdit"; } }
         public bool ShowCaretInReadOnly { get; set; } = true;
         public RichTextExportOptions OptionsExport { get; } = new RichTextExportOptions();
-        public DocumentFormat DocumentFormat { get; set; } = DocumentFormat.Rtf;
 
         /// <summary>The plain text of a rich text value.</summary>
         public string ConvertEditValueToPlainText(object editValue)
@@ -118,7 +118,6 @@ namespace DevExpress.XtraEditors.Repository
         public override BaseEdit CreateEditor() { var e = new RichTextEdit(); e.Properties.Assign(this); return e; }
     }
 
-    public enum DocumentFormat { Undefined, PlainText, Rtf, Html, OpenXml }
 
     public partial class RichTextExportOptions
     {

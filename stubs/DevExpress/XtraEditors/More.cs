@@ -73,10 +73,8 @@ namespace DevExpress.XtraEditors.ViewInfo
         public void CalcViewInfo(Graphics g) { }
         public Size CalcBestFit(Graphics g) { return new Size(18, 18); }
     }
-}
 
-namespace DevExpress.XtraEditors.Drawing
-{
+    // Kept beside the view info: a DevExpress.XtraEditors.Drawing namespace would hide System.Drawing from files that import DevExpress.XtraEditors.
     public partial class ControlGraphicsInfoArgs
     {
         public ControlGraphicsInfoArgs(object viewInfo, DevExpress.Utils.Drawing.GraphicsCache cache, Rectangle bounds) { ViewInfo = viewInfo; Cache = cache; Bounds = bounds; }
@@ -91,7 +89,7 @@ namespace DevExpress.XtraEditors.Drawing
     {
         public void Draw(ControlGraphicsInfoArgs info)
         {
-            var vi = info.ViewInfo as ViewInfo.CheckEditViewInfo;
+            var vi = info.ViewInfo as CheckEditViewInfo;
             if (vi == null) return;
             var r = vi.Bounds;
             int size = Math.Min(14, Math.Min(r.Width, r.Height));

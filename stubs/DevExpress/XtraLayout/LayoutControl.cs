@@ -67,7 +67,7 @@ namespace DevExpress.XtraLayout
 
     public partial class HiddenItemsCollection : ReadOnlyItemCollection
     {
-        public void AddRange(BaseLayoutItem[] items) { foreach (var i in items) { i.IsHidden = true; AddItem(i); } }
+        public override void AddRange(BaseLayoutItem[] items) { foreach (var i in items) { i.IsHidden = true; AddItem(i); } }
     }
 
     public partial class LayoutControl : Panel, ISupportInitialize, IStyleController
@@ -114,14 +114,16 @@ namespace DevExpress.XtraLayout
         public event EventHandler HideCustomization;
 
         /// <summary>All items of the layout, groups and pages included.</summary>
-        public List<BaseLayoutItem> Items
+        public ReadOnlyItemCollection Items
         {
             get
             {
                 var all = new List<BaseLayoutItem>();
                 if (_root != null) Collect(_root, all);
                 foreach (BaseLayoutItem h in HiddenItems) if (!all.Contains(h)) all.Add(h);
-                return all;
+                var items = new ReadOnlyItemCollection();
+                foreach (var i in all) items.AddItem(i);
+                return items;
             }
         }
 
@@ -135,8 +137,8 @@ namespace DevExpress.XtraLayout
             if (t != null) foreach (LayoutGroup p in t.TabPages) Collect(p, all);
         }
 
-        public Control GetControlByName(string name) { foreach (var i in Items.OfType<LayoutControlItem>()) if (i.Control != null && i.Control.Name == name) return i.Control; return null; }
-        public LayoutControlItem GetItemByControl(Control control) { return Items.OfType<LayoutControlItem>().FirstOrDefault(i => i.Control == control); }
+        public Control GetControlByName(string name) { foreach (var i in Items.Cast<BaseLayoutItem>().OfType<LayoutControlItem>()) if (i.Control != null && i.Control.Name == name) return i.Control; return null; }
+        public LayoutControlItem GetItemByControl(Control control) { return Items.Cast<BaseLayoutItem>().OfType<LayoutControlItem>().FirstOrDefault(i => i.Control == control); }
 
         XDocument _defaultLayout;
         public void BeginInit() { _update++; }
@@ -175,12 +177,9 @@ namespace DevExpress.XtraLayout
                 int designW = Math.Max(1, _root.Size.Width - 20);
                 double sx = _root.Size.Width > 0 && ClientSize.Width > 20 ? (ClientSize.Width - 20) / (double)designW : 1.0;
                 PlaceGroup(_root, new Point(10, 10), true, sx, placed);
+                var withItem = new HashSet<Control>(Items.Cast<BaseLayoutItem>().OfType<LayoutControlItem>().Where(i => i.Control != null).Select(i => i.Control));
                 foreach (Control c in Controls)
-                {
-                    if (placed.Contains(c) || _captions.ContainsValue(c) || c is FlowLayoutPanel && _tabHeaders.ContainsValue((FlowLayoutPanel)c)) continue;
-                    var item = GetItemByControl(c);
-                    if (item != null) c.Visible = false;
-                }
+                    if (!placed.Contains(c) && withItem.Contains(c)) c.Visible = false;
             }
             finally
             {
@@ -337,7 +336,7 @@ namespace DevExpress.XtraLayout
         XDocument SaveLayout()
         {
             var root = new XElement("Layout", new XAttribute("Version", LayoutVersion ?? ""));
-            foreach (var item in Items)
+            foreach (BaseLayoutItem item in Items)
             {
                 if (string.IsNullOrEmpty(item.Name)) continue;
                 var el = new XElement("Item", new XAttribute("Name", item.Name),
@@ -356,7 +355,7 @@ namespace DevExpress.XtraLayout
         void RestoreLayout(XDocument doc)
         {
             if (doc?.Root == null) return;
-            var all = Items.Where(i => !string.IsNullOrEmpty(i.Name)).GroupBy(i => i.Name).ToDictionary(g => g.Key, g => g.First());
+            var all = Items.Cast<BaseLayoutItem>().Where(i => !string.IsNullOrEmpty(i.Name)).GroupBy(i => i.Name).ToDictionary(g => g.Key, g => g.First());
             string version = (string)doc.Root.Attribute("Version") ?? "";
             BeginUpdate();
             try

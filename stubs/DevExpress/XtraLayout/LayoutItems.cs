@@ -42,6 +42,7 @@ namespace DevExpress.XtraLayout.Utils
         public BaseLayoutItem this[int index] { get { return (BaseLayoutItem)List[index]; } }
         public BaseLayoutItem FindByName(string name) { foreach (BaseLayoutItem i in List) if (i.Name == name) return i; return null; }
         internal void AddItem(BaseLayoutItem item) { if (!List.Contains(item)) List.Add(item); }
+        public virtual void AddRange(BaseLayoutItem[] items) { foreach (var i in items) AddItem(i); }
         internal void RemoveItem(BaseLayoutItem item) { List.Remove(item); }
         public bool Contains(BaseLayoutItem item) { return List.Contains(item); }
         public int IndexOf(BaseLayoutItem item) { return List.IndexOf(item); }
@@ -75,6 +76,11 @@ namespace DevExpress.XtraLayout
         public bool AllowDrag { get; set; } = true;
         public bool AllowDrop { get; set; } = true;
         public ItemDragDropMode AllowDragDrop { get; set; }
+    }
+
+    public partial class BaseLayoutItemOptionsPrint
+    {
+        public bool AllowPrint { get; set; } = true;
     }
 
     public partial class OptionsTableLayoutItem
@@ -142,6 +148,7 @@ namespace DevExpress.XtraLayout
         public bool IsHidden { get; internal set; }
         public bool ContentVisible { get; set; } = true;
         public BaseLayoutItemCustomizationOptions OptionsCustomization { get; } = new BaseLayoutItemCustomizationOptions();
+        public BaseLayoutItemOptionsPrint OptionsPrint { get; } = new BaseLayoutItemOptionsPrint();
         public event EventHandler TextChanged;
         public bool IsGroup { get { return this is LayoutGroup; } }
 

@@ -129,7 +129,7 @@ namespace DevExpress.XtraEditors.Repository
         }
     }
 
-    public enum ExportMode { Default, Value, DisplayText }
+    public enum ExportMode { Default, Value, DisplayText, Image }
 
     public partial class RepositoryItemCollection : CollectionBase
     {

@@ -32,7 +32,7 @@ namespace DevExpress.XtraEditors.Repository
         public string DisplayValueUnchecked { get; set; }
         public string DisplayValueGrayed { get; set; }
         public DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo CreateViewInfo() { return new DevExpress.XtraEditors.ViewInfo.CheckEditViewInfo(this); }
-        public DevExpress.XtraEditors.Drawing.CheckEditPainter CreatePainter() { return new DevExpress.XtraEditors.Drawing.CheckEditPainter(); }
+        public DevExpress.XtraEditors.ViewInfo.CheckEditPainter CreatePainter() { return new DevExpress.XtraEditors.ViewInfo.CheckEditPainter(); }
 
         public event EventHandler CheckedChanged;
         public event ChangingEventHandler QueryCheckStateByValue;
