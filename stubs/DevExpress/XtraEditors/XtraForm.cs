@@ -17,6 +17,8 @@ namespace DevExpress.XtraEditors
         public DefaultBoolean ShowMdiChildCaptionInParentTitle { get; set; }
         public string HtmlText { get; set; }
         public FormBorderEffect FormBorderEffect { get; set; }
+        public Color ActiveGlowColor { get; set; }
+        public Color InactiveGlowColor { get; set; }
         public static bool AllowFormSkinGlobal { get; set; }
     }
 
