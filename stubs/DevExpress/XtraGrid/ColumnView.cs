@@ -76,7 +76,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void OnGridDataSourceChanged()
         {
             if (_bindingList != null) _bindingList.ListChanged -= OnListChanged;
-            if (_currency != null) { _currency.PositionChanged -= OnCurrencyPositionChanged; _currency = null; }
+            if (_currency != null) { _currency.PositionChanged -= OnCurrencyPositionChanged; _currency.AddingNew -= OnCurrencyAddingNew; _currency = null; }
             _list = null; _bindingList = null; _props = null;
             var ds = GridControl?.DataSource;
             if (ds != null)
@@ -91,7 +91,7 @@ namespace DevExpress.XtraGrid.Views.Base
                 _bindingList = _list as IBindingList;
                 if (_bindingList != null) _bindingList.ListChanged += OnListChanged;
                 _currency = GridControl.CurrencySource;
-                if (_currency != null) _currency.PositionChanged += OnCurrencyPositionChanged;
+                if (_currency != null) { _currency.PositionChanged += OnCurrencyPositionChanged; _currency.AddingNew += OnCurrencyAddingNew; }
             }
             _selected.Clear();
             _newItemIndex = -1;
@@ -114,9 +114,10 @@ namespace DevExpress.XtraGrid.Views.Base
                 _props = _list == null ? null : ItemProperties(_list);
                 if (!IsUpdateLocked) GridControl?.RebuildColumns(this);
             }
-            if (e.ListChangedType == ListChangedType.ItemAdded && GridControl?.CurrencySource != null && !_addingNew)
+            if (e.ListChangedType == ListChangedType.ItemAdded && _currencyAddingNew)
             {
-                // BindingSource.AddNew made a row: it becomes the view's new row, focused.
+                // BindingSource.AddNew made the row: it is focused, as the grid follows its currency manager.
+                _currencyAddingNew = false;
                 RefreshData();
                 FocusedRowHandle = GetRowHandle(e.NewIndex);
                 return;
@@ -139,6 +140,8 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         bool _syncPosition;
         BindingSource _currency;
+        bool _currencyAddingNew;
+        void OnCurrencyAddingNew(object sender, AddingNewEventArgs e) { if (!_addingNew) _currencyAddingNew = true; }
 
         /// <summary>The properties of a list's rows: a typed list's own, else those of its item type (or first item).</summary>
         internal static PropertyDescriptorCollection ItemProperties(IList list)
@@ -226,7 +229,7 @@ namespace DevExpress.XtraGrid.Views.Base
         internal List<int> GetDisplayHandles()
         {
             var handles = Enumerable.Range(0, _visible.Count).ToList();
-            if (_newItemIndex >= 0) { if (NewRowOnTop) handles.Insert(0, GridControl.NewItemRowHandle); else handles.Add(GridControl.NewItemRowHandle); }
+            if (_newItemIndex >= 0 || ShowsNewItemRow) { if (NewRowOnTop) handles.Insert(0, GridControl.NewItemRowHandle); else handles.Add(GridControl.NewItemRowHandle); }
             if (ShowsAutoFilterRow) handles.Insert(0, GridControl.AutoFilterRowHandle);
             return handles;
         }
@@ -234,6 +237,9 @@ namespace DevExpress.XtraGrid.Views.Base
         // ---- the auto filter row: a text per column that the rows' cell texts must match ----
         readonly Dictionary<GridColumn, string> _autoFilter = new Dictionary<GridColumn, string>();
         internal virtual bool ShowsAutoFilterRow => false;
+        /// <summary>An empty row the user types into to add a row (the new item row), shown while no row is being added.</summary>
+        internal virtual bool ShowsNewItemRow => false;
+        internal bool IsAddingRow => _newItemIndex >= 0;
         internal bool HasAutoFilter => _autoFilter.Count > 0;
         internal string GetAutoFilterText(GridColumn column) => column != null && _autoFilter.TryGetValue(column, out var t) ? t : "";
         internal void SetAutoFilterText(GridColumn column, string text)
