@@ -317,7 +317,7 @@ Public Class ClientBulkEditView
 
     Protected Overridable Property HardRefreshClientList As Boolean
 
-    Public WriteOnly Property HealthFundList As XPCollection(Of vellaLix.Data.HealthFund)
+    Public WriteOnly Property HealthFundList As XPCollection(Of vellaLix.Data.HealthFund) Implements MPPresenter.IClientBulkEdit.HealthFundList
         Set(value As XPCollection(Of vellaLix.Data.HealthFund))
             ddHealthFunds.DataSource = value
             ddHealthFunds.ValueMember = "HealthFundGUID"

@@ -656,7 +656,7 @@ Partial Public Class ClientView
     ''' <summary>
     ''' Nothing is passed on as well, which clears the lookup's data source.
     ''' </summary>
-    Public WriteOnly Property TaskTemplateLookUpList As XPCollection(Of TaskTemplate)
+    Public WriteOnly Property TaskTemplateLookUpList As XPCollection(Of TaskTemplate) Implements MPPresenter.IClient.TaskTemplateLookUpList
         Set(value As XPCollection(Of TaskTemplate))
             _taskTemplateList = value
             If value IsNot Nothing Then

@@ -502,7 +502,7 @@ Partial Public Class ClientView
     End Property
     '
 
-    Public Property OccupationsList() As DevExpress.Xpo.XPCollection(Of Data.Occupations)
+    Public Property OccupationsList() As DevExpress.Xpo.XPCollection(Of Data.Occupations) Implements MPPresenter.IClient.OccupationsList
         Get
             Return _occupationsList
         End Get

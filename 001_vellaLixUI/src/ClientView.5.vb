@@ -521,7 +521,7 @@ Partial Public Class ClientView
     ''' DisplayMember and ValueMember must match AddressType property names, or the dropdown shows
     ''' blanks.
     ''' </summary>
-    Public WriteOnly Property AddressTypeList() As DevExpress.Xpo.XPCollection(Of AddressType)
+    Public WriteOnly Property AddressTypeList() As DevExpress.Xpo.XPCollection(Of AddressType) Implements MPPresenter.IClient.AddressTypeList
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of AddressType))
 
             ddAddressType.DataSource = value
@@ -545,7 +545,7 @@ Partial Public Class ClientView
 
     End Sub
 
-    Public Property HealthFundList() As DevExpress.Xpo.XPCollection(Of HealthFund)
+    Public Property HealthFundList() As DevExpress.Xpo.XPCollection(Of HealthFund) Implements MPPresenter.IClient.HealthFundList
         Set(ByVal Value As DevExpress.Xpo.XPCollection(Of HealthFund))
 
             ' Kept so the getter returns the same collection the editor is bound to.
@@ -565,7 +565,7 @@ Partial Public Class ClientView
         End Get
     End Property
 
-    Public Property MaritalStatusList() As DevExpress.Xpo.XPCollection(Of MaritalStatus)
+    Public Property MaritalStatusList() As DevExpress.Xpo.XPCollection(Of MaritalStatus) Implements MPPresenter.IClient.MaritalStatusList
 
         Set(ByVal Value As DevExpress.Xpo.XPCollection(Of MaritalStatus))
             _maritalStatusList = Value
@@ -586,7 +586,7 @@ Partial Public Class ClientView
 
     End Property
 
-    Public Property EthnicityList() As DevExpress.Xpo.XPCollection(Of Ethnicity)
+    Public Property EthnicityList() As DevExpress.Xpo.XPCollection(Of Ethnicity) Implements MPPresenter.IClient.EthnicityList
 
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of Ethnicity))
             _ethnicityList = value
@@ -607,7 +607,7 @@ Partial Public Class ClientView
     End Property
 
 
-    Public Property PaymentTypeList() As DevExpress.Xpo.XPCollection(Of PaymentTypes)
+    Public Property PaymentTypeList() As DevExpress.Xpo.XPCollection(Of PaymentTypes) Implements MPPresenter.IClient.PaymentTypeList
 
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of PaymentTypes))
 
@@ -628,7 +628,7 @@ Partial Public Class ClientView
     End Property
 
 
-    Public WriteOnly Property PhoneTypeList() As DevExpress.Xpo.XPCollection(Of PhoneType)
+    Public WriteOnly Property PhoneTypeList() As DevExpress.Xpo.XPCollection(Of PhoneType) Implements MPPresenter.IClient.PhoneTypeList
 
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of PhoneType))
 
@@ -644,7 +644,7 @@ Partial Public Class ClientView
 
     End Property
 
-    Public Property PostcodeList() As DevExpress.Xpo.XPCollection(Of Postcode)
+    Public Property PostcodeList() As DevExpress.Xpo.XPCollection(Of Postcode) Implements MPPresenter.IClient.PostcodeList
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of Postcode))
 
             _postcodeList = value
@@ -705,7 +705,7 @@ Partial Public Class ClientView
     End Property
 
 
-    Public WriteOnly Property ReferrerList() As DevExpress.Xpo.XPCollection(Of Referrers)
+    Public WriteOnly Property ReferrerList() As DevExpress.Xpo.XPCollection(Of Referrers) Implements MPPresenter.IClient.ReferrerList
         Set(ByVal value As DevExpress.Xpo.XPCollection(Of Referrers))
 
             With ReferrerID1LookupEdit

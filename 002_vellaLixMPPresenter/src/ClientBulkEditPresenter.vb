@@ -15,6 +15,7 @@ Public Class ClientBulkEditPresenter
     Public Sub New(ByVal view As IClientBulkEdit)
         _view = view
         _uOW = New UnitOfWork(XpoDefault.DataLayer)
+        _view.HealthFundList = SortedList(Of HealthFund)(_uOW, "HealthFund_")
     End Sub
 
     Public ReadOnly Property uOW() As UnitOfWork

@@ -299,6 +299,16 @@ Public Class ClientPresenter
         _view.ThirdPartyList = ThirdParties(_lookupsUOW)
         _view.ContactTypesList = SortedList(Of ContactTypes)(_lookupsUOW, "ContactType")
         _view.SegmentList = SortedList(Of Segment)(_lookupsUOW, "SegmentName")
+        _view.OccupationsList = SortedList(Of Occupations)(_lookupsUOW, "Occupation")
+        _view.AddressTypeList = SortedList(Of AddressType)(_lookupsUOW, "AddressType_")
+        _view.HealthFundList = SortedList(Of HealthFund)(_lookupsUOW, "HealthFund_")
+        _view.MaritalStatusList = SortedList(Of MaritalStatus)(_lookupsUOW, "MaritalStatus_")
+        _view.EthnicityList = SortedList(Of Ethnicity)(_lookupsUOW, "Ethnicity_")
+        _view.PaymentTypeList = SortedList(Of PaymentTypes)(_lookupsUOW, "PaymentType", New BinaryOperator("Enabled", True))
+        _view.PhoneTypeList = SortedList(Of PhoneType)(_lookupsUOW, "PhoneType_")
+        _view.PostcodeList = SortedList(Of Postcode)(_lookupsUOW, "Suburb")
+        _view.TaskTemplateLookUpList = New XPCollection(Of TaskTemplate)(_lookupsUOW)
+        UpdateReferrers()
     End Sub
 
     ''' <summary>
@@ -309,13 +319,10 @@ Public Class ClientPresenter
     End Sub
 
     ''' <summary>
-    ''' Reads the referrers again (after one was added elsewhere): the referrers the loaded
-    ''' referrals point at are reloaded in the client's unit of work.
+    ''' Reads the active referrers again (after one was added elsewhere) for the referral lookup.
     ''' </summary>
     Public Sub UpdateReferrers()
-        _clientDetailsUOW.ReloadChangedObjects()
-        Dim referrers As New XPCollection(Of Referrers)(_clientDetailsUOW)
-        referrers.Reload()
+        _view.ReferrerList = New XPCollection(Of Referrers)(_lookupsUOW, New BinaryOperator("ReferrerInactive", False))
     End Sub
 
 #End Region

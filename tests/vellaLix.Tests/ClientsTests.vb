@@ -201,6 +201,46 @@ Public Class ClientsTests
             Set(value As XPCollection(Of Segment))
             End Set
         End Property
+        Public WriteOnly Property OccupationsList As XPCollection(Of Occupations) Implements IClient.OccupationsList
+            Set(value As XPCollection(Of Occupations))
+            End Set
+        End Property
+        Public WriteOnly Property AddressTypeList As XPCollection(Of AddressType) Implements IClient.AddressTypeList
+            Set(value As XPCollection(Of AddressType))
+            End Set
+        End Property
+        Public WriteOnly Property HealthFundList As XPCollection(Of HealthFund) Implements IClient.HealthFundList
+            Set(value As XPCollection(Of HealthFund))
+            End Set
+        End Property
+        Public WriteOnly Property MaritalStatusList As XPCollection(Of MaritalStatus) Implements IClient.MaritalStatusList
+            Set(value As XPCollection(Of MaritalStatus))
+            End Set
+        End Property
+        Public WriteOnly Property EthnicityList As XPCollection(Of Ethnicity) Implements IClient.EthnicityList
+            Set(value As XPCollection(Of Ethnicity))
+            End Set
+        End Property
+        Public WriteOnly Property PaymentTypeList As XPCollection(Of PaymentTypes) Implements IClient.PaymentTypeList
+            Set(value As XPCollection(Of PaymentTypes))
+            End Set
+        End Property
+        Public WriteOnly Property PhoneTypeList As XPCollection(Of PhoneType) Implements IClient.PhoneTypeList
+            Set(value As XPCollection(Of PhoneType))
+            End Set
+        End Property
+        Public WriteOnly Property PostcodeList As XPCollection(Of Postcode) Implements IClient.PostcodeList
+            Set(value As XPCollection(Of Postcode))
+            End Set
+        End Property
+        Public WriteOnly Property ReferrerList As XPCollection(Of Referrers) Implements IClient.ReferrerList
+            Set(value As XPCollection(Of Referrers))
+            End Set
+        End Property
+        Public WriteOnly Property TaskTemplateLookUpList As XPCollection(Of TaskTemplate) Implements IClient.TaskTemplateLookUpList
+            Set(value As XPCollection(Of TaskTemplate))
+            End Set
+        End Property
         Public Property ClientHistory As XPCollection(Of ClientHistory) Implements IClient.ClientHistory
         Public Property Consultation As XPCollection(Of Consultation) Implements IClient.Consultation
         Public Property Contacts_Docs As XPCollection(Of Contacts) Implements IClient.Contacts_Docs
