@@ -61,6 +61,7 @@ Public Class HIServiceAuditLogReport
 
     End Sub
 
+    Public Property AddressList As DataSet Implements MPPresenter.IClientReports.AddressList
     Public WriteOnly Property reportdata As DataSet Implements MPPresenter.IClientReports.ReportData
         Set(value As DataSet)
 

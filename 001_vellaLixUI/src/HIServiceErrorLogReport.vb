@@ -54,6 +54,7 @@ Public Class HIServiceErrorLogReport
 
     End Sub
 
+    Public Property AddressList As DataSet Implements MPPresenter.IClientReports.AddressList
     Public WriteOnly Property reportdata As System.Data.DataSet Implements MPPresenter.IClientReports.ReportData
         Set(ByVal value As System.Data.DataSet)
             ' Clear DataMember first: the designer sets it to "Client", and a bare DataTable has
@@ -86,7 +87,7 @@ Public Class HIServiceErrorLogReport
         GetData()
     End Sub
 
-    Public ReadOnly Property gView As GridView Implements MPPresenter.IClientReports.MainGridView
+    Public ReadOnly Property gView As GridView Implements MPPresenter.IClientReports.gView
         Get
             Return gvAuditLog
         End Get
