@@ -21,7 +21,7 @@ Public Class ClientSearchPresenterNew
     Private _view As IClientSearchNew
     Private _searchBy As SearchByOption
     Private _clientFilter As String
-    Private _session As Session
+    Private _session As UnitOfWork
 
     ''' <summary>
     ''' clientFilter, when not empty, is a criteria string every listed client must also meet.
@@ -33,12 +33,13 @@ Public Class ClientSearchPresenterNew
     End Sub
 
     ''' <summary>
-    ''' The session the search reads through; the result's links open their lists in it.
+    ''' The unit of work the search reads through; the result's links (a client's appointments
+    ''' and phone numbers) open their lists in it.
     ''' </summary>
-    Public ReadOnly Property Session() As Session
+    Public ReadOnly Property Session() As UnitOfWork
         Get
             If IsNothing(_session) Then
-                _session = New Session(XpoDefault.DataLayer)
+                _session = New UnitOfWork(XpoDefault.DataLayer)
             End If
             Return _session
         End Get
