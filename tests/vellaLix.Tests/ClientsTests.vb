@@ -13,7 +13,8 @@ Public Class ClientsTests
         TestDatabase.CreateFirstUser()
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim user = uow.GetObjectByKey(Of Users)(1)
-            Dim seeAll As New Permissions(uow) With {.ID = PermissionsManager.Permissions.CanSeeAllClients, .PermissionName = "See all clients"}
+            Dim seeAll = If(uow.GetObjectByKey(Of Permissions)(CInt(PermissionsManager.Permissions.CanSeeAllClients)),
+                            New Permissions(uow) With {.ID = PermissionsManager.Permissions.CanSeeAllClients, .PermissionName = "CanSeeAllClients"})
             Dim granted As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(user.RoleID), .Permissions = seeAll, .Permitted = True}
             uow.CommitChanges()
         End Using
