@@ -34,3 +34,11 @@ Public Interface IClientAccessReport
     WriteOnly Property ClientList() As ICollection(Of UserVisibleClientList)
     WriteOnly Property UsersList() As ICollection(Of Users)
 End Interface
+
+''' <summary>
+''' The access a ClientAccess row gives to one area of a client (its Demographics, History,
+''' Consultations and Documents values).
+''' </summary>
+Public Enum ClientDetailAccess
+    None = 0
+End Enum
