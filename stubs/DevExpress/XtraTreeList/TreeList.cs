@@ -109,7 +109,6 @@ namespace DevExpress.XtraTreeList
 
         public void ClearNodes() { Nodes.Clear(); _nextId = 0; }
         public void ExpandAll() { base.ExpandAll(); }
-        public void CollapseAll() { base.CollapseAll(); }
 
         IEnumerable<TreeListNode> AllNodes(TreeListNodes nodes)
         {
@@ -122,7 +121,6 @@ namespace DevExpress.XtraTreeList
         public TreeListNode FindNodeByID(int nodeId) => AllNodes(Nodes).FirstOrDefault(n => n.Id == nodeId);
         public TreeListNode FindNodeByFieldValue(string fieldName, object cellValue) =>
             AllNodes(Nodes).FirstOrDefault(n => Equals(n.GetValue(fieldName), cellValue) || (n.GetValue(fieldName) != null && cellValue != null && n.GetValue(fieldName).ToString() == cellValue.ToString()));
-        public TreeListNode FindNodeByKeyID(object keyId) => FindNodeByFieldValue(KeyFieldName, keyId);
 
         internal void RaiseSelectImage(TreeListNode node, bool focused)
         {
@@ -149,7 +147,7 @@ namespace DevExpress.XtraTreeList
                 foreach (var item in list)
                 {
                     var node = new TreeListNode(this, NextId());
-                    foreach (PropertyDescriptor p in props) node.SetValue(p.Name, p.GetValue(item));
+                    foreach (PropertyDescriptor p in props) node.SetFieldValue(p.Name, p.GetValue(item));
                     var k = key?.GetValue(item);
                     if (k != null && !(k is DBNull)) byKey[k] = node;
                     pending.Add(Tuple.Create(node, parent?.GetValue(item)));
@@ -252,7 +250,9 @@ namespace DevExpress.XtraTreeList.Nodes
 {
     public partial class TreeListNode
     {
-        readonly Dictionary<string, object> _values = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
+        // Values given for a column (AppendNode) and values of a data source row's fields.
+        readonly Dictionary<TreeListColumn, object> _byColumn = new Dictionary<TreeListColumn, object>();
+        readonly Dictionary<string, object> _byField = new Dictionary<string, object>(StringComparer.OrdinalIgnoreCase);
         internal TreeListNode(TreeList owner, int id)
         {
             TreeList = owner; Id = id;
@@ -266,7 +266,6 @@ namespace DevExpress.XtraTreeList.Nodes
         public TreeListNode ParentNode { get; internal set; }
         public TreeListNode RootNode { get { var n = this; while (n.ParentNode != null) n = n.ParentNode; return n; } }
         public int Level => ParentNode == null ? 0 : ParentNode.Level + 1;
-        public bool HasChildren => Nodes.Count > 0;
         public object Tag { get; set; }
         public int ImageIndex { get; set; } = -1;
         public int SelectImageIndex { get; set; } = -1;
@@ -274,11 +273,28 @@ namespace DevExpress.XtraTreeList.Nodes
         public bool Expanded { get { return ViewNode.IsExpanded; } set { if (value) ViewNode.Expand(); else ViewNode.Collapse(); } }
         public bool Visible { get; set; } = true;
 
-        public object GetValue(TreeListColumn column) => column == null ? null : GetValue(string.IsNullOrEmpty(column.FieldName) ? column.Name : column.FieldName);
-        public object GetValue(string fieldName) => fieldName != null && _values.TryGetValue(fieldName, out var v) ? v : null;
+        public object GetValue(TreeListColumn column)
+        {
+            if (column == null) return null;
+            if (_byColumn.TryGetValue(column, out var v)) return v;
+            return !string.IsNullOrEmpty(column.FieldName) && _byField.TryGetValue(column.FieldName, out v) ? v : null;
+        }
+        public object GetValue(string fieldName)
+        {
+            var column = TreeList.Columns.ColumnByFieldName(fieldName);
+            if (column != null && _byColumn.ContainsKey(column)) return _byColumn[column];
+            return fieldName != null && _byField.TryGetValue(fieldName, out var v) ? v : null;
+        }
         public object GetValue(int columnIndex) => columnIndex >= 0 && columnIndex < TreeList.Columns.Count ? GetValue(TreeList.Columns[columnIndex]) : null;
-        public void SetValue(TreeListColumn column, object value) => SetValue(string.IsNullOrEmpty(column.FieldName) ? column.Name : column.FieldName, value);
-        public void SetValue(string fieldName, object value) { _values[fieldName] = value; ViewNode.Text = TreeList.NodeText(this); }
+        public void SetValue(TreeListColumn column, object value) { _byColumn[column] = value; ViewNode.Text = TreeList.NodeText(this); }
+        public void SetValue(string fieldName, object value)
+        {
+            var column = TreeList.Columns.ColumnByFieldName(fieldName);
+            if (column != null) _byColumn[column] = value; else _byField[fieldName] = value;
+            ViewNode.Text = TreeList.NodeText(this);
+        }
+        internal void SetFieldValue(string fieldName, object value) { _byField[fieldName] = value; ViewNode.Text = TreeList.NodeText(this); }
+        public void SetValue(int columnIndex, object value) { if (columnIndex >= 0 && columnIndex < TreeList.Columns.Count) SetValue(TreeList.Columns[columnIndex], value); }
         public object this[TreeListColumn column] { get { return GetValue(column); } set { SetValue(column, value); } }
         public object this[string fieldName] { get { return GetValue(fieldName); } set { SetValue(fieldName, value); } }
         public string GetDisplayText(TreeListColumn column) => Convert.ToString(GetValue(column));
@@ -293,9 +309,6 @@ namespace DevExpress.XtraTreeList.Nodes
         TreeNodeCollection ViewNodes => _parent == null ? ((TreeView)_owner).Nodes : _parent.ViewNode.Nodes;
         public int Count => _nodes.Count;
         public TreeListNode this[int index] => _nodes[index];
-        public TreeListNode FirstNode => _nodes.FirstOrDefault();
-        public TreeListNode LastNode => _nodes.LastOrDefault();
-        public TreeListNode ParentNode => _parent;
         internal void Add(TreeListNode node) { node.ParentNode = _parent; _nodes.Add(node); ViewNodes.Add(node.ViewNode); }
         public void Remove(TreeListNode node)
         {
@@ -315,7 +328,8 @@ namespace DevExpress.XtraTreeList.Columns
         public TreeListColumn() { OptionsColumn = new TreeListOptionsColumn(); AppearanceCell = new AppearanceObjectEx(); AppearanceHeader = new AppearanceObjectEx(); }
         public TreeList TreeList { get; internal set; }
         public string Name { get; set; }
-        public string FieldName { get; set; } = "";
+        string _fieldName = "";
+        public string FieldName { get { return _fieldName; } set { _fieldName = value ?? ""; if (TreeList != null) TreeList.RefreshTexts(TreeList.Nodes); } }
         public string Caption { get; set; } = "";
         public int Width { get; set; } = 50;
         public int MinWidth { get; set; } = 20;
@@ -326,7 +340,6 @@ namespace DevExpress.XtraTreeList.Columns
         public AppearanceObjectEx AppearanceCell { get; private set; }
         public AppearanceObjectEx AppearanceHeader { get; private set; }
         public FormatInfo Format { get; } = new FormatInfo();
-        public int AbsoluteIndex => TreeList == null ? -1 : TreeList.Columns.IndexOf(this);
         public int VisibleIndex { get { return _visibleIndex; } set { _visibleIndex = value; if (TreeList != null) TreeList.RefreshTexts(TreeList.Nodes); } }
         public bool Visible { get { return _visibleIndex >= 0; } set { if (value != Visible) VisibleIndex = value ? 0 : -1; } }
     }
@@ -348,7 +361,6 @@ namespace DevExpress.XtraTreeList.Columns
         public TreeListColumn this[int index] => (TreeListColumn)List[index];
         public TreeListColumn this[string fieldName] => ColumnByFieldName(fieldName);
         public TreeListColumn ColumnByFieldName(string fieldName) => InnerList.Cast<TreeListColumn>().FirstOrDefault(c => string.Equals(c.FieldName, fieldName, StringComparison.OrdinalIgnoreCase));
-        public TreeListColumn ColumnByName(string name) => InnerList.Cast<TreeListColumn>().FirstOrDefault(c => c.Name == name);
         public TreeListColumn Add() { var c = new TreeListColumn(); Add(c); return c; }
         public void Add(TreeListColumn column) { List.Add(column); column.TreeList = _owner; }
         public void AddRange(TreeListColumn[] columns) { foreach (var c in columns) Add(c); }
