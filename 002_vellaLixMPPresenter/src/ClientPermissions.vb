@@ -5,13 +5,14 @@
 Namespace ClientPermissions
 
     Public Enum ClientConsultationVisibility
-        Unspecified = 0
+        ' 0 hides the section: ClientForm enables a section's printing only when its visibility is not 0.
+        HIDE = 0
+        Unspecified = 12
         ALL = 1
         EDIT = 2
         ADD = 3
         VIEW = 4
         [ReadOnly] = VIEW
-        HIDE = 5
         OnlyOwnConsultation = 6
         TeamOnly = 7
         [Shared] = 8
@@ -21,7 +22,7 @@ Namespace ClientPermissions
     End Enum
 
     Public Enum ClientDemographicVisibility
-        EDIT = 0
+        EDIT = 2
         Write = EDIT
         VIEW = 1
         [ReadOnly] = VIEW
@@ -43,14 +44,14 @@ Namespace ClientPermissions
     End Enum
 
     Public Enum ClientHistoryVisibility
-        EDIT = 0
+        HIDE = 0
+        EDIT = 4
         Editable = EDIT
         Editing = EDIT
         Write = EDIT
         VIEW = 1
         [ReadOnly] = VIEW
         Confidential = 2
-        HIDE = 3
     End Enum
 
 End Namespace
