@@ -10,7 +10,7 @@ Imports vellaLix.UI.Presenters
 
 Namespace vellaLix.UI
 Public Class HIServiceAuditLogReport
-    Implements MPPresenter.IClientReports
+    Implements MPPresenter.IClientReports, MPPresenter.IReport
 
     Public Sub New()
         ' This call is required by the Windows Form Designer.
@@ -61,6 +61,7 @@ Public Class HIServiceAuditLogReport
 
     End Sub
 
+    Public Property AddressList As DataSet Implements MPPresenter.IClientReports.AddressList
     Public WriteOnly Property reportdata As DataSet Implements MPPresenter.IClientReports.ReportData
         Set(value As DataSet)
 

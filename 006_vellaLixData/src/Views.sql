@@ -9,9 +9,9 @@ FROM Users u
 GO
 
 CREATE VIEW [dbo].[vwAvailableCalendars] AS
-SELECT cv.CalendarVisibilityGUID, cv.UserID, cv.PractitionerID,
-	ISNULL(p.UserFirstName, '') + ' ' + ISNULL(p.UserLastName, '') AS UserFirstLastName,
-	cv.CalendarBackColour, cv.ShowCalendar
+SELECT cv.UserCalendarViewGUID, cv.UserID, cv.PractitionerID AS CalendarVisibilityPractitionerID,
+	ISNULL(p.UserFirstName, '') + ' ' + ISNULL(p.UserLastName, '') AS CalendarPractitionerFullName,
+	cv.CalendarBackColour, cv.ShowCalendar, cv.CalendarOrder
 FROM CalendarVisibility cv INNER JOIN Users p ON p.UserID = cv.PractitionerID
 WHERE p.UserEnabled = 1
 GO
@@ -23,9 +23,11 @@ WHERE ii.InvoiceItemAppointmentGUID IS NOT NULL
 GO
 
 CREATE VIEW [dbo].[vwThirdPartyInvoiceClients] AS
-SELECT ii.InvoiceItemGUID, ii.GLGUID, c.ClientGUID,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName, ii.InvoiceItemDescription
-FROM InvoicesItems ii INNER JOIN Client c ON c.ClientGUID = ii.InvoiceItemReferencedClientGUID
+SELECT MIN(ii.InvoiceItemGUID) AS InvoiceItemGUID, gl.GLGUID, gl.GLID, gl.ClientGUID AS ThirdPartyGUID, gl.InvoiceStatus,
+	gl.GLTransactionDateTime AS InvoiceDate, ii.InvoiceItemReferencedClientGUID
+FROM InvoicesItems ii INNER JOIN GeneralLedger gl ON gl.GLGUID = ii.GLGUID
+WHERE ii.InvoiceItemReferencedClientGUID IS NOT NULL
+GROUP BY gl.GLGUID, gl.GLID, gl.ClientGUID, gl.InvoiceStatus, gl.GLTransactionDateTime, ii.InvoiceItemReferencedClientGUID
 GO
 
 CREATE VIEW [dbo].[vwGLInvoicesItemsByReferencedGLGUID_ClientGUID] AS
@@ -52,8 +54,12 @@ FROM Email e
 GO
 
 CREATE VIEW [dbo].[vwClientEmails] AS
-SELECT e.EmailGUID, c.ClientGUID, c.FirstName, c.LastName, e.EmailAddress, c.MailingList, e.Unsubscribed
-FROM Email e INNER JOIN Client c ON c.ClientGUID = e.ClientGUID
+SELECT c.ClientGUID AS ID, c.FriendlyClientID AS ClientID,
+	(SELECT TOP 1 e.EmailAddress FROM Email e WHERE e.ClientGUID = c.ClientGUID ORDER BY e.PrimaryEmail DESC) AS Email,
+	c.FirstName, c.LastName, c.MailingList,
+	CASE WHEN EXISTS (SELECT 1 FROM Email e WHERE e.ClientGUID = c.ClientGUID AND e.Unsubscribed = 1) THEN 1 ELSE 0 END AS Unsubscribed
+FROM Client c
+WHERE EXISTS (SELECT 1 FROM Email e WHERE e.ClientGUID = c.ClientGUID)
 GO
 
 CREATE VIEW [dbo].[vwClientPhonePrint] AS
@@ -67,9 +73,9 @@ FROM Contacts ct
 GO
 
 CREATE VIEW [dbo].[vwConsultationItems] AS
-SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.ItemSellPrice, i.ItemGST, i.ItemColour
+SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.ItemSellPrice, i.ItemGST, i.ConsultationTypeColour
 FROM Items i
-WHERE i.IsConsultation = 1
+WHERE i.IsConsultationType = 1
 GO
 
 CREATE VIEW [dbo].[vwDASSChartData] AS
@@ -91,35 +97,33 @@ WHERE cn.CNumeric20 IS NOT NULL
 GO
 
 CREATE VIEW [dbo].[vwDailyTransactionSummary] AS
-SELECT gl.GLGUID, gl.GLTransactionDateTime, gl.GLTransactionTypeID, gl.GLLocationID, pt.PaymentType, gl.GLAmount,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName
+SELECT gl.GLGUID, gl.GLTransactionDateTime, e.MerchantID, pt.PaymentType, gl.GLAmount AS Amount, ISNULL(e.Amount, 0) AS TyroAmount
 FROM GeneralLedger gl
 	LEFT OUTER JOIN PaymentTypes pt ON pt.PaymentTypeGUID = gl.GLPaymentTypeGUID
-	LEFT OUTER JOIN Client c ON c.ClientGUID = gl.ClientGUID
+	LEFT OUTER JOIN EFTPOSData e ON e.GLGUID = gl.GLGUID
+WHERE gl.GLTransactionTypeID = 1
 GO
 
 CREATE VIEW [dbo].[vwEFTPOSReconciliation] AS
-SELECT e.ID, e.TransactionDateTime, e.MerchantID, e.TerminalID, e.CardType, e.Amount, e.CashOut, e.AuthorisationCode,
-	e.ReferenceNumber, e.Result, e.GLGUID, e.ClientGUID,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName
-FROM EFTPOSData e LEFT OUTER JOIN Client c ON c.ClientGUID = e.ClientGUID
+SELECT e.ID, e.TransactionDateTime, e.MerchantID, e.TerminalID, e.TransactionType, e.Status, e.Result, e.CardType, e.Amount, e.CashOut,
+	e.AuthorisationCode, e.ReferenceNumber, e.ClientGUID, e.GLGUID, gl.GLAmount, gl.GLLocationID, gl.GLPractitionerID, gl.Reconciled
+FROM EFTPOSData e LEFT OUTER JOIN GeneralLedger gl ON gl.GLGUID = e.GLGUID
 GO
 
 CREATE VIEW [dbo].[vwPaymentPrint_PayOnly] AS
-SELECT glp.GeneralLedgerPaymentGUID, pay.GLGUID, pay.GLID, pay.GLTransactionDateTime, pay.GLAmount, glp.AmountPaid,
-	inv.GLGUID AS InvoiceGLGUID, inv.GLID AS InvoiceGLID, pay.ClientGUID,
-	ISNULL(c.FirstName, '') + ' ' + ISNULL(c.LastName, '') AS ClientFirstLastName, pt.PaymentType
-FROM GeneralLedgerPayment glp
-	INNER JOIN GeneralLedger pay ON pay.GLGUID = glp.GLGUID
-	LEFT OUTER JOIN GeneralLedger inv ON inv.GLGUID = glp.GLPaymentForGLGUID
+SELECT pay.GLGUID, pay.GLID, pay.GLTransactionDateTime, pay.GLAmount, pay.GLEntryCreatedBy, pay.GLPaymentTypeGUID, pt.PaymentType,
+	pay.ClientGUID, c.FirstName, c.LastName
+FROM GeneralLedger pay
 	LEFT OUTER JOIN Client c ON c.ClientGUID = pay.ClientGUID
 	LEFT OUTER JOIN PaymentTypes pt ON pt.PaymentTypeGUID = pay.GLPaymentTypeGUID
+WHERE pay.GLTransactionTypeID = 1
 GO
 
 CREATE VIEW [dbo].[vwAccountItems] AS
-SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.AccountingItemCode, i.ItemSellPrice
-FROM Items i
-WHERE i.AccountingItemCode IS NOT NULL AND i.AccountingItemCode <> ''
+SELECT i.ItemGUID, i.ItemCode, i.ItemDescription, i.ItemLongDescription, i.ItemSellPrice, i.SellPriceIncludesGST, i.GSTApplicable,
+	i.IsConsultationType, i.IsSaleable, a.AccountName
+FROM Items i LEFT OUTER JOIN Account a ON a.AccountGUID = i.AccountGUID
+WHERE ISNULL(i.ItemInactive, 0) = 0
 GO
 
 CREATE VIEW [dbo].[vwClientAppointments] AS
