@@ -272,7 +272,7 @@ namespace DevExpress.Xpo
         public DataViewProperty this[string name] { get { return this.FirstOrDefault(p => string.Equals(p.Name, name, StringComparison.OrdinalIgnoreCase)); } }
     }
 
-    public class DataViewRecord
+    public class DataViewRecord : ICustomTypeDescriptor
     {
         readonly XPDataView view;
         readonly object[] values;
@@ -287,6 +287,19 @@ namespace DevExpress.Xpo
                 return i < values.Length ? values[i] : null;
             }
         }
+
+        AttributeCollection ICustomTypeDescriptor.GetAttributes() { return AttributeCollection.Empty; }
+        string ICustomTypeDescriptor.GetClassName() { return GetType().Name; }
+        string ICustomTypeDescriptor.GetComponentName() { return null; }
+        TypeConverter ICustomTypeDescriptor.GetConverter() { return null; }
+        EventDescriptor ICustomTypeDescriptor.GetDefaultEvent() { return null; }
+        PropertyDescriptor ICustomTypeDescriptor.GetDefaultProperty() { return null; }
+        object ICustomTypeDescriptor.GetEditor(Type editorBaseType) { return null; }
+        EventDescriptorCollection ICustomTypeDescriptor.GetEvents() { return EventDescriptorCollection.Empty; }
+        EventDescriptorCollection ICustomTypeDescriptor.GetEvents(Attribute[] attributes) { return EventDescriptorCollection.Empty; }
+        PropertyDescriptorCollection ICustomTypeDescriptor.GetProperties() { return view.GetItemProperties(null); }
+        PropertyDescriptorCollection ICustomTypeDescriptor.GetProperties(Attribute[] attributes) { return view.GetItemProperties(null); }
+        object ICustomTypeDescriptor.GetPropertyOwner(PropertyDescriptor pd) { return this; }
     }
 
     /// <summary>Rows of a SelectedData result shown as records with named properties.</summary>
