@@ -110,7 +110,7 @@ namespace DevExpress.Xpo
         }
     }
 
-    public abstract class XPBaseCollection : Component, IBindingList, ITypedList, ISupportInitialize
+    public abstract class XPBaseCollection : Component, IBindingList, ITypedList, ISupportInitialize, ICancelAddNew
     {
         readonly List<object> items = new List<object>();
         bool loaded;
@@ -127,7 +127,6 @@ namespace DevExpress.Xpo
         protected XPBaseCollection() { sorting.Changed += SortingChanged; LoadingEnabled = true; BindingBehavior = CollectionBindingBehavior.AllowNew | CollectionBindingBehavior.AllowRemove; }
 
         public event ListChangedEventHandler ListChanged;
-        public event EventHandler<XPCollectionChangedEventArgs> CollectionChanged;
 
         public Session Session
         {
@@ -165,7 +164,6 @@ namespace DevExpress.Xpo
         }
         void SortingChanged(object sender, EventArgs e) { Unload(); }
         public int TopReturnedObjects { get; set; }
-        public int SkipReturnedObjects { get; set; }
         public bool LoadingEnabled { get; set; }
         public bool DeleteObjectOnRemove { get; set; }
         public bool SelectDeleted { get; set; }
@@ -204,6 +202,7 @@ namespace DevExpress.Xpo
             if (loaded) return;
             loaded = true;
             items.Clear();
+            Session.RegisterCollection(this);
             if (classInfo == null || !LoadingEnabled) return;
             var ev = new ExpressionEvaluator(Session);
             IEnumerable<object> found;
@@ -219,9 +218,8 @@ namespace DevExpress.Xpo
                 found = ev.Sort(found, sorting);
             }
             else
-                found = Session.GetObjects(classInfo, criteria, sorting, SkipReturnedObjects > 0 ? 0 : TopReturnedObjects, SelectDeleted, false).Cast<object>();
+                found = Session.GetObjects(classInfo, criteria, sorting, TopReturnedObjects, SelectDeleted, false).Cast<object>();
             if (!ReferenceEquals(filter, null)) found = found.Where(o => ev.Fit(o, filter));
-            if (SkipReturnedObjects > 0) found = found.Skip(SkipReturnedObjects);
             if (TopReturnedObjects > 0) found = found.Take(TopReturnedObjects);
             items.AddRange(found.Where(o => !(o is PersistentBase) || !((PersistentBase)o).IsDeleted));
         }
@@ -233,7 +231,6 @@ namespace DevExpress.Xpo
             if (!loaded || items.Contains(obj)) return;
             items.Add(obj);
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemAdded, items.Count - 1));
-            CollectionChanged?.Invoke(this, new XPCollectionChangedEventArgs(XPCollectionChangedType.AfterAdd, obj));
         }
 
         internal void BaseRemoveFromList(object obj)
@@ -243,7 +240,13 @@ namespace DevExpress.Xpo
             if (i < 0) return;
             items.RemoveAt(i);
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemDeleted, i));
-            CollectionChanged?.Invoke(this, new XPCollectionChangedEventArgs(XPCollectionChangedType.AfterRemove, obj));
+        }
+
+        internal void BaseItemChanged(object obj)
+        {
+            if (!loaded) return;
+            int i = items.IndexOf(obj);
+            if (i >= 0) OnListChanged(new ListChangedEventArgs(ListChangedType.ItemChanged, i));
         }
 
         protected virtual void OnListChanged(ListChangedEventArgs e) { ListChanged?.Invoke(this, e); }
@@ -277,6 +280,9 @@ namespace DevExpress.Xpo
             if (DeleteObjectOnRemove || (ownerMember != null && ownerMember.IsAggregated)) Session.Delete(theObject);
             return true;
         }
+
+        /// <summary>The object at the index of the loaded list.</summary>
+        public object Object(int index) { return Items[index]; }
 
         public object Lookup(object key)
         {
@@ -314,8 +320,23 @@ namespace DevExpress.Xpo
         {
             var obj = classInfo.CreateNewObject(Session);
             BaseAdd(obj);
+            pendingNew = obj;
             return obj;
         }
+
+        object pendingNew;
+
+        /// <summary>A row added through the binding and then cancelled is dropped from the list and the session.</summary>
+        public void CancelNew(int itemIndex)
+        {
+            if (pendingNew == null || itemIndex < 0 || itemIndex >= Items.Count || !ReferenceEquals(Items[itemIndex], pendingNew)) return;
+            var obj = pendingNew;
+            pendingNew = null;
+            BaseRemove(obj);
+            if (Session.IsNewObject(obj)) Session.Delete(obj);
+        }
+
+        public void EndNew(int itemIndex) { pendingNew = null; }
 
         public void ApplySort(PropertyDescriptor property, ListSortDirection direction)
         {
@@ -355,15 +376,6 @@ namespace DevExpress.Xpo
             }
             return new PathPropertyDescriptorCollection(ObjectType, list.ToArray());
         }
-    }
-
-    public enum XPCollectionChangedType { BeforeAdd, AfterAdd, BeforeRemove, AfterRemove }
-
-    public class XPCollectionChangedEventArgs : EventArgs
-    {
-        public XPCollectionChangedEventArgs(XPCollectionChangedType type, object changedObject) { CollectionChangedType = type; ChangedObject = changedObject; }
-        public XPCollectionChangedType CollectionChangedType { get; private set; }
-        public object ChangedObject { get; private set; }
     }
 
     public class XPCollection : XPBaseCollection
@@ -419,6 +431,7 @@ namespace DevExpress.Xpo
         public void Clear() { foreach (var o in Items.ToList()) BaseRemove(o); }
         public void CopyTo(T[] array, int arrayIndex) { Items.Cast<T>().ToList().CopyTo(array, arrayIndex); }
         public new T Lookup(object key) { return (T)base.Lookup(key); }
+        public new T Object(int index) { return (T)Items[index]; }
         bool ICollection<T>.IsReadOnly { get { return false; } }
         public new IEnumerator<T> GetEnumerator() { return Items.Cast<T>().ToList().GetEnumerator(); }
         IEnumerator<T> IEnumerable<T>.GetEnumerator() { return GetEnumerator(); }

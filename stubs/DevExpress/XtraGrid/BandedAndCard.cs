@@ -14,10 +14,10 @@ namespace DevExpress.XtraGrid.Views.BandedGrid
     public partial class BandedGridView : GridView
     {
         public BandedGridView() : this(null) { }
-        public BandedGridView(GridControl grid) : base(grid) { Bands = new GridBandCollection(this); OptionsView = new BandedGridOptionsView(); }
+        public BandedGridView(GridControl grid) : base(grid) { Bands = new GridBandCollection(this); }
         public GridBandCollection Bands { get; private set; }
-        public new BandedGridOptionsView OptionsView { get; private set; }
-        internal override bool NewRowOnTop => OptionsView == null || OptionsView.NewItemRowPosition != NewItemRowPosition.Bottom;
+        public new BandedGridOptionsView OptionsView => (BandedGridOptionsView)base.OptionsView;
+        protected override GridOptionsView CreateOptionsView() => new BandedGridOptionsView();
     }
 
     public partial class AdvBandedGridView : BandedGridView
@@ -34,9 +34,7 @@ namespace DevExpress.XtraGrid.Views.BandedGrid
     public partial class BandedGridColumn : GridColumn
     {
         public int RowIndex { get; set; }
-        public int ColVIndex { get; set; }
-        public GridBand OwnerBand { get; internal set; }
-        public bool AutoFillDown { get; set; }
+        internal GridBand OwnerBand { get; set; }
     }
 
     public partial class GridBand
@@ -117,7 +115,8 @@ namespace DevExpress.XtraGrid.Views.Card
 
 namespace DevExpress.XtraGrid.Menu
 {
-    public partial class GridViewMenu
+    /// <summary>The menu a grid view shows on a right click; handlers of PopupMenuShowing add their items to it.</summary>
+    public partial class GridViewMenu : DevExpress.Utils.Menu.DXPopupMenu
     {
         public GridViewMenu(DevExpress.XtraGrid.Views.Grid.GridView view) { View = view; }
         public DevExpress.XtraGrid.Views.Grid.GridView View { get; private set; }

@@ -76,17 +76,22 @@ namespace DevExpress.XtraGrid.Views.Base
         internal override void OnGridDataSourceChanged()
         {
             if (_bindingList != null) _bindingList.ListChanged -= OnListChanged;
-            if (GridControl != null && GridControl.CurrencySource != null) GridControl.CurrencySource.PositionChanged -= OnCurrencyPositionChanged;
+            if (_currency != null) { _currency.PositionChanged -= OnCurrencyPositionChanged; _currency = null; }
             _list = null; _bindingList = null; _props = null;
             var ds = GridControl?.DataSource;
             if (ds != null)
             {
-                _list = ds is IList l && string.IsNullOrEmpty(GridControl.DataMember) ? l : ListBindingHelper.GetList(ds, GridControl.DataMember) as IList;
+                try { _list = ds is IList l && string.IsNullOrEmpty(GridControl.DataMember) ? l : ListBindingHelper.GetList(ds, GridControl.DataMember) as IList; }
+                catch (ArgumentException) { _list = null; ds = null; } // a data member the source does not have (yet) shows no rows
+            }
+            if (ds != null)
+            {
                 if (_list == null && ds is IEnumerable en) _list = en.Cast<object>().ToList();
-                _props = ItemProperties(_list);
+                _props = _list == null ? null : ItemProperties(_list);
                 _bindingList = _list as IBindingList;
                 if (_bindingList != null) _bindingList.ListChanged += OnListChanged;
-                if (GridControl.CurrencySource != null) GridControl.CurrencySource.PositionChanged += OnCurrencyPositionChanged;
+                _currency = GridControl.CurrencySource;
+                if (_currency != null) _currency.PositionChanged += OnCurrencyPositionChanged;
             }
             _selected.Clear();
             _newItemIndex = -1;
@@ -107,7 +112,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (e.ListChangedType == ListChangedType.Reset || e.ListChangedType == ListChangedType.PropertyDescriptorChanged)
             {
                 _props = _list == null ? null : ItemProperties(_list);
-                if (e.ListChangedType == ListChangedType.PropertyDescriptorChanged) GridControl?.RebuildColumns(this);
+                if (!IsUpdateLocked) GridControl?.RebuildColumns(this);
             }
             if (e.ListChangedType == ListChangedType.ItemAdded && GridControl?.CurrencySource != null && !_addingNew)
             {
@@ -118,7 +123,8 @@ namespace DevExpress.XtraGrid.Views.Base
             }
             if (e.ListChangedType == ListChangedType.ItemChanged && !IsUpdateLocked)
             {
-                GridControl?.RebuildRows(this);
+                var handle = GetRowHandle(e.NewIndex);
+                if (handle != GridControl.InvalidRowHandle) GridControl?.RefreshRowCells(this, handle);
                 return;
             }
             RefreshData();
@@ -127,11 +133,12 @@ namespace DevExpress.XtraGrid.Views.Base
 
         void OnCurrencyPositionChanged(object sender, EventArgs e)
         {
-            if (_syncPosition) return;
+            if (_syncPosition || _addingNew) return;
             var pos = GridControl.CurrencySource.Position;
             if (pos >= 0) FocusedRowHandle = GetRowHandle(pos);
         }
         bool _syncPosition;
+        BindingSource _currency;
 
         /// <summary>The properties of a list's rows: a typed list's own, else those of its item type (or first item).</summary>
         internal static PropertyDescriptorCollection ItemProperties(IList list)
@@ -212,18 +219,47 @@ namespace DevExpress.XtraGrid.Views.Base
         public int GetVisibleRowHandle(int rowVisibleIndex) => rowVisibleIndex >= 0 && rowVisibleIndex < _visible.Count ? rowVisibleIndex : GridControl.InvalidRowHandle;
         public int GetVisibleIndex(int rowHandle) => IsValidRowHandle(rowHandle) && rowHandle >= 0 ? rowHandle : -1;
         public int GetNextVisibleRow(int rowVisibleIndex) => rowVisibleIndex + 1 < _visible.Count ? rowVisibleIndex + 1 : GridControl.InvalidRowHandle;
-        public int GetPrevVisibleRow(int rowVisibleIndex) => rowVisibleIndex - 1 >= 0 && rowVisibleIndex - 1 < _visible.Count ? rowVisibleIndex - 1 : GridControl.InvalidRowHandle;
         public bool IsValidRowHandle(int rowHandle) => SourceIndex(rowHandle) >= 0;
         public bool IsDataRow(int rowHandle) => rowHandle >= 0 && rowHandle < _visible.Count;
         public bool IsNewItemRow(int rowHandle) => rowHandle == GridControl.NewItemRowHandle;
-        public bool IsFirstRow => FocusedRowHandle == 0;
-        public bool IsLastRow => FocusedRowHandle == _visible.Count - 1;
 
         internal List<int> GetDisplayHandles()
         {
             var handles = Enumerable.Range(0, _visible.Count).ToList();
             if (_newItemIndex >= 0) { if (NewRowOnTop) handles.Insert(0, GridControl.NewItemRowHandle); else handles.Add(GridControl.NewItemRowHandle); }
+            if (ShowsAutoFilterRow) handles.Insert(0, GridControl.AutoFilterRowHandle);
             return handles;
+        }
+
+        // ---- the auto filter row: a text per column that the rows' cell texts must match ----
+        readonly Dictionary<GridColumn, string> _autoFilter = new Dictionary<GridColumn, string>();
+        internal virtual bool ShowsAutoFilterRow => false;
+        internal bool HasAutoFilter => _autoFilter.Count > 0;
+        internal string GetAutoFilterText(GridColumn column) => column != null && _autoFilter.TryGetValue(column, out var t) ? t : "";
+        internal void SetAutoFilterText(GridColumn column, string text)
+        {
+            if (column == null) return;
+            if (string.IsNullOrEmpty(text)) _autoFilter.Remove(column); else _autoFilter[column] = text;
+            RefreshData();
+            ColumnFilterChanged?.Invoke(this, EventArgs.Empty);
+        }
+
+        bool FitsAutoFilter(int sourceIndex)
+        {
+            foreach (var f in _autoFilter)
+            {
+                var text = f.Key.FormatValue(GetCellValueBySource(sourceIndex, f.Key)) ?? "";
+                switch (f.Key.OptionsFilter.AutoFilterCondition)
+                {
+                    case AutoFilterCondition.Contains:
+                        if (text.IndexOf(f.Value, StringComparison.CurrentCultureIgnoreCase) < 0) return false; break;
+                    case AutoFilterCondition.Equals:
+                        if (!string.Equals(text, f.Value, StringComparison.CurrentCultureIgnoreCase)) return false; break;
+                    default:
+                        if (!text.StartsWith(f.Value, StringComparison.CurrentCultureIgnoreCase)) return false; break;
+                }
+            }
+            return true;
         }
 
         // ---- rows and cells ----
@@ -244,7 +280,10 @@ namespace DevExpress.XtraGrid.Views.Base
             var row = _list[sourceIndex];
             if (column.IsUnbound)
             {
-                _unboundValues.TryGetValue(UnboundKey(sourceIndex, column), out var stored);
+                object stored;
+                if (!_unboundValues.TryGetValue(UnboundKey(sourceIndex, column), out stored) && !string.IsNullOrEmpty(column.UnboundExpression))
+                    stored = new DevExpress.Data.Filtering.Helpers.ExpressionEvaluator((row as DevExpress.Xpo.PersistentBase)?.Session)
+                        .Evaluate(row, CriteriaOperator.Parse(column.UnboundExpression));
                 var e = new CustomColumnDataEventArgs(column, sourceIndex, row, stored, true);
                 CustomUnboundColumnData?.Invoke(this, e);
                 return e.Value;
@@ -264,7 +303,6 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         public object GetFocusedRowCellValue(GridColumn column) => GetRowCellValue(FocusedRowHandle, column);
         public object GetFocusedRowCellValue(string fieldName) => GetRowCellValue(FocusedRowHandle, fieldName);
-        public object GetFocusedValue() => FocusedColumn == null ? null : GetFocusedRowCellValue(FocusedColumn);
 
         public string GetRowCellDisplayText(int rowHandle, GridColumn column)
         {
@@ -310,12 +348,12 @@ namespace DevExpress.XtraGrid.Views.Base
             }
             _rowModified = true;
             CellValueChanged?.Invoke(this, new CellValueChangedEventArgs(rowHandle, column, value));
-            GridControl?.RebuildRows(this);
+            GridControl?.RefreshRowCells(this, rowHandle);
+            OnValuesChanged();
         }
         public void SetRowCellValue(int rowHandle, string fieldName, object value) => SetRowCellValue(rowHandle, Columns.ColumnByFieldName(fieldName), value);
         public void SetFocusedRowCellValue(GridColumn column, object value) => SetRowCellValue(FocusedRowHandle, column, value);
         public void SetFocusedRowCellValue(string fieldName, object value) => SetRowCellValue(FocusedRowHandle, fieldName, value);
-        public void SetFocusedValue(object value) { if (FocusedColumn != null) SetFocusedRowCellValue(FocusedColumn, value); }
 
         static object ConvertTo(object value, Type type)
         {
@@ -324,6 +362,7 @@ namespace DevExpress.XtraGrid.Views.Base
             var t = Nullable.GetUnderlyingType(type) ?? type;
             if (t.IsInstanceOfType(value)) return value;
             if (t == typeof(Guid)) return value is string s ? new Guid(s) : value;
+            if (t.IsEnum && !(value is string)) return Enum.ToObject(t, value);
             var conv = TypeDescriptor.GetConverter(t);
             if (value is string str && conv.CanConvertFrom(typeof(string))) return conv.ConvertFromString(null, CultureInfo.CurrentCulture, str);
             return value is IConvertible ? Convert.ChangeType(value, t, CultureInfo.CurrentCulture) : value;
@@ -339,8 +378,6 @@ namespace DevExpress.XtraGrid.Views.Base
         }
         static readonly GridColumn NoColumn = new GridColumn();
         public string GetColumnError(GridColumn column) => _columnErrors.TryGetValue(column ?? NoColumn, out var t) ? t : "";
-        public bool HasColumnErrors => _columnErrors.Count > 0;
-        public void ClearColumnErrors() => _columnErrors.Clear();
 
         // ---- focus ----
         public int FocusedRowHandle
@@ -361,16 +398,20 @@ namespace DevExpress.XtraGrid.Views.Base
                 }
                 int prev = _focused;
                 _focused = value;
+                bool selectionMoved = false;
                 if (!IsMultiSelect)
                 {
                     _selected.Clear();
                     int si = SourceIndex(value);
                     if (si >= 0) _selected.Add(si);
+                    selectionMoved = true;
                 }
                 SyncCurrencyPosition();
                 GridControl?.SyncCurrentCell(this);
                 FocusedRowChanged?.Invoke(this, new FocusedRowChangedEventArgs(prev, value));
                 FocusedRowObjectChanged?.Invoke(this, new FocusedRowObjectChangedEventArgs(value, GetRow(value)));
+                // Without multi-select the selection is the focused row, so it moves with it.
+                if (selectionMoved) OnSelectionChanged(CollectionChangeAction.Refresh, value);
             }
         }
 
@@ -387,8 +428,8 @@ namespace DevExpress.XtraGrid.Views.Base
         public void MoveLast() { if (_visible.Count > 0) FocusedRowHandle = _visible.Count - 1; }
         public void MoveNext() { if (FocusedRowHandle >= 0 && FocusedRowHandle + 1 < _visible.Count) FocusedRowHandle++; }
         public void MovePrev() { if (FocusedRowHandle > 0) FocusedRowHandle--; }
-        public void MoveNextPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Min(_visible.Count - 1, Math.Max(0, FocusedRowHandle) + 20); }
-        public void MovePrevPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - 20); }
+        internal void MoveNextPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Min(_visible.Count - 1, Math.Max(0, FocusedRowHandle) + 20); }
+        internal void MovePrevPage() { if (_visible.Count > 0) FocusedRowHandle = Math.Max(0, FocusedRowHandle - 20); }
         public int TopRowIndex { get; set; }
 
         // ---- selection ----
@@ -411,11 +452,6 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             int i = SourceIndex(rowHandle);
             if (i >= 0 && _selected.Remove(i)) OnSelectionChanged(CollectionChangeAction.Remove, rowHandle);
-        }
-        public void SelectRange(int startRowHandle, int endRowHandle)
-        {
-            for (int h = Math.Min(startRowHandle, endRowHandle); h <= Math.Max(startRowHandle, endRowHandle); h++) { int i = SourceIndex(h); if (i >= 0) _selected.Add(i); }
-            OnSelectionChanged(CollectionChangeAction.Refresh, GridControl.InvalidRowHandle);
         }
         public void SelectAll()
         {
@@ -440,15 +476,14 @@ namespace DevExpress.XtraGrid.Views.Base
         }
 
         // ---- editing ----
-        public bool RaiseShowingEditor()
+        internal bool RaiseShowingEditor()
         {
             if (!IsEditable || (FocusedColumn != null && !FocusedColumn.CanEdit)) return false;
             var e = new CancelEventArgs();
             ShowingEditor?.Invoke(this, e);
             return !e.Cancel;
         }
-        public void ShowEditor() { if (RaiseShowingEditor()) GridControl?.BeginEdit(true); }
-        public void HideEditor() { CloseEditor(); }
+        internal void ShowEditor() { if (RaiseShowingEditor()) GridControl?.BeginEdit(true); }
         public void CloseEditor()
         {
             if (GridControl != null && GridControl.IsCurrentCellInEditMode) GridControl.EndEdit();
@@ -460,8 +495,6 @@ namespace DevExpress.XtraGrid.Views.Base
             return true;
         }
         public void RefreshEditor(bool updateEditorValue) { }
-        public object EditingValue { get; set; }
-        public DevExpress.XtraEditors.BaseEdit ActiveEditor => null;
 
         public void AddNewRow()
         {
@@ -513,6 +546,7 @@ namespace DevExpress.XtraGrid.Views.Base
             RebuildVisible();
             _focused = GetRowHandle(source);
             GridControl?.RebuildRows(this);
+            OnValuesChanged();
             RowUpdated?.Invoke(this, new RowObjectEventArgs(_focused, row));
             return true;
         }
@@ -567,9 +601,9 @@ namespace DevExpress.XtraGrid.Views.Base
             set { ActiveFilterCriteria = string.IsNullOrEmpty(value) ? null : CriteriaOperator.Parse(value); }
         }
         public bool ActiveFilterEnabled { get; set; } = true;
-        public string FindFilterText => _findText;
+        public string FindFilterText { get { return _findText; } set { ApplyFindFilter(value); } }
         public void ApplyFindFilter(string text) { _findText = text ?? ""; RefreshData(); }
-        public void ClearColumnsFilter() { ActiveFilterCriteria = null; }
+        public void ClearColumnsFilter() { _autoFilter.Clear(); ActiveFilterCriteria = null; }
 
         protected virtual IEnumerable<GridColumn> FindColumns
         {
@@ -580,6 +614,7 @@ namespace DevExpress.XtraGrid.Views.Base
         {
             var row = _list[sourceIndex];
             if (ActiveFilterEnabled && !ReferenceEquals(_filter, null) && !GridFilter.Fit(_props, _filter, row)) return false;
+            if (_autoFilter.Count > 0 && !FitsAutoFilter(sourceIndex)) return false;
             if (!string.IsNullOrEmpty(_findText))
             {
                 var words = _findText.Split(new[] { ' ' }, StringSplitOptions.RemoveEmptyEntries);
@@ -594,26 +629,41 @@ namespace DevExpress.XtraGrid.Views.Base
             Columns.Cast<GridColumn>().Where(c => c.GroupIndex >= 0).OrderBy(c => c.GroupIndex)
             .Concat(SortInfo.Cast<GridColumnSortInfo>().Select(s => s.Column).Where(c => c.GroupIndex < 0 && c.SortOrder != ColumnSortOrder.None));
 
-        int Compare(int a, int b)
+        /// <summary>Sorts source rows by the sorted columns; each row's sort values are read once.</summary>
+        void SortRows(List<int> rows)
         {
-            foreach (var c in SortedColumns)
+            var columns = SortedColumns.ToList();
+            var keys = new Dictionary<int, object[]>(rows.Count);
+            foreach (var i in rows)
             {
-                var order = c.SortOrder == ColumnSortOrder.Descending ? ColumnSortOrder.Descending : ColumnSortOrder.Ascending;
-                object va = GetCellValueBySource(a, c), vb = GetCellValueBySource(b, c);
-                int r;
-                if (c.SortMode == ColumnSortMode.Custom && CustomColumnSort != null)
+                var k = new object[columns.Count];
+                for (int j = 0; j < columns.Count; j++)
                 {
-                    var e = new CustomColumnSortEventArgs(c, va, vb, order, a, b);
-                    CustomColumnSort(this, e);
-                    r = e.Handled ? e.Result : CompareValues(va, vb);
+                    var v = GetCellValueBySource(i, columns[j]);
+                    k[j] = columns[j].SortMode == ColumnSortMode.DisplayText ? columns[j].FormatValue(v) : v;
                 }
-                else if (c.SortMode == ColumnSortMode.DisplayText)
-                    r = string.Compare(c.FormatValue(va), c.FormatValue(vb), StringComparison.CurrentCultureIgnoreCase);
-                else r = CompareValues(va, vb);
-                if (order == ColumnSortOrder.Descending) r = -r;
-                if (r != 0) return r;
+                keys[i] = k;
             }
-            return a.CompareTo(b);
+            rows.Sort((a, b) =>
+            {
+                object[] ka = keys[a], kb = keys[b];
+                for (int j = 0; j < columns.Count; j++)
+                {
+                    var c = columns[j];
+                    var order = c.SortOrder == ColumnSortOrder.Descending ? ColumnSortOrder.Descending : ColumnSortOrder.Ascending;
+                    int r;
+                    if (c.SortMode == ColumnSortMode.Custom && CustomColumnSort != null)
+                    {
+                        var e = new CustomColumnSortEventArgs(c, ka[j], kb[j], order, a, b);
+                        CustomColumnSort(this, e);
+                        r = e.Handled ? e.Result : CompareValues(ka[j], kb[j]);
+                    }
+                    else r = CompareValues(ka[j], kb[j]);
+                    if (order == ColumnSortOrder.Descending) r = -r;
+                    if (r != 0) return r;
+                }
+                return a.CompareTo(b);
+            });
         }
 
         internal static int ColumnViewCompare(object a, object b) => CompareValues(a, b);
@@ -633,7 +683,7 @@ namespace DevExpress.XtraGrid.Views.Base
             if (_list != null)
                 for (int i = 0; i < _list.Count; i++)
                     if (i != _newItemIndex && Fits(i)) rows.Add(i);
-            if (SortedColumns.Any()) rows.Sort(Compare);
+            if (SortedColumns.Any()) SortRows(rows);
             _visible = rows;
             BuildGroups();
         }
@@ -704,14 +754,6 @@ namespace DevExpress.XtraGrid.Views.Base
             var g = GroupOf(rowHandle);
             return g != null && childIndex >= 0 && childIndex < g.Children.Count ? g.Children[childIndex] : GridControl.InvalidRowHandle;
         }
-        public int GetParentRowHandle(int rowHandle)
-        {
-            var g = GroupOf(rowHandle);
-            if (g != null) return g.Parent;
-            foreach (var grp in _groups) if (grp.Level == _groups.Max(x => x.Level) && grp.Children.Contains(rowHandle)) return grp.Handle;
-            return GridControl.InvalidRowHandle;
-        }
-        public int GetRowLevel(int rowHandle) => GroupOf(rowHandle)?.Level ?? GroupedColumns.Count;
         public object GetGroupRowValue(int rowHandle) => GroupOf(rowHandle)?.Value;
         public object GetGroupRowValue(int rowHandle, GridColumn column)
         {
@@ -719,7 +761,6 @@ namespace DevExpress.XtraGrid.Views.Base
             while (g != null && g.Column != column) g = GroupOf(g.Parent);
             return g?.Value;
         }
-        public bool GetRowExpanded(int rowHandle) => GroupOf(rowHandle)?.Expanded ?? false;
         public void SetRowExpanded(int rowHandle, bool expanded) => SetRowExpanded(rowHandle, expanded, false);
         public void SetRowExpanded(int rowHandle, bool expanded, bool recursive)
         {
@@ -729,7 +770,6 @@ namespace DevExpress.XtraGrid.Views.Base
             if (recursive) foreach (var c in g.Children) SetRowExpanded(c, expanded, true);
         }
         public void ExpandAllGroups() { foreach (var g in _groups) g.Expanded = true; }
-        public void CollapseAllGroups() { foreach (var g in _groups) g.Expanded = false; }
         /// <summary>The source rows under a group row (all levels).</summary>
         internal List<int> GroupSourceRows(int rowHandle)
         {
@@ -757,7 +797,7 @@ namespace DevExpress.XtraGrid.Views.Base
             else if (_focused != GridControl.InvalidRowHandle && _visible.Count == 0 && _newItemIndex < 0)
                 _focused = GridControl.InvalidRowHandle;
         }
-        public void RefreshRow(int rowHandle) => GridControl?.RebuildRows(this);
+        public void RefreshRow(int rowHandle) => GridControl?.RefreshRowCells(this, rowHandle);
 
         internal override void OnEndUpdate()
         {
@@ -787,7 +827,6 @@ namespace DevExpress.XtraGrid.Views.Base
                         Columns.AddVisible(p.Name);
             }
             finally { EndUpdate(); }
-            GridControl?.RebuildColumns(this);
         }
 
         // ---- summaries ----
@@ -820,8 +859,11 @@ namespace DevExpress.XtraGrid.Views.Base
             return null;
         }
         internal virtual void RaiseCustomSummary(CustomSummaryEventArgs e) { }
-        internal virtual void StyleRow(int rowHandle, DataGridViewRow row) { }
+        /// <summary>A cell value changed: summaries follow.</summary>
+        internal virtual void OnValuesChanged() { }
+        internal virtual void StyleRow(int rowHandle, DataGridViewRow row, DataGridViewColumnCollection columns) { }
         internal virtual void RaiseEmptyForeground(PaintEventArgs e) { }
+        internal virtual void CustomPaintCell(DataGridViewCellPaintingEventArgs e, int rowHandle, GridColumn column) { }
         internal IEnumerable<int> VisibleSourceRows => _visible;
 
         // ---- layout text: the columns' order, width, visibility, sort and grouping ----
@@ -882,9 +924,8 @@ namespace DevExpress.XtraGrid.Views.Base
     {
         readonly ColumnView _view;
         internal ViewFilter(ColumnView view) { _view = view; }
-        public void Clear() { _view.ActiveFilterCriteria = null; }
+        public void Clear() { _view.ClearColumnsFilter(); }
         public CriteriaOperator Criterion => _view.ActiveFilterCriteria;
-        public bool IsEmpty => ReferenceEquals(_view.ActiveFilterCriteria, null);
         public override string ToString() => _view.ActiveFilterString;
     }
 }

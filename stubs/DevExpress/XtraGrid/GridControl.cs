@@ -49,8 +49,18 @@ namespace DevExpress.XtraGrid
             KeyUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseKeyUp(e); };
             MouseDown += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseDown(e); };
             MouseMove += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseMove(e); };
-            MouseUp += (s, e) => { if (DefaultView != null) DefaultView.RaiseMouseUp(e); };
+            MouseUp += (s, e) =>
+            {
+                if (DefaultView != null) DefaultView.RaiseMouseUp(e);
+                if (e.Button == MouseButtons.Right) (DefaultView as GridView)?.RaisePopupMenu(e.Location);
+            };
             DataError += (s, e) => { e.ThrowException = false; };
+            ColumnHeaderMouseClick += OnGridColumnHeaderClick;
+            ColumnWidthChanged += (s, e) => KeepUserLayout();
+            // A check box cell takes its new value at once, as the grid's check editor does.
+            CurrentCellDirtyStateChanged += (s, e) => { if (!_syncing && CurrentCell is DataGridViewCheckBoxCell && IsCurrentCellDirty) CommitEdit(DataGridViewDataErrorContexts.Commit); };
+            ColumnDisplayIndexChanged += (s, e) => KeepUserLayout();
+            CellPainting += (s, e) => { if (MainView is ColumnView v && e.ColumnIndex >= 0) v.CustomPaintCell(e, e.RowIndex < 0 ? InvalidRowHandle : HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex)); };
         }
 
         [DefaultValue(null), AttributeProvider(typeof(IListSource))]
@@ -130,7 +140,7 @@ namespace DevExpress.XtraGrid
             EmbeddedNavigator.Show(_useNavigator && EmbeddedNavigator.Visible);
             EndUpdate();
         }
-        public void ForceInitialize() { if (MainView != null) MainView.OnGridDataSourceChanged(); }
+        public void ForceInitialize() { if (MainView == null) MainView = CreateDefaultView(); else RefreshDataSource(); }
         public void RefreshDataSource() { if (MainView != null) MainView.RefreshData(); }
 
         public bool IsPrintingAvailable => true;
@@ -161,12 +171,14 @@ namespace DevExpress.XtraGrid
                     col.Name = string.IsNullOrEmpty(c.Name) ? c.FieldName : c.Name;
                     col.HeaderText = c.GetCaption();
                     col.Width = Math.Max(c.Width, 5);
-                    col.ReadOnly = !c.CanEdit;
+                    // With an auto filter row the cells of every column take text; data cells are kept from editing on BeginEdit.
+                    col.ReadOnly = !c.CanEdit && !view.ShowsAutoFilterRow;
                     col.Tag = c;
                     col.SortMode = DataGridViewColumnSortMode.Programmatic;
                     Columns.Add(col);
                 }
-                ReadOnly = !view.IsEditable;
+                ReadOnly = !view.IsEditable && !view.ShowsAutoFilterRow;
+                AllowUserToOrderColumns = !(view is GridView gv) || gv.OptionsCustomization.AllowColumnMoving;
                 MultiSelect = view.IsMultiSelect;
             }
             finally { _syncing = false; }
@@ -183,20 +195,50 @@ namespace DevExpress.XtraGrid
             {
                 Rows.Clear();
                 DisplayHandles = view.GetDisplayHandles();
-                foreach (int handle in DisplayHandles)
+                // A grid without columns shows no rows.
+                if (Columns.Count == 0) return;
+                var rows = new DataGridViewRow[DisplayHandles.Count];
+                for (int r = 0; r < rows.Length; r++)
                 {
-                    var values = new object[Columns.Count];
-                    for (int i = 0; i < Columns.Count; i++)
-                    {
-                        var c = (GridColumn)Columns[i].Tag;
-                        values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
-                    }
-                    int r = Rows.Add(values);
-                    view.StyleRow(handle, Rows[r]);
+                    rows[r] = new DataGridViewRow();
+                    rows[r].CreateCells(this, CellValues(view, DisplayHandles[r]));
+                    if (DisplayHandles[r] == AutoFilterRowHandle) rows[r].DefaultCellStyle.BackColor = System.Drawing.Color.LightYellow;
+                    else view.StyleRow(DisplayHandles[r], rows[r], Columns);
                 }
+                Rows.AddRange(rows);
                 SyncCurrentCell(view);
             }
             finally { _syncing = false; }
+        }
+
+        object[] CellValues(ColumnView view, int handle)
+        {
+            var values = new object[Columns.Count];
+            for (int i = 0; i < Columns.Count; i++)
+            {
+                var c = (GridColumn)Columns[i].Tag;
+                if (handle == AutoFilterRowHandle) { values[i] = HoldsValue(Columns[i]) ? null : view.GetAutoFilterText(c); continue; }
+                values[i] = HoldsValue(Columns[i]) ? view.GetRowCellValue(handle, c) : view.GetRowCellDisplayText(handle, c);
+            }
+            return values;
+        }
+
+        /// <summary>Shows a row's values again after they changed.</summary>
+        internal void RefreshRowCells(ColumnView view, int handle)
+        {
+            if (view != MainView || IsUpdateLocked) return;
+            int r = DisplayHandles.IndexOf(handle);
+            if (r < 0 || r >= Rows.Count) { RebuildRows(view); return; }
+            bool old = _syncing;
+            _syncing = true;
+            try
+            {
+                var values = CellValues(view, handle);
+                var row = Rows[r];
+                for (int i = 0; i < values.Length && i < row.Cells.Count; i++) row.Cells[i].Value = values[i];
+                view.StyleRow(handle, row, Columns);
+            }
+            finally { _syncing = old; }
         }
 
         internal void SyncCurrentCell(ColumnView view)
@@ -218,6 +260,26 @@ namespace DevExpress.XtraGrid
             finally { _syncing = old; }
         }
 
+        Label _footer;
+        /// <summary>Shows the view's footer text at the bottom of the grid (none when empty).</summary>
+        internal void ShowFooter(string text)
+        {
+            if (string.IsNullOrEmpty(text)) { if (_footer != null) _footer.Visible = false; return; }
+            if (_footer == null)
+            {
+                _footer = new Label { Dock = DockStyle.Bottom, AutoSize = false, Height = 20, TextAlign = System.Drawing.ContentAlignment.MiddleRight, BackColor = System.Drawing.SystemColors.Control };
+                Controls.Add(_footer);
+            }
+            _footer.Text = text;
+            _footer.Visible = true;
+        }
+
+        protected override void OnParentChanged(EventArgs e)
+        {
+            base.OnParentChanged(e);
+            (MainView as GridView)?.UpdateFindPanel();
+        }
+
         protected override void OnPaint(PaintEventArgs e)
         {
             base.OnPaint(e);
@@ -232,6 +294,7 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null || CurrentCell == null) return;
             view.FocusedColumn = ColumnOf(CurrentCell.ColumnIndex);
+            if (HandleOfRow(CurrentCell.RowIndex) == AutoFilterRowHandle) return;
             view.FocusedRowHandle = HandleOfRow(CurrentCell.RowIndex);
         }
 
@@ -239,7 +302,11 @@ namespace DevExpress.XtraGrid
         {
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
-            if (!view.RaiseShowingEditor()) e.Cancel = true;
+            if (HandleOfRow(e.RowIndex) == AutoFilterRowHandle) return;
+            if (!view.RaiseShowingEditor()) { e.Cancel = true; return; }
+            // The cell's editor (CustomRowCellEdit may give another one) can be read-only.
+            var editor = (view as GridView)?.GetRowCellRepositoryItem(HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex));
+            if (editor != null && editor.ReadOnly) e.Cancel = true;
         }
 
         void OnGridCellValueChanged(object sender, DataGridViewCellEventArgs e)
@@ -249,17 +316,30 @@ namespace DevExpress.XtraGrid
             var handle = HandleOfRow(e.RowIndex);
             var column = ColumnOf(e.ColumnIndex);
             if (handle == InvalidRowHandle || column == null) return;
+            if (handle == AutoFilterRowHandle)
+            {
+                var text = Convert.ToString(Rows[e.RowIndex].Cells[e.ColumnIndex].Value);
+                // The rows are filtered again once the edit of the filter cell has ended.
+                if (IsHandleCreated) BeginInvoke(new Action(() => view.SetAutoFilterText(column, text)));
+                else view.SetAutoFilterText(column, text);
+                return;
+            }
             try
             {
                 var value = Rows[e.RowIndex].Cells[e.ColumnIndex].Value;
                 // A lookup cell shows the display member: the typed text is turned back into the row's value member.
                 var lookup = column.ColumnEdit as RepositoryItemLookUpEditBase;
                 if (lookup != null && lookup.DataSource != null && value is string text)
+                {
                     value = string.IsNullOrEmpty(text) ? null : lookup.GetKeyValueByDisplayText(text) ?? value;
+                    // A column that holds the looked-up object itself (a reference) takes the lookup's row.
+                    var row = value == null ? null : lookup.GetDataSourceRowByKeyValue(value);
+                    if (row != null && !(value is string) && column.ColumnType.IsInstanceOfType(row) && !column.ColumnType.IsInstanceOfType(value)) value = row;
+                }
                 view.SetRowCellValue(handle, column, value);
                 view.SetColumnError(column, null);
             }
-            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
+            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException || ex is NotSupportedException)
             {
                 // The typed text is no value of the column's type: the cell shows the old value again.
                 view.SetColumnError(column, "Invalid value: " + ex.Message);
@@ -286,6 +366,29 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null) return;
             view.AddNewRow();
+        }
+
+        /// <summary>Widths and order the user gave the columns go to the view's columns (so saved layouts keep them).</summary>
+        void KeepUserLayout()
+        {
+            if (_syncing || !(MainView is ColumnView)) return;
+            var shown = Columns.Cast<DataGridViewColumn>().OrderBy(c => c.DisplayIndex).ToList();
+            for (int i = 0; i < shown.Count; i++) (shown[i].Tag as GridColumn)?.SetFromGrid(shown[i].Width, i);
+        }
+
+        /// <summary>A click on a column header sorts by the column (again: the other way); without Shift the other sorts go.</summary>
+        void OnGridColumnHeaderClick(object sender, DataGridViewCellMouseEventArgs e)
+        {
+            var view = MainView as GridView;
+            var column = ColumnOf(e.ColumnIndex);
+            if (_syncing || view == null || column == null || e.Button != MouseButtons.Left) return;
+            if (!view.OptionsCustomization.AllowSort || column.OptionsColumn.AllowSort == DevExpress.Utils.DefaultBoolean.False) return;
+            var order = column.SortOrder == DevExpress.Data.ColumnSortOrder.Ascending ? DevExpress.Data.ColumnSortOrder.Descending : DevExpress.Data.ColumnSortOrder.Ascending;
+            view.BeginUpdate();
+            if ((ModifierKeys & Keys.Shift) == 0)
+                foreach (GridColumn c in view.Columns) if (c != column && c.GroupIndex < 0) c.SortOrder = DevExpress.Data.ColumnSortOrder.None;
+            column.SortOrder = order;
+            view.EndUpdate();
         }
 
         void OnGridRowValidating(object sender, DataGridViewCellCancelEventArgs e)
