@@ -16,6 +16,7 @@ namespace DevExpress.LookAndFeel
         public bool UseWindowsXPTheme { get; set; }
         public void SetSkinStyle(string skinName) { SkinName = skinName; Style = LookAndFeelStyle.Skin; }
         public void SetDefaultStyle() { Style = LookAndFeelStyle.Skin; }
+        public void SetStyle3D() { Style = LookAndFeelStyle.Style3D; UseDefaultLookAndFeel = false; }
         public void Reset() { SkinName = "DevExpress Style"; }
     }
 

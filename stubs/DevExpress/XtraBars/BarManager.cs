@@ -13,6 +13,7 @@ namespace DevExpress.XtraBars
 {
     public enum BarDockStyle { None, Left, Top, Right, Bottom, Standalone }
     [Flags] public enum BarCanDockStyle { None = 0, Floating = 1, Left = 2, Top = 4, Right = 8, Bottom = 16, Standalone = 32, All = 63 }
+    public enum AnimationType { Default, System, None, Random, Unfold, Slide, Fade }
     public enum MenuDrawMode { Default, SmallImagesText, LargeImagesText, LargeImagesTextDescription }
     public enum BarMenuMerge { Add, Replace, Remove, MergeItems }
     public enum BarItemLinkAlignment { Default, Left, Right }
@@ -221,6 +222,8 @@ namespace DevExpress.XtraBars
     {
         public BarAndDockingController() { }
         public BarAndDockingController(IContainer container) { container?.Add(this); }
+        static BarAndDockingController _default;
+        public static BarAndDockingController Default { get { return _default ?? (_default = new BarAndDockingController()); } }
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
         public BarControllerProperties PropertiesBar { get; } = new BarControllerProperties();
         public DockingControllerProperties PropertiesDocking { get; } = new DockingControllerProperties();
@@ -234,6 +237,8 @@ namespace DevExpress.XtraBars
         public Size DefaultGlyphSize { get; set; } = new Size(16, 16);
         public Size DefaultLargeGlyphSize { get; set; } = new Size(32, 32);
         public bool AllowLinkLighting { get; set; }
+        public AnimationType MenuAnimationType { get; set; }
+        public bool SubmenuHasShadow { get; set; } = true;
         public DevExpress.Utils.DefaultBoolean ScaleIcons { get; set; }
         public int LargeIconSize { get; set; }
     }

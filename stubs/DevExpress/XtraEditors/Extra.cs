@@ -100,6 +100,7 @@ namespace DevExpress.XtraEditors.Repository
     {
         public override string EditorTypeName { get { return "RichTextEdit"; } }
         public bool ShowCaretInReadOnly { get; set; } = true;
+        public DevExpress.XtraRichEdit.DocumentFormat DocumentFormat { get; set; } = DevExpress.XtraRichEdit.DocumentFormat.Rtf;
         public RichTextExportOptions OptionsExport { get; } = new RichTextExportOptions();
 
         /// <summary>The plain text of a rich text value.</summary>

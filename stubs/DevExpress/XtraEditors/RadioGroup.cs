@@ -231,6 +231,7 @@ namespace DevExpress.XtraEditors
     public partial class ListBoxControl : BaseListBoxControl
     {
         public ListBoxControl() { IntegralHeight = false; }
+        public object GetItem(int index) { return Items[index]; }
         public SortOrder SortOrder { get { return Sorted ? SortOrder.Ascending : SortOrder.None; } set { Sorted = value != SortOrder.None; } }
     }
 

@@ -128,7 +128,8 @@ namespace DevExpress.XtraEditors
         }
 
         protected override Repository.RepositoryItem CreateRepositoryItem() { return new RepositoryItemTextEdit(); }
-        protected override Control CreateInnerControl() { return new TextBox { BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle }; }
+        protected override Control CreateInnerControl() { return new TextBoxMaskBox { BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle }; }
+        public TextBoxMaskBox MaskBox { get { return InnerControl as TextBoxMaskBox; } }
         public new RepositoryItemTextEdit Properties { get { return (RepositoryItemTextEdit)base.Properties; } }
 
         protected TextBox TextBox { get { return InnerControl as TextBox; } }
@@ -165,6 +166,9 @@ namespace DevExpress.XtraEditors
         public void Cut() { TextBox.Cut(); }
         public void Undo() { TextBox.Undo(); }
     }
+
+    /// <summary>The text box inside a text editor.</summary>
+    public partial class TextBoxMaskBox : TextBox { }
 
     public partial class ButtonEdit : TextEdit
     {

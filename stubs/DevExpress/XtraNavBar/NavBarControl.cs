@@ -226,6 +226,23 @@ namespace DevExpress.XtraNavBar
         internal void RaiseGroupExpanded(NavBarGroup g) { GroupExpanded?.Invoke(this, new NavBarGroupEventArgs(g)); }
         internal void RaiseGroupCollapsed(NavBarGroup g) { GroupCollapsed?.Invoke(this, new NavBarGroupEventArgs(g)); }
 
+        /// <summary>What is under a point of the control: a group caption, a link, or nothing.</summary>
+        public NavBarHitInfo CalcHitInfo(Point point)
+        {
+            var hit = IsNavigationPane ? new NavBarNavigationPaneHitInfo() : new NavBarHitInfo();
+            var c = GetChildAtPoint(point);
+            while (c != null)
+            {
+                var p = c.PointToClient(PointToScreen(point));
+                if (c.Tag is NavBarGroup) { hit.HitTest = NavBarHitTest.GroupCaption; hit.Group = (NavBarGroup)c.Tag; return hit; }
+                if (c.Tag is NavBarItemLink) { hit.HitTest = NavBarHitTest.Link; hit.Link = (NavBarItemLink)c.Tag; hit.Group = hit.Link.Group; return hit; }
+                var next = c.GetChildAtPoint(p);
+                if (next == null && c is NavBarGroupControlContainer) { hit.HitTest = NavBarHitTest.GroupClient; hit.Group = ((NavBarGroupControlContainer)c).OwnerGroup; return hit; }
+                c = next;
+            }
+            return hit;
+        }
+
         bool IsNavigationPane { get { return View is ViewInfo.NavigationPaneViewInfoRegistrator || PaintStyleKind == NavBarViewKind.NavigationPane; } }
 
         public NavBarGroup ActiveGroup
@@ -319,6 +336,19 @@ namespace DevExpress.XtraNavBar
             }
         }
     }
+
+    public enum NavBarHitTest { None, GroupCaption, GroupClient, Link, LinkImage, LinkCaption, UpButton, DownButton, NavigationPaneHeader }
+
+    public partial class NavBarHitInfo
+    {
+        public NavBarHitTest HitTest { get; internal set; }
+        public NavBarGroup Group { get; internal set; }
+        public NavBarItemLink Link { get; internal set; }
+        public bool InGroupCaption { get { return HitTest == NavBarHitTest.GroupCaption; } }
+        public bool InLink { get { return HitTest == NavBarHitTest.Link; } }
+    }
+
+    public partial class NavBarNavigationPaneHitInfo : NavBarHitInfo { }
 
     public partial class NavBarAppearances
     {

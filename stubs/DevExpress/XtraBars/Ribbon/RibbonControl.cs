@@ -32,6 +32,8 @@ namespace DevExpress.XtraBars.Ribbon
         public string Name { get; set; }
         public string Text { get { return _text; } set { _text = value ?? ""; Changed(); } }
         public bool Visible { get { return _visible; } set { _visible = value; Changed(); } }
+        bool _enabled = true;
+        public bool Enabled { get { return _enabled; } set { _enabled = value; foreach (BarItemLink l in ItemLinks) l.Item.Enabled = value; } }
         public bool ShowCaptionButton { get; set; } = true;
         public bool AllowTextClipping { get; set; } = true;
         public bool AllowMinimize { get; set; } = true;
@@ -146,12 +148,14 @@ namespace DevExpress.XtraBars.Ribbon
         public RibbonPageCollection Pages { get; }
         public RibbonControl Ribbon { get; internal set; }
         public RibbonPage GetPageByText(string text) { return Pages.GetPageByText(text); }
+        public virtual List<RibbonPage> GetVisiblePages() { return Pages.Cast<RibbonPage>().Where(p => p.Visible).ToList(); }
     }
 
     /// <summary>The category that holds the ribbon's own pages; GetPageByText searches every page.</summary>
     public partial class RibbonPageCategoryTotal : RibbonPageCategory
     {
         public new RibbonPage GetPageByText(string text) { return Ribbon?.AllPages.FirstOrDefault(p => p.Text == text); }
+        public override List<RibbonPage> GetVisiblePages() { return Ribbon == null ? new List<RibbonPage>() : Ribbon.AllPages.Where(p => p.Visible && (p.Category == null || p.Category.Visible)).ToList(); }
     }
 
     public partial class RibbonPageCategoryCollection : CollectionBase
@@ -163,6 +167,7 @@ namespace DevExpress.XtraBars.Ribbon
         public int Add(RibbonPageCategory category) { return List.Add(category); }
         public void AddRange(RibbonPageCategory[] categories) { foreach (var c in categories) List.Add(c); }
         protected override void OnInsertComplete(int index, object value) { ((RibbonPageCategory)value).Ribbon = _ribbon; _ribbon.Rebuild(); }
+        public RibbonPageCategory GetCategoryByText(string text) { foreach (RibbonPageCategory c in List) if (c.Text == text) return c; return null; }
     }
 
     public partial class RibbonPageChangingEventArgs : CancelEventArgs
@@ -206,6 +211,7 @@ namespace DevExpress.XtraBars.Ribbon
         public RibbonPageCollection Pages { get; }
         public RibbonPageCategoryCollection PageCategories { get; }
         public RibbonPageCategory TotalPageCategory { get; }
+        public RibbonPageCategoryCollection MergedCategories { get { return PageCategories; } }
         public RepositoryItemCollection RepositoryItems { get; } = new RepositoryItemCollection();
         public BarButtonItem ExpandCollapseItem { get; }
         public BarItemLinkCollection QuickToolbarItemLinks { get { return Toolbar.ItemLinks; } }
