@@ -22,7 +22,7 @@ Public Interface IInvoice
     Property ClientEntryTypeID As ApplicationEnums.ClientType
     Property ReferencedClientGUID As Guid
     Property Payments As XPCollection(Of GeneralLedgerPayment)
-    Property InvoiceStatuses As XPCollection(Of InvoiceStatus)
+    Property InvoiceStatuses As XPCollection(Of Data.InvoiceStatus)
     ReadOnly Property MPS As MPSettings
     Sub PrepareForResubmission(invoiceGUID As Guid, claimType As String, originalClaimID As String, medicareClaimHistoryGUID As Guid)
 

@@ -11,7 +11,7 @@ Public Interface IInvoiceMaster
     Property ClientEntryTypeID() As ApplicationEnums.ClientType
     Property ClientThirdPartyInvoices() As XPView
     Property ThirdPartyClients() As XPView
-    WriteOnly Property InvoiceStatusList() As XPCollection(Of InvoiceStatus)
+    WriteOnly Property InvoiceStatusList() As XPCollection(Of Data.InvoiceStatus)
     Sub ReloadTransactionList()
     Sub CalculateBalance()
     ReadOnly Property ShowDeletedVoidedTransactions() As Boolean

@@ -35,7 +35,7 @@ Public Class InvoicePresenter
     Private Sub Init()
         _view.ItemList = New XPCollection(Of Items)(_uOW, New BinaryOperator("ItemInactive", False), New SortProperty("ItemCode", DevExpress.Xpo.DB.SortingDirection.Ascending))
         _view.UserList = New XPCollection(Of Users)(_uOW, Nothing, New SortProperty("UserFirstLastName", DevExpress.Xpo.DB.SortingDirection.Ascending))
-        _view.InvoiceStatuses = New XPCollection(Of InvoiceStatus)(_uOW, Nothing, New SortProperty("InvoiceStatusID", DevExpress.Xpo.DB.SortingDirection.Ascending))
+        _view.InvoiceStatuses = New XPCollection(Of Data.InvoiceStatus)(_uOW, Nothing, New SortProperty("InvoiceStatusID", DevExpress.Xpo.DB.SortingDirection.Ascending))
     End Sub
 
     Public ReadOnly Property uOW As UnitOfWork
