@@ -91,7 +91,7 @@ Public Class InvoiceMasterView
     ''' Get or Set the Current ClientGUID
     ''' </summary>
     ''' <returns></returns>
-    Public Property ClientGUID() As System.Guid
+    Public Property ClientGUID() As System.Guid Implements IInvoiceMaster.ClientGUID
         Get
             Return _clientGUIDToBeCharged
         End Get

@@ -4,6 +4,7 @@ Imports System.Collections.Generic
 
 Public Interface IInvoiceMaster
 
+    Property ClientGUID() As Guid
     Property ReferencedClientGUID() As Guid
     Property TransactionList() As ICollection(Of Transactions)
     WriteOnly Property TransactionTypeList() As DataTable
