@@ -497,7 +497,7 @@ Public Class InvoicePresenter
     ''' </summary>
     Public Sub PrepareForResubmission(ByVal invoiceGUID As Guid, ByVal claimType As String, ByVal originalClaimID As String, ByVal medicareClaimHistoryGUID As Guid)
         Dim c As MedicareClaimHistory = _uOW.GetObjectByKey(Of MedicareClaimHistory)(medicareClaimHistoryGUID)
-        If c IsNot Nothing Then c.ClaimStatus = "Resubmit"
+        If c IsNot Nothing Then c.ClaimStatus = MedicareClaimReportPresenter.StatusResubmit
         Dim gl As GeneralLedger = _uOW.GetObjectByKey(Of GeneralLedger)(invoiceGUID)
         If gl IsNot Nothing Then gl.GLHistory = String.Format("{0}{1:g} {2} claim {3} prepared for resubmission{4}", gl.GLHistory, Now, claimType, originalClaimID, vbNewLine)
         _uOW.CommitChanges()
