@@ -30,11 +30,13 @@ namespace DevExpress.XtraGrid.Views.Grid
             OptionsEditForm = new GridOptionsEditForm();
             OptionsFilter = new GridOptionsFilter();
             OptionsFind = new ColumnViewOptionsFind();
+            OptionsFind.Changed = UpdateFindPanel;
             OptionsLayout = new OptionsLayoutGrid();
             OptionsMenu = new GridOptionsMenu();
             OptionsPrint = new GridOptionsPrint();
             OptionsSelection = new GridOptionsSelection();
-            OptionsView = new GridOptionsView();
+            OptionsView = CreateOptionsView();
+            OptionsView.Changed = () => { if (GridControl != null) { GridControl.RebuildColumns(this); GridControl.RebuildRows(this); } };
             Appearance = new GridViewAppearances();
             AppearancePrint = new GridViewAppearances();
             GroupSummary = new GridGroupSummaryItemCollection();
@@ -52,6 +54,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public GridOptionsPrint OptionsPrint { get; private set; }
         public GridOptionsSelection OptionsSelection { get; private set; }
         public GridOptionsView OptionsView { get; private set; }
+        protected virtual GridOptionsView CreateOptionsView() => new GridOptionsView();
         public GridViewAppearances Appearance { get; private set; }
         public GridViewAppearances AppearancePrint { get; private set; }
         public GridGroupSummaryItemCollection GroupSummary { get; private set; }
@@ -67,10 +70,16 @@ namespace DevExpress.XtraGrid.Views.Grid
         public int HorzScrollStep { get; set; }
         public int BestFitMaxRowCount { get; set; } = -1;
         public Rectangle CustomizationFormBounds { get; set; }
-        public int GroupCount => Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0);
+        /// <summary>How many columns group the rows; setting it groups by the first sorted columns (SortInfo).</summary>
+        public int GroupCount
+        {
+            get { return Columns.Cast<GridColumn>().Count(c => c.GroupIndex >= 0); }
+            set { SortInfo.GroupCount = value; }
+        }
 
         public override bool IsEditable => OptionsBehavior.Editable && !OptionsBehavior.ReadOnly;
         internal override bool IsMultiSelect => OptionsSelection.MultiSelect;
+        internal override bool ShowsAutoFilterRow => OptionsView.ShowAutoFilterRow;
         internal override bool NewRowOnTop => OptionsView.NewItemRowPosition != NewItemRowPosition.Bottom;
         protected override string LayoutVersion => OptionsLayout.LayoutVersion;
         protected override IEnumerable<GridColumn> FindColumns
@@ -108,6 +117,18 @@ namespace DevExpress.XtraGrid.Views.Grid
             RaiseClick(m);
         }
 
+        /// <summary>A right click: PopupMenuShowing decides whether the menu shows and what it holds.</summary>
+        internal void RaisePopupMenu(Point pt)
+        {
+            var hit = CalcHitInfo(pt);
+            var type = hit.InRow ? GridMenuType.Row : hit.InColumn ? GridMenuType.Column : GridMenuType.User;
+            var menu = new DevExpress.XtraGrid.Menu.GridViewMenu(this);
+            var e = new PopupMenuShowingEventArgs(type, menu, hit, pt);
+            PopupMenuShowing?.Invoke(this, e);
+            if (!e.Allow) return;
+            if (menu.Items.Count > 0) menu.ShowPopup(GridControl, pt);
+        }
+
         /// <summary>The editor a cell uses: the column's ColumnEdit unless CustomRowCellEdit gives another.</summary>
         public DevExpress.XtraEditors.Repository.RepositoryItem GetRowCellRepositoryItem(int rowHandle, GridColumn column)
         {
@@ -119,17 +140,18 @@ namespace DevExpress.XtraGrid.Views.Grid
         internal override void RaiseCustomSummary(CustomSummaryEventArgs e) => CustomSummaryCalculate?.Invoke(this, e);
 
         /// <summary>Colours a drawn row and its cells as the view's row appearance, style conditions and RowStyle/RowCellStyle handlers say.</summary>
-        internal override void StyleRow(int rowHandle, DataGridViewRow row)
+        internal override void StyleRow(int rowHandle, DataGridViewRow row, DataGridViewColumnCollection columns)
         {
             var a = new AppearanceObject();
             a.Assign(Appearance.Row);
             ApplyFormatRules(rowHandle, null, a);
             RowStyle?.Invoke(this, new RowStyleEventArgs(rowHandle, a));
             Apply(a, row.DefaultCellStyle);
-            if (RowCellStyle == null && FormatConditions.Count == 0) return;
-            foreach (DataGridViewCell cell in row.Cells)
+            if (RowCellStyle == null && FormatConditions.Count == 0 && FormatRules.Count == 0) return;
+            for (int i = 0; i < row.Cells.Count && i < columns.Count; i++)
             {
-                var column = GridControl.Columns[cell.ColumnIndex].Tag as GridColumn;
+                var cell = row.Cells[i];
+                var column = columns[i].Tag as GridColumn;
                 if (column == null) continue;
                 var ca = new AppearanceObject();
                 ca.Assign(a);
@@ -145,6 +167,27 @@ namespace DevExpress.XtraGrid.Views.Grid
             if (!a.BackColor.IsEmpty) style.BackColor = a.BackColor;
             if (!a.ForeColor.IsEmpty) style.ForeColor = a.ForeColor;
             if (a.Options.UseFont || !ReferenceEquals(a.Font, Control.DefaultFont)) style.Font = a.Font;
+        }
+
+        /// <summary>Lets CustomDrawCell / CustomDrawColumnHeader handlers draw a cell (or change its colours) as the grid paints it.</summary>
+        internal override void CustomPaintCell(DataGridViewCellPaintingEventArgs e, int rowHandle, GridColumn column)
+        {
+            if (column == null) return;
+            if (e.RowIndex < 0)
+            {
+                if (CustomDrawColumnHeader == null) return;
+                var h = new ColumnHeaderCustomDrawEventArgs(e.Graphics, e.CellBounds, new AppearanceObject(), column);
+                CustomDrawColumnHeader(this, h);
+                if (h.Handled) e.Handled = true;
+                return;
+            }
+            if (CustomDrawCell == null || rowHandle == GridControl.AutoFilterRowHandle) return;
+            var a = new AppearanceObject { BackColor = e.CellStyle.BackColor, ForeColor = e.CellStyle.ForeColor, Font = e.CellStyle.Font };
+            var args = new RowCellCustomDrawEventArgs(e.Graphics, e.CellBounds, a, rowHandle, column, GetRowCellValue(rowHandle, column), Convert.ToString(e.FormattedValue));
+            CustomDrawCell(this, args);
+            if (args.Handled) { e.Handled = true; return; }
+            e.CellStyle.BackColor = a.BackColor;
+            e.CellStyle.ForeColor = a.ForeColor;
         }
 
         internal override void RaiseEmptyForeground(PaintEventArgs e)
@@ -163,8 +206,17 @@ namespace DevExpress.XtraGrid.Views.Grid
                     if (string.IsNullOrEmpty(s.FieldName)) s.FieldName = c.FieldName;
                     s.SetValue(ComputeSummary(s, VisibleSourceRows.ToList(), OptionsBehavior.SummariesIgnoreNullValues));
                 }
+            // The footer: each column's total summaries under the grid.
+            if (GridControl != null && GridControl.MainView == this)
+            {
+                var texts = OptionsView.ShowFooter
+                    ? VisibleColumns.SelectMany(c => c.Summary.Cast<GridColumnSummaryItem>().Where(x => x.SummaryType != SummaryItemType.None)
+                        .Select(x => c.GetCaption() + ": " + x.GetDisplayText(x.SummaryValue))).ToList()
+                    : new List<string>();
+                GridControl.ShowFooter(string.Join("    ", texts));
+            }
         }
-        public void UpdateSummary() => UpdateTotalSummary();
+        internal override void OnValuesChanged() => UpdateTotalSummary();
         public override void RefreshData()
         {
             base.RefreshData();
@@ -173,9 +225,17 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         // ---- grouping ----
         public void ClearGrouping() { BeginUpdate(); foreach (GridColumn c in Columns) c.GroupIndex = -1; EndUpdate(); EndGrouping?.Invoke(this, EventArgs.Empty); }
-        public void CollapseAllDetails() { }
-        public void ExpandMasterRow(int rowHandle) { }
-        public void SetMasterRowExpanded(int rowHandle, bool expanded) { }
+        public void CollapseAllDetails() => _expandedMasters.Clear();
+        // Master rows open their detail levels only as a state: details are not drawn by this grid.
+        readonly HashSet<Tuple<int, string>> _expandedMasters = new HashSet<Tuple<int, string>>();
+        public void ExpandMasterRow(int rowHandle) => SetMasterRowExpanded(rowHandle, true);
+        public void SetMasterRowExpanded(int rowHandle, bool expanded) => SetMasterRowExpanded(rowHandle, "", expanded);
+        public void SetMasterRowExpanded(int rowHandle, int relationIndex, bool expanded) => SetMasterRowExpanded(rowHandle, relationIndex.ToString(), expanded);
+        public void SetMasterRowExpanded(int rowHandle, string levelName, bool expanded)
+        {
+            var key = Tuple.Create(GetDataSourceRowIndex(rowHandle), levelName ?? "");
+            if (expanded) _expandedMasters.Add(key); else _expandedMasters.Remove(key);
+        }
         public BaseView GetDetailView(int rowHandle, int relationIndex) => null;
         /// <summary>The group summaries of a group row, computed from its rows: "(a, b)".</summary>
         public string GetGroupSummaryText(int rowHandle)
@@ -184,14 +244,41 @@ namespace DevExpress.XtraGrid.Views.Grid
             var rows = GroupSourceRows(rowHandle);
             return "(" + string.Join(", ", GroupSummary.Cast<GridGroupSummaryItem>().Select(s => s.GetDisplayText(ComputeSummary(s, rows, OptionsBehavior.SummariesIgnoreNullValues)))) + ")";
         }
-        public object GetGroupSummaryValue(int rowHandle, GridGroupSummaryItem item) => IsGroupRow(rowHandle) ? ComputeSummary(item, GroupSourceRows(rowHandle), OptionsBehavior.SummariesIgnoreNullValues) : null;
         public void BeginSort() => BeginUpdate();
         public void EndSort() => EndUpdate();
         public AppearanceObject PaintAppearance => Appearance.Row;
 
         // ---- find panel ----
-        public void ShowFindPanel() { OptionsFind.AlwaysVisible = true; }
-        public void HideFindPanel() { ApplyFindFilter(""); }
+        DevExpress.XtraGrid.Controls.FindControl _findPanel;
+        bool _findShown;
+        public void HideFindPanel()
+        {
+            _findShown = false;
+            if (OptionsFind.ClearFindOnClose) ApplyFindFilter("");
+            UpdateFindPanel();
+        }
+
+        /// <summary>Shows the find panel above the grid (in the grid's parent) while it is asked for.</summary>
+        internal void UpdateFindPanel()
+        {
+            bool show = (_findShown || OptionsFind.AlwaysVisible) && OptionsFind.AllowFindPanel;
+            var grid = GridControl;
+            if (show && _findPanel == null && grid != null && grid.MainView == this)
+                _findPanel = CreateFindPanel(OptionsFind);
+            if (_findPanel == null) return;
+            var parent = grid?.Parent;
+            if (show && parent != null && grid.Dock == DockStyle.Fill && !(parent is DevExpress.XtraLayout.LayoutControl))
+            {
+                if (_findPanel.Parent != parent)
+                {
+                    _findPanel.Dock = DockStyle.Top;
+                    parent.Controls.Add(_findPanel);
+                    parent.Controls.SetChildIndex(_findPanel, parent.Controls.GetChildIndex(grid) + 1);
+                }
+                _findPanel.Visible = true;
+            }
+            else _findPanel.Visible = false;
+        }
 
         public void BestFitColumns() { }
         public void BestFitColumns(bool fast) { }
@@ -219,35 +306,99 @@ namespace DevExpress.XtraGrid.Views.Grid
         protected virtual string ViewName => "GridView";
         protected virtual DevExpress.XtraGrid.Controls.FindControl CreateFindPanel(object findPanelProperties) => new DevExpress.XtraGrid.Controls.FindControl(this, findPanelProperties);
 
-        /// <summary>Applies to an appearance the view's style conditions that hold for a cell.</summary>
+        /// <summary>Applies to an appearance the view's style conditions and format rules that hold for a cell
+        /// (column Nothing: those that apply to the whole row).</summary>
         internal void ApplyFormatRules(int rowHandle, GridColumn column, AppearanceObject appearance)
         {
             foreach (StyleFormatCondition c in FormatConditions)
             {
-                if (!c.Enabled || (!c.ApplyToRow && c.Column != null && c.Column != column)) continue;
+                if (!c.Enabled || !(c.ApplyToRow || (column != null && (c.Column == null || c.Column == column)))) continue;
                 var value = c.Column == null ? null : GetRowCellValue(rowHandle, c.Column);
                 if (StyleConditionHolds(c, value, rowHandle)) appearance.Assign(c.Appearance);
             }
+            foreach (GridFormatRule r in FormatRules)
+            {
+                if (!r.Enabled || r.Rule == null) continue;
+                var target = r.ColumnApplyTo ?? r.Column;
+                if (!(r.ApplyToRow || (column != null && target == column))) continue;
+                if (!FormatRuleHolds(r, rowHandle)) continue;
+                Merge(appearance, r.Rule.Appearance);
+                ApplyPredefined(appearance, r.Rule.PredefinedName);
+                if (r.StopIfTrue) break;
+            }
+        }
+
+        /// <summary>The looks a rule can name instead of its own appearance ("Red Fill", "Green Fill, Green Text", "Green Bold Text" ...).</summary>
+        static void ApplyPredefined(AppearanceObject target, string name)
+        {
+            if (string.IsNullOrEmpty(name)) return;
+            if (name.StartsWith("Red Fill")) target.BackColor = Color.FromArgb(255, 199, 206);
+            else if (name.StartsWith("Green Fill")) target.BackColor = Color.FromArgb(198, 239, 206);
+            else if (name.StartsWith("Yellow Fill")) target.BackColor = Color.FromArgb(255, 235, 156);
+            if (name.Contains("Red Text")) target.ForeColor = Color.FromArgb(156, 0, 6);
+            else if (name.Contains("Green Text") || name.StartsWith("Green Bold Text")) target.ForeColor = Color.FromArgb(0, 97, 0);
+            else if (name.Contains("Yellow Text")) target.ForeColor = Color.FromArgb(156, 101, 0);
+            if (name.Contains("Bold")) { target.Font = new Font(target.Font, FontStyle.Bold); target.Options.UseFont = true; }
+        }
+
+        static void Merge(AppearanceObject target, AppearanceObject source)
+        {
+            if (!source.BackColor.IsEmpty) target.BackColor = source.BackColor;
+            if (!source.ForeColor.IsEmpty) target.ForeColor = source.ForeColor;
+            if (source.Options.UseFont) { target.Font = source.Font; target.Options.UseFont = true; }
+        }
+
+        bool FormatRuleHolds(GridFormatRule r, int rowHandle)
+        {
+            var value = r.Column == null ? null : GetRowCellValue(rowHandle, r.Column);
+            switch (r.Rule)
+            {
+                case DevExpress.XtraEditors.FormatConditionRuleExpression x:
+                    return ExpressionHolds(x.Expression, rowHandle);
+                case DevExpress.XtraEditors.FormatConditionRuleValue v:
+                    if (v.Condition == DevExpress.XtraEditors.FormatCondition.Expression) return ExpressionHolds(v.Expression, rowHandle);
+                    return ConditionHolds((FormatConditionEnum)(int)v.Condition, value, v.Value1, v.Value2);
+                case DevExpress.XtraEditors.FormatConditionRuleUniqueDuplicate u:
+                    if (r.Column == null) return false;
+                    int same = VisibleSourceRows.Count(i => ColumnViewCompare(GetListSourceRowCellValue(i, r.Column), value) == 0);
+                    return u.FormatRule == DevExpress.XtraEditors.FormatRuleUniqueDuplicate.Duplicate ? same > 1 : same == 1;
+            }
+            return false;
+        }
+
+        bool ExpressionHolds(string expression, int rowHandle)
+        {
+            var row = GetRow(rowHandle);
+            return row != null && !string.IsNullOrEmpty(expression) && GridFilter.Fit(null, DevExpress.Data.Filtering.CriteriaOperator.Parse(expression), row);
+        }
+
+        static bool ConditionHolds(FormatConditionEnum condition, object value, object value1, object value2)
+        {
+            int Cmp(object other) => ColumnViewCompare(value, other is string s && value != null && !(value is string) ? ConvertLike(s, value) : other);
+            switch (condition)
+            {
+                case FormatConditionEnum.Equal: return Cmp(value1) == 0;
+                case FormatConditionEnum.NotEqual: return Cmp(value1) != 0;
+                case FormatConditionEnum.Less: return Cmp(value1) < 0;
+                case FormatConditionEnum.LessOrEqual: return Cmp(value1) <= 0;
+                case FormatConditionEnum.Greater: return Cmp(value1) > 0;
+                case FormatConditionEnum.GreaterOrEqual: return Cmp(value1) >= 0;
+                case FormatConditionEnum.Between: return Cmp(value1) >= 0 && Cmp(value2) <= 0;
+                case FormatConditionEnum.NotBetween: return Cmp(value1) < 0 || Cmp(value2) > 0;
+            }
+            return false;
+        }
+
+        static object ConvertLike(string text, object sample)
+        {
+            try { return TypeDescriptor.GetConverter(sample.GetType()).ConvertFromInvariantString(text); }
+            catch (Exception) { return text; }
         }
 
         bool StyleConditionHolds(StyleFormatCondition c, object value, int rowHandle)
         {
-            int Cmp(object other) => ColumnViewCompare(value, other);
-            switch (c.Condition)
-            {
-                case FormatConditionEnum.Equal: return Cmp(c.Value1) == 0;
-                case FormatConditionEnum.NotEqual: return Cmp(c.Value1) != 0;
-                case FormatConditionEnum.Less: return Cmp(c.Value1) < 0;
-                case FormatConditionEnum.LessOrEqual: return Cmp(c.Value1) <= 0;
-                case FormatConditionEnum.Greater: return Cmp(c.Value1) > 0;
-                case FormatConditionEnum.GreaterOrEqual: return Cmp(c.Value1) >= 0;
-                case FormatConditionEnum.Between: return Cmp(c.Value1) >= 0 && Cmp(c.Value2) <= 0;
-                case FormatConditionEnum.NotBetween: return Cmp(c.Value1) < 0 || Cmp(c.Value2) > 0;
-                case FormatConditionEnum.Expression:
-                    var row = GetRow(rowHandle);
-                    return row != null && !string.IsNullOrEmpty(c.Expression) && GridFilter.Fit(null, DevExpress.Data.Filtering.CriteriaOperator.Parse(c.Expression), row);
-            }
-            return false;
+            if (c.Condition == FormatConditionEnum.Expression) return ExpressionHolds(c.Expression, rowHandle);
+            return ConditionHolds(c.Condition, value, c.Value1, c.Value2);
         }
     }
 
@@ -398,8 +549,6 @@ namespace DevExpress.Utils
         public OptionsColumnLayout Columns { get; private set; }
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
-        public bool StoreDataSettings { get; set; } = true;
-        public bool StoreVisualOptions { get; set; } = true;
     }
     public partial class OptionsColumnLayout
     {
@@ -407,7 +556,6 @@ namespace DevExpress.Utils
         public bool RemoveOldColumns { get; set; } = true;
         public bool StoreAllOptions { get; set; }
         public bool StoreAppearance { get; set; }
-        public bool StoreLayout { get; set; } = true;
     }
 }
 
@@ -426,12 +574,13 @@ namespace DevExpress.XtraGrid.Views.Base
         public EditorShowMode EditorShowMode { get; set; }
         public CacheRowValuesMode CacheValuesOnRowUpdating { get; set; }
         public bool SummariesIgnoreNullValues { get; set; }
-        public bool AutoFocusNewRow { get; set; }
     }
     public partial class ColumnViewOptionsFind
     {
         public bool AllowFindPanel { get; set; } = true;
-        public bool AlwaysVisible { get; set; }
+        bool _alwaysVisible;
+        public bool AlwaysVisible { get { return _alwaysVisible; } set { _alwaysVisible = value; Changed?.Invoke(); } }
+        internal Action Changed;
         public bool ClearFindOnClose { get; set; } = true;
         public string FindFilterColumns { get; set; } = "*";
         public DevExpress.XtraEditors.FindMode FindMode { get; set; }
@@ -443,7 +592,9 @@ namespace DevExpress.XtraGrid.Views.Base
     }
     public partial class ColumnViewOptionsView
     {
-        public bool ShowAutoFilterRow { get; set; }
+        bool _showAutoFilterRow;
+        public bool ShowAutoFilterRow { get { return _showAutoFilterRow; } set { if (_showAutoFilterRow == value) return; _showAutoFilterRow = value; Changed?.Invoke(); } }
+        internal Action Changed;
         public ShowFilterPanelMode ShowFilterPanelMode { get; set; }
         public ShowButtonModeEnum ShowButtonMode { get; set; }
         public bool ShowViewCaption { get; set; }
