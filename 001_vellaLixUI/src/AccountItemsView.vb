@@ -6,7 +6,7 @@ Public Class AccountItemsView
     Inherits DevExpress.XtraEditors.XtraUserControl
     Implements MPPresenter.IAccountItems
 
-    Private presenter As AccountItemPresenter
+    Private presenter As MPPresenter.AccountItemPresenter
 
     Public Sub New()
 
@@ -14,7 +14,7 @@ Public Class AccountItemsView
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        presenter = New AccountItemPresenter(Me)
+        presenter = New MPPresenter.AccountItemPresenter(Me)
     End Sub
 
     Public WriteOnly Property AccountItemsList As DevExpress.Xpo.XPDataView Implements MPPresenter.IAccountItems.AccountItemsList

@@ -58,11 +58,11 @@ Public Class CategoryExpensesView
     End Property
 
 
-    Public Sub AddNew() Implements MPPresenter.ICategoryExpenses.AddNew
+    Public Sub AddNew() Implements MPPresenter.ICategoryExpenses.AddNew, IMaintenanceControlGrid.AddNew
         CategoryExpensesBindingSource.AddNew()
     End Sub
 
-    Public Sub ApplyChanges() Implements MPPresenter.ICategoryExpenses.ApplyChanges
+    Public Sub ApplyChanges() Implements MPPresenter.ICategoryExpenses.ApplyChanges, IMaintenanceControlGrid.ApplyChanges
         If IsValid() Then
             ' Commit the row still being edited into its object first, so that presenter.Update
             ' sees the latest grid values.
@@ -71,21 +71,21 @@ Public Class CategoryExpensesView
         End If
     End Sub
 
-    Public Function IsValid() As Boolean Implements MPPresenter.ICategoryExpenses.IsValid
+    Public Function IsValid() As Boolean Implements MPPresenter.ICategoryExpenses.IsValid, IMaintenanceControlGrid.IsValid
         ' Always True, so ApplyChanges always commits and updates.
         Return True
     End Function
 
-    Public Sub Cancel() Implements MPPresenter.ICategoryExpenses.Cancel
+    Public Sub Cancel() Implements MPPresenter.ICategoryExpenses.Cancel, IMaintenanceControlGrid.Cancel
         CategoryExpensesBindingSource.CancelEdit()
     End Sub
 
-    Public Sub ExcelExport(ByVal fileLocation As String) Implements MPPresenter.ICategoryExpenses.ExcelExport
+    Public Sub ExcelExport(ByVal fileLocation As String) Implements MPPresenter.ICategoryExpenses.ExcelExport, IMaintenanceControlGrid.ExcelExport
         ' The sheet title ends with the current date as an eight-digit yyyyMMdd value.
         MainForm.ExportReportToExcel(GridView1, String.Format("Data Maintenance - Expense Categories ({0})", Format(Date.Now, "yyyyMMdd")), Nothing)
     End Sub
 
-    Public Sub PrintGrid() Implements MPPresenter.ICategoryExpenses.PrintGrid
+    Public Sub PrintGrid() Implements MPPresenter.ICategoryExpenses.PrintGrid, IMaintenanceControlGrid.PrintGrid
         If MaintenanceGridControl.IsPrintingAvailable Then
             MaintenanceGridControl.ShowPrintPreview()
         Else
@@ -105,7 +105,7 @@ Public Class CategoryExpensesView
         Return (New MaintenanceReferentialIntegrity).OKToDelete(ApplicationEnums.MaintenanceTables.CategoryExpenses, RecordID)
     End Function
 
-    Public Sub DeleteRecord() Implements MPPresenter.ICategoryExpenses.DeleteRecord
+    Public Sub DeleteRecord() Implements MPPresenter.ICategoryExpenses.DeleteRecord, IMaintenanceControlGrid.DeleteRecord
         If XtraMessageBox.Show("Delete Record?", "Confirm Delete", MessageBoxButtons.OKCancel) = System.Windows.Forms.DialogResult.OK Then
             ' get values from within grid
             Dim RecordID As Guid = DirectCast(GridView1.GetFocusedRowCellValue(GridView1.Columns(IDField)), Guid)
@@ -137,14 +137,14 @@ Public Class CategoryExpensesView
         End If
     End Sub
 
-    Public Function HasChanges() As Boolean Implements MPPresenter.ICategoryExpenses.HasChanges
+    Public Function HasChanges() As Boolean Implements MPPresenter.ICategoryExpenses.HasChanges, IMaintenanceControlGrid.HasChanges
         ' An uncommitted edit in the focused row would not yet count as a tracked change, so it is
         ' ended first. This commits that edit as a side effect.
         CategoryExpensesBindingSource.EndEdit()
         Return presenter.uOW.TrackingChanges
     End Function
 
-    Public Sub ShowRelatedRecords() Implements MPPresenter.ICategoryExpenses.ShowRelatedRecords
+    Public Sub ShowRelatedRecords() Implements MPPresenter.ICategoryExpenses.ShowRelatedRecords, IMaintenanceControlGrid.ShowRelatedRecords
         Dim RecordID As Guid = Guid.Empty
         Dim RecordName As String = String.Empty
         GetRecord(RecordID, RecordName)

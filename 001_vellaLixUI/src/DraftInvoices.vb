@@ -180,8 +180,8 @@ Public Class DraftInvoices
         End Set
     End Property
 
-    Public WriteOnly Property LocationList() As DevExpress.Xpo.XPCollection(Of Locations) Implements IInvoiceReportsBase.LocationList
-        Set(ByVal value As DevExpress.Xpo.XPCollection(Of Locations))
+    Public WriteOnly Property LocationList() As DevExpress.Xpo.XPCollection(Of Data.Locations) Implements IInvoiceReportsBase.LocationList
+        Set(ByVal value As DevExpress.Xpo.XPCollection(Of Data.Locations))
             With Me.ddLocationList
                 .DataSource = value
                 .ValueMember = "LocationID"

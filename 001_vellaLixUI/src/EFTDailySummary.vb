@@ -353,14 +353,14 @@ Public Class EFTDailySummary
             Return (CurrentUser.UserID)
         End Get
     End Property
-    Public Sub ShowFlyout()
+    Public Sub ShowFlyout() Implements IReport.ShowFlyout
         _fp.FlyoutPanel1.ShowPopup()
     End Sub
     ''' <summary>
     ''' This runs from the constructor, so the flyout exists and starts hidden before the form is
     ''' shown.
     ''' </summary>
-    Public Sub InitialiseFlyout()
+    Public Sub InitialiseFlyout() Implements IReport.InitialiseFlyout
         _fp = New ReportFlyoutWarning
         _fp.FlyoutPanel1.OwnerControl = Me.LayoutControl1
         Me.Controls.Add(_fp)

@@ -367,7 +367,7 @@ Public Class HealthPointPaymentsReconciliation
         _fp.FlyoutPanel1.ShowPopup()
     End Sub
 
-    Public Sub InitialiseFlyout()
+    Public Sub InitialiseFlyout() Implements IReport.InitialiseFlyout
         'initialise a new flyout window
         _fp = New ReportFlyoutWarning
         ' The flyout opens over LayoutControl1, which has to exist first, so this runs after

@@ -281,10 +281,10 @@ Public Class NDISReport
         End Get
     End Property
 
-    Public Sub ShowFlyout()
+    Public Sub ShowFlyout() Implements IReport.ShowFlyout
         _fp.FlyoutPanel1.ShowPopup()
     End Sub
-    Public Sub InitialiseFlyout()
+    Public Sub InitialiseFlyout() Implements IReport.InitialiseFlyout
         _fp = New ReportFlyoutWarning
         _fp.FlyoutPanel1.OwnerControl = LayoutControl1
         Me.Controls.Add(_fp)

@@ -192,7 +192,7 @@ Partial Public Class PaymentView
     End Property
 
 
-    Public Function AddNewInvoicePayment(ByVal Invoice As GeneralLedger) As Integer Implements IPaymentView.AddNewPayment
+    Public Function AddNewInvoicePayment(ByVal Invoice As GeneralLedger) As Integer
         ' A DBNull grand total is routed to the overload without an invoice, so the payment dialog
         ' is shown instead of taking the amount from the invoice.
         If IsDBNull(Invoice.InvoiceGrandTotal) Then

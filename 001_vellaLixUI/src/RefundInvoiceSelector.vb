@@ -216,7 +216,7 @@ Public Class RefundInvoiceSelector
 
     Private _practitionerList As XPCollection(Of Users)
 
-    Public Property PractitionerList() As XPCollection(Of Users)
+    Public Property PractitionerList() As XPCollection(Of Users) Implements IRefundProcessing.PractitionerList
         Get
             Return _practitionerList
         End Get
@@ -244,7 +244,7 @@ Public Class RefundInvoiceSelector
     End Function
 
     Private _locationList As XPCollection(Of Locations)
-    Public Property LocationList() As XPCollection(Of Locations)
+    Public Property LocationList() As XPCollection(Of Locations) Implements IRefundProcessing.LocationList
         Get
             Return _locationList
         End Get

@@ -1,6 +1,5 @@
 Imports vellaLix.Data
 Imports DevExpress.Xpo
-Imports System.Collections.Generic
 
 Public Interface ICategoryExpenses
 
