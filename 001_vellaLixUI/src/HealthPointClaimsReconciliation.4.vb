@@ -48,7 +48,7 @@ Partial Public Class HealthPointClaimsReconciliation
                         ' covers it. For example, a balance of 120 with a benefit of 80 pays 80,
                         ' while a balance of 50 is skipped.
                         If TBP > 0 AndAlso balance >= TBP Then
-                            CreatePayment(invGLGUID, TBP)
+                            Me.CreatePayment(invGLGUID, TBP)
                         End If
                     End If
                 End If

@@ -140,7 +140,7 @@ Partial Public Class InvoiceView
         End If
     End Sub
     Private Sub ReprintVoucherProcess()
-        Dim vp As New VoucherPrint(AddressOf presenter.ReprintPayment, Invoice)
+        Dim vp As New VoucherPrint(presenter.ReprintPayment, Invoice)
         vp.PrintVoucher()
     End Sub
 

@@ -7,7 +7,7 @@ Imports vellaLix.Data
 ''' Presenter for one refund. It shares the view's unit of work, so the refund and both pick lists
 ''' are saved by the same commit.
 ''' </summary>
-Public Class RefundPresenter
+Partial Public Class RefundPresenter
 
 
     Private _view As IRefundView
