@@ -286,4 +286,27 @@ Public Class InvoicesTests
         Assert.Equal(0, view.TransactionList.Tables(0).Rows.Count)
     End Sub
 
+    <Fact>
+    Public Sub RefundIsNumberedAndTakenFromTheCreditOnly()
+        Dim consult, report As Guid
+        Dim client = NewPractice("vellaLixTestRefunds", consult, report)
+        Dim invoice = NewInvoice(client, report)
+        Dim view = Pay(client, 80, invoice, 50)
+        Dim presenter As New PaymentPresenter(view)
+        presenter.GetPayment(view.Payment.GLGUID)
+        Assert.Equal(30D, view.AccountCredit)
+
+        Assert.Equal(-1, presenter.CreateNewRefund(New PaymentDetails With {.Amount = 31}))
+        Dim first = presenter.CreateNewRefund(New PaymentDetails With {.Amount = 20})
+        presenter.SavePayment()
+        Assert.Equal(10D, view.AccountCredit)
+        Assert.Equal(first + 1, presenter.CreateNewRefund(New PaymentDetails With {.Amount = 10}))
+        presenter.SavePayment()
+
+        Dim again As New PaymentView With {.ClientGUID = client}
+        Call New PaymentPresenter(again).GetPayment(view.Payment.GLGUID)
+        Assert.Equal(30D, again.RefundAmount)
+        Assert.Equal(0D, again.AccountCredit)
+    End Sub
+
 End Class
