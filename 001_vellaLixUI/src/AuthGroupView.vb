@@ -174,7 +174,7 @@ Public Class AuthGroupView
 
 #Region "Implementations of IMaintenanceControlGrid"
 
-    ReadOnly Property MaintenanceGrid As GridView
+    ReadOnly Property MaintenanceGrid As GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return Me.GridView1
         End Get

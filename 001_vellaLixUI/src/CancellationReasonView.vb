@@ -58,11 +58,11 @@ Public Class CancellationReasonView
         End Set
     End Property
 
-    Sub AddNew() Implements ICancellationReason.AddNew
+    Sub AddNew() Implements ICancellationReason.AddNew, IMaintenanceControlGrid.AddNew
         CancellationReasonBindingSource.AddNew()
     End Sub
 
-    Sub ApplyChanges() Implements ICancellationReason.ApplyChanges
+    Sub ApplyChanges() Implements ICancellationReason.ApplyChanges, IMaintenanceControlGrid.ApplyChanges
 
         If Me.IsValid Then
             ' End the edit before updating so the row being edited is included in the save.
@@ -73,20 +73,20 @@ Public Class CancellationReasonView
     End Sub
 
 
-    Function IsValid() As Boolean Implements ICancellationReason.IsValid
+    Function IsValid() As Boolean Implements ICancellationReason.IsValid, IMaintenanceControlGrid.IsValid
         Return True
     End Function
-    Sub Cancel() Implements ICancellationReason.Cancel
+    Sub Cancel() Implements ICancellationReason.Cancel, IMaintenanceControlGrid.Cancel
         Me.CancellationReasonBindingSource.CancelEdit()
     End Sub
 
-    Sub ExcelExport(ByVal fileLocation As String) Implements ICancellationReason.ExcelExport
+    Sub ExcelExport(ByVal fileLocation As String) Implements ICancellationReason.ExcelExport, IMaintenanceControlGrid.ExcelExport
         ' The title carries the export date, for example "Data Maintenance - Cancellation Reasons
         ' (20240131)".
         vellaLix.UI.MainForm.ExportReportToExcel(Me.GridView1, String.Format("Data Maintenance - Cancellation Reasons ({0})", Format(Date.Now, "yyyyMMdd")), Nothing)
     End Sub
 
-    Public Sub PrintGrid() Implements ICancellationReason.PrintGrid
+    Public Sub PrintGrid() Implements ICancellationReason.PrintGrid, IMaintenanceControlGrid.PrintGrid
         Try
             ' Checking first gives a readable message instead of an exception when no printer is
             ' installed.
@@ -121,7 +121,7 @@ Public Class CancellationReasonView
         Return New MaintenanceReferentialIntegrity().OKToDelete(ApplicationEnums.MaintenanceTables.CancellationReason, RecordID)
     End Function
 
-    Public Sub DeleteRecord() Implements ICancellationReason.DeleteRecord
+    Public Sub DeleteRecord() Implements ICancellationReason.DeleteRecord, IMaintenanceControlGrid.DeleteRecord
         Const promptMsg = "Delete Record?"
         Dim retVal As DialogResult
 
@@ -153,14 +153,14 @@ Public Class CancellationReasonView
         End If
     End Sub
 
-    Public Function HasChanges() As Boolean Implements ICancellationReason.HasChanges
+    Public Function HasChanges() As Boolean Implements ICancellationReason.HasChanges, IMaintenanceControlGrid.HasChanges
         ' Commit the current cell edit first, otherwise an edit still in progress would not count
         ' as a change.
         Me.CancellationReasonBindingSource.EndEdit()
         Return Me.presenter.uOW.TrackingChanges
     End Function
 
-    Sub ShowRelatedRecords() Implements ICancellationReason.ShowRelatedRecords
+    Sub ShowRelatedRecords() Implements ICancellationReason.ShowRelatedRecords, IMaintenanceControlGrid.ShowRelatedRecords
         ' These defaults are overwritten from the focused row by GetRecord.
         Dim recID As Guid = Guid.Empty, recName As String = String.Empty
         GetRecord(recID, recName)
@@ -172,7 +172,7 @@ Public Class CancellationReasonView
         RecordName = Me.GridView1.GetFocusedRowCellDisplayText(Me.GridView1.Columns(FieldName))
 
     End Sub
-    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return Me.GridView1
         End Get

@@ -252,7 +252,7 @@ Public Class ClientSMSBroadcast
 
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid() As GridView Implements IClientSegment.MaintenanceGrid
+    Public ReadOnly Property MaintenanceGrid() As GridView Implements IClientSegment.MaintenanceGrid, IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return gvSegmentClients
         End Get

@@ -190,7 +190,7 @@ Public Class ClientSegmentView : Implements MPPresenter.IClientSegment, IMainten
         End If
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid() As Views.Grid.GridView Implements MPPresenter.IClientSegment.MaintenanceGrid
+    Public ReadOnly Property MaintenanceGrid() As Views.Grid.GridView Implements MPPresenter.IClientSegment.MaintenanceGrid, IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return gvClientListAllocation
         End Get

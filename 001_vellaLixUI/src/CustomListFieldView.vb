@@ -166,7 +166,7 @@ Public Class CustomListFieldView
         End Set
     End Property
 
-    Public ReadOnly Property MaintenanceGrid As GridView
+    Public ReadOnly Property MaintenanceGrid As GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

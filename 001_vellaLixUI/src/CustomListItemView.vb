@@ -66,26 +66,26 @@ Public Class CustomListItemView
             GridView1.BestFitColumns()
         End Set
     End Property
-    Sub AddNew() Implements ICustomListItem.AddNew
+    Sub AddNew() Implements ICustomListItem.AddNew, IMaintenanceControlGrid.AddNew
         'Not applied here
     End Sub
-    Sub ApplyChanges() Implements ICustomListItem.ApplyChanges
+    Sub ApplyChanges() Implements ICustomListItem.ApplyChanges, IMaintenanceControlGrid.ApplyChanges
         ' Row rules live in GridView1_ValidateRow; IsValid always returns True, so Update always
         ' runs.
         If IsValid() = True Then
             presenter.Update()
         End If
     End Sub
-    Function IsValid() As Boolean Implements ICustomListItem.IsValid
+    Function IsValid() As Boolean Implements ICustomListItem.IsValid, IMaintenanceControlGrid.IsValid
         IsValid = True
     End Function
-    Sub Cancel() Implements ICustomListItem.Cancel
+    Sub Cancel() Implements ICustomListItem.Cancel, IMaintenanceControlGrid.Cancel
         'Not applied here
     End Sub
-    Sub ExcelExport(fileLocation As String) Implements ICustomListItem.ExcelExport
+    Sub ExcelExport(fileLocation As String) Implements ICustomListItem.ExcelExport, IMaintenanceControlGrid.ExcelExport
         MainForm.ExportReportToExcel(Me.GridView1, "Data Maintenance - Custom Items (" & Format(Date.Now, "yyyyMMdd") & ")", Nothing)
     End Sub
-    Sub PrintGrid() Implements ICustomListItem.PrintGrid
+    Sub PrintGrid() Implements ICustomListItem.PrintGrid, IMaintenanceControlGrid.PrintGrid
         If MaintenanceGridControl.IsPrintingAvailable Then
             MaintenanceGridControl.ShowPrintPreview()
         Else
@@ -153,7 +153,7 @@ Public Class CustomListItemView
         End If
     End Sub
 
-    Function HasChanges() As Boolean Implements ICustomListItem.HasChanges
+    Function HasChanges() As Boolean Implements ICustomListItem.HasChanges, IMaintenanceControlGrid.HasChanges
         Return presenter.uOW.TrackingChanges
     End Function
 
@@ -185,7 +185,7 @@ Public Class CustomListItemView
         End Get
     End Property
 
-    ReadOnly Property MaintenanceGrid() As DevExpress.XtraGrid.Views.Grid.GridView Implements ICustomListItem.MaintenanceGrid
+    ReadOnly Property MaintenanceGrid() As DevExpress.XtraGrid.Views.Grid.GridView Implements ICustomListItem.MaintenanceGrid, IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get
@@ -223,7 +223,7 @@ Public Class CustomListItemView
         e.ExceptionMode = ExceptionMode.NoAction
     End Sub
 
-    Sub SetAutoFilterRow(ShowAutoFilterRow As Boolean) Implements ICustomListItem.SetAutoFilterRow
+    Sub SetAutoFilterRow(ShowAutoFilterRow As Boolean) Implements ICustomListItem.SetAutoFilterRow, IMaintenanceControlGrid.SetAutoFilterRow
         GridView1.OptionsView.ShowAutoFilterRow = ShowAutoFilterRow
         GridView1.Appearance.Row.BackColor = Color.PowderBlue
         GridView1.Appearance.Row.Options.UseBackColor = True

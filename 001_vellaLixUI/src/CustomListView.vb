@@ -143,7 +143,7 @@ Public Class CustomListView : Implements ICustomList, IMaintenanceControlGrid
         ' This takes the display text, while DeleteRecord reads the raw cell value for the name.
         RecordName = GridView1.GetFocusedRowCellDisplayText(GridView1.Columns(FieldName))
     End Sub
-    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

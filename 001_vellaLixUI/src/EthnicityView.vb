@@ -213,7 +213,7 @@ Public Class EthnicityView
 
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
 
         Get
             Return Me.GridView1

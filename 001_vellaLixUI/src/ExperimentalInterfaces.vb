@@ -35,6 +35,7 @@ Public Interface IMaintenanceControl
 End Interface
 
 Public Interface IMaintenanceControlGrid
+    Inherits MPPresenter.IMaintenanceControlGrid
     Sub ApplyChanges()
     Sub AddNew()
     Sub Cancel()

@@ -195,7 +195,7 @@ Public Class GSTCodeView
     End Sub
 
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

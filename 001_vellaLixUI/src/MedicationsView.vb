@@ -161,7 +161,7 @@ Public Class MedicationsView
         RecordName = GridView1.GetFocusedRowCellDisplayText(GridView1.Columns(FieldName))
     End Sub
 
-    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

@@ -195,7 +195,7 @@ Public Class MeetingTypeView
 #End Region
 
 #Region " Interface Implementation "
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

@@ -200,7 +200,7 @@ Public Class PostcodesView
 
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

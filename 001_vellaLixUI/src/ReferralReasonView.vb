@@ -187,7 +187,7 @@ Public Class ReferralReasonView
         RecordName = Me.GridView1.GetFocusedRowCellDisplayText(Me.GridView1.Columns(FieldName))
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return Me.GridView1
         End Get

@@ -160,7 +160,7 @@ Public Class ReferralSourceView
         RecordName = CType(GridView1.GetFocusedRowCellDisplayText(GridView1.Columns(FieldName)), String)
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return Me.GridView1
         End Get

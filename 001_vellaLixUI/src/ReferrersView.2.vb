@@ -284,7 +284,7 @@ Partial Public Class ReferrersView
         RecordName = Me.gvReferrers.GetFocusedRowCellDisplayText(Me.gvReferrers.Columns(FieldName))
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid() As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid() As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return Me.gvReferrers
         End Get

@@ -1,7 +1,7 @@
 Imports DevExpress.Xpo
 Imports DevExpress.Data.Filtering
 Imports DevExpress.XtraGrid.Views.Base
-Imports vellaLix.MPPresenter.IBaseMaintenance
+Imports IBaseMaintenance = vellaLix.MPPresenter.IBaseMaintenance
 Imports DevExpress.XtraGrid.Views.Grid
 
 Namespace vellaLix.UI
@@ -176,7 +176,7 @@ Public Class ReminderTemplateView
 
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return gvReminderTemplates
         End Get

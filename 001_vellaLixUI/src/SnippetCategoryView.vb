@@ -170,7 +170,7 @@ Public Class SnippetCategoryView
         RecordName = GridView1.GetFocusedRowCellDisplayText(GridView1.Columns(FieldName))
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As GridView
+    Public ReadOnly Property MaintenanceGrid As GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

@@ -181,7 +181,7 @@ Public Class SnippetsView
         RecordName = GridView1.GetFocusedRowCellDisplayText(GridView1.Columns.Item(FieldName))
     End Sub
 
-    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

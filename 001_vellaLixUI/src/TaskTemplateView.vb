@@ -174,7 +174,7 @@ Public Class TaskTemplateView
         RecordName = gvTaskTemplate.GetFocusedRowCellDisplayText(gvTaskTemplate.Columns(FieldName))
     End Sub
 
-    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return gvTaskTemplate
         End Get

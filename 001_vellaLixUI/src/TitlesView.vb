@@ -187,7 +187,7 @@ Public Class TitlesView
 #End Region
 
 #Region "IMaintenanceControlGrid"
-    Public ReadOnly Property MaintenanceGrid() As DevExpress.XtraGrid.Views.Grid.GridView
+    Public ReadOnly Property MaintenanceGrid() As DevExpress.XtraGrid.Views.Grid.GridView Implements IMaintenanceControlGrid.MaintenanceGrid
         Get
             Return GridView1
         End Get

@@ -2,7 +2,7 @@ Imports vellaLix.Data
 Imports DevExpress.Xpo
 
 Public Interface IPhoneTypes
-    Inherits IBaseEditor, IMaintenanceControlGrid
+    Inherits IBaseEditor
     Property PhoneTypesList() As XPCollection(Of PhoneType)
     Sub AddNew()
     Sub ApplyChanges()
