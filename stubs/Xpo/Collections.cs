@@ -295,7 +295,8 @@ namespace DevExpress.Xpo
 
         int IList.Add(object value) { return BaseAdd(value); }
         void IList.Remove(object value) { BaseRemove(value); }
-        void IList.RemoveAt(int index) { BaseRemove(Items[index]); }
+        // Mono's CurrencyManager cancels a row added through the binding by removing it (it never calls CancelNew).
+        void IList.RemoveAt(int index) { if (pendingNew != null && ReferenceEquals(Items[index], pendingNew)) CancelNew(index); else BaseRemove(Items[index]); }
         void IList.Insert(int index, object value) { BaseAdd(value); }
         void IList.Clear() { foreach (var o in Items.ToList()) BaseRemove(o); }
         bool IList.IsReadOnly { get { return false; } }
