@@ -13,7 +13,7 @@ Public Interface ITitles
 End Interface
 
 ''' <summary>
-''' The titles (Mr, Mrs, Dr …) with the gender each implies maintenance grid.
+''' The titles maintenance grid (Mr, Mrs, Dr …, each with the gender it implies).
 ''' </summary>
 Public Class TitlesPresenter
     Inherits MaintenanceListPresenter(Of Titles)
