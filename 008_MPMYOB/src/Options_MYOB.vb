@@ -105,7 +105,7 @@ Public Class Options_MYOB : Implements IOptionsBase
         End If
     End Sub
 
-    Public Sub SaveSettings()
+    Public Sub SaveSettings() Implements IOptionsBase.SaveSettings
         _mPS.MYOBFileID = btnMYOBSelectFile.Text
         _mPS.MYOBFileName = txtMYOBFileName.Text
         _mPS.MYOBUsername = txtMYOBUsername.Text
@@ -168,7 +168,7 @@ Public Class Options_MYOB : Implements IOptionsBase
 
     End Sub
 
-    Public Sub LoadSettings()
+    Public Sub LoadSettings() Implements IOptionsBase.LoadSettings
         'load the settings into the screen controls
         btnMYOBSelectFile.Text = _mPS.MYOBFileID
         txtMYOBUsername.Text = _mPS.MYOBUsername

@@ -185,6 +185,13 @@ Public Class Config
 
     End Function
 
+    ' The SMS gateway account's password comes with the licence configuration: an encrypted registry value.
+    Public Shared Function getMessageMediaPassword() As String
+        Dim stored As String = GetRegistryValue("MessageMediaPassword")
+        If String.IsNullOrEmpty(stored) Then Return String.Empty
+        Return Decrypt(stored, True)
+    End Function
+
     Public Shared Function getLocalDBPassword() As String
         Try
             getLocalDBPassword = GetRegistryValue("AnaeslLDBPassword")

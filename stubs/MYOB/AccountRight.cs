@@ -3,7 +3,8 @@
 // MYOB/ in the user's application-data folder (or under the folder the ApiConfiguration's
 // file: URI names). Each holds accounts.txt (DisplayID|Name|IsHeader|IsBank) and
 // taxcodes.txt (Code|Description|Rate) that the account and tax-code lists answer from, and
-// sent.xml that keeps every record inserted through a service.
+// sent.xml that keeps every record inserted through a service (customers, items, invoices,
+// payments); financialyear.txt (e.g. 2025) names the financial year the file records.
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -58,6 +59,8 @@ namespace MYOB.AccountRight.SDK.Contracts
         public string Name { get; set; }
         public string LibraryPath { get; set; }
         public Uri Uri { get; set; }
+        /// <summary>The year (ending 30 June) the company file records: financialyear.txt, else the one today falls in.</summary>
+        public int CurrentFinancialYear { get; set; }
     }
 
     public class PagedCollection<T>
@@ -115,7 +118,9 @@ namespace MYOB.AccountRight.SDK.Services
             if (!Directory.Exists(_configuration.Folder)) throw new ApiCommunicationException("The AccountRight API at " + _configuration.ApiBaseUrl + " can't be reached.");
             return Directory.GetDirectories(_configuration.Folder).OrderBy(d => d).Select(d => new CompanyFile
             {
-                Id = Store.IdOf(d), Name = Path.GetFileName(d), LibraryPath = d, Uri = new Uri(d)
+                Id = Store.IdOf(d), Name = Path.GetFileName(d), LibraryPath = d, Uri = new Uri(d),
+                CurrentFinancialYear = File.Exists(Path.Combine(d, "financialyear.txt")) ? int.Parse(File.ReadAllText(Path.Combine(d, "financialyear.txt")).Trim(), CultureInfo.InvariantCulture)
+                    : (DateTime.Today.Month >= 7 ? DateTime.Today.Year + 1 : DateTime.Today.Year)
             }).ToArray();
         }
     }
@@ -219,5 +224,93 @@ namespace MYOB.AccountRight.SDK.Services.GeneralLedger
                 UID = Store.Uid(folder, "taxcode:" + f[0]), Code = f[0], Description = f.Length > 1 ? f[1] : "",
                 Rate = f.Length > 2 ? decimal.Parse(f[2], CultureInfo.InvariantCulture) : 0
             }).ToList();
+    }
+}
+
+namespace MYOB.AccountRight.SDK.Contracts.Version2.Contact
+{
+    public class Customer : BaseEntity
+    {
+        public string DisplayID { get; set; }
+        public string LastName { get; set; }
+        public string FirstName { get; set; }
+        public bool IsIndividual { get; set; }
+        public string Phone { get; set; }
+        public string Email { get; set; }
+        public string Address { get; set; }
+    }
+}
+
+namespace MYOB.AccountRight.SDK.Contracts.Version2.Inventory
+{
+    public class Item : BaseEntity
+    {
+        public string Number { get; set; }
+        public string Name { get; set; }
+        public decimal SellingPrice { get; set; }
+        public string TaxCode { get; set; }
+        public string IncomeAccountDisplayID { get; set; }
+    }
+}
+
+namespace MYOB.AccountRight.SDK.Contracts.Version2.Sale
+{
+    public class ItemInvoiceLine
+    {
+        public string ItemNumber { get; set; }
+        public string Description { get; set; }
+        public decimal ShipQuantity { get; set; }
+        public decimal UnitPrice { get; set; }
+        public decimal Total { get; set; }
+        public string TaxCode { get; set; }
+    }
+
+    public class ItemInvoice : BaseEntity
+    {
+        public string Number { get; set; }
+        public DateTime Date { get; set; }
+        public string CustomerDisplayID { get; set; }
+        public string SalespersonName { get; set; }
+        public System.Collections.Generic.List<ItemInvoiceLine> Lines { get; set; } = new System.Collections.Generic.List<ItemInvoiceLine>();
+    }
+
+    public class CustomerPayment : BaseEntity
+    {
+        public string CustomerDisplayID { get; set; }
+        public DateTime Date { get; set; }
+        public decimal AmountReceived { get; set; }
+        public string DepositAccountDisplayID { get; set; }
+        public string PaymentMethod { get; set; }
+        public string InvoiceNumber { get; set; }
+        public string Memo { get; set; }
+    }
+}
+
+namespace MYOB.AccountRight.SDK.Services.Contact
+{
+    public class CustomerService : MutableService<Contracts.Version2.Contact.Customer>
+    {
+        public CustomerService(IApiConfiguration configuration) : base(configuration) { }
+    }
+}
+
+namespace MYOB.AccountRight.SDK.Services.Inventory
+{
+    public class ItemService : MutableService<Contracts.Version2.Inventory.Item>
+    {
+        public ItemService(IApiConfiguration configuration) : base(configuration) { }
+    }
+}
+
+namespace MYOB.AccountRight.SDK.Services.Sale
+{
+    public class ItemInvoiceService : MutableService<Contracts.Version2.Sale.ItemInvoice>
+    {
+        public ItemInvoiceService(IApiConfiguration configuration) : base(configuration) { }
+    }
+
+    public class CustomerPaymentService : MutableService<Contracts.Version2.Sale.CustomerPayment>
+    {
+        public CustomerPaymentService(IApiConfiguration configuration) : base(configuration) { }
     }
 }
