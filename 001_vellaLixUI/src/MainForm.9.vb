@@ -46,7 +46,7 @@ Partial Public Class MainForm
         notifyiconMBS = Nothing
     End Sub
 
-    Public Sub SendPopup(FromUserID As Integer, ToUserID As Integer, NoteText As String) Implements ISyncView.SendPopup, IGCal.SendPopup '-2.0.20
+    Public Sub SendPopup(FromUserID As Integer, ToUserID As Integer, NoteText As String) Implements IGCal.SendPopup '-2.0.20
 
         Dim uow As New UnitOfWork(XpoDefault.DataLayer)
         Dim objNote As New Notes(uow)

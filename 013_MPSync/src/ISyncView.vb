@@ -12,5 +12,4 @@ Public Interface ISyncView
     Sub UpdateSyncUI(SyncRequired As Boolean)
     Sub SyncCompleted()
     Sub FileSyncCompleted(message As String, success As Boolean)
-    Sub SendPopup(FromUserID As Integer, ToUserID As Integer, NoteText As String)
 End Interface

@@ -14,8 +14,14 @@ Imports CalteBex
 ''' </summary>
 Public Class Main
 
+    ' The appointment book is checked every minute, everything is synchronised every 15 minutes.
+    Private Shared ReadOnly ApptCheckInterval As TimeSpan = TimeSpan.FromMinutes(1)
+    Private Shared ReadOnly FullSyncInterval As TimeSpan = TimeSpan.FromMinutes(15)
+
     Private _view As ISyncView
     Private _worker As Thread
+    Private _timer As Timer
+    Private _lastDocSync As Date
     Private _shutDown As Boolean
     Private ReadOnly _lock As New Object
 
@@ -35,14 +41,49 @@ Public Class Main
     Public Sub Startup(view As ISyncView, StartupSync As Boolean)
         _view = view
         _shutDown = False
-        If StartupSync AndAlso Syncs Then Start(Sub() SyncTables(ScopeGroup.InitialSynch))
+        If Not Syncs Then Return
+        If StartupSync Then
+            Start(Sub() SyncTables(ScopeGroup.InitialSynch))
+        Else
+            ' The view shows the time left to the next check and the next full sync.
+            _view.NextApptCheckStartTime = Now.Add(ApptCheckInterval)
+            _view.NextFullSyncStartTime = Now.Add(FullSyncInterval)
+            _lastDocSync = Today
+            _timer = New Timer(AddressOf Scheduled, Nothing, 5000, 5000)
+        End If
     End Sub
+
+    ' Runs the sync that is due: the full sync, else the appointment book check, and the daily
+    ' document sync once its time of day has passed.
+    Private Sub Scheduled(state As Object)
+        If Not Syncs OrElse Not _view.IsOnline OrElse _view.SyncInProgress Then Return
+        If _worker IsNot Nothing AndAlso _worker.IsAlive Then Return
+        If Now >= _view.NextFullSyncStartTime Then
+            _view.NextFullSyncStartTime = Now.Add(FullSyncInterval)
+            _view.NextApptCheckStartTime = Now.Add(ApptCheckInterval)
+            SyncDB()
+        ElseIf Now >= _view.NextApptCheckStartTime Then
+            _view.NextApptCheckStartTime = Now.Add(ApptCheckInterval)
+            SyncGroup(ScopeGroup.ApptSync)
+        ElseIf _view.Settings.DailyDocSync AndAlso _lastDocSync < Today AndAlso Now.TimeOfDay >= DocSyncTime() Then
+            _lastDocSync = Today
+            SyncFiles()
+        End If
+    End Sub
+
+    Private Function DocSyncTime() As TimeSpan
+        Dim t As Date
+        If Date.TryParse(_view.Settings.DailyDocSyncTime, t) Then Return t.TimeOfDay
+        Return TimeSpan.Zero
+    End Function
 
     ''' <summary>
     ''' Lets a running sync end and starts no more.
     ''' </summary>
     Public Sub Shutdown()
         _shutDown = True
+        If _timer IsNot Nothing Then _timer.Dispose()
+        _timer = Nothing
         Dim w = _worker
         If w IsNot Nothing AndAlso w.IsAlive Then w.Join(TimeSpan.FromSeconds(60))
     End Sub

@@ -73,7 +73,7 @@ namespace MYOB.AccountRight.SDK.Contracts
     public abstract class BaseEntity
     {
         public Guid UID { get; set; }
-        public Uri URI { get; set; }
+        [System.Xml.Serialization.XmlIgnore] public Uri URI { get; set; }
     }
 }
 

@@ -24,8 +24,6 @@ Public Class MPSyncTests
         End Sub
         Public Sub FileSyncCompleted(message As String, success As Boolean) Implements MPSync.ISyncView.FileSyncCompleted
         End Sub
-        Public Sub SendPopup(FromUserID As Integer, ToUserID As Integer, NoteText As String) Implements MPSync.ISyncView.SendPopup
-        End Sub
     End Class
 
     ' A network database holding client Ann and a local one holding client Bob.
