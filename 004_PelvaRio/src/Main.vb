@@ -292,8 +292,16 @@ Public Class Main
         End If
     End Function
     Private Shared Function GetBaseURL() As String
-        Return String.Format(baseURL, APIVersion)
+        Return String.Format(BaseURLSetting, APIVersion)
     End Function
+    ''' <summary>
+    ''' The service address (registry ClaimingBaseURL, with {0} for the API version).
+    ''' </summary>
+    Friend Shared ReadOnly Property BaseURLSetting As String
+        Get
+            Return Config.GetRegistryValue("ClaimingBaseURL", baseURL)
+        End Get
+    End Property
     Public Shared Function CheckStatus(ByVal claimID As Object, ByVal medicareClaimHistoryGUID As Object, ByVal authGroupID As Object) As String
         Return CheckStatusBase(claimID, medicareClaimHistoryGUID, authGroupID)
     End Function

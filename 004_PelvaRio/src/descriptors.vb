@@ -125,7 +125,7 @@ Public Class MedicareClaim
                                 ' The first referral found is kept for every later item and
                                 ' for the claim-level referral below; the referrals of later
                                 ' appointments are never read.
-                                Me._ItemReferral = UOW.GetObjectByKey(Of Referral)(item._Appointment.AppointmentReferralGUID.ReferralGUID)
+                                Me._ItemReferral = UOW.GetObjectByKey(Of vellaLix.Data.Referral)(item._Appointment.AppointmentReferralGUID.ReferralGUID)
                             End If
 
                             item._ItemDescriptionMBS = invoiceItem.Description      ' The MBS description from MP's Item
@@ -379,7 +379,7 @@ Public Class VAAClaim
                                 'check that we have a referral
                                 If IsNothing(Me._ItemReferral) AndAlso Not IsNothing(item._Appointment.AppointmentReferralGUID) Then
                                     'there is one in the Appointment
-                                    Me._ItemReferral = UOW.GetObjectByKey(Of Referral)(item._Appointment.AppointmentReferralGUID.ReferralGUID)
+                                    Me._ItemReferral = UOW.GetObjectByKey(Of vellaLix.Data.Referral)(item._Appointment.AppointmentReferralGUID.ReferralGUID)
                                 End If
 
                                 ' Only non-KM lines are checked against earlier claims.
