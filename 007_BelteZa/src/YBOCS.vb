@@ -499,12 +499,12 @@ Public Class YBOCS
         constantLine1.ShowBehind = True
         constantLine1.Title.Visible = True
         constantLine1.Title.Text = "Subclinical"
-        constantLine1.Title.TextColor = Drawing.Color.RosyBrown
+        constantLine1.Title.TextColor = System.Drawing.Color.RosyBrown
         constantLine1.Title.EnableAntialiasing = DevExpress.Utils.DefaultBoolean.False
-        constantLine1.Title.Font = New Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
+        constantLine1.Title.Font = New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
         constantLine1.Title.ShowBelowLine = True
         constantLine1.Title.Alignment = DevExpress.XtraCharts.ConstantLineTitleAlignment.Far
-        constantLine1.Color = Drawing.Color.RosyBrown
+        constantLine1.Color = System.Drawing.Color.RosyBrown
         constantLine1.LineStyle.DashStyle = DevExpress.XtraCharts.DashStyle.Dash
         constantLine1.LineStyle.Thickness = 1
 
@@ -519,12 +519,12 @@ Public Class YBOCS
         constantLine2.ShowBehind = True
         constantLine2.Title.Visible = True
         constantLine2.Title.Text = "Mild"
-        constantLine2.Title.TextColor = Drawing.Color.DarkViolet
+        constantLine2.Title.TextColor = System.Drawing.Color.DarkViolet
         constantLine2.Title.EnableAntialiasing = DevExpress.Utils.DefaultBoolean.False
-        constantLine2.Title.Font = New Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
+        constantLine2.Title.Font = New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
         constantLine2.Title.ShowBelowLine = True
         constantLine2.Title.Alignment = DevExpress.XtraCharts.ConstantLineTitleAlignment.Far
-        constantLine2.Color = Drawing.Color.DarkViolet
+        constantLine2.Color = System.Drawing.Color.DarkViolet
         constantLine2.LineStyle.DashStyle = DevExpress.XtraCharts.DashStyle.Dash
         constantLine2.LineStyle.Thickness = 1
 #End Region
@@ -538,12 +538,12 @@ Public Class YBOCS
         constantLine3.ShowBehind = True
         constantLine3.Title.Visible = True
         constantLine3.Title.Text = "Moderate"
-        constantLine3.Title.TextColor = Drawing.Color.DeepPink
+        constantLine3.Title.TextColor = System.Drawing.Color.DeepPink
         constantLine3.Title.EnableAntialiasing = DevExpress.Utils.DefaultBoolean.False
-        constantLine3.Title.Font = New Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
+        constantLine3.Title.Font = New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
         constantLine3.Title.ShowBelowLine = True
         constantLine3.Title.Alignment = DevExpress.XtraCharts.ConstantLineTitleAlignment.Far
-        constantLine3.Color = Drawing.Color.DeepPink
+        constantLine3.Color = System.Drawing.Color.DeepPink
         constantLine3.LineStyle.DashStyle = DevExpress.XtraCharts.DashStyle.Dash
         constantLine3.LineStyle.Thickness = 1
 #End Region
@@ -557,12 +557,12 @@ Public Class YBOCS
         constantLine4.ShowBehind = True
         constantLine4.Title.Visible = True
         constantLine4.Title.Text = "Severe"
-        constantLine4.Title.TextColor = Drawing.Color.DarkSeaGreen
+        constantLine4.Title.TextColor = System.Drawing.Color.DarkSeaGreen
         constantLine4.Title.EnableAntialiasing = DevExpress.Utils.DefaultBoolean.False
-        constantLine4.Title.Font = New Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
+        constantLine4.Title.Font = New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
         constantLine4.Title.ShowBelowLine = True
         constantLine4.Title.Alignment = DevExpress.XtraCharts.ConstantLineTitleAlignment.Far
-        constantLine4.Color = Drawing.Color.DarkSeaGreen
+        constantLine4.Color = System.Drawing.Color.DarkSeaGreen
         constantLine4.LineStyle.DashStyle = DevExpress.XtraCharts.DashStyle.Dash
         constantLine4.LineStyle.Thickness = 1
 #End Region
@@ -576,12 +576,12 @@ Public Class YBOCS
         constantLine5.ShowBehind = True
         constantLine5.Title.Visible = True
         constantLine5.Title.Text = "Extreme"
-        constantLine5.Title.TextColor = Drawing.Color.YellowGreen
+        constantLine5.Title.TextColor = System.Drawing.Color.YellowGreen
         constantLine5.Title.EnableAntialiasing = DevExpress.Utils.DefaultBoolean.False
-        constantLine5.Title.Font = New Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
+        constantLine5.Title.Font = New System.Drawing.Font("Tahoma", 10, System.Drawing.FontStyle.Bold)
         constantLine5.Title.ShowBelowLine = True
         constantLine5.Title.Alignment = DevExpress.XtraCharts.ConstantLineTitleAlignment.Far
-        constantLine5.Color = Drawing.Color.YellowGreen
+        constantLine5.Color = System.Drawing.Color.YellowGreen
         constantLine5.LineStyle.DashStyle = DevExpress.XtraCharts.DashStyle.Dash
         constantLine5.LineStyle.Thickness = 1
 #End Region
@@ -592,7 +592,7 @@ Public Class YBOCS
     Private Sub btnCopy_Click(sender As Object, e As EventArgs) Handles btnCopy.Click
         Dim jpegStream As New System.IO.MemoryStream()
         Try
-            Me.ChartControl1.ExportToImage(jpegStream, Drawing.Imaging.ImageFormat.Png)
+            Me.ChartControl1.ExportToImage(jpegStream, System.Drawing.Imaging.ImageFormat.Png)
 
             ' The export leaves the position at the end of the stream, so it is rewound before
             ' Bitmap reads the image. The format is PNG despite the variable name.
