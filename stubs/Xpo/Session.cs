@@ -402,6 +402,7 @@ namespace DevExpress.Xpo
         }
 
         public bool IsNewObject(object theObject) { var pb = theObject as PersistentBase; return pb != null && newObjects.Contains(pb); }
+        public bool IsObjectToDelete(object theObject) { var pb = theObject as PersistentBase; return pb != null && toDelete.Contains(pb); }
         public ICollection GetObjectsToSave() { return toSave.Where(o => !o.IsDeleted).ToList(); }
 
         public void Save(object theObject)
@@ -464,6 +465,9 @@ namespace DevExpress.Xpo
             }
             newObjects.Clear();
         }
+
+        /// <summary>Forgets the loaded objects, so that the next reads build them afresh from the database.</summary>
+        public void DropIdentityMap() { identityMap.Clear(); }
 
         public void ReloadChangedObjects()
         {
