@@ -1,0 +1,142 @@
+Imports vellaLix.Data
+
+''' <summary>
+''' Lumbar spine and pelvis test panel: left/right plus/minus findings, kept in one consultation
+''' field as a semicolon-separated list, left then right for each test.
+''' </summary>
+Public Class LSpinePelvis
+    Implements IPracticeControl
+
+    Private hostLayout As DevExpress.XtraLayout.LayoutControl
+    Private _consultationRow As vellaLix.Data.Consultation
+    Private _consultationFields() As String
+    Private _clientName As String
+    Private _appointmentDate As Date
+    ''' <summary>The first and last row kept in each consultation field.</summary>
+    Private ReadOnly _fieldRows(,) As Integer = {{1, 10}}
+
+    Sub New()
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+
+    Sub New(ByVal Title As String, ByVal LayoutItemName As String, ByVal ConsultationField As String)
+        InitializeComponent()
+        Me.LayoutItemName = LayoutItemName
+        _consultationFields = New String() {ConsultationField}
+        Me.Title = Title
+    End Sub
+
+    ''' <summary>
+    ''' The (first) consultation field the panel keeps its findings in.
+    ''' </summary>
+    Public Property ConsultationField As String Implements IPracticeControl.ConsultationField
+        Get
+            If IsNothing(_consultationFields) Then Return Nothing
+            Return _consultationFields(0)
+        End Get
+        Set(value As String)
+            If IsNothing(_consultationFields) Then _consultationFields = New String() {value} Else _consultationFields(0) = value
+        End Set
+    End Property
+
+    Public Property LayoutItemName As String Implements IPracticeControl.LayoutItemName
+
+    Public Property Title As String Implements IPracticeControl.Title
+        Get
+            Return LabelControl1.Text
+        End Get
+        Set(value As String)
+            LabelControl1.Text = value
+        End Set
+    End Property
+
+    Public Sub LoadControl(ByVal ClientLayoutControl As DevExpress.XtraLayout.LayoutControl, ByRef uOW As vellaLix.Data.UOWBPA) Implements IPracticeControl.LoadControl
+        hostLayout = ClientLayoutControl
+        ' The host's own items for the fields this panel fills are kept out of its customization form.
+        For Each field In _consultationFields
+            If Not IsNothing(hostLayout.Items.FindByName(field)) Then hostLayout.Items.FindByName(field).ShowInCustomizationForm = False
+        Next
+
+        Dim LI As New DevExpress.XtraLayout.LayoutControlItem
+        LI.Name = LayoutItemName
+        hostLayout.HiddenItems.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {LI})
+        LI.Control = Me
+        LI.Text = LayoutItemName
+        LI.TextVisible = False
+        LI.CustomizationFormText = LayoutItemName
+    End Sub
+
+    Public Sub LoadClient(ByRef ClientHistoryRow As vellaLix.Data.ClientHistory) Implements IPracticeControl.LoadClient
+    End Sub
+
+    Public Sub LoadClient(ByRef ClientHistoryRow As ClientHistory, ByRef Client As Client) Implements IPracticeControl.LoadClient
+    End Sub
+
+    ''' <summary>
+    ''' Shows the findings kept in the consultation: each row's values, each followed by a semicolon, rows
+    ''' in order. No row or an empty field clears every row.
+    ''' </summary>
+    Public Sub LoadConsultation(ByRef ConsultationRow As vellaLix.Data.Consultation, ByRef ClientName As String) Implements IPracticeControl.LoadConsultation
+        _consultationRow = ConsultationRow
+        _clientName = ClientName
+        If Not IsNothing(ConsultationRow) Then _appointmentDate = Utils.GetAppointmentDate(ConsultationRow.AppointmentGUID)
+
+        ' Handlers are off while the rows are filled, so filling writes nothing back.
+        RemoveHandlers()
+        For f = 0 To _fieldRows.GetUpperBound(0)
+            Dim stored As Object = Nothing
+            If Not IsNothing(ConsultationRow) Then stored = _consultationRow.GetMemberValue(_consultationFields(f))
+            Dim values() As String = If(IsNothing(stored), New String() {}, stored.ToString().Split(New Char() {";"c}))
+            For row = _fieldRows(f, 0) To _fieldRows(f, 1)
+                Dim first As Integer = (row - _fieldRows(f, 0)) * 2
+                If values.Length < first + 2 Then
+                    CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus).LeftValue = 0
+                    CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus).RightValue = 0
+                Else
+                    Dim parts() As String = New String() {values(first + 0), values(first + 1)}
+                    CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus).LeftValue = If(parts(0) = String.Empty, 0, CInt(parts(0)))
+                    CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus).RightValue = If(parts(1) = String.Empty, 0, CInt(parts(1)))
+                End If
+            Next
+        Next
+        AddHandlers()
+    End Sub
+
+    Private Sub RemoveHandlers()
+        For row = 1 To 10
+            RemoveHandler CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus).EditValueChanged, AddressOf Row_EditValueChanged
+        Next
+    End Sub
+
+    Private Sub AddHandlers()
+        For row = 1 To 10
+            AddHandler CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus).EditValueChanged, AddressOf Row_EditValueChanged
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds each field from its rows on any change; a field whose rows are all empty is
+    ''' cleared. A row must already be loaded by LoadConsultation.
+    ''' </summary>
+    Private Sub Row_EditValueChanged()
+        If IsNothing(_consultationRow) Then Exit Sub
+        For f = 0 To _fieldRows.GetUpperBound(0)
+            Dim findings As New System.Text.StringBuilder
+            Dim anySet As Boolean = False
+            For row = _fieldRows(f, 0) To _fieldRows(f, 1)
+                Dim ctl = CType(LayoutControl1.Controls("CtlDoublePlusMinus" & row), ctlDoublePlusMinus)
+                If ctl.LeftValue <> 0 Then anySet = True
+                findings.Append(ctl.LeftValue.ToString)
+                findings.Append(";")
+                If ctl.RightValue <> 0 Then anySet = True
+                findings.Append(ctl.RightValue.ToString)
+                findings.Append(";")
+            Next
+            _consultationRow.SetMemberValue(_consultationFields(f), If(anySet, findings.ToString, Nothing))
+        Next
+    End Sub
+
+    Public Sub Save() Implements IPracticeControl.Save
+    End Sub
+End Class
