@@ -23,7 +23,7 @@ Partial Public Class ClientView
 
     Dim consultationLoaded As Boolean = False
     Private _debugStartup As Boolean = False
-    Dim SpellCheckerOptionsRegLocation As String = CalteBex.Config.RegistryBase_User & "\SpellCheckOptions"
+    Shared SpellCheckerOptionsRegLocation As String = CalteBex.Config.RegistryBase_User & "\SpellCheckOptions"
 #End Region
 
 
