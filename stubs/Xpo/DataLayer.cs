@@ -208,6 +208,13 @@ namespace DevExpress.Xpo
     public static class XpoDefault
     {
         public static IDataLayer DataLayer { get; set; }
+        static Session session;
+        /// <summary>The session that objects made without one use (Session.DefaultSession).</summary>
+        public static Session Session
+        {
+            get { return session ?? (session = new Session()); }
+            set { session = value; }
+        }
         public static bool TrackPropertiesModifications { get; set; }
         public static OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
 

@@ -16,7 +16,6 @@ namespace DevExpress.Xpo
 {
     public class Session : Component
     {
-        static Session defaultSession;
         [ThreadStatic] static bool constructingForLoad;
 
         readonly Dictionary<Tuple<Type, object>, PersistentBase> identityMap = new Dictionary<Tuple<Type, object>, PersistentBase>();
@@ -29,10 +28,7 @@ namespace DevExpress.Xpo
         public Session(IContainer container) : this((IDataLayer)null) { if (container != null) container.Add(this); }
         public Session(IDataLayer layer, params IDisposable[] disposeOnDisconnect) { dataLayer = layer; }
 
-        public static Session DefaultSession
-        {
-            get { return defaultSession ?? (defaultSession = new Session()); }
-        }
+        public static Session DefaultSession { get { return XpoDefault.Session; } }
 
         public static bool GlobalSuppressExceptionOnReferredObjectAbsentInDataStore { get; set; }
 
