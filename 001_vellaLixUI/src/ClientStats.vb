@@ -131,7 +131,7 @@ Namespace vellaLix.UI
             End Set
         End Property
 
-        Public ReadOnly Property filtervalue() As Integer Implements IReport.filtervalue
+        Public ReadOnly Property filtervalue() As Integer Implements IClientStats.filtervalue
             Get
                 ' Holds 1, 3, 6 or 12 months, or 0 for all history, from the radio group items.
                 Return CInt(rgrpLastApptDate.EditValue)
@@ -146,7 +146,7 @@ Namespace vellaLix.UI
 
 #End Region
 
-        Public ReadOnly Property filtertype() As String Implements IReport.filtertype
+        Public ReadOnly Property filtertype() As String Implements IClientStats.filtertype
             Get
                 Return CStr(cboFilter.EditValue)
             End Get

@@ -14,7 +14,7 @@ using DevExpress.Xpo.Metadata;
 
 namespace DevExpress.Xpo
 {
-    public class Session : Component
+    public partial class Session : Component
     {
         [ThreadStatic] static bool constructingForLoad;
 

@@ -303,7 +303,7 @@ namespace DevExpress.Xpo
     }
 
     /// <summary>Rows of a SelectedData result shown as records with named properties.</summary>
-    public class XPDataView : RecordList
+    public partial class XPDataView : RecordList
     {
         readonly List<DataViewRecord> records = new List<DataViewRecord>();
 
