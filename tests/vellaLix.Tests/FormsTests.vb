@@ -1,0 +1,81 @@
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' The missing 001 forms of issue 21 (first half). Out of the build until 001 compiles
+' (vellaLix.Tests.vbproj).
+Public Class FormsTests
+
+    ' Behind the licence check, as MyApplication_Startup leaves the program after login; the user
+    ' may see all clients.
+    Private Shared Sub LogIn(dbName As String)
+        TestDatabase.CreateDatabase(dbName)
+        TestDatabase.CreateFirstUser()
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Global.My.MyApplication.CurrentUser = uow.GetObjectByKey(Of Users)(1)
+            Global.My.MyApplication.CurrentUserRole = uow.GetObjectByKey(Of Role)(Global.My.MyApplication.CurrentUser.RoleID)
+            Global.My.MyApplication.MPS = New MPPresenter.MPSettings()
+            Dim seeAll As New Permissions(uow) With {.ID = PermissionsManager.Permissions.CanSeeAllClients, .PermissionName = "CanSeeAllClients"}
+            Dim granted As New RolePermissions(uow) With {.Role = Global.My.MyApplication.CurrentUserRole, .Permissions = seeAll, .Permitted = True}
+            uow.CommitChanges()
+        End Using
+        PermissionsManager.CurrentUser = Global.My.MyApplication.CurrentUser
+    End Sub
+
+    <Fact>
+    Public Sub ClientSearchFindsAClientByLastNameAndOpensIt()
+        LogIn("vellaLixTestFormsSearch")
+        Dim clientGUID As Guid
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim c As New Client(uow) With {.FirstName = "Ava", .LastName = "Lindqvist", .ClientEntryTypeID = CEntryType.CurrentClient}
+            Dim other As New Client(uow) With {.FirstName = "Ben", .LastName = "Lind", .ClientEntryTypeID = CEntryType.CurrentClient}
+            uow.CommitChanges()
+            clientGUID = c.ClientGUID
+        End Using
+
+        Using main As New MainForm, search As New ClientSearch
+            main.Show()
+            search.Show()
+            Dim control = DirectCast(search.Controls.Find("ClientSearchControlNew1", True).Single(), ClientSearchControlNew)
+            control.RadioGroupSelectedIndex = MPPresenter.ClientSearchPresenterNew.SearchByOption.NAME
+            control.Controls.Find("teSearch", True).Single().Text = "Lindqvist"
+            control.SearchClient()
+            Assert.Equal(1, control.ResultGridView.RowCount)
+            Dim found = CType(control.ResultGridView.GetRowCellValue(0, "ClientGUID"), Guid)
+            Assert.Equal(clientGUID, found)
+
+            ClientSearchControlNew.GoToClient(found, search)
+            Dim clientForm = System.Windows.Forms.Application.OpenForms("ClientForm")
+            Dim view = DirectCast(clientForm.Controls.Find("ClientView1", True).Single(), ClientView)
+            Assert.Equal(clientGUID, view.ClientGUID)
+            Assert.False(search.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AppointmentSummaryCountsEachPractitionersAppointmentsInTheRange()
+        LogIn("vellaLixTestFormsApptSummary")
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim day = New Date(2026, 3, 10)
+            For Each a In {New With {.User = 1, .On = day, .Cancelled = False, .Arrived = True},
+                           New With {.User = 1, .On = day.AddDays(5), .Cancelled = True, .Arrived = False},
+                           New With {.User = 1, .On = day.AddDays(40), .Cancelled = False, .Arrived = True},
+                           New With {.User = 2, .On = day.AddDays(1), .Cancelled = False, .Arrived = False}}
+                Dim appt As New Appointments(uow) With {.PractitionerID = a.User, .AppointmentDate = a.On, .AppointmentStartTime = a.On.AddHours(9),
+                                                        .AppointmentEndTime = a.On.AddHours(10), .AppointmentCancelled = a.Cancelled, .AppointmentArrived = a.Arrived}
+            Next
+            uow.CommitChanges()
+        End Using
+
+        Using report As New AppointmentSummaryReport
+            report.StartDate = New Date(2026, 3, 1)
+            report.EndDate = New Date(2026, 3, 31)
+            Dim rows = report.GetSummary().Rows.Cast(Of DataRow).ToDictionary(Function(r) CInt(r("PractitionerID")))
+            Assert.Equal(2, rows.Count)
+            Assert.Equal("Default User", rows(1)("Practitioner"))
+            Assert.Equal({2, 1, 1}, {CInt(rows(1)("Appointments")), CInt(rows(1)("Attended")), CInt(rows(1)("Cancelled"))})
+            Assert.Equal({1, 0, 0}, {CInt(rows(2)("Appointments")), CInt(rows(2)("Attended")), CInt(rows(2)("Cancelled"))})
+        End Using
+    End Sub
+
+End Class
