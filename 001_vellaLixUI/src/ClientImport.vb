@@ -73,11 +73,12 @@ Public Class ClientImport
 
     ''' <summary>
     ''' Imports the rows; returns the problems of the rows left out. postcodes is True when a
-    ''' suburb/postcode pair was not found.
+    ''' suburb/postcode pair was not found; imported is the number of clients made.
     ''' </summary>
-    Public Shared Function ImportClients(rows As DataTable, ByRef postcodes As Boolean) As List(Of GridErrors)
+    Public Shared Function ImportClients(rows As DataTable, ByRef postcodes As Boolean, ByRef imported As Integer) As List(Of GridErrors)
         Dim errs As New List(Of GridErrors)
         postcodes = False
+        imported = 0
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             For Each row As DataRow In rows.Rows
                 Dim name As String = (Value(row, "FirstName") & " " & Value(row, "LastName")).Trim
@@ -103,6 +104,7 @@ Public Class ClientImport
                 End If
 
                 Dim c As New Client(uow)
+                imported += 1
                 c.FirstName = Value(row, "FirstName")
                 c.LastName = Value(row, "LastName")
                 c.DateOfBirth = dob
@@ -149,17 +151,17 @@ Public Class ClientImport
 
     Private Sub btnImport_Click(sender As Object, e As EventArgs) Handles btnImport.Click
         Dim postcodes As Boolean
+        Dim imported As Integer
         Dim errs As List(Of GridErrors)
         Try
             MainForm.ShowNewWaitDialog("Importing clients...")
-            errs = ImportClients(_rows, postcodes)
+            errs = ImportClients(_rows, postcodes, imported)
         Catch ex As Exception
             XtraMessageBox.Show("Error importing clients." & vbNewLine & ex.Message, "Client Import", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         Finally
             MainForm.HideNewWaitDialog()
         End Try
-        Dim imported As Integer = _rows.Rows.Count - errs.Select(Function(x) x.ClientName).Distinct.Count
         XtraMessageBox.Show(String.Format("{0} client(s) imported, {1} problem(s) found.", imported, errs.Count), "Client Import", MessageBoxButtons.OK, MessageBoxIcon.Information)
         btnImport.Enabled = False
         If errs.Count > 0 Then

@@ -9,7 +9,7 @@ Public Class ClientViewMemoEdit
     ''' <summary>
     ''' True while the memo may not be edited.
     ''' </summary>
-    Public Property [ReadOnly] As Boolean
+    Public Shadows Property [ReadOnly] As Boolean
         Get
             Return Me.Properties.ReadOnly
         End Get
