@@ -421,7 +421,7 @@ Namespace vellaLix.UI
 
 #Region "Appointment Lookup Collections"
 
-        Public Property LocationList As XPCollection(Of Locations) Implements IAppointmentBook.LocationList
+        Public Property LocationList As XPCollection(Of Data.Locations) Implements IAppointmentBook.LocationList
             Get
                 ' Loaded lazily from MainForm on first read. The setter never consults MainForm.
                 If IsNothing(_locationList) Then
@@ -430,7 +430,7 @@ Namespace vellaLix.UI
                 End If
                 Return _locationList
             End Get
-            Set(value As XPCollection(Of Locations))
+            Set(value As XPCollection(Of Data.Locations))
                 ' The value must not be Nothing, because Count is read below. Items are cleared
                 ' first, so setting the list again rebuilds the dropdown without duplicates.
                 _locationList = value

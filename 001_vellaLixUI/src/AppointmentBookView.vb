@@ -368,7 +368,7 @@ Partial Public Class AppointmentBookView
 
     Private _SuspendNotesUpdate As Boolean
 
-    Private _locationList As XPCollection(Of Locations)
+    Private _locationList As XPCollection(Of Data.Locations)
 
     Private _statusList As XPCollection(Of Data.AppointmentStatus)
 

@@ -87,7 +87,7 @@ Public Class FutureAppointmentsView
     Function GetPractitioners() As XPCollection(Of Users)
         Return New XPCollection(Of Users)(_session)
     End Function
-    Function GetLocations() As XPCollection(Of Locations)
+    Function GetLocations() As XPCollection(Of Data.Locations)
         Return New XPCollection(Of Locations)(_session)
     End Function
 

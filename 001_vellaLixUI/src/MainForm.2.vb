@@ -130,7 +130,7 @@ Namespace vellaLix.UI
         ''' </summary>
         ''' <param name="Message">Vwrsion details</param>
         ''' <remarks></remarks>
-        Sub VersionNumber(ByVal Message As String) Implements ITyro.Version
+        Sub VersionNumber(ByVal Message As String) Implements ITyro.VersionNumber
             XtraMessageBox.Show(Message, "Tyro EFT Version Details", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Sub
 

@@ -269,8 +269,8 @@ Public Class Options_Invoices
     ''' (7, "South") in ddLocation. The statement drop-down gets the collection itself, with no -1
     ''' row, so its empty state reads "No location selected".
     ''' </summary>
-    Public WriteOnly Property Locations() As XPCollection(Of Locations) Implements IOptions_Invoices.Locations
-        Set(ByVal value As XPCollection(Of Locations))
+    Public WriteOnly Property Locations() As XPCollection(Of Data.Locations) Implements IOptions_Invoices.Locations
+        Set(ByVal value As XPCollection(Of Data.Locations))
             Dim dt As New DataTable
             Dim id As New DataColumn("ID", Type.GetType("System.Int32"))
             Dim val As New DataColumn("Value", Type.GetType("System.String"))

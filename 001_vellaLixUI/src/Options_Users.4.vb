@@ -550,8 +550,8 @@ Partial Public Class Options_Users
         End Set
     End Property
 
-    Public WriteOnly Property LocationsList() As DevExpress.Xpo.XPCollection(Of Locations) Implements IUsers.LocationsList
-        Set(ByVal value As DevExpress.Xpo.XPCollection(Of Locations))
+    Public WriteOnly Property LocationsList() As DevExpress.Xpo.XPCollection(Of Data.Locations) Implements IUsers.LocationsList
+        Set(ByVal value As DevExpress.Xpo.XPCollection(Of Data.Locations))
             With Me.LocationLookupEdit
                 .DataSource = value
                 .DisplayMember = "Location"

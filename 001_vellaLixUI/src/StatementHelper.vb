@@ -13,7 +13,7 @@ Public Class StatementHelper
     Private _clientAddressDS As DataTable
     Private _client As Client
     Private _data As DataTable
-    Private _location As Locations
+    Private _location As Data.Locations
     Private _uowLocations As New UOWBPA(DevExpress.Xpo.XpoDefault.DataLayer)
     Private _practitionerID As Integer
     Private _uowClient As New UOWBPA(DevExpress.Xpo.XpoDefault.DataLayer)
