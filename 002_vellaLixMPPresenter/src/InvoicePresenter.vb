@@ -18,6 +18,8 @@ Public Class InvoicePresenter
     Private _view As IInvoice
     Private _uOW As UnitOfWork
     Private _itemGUID As Guid
+    Private _itemList As XPCollection(Of Items)
+    Private _appointmentGUID As Guid
 
     Public Sub New(ByVal view As IInvoice)
         _view = view
@@ -33,7 +35,8 @@ Public Class InvoicePresenter
     End Sub
 
     Private Sub Init()
-        _view.ItemList = New XPCollection(Of Items)(_uOW, New BinaryOperator("ItemInactive", False), New SortProperty("ItemCode", DevExpress.Xpo.DB.SortingDirection.Ascending))
+        _itemList = New XPCollection(Of Items)(_uOW, New BinaryOperator("ItemInactive", False), New SortProperty("ItemCode", DevExpress.Xpo.DB.SortingDirection.Ascending))
+        _view.ItemList = _itemList
         _view.UserList = New XPCollection(Of Users)(_uOW, Nothing, New SortProperty("UserFirstLastName", DevExpress.Xpo.DB.SortingDirection.Ascending))
         _view.InvoiceStatuses = New XPCollection(Of Data.InvoiceStatus)(_uOW, Nothing, New SortProperty("InvoiceStatusID", DevExpress.Xpo.DB.SortingDirection.Ascending))
     End Sub
@@ -53,6 +56,27 @@ Public Class InvoicePresenter
         End Get
         Set(value As Guid)
             _itemGUID = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The items that can be invoiced (not inactive), by code.
+    ''' </summary>
+    Public ReadOnly Property ItemList As XPCollection(Of Items)
+        Get
+            Return _itemList
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The appointment a quote is being linked to (QuoteAppointmentSelector).
+    ''' </summary>
+    Public Property AppointmentGUID As Guid
+        Get
+            Return _appointmentGUID
+        End Get
+        Set(value As Guid)
+            _appointmentGUID = value
         End Set
     End Property
 
@@ -193,6 +217,21 @@ Public Class InvoicePresenter
         gl.GLID = NextTransactionID(_uOW, TransactionType.Invoice, gl.GLLocationID)
         gl.InvoiceStatus = ApplicationEnums.InvoiceStatus.Draft
         gl.GLTransactionDateTime = Now
+        SaveInvoice()
+    End Sub
+
+    ''' <summary>
+    ''' Links the appointment to the quote's line for the appointment's item (with none, to its first
+    ''' line not linked yet) and saves.
+    ''' </summary>
+    Public Sub LinkToAppointment(ByVal appointmentGUID As Guid)
+        Dim appt As Appointments = _uOW.GetObjectByKey(Of Appointments)(appointmentGUID)
+        If appt Is Nothing OrElse _view.Invoice Is Nothing Then Exit Sub
+        Dim itemGUID As Guid = If(appt.AppointmentItemGUID Is Nothing, Guid.Empty, appt.AppointmentItemGUID.ItemGUID)
+        Dim unlinked As List(Of InvoicesItems) = _view.Invoice.InvoicesItems.Where(Function(i) i.Appointment Is Nothing).ToList()
+        Dim line As InvoicesItems = unlinked.FirstOrDefault(Function(i) i.ItemGUID = itemGUID)
+        If line Is Nothing Then line = unlinked.FirstOrDefault()
+        If line IsNot Nothing Then line.Appointment = appt
         SaveInvoice()
     End Sub
 
@@ -391,8 +430,16 @@ Public Class InvoicePresenter
         If payDetails Is Nothing OrElse _view.Invoice Is Nothing Then Return -1
         Dim pay As GeneralLedger = PayInvoice(_view.Invoice, payDetails.Amount, payDetails.Method, payDetails.LocationID, payDetails.PractitionerID, CInt(clientEntryTypeID))
         If pay Is Nothing Then Return -1
+        ' The dialog's own record carries the health fund, the Tyro transaction and the cheque
+        ' number; the payment made here takes them over and stands in its place.
+        Dim dialogRecord As GeneralLedger = payDetails.GLRecord
+        If dialogRecord IsNot Nothing Then
+            If dialogRecord.HealthFund IsNot Nothing Then pay.HealthFund = _uOW.GetObjectByKey(Of HealthFund)(dialogRecord.HealthFund.HealthFundGUID)
+            pay.GLTyroTransactionID = dialogRecord.GLTyroTransactionID
+            pay.ChequeNumber = dialogRecord.ChequeNumber
+        End If
+        If payDetails.ProcessedBy <> 0 Then pay.GLEntryCreatedBy = payDetails.ProcessedBy
         payDetails.GLRecord = pay
-        payDetails.Invoice = _view.Invoice
         Return pay.GLID
     End Function
 
