@@ -127,7 +127,6 @@ namespace DevExpress.Xpo
         protected XPBaseCollection() { sorting.Changed += SortingChanged; LoadingEnabled = true; BindingBehavior = CollectionBindingBehavior.AllowNew | CollectionBindingBehavior.AllowRemove; }
 
         public event ListChangedEventHandler ListChanged;
-        public event EventHandler<XPCollectionChangedEventArgs> CollectionChanged;
 
         public Session Session
         {
@@ -165,7 +164,6 @@ namespace DevExpress.Xpo
         }
         void SortingChanged(object sender, EventArgs e) { Unload(); }
         public int TopReturnedObjects { get; set; }
-        public int SkipReturnedObjects { get; set; }
         public bool LoadingEnabled { get; set; }
         public bool DeleteObjectOnRemove { get; set; }
         public bool SelectDeleted { get; set; }
@@ -220,9 +218,8 @@ namespace DevExpress.Xpo
                 found = ev.Sort(found, sorting);
             }
             else
-                found = Session.GetObjects(classInfo, criteria, sorting, SkipReturnedObjects > 0 ? 0 : TopReturnedObjects, SelectDeleted, false).Cast<object>();
+                found = Session.GetObjects(classInfo, criteria, sorting, TopReturnedObjects, SelectDeleted, false).Cast<object>();
             if (!ReferenceEquals(filter, null)) found = found.Where(o => ev.Fit(o, filter));
-            if (SkipReturnedObjects > 0) found = found.Skip(SkipReturnedObjects);
             if (TopReturnedObjects > 0) found = found.Take(TopReturnedObjects);
             items.AddRange(found.Where(o => !(o is PersistentBase) || !((PersistentBase)o).IsDeleted));
         }
@@ -234,7 +231,6 @@ namespace DevExpress.Xpo
             if (!loaded || items.Contains(obj)) return;
             items.Add(obj);
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemAdded, items.Count - 1));
-            CollectionChanged?.Invoke(this, new XPCollectionChangedEventArgs(XPCollectionChangedType.AfterAdd, obj));
         }
 
         internal void BaseRemoveFromList(object obj)
@@ -244,7 +240,13 @@ namespace DevExpress.Xpo
             if (i < 0) return;
             items.RemoveAt(i);
             OnListChanged(new ListChangedEventArgs(ListChangedType.ItemDeleted, i));
-            CollectionChanged?.Invoke(this, new XPCollectionChangedEventArgs(XPCollectionChangedType.AfterRemove, obj));
+        }
+
+        internal void BaseItemChanged(object obj)
+        {
+            if (!loaded) return;
+            int i = items.IndexOf(obj);
+            if (i >= 0) OnListChanged(new ListChangedEventArgs(ListChangedType.ItemChanged, i));
         }
 
         protected virtual void OnListChanged(ListChangedEventArgs e) { ListChanged?.Invoke(this, e); }
@@ -293,7 +295,8 @@ namespace DevExpress.Xpo
 
         int IList.Add(object value) { return BaseAdd(value); }
         void IList.Remove(object value) { BaseRemove(value); }
-        void IList.RemoveAt(int index) { BaseRemove(Items[index]); }
+        // Mono's CurrencyManager cancels a row added through the binding by removing it (it never calls CancelNew).
+        void IList.RemoveAt(int index) { if (pendingNew != null && ReferenceEquals(Items[index], pendingNew)) CancelNew(index); else BaseRemove(Items[index]); }
         void IList.Insert(int index, object value) { BaseAdd(value); }
         void IList.Clear() { foreach (var o in Items.ToList()) BaseRemove(o); }
         bool IList.IsReadOnly { get { return false; } }
@@ -376,26 +379,13 @@ namespace DevExpress.Xpo
         }
     }
 
-    public enum XPCollectionChangedType { BeforeAdd, AfterAdd, BeforeRemove, AfterRemove }
-
-    public class XPCollectionChangedEventArgs : EventArgs
-    {
-        public XPCollectionChangedEventArgs(XPCollectionChangedType type, object changedObject) { CollectionChangedType = type; ChangedObject = changedObject; }
-        public XPCollectionChangedType CollectionChangedType { get; private set; }
-        public object ChangedObject { get; private set; }
-    }
-
     public class XPCollection : XPBaseCollection
     {
         public XPCollection() { }
         public XPCollection(IContainer container) { if (container != null) container.Add(this); }
         public XPCollection(Session session, Type objType) { Session = session; ObjectType = objType; }
-        public XPCollection(Session session, Type objType, bool loadingEnabled) : this(session, objType) { LoadingEnabled = loadingEnabled; }
         public XPCollection(Session session, Type objType, CriteriaOperator theCriteria, params SortProperty[] sortProperties)
             : this(session, objType) { Criteria = theCriteria; Sorting = new SortingCollection(sortProperties ?? new SortProperty[0]); }
-        public XPCollection(Session session, XPClassInfo objInfo, CriteriaOperator theCriteria, params SortProperty[] sortProperties)
-            : this(session, objInfo.ClassType, theCriteria, sortProperties) { }
-        public XPCollection(Type objType) : this(Session.DefaultSession, objType) { }
         internal XPCollection(Session session, PersistentBase owner, XPMemberInfo member)
         {
             Session = session; SetClassInfo(XPClassInfo.Get(member.CollectionElementType)); this.owner = owner; ownerMember = member;
@@ -408,20 +398,11 @@ namespace DevExpress.Xpo
 
     public class XPCollection<T> : XPBaseCollection, IList<T>
     {
-        public XPCollection() { ObjectType = typeof(T); }
         public XPCollection(Session session) { Session = session; ObjectType = typeof(T); }
-        public XPCollection(Session session, bool loadingEnabled) : this(session) { LoadingEnabled = loadingEnabled; }
         public XPCollection(Session session, CriteriaOperator theCriteria, params SortProperty[] sortProperties) : this(session)
         {
             Criteria = theCriteria; Sorting = new SortingCollection(sortProperties ?? new SortProperty[0]);
         }
-        public XPCollection(Session session, IEnumerable<T> originalCollection) : this(session, false)
-        {
-            LoadingEnabled = true;
-            Load();
-            foreach (var o in originalCollection) BaseAddToList(o);
-        }
-        public XPCollection(CriteriaOperator theCriteria, params SortProperty[] sortProperties) : this(Session.DefaultSession, theCriteria, sortProperties) { }
         internal XPCollection(Session session, PersistentBase owner, XPMemberInfo member)
         {
             Session = session; SetClassInfo(XPClassInfo.Get(member.CollectionElementType ?? typeof(T))); this.owner = owner; ownerMember = member;

@@ -13,7 +13,6 @@ namespace DevExpress.Xpo
 {
     public enum OptimisticLockingReadBehavior { Default, Ignore, ReloadObject, Mixed, ThrowException, MergeCollisionIgnore }
     public enum LockingOption { None, Optimistic }
-    public enum PersistentCriteriaEvaluationBehavior { BeforeTransaction, InTransaction }
 
     public interface IDataLayer : IDisposable
     {
@@ -170,7 +169,6 @@ namespace DevExpress.Xpo
 
         internal static string SqlType(XPMemberInfo m)
         {
-            if (m.DbType != null) return m.DbType;
             var t = m.StorageType;
             if (t.IsEnum) t = Enum.GetUnderlyingType(t);
             if (t == typeof(string))
@@ -200,7 +198,6 @@ namespace DevExpress.Xpo
             AutoCreateOption = autoCreateOption;
             Store = new DataStore(connectionString, autoCreateOption);
         }
-        public SimpleDataLayer(string connectionString) : this(connectionString, AutoCreateOption.SchemaOnly) { }
         public string ConnectionString { get; private set; }
         public AutoCreateOption AutoCreateOption { get; private set; }
         public DataStore Store { get; private set; }
@@ -208,16 +205,9 @@ namespace DevExpress.Xpo
         public void Dispose() { }
     }
 
-    public class ThreadSafeDataLayer : SimpleDataLayer
-    {
-        public ThreadSafeDataLayer(string connectionString, AutoCreateOption autoCreateOption) : base(connectionString, autoCreateOption) { }
-    }
-
     public static class XpoDefault
     {
-        static Session session;
         public static IDataLayer DataLayer { get; set; }
-        public static string ConnectionString { get; set; }
         public static bool TrackPropertiesModifications { get; set; }
         public static OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
 
@@ -225,19 +215,6 @@ namespace DevExpress.Xpo
         {
             if (string.IsNullOrEmpty(connectionString)) throw new ArgumentException("connectionString");
             return new SimpleDataLayer(connectionString, autoCreateOption);
-        }
-
-        public static Session Session
-        {
-            get { return session ?? (session = new Session()); }
-            set { session = value; }
-        }
-
-        internal static IDataLayer GetOrCreateDataLayer()
-        {
-            if (DataLayer == null && !string.IsNullOrEmpty(ConnectionString))
-                DataLayer = GetDataLayer(ConnectionString, AutoCreateOption.SchemaOnly);
-            return DataLayer;
         }
     }
 }

@@ -18,14 +18,12 @@ namespace DevExpress.Xpo
     {
         static Session defaultSession;
         [ThreadStatic] static bool constructingForLoad;
-        [ThreadStatic] internal static PersistentBase ConstructedForLoad;
 
         readonly Dictionary<Tuple<Type, object>, PersistentBase> identityMap = new Dictionary<Tuple<Type, object>, PersistentBase>();
         readonly List<PersistentBase> toSave = new List<PersistentBase>();
         readonly List<PersistentBase> toDelete = new List<PersistentBase>();
         readonly HashSet<PersistentBase> newObjects = new HashSet<PersistentBase>();
         IDataLayer dataLayer;
-        int transactionLevel;
 
         public Session() : this((IDataLayer)null) { }
         public Session(IContainer container) : this((IDataLayer)null) { if (container != null) container.Add(this); }
@@ -40,14 +38,12 @@ namespace DevExpress.Xpo
 
         public IDataLayer DataLayer
         {
-            get { return dataLayer ?? XpoDefault.GetOrCreateDataLayer(); }
+            get { return dataLayer ?? XpoDefault.DataLayer; }
         }
 
-        public string ConnectionString { get; set; }
         public bool TrackPropertiesModifications { get; set; }
         public OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
         public LockingOption LockingOption { get; set; }
-        public bool IsConnected { get { return DataLayer != null; } }
         public bool? IsObjectModifiedOnNonPersistentPropertyChange { get; set; }
         public XPDictionary Dictionary { get { return dictionary; } }
         static readonly XPDictionary dictionary = new XPDictionary();
@@ -55,17 +51,10 @@ namespace DevExpress.Xpo
         /// <summary>True while the session holds changes not yet written (objects to save or delete).</summary>
         public bool TrackingChanges { get { return IsInTransaction && (toSave.Count > 0 || toDelete.Count > 0); } }
 
-        public void Connect()
-        {
-            if (dataLayer == null && !string.IsNullOrEmpty(ConnectionString))
-                dataLayer = XpoDefault.GetDataLayer(ConnectionString, AutoCreateOption.SchemaOnly);
-        }
-
         DataStore Store
         {
             get
             {
-                if (dataLayer == null && !string.IsNullOrEmpty(ConnectionString)) Connect();
                 var layer = DataLayer;
                 if (layer == null) throw new InvalidOperationException("The session has no data layer: set XpoDefault.DataLayer first.");
                 return layer.Store;
@@ -92,9 +81,7 @@ namespace DevExpress.Xpo
             constructingForLoad = true;
             try
             {
-                ConstructedForLoad = null;
-                var obj = (PersistentBase)Construct(ci.ClassType, this);
-                return obj;
+                return (PersistentBase)Construct(ci.ClassType, this);
             }
             finally { constructingForLoad = false; }
         }
@@ -109,8 +96,8 @@ namespace DevExpress.Xpo
             if (IsInTransaction && !obj.IsDeleted && obj.ClassInfo.IsPersistent && !toSave.Contains(obj)) toSave.Add(obj);
         }
 
-        protected virtual bool IsInTransaction { get { return transactionLevel > 0; } }
-        public bool InTransaction { get { return IsInTransaction; } }
+        /// <summary>A unit of work keeps its changes until CommitChanges; a plain session writes each Save and Delete at once.</summary>
+        protected virtual bool IsInTransaction { get { return false; } }
 
         // ---------- identity map ----------
 
@@ -162,7 +149,6 @@ namespace DevExpress.Xpo
 
         object FromStorage(XPMemberInfo m, object value)
         {
-            if (m.Converter != null) return m.Converter.ConvertFromStorageType(ConvertTo(value, m.Converter.StorageType));
             if (m.ReferenceType != null)
             {
                 if (value == null) return null;
@@ -177,7 +163,6 @@ namespace DevExpress.Xpo
 
         object ToStorage(XPMemberInfo m, object value)
         {
-            if (m.Converter != null) return m.Converter.ConvertToStorageType(value);
             if (value is PersistentBase) return ((PersistentBase)value).ClassInfo.GetId(value);
             if (value is Enum) return Convert.ToInt32(value);
             if (value is DateTime && (DateTime)value == DateTime.MinValue) return null;
@@ -220,7 +205,39 @@ namespace DevExpress.Xpo
             Store.EnsureTable(ci);
             string[] columns;
             var rows = Store.Select("SELECT * FROM [" + ci.TableName + "]" + where, parameters, out columns);
+            Prefetch(ci, columns, rows);
             return rows.Select(r => Materialize(ci, columns, r, reload)).ToList();
+        }
+
+        readonly HashSet<Tuple<Type, object>> fetching = new HashSet<Tuple<Type, object>>();
+
+        /// <summary>Loads the objects that the rows refer to with one query per class, rather than one per reference.</summary>
+        void Prefetch(XPClassInfo ci, string[] columns, List<object[]> rows)
+        {
+            if (rows.Count < 2) return;
+            foreach (var m in ci.PersistentProperties.Where(m => m.ReferenceType != null && m.ReferenceType.IsPersistent && m.ReferenceType.KeyProperty != null))
+            {
+                int i = Array.FindIndex(columns, c => string.Equals(c, m.MappingField, StringComparison.OrdinalIgnoreCase));
+                if (i < 0) continue;
+                var rci = m.ReferenceType;
+                var keys = new List<object>();
+                foreach (var row in rows)
+                {
+                    object k;
+                    try { k = NormalizeKey(rci, row[i]); } catch (Exception) { continue; }
+                    if (k == null || identityMap.ContainsKey(MapKey(rci, k)) || !fetching.Add(MapKey(rci, k))) continue;
+                    keys.Add(k);
+                }
+                try
+                {
+                    for (int start = 0; start < keys.Count; start += 200)
+                    {
+                        var chunk = keys.Skip(start).Take(200).ToList();
+                        LoadRows(rci, " WHERE [" + rci.KeyProperty.MappingField + "] IN (" + string.Join(", ", chunk.Select((k, n) => "@p" + n)) + ")", chunk);
+                    }
+                }
+                finally { foreach (var k in keys) fetching.Remove(MapKey(rci, k)); }
+            }
         }
 
         /// <summary>Turns the plain equalities of the criteria into a WHERE clause; the whole criteria is still evaluated on the objects.</summary>
@@ -243,7 +260,7 @@ namespace DevExpress.Xpo
                     var r = ci.FindMember(path[0]);
                     if (r != null && r.ReferenceType != null && r.ReferenceType.KeyProperty != null && r.ReferenceType.KeyProperty.Name == path[1]) m = r;
                 }
-                if (m == null || !m.IsPersistent || m.Converter != null) continue;
+                if (m == null || !m.IsPersistent) continue;
                 var st = m.StorageType;
                 if (!(st == typeof(int) || st == typeof(Guid) || st == typeof(long) || st == typeof(short) || st.IsEnum)) continue;
                 object v;
@@ -316,18 +333,6 @@ namespace DevExpress.Xpo
         public T FindObject<T>(CriteriaOperator criteria) { return (T)FindObject(XPClassInfo.Get(typeof(T)), criteria, false); }
         public T FindObject<T>(CriteriaOperator criteria, bool selectDeleted) { return (T)FindObject(XPClassInfo.Get(typeof(T)), criteria, selectDeleted); }
 
-        public object FindObject(PersistentCriteriaEvaluationBehavior behavior, Type type, CriteriaOperator criteria)
-        {
-            if (behavior == PersistentCriteriaEvaluationBehavior.InTransaction)
-            {
-                var ev = new ExpressionEvaluator(this);
-                var pending = newObjects.Where(o => type.IsInstanceOfType(o) && !o.IsDeleted && ev.Fit(o, criteria)).FirstOrDefault();
-                if (pending != null) return pending;
-            }
-            return FindObject(type, criteria);
-        }
-
-        public T FindObject<T>(PersistentCriteriaEvaluationBehavior behavior, CriteriaOperator criteria) { return (T)FindObject(behavior, typeof(T), criteria); }
 
         public object Evaluate(XPClassInfo classInfo, CriteriaOperator expression, CriteriaOperator criteria)
         {
@@ -379,14 +384,8 @@ namespace DevExpress.Xpo
         public object ExecuteScalar(string sql, QueryParameterCollection parameters) { return Store.ExecuteScalar(sql, parameters == null ? null : parameters.Cast<object>().ToList()); }
         public int ExecuteNonQuery(string sql) { return Store.ExecuteNonQuery(sql); }
         public int ExecuteNonQuery(string sql, QueryParameterCollection parameters) { return Store.ExecuteNonQuery(sql, parameters == null ? null : parameters.Cast<object>().ToList()); }
-        public int ExecuteNonQuery(string sql, string[] parameterNames, object[] parameterValues) { return Store.ExecuteNonQuery(sql, parameterValues, parameterNames.Select(n => n.StartsWith("@") ? n : "@" + n).ToArray()); }
         public SelectedData ExecuteQuery(string sql) { return Store.SelectData(sql, null); }
         public SelectedData ExecuteQuery(string sql, QueryParameterCollection parameters) { return Store.SelectData(sql, parameters == null ? null : parameters.Cast<object>().ToList()); }
-        public SelectedData ExecuteSproc(string sprocName, params OperandValue[] parameters)
-        {
-            var names = Enumerable.Range(0, parameters == null ? 0 : parameters.Length).Select(i => "@p" + i);
-            return Store.SelectData("EXEC " + sprocName + " " + string.Join(", ", names), parameters == null ? null : parameters.Cast<object>().ToList());
-        }
 
         // ---------- saving and deleting ----------
 
@@ -408,16 +407,24 @@ namespace DevExpress.Xpo
             }
         }
 
+        /// <summary>Tells the loaded collections that hold the object that it changed (grids redraw its row).</summary>
+        internal void NotifyItemChanged(PersistentBase obj)
+        {
+            foreach (var w in loadedCollections.ToList())
+            {
+                var c = w.Target as XPBaseCollection;
+                if (c != null) c.BaseItemChanged(obj);
+            }
+        }
+
         internal IEnumerable<object> PendingObjects(XPClassInfo ci)
         {
             return newObjects.Where(o => ci.ClassType.IsInstanceOfType(o) && !o.IsDeleted).Cast<object>().ToList();
         }
 
         public bool IsNewObject(object theObject) { var pb = theObject as PersistentBase; return pb != null && newObjects.Contains(pb); }
-        public bool IsObjectToSave(object theObject) { return theObject is PersistentBase && toSave.Contains((PersistentBase)theObject); }
-        public bool IsObjectToDelete(object theObject) { return theObject is PersistentBase && toDelete.Contains((PersistentBase)theObject); }
+        public bool IsObjectToDelete(object theObject) { var pb = theObject as PersistentBase; return pb != null && toDelete.Contains(pb); }
         public ICollection GetObjectsToSave() { return toSave.Where(o => !o.IsDeleted).ToList(); }
-        public ICollection GetObjectsToDelete() { return toDelete.ToList(); }
 
         public void Save(object theObject)
         {
@@ -458,19 +465,12 @@ namespace DevExpress.Xpo
             toSave.Remove(obj);
         }
 
-        public void BeginTransaction() { transactionLevel++; }
 
-        public void CommitTransaction()
-        {
-            Flush();
-            if (transactionLevel > 0) transactionLevel--;
-        }
 
-        public virtual void RollbackTransaction()
-        {
-            DropChanges();
-            if (transactionLevel > 0) transactionLevel--;
-        }
+        /// <summary>Writes the changes the session holds.</summary>
+        public void CommitTransaction() { Flush(); }
+
+        public void RollbackTransaction() { DropChanges(); }
 
         /// <summary>Forgets unsaved changes: changed objects are read again from the database, new ones are dropped.</summary>
         public void DropChanges()
@@ -487,12 +487,14 @@ namespace DevExpress.Xpo
             newObjects.Clear();
         }
 
+        /// <summary>Forgets the loaded objects, so that the next reads build them afresh from the database.</summary>
+        public void DropIdentityMap() { identityMap.Clear(); }
+
         public void ReloadChangedObjects()
         {
             foreach (var o in toSave.Where(o => !newObjects.Contains(o)).ToList()) Reload(o);
         }
 
-        public void DropIdentityMap() { identityMap.Clear(); }
 
         /// <summary>Writes the objects to save and deletes the objects to delete, in one database transaction.</summary>
         protected void Flush()
@@ -600,13 +602,5 @@ namespace DevExpress.Xpo
         protected override bool IsInTransaction { get { return true; } }
 
         public void CommitChanges() { Flush(); }
-
-        public override void RollbackTransaction() { DropChanges(); }
-    }
-
-    public class NestedUnitOfWork : UnitOfWork
-    {
-        public NestedUnitOfWork(Session parent) : base(parent.DataLayer) { Parent = parent; }
-        public Session Parent { get; private set; }
     }
 }

@@ -57,6 +57,8 @@ namespace DevExpress.XtraGrid
             DataError += (s, e) => { e.ThrowException = false; };
             ColumnHeaderMouseClick += OnGridColumnHeaderClick;
             ColumnWidthChanged += (s, e) => KeepUserLayout();
+            // A check box cell takes its new value at once, as the grid's check editor does.
+            CurrentCellDirtyStateChanged += (s, e) => { if (!_syncing && CurrentCell is DataGridViewCheckBoxCell && IsCurrentCellDirty) CommitEdit(DataGridViewDataErrorContexts.Commit); };
             ColumnDisplayIndexChanged += (s, e) => KeepUserLayout();
             CellPainting += (s, e) => { if (MainView is ColumnView v && e.ColumnIndex >= 0) v.CustomPaintCell(e, e.RowIndex < 0 ? InvalidRowHandle : HandleOfRow(e.RowIndex), ColumnOf(e.ColumnIndex)); };
         }
@@ -201,6 +203,7 @@ namespace DevExpress.XtraGrid
                     rows[r] = new DataGridViewRow();
                     rows[r].CreateCells(this, CellValues(view, DisplayHandles[r]));
                     if (DisplayHandles[r] == AutoFilterRowHandle) rows[r].DefaultCellStyle.BackColor = System.Drawing.Color.LightYellow;
+                    else if (DisplayHandles[r] == NewItemRowHandle && !view.IsAddingRow) rows[r].DefaultCellStyle.BackColor = System.Drawing.Color.WhiteSmoke;
                     else view.StyleRow(DisplayHandles[r], rows[r], Columns);
                 }
                 Rows.AddRange(rows);
@@ -292,7 +295,8 @@ namespace DevExpress.XtraGrid
             var view = MainView as ColumnView;
             if (_syncing || view == null || CurrentCell == null) return;
             view.FocusedColumn = ColumnOf(CurrentCell.ColumnIndex);
-            if (HandleOfRow(CurrentCell.RowIndex) == AutoFilterRowHandle) return;
+            var current = HandleOfRow(CurrentCell.RowIndex);
+            if (current == AutoFilterRowHandle || (current == NewItemRowHandle && !view.IsAddingRow)) return;
             view.FocusedRowHandle = HandleOfRow(CurrentCell.RowIndex);
         }
 
@@ -328,11 +332,18 @@ namespace DevExpress.XtraGrid
                 // A lookup cell shows the display member: the typed text is turned back into the row's value member.
                 var lookup = column.ColumnEdit as RepositoryItemLookUpEditBase;
                 if (lookup != null && lookup.DataSource != null && value is string text)
+                {
                     value = string.IsNullOrEmpty(text) ? null : lookup.GetKeyValueByDisplayText(text) ?? value;
+                    // A column that holds the looked-up object itself (a reference) takes the lookup's row.
+                    var row = value == null ? null : lookup.GetDataSourceRowByKeyValue(value);
+                    if (row != null && !(value is string) && column.ColumnType.IsInstanceOfType(row) && !column.ColumnType.IsInstanceOfType(value)) value = row;
+                }
+                // Typing into the empty new item row starts a new row.
+                if (handle == NewItemRowHandle && !view.IsAddingRow) view.AddNewRow();
                 view.SetRowCellValue(handle, column, value);
                 view.SetColumnError(column, null);
             }
-            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException)
+            catch (Exception ex) when (ex is FormatException || ex is InvalidCastException || ex is ArgumentException || ex is OverflowException || ex is NotSupportedException)
             {
                 // The typed text is no value of the column's type: the cell shows the old value again.
                 view.SetColumnError(column, "Invalid value: " + ex.Message);

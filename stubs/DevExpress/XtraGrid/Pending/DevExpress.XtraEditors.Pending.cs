@@ -1,6 +1,4 @@
 // Stand-in for DevExpress.XtraEditors types (owner: dx-forms), pending the owner's version; delete when it arrives.
-using System;
-
 namespace DevExpress.XtraEditors
 {
     public enum FindMode { Default, Always, FindClick }
