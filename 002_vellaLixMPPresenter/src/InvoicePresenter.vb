@@ -97,7 +97,9 @@ Public Class InvoicePresenter
     Public Shared Function NextTransactionID(ByVal uow As UnitOfWork, ByVal type As TransactionType, ByVal locationID As Integer) As Integer
         Dim perLocation As Boolean = InvoiceNumberingPerLocation
         Dim loc As Integer = If(perLocation, locationID, -1)
-        Dim nextID As GeneralLedgerNextID = uow.FindObject(Of GeneralLedgerNextID)(PersistentCriteriaEvaluationBehavior.InTransaction, CriteriaOperator.Parse("GLNextIDTransactionTypeID = ? And GLNextIDLocationID = ?", CInt(type), loc))
+        ' A row made earlier in this unit of work and not saved yet counts as well.
+        Dim nextID As GeneralLedgerNextID = uow.GetObjectsToSave().OfType(Of GeneralLedgerNextID)().FirstOrDefault(Function(n) n.GLNextIDTransactionTypeID = CInt(type) AndAlso n.GLNextIDLocationID = loc)
+        If nextID Is Nothing Then nextID = uow.FindObject(Of GeneralLedgerNextID)(CriteriaOperator.Parse("GLNextIDTransactionTypeID = ? And GLNextIDLocationID = ?", CInt(type), loc))
         Dim id As Integer
         If nextID Is Nothing Then
             Select Case type
