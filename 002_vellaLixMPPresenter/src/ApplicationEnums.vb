@@ -118,27 +118,30 @@ Public Module ApplicationEnums
         Consultation = 1
     End Enum
 
+    ' The numbers are those the invoice status dialog (InvoiceStatusView) and the statement's
+    ' SQL use: 1 draft, 3 awaiting payment, 4 paid, 5 void, 6 deleted.
     Public Enum InvoiceStatus
-        Draft = 0
-        Issued = 1
+        Draft = 1
+        Issued = 2
         Sent = Issued
-        Outstanding = 2
-        PartPaid = 3
-        Partial_Paid = PartPaid
+        Outstanding = 3
         Paid = 4
         Fully_Paid = Paid
-        OverPaid = 5
-        Void = 6
+        Void = 5
         Voided = Void
-        Write_off = 7
-        Quoted = 8
+        PartPaid = 7
+        Partial_Paid = PartPaid
+        OverPaid = 8
+        Write_off = 9
+        Quoted = 10
     End Enum
 
+    ' The numbers are those of vellaLix.Data.TransactionType, which GeneralLedger stores.
     Public Enum GLTransactionType
         None = 0
-        Invoice = 1
-        Payment = 2
-        Quote = 3
+        Payment = 1
+        Invoice = 2
+        Quote = 5
     End Enum
 
     Public Enum DocumentType
