@@ -28,7 +28,7 @@ Public Class PhoneTypesView
         InitializeComponent()
         ' This must follow InitializeComponent, which creates the GridView1 that MaintenanceGrid
         ' returns.
-        ShowFindPanelAndDisableFilters(Me.MaintenanceGrid)
+        vellaLix.UI.BaseMaintenance.ShowFindPanelAndDisableFilters(Me.MaintenanceGrid)
         presenter = New MPPresenter.PhoneTypesPresenter(Me)
         _baseMaintenance = BaseMaintenance
 

@@ -31,7 +31,7 @@ Public Class SnippetCategoryView
     Public Sub New(ByVal BaseMaintenance As IBaseMaintenance)
         MyBase.New()
         InitializeComponent()
-        ShowFindPanelAndDisableFilters(MaintenanceGrid)
+        vellaLix.UI.BaseMaintenance.ShowFindPanelAndDisableFilters(MaintenanceGrid)
         presenter = New SnippetCategoryPresenter(Me)
         _baseMaintenance = BaseMaintenance
         MaintenanceGridControl.EmbeddedNavigator.Buttons.Append.Hint = "Add"

@@ -15,7 +15,7 @@ Public Class TitlesView
 
         ' Add any initialization after the InitializeComponent() call.
 
-        ShowFindPanelAndDisableFilters(Me.MaintenanceGrid)
+        vellaLix.UI.BaseMaintenance.ShowFindPanelAndDisableFilters(Me.MaintenanceGrid)
 
         presenter = New MPPresenter.TitlesPresenter(Me)
 
