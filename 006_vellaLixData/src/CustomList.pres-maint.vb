@@ -2,7 +2,8 @@ Imports DevExpress.Xpo
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' The list's description, shown and edited in the custom lists grid and offered in the List column of the item and field grids.
+    ''' The list's description, shown and edited in the custom lists grid and offered in the List
+    ''' column of the item and field grids.
     ''' </summary>
     Partial Public Class CustomList
         Private fCustomListDescription As String

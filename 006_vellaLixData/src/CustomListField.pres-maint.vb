@@ -2,7 +2,8 @@ Imports DevExpress.Xpo
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' Whether the field takes several items of its list, and whether it is filled in per consultation, as the custom list fields grid edits them.
+    ''' Whether the field takes several items of its list, and whether it is filled in per
+    ''' consultation, as the custom list fields grid edits them.
     ''' </summary>
     Partial Public Class CustomListField
         Private fMultiSelect As Boolean
