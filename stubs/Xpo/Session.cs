@@ -14,11 +14,9 @@ using DevExpress.Xpo.Metadata;
 
 namespace DevExpress.Xpo
 {
-    public class Session : Component
+    public partial class Session : Component
     {
-        static Session defaultSession;
         [ThreadStatic] static bool constructingForLoad;
-        [ThreadStatic] internal static PersistentBase ConstructedForLoad;
 
         readonly Dictionary<Tuple<Type, object>, PersistentBase> identityMap = new Dictionary<Tuple<Type, object>, PersistentBase>();
         readonly List<PersistentBase> toSave = new List<PersistentBase>();
@@ -30,19 +28,15 @@ namespace DevExpress.Xpo
         public Session(IContainer container) : this((IDataLayer)null) { if (container != null) container.Add(this); }
         public Session(IDataLayer layer, params IDisposable[] disposeOnDisconnect) { dataLayer = layer; }
 
-        public static Session DefaultSession
-        {
-            get { return defaultSession ?? (defaultSession = new Session()); }
-        }
+        public static Session DefaultSession { get { return XpoDefault.Session; } }
 
         public static bool GlobalSuppressExceptionOnReferredObjectAbsentInDataStore { get; set; }
 
         public IDataLayer DataLayer
         {
-            get { return dataLayer ?? XpoDefault.GetOrCreateDataLayer(); }
+            get { return dataLayer ?? XpoDefault.DataLayer; }
         }
 
-        public string ConnectionString { get; set; }
         public bool TrackPropertiesModifications { get; set; }
         public OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
         public LockingOption LockingOption { get; set; }
@@ -53,17 +47,10 @@ namespace DevExpress.Xpo
         /// <summary>True while the session holds changes not yet written (objects to save or delete).</summary>
         public bool TrackingChanges { get { return IsInTransaction && (toSave.Count > 0 || toDelete.Count > 0); } }
 
-        public void Connect()
-        {
-            if (dataLayer == null && !string.IsNullOrEmpty(ConnectionString))
-                dataLayer = XpoDefault.GetDataLayer(ConnectionString, AutoCreateOption.SchemaOnly);
-        }
-
         DataStore Store
         {
             get
             {
-                if (dataLayer == null && !string.IsNullOrEmpty(ConnectionString)) Connect();
                 var layer = DataLayer;
                 if (layer == null) throw new InvalidOperationException("The session has no data layer: set XpoDefault.DataLayer first.");
                 return layer.Store;
@@ -90,9 +77,7 @@ namespace DevExpress.Xpo
             constructingForLoad = true;
             try
             {
-                ConstructedForLoad = null;
-                var obj = (PersistentBase)Construct(ci.ClassType, this);
-                return obj;
+                return (PersistentBase)Construct(ci.ClassType, this);
             }
             finally { constructingForLoad = false; }
         }
@@ -216,7 +201,39 @@ namespace DevExpress.Xpo
             Store.EnsureTable(ci);
             string[] columns;
             var rows = Store.Select("SELECT * FROM [" + ci.TableName + "]" + where, parameters, out columns);
+            Prefetch(ci, columns, rows);
             return rows.Select(r => Materialize(ci, columns, r, reload)).ToList();
+        }
+
+        readonly HashSet<Tuple<Type, object>> fetching = new HashSet<Tuple<Type, object>>();
+
+        /// <summary>Loads the objects that the rows refer to with one query per class, rather than one per reference.</summary>
+        void Prefetch(XPClassInfo ci, string[] columns, List<object[]> rows)
+        {
+            if (rows.Count < 2) return;
+            foreach (var m in ci.PersistentProperties.Where(m => m.ReferenceType != null && m.ReferenceType.IsPersistent && m.ReferenceType.KeyProperty != null))
+            {
+                int i = Array.FindIndex(columns, c => string.Equals(c, m.MappingField, StringComparison.OrdinalIgnoreCase));
+                if (i < 0) continue;
+                var rci = m.ReferenceType;
+                var keys = new List<object>();
+                foreach (var row in rows)
+                {
+                    object k;
+                    try { k = NormalizeKey(rci, row[i]); } catch (Exception) { continue; }
+                    if (k == null || identityMap.ContainsKey(MapKey(rci, k)) || !fetching.Add(MapKey(rci, k))) continue;
+                    keys.Add(k);
+                }
+                try
+                {
+                    for (int start = 0; start < keys.Count; start += 200)
+                    {
+                        var chunk = keys.Skip(start).Take(200).ToList();
+                        LoadRows(rci, " WHERE [" + rci.KeyProperty.MappingField + "] IN (" + string.Join(", ", chunk.Select((k, n) => "@p" + n)) + ")", chunk);
+                    }
+                }
+                finally { foreach (var k in keys) fetching.Remove(MapKey(rci, k)); }
+            }
         }
 
         /// <summary>Turns the plain equalities of the criteria into a WHERE clause; the whole criteria is still evaluated on the objects.</summary>
@@ -402,6 +419,7 @@ namespace DevExpress.Xpo
         }
 
         public bool IsNewObject(object theObject) { var pb = theObject as PersistentBase; return pb != null && newObjects.Contains(pb); }
+        public bool IsObjectToDelete(object theObject) { var pb = theObject as PersistentBase; return pb != null && toDelete.Contains(pb); }
         public ICollection GetObjectsToSave() { return toSave.Where(o => !o.IsDeleted).ToList(); }
 
         public void Save(object theObject)
@@ -464,6 +482,9 @@ namespace DevExpress.Xpo
             }
             newObjects.Clear();
         }
+
+        /// <summary>Forgets the loaded objects, so that the next reads build them afresh from the database.</summary>
+        public void DropIdentityMap() { identityMap.Clear(); }
 
         public void ReloadChangedObjects()
         {
