@@ -243,6 +243,8 @@ namespace DevExpress.XtraNavBar
             return hit;
         }
 
+        internal ViewInfo.NavigationPaneViewInfo ViewInfo { get; } = new ViewInfo.NavigationPaneViewInfo();
+
         bool IsNavigationPane { get { return View is ViewInfo.NavigationPaneViewInfoRegistrator || PaintStyleKind == NavBarViewKind.NavigationPane; } }
 
         public NavBarGroup ActiveGroup
@@ -337,7 +339,7 @@ namespace DevExpress.XtraNavBar
         }
     }
 
-    public enum NavBarHitTest { None, GroupCaption, GroupClient, Link, LinkImage, LinkCaption, UpButton, DownButton, NavigationPaneHeader }
+    public enum NavBarHitTest { None, GroupCaption, GroupClient, Link, LinkImage, LinkCaption, UpButton, DownButton, NavigationPaneHeader, NavigationPaneOverflowPanel, NavigationPaneOverflowPanelButton }
 
     public partial class NavBarHitInfo
     {
@@ -348,7 +350,11 @@ namespace DevExpress.XtraNavBar
         public bool InLink { get { return HitTest == NavBarHitTest.Link; } }
     }
 
-    public partial class NavBarNavigationPaneHitInfo : NavBarHitInfo { }
+    public partial class NavBarNavigationPaneHitInfo : NavBarHitInfo
+    {
+        /// <summary>The overflow panel button under the point (this nav bar shows every group header, so it has none).</summary>
+        public int OverflowPanelButtonIndex { get; internal set; } = -1;
+    }
 
     public partial class NavBarAppearances
     {
@@ -364,6 +370,22 @@ namespace DevExpress.XtraNavBar.ViewInfo
 {
     public partial class BaseViewInfoRegistrator { }
     public partial class NavigationPaneViewInfoRegistrator : BaseViewInfoRegistrator { }
+
+    public partial class NavigationPaneOverflowPanelObjectInfo
+    {
+        public string HintText { get; set; }
+        public NavBarGroup Group { get; set; }
+    }
+
+    public partial class NavigationPaneOverflowPanelInfo
+    {
+        public System.Collections.Generic.List<NavigationPaneOverflowPanelObjectInfo> Buttons { get; } = new System.Collections.Generic.List<NavigationPaneOverflowPanelObjectInfo>();
+    }
+
+    public partial class NavigationPaneViewInfo
+    {
+        public NavigationPaneOverflowPanelInfo OverflowInfo { get; } = new NavigationPaneOverflowPanelInfo();
+    }
     public partial class SkinNavigationPaneViewInfoRegistrator : NavigationPaneViewInfoRegistrator { }
     public partial class ExplorerBarViewInfoRegistrator : BaseViewInfoRegistrator { }
     public partial class SkinExplorerBarViewInfoRegistrator : ExplorerBarViewInfoRegistrator { }

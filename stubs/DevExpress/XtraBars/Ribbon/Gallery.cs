@@ -149,3 +149,41 @@ namespace DevExpress.XtraBars.Helpers
         }
     }
 }
+
+namespace DevExpress.XtraBars.Ribbon
+{
+    /// <summary>A recent-file entry of an application menu: caption number, text, a pin image that toggles Checked, LabelClick.</summary>
+    public partial class AppMenuFileLabel : Control
+    {
+        readonly Label _caption = new Label { Dock = DockStyle.Left, Width = 24, TextAlign = ContentAlignment.MiddleLeft };
+        readonly Label _text = new Label { Dock = DockStyle.Fill, TextAlign = ContentAlignment.MiddleLeft };
+        readonly PictureBox _pin = new PictureBox { Dock = DockStyle.Right, Width = 20, SizeMode = PictureBoxSizeMode.CenterImage };
+        readonly ToolTip _tip = new ToolTip();
+        bool _checked;
+        Image _image, _selectedImage;
+        string _toolTip = "";
+
+        public AppMenuFileLabel()
+        {
+            Height = 22;
+            Controls.Add(_text); Controls.Add(_caption); Controls.Add(_pin);
+            _text.Click += (s, e) => LabelClick?.Invoke(this, EventArgs.Empty);
+            _caption.Click += (s, e) => LabelClick?.Invoke(this, EventArgs.Empty);
+            _pin.Click += (s, e) => Checked = !Checked;
+        }
+
+        public string Caption { get { return _caption.Text; } set { _caption.Text = value; } }
+        public override string Text { get { return base.Text; } set { base.Text = value; if (_text != null) _text.Text = value; } }
+        public bool AutoHeight { get; set; }
+        public Image Image { get { return _image; } set { _image = value; ShowPin(); } }
+        public Image SelectedImage { get { return _selectedImage; } set { _selectedImage = value; ShowPin(); } }
+        public string ToolTip { get { return _toolTip; } set { _toolTip = value ?? ""; _tip.SetToolTip(_text, _toolTip); } }
+        public bool Checked { get { return _checked; } set { _checked = value; ShowPin(); CheckedChanged?.Invoke(this, EventArgs.Empty); } }
+        public event EventHandler LabelClick;
+        public event EventHandler CheckedChanged;
+        void ShowPin() { if (_pin != null) _pin.Image = _checked ? _selectedImage : _image; }
+        public override Color BackColor { get { return base.BackColor; } set { base.BackColor = value; if (_text != null) _text.BackColor = value; } }
+        public override Color ForeColor { get { return base.ForeColor; } set { base.ForeColor = value; if (_text != null) _text.ForeColor = value; } }
+        protected override void Dispose(bool disposing) { if (disposing) _tip.Dispose(); base.Dispose(disposing); }
+    }
+}
