@@ -152,12 +152,8 @@ namespace DevExpress.XtraLayout
         public void ShowPrintPreview() { }
         public void Print() { }
 
-        internal void OnItemChanged(BaseLayoutItem item)
-        {
-            var g = item as LayoutGroup;
-            if (g != null && !(g is TabbedGroup)) GroupExpandChanged?.Invoke(this, new LayoutGroupEventArgs(g));
-            Arrange();
-        }
+        internal void OnItemChanged(BaseLayoutItem item) { Arrange(); }
+        internal void RaiseGroupExpandChanged(LayoutGroup group) { GroupExpandChanged?.Invoke(this, new LayoutGroupEventArgs(group)); }
 
         protected override void OnLayout(LayoutEventArgs levent) { base.OnLayout(levent); Arrange(); }
         protected override void OnControlAdded(ControlEventArgs e) { base.OnControlAdded(e); }

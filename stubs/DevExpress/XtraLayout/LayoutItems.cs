@@ -130,7 +130,7 @@ namespace DevExpress.XtraLayout
         public int Height { get { return _size.Height; } set { Size = new Size(_size.Width, value); } }
         public int X { get { return _location.X; } }
         public int Y { get { return _location.Y; } }
-        public Size MinSize { get; set; }
+        public virtual Size MinSize { get; set; }
         public Size MaxSize { get; set; }
         public SizeConstraintsType SizeConstraintsType { get; set; }
         public Utils.Padding Padding { get; set; } = new Utils.Padding(2);
@@ -286,7 +286,32 @@ namespace DevExpress.XtraLayout
         public ContentAlignment ContentImageAlignment { get; set; }
         public System.Windows.Forms.Padding CaptionImagePadding { get; set; }
         public DevExpress.XtraTab.Buttons.CustomHeaderButtonCollection CustomHeaderButtons { get; } = new DevExpress.XtraTab.Buttons.CustomHeaderButtonCollection();
-        public bool Expanded { get { return _expanded; } set { _expanded = value; Changed(); } }
+        public bool Expanded
+        {
+            get { return _expanded; }
+            set { if (_expanded == value) return; _expanded = value; Changed(); Owner?.RaiseGroupExpandChanged(this); }
+        }
+
+        /// <summary>The size the group's visible items need (set explicitly, or measured from the items' bounds).</summary>
+        public override Size MinSize
+        {
+            get
+            {
+                if (!base.MinSize.IsEmpty) return base.MinSize;
+                int w = 0, h = 0;
+                foreach (BaseLayoutItem i in Items)
+                {
+                    if (!i.Visible && !i.IsHidden && i.Visibility == LayoutVisibility.Never) continue;
+                    if (i.IsHidden) continue;
+                    w = Math.Max(w, i.Location.X + i.Size.Width);
+                    h = Math.Max(h, i.Location.Y + i.Size.Height);
+                }
+                int pad = Parent == null ? 20 : GroupBordersVisible && !(this is TabbedGroup) ? 24 : 0;
+                int top = Parent != null && GroupBordersVisible && !(this is TabbedGroup) ? 18 : 0;
+                return new Size(w + pad, h + pad + top);
+            }
+            set { base.MinSize = value; }
+        }
 
         /// <summary>Whether a child item is shown by this group (tabbed groups show the selected page only).</summary>
         internal protected virtual bool IsItemShown(BaseLayoutItem item) { return _expanded; }
