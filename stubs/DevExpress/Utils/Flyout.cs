@@ -29,8 +29,8 @@ namespace DevExpress.Utils
         public bool IsPopupOpen { get; private set; }
         /// <summary>The state of the shown panel: the form that holds it.</summary>
         public FlyoutPanelState FlyoutPanelState { get { return new FlyoutPanelState(FindForm()); } }
-        public event EventHandler Shown;
-        public event EventHandler Hidden;
+        public event FlyoutPanelEventHandler Shown;
+        public event FlyoutPanelEventHandler Hidden;
 
         /// <summary>Shows the panel on top of its owner control (at the anchor the options give).</summary>
         public void ShowPopup() { ShowPopup(false); }
@@ -50,7 +50,7 @@ namespace DevExpress.Utils
             Visible = true;
             BringToFront();
             IsPopupOpen = true;
-            Shown?.Invoke(this, EventArgs.Empty);
+            Shown?.Invoke(this, new FlyoutPanelEventArgs());
         }
 
         public void HidePopup() { HidePopup(false); }
@@ -59,9 +59,12 @@ namespace DevExpress.Utils
             if (!IsPopupOpen) return;
             Visible = false;
             IsPopupOpen = false;
-            Hidden?.Invoke(this, EventArgs.Empty);
+            Hidden?.Invoke(this, new FlyoutPanelEventArgs());
         }
     }
+
+    public partial class FlyoutPanelEventArgs : EventArgs { }
+    public delegate void FlyoutPanelEventHandler(object sender, FlyoutPanelEventArgs e);
 
     public partial class FlyoutPanelState
     {
