@@ -119,6 +119,8 @@ namespace DevExpress.Utils
         public bool KeepWhileHovered { get; set; }
         public bool CloseOnClick { get; set; }
 
+        /// <summary>The object whose tip is shown (set when a tip is shown for it).</summary>
+        public object ActiveObject { get; private set; }
         public event ToolTipControllerBeforeShowEventHandler BeforeShow;
         public event ToolTipControllerGetActiveObjectInfoEventHandler GetActiveObjectInfo;
 
@@ -150,13 +152,15 @@ namespace DevExpress.Utils
             var ctl = e.SelectedControl ?? Form.ActiveForm;
             if (ctl == null) return;
             string text = e.ToolTip ?? e.SuperTip?.ToString();
+            ActiveObject = e.SelectedObject ?? e.SelectedControl;
             _tip.ToolTipTitle = e.Title ?? "";
             _tip.Show(text ?? "", ctl, ctl.PointToClient(screenPoint));
         }
         public void ShowHint(string text) { ShowHint(new ToolTipControllerShowEventArgs { ToolTip = text }); }
         public void ShowHint(string text, Point screenPoint) { ShowHint(new ToolTipControllerShowEventArgs { ToolTip = text }, screenPoint); }
         public void ShowHint(string text, string title, Point screenPoint) { ShowHint(new ToolTipControllerShowEventArgs { ToolTip = text, Title = title }, screenPoint); }
-        public void HideHint() { foreach (Control c in _superTips.Keys) _tip.Hide(c); if (Form.ActiveForm != null) _tip.Hide(Form.ActiveForm); }
+        public void HideHint() { ActiveObject = null; HideAll(); }
+        void HideAll() { foreach (Control c in _superTips.Keys) _tip.Hide(c); if (Form.ActiveForm != null) _tip.Hide(Form.ActiveForm); }
 
         // Asks the handlers of GetActiveObjectInfo for the tip of a point of a control.
         public ToolTipControlInfo RaiseGetActiveObjectInfo(Control control, Point point)

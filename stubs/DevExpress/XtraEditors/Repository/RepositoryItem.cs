@@ -31,6 +31,7 @@ namespace DevExpress.XtraEditors.Repository
         public bool UseReadOnlyAppearance { get; set; } = true;
         public DefaultBoolean AllowHtmlDraw { get; set; }
         public ContextMenuStrip ContextMenuStrip { get; set; }
+        public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
         public virtual string EditorTypeName { get { return "BaseEdit"; } }
         public ExportMode ExportMode { get; set; }
 
