@@ -198,7 +198,6 @@ namespace DevExpress.Xpo
             AutoCreateOption = autoCreateOption;
             Store = new DataStore(connectionString, autoCreateOption);
         }
-        public SimpleDataLayer(string connectionString) : this(connectionString, AutoCreateOption.SchemaOnly) { }
         public string ConnectionString { get; private set; }
         public AutoCreateOption AutoCreateOption { get; private set; }
         public DataStore Store { get; private set; }
@@ -208,9 +207,14 @@ namespace DevExpress.Xpo
 
     public static class XpoDefault
     {
-        static Session session;
         public static IDataLayer DataLayer { get; set; }
-        public static string ConnectionString { get; set; }
+        static Session session;
+        /// <summary>The session that objects made without one use (Session.DefaultSession).</summary>
+        public static Session Session
+        {
+            get { return session ?? (session = new Session()); }
+            set { session = value; }
+        }
         public static bool TrackPropertiesModifications { get; set; }
         public static OptimisticLockingReadBehavior OptimisticLockingReadBehavior { get; set; }
 
@@ -218,19 +222,6 @@ namespace DevExpress.Xpo
         {
             if (string.IsNullOrEmpty(connectionString)) throw new ArgumentException("connectionString");
             return new SimpleDataLayer(connectionString, autoCreateOption);
-        }
-
-        public static Session Session
-        {
-            get { return session ?? (session = new Session()); }
-            set { session = value; }
-        }
-
-        internal static IDataLayer GetOrCreateDataLayer()
-        {
-            if (DataLayer == null && !string.IsNullOrEmpty(ConnectionString))
-                DataLayer = GetDataLayer(ConnectionString, AutoCreateOption.SchemaOnly);
-            return DataLayer;
         }
     }
 }
