@@ -315,7 +315,7 @@ namespace DevExpress.XtraBars
         protected void RaiseCloseUp() { CloseUp?.Invoke(this, EventArgs.Empty); }
     }
 
-    public partial class PopupMenuBase : PopupControl
+    public partial class PopupMenuBase : PopupControl, ISupportInitialize
     {
         public PopupMenuBase() { LinksPersistInfo = new LinksInfo(ItemLinks); }
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();
@@ -326,6 +326,8 @@ namespace DevExpress.XtraBars
         public BarItemLink AddItem(BarItem item) { return ItemLinks.Add(item); }
         public void AddItems(BarItem[] items) { ItemLinks.AddRange(items); }
         public void ClearLinks() { ItemLinks.Clear(); }
+        public virtual void BeginInit() { }
+        public virtual void EndInit() { }
         internal void FillDropDown(ToolStripItemCollection items) { LinkRenderer.Fill(items, ItemLinks, true); }
     }
 

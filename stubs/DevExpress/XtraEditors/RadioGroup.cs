@@ -207,7 +207,7 @@ namespace DevExpress.XtraEditors
         protected override void UpdateReadOnly() { }
     }
 
-    public partial class BaseListBoxControl : ListBox
+    public partial class BaseListBoxControl : ListBox, ISupportInitialize
     {
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public DevExpress.LookAndFeel.UserLookAndFeel LookAndFeel { get; } = new DevExpress.LookAndFeel.UserLookAndFeel();
@@ -217,6 +217,8 @@ namespace DevExpress.XtraEditors
         public bool HighlightedItemStyle { get; set; }
         public ToolTipController ToolTipController { get; set; }
         public object GetItemValue(int index) { return index >= 0 && index < Items.Count ? ValueOf(Items[index]) : null; }
+        public void BeginInit() { }
+        public void EndInit() { }
         protected virtual object ValueOf(object item)
         {
             var li = item as ListBoxItem;
@@ -240,7 +242,7 @@ namespace DevExpress.XtraEditors
         public object ImageList { get; set; }
     }
 
-    public partial class CheckedListBoxControl : CheckedListBox
+    public partial class CheckedListBoxControl : CheckedListBox, ISupportInitialize
     {
         bool _syncing;
         public CheckedListBoxControl() { IntegralHeight = false; CheckOnClick = true; }
@@ -296,6 +298,8 @@ namespace DevExpress.XtraEditors
         public CheckedListBoxItem GetItem(int index) { return Items[index]; }
         public int ItemCount { get { return base.Items.Count; } }
         public new bool GetItemChecked(int index) { return GetItemCheckState(index) == CheckState.Checked; }
+        public void BeginInit() { }
+        public void EndInit() { }
         public void CheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, true); }
         public void UnCheckAll() { for (int i = 0; i < base.Items.Count; i++) SetItemChecked(i, false); }
     }

@@ -18,7 +18,7 @@ namespace DevExpress.XtraEditors
         public Size SvgImageSize { get; set; }
     }
 
-    public partial class SimpleButton : Button
+    public partial class SimpleButton : Button, System.ComponentModel.ISupportInitialize
     {
         public SimpleButton() { }
         public AppearanceObject Appearance { get; } = new AppearanceObject();
@@ -36,6 +36,8 @@ namespace DevExpress.XtraEditors
         public bool AllowFocus { get { return GetStyle(ControlStyles.Selectable); } set { SetStyle(ControlStyles.Selectable, value); } }
         public bool AllowHtmlDraw { get; set; }
         public bool AutoWidthInLayoutControl { get; set; }
+        public void BeginInit() { }
+        public void EndInit() { }
         public new ImageLocation ImageLocation { get; set; }
         public new Image Image { get { return base.Image; } set { base.Image = value; ImageOptions.Image = value; } }
     }

@@ -96,14 +96,11 @@ namespace DevExpress.XtraBars.Ribbon
     public partial class RibbonGalleryBarItemGallery : BaseGallery { }
 
     /// <summary>A popup menu that shows its gallery's items.</summary>
-    public partial class GalleryDropDown : PopupMenu, ISupportInitialize
+    public partial class GalleryDropDown : PopupMenu
     {
         public GalleryDropDown() { Gallery = new InDropDownGallery(); BeforePopup += (s, e) => Fill(); }
         public GalleryDropDown(IContainer container) : this() { container?.Add(this); }
         public InDropDownGallery Gallery { get; }
-        public void BeginInit() { }
-        public void EndInit() { }
-
         void Fill()
         {
             ItemLinks.Clear();

@@ -14,7 +14,7 @@ namespace DevExpress.XtraEditors.DXErrorProvider
     public enum ConditionOperator { None, Equals, NotEquals, Between, NotBetween, Less, Greater, GreaterOrEqual, LessOrEqual, BeginsWith, EndsWith, Contains, NotContains, Like, NotLike, IsBlank, IsNotBlank, AnyOf, NotAnyOf }
     public enum CompareControlOperator { None, Equals, NotEquals, Less, Greater, GreaterOrEqual, LessOrEqual }
 
-    public partial class DXErrorProvider : Component
+    public partial class DXErrorProvider : Component, ISupportInitialize
     {
         readonly ErrorProvider _shown = new ErrorProvider { BlinkStyle = ErrorBlinkStyle.NeverBlink };
         readonly Dictionary<Control, Tuple<string, ErrorType>> _errors = new Dictionary<Control, Tuple<string, ErrorType>>();
@@ -45,6 +45,8 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         public IList<Control> GetControlsWithError() { return _errors.Keys.ToList(); }
         public IList<Control> GetControlsWithError(ErrorType errorType) { return _errors.Where(e => e.Value.Item2 == errorType).Select(e => e.Key).ToList(); }
         public void UpdateBinding() { }
+        public void BeginInit() { }
+        public void EndInit() { }
         protected override void Dispose(bool disposing) { if (disposing) _shown.Dispose(); base.Dispose(disposing); }
     }
 
@@ -158,7 +160,7 @@ namespace DevExpress.XtraEditors.DXErrorProvider
     }
     public delegate void ValidationSucceededEventHandler(object sender, ValidationSucceededEventArgs e);
 
-    public partial class DXValidationProvider : Component
+    public partial class DXValidationProvider : Component, ISupportInitialize
     {
         readonly Dictionary<Control, ValidationRuleBase> _rules = new Dictionary<Control, ValidationRuleBase>();
         readonly HashSet<Control> _invalid = new HashSet<Control>();
@@ -225,6 +227,7 @@ namespace DevExpress.XtraEditors.DXErrorProvider
         public string GetError(Control control) { return _errors.GetError(control); }
         public void RemoveControlError(Control control) { _invalid.Remove(control); _errors.SetError(control, null); }
         public void Reset() { foreach (var c in _invalid.ToList()) _errors.SetError(c, null); _invalid.Clear(); }
-        public void ValidateHidden() { Validate(); }
+        public void BeginInit() { }
+        public void EndInit() { }
     }
 }
