@@ -110,6 +110,7 @@ namespace DevExpress.XtraGrid
         public GridLevelTree LevelTree { get; private set; }
         public RepositoryItemCollection RepositoryItems { get; private set; }
         public PersistentRepository ExternalRepository { get; set; }
+        [DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
         public GridControlNavigator EmbeddedNavigator { get; private set; }
         bool _useNavigator;
         public bool UseEmbeddedNavigator

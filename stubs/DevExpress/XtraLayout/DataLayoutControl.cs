@@ -2,7 +2,7 @@
 // data source and member its editors are bound through (BelteZa's ATAPS_Main sets them).
 namespace DevExpress.XtraDataLayout
 {
-    public class DataLayoutControl : DevExpress.XtraLayout.LayoutControl
+    public partial class DataLayoutControl : DevExpress.XtraLayout.LayoutControl
     {
         public object DataSource { get; set; }
         public string DataMember { get; set; }
