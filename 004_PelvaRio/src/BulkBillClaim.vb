@@ -46,7 +46,7 @@ Public Class BulkBillClaim
             Dim I As Integer = 0
             For Each invItem As vellaLix.Data.InvoicesItems In invoice.InvoicesItems
                 If String.IsNullOrEmpty(invItem.InvoiceItemCode) Then Continue For
-                Dim MBSItem As vellaLix.Data.MBS = UOW.GetObjectByKey(Of vellaLix.Data.MBS)(invItem.InvoiceItemCode)
+                Dim MBSItem As vellaLix.Data.MBS = UOW.FindObject(Of vellaLix.Data.MBS)(DevExpress.Data.Filtering.CriteriaOperator.Parse("ItemNum = ?", invItem.InvoiceItemCode))
                 If IsNothing(MBSItem) Then Continue For
                 If IsNothing(invItem.Appointment) Then
                     resultMessage = String.Format("No Appointment defined for Item {0}. We require an Appointment Date and Referral to be defined to enable submission of a Medicare Claim", invItem.InvoiceItemCode)

@@ -1,5 +1,5 @@
-// Stand-in for the DevExpress LayoutView, LayoutViewOptionsFilter and SimpleLabelItem members that
-// PelvaRio's ClaimDetails sets: plain settings kept for the form to read back.
+// Stand-in for the DevExpress LayoutView, LayoutViewOptionsFilter, SimpleLabelItem and DXValidationProvider
+// members that PelvaRio's ClaimDetails uses: plain settings kept for the form to read back.
 namespace DevExpress.XtraGrid.Views.Layout
 {
     public partial class LayoutView
@@ -16,5 +16,15 @@ namespace DevExpress.XtraLayout
     public partial class SimpleLabelItem
     {
         public bool StartNewLine { get; set; }
+    }
+}
+namespace DevExpress.XtraEditors.DXErrorProvider
+{
+    // ClaimDetails' designer code begins and ends the validation provider's initialisation, as
+    // for its other components; there is nothing to hold back while it does.
+    public partial class DXValidationProvider : System.ComponentModel.ISupportInitialize
+    {
+        public void BeginInit() { }
+        public void EndInit() { }
     }
 }
