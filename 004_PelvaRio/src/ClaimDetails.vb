@@ -13,20 +13,19 @@ Public Class ClaimDetails
         BindingSource1.DataSource = claim
         Text = String.Format("{0} Claim", claim.type)
         ConfirmTextBox.Text = String.Format("{0} item(s), total {1:C}", claim.items.Count, claim.items.Sum(Function(i) i.chargeAmount))
-        Bind(PatientNameFirst, "patient.name.first")
-        Bind(PatientNameFamily, "patient.name.family")
-        Bind(PatientDateOfBirth, "patient.dateOfBirth")
-        Bind(ProviderServicing, "provider.servicing")
-        Bind(LocationName, "location.name")
-        Bind(ReferralProvider, "referral.provider")
+        Bind(PatientNameFirst, claim.patient.name, "first")
+        Bind(PatientNameFamily, claim.patient.name, "family")
+        Bind(ProviderServicing, claim.provider, "servicing")
+        Bind(LocationName, claim.location, "name")
+        Bind(ReferralProvider, claim.referral, "provider")
         If Not IsNothing(claim.patient.medicare) Then
-            Bind(PatientMedicareNumber, "patient.medicare.number")
-            Bind(PatientMedicareReference, "patient.medicare.ref")
+            Bind(PatientMedicareNumber, claim.patient.medicare, "number")
+            Bind(PatientMedicareReference, claim.patient.medicare, "ref")
         End If
-        If Not IsNothing(claim.patient.dva) Then Bind(PatientDvaNumber, "patient.dva.number")
+        If Not IsNothing(claim.patient.dva) Then Bind(PatientDvaNumber, claim.patient.dva, "number")
     End Sub
 
-    Private Sub Bind(ByVal editor As Control, ByVal member As String)
-        editor.DataBindings.Add("EditValue", BindingSource1, member, True, DataSourceUpdateMode.OnPropertyChanged)
+    Private Sub Bind(ByVal editor As Control, ByVal part As Object, ByVal member As String)
+        editor.DataBindings.Add("EditValue", part, member, True, DataSourceUpdateMode.OnPropertyChanged)
     End Sub
 End Class

@@ -124,7 +124,7 @@ Public Class PartsTests
     Private Shared Function ConfirmClaimDetails() As Timer
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms
+                               For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
                                    If TypeOf f Is PelvaRio.ClaimDetails Then f.DialogResult = DialogResult.OK
                                Next
                            End Sub
