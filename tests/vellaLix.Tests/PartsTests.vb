@@ -206,4 +206,29 @@ Public Class PartsTests
         Assert.Contains(report.claim, Function(c) c.reftag = claim.TransactionID AndAlso c.privatehealthfundtotalbenefitamount = 40D)
     End Sub
 
+    ' The schedule-fee import reads the practice's fee site; a local folder (file://) stands in for
+    ' the FTP site, laid out the same way.
+    <Fact>
+    Public Sub MBSUpdaterImportsTheLatestScheduleFile()
+        UseNewDatabase("vellaLixTestPartsMBS")
+        Dim site = IO.Path.Combine(IO.Path.GetTempPath(), "vellaLixFeeSite" & Guid.NewGuid.ToString("N"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(site, "MBS"))
+        Dim updater As New PelvaRio.MBSUpdater(New Uri(site).AbsoluteUri, "", "")
+        Assert.Equal(PelvaRio.ImportResult.NoFileFound, updater.Process())
+
+        Dim month = New Date(2026, 7, 1).ToString("MMMM yyyy")
+        IO.File.WriteAllText(IO.Path.Combine(site, "MBS", New Date(2025, 11, 1).ToString("MMMM yyyy") & ".xml"), "<MBS_XML/>")
+        IO.File.WriteAllText(IO.Path.Combine(site, "MBS", month & ".xml"),
+            "<MBS_XML><Data><ItemNum>10960</ItemNum><Description>Physiotherapy</Description><ScheduleFee>65.10</ScheduleFee><Benefit85>55.35</Benefit85></Data>" &
+            "<Data><ItemNum>10970</ItemNum><ScheduleFee>65.10</ScheduleFee><Benefit85>55.35</Benefit85></Data></MBS_XML>")
+        updater = New PelvaRio.MBSUpdater(New Uri(site).AbsoluteUri, "", "")
+        Assert.Equal(month, updater.LatestFile)
+        Assert.Equal(PelvaRio.ImportResult.None, updater.Process())
+        Assert.Equal(2, updater.ImportedLines)
+        Dim mbs = New UnitOfWork(XpoDefault.DataLayer).FindObject(Of MBS)(CriteriaOperator.Parse("ItemNum = '10960'"))
+        Assert.Equal(65.1D, mbs.ScheduleFee)
+        Assert.Equal(55.35D, mbs.Benefit85)
+        IO.Directory.Delete(site, True)
+    End Sub
+
 End Class
