@@ -71,7 +71,7 @@ Public Class EFTPOS
     End Sub
 
     Public Sub VersionNumber()
-        _tyroUILink.VersionNumber(String.Format("Version Number: {0}.{1}.{2}",
+        _tyroUILink.Version(String.Format("Version Number: {0}.{1}.{2}",
                                                 adapter.VersionNumberMajor, adapter.VersionNumberMinor, adapter.VersionNumberPatch))
     End Sub
 
