@@ -14,7 +14,7 @@ Public Class Spine
     Private _clientName As String
     Private _appointmentDate As Date
     ''' <summary>The first and last row kept in each consultation field.</summary>
-    Private ReadOnly _fieldRows(,) As Integer = {{1, 8}, {9, 20}, {21, 27}}
+    Private ReadOnly _fieldRows(,) As Integer = {{1, 8}, {9, 20}, {21, 26}}
 
     Sub New()
         ' This call is required by the Windows Form Designer.
@@ -107,13 +107,13 @@ Public Class Spine
     End Sub
 
     Private Sub RemoveHandlers()
-        For row = 1 To 27
+        For row = 1 To 26
             RemoveHandler CType(LayoutControl1.Controls("CtlLeftRight" & row), ctlLeftRight).EditValueChanged, AddressOf Row_EditValueChanged
         Next
     End Sub
 
     Private Sub AddHandlers()
-        For row = 1 To 27
+        For row = 1 To 26
             AddHandler CType(LayoutControl1.Controls("CtlLeftRight" & row), ctlLeftRight).EditValueChanged, AddressOf Row_EditValueChanged
         Next
     End Sub

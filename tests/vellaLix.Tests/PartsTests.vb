@@ -231,4 +231,30 @@ Public Class PartsTests
         IO.Directory.Delete(site, True)
     End Sub
 
+    ' The manipulation panel keeps the cervical, thoracic and lumbar segments in the three fields
+    ' it is given; a finding on one segment is written to its region's field and read back.
+    <Fact>
+    Public Sub SpineFindingIsKeptInItsRegionsField()
+        UseNewDatabase("vellaLixTestPartsSpine")
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim consultation As New Consultation(uow) With {.ConsultationDate = Today}
+            Dim spine As New BelteZa.Spine("Manipulation", "ManipulationLayoutItem", "CText41", "CText38", "CText37")
+            Dim host As New Form
+            host.Controls.Add(spine)
+            host.Show()
+            spine.LoadConsultation(consultation, "Ann Lee")
+            ' Segment 9 is T1/T2, the first thoracic one; 2 is the right side.
+            CType(spine.Controls.Find("CtlLeftRight9", True)(0), BelteZa.ctlLeftRight).EditValue = 2
+            Assert.Null(consultation.CText41)
+            Assert.Equal("2;;;" & String.Concat(Enumerable.Repeat("0;;;", 11)), consultation.CText38)
+            Assert.Null(consultation.CText37)
+
+            Dim reloaded As New BelteZa.Spine("Manipulation", "ManipulationLayoutItem", "CText41", "CText38", "CText37")
+            host.Controls.Add(reloaded)
+            reloaded.LoadConsultation(consultation, "Ann Lee")
+            Assert.Equal(2, CType(reloaded.Controls.Find("CtlLeftRight9", True)(0), BelteZa.ctlLeftRight).EditValue)
+            host.Close()
+        End Using
+    End Sub
+
 End Class
