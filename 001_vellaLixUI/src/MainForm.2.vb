@@ -130,7 +130,7 @@ Namespace vellaLix.UI
         ''' </summary>
         ''' <param name="Message">Vwrsion details</param>
         ''' <remarks></remarks>
-        Sub VersionNumber(ByVal Message As String) Implements ITyro.VersionNumber
+        Sub VersionNumber(ByVal Message As String) Implements ITyro.Version
             XtraMessageBox.Show(Message, "Tyro EFT Version Details", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Sub
 

@@ -5,7 +5,7 @@ Public Interface ITyro
     Sub TyroReceipt(ByVal Message As String)
     Sub TyroError(ByVal Message As String)
     Sub TyroTransactionCompleted(ByVal Status As String, ByVal Message As String)
-    Sub VersionNumber(ByVal Message As String)
+    Sub Version(ByVal Message As String)
     ReadOnly Property SiteReference As String
     Property TAdapter As EFTPOS
     Function GetTyroReconcilliationDetail(ByVal RecoDate As Date, ByVal MID As String) As reconciliationdetail
