@@ -18,13 +18,3 @@ namespace DevExpress.XtraLayout
         public bool StartNewLine { get; set; }
     }
 }
-namespace DevExpress.XtraEditors.DXErrorProvider
-{
-    // ClaimDetails' designer code begins and ends the validation provider's initialisation, as
-    // for its other components; there is nothing to hold back while it does.
-    public partial class DXValidationProvider : System.ComponentModel.ISupportInitialize
-    {
-        public void BeginInit() { }
-        public void EndInit() { }
-    }
-}
