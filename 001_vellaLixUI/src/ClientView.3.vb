@@ -495,6 +495,8 @@ Partial Public Class ClientView
                 ClientBindingSource.SuspendBinding()
                 ClientBindingSource.DataSource = value
                 ClientBindingSource.ResumeBinding()
+                ' Mono's binding manager does not push the new object to the editors on resume.
+                ClientBindingSource.ResetBindings(False)
             End If
             _clientrow = value
 

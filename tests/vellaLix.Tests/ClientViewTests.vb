@@ -39,6 +39,8 @@ Public Class ClientViewTests
             Assert.Equal("Knee pain", referrals.GetRowCellValue(0, "ReferralDetails"))
 
             lastName.EditValue = "Rossi-Bianchi"
+            ' Leaving the editor writes its value to the client, as when the user clicks Save.
+            form.ValidateChildren()
             Assert.True(view.SaveClient(False, False))
         End Using
         Using s As New Session(XpoDefault.DataLayer)
