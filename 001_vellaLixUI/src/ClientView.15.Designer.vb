@@ -1,8 +1,6 @@
 Namespace vellaLix.UI
 Partial Public Class ClientView
 
-
-    'Required by the Windows Form Designer
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -1993,6 +1991,7 @@ Partial Public Class ClientView
         '
         Me.colOwner.Caption = "CreatedByUserID"
         Me.colOwner.FieldName = "CreatedByUserID"
+        Me.colOwner.ColumnEdit = Me.ddUserList
         Me.colOwner.Name = "colOwner"
         Me.colOwner.Visible = True
         '
@@ -2150,6 +2149,7 @@ Partial Public Class ClientView
         '
         Me.colOwner1.Caption = "UserID"
         Me.colOwner1.FieldName = "UserID"
+        Me.colOwner1.ColumnEdit = Me.ddUserList
         Me.colOwner1.Name = "colOwner1"
         Me.colOwner1.Visible = True
         '
@@ -2264,6 +2264,7 @@ Partial Public Class ClientView
         '
         Me.colAddedByUserID.Caption = "UserID"
         Me.colAddedByUserID.FieldName = "UserID"
+        Me.colAddedByUserID.ColumnEdit = Me.ddUserList
         Me.colAddedByUserID.Name = "colAddedByUserID"
         Me.colAddedByUserID.Visible = True
         '
@@ -2271,6 +2272,7 @@ Partial Public Class ClientView
         '
         Me.colAddedByUser.Caption = ""
         Me.colAddedByUser.FieldName = "colAddedByUser"
+        Me.colAddedByUser.ColumnEdit = Me.ddUserList
         Me.colAddedByUser.Name = "colAddedByUser"
         Me.colAddedByUser.UnboundType = DevExpress.Data.UnboundColumnType.Object
         Me.colAddedByUser.Visible = True
@@ -3007,6 +3009,19 @@ Partial Public Class ClientView
         'LayoutViewCard1
         '
         Me.LayoutViewCard1.Name = "LayoutViewCard1"
+        '
+        'ImagesRedNumeric
+        '
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
         '
         'DxErrorProvider1
         '
