@@ -3038,6 +3038,8 @@ Partial Public Class ClientView
         'LayoutControlGroup1
         '
         Me.LayoutControlGroup1.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup2, Me.tbcClient})
+        Me.LayoutControlGroup1.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup1.Size = New System.Drawing.Size(1000, 1764)
         Me.LayoutControlGroup1.Name = "LayoutControlGroup1"
         Me.LayoutControlGroup1.GroupBordersVisible = False
         Me.LayoutControlGroup1.TextVisible = False
@@ -3045,92 +3047,124 @@ Partial Public Class ClientView
         'LayoutControlGroup2
         '
         Me.LayoutControlGroup2.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem9, Me.LayoutControlItem15, Me.LayoutControlItem6, Me.EmptySpaceItem1, Me.LayoutControlItem7, Me.LayoutControlItem8, Me.PreferredNameTextEditLayoutItem, Me.LayoutControlItem10, Me.GenderLayoutControlItem, Me.AgeLayoutControlItem, Me.ClientIDLayoutControlItem, Me.LayoutControlItem16, Me.LayoutControlItem17, Me.BalanceOwingLayoutControlItem})
+        Me.LayoutControlGroup2.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup2.Size = New System.Drawing.Size(980, 264)
         Me.LayoutControlGroup2.Name = "LayoutControlGroup2"
         '
         'LayoutControlItem9
         '
         Me.LayoutControlItem9.Control = Me.PictureEdit1
+        Me.LayoutControlItem9.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlItem9.Size = New System.Drawing.Size(956, 80)
         Me.LayoutControlItem9.Name = "LayoutControlItem9"
         Me.LayoutControlItem9.TextVisible = False
         '
         'LayoutControlItem15
         '
         Me.LayoutControlItem15.Control = Me.btnAddImage
+        Me.LayoutControlItem15.Location = New System.Drawing.Point(0, 84)
+        Me.LayoutControlItem15.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem15.Name = "LayoutControlItem15"
         Me.LayoutControlItem15.TextVisible = False
         '
         'LayoutControlItem6
         '
         Me.LayoutControlItem6.Control = Me.ClientTitleGUIDLookUpEdit
+        Me.LayoutControlItem6.Location = New System.Drawing.Point(318, 84)
+        Me.LayoutControlItem6.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem6.Name = "LayoutControlItem6"
         Me.LayoutControlItem6.Text = "Title"
         '
         'EmptySpaceItem1
         '
+        Me.EmptySpaceItem1.Location = New System.Drawing.Point(636, 84)
+        Me.EmptySpaceItem1.Size = New System.Drawing.Size(312, 10)
         Me.EmptySpaceItem1.Name = "EmptySpaceItem1"
         '
         'LayoutControlItem7
         '
         Me.LayoutControlItem7.Control = Me.FirstNameTextEdit
+        Me.LayoutControlItem7.Location = New System.Drawing.Point(0, 112)
+        Me.LayoutControlItem7.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem7.Name = "LayoutControlItem7"
         Me.LayoutControlItem7.Text = "First Name"
         '
         'LayoutControlItem8
         '
         Me.LayoutControlItem8.Control = Me.LastNameTextEdit
+        Me.LayoutControlItem8.Location = New System.Drawing.Point(318, 112)
+        Me.LayoutControlItem8.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem8.Name = "LayoutControlItem8"
         Me.LayoutControlItem8.Text = "Last Name"
         '
         'PreferredNameTextEditLayoutItem
         '
         Me.PreferredNameTextEditLayoutItem.Control = Me.PreferredNameTextEdit
+        Me.PreferredNameTextEditLayoutItem.Location = New System.Drawing.Point(636, 112)
+        Me.PreferredNameTextEditLayoutItem.Size = New System.Drawing.Size(312, 24)
         Me.PreferredNameTextEditLayoutItem.Name = "PreferredNameTextEditLayoutItem"
         Me.PreferredNameTextEditLayoutItem.Text = "Preferred Name"
         '
         'LayoutControlItem10
         '
         Me.LayoutControlItem10.Control = Me.dteDOB
+        Me.LayoutControlItem10.Location = New System.Drawing.Point(0, 140)
+        Me.LayoutControlItem10.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem10.Name = "LayoutControlItem10"
         Me.LayoutControlItem10.Text = "Date of Birth"
         '
         'GenderLayoutControlItem
         '
         Me.GenderLayoutControlItem.Control = Me.ddGender
+        Me.GenderLayoutControlItem.Location = New System.Drawing.Point(318, 140)
+        Me.GenderLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.GenderLayoutControlItem.Name = "GenderLayoutControlItem"
         Me.GenderLayoutControlItem.Text = "Gender"
         '
         'AgeLayoutControlItem
         '
         Me.AgeLayoutControlItem.Control = Me.txtAge
+        Me.AgeLayoutControlItem.Location = New System.Drawing.Point(636, 140)
+        Me.AgeLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.AgeLayoutControlItem.Name = "AgeLayoutControlItem"
         Me.AgeLayoutControlItem.Text = "Age"
         '
         'ClientIDLayoutControlItem
         '
         Me.ClientIDLayoutControlItem.Control = Me.FriendlyIDTextEdit
+        Me.ClientIDLayoutControlItem.Location = New System.Drawing.Point(0, 168)
+        Me.ClientIDLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.ClientIDLayoutControlItem.Name = "ClientIDLayoutControlItem"
         Me.ClientIDLayoutControlItem.Text = "Client ID"
         '
         'LayoutControlItem16
         '
         Me.LayoutControlItem16.Control = Me.ddPractitioner
+        Me.LayoutControlItem16.Location = New System.Drawing.Point(318, 168)
+        Me.LayoutControlItem16.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem16.Name = "LayoutControlItem16"
         Me.LayoutControlItem16.Text = "Practitioner"
         '
         'LayoutControlItem17
         '
         Me.LayoutControlItem17.Control = Me.DeceasedCheckEdit
+        Me.LayoutControlItem17.Location = New System.Drawing.Point(636, 168)
+        Me.LayoutControlItem17.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem17.Name = "LayoutControlItem17"
         Me.LayoutControlItem17.Text = "Deceased"
         '
         'BalanceOwingLayoutControlItem
         '
         Me.BalanceOwingLayoutControlItem.Control = Me.txtBalanceOwing
+        Me.BalanceOwingLayoutControlItem.Location = New System.Drawing.Point(0, 196)
+        Me.BalanceOwingLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.BalanceOwingLayoutControlItem.Name = "BalanceOwingLayoutControlItem"
         Me.BalanceOwingLayoutControlItem.Text = "Balance Owing"
         '
         'tbcClient
         '
+        Me.tbcClient.Location = New System.Drawing.Point(0, 264)
+        Me.tbcClient.Size = New System.Drawing.Size(980, 1480)
         Me.tbcClient.Name = "tbcClient"
         Me.tbcClient.SelectedTabPage = Me.tbpContactDetails
         Me.tbcClient.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.tbpContactDetails, Me.grpReferrals, Me.tbpAppointments, Me.tbpHistory, Me.tbpDocuments, Me.tbpTasks, Me.tbpBodyChart})
@@ -3138,359 +3172,479 @@ Partial Public Class ClientView
         'tbpContactDetails
         '
         Me.tbpContactDetails.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup3, Me.LayoutControlGroup4, Me.HealthCareBenefitsLayoutGroup})
+        Me.tbpContactDetails.Location = New System.Drawing.Point(0, 0)
+        Me.tbpContactDetails.Size = New System.Drawing.Size(980, 1456)
         Me.tbpContactDetails.Name = "tbpContactDetails"
         Me.tbpContactDetails.Text = "Contact Details"
         '
         'LayoutControlGroup3
         '
         Me.LayoutControlGroup3.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem11, Me.LayoutControlItem12, Me.Addresses})
+        Me.LayoutControlGroup3.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup3.Size = New System.Drawing.Size(956, 532)
         Me.LayoutControlGroup3.Name = "LayoutControlGroup3"
         Me.LayoutControlGroup3.Text = "Phone, Email and Address"
         '
         'LayoutControlItem11
         '
         Me.LayoutControlItem11.Control = Me.grdPhone
+        Me.LayoutControlItem11.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlItem11.Size = New System.Drawing.Size(932, 160)
         Me.LayoutControlItem11.Name = "LayoutControlItem11"
         Me.LayoutControlItem11.Text = "Phone"
         '
         'LayoutControlItem12
         '
         Me.LayoutControlItem12.Control = Me.grdEmail
+        Me.LayoutControlItem12.Location = New System.Drawing.Point(0, 164)
+        Me.LayoutControlItem12.Size = New System.Drawing.Size(932, 160)
         Me.LayoutControlItem12.Name = "LayoutControlItem12"
         Me.LayoutControlItem12.Text = "Email"
         '
         'Addresses
         '
         Me.Addresses.Control = Me.grdAddress
+        Me.Addresses.Location = New System.Drawing.Point(0, 328)
+        Me.Addresses.Size = New System.Drawing.Size(932, 160)
         Me.Addresses.Name = "Addresses"
         Me.Addresses.Text = "Addresses"
         '
         'LayoutControlGroup4
         '
         Me.LayoutControlGroup4.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.OccupationList, Me.OccupationNotes, Me.EthnicityLayoutControlItem, Me.MaritalStatusLayoutControlItem, Me.NotesLayout, Me.chkMailingListLayoutItem, Me.SMSReminders, Me.EmailReminders, Me.PhoneReminderLayoutControl, Me.LayoutControlItem18, Me.PreferredPaymentTypeLayout, Me.ThirdPartyBillLookupEditLayoutControl, Me.PreferredConsultationTypeLayout, Me.LayoutControlItem19, Me.ClientCreatedDateLayout, Me.ClientCreatedByLayout, Me.ClientLastUpdatedDateLayout, Me.ClientLastUpdatedByLayout})
+        Me.LayoutControlGroup4.Location = New System.Drawing.Point(0, 532)
+        Me.LayoutControlGroup4.Size = New System.Drawing.Size(956, 556)
         Me.LayoutControlGroup4.Name = "LayoutControlGroup4"
         Me.LayoutControlGroup4.Text = "Other Details"
         '
         'OccupationList
         '
         Me.OccupationList.Control = Me.OccupationGUIDLookUpEdit
+        Me.OccupationList.Location = New System.Drawing.Point(0, 0)
+        Me.OccupationList.Size = New System.Drawing.Size(460, 24)
         Me.OccupationList.Name = "OccupationList"
         Me.OccupationList.Text = "Occupation"
         '
         'OccupationNotes
         '
         Me.OccupationNotes.Control = Me.OccupationMemoEdit
+        Me.OccupationNotes.Location = New System.Drawing.Point(0, 28)
+        Me.OccupationNotes.Size = New System.Drawing.Size(932, 60)
         Me.OccupationNotes.Name = "OccupationNotes"
         Me.OccupationNotes.Text = "Occupation Details"
         '
         'EthnicityLayoutControlItem
         '
         Me.EthnicityLayoutControlItem.Control = Me.EthnicityLookUpEdit
+        Me.EthnicityLayoutControlItem.Location = New System.Drawing.Point(0, 92)
+        Me.EthnicityLayoutControlItem.Size = New System.Drawing.Size(460, 24)
         Me.EthnicityLayoutControlItem.Name = "EthnicityLayoutControlItem"
         Me.EthnicityLayoutControlItem.Text = "Ethnicity"
         '
         'MaritalStatusLayoutControlItem
         '
         Me.MaritalStatusLayoutControlItem.Control = Me.ddMaritalStatus
+        Me.MaritalStatusLayoutControlItem.Location = New System.Drawing.Point(466, 92)
+        Me.MaritalStatusLayoutControlItem.Size = New System.Drawing.Size(460, 24)
         Me.MaritalStatusLayoutControlItem.Name = "MaritalStatusLayoutControlItem"
         Me.MaritalStatusLayoutControlItem.Text = "Marital Status"
         '
         'NotesLayout
         '
         Me.NotesLayout.Control = Me.NotesMemoEdit
+        Me.NotesLayout.Location = New System.Drawing.Point(0, 120)
+        Me.NotesLayout.Size = New System.Drawing.Size(932, 60)
         Me.NotesLayout.Name = "NotesLayout"
         Me.NotesLayout.Text = "Notes"
         '
         'chkMailingListLayoutItem
         '
         Me.chkMailingListLayoutItem.Control = Me.chkMailingList
+        Me.chkMailingListLayoutItem.Location = New System.Drawing.Point(0, 184)
+        Me.chkMailingListLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.chkMailingListLayoutItem.Name = "chkMailingListLayoutItem"
         Me.chkMailingListLayoutItem.Text = "Mailing List"
         '
         'SMSReminders
         '
         Me.SMSReminders.Control = Me.SMS_ReminderCheckEdit
+        Me.SMSReminders.Location = New System.Drawing.Point(466, 184)
+        Me.SMSReminders.Size = New System.Drawing.Size(460, 24)
         Me.SMSReminders.Name = "SMSReminders"
         Me.SMSReminders.Text = "SMS Reminders"
         '
         'EmailReminders
         '
         Me.EmailReminders.Control = Me.Email_ReminderCheckEdit
+        Me.EmailReminders.Location = New System.Drawing.Point(0, 212)
+        Me.EmailReminders.Size = New System.Drawing.Size(460, 24)
         Me.EmailReminders.Name = "EmailReminders"
         Me.EmailReminders.Text = "Email Reminders"
         '
         'PhoneReminderLayoutControl
         '
         Me.PhoneReminderLayoutControl.Control = Me.Phone_ReminderCheckEdit
+        Me.PhoneReminderLayoutControl.Location = New System.Drawing.Point(466, 212)
+        Me.PhoneReminderLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.PhoneReminderLayoutControl.Name = "PhoneReminderLayoutControl"
         Me.PhoneReminderLayoutControl.Text = "Phone Reminders"
         '
         'LayoutControlItem18
         '
         Me.LayoutControlItem18.Control = Me.PrivacyFormCheckEdit
+        Me.LayoutControlItem18.Location = New System.Drawing.Point(0, 240)
+        Me.LayoutControlItem18.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem18.Name = "LayoutControlItem18"
         Me.LayoutControlItem18.Text = "Privacy Form Signed"
         '
         'PreferredPaymentTypeLayout
         '
         Me.PreferredPaymentTypeLayout.Control = Me.PaymentTypeIDLookUpEdit
+        Me.PreferredPaymentTypeLayout.Location = New System.Drawing.Point(466, 240)
+        Me.PreferredPaymentTypeLayout.Size = New System.Drawing.Size(460, 24)
         Me.PreferredPaymentTypeLayout.Name = "PreferredPaymentTypeLayout"
         Me.PreferredPaymentTypeLayout.Text = "Preferred Payment Type"
         '
         'ThirdPartyBillLookupEditLayoutControl
         '
         Me.ThirdPartyBillLookupEditLayoutControl.Control = Me.ThirdPartyBillLookupEdit
+        Me.ThirdPartyBillLookupEditLayoutControl.Location = New System.Drawing.Point(0, 268)
+        Me.ThirdPartyBillLookupEditLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.ThirdPartyBillLookupEditLayoutControl.Name = "ThirdPartyBillLookupEditLayoutControl"
         Me.ThirdPartyBillLookupEditLayoutControl.Text = "Third Party Billing"
         '
         'PreferredConsultationTypeLayout
         '
         Me.PreferredConsultationTypeLayout.Control = Me.grdConsultationType
+        Me.PreferredConsultationTypeLayout.Location = New System.Drawing.Point(466, 268)
+        Me.PreferredConsultationTypeLayout.Size = New System.Drawing.Size(460, 24)
         Me.PreferredConsultationTypeLayout.Name = "PreferredConsultationTypeLayout"
         Me.PreferredConsultationTypeLayout.Text = "Preferred Consultation Type"
         '
         'LayoutControlItem19
         '
         Me.LayoutControlItem19.Control = Me.grdSegments
+        Me.LayoutControlItem19.Location = New System.Drawing.Point(0, 296)
+        Me.LayoutControlItem19.Size = New System.Drawing.Size(932, 160)
         Me.LayoutControlItem19.Name = "LayoutControlItem19"
         Me.LayoutControlItem19.Text = "Segments"
         '
         'ClientCreatedDateLayout
         '
         Me.ClientCreatedDateLayout.Control = Me.ClientCreatedDateEdit
+        Me.ClientCreatedDateLayout.Location = New System.Drawing.Point(0, 460)
+        Me.ClientCreatedDateLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientCreatedDateLayout.Name = "ClientCreatedDateLayout"
         Me.ClientCreatedDateLayout.Text = "Created"
         '
         'ClientCreatedByLayout
         '
         Me.ClientCreatedByLayout.Control = Me.ClientCreatedByLookUpEdit
+        Me.ClientCreatedByLayout.Location = New System.Drawing.Point(466, 460)
+        Me.ClientCreatedByLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientCreatedByLayout.Name = "ClientCreatedByLayout"
         Me.ClientCreatedByLayout.Text = "Created By"
         '
         'ClientLastUpdatedDateLayout
         '
         Me.ClientLastUpdatedDateLayout.Control = Me.ClientLastUpdatedDateEdit
+        Me.ClientLastUpdatedDateLayout.Location = New System.Drawing.Point(0, 488)
+        Me.ClientLastUpdatedDateLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientLastUpdatedDateLayout.Name = "ClientLastUpdatedDateLayout"
         Me.ClientLastUpdatedDateLayout.Text = "Last Updated"
         '
         'ClientLastUpdatedByLayout
         '
         Me.ClientLastUpdatedByLayout.Control = Me.ClientLastUpdatedByLookUpEdit
+        Me.ClientLastUpdatedByLayout.Location = New System.Drawing.Point(466, 488)
+        Me.ClientLastUpdatedByLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientLastUpdatedByLayout.Name = "ClientLastUpdatedByLayout"
         Me.ClientLastUpdatedByLayout.Text = "Last Updated By"
         '
         'HealthCareBenefitsLayoutGroup
         '
         Me.HealthCareBenefitsLayoutGroup.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.HealthFundLookup, Me.HealthFundMemberID, Me.HFFamilyNumber, Me.BenefitType, Me.MedicareNo, Me.MedicareReferenceNumberLayoutControl, Me.MedicareExpiryDate, Me.lciMedicareVerify, Me.MedicareDetailsLastVerifiedLayoutControl, Me.lciMedicareBankAccountRegistered, Me.DVANumberLayoutItem, Me.DVACardTypeLayoutItem, Me.DVADisabilityLayoutItem, Me.ClaimantsLayoutItem, Me.lciDVAVerify, Me.NDISNumberLayoutControlItem, Me.LayoutControlItem20, Me.LayoutControlItem25, Me.LayoutControlItem26, Me.LayoutControlHistoricalHealthIdentifiers, Me.LayoutControlItem27, Me.lciGenerateSLK})
+        Me.HealthCareBenefitsLayoutGroup.Location = New System.Drawing.Point(0, 1088)
+        Me.HealthCareBenefitsLayoutGroup.Size = New System.Drawing.Size(956, 348)
         Me.HealthCareBenefitsLayoutGroup.Name = "HealthCareBenefitsLayoutGroup"
         Me.HealthCareBenefitsLayoutGroup.Text = "Health Care Benefits"
         '
         'HealthFundLookup
         '
         Me.HealthFundLookup.Control = Me.HealthFundIDLookUpEdit
+        Me.HealthFundLookup.Location = New System.Drawing.Point(0, 0)
+        Me.HealthFundLookup.Size = New System.Drawing.Size(460, 24)
         Me.HealthFundLookup.Name = "HealthFundLookup"
         Me.HealthFundLookup.Text = "Health Fund"
         '
         'HealthFundMemberID
         '
         Me.HealthFundMemberID.Control = Me.HealthFundMemberIDTextEdit
+        Me.HealthFundMemberID.Location = New System.Drawing.Point(466, 0)
+        Me.HealthFundMemberID.Size = New System.Drawing.Size(460, 24)
         Me.HealthFundMemberID.Name = "HealthFundMemberID"
         Me.HealthFundMemberID.Text = "Member ID"
         '
         'HFFamilyNumber
         '
         Me.HFFamilyNumber.Control = Me.txtHFFamilyNo
+        Me.HFFamilyNumber.Location = New System.Drawing.Point(0, 28)
+        Me.HFFamilyNumber.Size = New System.Drawing.Size(460, 24)
         Me.HFFamilyNumber.Name = "HFFamilyNumber"
         Me.HFFamilyNumber.Text = "Family No"
         '
         'BenefitType
         '
         Me.BenefitType.Control = Me.BenefitTypeLookup
+        Me.BenefitType.Location = New System.Drawing.Point(466, 28)
+        Me.BenefitType.Size = New System.Drawing.Size(460, 24)
         Me.BenefitType.Name = "BenefitType"
         Me.BenefitType.Text = "Benefit Type"
         '
         'MedicareNo
         '
         Me.MedicareNo.Control = Me.MedicareNoTextEdit
+        Me.MedicareNo.Location = New System.Drawing.Point(0, 56)
+        Me.MedicareNo.Size = New System.Drawing.Size(460, 24)
         Me.MedicareNo.Name = "MedicareNo"
         Me.MedicareNo.Text = "Medicare No"
         '
         'MedicareReferenceNumberLayoutControl
         '
         Me.MedicareReferenceNumberLayoutControl.Control = Me.MedicareReferenceNumberList
+        Me.MedicareReferenceNumberLayoutControl.Location = New System.Drawing.Point(466, 56)
+        Me.MedicareReferenceNumberLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.MedicareReferenceNumberLayoutControl.Name = "MedicareReferenceNumberLayoutControl"
         Me.MedicareReferenceNumberLayoutControl.Text = "IRN"
         '
         'MedicareExpiryDate
         '
         Me.MedicareExpiryDate.Control = Me.MedicareExpiryDateEdit
+        Me.MedicareExpiryDate.Location = New System.Drawing.Point(0, 84)
+        Me.MedicareExpiryDate.Size = New System.Drawing.Size(460, 24)
         Me.MedicareExpiryDate.Name = "MedicareExpiryDate"
         Me.MedicareExpiryDate.Text = "Medicare Expiry"
         '
         'lciMedicareVerify
         '
         Me.lciMedicareVerify.Control = Me.btnMedicareVerify
+        Me.lciMedicareVerify.Location = New System.Drawing.Point(466, 84)
+        Me.lciMedicareVerify.Size = New System.Drawing.Size(460, 24)
         Me.lciMedicareVerify.Name = "lciMedicareVerify"
         Me.lciMedicareVerify.TextVisible = False
         '
         'MedicareDetailsLastVerifiedLayoutControl
         '
         Me.MedicareDetailsLastVerifiedLayoutControl.Control = Me.MedicareDetailsLastVerifiedDate
+        Me.MedicareDetailsLastVerifiedLayoutControl.Location = New System.Drawing.Point(0, 112)
+        Me.MedicareDetailsLastVerifiedLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.MedicareDetailsLastVerifiedLayoutControl.Name = "MedicareDetailsLastVerifiedLayoutControl"
         Me.MedicareDetailsLastVerifiedLayoutControl.Text = "Last Verified"
         '
         'lciMedicareBankAccountRegistered
         '
         Me.lciMedicareBankAccountRegistered.Control = Me.chkMedicareBankAccountRegistered
+        Me.lciMedicareBankAccountRegistered.Location = New System.Drawing.Point(466, 112)
+        Me.lciMedicareBankAccountRegistered.Size = New System.Drawing.Size(460, 24)
         Me.lciMedicareBankAccountRegistered.Name = "lciMedicareBankAccountRegistered"
         Me.lciMedicareBankAccountRegistered.Text = "Bank Account Registered"
         '
         'DVANumberLayoutItem
         '
         Me.DVANumberLayoutItem.Control = Me.DVANumberTextEdit
+        Me.DVANumberLayoutItem.Location = New System.Drawing.Point(0, 140)
+        Me.DVANumberLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.DVANumberLayoutItem.Name = "DVANumberLayoutItem"
         Me.DVANumberLayoutItem.Text = "DVA No"
         '
         'DVACardTypeLayoutItem
         '
         Me.DVACardTypeLayoutItem.Control = Me.DVACardTypeComboBoxEdit
+        Me.DVACardTypeLayoutItem.Location = New System.Drawing.Point(466, 140)
+        Me.DVACardTypeLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.DVACardTypeLayoutItem.Name = "DVACardTypeLayoutItem"
         Me.DVACardTypeLayoutItem.Text = "DVA Card Type"
         '
         'DVADisabilityLayoutItem
         '
         Me.DVADisabilityLayoutItem.Control = Me.DVADisabilityTextEdit
+        Me.DVADisabilityLayoutItem.Location = New System.Drawing.Point(0, 168)
+        Me.DVADisabilityLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.DVADisabilityLayoutItem.Name = "DVADisabilityLayoutItem"
         Me.DVADisabilityLayoutItem.Text = "DVA Disability"
         '
         'ClaimantsLayoutItem
         '
         Me.ClaimantsLayoutItem.Control = Me.btnClaimants
+        Me.ClaimantsLayoutItem.Location = New System.Drawing.Point(466, 168)
+        Me.ClaimantsLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.ClaimantsLayoutItem.Name = "ClaimantsLayoutItem"
         Me.ClaimantsLayoutItem.TextVisible = False
         '
         'lciDVAVerify
         '
         Me.lciDVAVerify.Control = Me.btnDVAVerify
+        Me.lciDVAVerify.Location = New System.Drawing.Point(0, 196)
+        Me.lciDVAVerify.Size = New System.Drawing.Size(460, 24)
         Me.lciDVAVerify.Name = "lciDVAVerify"
         Me.lciDVAVerify.TextVisible = False
         '
         'NDISNumberLayoutControlItem
         '
         Me.NDISNumberLayoutControlItem.Control = Me.NDISNumberTextEdit
+        Me.NDISNumberLayoutControlItem.Location = New System.Drawing.Point(466, 196)
+        Me.NDISNumberLayoutControlItem.Size = New System.Drawing.Size(460, 24)
         Me.NDISNumberLayoutControlItem.Name = "NDISNumberLayoutControlItem"
         Me.NDISNumberLayoutControlItem.Text = "NDIS No"
         '
         'LayoutControlItem20
         '
         Me.LayoutControlItem20.Control = Me.HealthIdentifierTextEdit
+        Me.LayoutControlItem20.Location = New System.Drawing.Point(0, 224)
+        Me.LayoutControlItem20.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem20.Name = "LayoutControlItem20"
         Me.LayoutControlItem20.Text = "IHI"
         '
         'LayoutControlItem25
         '
         Me.LayoutControlItem25.Control = Me.HealthIdentifierStatusTextEdit
+        Me.LayoutControlItem25.Location = New System.Drawing.Point(466, 224)
+        Me.LayoutControlItem25.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem25.Name = "LayoutControlItem25"
         Me.LayoutControlItem25.Text = "IHI Status"
         '
         'LayoutControlItem26
         '
         Me.LayoutControlItem26.Control = Me.btnFindHealthIdentifier
+        Me.LayoutControlItem26.Location = New System.Drawing.Point(0, 252)
+        Me.LayoutControlItem26.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem26.Name = "LayoutControlItem26"
         Me.LayoutControlItem26.TextVisible = False
         '
         'LayoutControlHistoricalHealthIdentifiers
         '
         Me.LayoutControlHistoricalHealthIdentifiers.Control = Me.HyperLinkHistoricalHealthIdentifiers
+        Me.LayoutControlHistoricalHealthIdentifiers.Location = New System.Drawing.Point(466, 252)
+        Me.LayoutControlHistoricalHealthIdentifiers.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlHistoricalHealthIdentifiers.Name = "LayoutControlHistoricalHealthIdentifiers"
         Me.LayoutControlHistoricalHealthIdentifiers.TextVisible = False
         '
         'LayoutControlItem27
         '
         Me.LayoutControlItem27.Control = Me.teSLK
+        Me.LayoutControlItem27.Location = New System.Drawing.Point(0, 280)
+        Me.LayoutControlItem27.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem27.Name = "LayoutControlItem27"
         Me.LayoutControlItem27.Text = "SLK"
         '
         'lciGenerateSLK
         '
         Me.lciGenerateSLK.Control = Me.btnGenerateSLK
+        Me.lciGenerateSLK.Location = New System.Drawing.Point(466, 280)
+        Me.lciGenerateSLK.Size = New System.Drawing.Size(460, 24)
         Me.lciGenerateSLK.Name = "lciGenerateSLK"
         Me.lciGenerateSLK.TextVisible = False
         '
         'grpReferrals
         '
         Me.grpReferrals.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grdReferralLayout, Me.lciReferredBy})
+        Me.grpReferrals.Location = New System.Drawing.Point(0, 0)
+        Me.grpReferrals.Size = New System.Drawing.Size(980, 212)
         Me.grpReferrals.Name = "grpReferrals"
         Me.grpReferrals.Text = "Referrals"
         '
         'grdReferralLayout
         '
         Me.grdReferralLayout.Control = Me.grdReferral
+        Me.grdReferralLayout.Location = New System.Drawing.Point(0, 0)
+        Me.grdReferralLayout.Size = New System.Drawing.Size(956, 160)
         Me.grdReferralLayout.Name = "grdReferralLayout"
         Me.grdReferralLayout.TextVisible = False
         '
         'lciReferredBy
         '
         Me.lciReferredBy.Control = Me.ddReferredByClient
+        Me.lciReferredBy.Location = New System.Drawing.Point(0, 164)
+        Me.lciReferredBy.Size = New System.Drawing.Size(950, 24)
         Me.lciReferredBy.Name = "lciReferredBy"
         Me.lciReferredBy.Text = "Referred By"
         '
         'tbpAppointments
         '
         Me.tbpAppointments.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.AppointmentList, Me.LayoutControlItem14, Me.lciCancelledQty, Me.lciAppointmentsBookedThisYear, Me.lciAppointmentsAttendedThisYear, Me.LayoutControlItem1, Me.lciLastAppointment, Me.lciNextAppointment, Me.grpConsultationLayout})
+        Me.tbpAppointments.Location = New System.Drawing.Point(0, 0)
+        Me.tbpAppointments.Size = New System.Drawing.Size(980, 190)
         Me.tbpAppointments.Name = "tbpAppointments"
         Me.tbpAppointments.Text = "Appointments"
         '
         'AppointmentList
         '
         Me.AppointmentList.Control = Me.AppointmentLookUpEdit
+        Me.AppointmentList.Location = New System.Drawing.Point(0, 0)
+        Me.AppointmentList.Size = New System.Drawing.Size(472, 24)
         Me.AppointmentList.Name = "AppointmentList"
         Me.AppointmentList.Text = "Appointment"
         '
         'LayoutControlItem14
         '
         Me.LayoutControlItem14.Control = Me.txtAppointmentQty
+        Me.LayoutControlItem14.Location = New System.Drawing.Point(478, 0)
+        Me.LayoutControlItem14.Size = New System.Drawing.Size(472, 24)
         Me.LayoutControlItem14.Name = "LayoutControlItem14"
         Me.LayoutControlItem14.Text = "Appointments"
         '
         'lciCancelledQty
         '
         Me.lciCancelledQty.Control = Me.txtCancellationQty
+        Me.lciCancelledQty.Location = New System.Drawing.Point(0, 28)
+        Me.lciCancelledQty.Size = New System.Drawing.Size(472, 24)
         Me.lciCancelledQty.Name = "lciCancelledQty"
         Me.lciCancelledQty.Text = "Cancelled"
         '
         'lciAppointmentsBookedThisYear
         '
         Me.lciAppointmentsBookedThisYear.Control = Me.txtAppointmentsBookedThisYear
+        Me.lciAppointmentsBookedThisYear.Location = New System.Drawing.Point(478, 28)
+        Me.lciAppointmentsBookedThisYear.Size = New System.Drawing.Size(472, 24)
         Me.lciAppointmentsBookedThisYear.Name = "lciAppointmentsBookedThisYear"
         Me.lciAppointmentsBookedThisYear.Text = "Booked This Year"
         '
         'lciAppointmentsAttendedThisYear
         '
         Me.lciAppointmentsAttendedThisYear.Control = Me.txtAppointmentsAttendedThisYear
+        Me.lciAppointmentsAttendedThisYear.Location = New System.Drawing.Point(0, 56)
+        Me.lciAppointmentsAttendedThisYear.Size = New System.Drawing.Size(472, 24)
         Me.lciAppointmentsAttendedThisYear.Name = "lciAppointmentsAttendedThisYear"
         Me.lciAppointmentsAttendedThisYear.Text = "Attended This Year"
         '
         'LayoutControlItem1
         '
         Me.LayoutControlItem1.Control = Me.dteFirstAppointment
+        Me.LayoutControlItem1.Location = New System.Drawing.Point(478, 56)
+        Me.LayoutControlItem1.Size = New System.Drawing.Size(472, 24)
         Me.LayoutControlItem1.Name = "LayoutControlItem1"
         Me.LayoutControlItem1.Text = "First Appointment"
         '
         'lciLastAppointment
         '
         Me.lciLastAppointment.Control = Me.dteLastAppointment
+        Me.lciLastAppointment.Location = New System.Drawing.Point(0, 84)
+        Me.lciLastAppointment.Size = New System.Drawing.Size(472, 24)
         Me.lciLastAppointment.Name = "lciLastAppointment"
         Me.lciLastAppointment.Text = "Last Appointment"
         '
         'lciNextAppointment
         '
         Me.lciNextAppointment.Control = Me.dteNextAppointment
+        Me.lciNextAppointment.Location = New System.Drawing.Point(478, 84)
+        Me.lciNextAppointment.Size = New System.Drawing.Size(472, 24)
         Me.lciNextAppointment.Name = "lciNextAppointment"
         Me.lciNextAppointment.Text = "Next Appointment"
         '
         'grpConsultationLayout
         '
+        Me.grpConsultationLayout.Location = New System.Drawing.Point(0, 112)
+        Me.grpConsultationLayout.Size = New System.Drawing.Size(956, 58)
         Me.grpConsultationLayout.Name = "grpConsultationLayout"
         Me.grpConsultationLayout.SelectedTabPage = Me.grpConsultationDetails
         Me.grpConsultationLayout.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grpConsultationDetails})
@@ -3498,144 +3652,194 @@ Partial Public Class ClientView
         'grpConsultationDetails
         '
         Me.grpConsultationDetails.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.EmptySpaceItem16})
+        Me.grpConsultationDetails.Location = New System.Drawing.Point(0, 0)
+        Me.grpConsultationDetails.Size = New System.Drawing.Size(956, 34)
         Me.grpConsultationDetails.Name = "grpConsultationDetails"
         Me.grpConsultationDetails.Text = "Consultation"
         '
         'EmptySpaceItem16
         '
+        Me.EmptySpaceItem16.Location = New System.Drawing.Point(0, 0)
+        Me.EmptySpaceItem16.Size = New System.Drawing.Size(926, 10)
         Me.EmptySpaceItem16.Name = "EmptySpaceItem16"
         '
         'tbpHistory
         '
         Me.tbpHistory.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grpHistoryLayout})
+        Me.tbpHistory.Location = New System.Drawing.Point(0, 0)
+        Me.tbpHistory.Size = New System.Drawing.Size(980, 556)
         Me.tbpHistory.Name = "tbpHistory"
         Me.tbpHistory.Text = "History"
         '
         'grpHistoryLayout
         '
+        Me.grpHistoryLayout.Location = New System.Drawing.Point(0, 0)
+        Me.grpHistoryLayout.Size = New System.Drawing.Size(956, 536)
         Me.grpHistoryLayout.Name = "grpHistoryLayout"
         Me.grpHistoryLayout.SelectedTabPage = Me.grpPersonalHistory
         Me.grpHistoryLayout.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grpPersonalHistory, Me.grpMedicalHistory, Me.grpOtherHistory, Me.grpDiet})
         '
         'grpPersonalHistory
         '
+        Me.grpPersonalHistory.Location = New System.Drawing.Point(0, 0)
+        Me.grpPersonalHistory.Size = New System.Drawing.Size(956, 20)
         Me.grpPersonalHistory.Name = "grpPersonalHistory"
         Me.grpPersonalHistory.Text = "Personal History"
         '
         'grpMedicalHistory
         '
         Me.grpMedicalHistory.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.MedicalConditionsGrid, Me.MedicationGridLayoutControl, Me.SupplementsGrid})
+        Me.grpMedicalHistory.Location = New System.Drawing.Point(0, 0)
+        Me.grpMedicalHistory.Size = New System.Drawing.Size(956, 512)
         Me.grpMedicalHistory.Name = "grpMedicalHistory"
         Me.grpMedicalHistory.Text = "Medical History"
         '
         'MedicalConditionsGrid
         '
         Me.MedicalConditionsGrid.Control = Me.ClientMedicalConditionsGridControl
+        Me.MedicalConditionsGrid.Location = New System.Drawing.Point(0, 0)
+        Me.MedicalConditionsGrid.Size = New System.Drawing.Size(932, 160)
         Me.MedicalConditionsGrid.Name = "MedicalConditionsGrid"
         Me.MedicalConditionsGrid.TextVisible = False
         '
         'MedicationGridLayoutControl
         '
         Me.MedicationGridLayoutControl.Control = Me.ClientMedicationsGridControl
+        Me.MedicationGridLayoutControl.Location = New System.Drawing.Point(0, 164)
+        Me.MedicationGridLayoutControl.Size = New System.Drawing.Size(932, 160)
         Me.MedicationGridLayoutControl.Name = "MedicationGridLayoutControl"
         Me.MedicationGridLayoutControl.TextVisible = False
         '
         'SupplementsGrid
         '
         Me.SupplementsGrid.Control = Me.ClientSupplementsGridControl
+        Me.SupplementsGrid.Location = New System.Drawing.Point(0, 328)
+        Me.SupplementsGrid.Size = New System.Drawing.Size(932, 160)
         Me.SupplementsGrid.Name = "SupplementsGrid"
         Me.SupplementsGrid.TextVisible = False
         '
         'grpOtherHistory
         '
+        Me.grpOtherHistory.Location = New System.Drawing.Point(0, 0)
+        Me.grpOtherHistory.Size = New System.Drawing.Size(956, 20)
         Me.grpOtherHistory.Name = "grpOtherHistory"
         Me.grpOtherHistory.Text = "Other History"
         '
         'grpDiet
         '
+        Me.grpDiet.Location = New System.Drawing.Point(0, 0)
+        Me.grpDiet.Size = New System.Drawing.Size(956, 20)
         Me.grpDiet.Name = "grpDiet"
         Me.grpDiet.Text = "Diet"
         '
         'tbpDocuments
         '
         Me.tbpDocuments.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup10, Me.LayoutControlGroup11})
+        Me.tbpDocuments.Location = New System.Drawing.Point(0, 0)
+        Me.tbpDocuments.Size = New System.Drawing.Size(980, 540)
         Me.tbpDocuments.Name = "tbpDocuments"
         Me.tbpDocuments.Text = "Documents"
         '
         'LayoutControlGroup10
         '
         Me.LayoutControlGroup10.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.btnAddDocLayoutItem, Me.DocumentsLayoutControlItem, Me.btnPrintAllDocs_LayoutItem, Me.LayoutControlItem2})
+        Me.LayoutControlGroup10.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup10.Size = New System.Drawing.Size(956, 260)
         Me.LayoutControlGroup10.Name = "LayoutControlGroup10"
         Me.LayoutControlGroup10.Text = "Documents"
         '
         'btnAddDocLayoutItem
         '
         Me.btnAddDocLayoutItem.Control = Me.btnAddDocument
+        Me.btnAddDocLayoutItem.Location = New System.Drawing.Point(0, 0)
+        Me.btnAddDocLayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnAddDocLayoutItem.Name = "btnAddDocLayoutItem"
         Me.btnAddDocLayoutItem.TextVisible = False
         '
         'DocumentsLayoutControlItem
         '
         Me.DocumentsLayoutControlItem.Control = Me.grdDocuments
+        Me.DocumentsLayoutControlItem.Location = New System.Drawing.Point(0, 28)
+        Me.DocumentsLayoutControlItem.Size = New System.Drawing.Size(932, 160)
         Me.DocumentsLayoutControlItem.Name = "DocumentsLayoutControlItem"
         Me.DocumentsLayoutControlItem.TextVisible = False
         '
         'btnPrintAllDocs_LayoutItem
         '
         Me.btnPrintAllDocs_LayoutItem.Control = Me.btnPrintAllDocs
+        Me.btnPrintAllDocs_LayoutItem.Location = New System.Drawing.Point(0, 192)
+        Me.btnPrintAllDocs_LayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnPrintAllDocs_LayoutItem.Name = "btnPrintAllDocs_LayoutItem"
         Me.btnPrintAllDocs_LayoutItem.TextVisible = False
         '
         'LayoutControlItem2
         '
         Me.LayoutControlItem2.Control = Me.btnRefreshDocs
+        Me.LayoutControlItem2.Location = New System.Drawing.Point(233, 192)
+        Me.LayoutControlItem2.Size = New System.Drawing.Size(227, 24)
         Me.LayoutControlItem2.Name = "LayoutControlItem2"
         Me.LayoutControlItem2.TextVisible = False
         '
         'LayoutControlGroup11
         '
         Me.LayoutControlGroup11.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.btnAddPhoneLayoutItem, Me.AddEmailLayoutControlItem, Me.ContactsLayoutControlItem, Me.btnPrintAllContactsLayoutItem})
+        Me.LayoutControlGroup11.Location = New System.Drawing.Point(0, 260)
+        Me.LayoutControlGroup11.Size = New System.Drawing.Size(956, 260)
         Me.LayoutControlGroup11.Name = "LayoutControlGroup11"
         Me.LayoutControlGroup11.Text = "Contacts"
         '
         'btnAddPhoneLayoutItem
         '
         Me.btnAddPhoneLayoutItem.Control = Me.btnAddPhone
+        Me.btnAddPhoneLayoutItem.Location = New System.Drawing.Point(0, 0)
+        Me.btnAddPhoneLayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnAddPhoneLayoutItem.Name = "btnAddPhoneLayoutItem"
         Me.btnAddPhoneLayoutItem.TextVisible = False
         '
         'AddEmailLayoutControlItem
         '
         Me.AddEmailLayoutControlItem.Control = Me.btnAddEmail
+        Me.AddEmailLayoutControlItem.Location = New System.Drawing.Point(233, 0)
+        Me.AddEmailLayoutControlItem.Size = New System.Drawing.Size(227, 24)
         Me.AddEmailLayoutControlItem.Name = "AddEmailLayoutControlItem"
         Me.AddEmailLayoutControlItem.TextVisible = False
         '
         'ContactsLayoutControlItem
         '
         Me.ContactsLayoutControlItem.Control = Me.grdContacts
+        Me.ContactsLayoutControlItem.Location = New System.Drawing.Point(0, 28)
+        Me.ContactsLayoutControlItem.Size = New System.Drawing.Size(932, 160)
         Me.ContactsLayoutControlItem.Name = "ContactsLayoutControlItem"
         Me.ContactsLayoutControlItem.TextVisible = False
         '
         'btnPrintAllContactsLayoutItem
         '
         Me.btnPrintAllContactsLayoutItem.Control = Me.btnPrintAllContacts
+        Me.btnPrintAllContactsLayoutItem.Location = New System.Drawing.Point(0, 192)
+        Me.btnPrintAllContactsLayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnPrintAllContactsLayoutItem.Name = "btnPrintAllContactsLayoutItem"
         Me.btnPrintAllContactsLayoutItem.TextVisible = False
         '
         'tbpTasks
         '
         Me.tbpTasks.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.lciGridTasks})
+        Me.tbpTasks.Location = New System.Drawing.Point(0, 0)
+        Me.tbpTasks.Size = New System.Drawing.Size(980, 184)
         Me.tbpTasks.Name = "tbpTasks"
         Me.tbpTasks.Text = "Tasks"
         '
         'lciGridTasks
         '
         Me.lciGridTasks.Control = Me.grdTasks
+        Me.lciGridTasks.Location = New System.Drawing.Point(0, 0)
+        Me.lciGridTasks.Size = New System.Drawing.Size(956, 160)
         Me.lciGridTasks.Name = "lciGridTasks"
         Me.lciGridTasks.TextVisible = False
         '
         'tbpBodyChart
         '
+        Me.tbpBodyChart.Location = New System.Drawing.Point(0, 0)
+        Me.tbpBodyChart.Size = New System.Drawing.Size(980, 20)
         Me.tbpBodyChart.Name = "tbpBodyChart"
         Me.tbpBodyChart.Text = "BodyChart"
         '
