@@ -3030,6 +3030,10 @@ Partial Public Class ClientView
         'SpellChecker1
         '
         Me.SpellChecker1.ParentContainer = Me
+        Me.SpellChecker1.SetShowSpellCheckMenu(Me.NotesMemoEdit, True)
+        Me.SpellChecker1.SetCanCheckText(Me.NotesMemoEdit, True)
+        Me.SpellChecker1.SetShowSpellCheckMenu(Me.OccupationMemoEdit, True)
+        Me.SpellChecker1.SetCanCheckText(Me.OccupationMemoEdit, True)
         '
         'ClientCharts1
         '

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports DevExpress.Xpo
 Imports vellaLix.Data
 Imports vellaLix.UI
@@ -6,23 +7,33 @@ Imports vellaLix.UI
 ' (ClientView.15.Designer.vb). Out of the build until 001 compiles (vellaLix.Tests.vbproj).
 Public Class ClientViewTests
 
+    ' The program's My.MyApplication is Friend: its shared state is set through reflection, with the
+    ' values MyApplication_Startup leaves after the licence check and the login.
+    Private Shared Sub LogIn()
+        Dim app = GetType(ClientForm).Assembly.GetType("My.MyApplication")
+        Dim startup = Activator.CreateInstance(app, True)
+        app.GetMethod("LoadUserLists", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(startup, Nothing)
+        Dim uow = DirectCast(app.GetProperty("Uow", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), UnitOfWork)
+        Dim user = uow.GetObjectByKey(Of Users)(1)
+        app.GetField("MPS").SetValue(Nothing, New MPPresenter.MPSettings(False))
+        app.GetField("CurrentUser").SetValue(Nothing, user)
+        app.GetField("CurrentUserRole").SetValue(Nothing, uow.GetObjectByKey(Of Role)(user.RoleID))
+        PermissionsManager.CurrentUser = user
+    End Sub
+
     <Fact>
     Public Sub ClientFormShowsTheClientAndSavesItsLastName()
         TestDatabase.CreateDatabase("vellaLixTestClientView")
         TestDatabase.CreateFirstUser()
         Dim clientGUID As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            ' Behind the licence check, as MyApplication_Startup leaves the program after login.
-            My.MyApplication.CurrentUser = uow.GetObjectByKey(Of Users)(1)
-            My.MyApplication.CurrentUserRole = uow.GetObjectByKey(Of Role)(My.MyApplication.CurrentUser.RoleID)
-            My.MyApplication.MPS = New MPPresenter.MPSettings()
             Dim c As New Client(uow) With {.FirstName = "Mia", .LastName = "Rossi", .ClientEntryTypeID = CEntryType.CurrentClient}
             c.Phones.Add(New Phone(uow) With {.PhoneNo = "0412 345 678"})
             c.Referrals.Add(New Referral(uow) With {.ReferralDate = Today, .ReferralDetails = "Knee pain"})
             uow.CommitChanges()
             clientGUID = c.ClientGUID
         End Using
-        PermissionsManager.CurrentUser = My.MyApplication.CurrentUser
+        LogIn()
 
         Using form As New ClientForm
             form.Show()
