@@ -623,7 +623,7 @@ Partial Public Class ClientView
         End If
     End Sub
 
-    Private Sub gvSegments_ShowingEditor(sender As Object, e As ComponentModel.CancelEventArgs) Handles gvSegments.ShowingEditor
+    Private Sub gvSegments_ShowingEditor(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles gvSegments.ShowingEditor
         With Me.gvSegments
             ' The remove button can't be used on the new item row, because there is no saved
             ' ClientSegment there to delete.
