@@ -4014,7 +4014,6 @@ Partial Public Class ClientView
         'ClientView
         '
         Me.Controls.Add(Me.ClientLayout)
-        Me.Controls.Add(Me.ClientAccessPopup)
         Me.Name = "ClientView"
         CType(Me.PhoneTypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Addresses, System.ComponentModel.ISupportInitialize).EndInit()
