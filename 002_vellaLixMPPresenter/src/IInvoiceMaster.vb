@@ -4,6 +4,7 @@ Imports System.Collections.Generic
 
 Public Interface IInvoiceMaster
 
+    Property ClientGUID() As Guid
     Property ReferencedClientGUID() As Guid
     Property TransactionList() As ICollection(Of Transactions)
     WriteOnly Property TransactionTypeList() As DataTable
@@ -11,7 +12,7 @@ Public Interface IInvoiceMaster
     Property ClientEntryTypeID() As ApplicationEnums.ClientType
     Property ClientThirdPartyInvoices() As XPView
     Property ThirdPartyClients() As XPView
-    WriteOnly Property InvoiceStatusList() As XPCollection(Of InvoiceStatus)
+    WriteOnly Property InvoiceStatusList() As XPCollection(Of Data.InvoiceStatus)
     Sub ReloadTransactionList()
     Sub CalculateBalance()
     ReadOnly Property ShowDeletedVoidedTransactions() As Boolean
