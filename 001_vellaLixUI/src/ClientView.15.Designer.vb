@@ -1392,7 +1392,7 @@ Partial Public Class ClientView
         'AppointmentLookUpEdit
         '
         Me.AppointmentLookUpEdit.Properties.DataSource = Me.AppointmentsBindingSource
-        Me.AppointmentLookUpEdit.Properties.DisplayMember = "StartTime"
+        Me.AppointmentLookUpEdit.Properties.DisplayMember = "AppointmentStartTime"
         Me.AppointmentLookUpEdit.Properties.ValueMember = "AppointmentGUID"
         Me.AppointmentLookUpEdit.Properties.View = Me.gvAppointmentList
         '
@@ -1711,17 +1711,9 @@ Partial Public Class ClientView
         Me.colPrimaryPhone.Name = "colPrimaryPhone"
         Me.colPrimaryPhone.Visible = True
         '
-        'colPhoneNotes
-        '
-        Me.colPhoneNotes.Caption = "PhoneNotes"
-        Me.colPhoneNotes.FieldName = "PhoneNotes"
-        Me.colPhoneNotes.ColumnEdit = Me.txtPhoneNotes
-        Me.colPhoneNotes.Name = "colPhoneNotes"
-        Me.colPhoneNotes.Visible = True
-        '
         'gvPhone
         '
-        Me.gvPhone.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colPhoneGUID, Me.colClientGUID1, Me.colPhoneTypeID, Me.colPhoneNo, Me.colPhoneExtension, Me.colPrimaryPhone, Me.colPhoneNotes})
+        Me.gvPhone.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colPhoneGUID, Me.colClientGUID1, Me.colPhoneTypeID, Me.colPhoneNo, Me.colPhoneExtension, Me.colPrimaryPhone})
         Me.gvPhone.GridControl = Me.grdPhone
         Me.gvPhone.Name = "gvPhone"
         '
@@ -1805,24 +1797,9 @@ Partial Public Class ClientView
         Me.colPostcodeID.Name = "colPostcodeID"
         Me.colPostcodeID.Visible = True
         '
-        'colStateID
-        '
-        Me.colStateID.Caption = "Postcode"
-        Me.colStateID.FieldName = "Postcode.StateRegion"
-        Me.colStateID.Name = "colStateID"
-        Me.colStateID.Visible = True
-        '
-        'colAddressNotes
-        '
-        Me.colAddressNotes.Caption = "AddressNotes"
-        Me.colAddressNotes.FieldName = "AddressNotes"
-        Me.colAddressNotes.ColumnEdit = Me.repoAddressNotesME
-        Me.colAddressNotes.Name = "colAddressNotes"
-        Me.colAddressNotes.Visible = True
-        '
         'gvAddress
         '
-        Me.gvAddress.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAddressGUID, Me.colClientGUID3, Me.colAddressTypeID, Me.colAddressLine1, Me.colAddressLine2, Me.colPostcodeID, Me.colStateID, Me.colAddressNotes})
+        Me.gvAddress.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAddressGUID, Me.colClientGUID3, Me.colAddressTypeID, Me.colAddressLine1, Me.colAddressLine2, Me.colPostcodeID})
         Me.gvAddress.GridControl = Me.grdAddress
         Me.gvAddress.Name = "gvAddress"
         '
@@ -2349,37 +2326,9 @@ Partial Public Class ClientView
         Me.colMedicalConditionID.Name = "colMedicalConditionID"
         Me.colMedicalConditionID.Visible = True
         '
-        'colMedicalConditionCurrent
-        '
-        Me.colMedicalConditionCurrent.Caption = "Current"
-        Me.colMedicalConditionCurrent.FieldName = "Current"
-        Me.colMedicalConditionCurrent.Name = "colMedicalConditionCurrent"
-        Me.colMedicalConditionCurrent.Visible = True
-        '
-        'colMedicalConditionPast
-        '
-        Me.colMedicalConditionPast.Caption = "Past"
-        Me.colMedicalConditionPast.FieldName = "Past"
-        Me.colMedicalConditionPast.Name = "colMedicalConditionPast"
-        Me.colMedicalConditionPast.Visible = True
-        '
-        'colMedicalConditionPastDate
-        '
-        Me.colMedicalConditionPastDate.Caption = "PastDate"
-        Me.colMedicalConditionPastDate.FieldName = "PastDate"
-        Me.colMedicalConditionPastDate.Name = "colMedicalConditionPastDate"
-        Me.colMedicalConditionPastDate.Visible = True
-        '
-        'colMedicalConditionNotes
-        '
-        Me.colMedicalConditionNotes.Caption = "Notes"
-        Me.colMedicalConditionNotes.FieldName = "Notes"
-        Me.colMedicalConditionNotes.Name = "colMedicalConditionNotes"
-        Me.colMedicalConditionNotes.Visible = True
-        '
         'gvClientMedicalConditions
         '
-        Me.gvClientMedicalConditions.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicalConditionID, Me.colMedicalClientID, Me.colMedicalConditionID, Me.colMedicalConditionCurrent, Me.colMedicalConditionPast, Me.colMedicalConditionPastDate, Me.colMedicalConditionNotes})
+        Me.gvClientMedicalConditions.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicalConditionID, Me.colMedicalClientID, Me.colMedicalConditionID})
         Me.gvClientMedicalConditions.GridControl = Me.ClientMedicalConditionsGridControl
         Me.gvClientMedicalConditions.Name = "gvClientMedicalConditions"
         '
@@ -2405,37 +2354,9 @@ Partial Public Class ClientView
         Me.colMedicationID.Name = "colMedicationID"
         Me.colMedicationID.Visible = True
         '
-        'colMedicationCurrent
-        '
-        Me.colMedicationCurrent.Caption = "Current"
-        Me.colMedicationCurrent.FieldName = "Current"
-        Me.colMedicationCurrent.Name = "colMedicationCurrent"
-        Me.colMedicationCurrent.Visible = True
-        '
-        'colMedicationPast
-        '
-        Me.colMedicationPast.Caption = "Past"
-        Me.colMedicationPast.FieldName = "Past"
-        Me.colMedicationPast.Name = "colMedicationPast"
-        Me.colMedicationPast.Visible = True
-        '
-        'colMedicationPastDate
-        '
-        Me.colMedicationPastDate.Caption = "PastDate"
-        Me.colMedicationPastDate.FieldName = "PastDate"
-        Me.colMedicationPastDate.Name = "colMedicationPastDate"
-        Me.colMedicationPastDate.Visible = True
-        '
-        'colMedicationNotes
-        '
-        Me.colMedicationNotes.Caption = "Notes"
-        Me.colMedicationNotes.FieldName = "Notes"
-        Me.colMedicationNotes.Name = "colMedicationNotes"
-        Me.colMedicationNotes.Visible = True
-        '
         'gvMedication
         '
-        Me.gvMedication.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicationID, Me.colClientID7, Me.colMedicationID, Me.colMedicationCurrent, Me.colMedicationPast, Me.colMedicationPastDate, Me.colMedicationNotes})
+        Me.gvMedication.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicationID, Me.colClientID7, Me.colMedicationID})
         Me.gvMedication.GridControl = Me.ClientMedicationsGridControl
         Me.gvMedication.Name = "gvMedication"
         '
@@ -2461,16 +2382,9 @@ Partial Public Class ClientView
         Me.colSupplementID.Name = "colSupplementID"
         Me.colSupplementID.Visible = True
         '
-        'colSupplementQty
-        '
-        Me.colSupplementQty.Caption = "Qty"
-        Me.colSupplementQty.FieldName = "Qty"
-        Me.colSupplementQty.Name = "colSupplementQty"
-        Me.colSupplementQty.Visible = True
-        '
         'gvClientSupplements
         '
-        Me.gvClientSupplements.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientSupplementID, Me.colSupplementClientID, Me.colSupplementID, Me.colSupplementQty})
+        Me.gvClientSupplements.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientSupplementID, Me.colSupplementClientID, Me.colSupplementID})
         Me.gvClientSupplements.GridControl = Me.ClientSupplementsGridControl
         Me.gvClientSupplements.Name = "gvClientSupplements"
         '
@@ -2490,17 +2404,10 @@ Partial Public Class ClientView
         '
         'colApptStartTime
         '
-        Me.colApptStartTime.Caption = "StartTime"
-        Me.colApptStartTime.FieldName = "StartTime"
+        Me.colApptStartTime.Caption = "AppointmentStartTime"
+        Me.colApptStartTime.FieldName = "AppointmentStartTime"
         Me.colApptStartTime.Name = "colApptStartTime"
         Me.colApptStartTime.Visible = True
-        '
-        'colTime
-        '
-        Me.colTime.Caption = "StartTime"
-        Me.colTime.FieldName = "StartTime"
-        Me.colTime.Name = "colTime"
-        Me.colTime.Visible = True
         '
         'colPractitioner
         '
@@ -2512,14 +2419,14 @@ Partial Public Class ClientView
         '
         'colAppointmentCancelled
         '
-        Me.colAppointmentCancelled.Caption = "Cancelled"
-        Me.colAppointmentCancelled.FieldName = "Cancelled"
+        Me.colAppointmentCancelled.Caption = "AppointmentCancelled"
+        Me.colAppointmentCancelled.FieldName = "AppointmentCancelled"
         Me.colAppointmentCancelled.Name = "colAppointmentCancelled"
         Me.colAppointmentCancelled.Visible = True
         '
         'gvAppointmentList
         '
-        Me.gvAppointmentList.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAppointmentID, Me.colClientID6, Me.colApptStartTime, Me.colTime, Me.colPractitioner, Me.colAppointmentCancelled})
+        Me.gvAppointmentList.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAppointmentID, Me.colClientID6, Me.colApptStartTime, Me.colPractitioner, Me.colAppointmentCancelled})
         Me.gvAppointmentList.Name = "gvAppointmentList"
         Dim AppointmentRule0 As New DevExpress.XtraGrid.GridFormatRule()
         Dim AppointmentRuleValue0 As New DevExpress.XtraEditors.FormatConditionRuleValue()
@@ -2599,22 +2506,22 @@ Partial Public Class ClientView
         '
         'colReferrerOrganisationX
         '
-        Me.colReferrerOrganisationX.Caption = "Organisation"
-        Me.colReferrerOrganisationX.FieldName = "Organisation"
+        Me.colReferrerOrganisationX.Caption = "ReferrerOrganisation"
+        Me.colReferrerOrganisationX.FieldName = "ReferrerOrganisation"
         Me.colReferrerOrganisationX.Name = "colReferrerOrganisationX"
         Me.colReferrerOrganisationX.Visible = True
         '
         'colProviderIDX
         '
-        Me.colProviderIDX.Caption = "ProviderID"
-        Me.colProviderIDX.FieldName = "ProviderID"
+        Me.colProviderIDX.Caption = "ReferrerProviderID"
+        Me.colProviderIDX.FieldName = "ReferrerProviderID"
         Me.colProviderIDX.Name = "colProviderIDX"
         Me.colProviderIDX.Visible = True
         '
         'colReferrerInactiveX
         '
-        Me.colReferrerInactiveX.Caption = "Inactive"
-        Me.colReferrerInactiveX.FieldName = "Inactive"
+        Me.colReferrerInactiveX.Caption = "ReferrerInactive"
+        Me.colReferrerInactiveX.FieldName = "ReferrerInactive"
         Me.colReferrerInactiveX.Name = "colReferrerInactiveX"
         Me.colReferrerInactiveX.Visible = True
         '
@@ -2650,6 +2557,10 @@ Partial Public Class ClientView
         'colAccountName
         '
         Me.colAccountName.Name = "colAccountName"
+        '
+        'colAddressNotes
+        '
+        Me.colAddressNotes.Name = "colAddressNotes"
         '
         'colAppointmentID1
         '
@@ -2783,6 +2694,38 @@ Partial Public Class ClientView
         '
         Me.colLetterID.Name = "colLetterID"
         '
+        'colMedicalConditionCurrent
+        '
+        Me.colMedicalConditionCurrent.Name = "colMedicalConditionCurrent"
+        '
+        'colMedicalConditionNotes
+        '
+        Me.colMedicalConditionNotes.Name = "colMedicalConditionNotes"
+        '
+        'colMedicalConditionPast
+        '
+        Me.colMedicalConditionPast.Name = "colMedicalConditionPast"
+        '
+        'colMedicalConditionPastDate
+        '
+        Me.colMedicalConditionPastDate.Name = "colMedicalConditionPastDate"
+        '
+        'colMedicationCurrent
+        '
+        Me.colMedicationCurrent.Name = "colMedicationCurrent"
+        '
+        'colMedicationNotes
+        '
+        Me.colMedicationNotes.Name = "colMedicationNotes"
+        '
+        'colMedicationPast
+        '
+        Me.colMedicationPast.Name = "colMedicationPast"
+        '
+        'colMedicationPastDate
+        '
+        Me.colMedicationPastDate.Name = "colMedicationPastDate"
+        '
         'colOwingAmount
         '
         Me.colOwingAmount.Name = "colOwingAmount"
@@ -2795,9 +2738,25 @@ Partial Public Class ClientView
         '
         Me.colPermissions.Name = "colPermissions"
         '
+        'colPhoneNotes
+        '
+        Me.colPhoneNotes.Name = "colPhoneNotes"
+        '
         'colPrimaryPractitionerCA
         '
         Me.colPrimaryPractitionerCA.Name = "colPrimaryPractitionerCA"
+        '
+        'colStateID
+        '
+        Me.colStateID.Name = "colStateID"
+        '
+        'colSupplementQty
+        '
+        Me.colSupplementQty.Name = "colSupplementQty"
+        '
+        'colTime
+        '
+        Me.colTime.Name = "colTime"
         '
         'colUserCA
         '
