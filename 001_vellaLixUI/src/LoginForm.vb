@@ -10,7 +10,6 @@ Imports DevExpress.XtraLayout.Utils
 Imports DevExpress.XtraLayout
 Imports DevExpress.LookAndFeel
 Imports DevExpress.XtraEditors.Repository
-Imports vellaLix.MPPresenter.ILogin
 Imports System.Windows.Forms.VisualStyles
 Imports DevExpress.XtraBars
 

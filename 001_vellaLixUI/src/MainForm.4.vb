@@ -578,7 +578,7 @@ Namespace vellaLix.UI
         ''' Unused
         ''' </summary>
         ''' <returns></returns>
-        Public ReadOnly Property SiteReference As String Implements IMain.SiteReference, ITyro.SiteReference
+        Public ReadOnly Property SiteReference As String Implements IMain.SiteReference, TelriRa.ITyro.SiteReference
             Get
                 Return My.MyApplication.MPS.TyroSiteReference
             End Get

@@ -52,7 +52,7 @@ Public Class Options_Certificates
     ''' whose certificate is no longer found, therefore shows as not installed. An empty thumbprint
     ''' is skipped without a store lookup.
     ''' </summary>
-    Public Sub LoadSettings() 
+    Public Sub LoadSettings() Implements MPPresenter.IOptionsBase.LoadSettings
         _hiCertificateStatus = CertificateStatus.NotInstalled
         _pcehrCertificateStatus = CertificateStatus.NotInstalled
         _medicareOnlineCertificateStatus = CertificateStatus.NotInstalled

@@ -119,7 +119,7 @@ Namespace vellaLix.UI
         ''' This is called before every connect attempt, so ConnectToMYOB always sees the values on
         ''' screen. Calling it also marks MYOB as not connected.
         ''' </summary>
-        Public Sub SaveSettings()
+        Public Sub SaveSettings() Implements MPPresenter.IOptionsBase.SaveSettings
             _mPS.MYOBFileID = btnMYOBSelectFile.Text
             _mPS.MYOBFileName = txtMYOBFileName.Text
             _mPS.MYOBUsername = txtMYOBUsername.Text

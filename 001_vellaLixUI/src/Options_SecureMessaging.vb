@@ -108,7 +108,7 @@ Public Class Options_SecureMessaging
 
     End Sub
 
-    Public Sub LoadSettings()
+    Public Sub LoadSettings() Implements IOptionsBase.LoadSettings
 
         With My.MyApplication.MPS
             chkReferralNetActive.EditValue = .ReferralNetActive
@@ -139,7 +139,7 @@ Public Class Options_SecureMessaging
 
     End Sub
 
-    Public Sub SaveSettings()
+    Public Sub SaveSettings() Implements IOptionsBase.SaveSettings
 
         With My.MyApplication.MPS
 
@@ -188,7 +188,7 @@ Public Class Options_SecureMessaging
     ''' <summary>
     ''' MyParent is the form that called this UserControl. Also responisble for managing this UC.
     ''' </summary>
-    Property MyOptionsView As OptionsView Implements IOptionsBase.MyOptionsView
+    Property MyOptionsView As OptionsView
         Get
             Return _MyOptionsView
         End Get
@@ -205,7 +205,7 @@ Public Class Options_SecureMessaging
     End Sub
 
 
-    Public Property ReferralNetCertificateThumbprint As String Implements IOptionsBase.ReferralNetCertificateThumbprint
+    Public Property ReferralNetCertificateThumbprint As String
         Get
             Return _ReferralNetCertificateThumbprint
         End Get
@@ -214,7 +214,7 @@ Public Class Options_SecureMessaging
         End Set
     End Property
 
-    Public Sub RefreshRefNetCertStatus() Implements IOptionsBase.RefreshRefNetCertStatus
+    Public Sub RefreshRefNetCertStatus()
 
 
         ' With no thumbprint, the status text is left as it is.

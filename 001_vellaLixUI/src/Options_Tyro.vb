@@ -22,7 +22,7 @@ Public Class Options_Tyro
 
     End Sub
 
-    Public Sub SaveSettings()
+    Public Sub SaveSettings() Implements MPPresenter.IOptionsBase.SaveSettings
         My.MyApplication.MPS.TyroSiteReference = CStr(TyroSiteReferenceTextEdit.EditValue)
         If TyroOldValue <> TyroEnabledCheckbox.Checked Then
             Config.setDBOptionValue("TyroEftposEnabled", TyroEnabledCheckbox.Checked.ToString)

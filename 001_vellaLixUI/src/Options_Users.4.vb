@@ -574,12 +574,12 @@ Partial Public Class Options_Users
 
 
 #Region "Settings"
-    Public Sub LoadSettings()
+    Public Sub LoadSettings() Implements IOptionsBase.LoadSettings
 
 
     End Sub
 
-    Public Sub SaveSettings()
+    Public Sub SaveSettings() Implements IOptionsBase.SaveSettings
 
     End Sub
 
