@@ -45,6 +45,11 @@ Public Class HL7_ReferralNet
             Dim message As String = IO.File.ReadAllText(IO.Directory.GetFiles(folder)(0))
             Dim service As New ReferralNet.ReferralNetClient(referralNetID, password, certificateThumbprint)
             service.Send(recipient.ReferralNetUserID, MessageGUIDString, message)
+            ' A copy of what was sent stays in the outgoing folder that the settings name.
+            Dim outgoing As String = CalteBex.Config.GetRegistryValue("ReferralNetOutgoingFolder")
+            If Not String.IsNullOrEmpty(outgoing) AndAlso IO.Directory.Exists(outgoing) Then
+                IO.File.WriteAllText(IO.Path.Combine(outgoing, MessageGUIDString & ".hl7"), message, New System.Text.UTF8Encoding(False))
+            End If
             Return "OK"
         Catch ex As Exception
             Return "ERR: " & ex.Message
