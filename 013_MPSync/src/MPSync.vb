@@ -83,9 +83,9 @@ Public Module MPSync
     ''' </summary>
     Friend Function GroupTables(group As ScopeGroup) As List(Of KeyValuePair(Of String, String))
         Dim tables As New List(Of KeyValuePair(Of String, String))
-        Dim session = DevExpress.Xpo.XpoDefault.Session
+        Dim dictionary As New DevExpress.Xpo.Metadata.ReflectionDictionary
         For Each t In GroupTypes(group)
-            Dim ci = session.GetClassInfo(t)
+            Dim ci = dictionary.GetClassInfo(t)
             If ci.KeyProperty IsNot Nothing Then tables.Add(New KeyValuePair(Of String, String)(ci.TableName, ci.KeyProperty.MappingField))
         Next
         Select Case group
