@@ -496,7 +496,7 @@ Namespace vellaLix.UI
         ''' RefreshAppointmentBook is cleared only after the book has been refreshed. If no book is
         ''' open, the flag stays set for later.
         ''' </summary>
-        Public Sub SyncCompleted() Implements IMain.SyncCompleted
+        Public Sub SyncCompleted() Implements IMain.SyncCompleted, ISyncView.SyncCompleted
             Try
                 If RefreshAppointmentBook Then
                     If Not IsNothing(ApptBook) Then
@@ -525,7 +525,7 @@ Namespace vellaLix.UI
             ApptBook.ChangeCalendarView(Timespan, IsToday)
         End Sub
 
-        Public Sub UpdateSyncUI(SyncRequired As Boolean) Implements IMain.UpdateSyncUI
+        Public Sub UpdateSyncUI(SyncRequired As Boolean) Implements IMain.UpdateSyncUI, ISyncView.UpdateSyncUI
             Try
                 Dim uui As New UpdateSyncUIDelegate(AddressOf UpdateSyncUI_1)
                 ' Invoke waits for the UI update. Any exception, such as a window handle not yet
@@ -536,12 +536,12 @@ Namespace vellaLix.UI
 
         End Sub
 
-        Public ReadOnly Property IsOnline As Boolean
+        Public ReadOnly Property IsOnline As Boolean Implements ISyncView.IsOnline
             Get
                 Return My.MyApplication.Online
             End Get
         End Property
-        Public Property NextApptCheckStartTime As Date Implements IMain.NextApptCheckStartTime
+        Public Property NextApptCheckStartTime As Date Implements IMain.NextApptCheckStartTime, ISyncView.NextApptCheckStartTime
             Get
                 Return _nextApptCheckStartTime
             End Get
@@ -554,7 +554,7 @@ Namespace vellaLix.UI
             End Set
         End Property
 
-        Public Property NextFullSyncStartTime As Date Implements IMain.NextFullSyncStartTime
+        Public Property NextFullSyncStartTime As Date Implements IMain.NextFullSyncStartTime, ISyncView.NextFullSyncStartTime
             Get
                 Return _nextFullSyncStartTime
             End Get
@@ -568,7 +568,7 @@ Namespace vellaLix.UI
 
         Public Shared Property OKToClose As Boolean
 
-        Public ReadOnly Property Settings As MPSettings Implements IMain.Settings
+        Public ReadOnly Property Settings As MPSettings Implements IMain.Settings, ISyncView.Settings
             Get
                 Return My.MyApplication.MPS
             End Get
@@ -584,7 +584,7 @@ Namespace vellaLix.UI
             End Get
         End Property
         ''' <value>True if a process that might interfere with the Sync process is running. E.g. "New Letter" or Edit Letter". Otherwise false</value>
-        Public Property SyncInProgress As Boolean Implements IMain.SyncInProgress
+        Public Property SyncInProgress As Boolean Implements IMain.SyncInProgress, ISyncView.SyncInProgress
 #End Region
 
 
