@@ -22,7 +22,10 @@ Public Class MPSyncTests
         Public Sub SyncCompleted() Implements MPSync.ISyncView.SyncCompleted
             Done.Set()
         End Sub
+        Public FileSyncSucceeded As Boolean
         Public Sub FileSyncCompleted(message As String, success As Boolean) Implements MPSync.ISyncView.FileSyncCompleted
+            FileSyncSucceeded = success
+            Done.Set()
         End Sub
     End Class
 
@@ -75,7 +78,28 @@ Public Class MPSyncTests
             uow.CommitChanges()
         End Using
         RunSync(sync, view)
+        sync.Shutdown()
         Assert.Equal("Robert", NetworkFirstName(ids(1)))
+    End Sub
+
+    <Fact>
+    Public Sub SyncFilesCopiesANewDocumentToTheNetworkFolder()
+        Dim root = IO.Path.Combine(IO.Path.GetTempPath, "vellaLixTestSyncFiles")
+        If IO.Directory.Exists(root) Then IO.Directory.Delete(root, True)
+        IO.Directory.CreateDirectory(IO.Path.Combine(root, "network"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(root, "local", "C7"))
+        IO.File.WriteAllText(IO.Path.Combine(root, "local", "C7", "letter.rtf"), "{\rtf1 Dear Jo}")
+        Dim view As New SyncView
+        view.Settings.ComputerSyncs = True
+        view.Settings.LocalDocumentFolder = IO.Path.Combine(root, "local")
+        view.Settings.RemoteDocumentPath = IO.Path.Combine(root, "network")
+        Dim sync As New MPSync.Main
+        sync.Startup(view, False)
+        sync.SyncFiles()
+        Assert.True(view.Done.WaitOne(TimeSpan.FromSeconds(30)))
+        sync.Shutdown()
+        Assert.True(view.FileSyncSucceeded)
+        Assert.Equal("{\rtf1 Dear Jo}", IO.File.ReadAllText(IO.Path.Combine(root, "network", "C7", "letter.rtf")))
     End Sub
 
     <Fact>
