@@ -30,4 +30,28 @@ Public Class MPHL7Tests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ArgusSendsALetterToAnAddressBookEntry()
+        TestDatabase.CreateDatabase("vellaLixTestArgus")
+        XpoDefault.DataLayer = XpoDefault.GetDataLayer(Config.GetXPOConn, DB.AutoCreateOption.SchemaOnly)
+        Dim service = IO.Path.Combine(IO.Path.GetTempPath, "vellaLixTestArgus")
+        If IO.Directory.Exists(service) Then IO.Directory.Delete(service, True)
+        IO.Directory.CreateDirectory(service)
+        IO.File.WriteAllText(IO.Path.Combine(service, "addressbook.txt"), "12|Bay Clinic|Physio|Jo|Reed|345|true|jo.reed@argus|||")
+        Dim letter = IO.Path.Combine(service, "Ann_Lee.rtf")
+        IO.File.WriteAllText(letter, "{\rtf1 Dear Jo}")
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim client As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .FriendlyClientID = "C7"}
+            Dim argus As New MPHL7.HL7_ArgusWeb
+            Assert.True(argus.Init("clinic", "secret", New Uri(service).AbsoluteUri, ""))
+            Dim found As New List(Of MPHL7.ArgusResultsFinal.ServicePractitioner)
+            argus.SearchArgus("re", MPHL7.HL7_ArgusWeb.ArgusSearchType.LastName, found)
+
+            Dim address = found.Single.service_foreign_key & "-" & found.Single.prac_foreign_key
+            Assert.Equal("OK", argus.SendWrappedMessage("Pat Kim", "pat@argus", "Lee, Ann", client, "N/A", "Correspondence", "01/02/2026", address, "Jo Reed", letter))
+            Dim sent = XDocument.Load(IO.Directory.GetFiles(IO.Path.Combine(service, "Outbox"), "*.xml").Single)
+            Assert.Equal("12-345", sent.Root.Element("to").Attribute("address").Value)
+        End Using
+    End Sub
+
 End Class
