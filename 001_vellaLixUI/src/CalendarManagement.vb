@@ -38,7 +38,7 @@ Public Class CalendarManagement
         End Set
     End Property
 
-    Public Property UserList() As XPCollection(Of Users)
+    Public Property UserList() As XPCollection(Of Users) Implements IOptions_CalendarManagement.UserList
         Get
             Return _userList
         End Get

@@ -105,7 +105,7 @@ Public Class ClientExportExtended
         Me.Close()
     End Sub
 
-    Public Property FromDate As Date Implements IReport.FromDate
+    Public Property FromDate As Date
         Get
             Return _fromDate
         End Get
@@ -114,7 +114,7 @@ Public Class ClientExportExtended
         End Set
     End Property
 
-    Public Property ToDate As Date Implements IReport.ToDate
+    Public Property ToDate As Date
         Get
             Return _toDate
         End Get

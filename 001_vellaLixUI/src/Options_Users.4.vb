@@ -520,8 +520,8 @@ Partial Public Class Options_Users
 
 #Region "IUsers "
 
-    Public WriteOnly Property EmailTemplateList() As DevExpress.Xpo.XPCollection(Of Templates) Implements IUsers.EmailTemplateList
-        Set(ByVal value As DevExpress.Xpo.XPCollection(Of Templates))
+    Public WriteOnly Property EmailTemplateList() As DevExpress.Xpo.XPCollection(Of Data.Templates) Implements IUsers.EmailTemplateList
+        Set(ByVal value As DevExpress.Xpo.XPCollection(Of Data.Templates))
             With Me.ddTemplatesEmail.Properties
                 .DataSource = value
                 .DisplayMember = "TemplateName"

@@ -58,26 +58,26 @@ Public Class SegmentView
         End Set
     End Property
 
-    Public Sub AddNew() Implements ISegment.AddNew
+    Public Sub AddNew() Implements ISegment.AddNew, IMaintenanceControlGrid.AddNew
 
     End Sub
 
-    Public Sub ApplyChanges() Implements ISegment.ApplyChanges
+    Public Sub ApplyChanges() Implements ISegment.ApplyChanges, IMaintenanceControlGrid.ApplyChanges
         If IsValid() Then
             presenter.Update()
         End If
     End Sub
 
-    Public Function IsValid() As Boolean Implements ISegment.IsValid
+    Public Function IsValid() As Boolean Implements ISegment.IsValid, IMaintenanceControlGrid.IsValid
         ' Do Validation on each edit field here
         Return True
     End Function
 
-    Public Sub Cancel() Implements ISegment.Cancel
+    Public Sub Cancel() Implements ISegment.Cancel, IMaintenanceControlGrid.Cancel
 
     End Sub
 
-    Public Sub ExcelExport(fileLocation As String) Implements ISegment.ExcelExport
+    Public Sub ExcelExport(fileLocation As String) Implements ISegment.ExcelExport, IMaintenanceControlGrid.ExcelExport
         ' We are replacing the fileLocation parameter with the default location for now
         MainForm.ExportReportToExcel(GridView1, $"Data Maintenance - GST Codes ({Format(Now, "yyyyMMdd")})", Nothing)
     End Sub
@@ -104,7 +104,7 @@ Public Class SegmentView
         Return ri.OKToDelete(MPPresenter.ApplicationEnums.MaintenanceTables.Segment, RecordID)
     End Function
 
-    Public Sub DeleteRecord() Implements ISegment.DeleteRecord
+    Public Sub DeleteRecord() Implements ISegment.DeleteRecord, IMaintenanceControlGrid.DeleteRecord
 
         Dim response = XtraMessageBox.Show("Delete Record?", "Confirm Delete", MessageBoxButtons.OKCancel)
         If response <> Windows.Forms.DialogResult.OK Then
@@ -142,11 +142,11 @@ Public Class SegmentView
         End If
     End Sub
 
-    Public Function HasChanges() As Boolean Implements ISegment.HasChanges
+    Public Function HasChanges() As Boolean Implements ISegment.HasChanges, IMaintenanceControlGrid.HasChanges
         Return presenter.HasChanges
     End Function
 
-    Public Sub ShowRelatedRecords() Implements ISegment.ShowRelatedRecords
+    Public Sub ShowRelatedRecords() Implements ISegment.ShowRelatedRecords, IMaintenanceControlGrid.ShowRelatedRecords
         Dim ID As Guid = Guid.Empty
         Dim RName As String = String.Empty
 

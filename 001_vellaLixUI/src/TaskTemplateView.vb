@@ -86,7 +86,7 @@ Public Class TaskTemplateView
 
     End Sub
 
-    Public Sub ExcelExport(ByVal fileLocation As String) Implements IReport.ExcelExport, IMaintenanceControlGrid.ExcelExport
+    Public Sub ExcelExport(ByVal fileLocation As String) Implements IMaintenanceControlGrid.ExcelExport
         ' The export title is stamped with today's date in yyyyMMdd form.
         MainForm.ExportReportToExcel(gvTaskTemplate, String.Format("Data Maintenance - Task Templates ({0})", Format(Date.Now, "yyyyMMdd")), Nothing)
     End Sub
@@ -223,7 +223,7 @@ Public Class TaskTemplateView
         End Get
     End Property
 
-    Public ReadOnly Property UserID As Integer Implements MPPresenter.ITaskTemplate.UserID
+    Public ReadOnly Property UserID As Integer Implements MPPresenter.ITaskTemplate.UserID, IReport.UserID
         Get
             Return My.Application.CurrentUser.UserID
         End Get
@@ -281,11 +281,11 @@ Public Class TaskTemplateView
 
         End Select
     End Sub
-    Public Sub ShowFlyout()
+    Public Sub ShowFlyout() Implements IReport.ShowFlyout
         _fp.FlyoutPanel1.ShowPopup()
     End Sub
 
-    Public Sub InitialiseFlyout()
+    Public Sub InitialiseFlyout() Implements IReport.InitialiseFlyout
 
         _fp = New MaintenanceFlyoutWarning()
         _fp.FlyoutPanel1.OwnerControl = MaintenanceGridControl

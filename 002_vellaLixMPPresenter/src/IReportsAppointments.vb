@@ -15,6 +15,7 @@ Public Interface IAppointmentSummaryReport
 End Interface
 
 Public Interface IQuotes
+    Inherits IPresenterView
     Property FromDate() As String
     Property ToDate() As String
     Property QuoteList() As DataSet
