@@ -46,6 +46,7 @@ namespace DevExpress.XtraEditors
         /// <summary>The hosted Windows Forms control.</summary>
         protected Control InnerControl { get { return _inner; } }
 
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public RepositoryItem Properties { get { return _properties; } }
         public virtual string EditorTypeName { get { return _properties.EditorTypeName; } }
 

@@ -141,6 +141,7 @@ namespace DevExpress.XtraEditors
 
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemComboBox(); }
         protected override Control CreateInnerControl() { return new ComboBox { DropDownStyle = ComboBoxStyle.DropDown, IntegralHeight = false }; }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemComboBox Properties { get { return (RepositoryItemComboBox)base.Properties; } }
         public event ProcessNewValueEventHandler ProcessNewValue { add { Properties.ProcessNewValue += value; } remove { Properties.ProcessNewValue -= value; } }
         public event EventHandler SelectedIndexChanged { add { Properties.SelectedIndexChanged += value; } remove { Properties.SelectedIndexChanged -= value; } }
@@ -211,6 +212,7 @@ namespace DevExpress.XtraEditors
     {
         public ImageComboBoxEdit() { if (Combo != null) Combo.DropDownStyle = ComboBoxStyle.DropDownList; }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemImageComboBox { TextEditStyle = TextEditStyles.DisableTextEditor }; }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemImageComboBox Properties { get { return (RepositoryItemImageComboBox)base.Properties; } }
         protected override object ItemValue(object item) { var i = item as ImageComboBoxItem; return i != null ? i.Value : item; }
         public new ImageComboBoxItem SelectedItem { get { return base.SelectedItem as ImageComboBoxItem; } set { base.SelectedItem = value; } }
@@ -219,6 +221,7 @@ namespace DevExpress.XtraEditors
     public partial class MRUEdit : ComboBoxEdit
     {
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemMRUEdit(); }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemMRUEdit Properties { get { return (RepositoryItemMRUEdit)base.Properties; } }
     }
 }

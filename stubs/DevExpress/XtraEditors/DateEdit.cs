@@ -99,6 +99,7 @@ namespace DevExpress.XtraEditors
 
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemDateEdit(); }
         protected override Control CreateInnerControl() { return new DateTimePicker(); }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemDateEdit Properties { get { return (RepositoryItemDateEdit)base.Properties; } }
         DateTimePicker Picker { get { return (DateTimePicker)InnerControl; } }
 
@@ -149,6 +150,7 @@ namespace DevExpress.XtraEditors
     public partial class BaseSpinEdit : ButtonEdit
     {
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemBaseSpinEdit(); }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemBaseSpinEdit Properties { get { return (RepositoryItemBaseSpinEdit)base.Properties; } }
         public event Controls.SpinEventHandler Spin;
         protected void RaiseSpin(Controls.SpinEventArgs e) { Spin?.Invoke(this, e); }
@@ -165,6 +167,7 @@ namespace DevExpress.XtraEditors
         }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemTimeEdit(); }
         protected override Control CreateInnerControl() { return new DateTimePicker(); }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemTimeEdit Properties { get { return (RepositoryItemTimeEdit)base.Properties; } }
         DateTimePicker Picker { get { return (DateTimePicker)InnerControl; } }
         public DateTime Time { get { return EditValue is DateTime ? (DateTime)EditValue : DateTime.MinValue; } set { EditValue = value; } }
@@ -198,6 +201,7 @@ namespace DevExpress.XtraEditors
         }
         protected override RepositoryItem CreateRepositoryItem() { return new RepositoryItemSpinEdit(); }
         protected override Control CreateInnerControl() { return new NumericUpDown { DecimalPlaces = 2, TextAlign = HorizontalAlignment.Right }; }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemSpinEdit Properties { get { return (RepositoryItemSpinEdit)base.Properties; } }
         NumericUpDown Numeric { get { return (NumericUpDown)InnerControl; } }
 

@@ -130,6 +130,7 @@ namespace DevExpress.XtraEditors
         protected override Repository.RepositoryItem CreateRepositoryItem() { return new RepositoryItemTextEdit(); }
         protected override Control CreateInnerControl() { return new TextBoxMaskBox { BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle }; }
         public TextBoxMaskBox MaskBox { get { return InnerControl as TextBoxMaskBox; } }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemTextEdit Properties { get { return (RepositoryItemTextEdit)base.Properties; } }
 
         protected TextBox TextBox { get { return InnerControl as TextBox; } }
@@ -183,6 +184,7 @@ namespace DevExpress.XtraEditors
         }
 
         protected override Repository.RepositoryItem CreateRepositoryItem() { return new RepositoryItemButtonEdit(); }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemButtonEdit Properties { get { return (RepositoryItemButtonEdit)base.Properties; } }
 
         public event ButtonPressedEventHandler ButtonClick { add { Properties.ButtonClick += value; } remove { Properties.ButtonClick -= value; } }
@@ -251,6 +253,7 @@ namespace DevExpress.XtraEditors
             Size = new Size(100, 96);
         }
         protected override Repository.RepositoryItem CreateRepositoryItem() { return new RepositoryItemMemoEdit(); }
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemMemoEdit Properties { get { return (RepositoryItemMemoEdit)base.Properties; } }
         protected internal override void OnPropertiesChanged()
         {

@@ -48,6 +48,7 @@ namespace DevExpress.XtraEditors
 {
     public partial class GridLookUpEditBase : LookUpEditBase
     {
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemGridLookUpEditBase Properties => (RepositoryItemGridLookUpEditBase)base.Properties;
         public object GetSelectedDataRow() => Properties.GetDataSourceRowByKeyValue(EditValue);
     }
@@ -55,12 +56,14 @@ namespace DevExpress.XtraEditors
     public partial class GridLookUpEdit : GridLookUpEditBase
     {
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemGridLookUpEdit();
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemGridLookUpEdit Properties => (RepositoryItemGridLookUpEdit)base.Properties;
     }
 
     public partial class SearchLookUpEdit : GridLookUpEditBase
     {
         protected override RepositoryItem CreateRepositoryItem() => new RepositoryItemSearchLookUpEdit();
+        [System.ComponentModel.DesignerSerializationVisibility(System.ComponentModel.DesignerSerializationVisibility.Content)]
         public new RepositoryItemSearchLookUpEdit Properties => (RepositoryItemSearchLookUpEdit)base.Properties;
     }
 }
