@@ -1,0 +1,252 @@
+Namespace vellaLix.UI
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class XeroExports
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.pnlTop = New DevExpress.XtraEditors.PanelControl()
+        Me.lblFrom = New DevExpress.XtraEditors.LabelControl()
+        Me.dteFrom = New DevExpress.XtraEditors.DateEdit()
+        Me.lblTo = New DevExpress.XtraEditors.LabelControl()
+        Me.dteTo = New DevExpress.XtraEditors.DateEdit()
+        Me.btnGo = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnPrintPreview = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnXero = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnExcel = New DevExpress.XtraEditors.SimpleButton()
+        Me.btnClose = New DevExpress.XtraEditors.SimpleButton()
+        Me.grdReport = New DevExpress.XtraGrid.GridControl()
+        Me.gvReport = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.colGLGUID = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colGLID = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colGLTransactionDateTime = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colLastName = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFirstName = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colGLAmount = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colXeroID = New DevExpress.XtraGrid.Columns.GridColumn()
+        CType(Me.pnlTop, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.pnlTop.SuspendLayout()
+        CType(Me.grdReport, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gvReport, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'pnlTop
+        '
+        Me.pnlTop.Controls.Add(Me.lblFrom)
+        Me.pnlTop.Controls.Add(Me.dteFrom)
+        Me.pnlTop.Controls.Add(Me.lblTo)
+        Me.pnlTop.Controls.Add(Me.dteTo)
+        Me.pnlTop.Controls.Add(Me.btnGo)
+        Me.pnlTop.Controls.Add(Me.btnPrintPreview)
+        Me.pnlTop.Controls.Add(Me.btnXero)
+        Me.pnlTop.Controls.Add(Me.btnExcel)
+        Me.pnlTop.Controls.Add(Me.btnClose)
+        Me.pnlTop.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlTop.Location = New System.Drawing.Point(0, 0)
+        Me.pnlTop.Name = "pnlTop"
+        Me.pnlTop.Size = New System.Drawing.Size(900, 40)
+        Me.pnlTop.TabIndex = 0
+        '
+        'lblFrom
+        '
+        Me.lblFrom.Location = New System.Drawing.Point(10, 13)
+        Me.lblFrom.Name = "lblFrom"
+        Me.lblFrom.Size = New System.Drawing.Size(30, 13)
+        Me.lblFrom.TabIndex = 0
+        Me.lblFrom.Text = "From"
+        '
+        'dteFrom
+        '
+        Me.dteFrom.EditValue = Nothing
+        Me.dteFrom.Location = New System.Drawing.Point(48, 9)
+        Me.dteFrom.Name = "dteFrom"
+        Me.dteFrom.Size = New System.Drawing.Size(100, 20)
+        Me.dteFrom.TabIndex = 1
+        '
+        'lblTo
+        '
+        Me.lblTo.Location = New System.Drawing.Point(156, 13)
+        Me.lblTo.Name = "lblTo"
+        Me.lblTo.Size = New System.Drawing.Size(20, 13)
+        Me.lblTo.TabIndex = 2
+        Me.lblTo.Text = "To"
+        '
+        'dteTo
+        '
+        Me.dteTo.EditValue = Nothing
+        Me.dteTo.Location = New System.Drawing.Point(184, 9)
+        Me.dteTo.Name = "dteTo"
+        Me.dteTo.Size = New System.Drawing.Size(100, 20)
+        Me.dteTo.TabIndex = 3
+        '
+        'btnGo
+        '
+        Me.btnGo.Location = New System.Drawing.Point(292, 9)
+        Me.btnGo.Name = "btnGo"
+        Me.btnGo.Size = New System.Drawing.Size(75, 23)
+        Me.btnGo.TabIndex = 4
+        Me.btnGo.Text = "Get Data"
+        '
+        'btnPrintPreview
+        '
+        Me.btnPrintPreview.Location = New System.Drawing.Point(375, 9)
+        Me.btnPrintPreview.Name = "btnPrintPreview"
+        Me.btnPrintPreview.Size = New System.Drawing.Size(90, 23)
+        Me.btnPrintPreview.TabIndex = 5
+        Me.btnPrintPreview.Text = "Print Preview"
+        '
+        'btnXero
+        '
+        Me.btnXero.Location = New System.Drawing.Point(473, 9)
+        Me.btnXero.Name = "btnXero"
+        Me.btnXero.Size = New System.Drawing.Size(75, 23)
+        Me.btnXero.TabIndex = 6
+        Me.btnXero.Text = "Send to Xero"
+        '
+        'btnExcel
+        '
+        Me.btnExcel.Location = New System.Drawing.Point(556, 9)
+        Me.btnExcel.Name = "btnExcel"
+        Me.btnExcel.Size = New System.Drawing.Size(75, 23)
+        Me.btnExcel.TabIndex = 7
+        Me.btnExcel.Text = "Excel"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(639, 9)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.TabIndex = 8
+        Me.btnClose.Text = "Close"
+        '
+        'grdReport
+        '
+        Me.grdReport.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.grdReport.Location = New System.Drawing.Point(0, 40)
+        Me.grdReport.MainView = Me.gvReport
+        Me.grdReport.Name = "grdReport"
+        Me.grdReport.Size = New System.Drawing.Size(900, 460)
+        Me.grdReport.TabIndex = 1
+        Me.grdReport.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gvReport})
+        '
+        'gvReport
+        '
+        Me.gvReport.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colGLGUID, Me.colGLID, Me.colGLTransactionDateTime, Me.colLastName, Me.colFirstName, Me.colGLAmount, Me.colXeroID})
+        Me.gvReport.GridControl = Me.grdReport
+        Me.gvReport.Name = "gvReport"
+        Me.gvReport.OptionsBehavior.Editable = False
+        Me.gvReport.OptionsView.ShowFooter = True
+        '
+        'colGLGUID
+        '
+        Me.colGLGUID.Caption = "Payment GUID"
+        Me.colGLGUID.FieldName = "GLGUID"
+        Me.colGLGUID.Name = "colGLGUID"
+        Me.colGLGUID.Visible = False
+        '
+        'colGLID
+        '
+        Me.colGLID.Caption = "Receipt No"
+        Me.colGLID.FieldName = "GLID"
+        Me.colGLID.Name = "colGLID"
+        Me.colGLID.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Count, "GLID", "Count: {0}")})
+        Me.colGLID.Visible = True
+        Me.colGLID.VisibleIndex = 0
+        '
+        'colGLTransactionDateTime
+        '
+        Me.colGLTransactionDateTime.Caption = "Date"
+        Me.colGLTransactionDateTime.DisplayFormat.FormatString = "d"
+        Me.colGLTransactionDateTime.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.colGLTransactionDateTime.FieldName = "GLTransactionDateTime"
+        Me.colGLTransactionDateTime.Name = "colGLTransactionDateTime"
+        Me.colGLTransactionDateTime.Visible = True
+        Me.colGLTransactionDateTime.VisibleIndex = 1
+        '
+        'colLastName
+        '
+        Me.colLastName.Caption = "Last Name"
+        Me.colLastName.FieldName = "LastName"
+        Me.colLastName.Name = "colLastName"
+        Me.colLastName.Visible = True
+        Me.colLastName.VisibleIndex = 2
+        '
+        'colFirstName
+        '
+        Me.colFirstName.Caption = "First Name"
+        Me.colFirstName.FieldName = "FirstName"
+        Me.colFirstName.Name = "colFirstName"
+        Me.colFirstName.Visible = True
+        Me.colFirstName.VisibleIndex = 3
+        '
+        'colGLAmount
+        '
+        Me.colGLAmount.Caption = "Amount"
+        Me.colGLAmount.DisplayFormat.FormatString = "c2"
+        Me.colGLAmount.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.colGLAmount.FieldName = "GLAmount"
+        Me.colGLAmount.Name = "colGLAmount"
+        Me.colGLAmount.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "GLAmount", "Total: {0:c2}")})
+        Me.colGLAmount.Visible = True
+        Me.colGLAmount.VisibleIndex = 4
+        '
+        'colXeroID
+        '
+        Me.colXeroID.Caption = "Xero ID"
+        Me.colXeroID.FieldName = "XeroID"
+        Me.colXeroID.Name = "colXeroID"
+        Me.colXeroID.Visible = True
+        Me.colXeroID.VisibleIndex = 5
+        '
+        'XeroExports
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 500)
+        Me.Controls.Add(Me.grdReport)
+        Me.Controls.Add(Me.pnlTop)
+        Me.Name = "XeroExports"
+        Me.Text = "Xero Exports"
+        CType(Me.pnlTop, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.pnlTop.ResumeLayout(False)
+        CType(Me.grdReport, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvReport, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents pnlTop As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents lblFrom As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dteFrom As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents lblTo As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dteTo As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents btnGo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPrintPreview As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnXero As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnExcel As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnClose As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdReport As DevExpress.XtraGrid.GridControl
+    Friend WithEvents gvReport As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colGLGUID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGLID As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGLTransactionDateTime As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLastName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFirstName As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colGLAmount As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colXeroID As DevExpress.XtraGrid.Columns.GridColumn
+End Class
+End Namespace
