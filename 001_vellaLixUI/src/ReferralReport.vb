@@ -16,7 +16,7 @@ Public Class ReferralReport
     ''' @StartDate is the first day of the range and @EndDate the day after its last, so the whole
     ''' 'To' day is included.
     ''' </summary>
-    Private Const ReportSQL As String = "SELECT r.ReferralGUID, r.ClientGUID, r.ReferralDate, c.LastName, c.FirstName, rf.ReferrerFirstName, rf.ReferrerLastName, rf.ReferrerProviderID, rr.ReferralReason_, r.ReferralDurationMonths, r.ReferralDurationNoOfVisits, r.IsCurrentReferral  " &
+    Private Const ReportSQL As String = "SELECT r.ReferralGUID, r.ClientGUID, r.ReferralDate, c.LastName, c.FirstName, rf.ReferrerFirstName, rf.ReferrerLastName, rf.ReferrerProviderID, rr.ReferralReason AS ReferralReason_, r.ReferralDurationMonths, r.ReferralDurationNoOfVisits, r.IsCurrentReferral  " &
         "FROM Referral r  " &
         "LEFT OUTER JOIN Client c ON c.ClientGUID = r.ClientGUID  " &
         "LEFT OUTER JOIN Referrers rf ON rf.ReferrerGUID = r.ReferrerGUID  " &
