@@ -1,6 +1,7 @@
 -- The permissions a role can be given (class Permissions; RolePermissions rows refer to them by
 -- ID). The ids are the ones the program tests: the enums Permission, PermissionName,
--- SecureFeatures, PermissionSets and PermissionsManager.PrivilegeEnum/Permissions/Permission,
+-- SecureFeatures, PermissionSets and PermissionsManager.PrivilegeEnum/Permissions/Permission, the UI's
+-- USER_PERMISSION and ApplicationObjectsEnum,
 -- and the numbers the screens pass to PermissionsManager.HasPermission. XPO adds the class's
 -- other columns to this table when it first uses it. Batches are separated by GO lines.
 
@@ -15,6 +16,7 @@ INSERT INTO [dbo].[Permissions] ([ID], [PermissionName], [PermissionDescription]
 (18, N'EditItems', N'Change items and their fees'),
 (1001, N'CanSeeAllClients', N'See every client, whatever the client access rows say'),
 (1010, N'EditOtherAppointments', N'Change other practitioners'' appointments'),
+(1024, N'ReportView', N'Open the custom reports list in maintenance'),
 (1025, N'AccessOptions', N'Open the options'),
 (2001, N'EditInvoices', N'Change invoices'),
 (2003, N'DeleteRefunds', N'Delete refunds'),
@@ -25,6 +27,7 @@ INSERT INTO [dbo].[Permissions] ([ID], [PermissionName], [PermissionDescription]
 (3021, N'UpdateMBS', N'Import the MBS and DVA fee schedules'),
 (4000, N'EditLookupLists', N'Change lookup lists in maintenance'),
 (4023, N'DeleteDocuments', N'Delete client documents'),
+(4024, N'DeleteTask', N'Delete client tasks'),
 (5000, N'UserAdmin', N'Manage users, roles and their security'),
 (5001, N'BulkEditClients', N'Change or delete many clients at once'),
 (5004, N'PracticeOptions', N'Change the practice options'),
@@ -36,5 +39,6 @@ INSERT INTO [dbo].[Permissions] ([ID], [PermissionName], [PermissionDescription]
 (5010, N'CalendarAdmin', N'Manage calendars'),
 (5011, N'AccessAuditLogs', N'Read the audit logs'),
 (5012, N'ImportMedicarePDF', N'Import Medicare PDF statements'),
+(5013, N'AdminMergeClients', N'Merge client records'),
 (6000, N'CanUseMailMerge', N'Use mail merge')
 GO
