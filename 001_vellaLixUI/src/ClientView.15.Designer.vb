@@ -1,16 +1,6 @@
 Namespace vellaLix.UI
 Partial Public Class ClientView
 
-    'The grids of the client's phones, emails, addresses, referrals, tasks, segments and
-    'medications follow the current client through these binding sources.
-    Friend WithEvents PhonesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents EmailsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents AddressesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents ReferralsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents TaskBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents SegmentsBindingSource As System.Windows.Forms.BindingSource
-
-    'Required by the Windows Form Designer
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.
     'Do not modify it using the code editor.
@@ -459,6 +449,7 @@ Partial Public Class ClientView
         Me.colPermissions = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.grdPermissions = New DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEdit()
         Me.RepositoryItemGridLookUpEdit1View = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.RowStateHelper1 = New RowStateHelper()
         Me.EmptySpaceItem4 = New DevExpress.XtraLayout.EmptySpaceItem()
         Me.EmptySpaceItem5 = New DevExpress.XtraLayout.EmptySpaceItem()
         Me.EmptySpaceItem1 = New DevExpress.XtraLayout.EmptySpaceItem()
@@ -541,12 +532,6 @@ Partial Public Class ClientView
         Me.colAddedByUser = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.ddAddedByUser = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
         Me.DxValidationProvider1 = New DevExpress.XtraEditors.DXErrorProvider.DXValidationProvider(Me.components)
-        Me.PhonesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.EmailsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.AddressesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.ReferralsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.TaskBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.SegmentsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         CType(Me.PhoneTypeBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Addresses, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.EmptySpaceItem23, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -780,48 +765,12 @@ Partial Public Class ClientView
         CType(Me.DVADisabilityLayoutItem, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DVACardTypeLayoutItem, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ClaimantsLayoutItem, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PhonesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.EmailsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.AddressesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ReferralsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.TaskBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SegmentsBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ClientLayout.SuspendLayout()
         Me.SuspendLayout()
         '
         'ClientBindingSource
         '
         Me.ClientBindingSource.DataSource = Me.xpcClient
-        '
-        'PhonesBindingSource
-        '
-        Me.PhonesBindingSource.DataMember = "Phones"
-        Me.PhonesBindingSource.DataSource = Me.ClientBindingSource
-        '
-        'EmailsBindingSource
-        '
-        Me.EmailsBindingSource.DataMember = "Emails"
-        Me.EmailsBindingSource.DataSource = Me.ClientBindingSource
-        '
-        'AddressesBindingSource
-        '
-        Me.AddressesBindingSource.DataMember = "Addresses"
-        Me.AddressesBindingSource.DataSource = Me.ClientBindingSource
-        '
-        'ReferralsBindingSource
-        '
-        Me.ReferralsBindingSource.DataMember = "Referrals"
-        Me.ReferralsBindingSource.DataSource = Me.ClientBindingSource
-        '
-        'TaskBindingSource
-        '
-        Me.TaskBindingSource.DataMember = "Task"
-        Me.TaskBindingSource.DataSource = Me.ClientBindingSource
-        '
-        'SegmentsBindingSource
-        '
-        Me.SegmentsBindingSource.DataMember = "Segments"
-        Me.SegmentsBindingSource.DataSource = Me.ClientBindingSource
         '
         'xpcClient
         '
@@ -1016,7 +965,8 @@ Partial Public Class ClientView
         'grdPhone
         '
         Me.grdPhone.Name = "grdPhone"
-        Me.grdPhone.DataSource = Me.PhonesBindingSource
+        Me.grdPhone.DataMember = "Phones"
+        Me.grdPhone.DataSource = Me.ClientBindingSource
         Me.grdPhone.MainView = Me.gvPhone
         Me.grdPhone.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.txtPhoneNotes, Me.chkPrimaryPhone, Me.ddPhoneType})
         Me.grdPhone.UseEmbeddedNavigator = True
@@ -1025,7 +975,8 @@ Partial Public Class ClientView
         'grdEmail
         '
         Me.grdEmail.Name = "grdEmail"
-        Me.grdEmail.DataSource = Me.EmailsBindingSource
+        Me.grdEmail.DataMember = "Emails"
+        Me.grdEmail.DataSource = Me.ClientBindingSource
         Me.grdEmail.MainView = Me.gvEmail
         Me.grdEmail.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.lnkEmailAddress, Me.chkPrimaryEmail})
         Me.grdEmail.UseEmbeddedNavigator = True
@@ -1034,7 +985,8 @@ Partial Public Class ClientView
         'grdAddress
         '
         Me.grdAddress.Name = "grdAddress"
-        Me.grdAddress.DataSource = Me.AddressesBindingSource
+        Me.grdAddress.DataMember = "Addresses"
+        Me.grdAddress.DataSource = Me.ClientBindingSource
         Me.grdAddress.MainView = Me.gvAddress
         Me.grdAddress.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.ddAddressType, Me.ddPostcode, Me.repoAddressNotesME})
         Me.grdAddress.UseEmbeddedNavigator = True
@@ -1125,7 +1077,8 @@ Partial Public Class ClientView
         'grdSegments
         '
         Me.grdSegments.Name = "grdSegments"
-        Me.grdSegments.DataSource = Me.SegmentsBindingSource
+        Me.grdSegments.DataMember = "Segments"
+        Me.grdSegments.DataSource = Me.ClientBindingSource
         Me.grdSegments.MainView = Me.gvSegments
         Me.grdSegments.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.repoSegmentLUE, Me.repoSegmentClientLUE, Me.repoRemoveSegmentBUE, Me.RepositoryItemTextEdit1})
         Me.grdSegments.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.gvSegments})
@@ -1365,7 +1318,8 @@ Partial Public Class ClientView
         'grdReferral
         '
         Me.grdReferral.Name = "grdReferral"
-        Me.grdReferral.DataSource = Me.ReferralsBindingSource
+        Me.grdReferral.DataMember = "Referrals"
+        Me.grdReferral.DataSource = Me.ClientBindingSource
         Me.grdReferral.MainView = Me.gvReferral2
         Me.grdReferral.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.ReferrerID1LookupEdit, Me.ReferralReasonLookup, Me.ReferralDetailsMemoEdit, Me.ReferralDateDateEdit, Me.ddCurrentReferral, Me.InsuranceTypeLookupEdit})
         Me.grdReferral.UseEmbeddedNavigator = True
@@ -1380,7 +1334,8 @@ Partial Public Class ClientView
         'grdTasks
         '
         Me.grdTasks.Name = "grdTasks"
-        Me.grdTasks.DataSource = Me.TaskBindingSource
+        Me.grdTasks.DataMember = "Task"
+        Me.grdTasks.DataSource = Me.ClientBindingSource
         Me.grdTasks.MainView = Me.gvTasks
         Me.grdTasks.RepositoryItems.AddRange(New DevExpress.XtraEditors.Repository.RepositoryItem() {Me.repoTaskTemplateLUE, Me.repoUsersCCBE, Me.repoViewBE, Me.repoDeleteBE, Me.repoDisabledViewBE, Me.repoDisabledDeleteBE, Me.ddUserList, Me.RepositoryItemDateEdit1, Me.RepositoryItemCheckEdit1, Me.ddNotes})
         Me.grdTasks.UseEmbeddedNavigator = True
@@ -1437,7 +1392,7 @@ Partial Public Class ClientView
         'AppointmentLookUpEdit
         '
         Me.AppointmentLookUpEdit.Properties.DataSource = Me.AppointmentsBindingSource
-        Me.AppointmentLookUpEdit.Properties.DisplayMember = "StartTime"
+        Me.AppointmentLookUpEdit.Properties.DisplayMember = "AppointmentStartTime"
         Me.AppointmentLookUpEdit.Properties.ValueMember = "AppointmentGUID"
         Me.AppointmentLookUpEdit.Properties.View = Me.gvAppointmentList
         '
@@ -1756,17 +1711,9 @@ Partial Public Class ClientView
         Me.colPrimaryPhone.Name = "colPrimaryPhone"
         Me.colPrimaryPhone.Visible = True
         '
-        'colPhoneNotes
-        '
-        Me.colPhoneNotes.Caption = "PhoneNotes"
-        Me.colPhoneNotes.FieldName = "PhoneNotes"
-        Me.colPhoneNotes.ColumnEdit = Me.txtPhoneNotes
-        Me.colPhoneNotes.Name = "colPhoneNotes"
-        Me.colPhoneNotes.Visible = True
-        '
         'gvPhone
         '
-        Me.gvPhone.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colPhoneGUID, Me.colClientGUID1, Me.colPhoneTypeID, Me.colPhoneNo, Me.colPhoneExtension, Me.colPrimaryPhone, Me.colPhoneNotes})
+        Me.gvPhone.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colPhoneGUID, Me.colClientGUID1, Me.colPhoneTypeID, Me.colPhoneNo, Me.colPhoneExtension, Me.colPrimaryPhone})
         Me.gvPhone.GridControl = Me.grdPhone
         Me.gvPhone.Name = "gvPhone"
         '
@@ -1850,24 +1797,9 @@ Partial Public Class ClientView
         Me.colPostcodeID.Name = "colPostcodeID"
         Me.colPostcodeID.Visible = True
         '
-        'colStateID
-        '
-        Me.colStateID.Caption = "Postcode"
-        Me.colStateID.FieldName = "Postcode.StateRegion"
-        Me.colStateID.Name = "colStateID"
-        Me.colStateID.Visible = True
-        '
-        'colAddressNotes
-        '
-        Me.colAddressNotes.Caption = "AddressNotes"
-        Me.colAddressNotes.FieldName = "AddressNotes"
-        Me.colAddressNotes.ColumnEdit = Me.repoAddressNotesME
-        Me.colAddressNotes.Name = "colAddressNotes"
-        Me.colAddressNotes.Visible = True
-        '
         'gvAddress
         '
-        Me.gvAddress.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAddressGUID, Me.colClientGUID3, Me.colAddressTypeID, Me.colAddressLine1, Me.colAddressLine2, Me.colPostcodeID, Me.colStateID, Me.colAddressNotes})
+        Me.gvAddress.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAddressGUID, Me.colClientGUID3, Me.colAddressTypeID, Me.colAddressLine1, Me.colAddressLine2, Me.colPostcodeID})
         Me.gvAddress.GridControl = Me.grdAddress
         Me.gvAddress.Name = "gvAddress"
         '
@@ -2037,6 +1969,7 @@ Partial Public Class ClientView
         '
         Me.colOwner.Caption = "CreatedByUserID"
         Me.colOwner.FieldName = "CreatedByUserID"
+        Me.colOwner.ColumnEdit = Me.ddUserList
         Me.colOwner.Name = "colOwner"
         Me.colOwner.Visible = True
         '
@@ -2194,6 +2127,7 @@ Partial Public Class ClientView
         '
         Me.colOwner1.Caption = "UserID"
         Me.colOwner1.FieldName = "UserID"
+        Me.colOwner1.ColumnEdit = Me.ddUserList
         Me.colOwner1.Name = "colOwner1"
         Me.colOwner1.Visible = True
         '
@@ -2308,6 +2242,7 @@ Partial Public Class ClientView
         '
         Me.colAddedByUserID.Caption = "UserID"
         Me.colAddedByUserID.FieldName = "UserID"
+        Me.colAddedByUserID.ColumnEdit = Me.ddUserList
         Me.colAddedByUserID.Name = "colAddedByUserID"
         Me.colAddedByUserID.Visible = True
         '
@@ -2315,6 +2250,7 @@ Partial Public Class ClientView
         '
         Me.colAddedByUser.Caption = ""
         Me.colAddedByUser.FieldName = "colAddedByUser"
+        Me.colAddedByUser.ColumnEdit = Me.ddUserList
         Me.colAddedByUser.Name = "colAddedByUser"
         Me.colAddedByUser.UnboundType = DevExpress.Data.UnboundColumnType.Object
         Me.colAddedByUser.Visible = True
@@ -2390,37 +2326,9 @@ Partial Public Class ClientView
         Me.colMedicalConditionID.Name = "colMedicalConditionID"
         Me.colMedicalConditionID.Visible = True
         '
-        'colMedicalConditionCurrent
-        '
-        Me.colMedicalConditionCurrent.Caption = "Current"
-        Me.colMedicalConditionCurrent.FieldName = "Current"
-        Me.colMedicalConditionCurrent.Name = "colMedicalConditionCurrent"
-        Me.colMedicalConditionCurrent.Visible = True
-        '
-        'colMedicalConditionPast
-        '
-        Me.colMedicalConditionPast.Caption = "Past"
-        Me.colMedicalConditionPast.FieldName = "Past"
-        Me.colMedicalConditionPast.Name = "colMedicalConditionPast"
-        Me.colMedicalConditionPast.Visible = True
-        '
-        'colMedicalConditionPastDate
-        '
-        Me.colMedicalConditionPastDate.Caption = "PastDate"
-        Me.colMedicalConditionPastDate.FieldName = "PastDate"
-        Me.colMedicalConditionPastDate.Name = "colMedicalConditionPastDate"
-        Me.colMedicalConditionPastDate.Visible = True
-        '
-        'colMedicalConditionNotes
-        '
-        Me.colMedicalConditionNotes.Caption = "Notes"
-        Me.colMedicalConditionNotes.FieldName = "Notes"
-        Me.colMedicalConditionNotes.Name = "colMedicalConditionNotes"
-        Me.colMedicalConditionNotes.Visible = True
-        '
         'gvClientMedicalConditions
         '
-        Me.gvClientMedicalConditions.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicalConditionID, Me.colMedicalClientID, Me.colMedicalConditionID, Me.colMedicalConditionCurrent, Me.colMedicalConditionPast, Me.colMedicalConditionPastDate, Me.colMedicalConditionNotes})
+        Me.gvClientMedicalConditions.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicalConditionID, Me.colMedicalClientID, Me.colMedicalConditionID})
         Me.gvClientMedicalConditions.GridControl = Me.ClientMedicalConditionsGridControl
         Me.gvClientMedicalConditions.Name = "gvClientMedicalConditions"
         '
@@ -2446,37 +2354,9 @@ Partial Public Class ClientView
         Me.colMedicationID.Name = "colMedicationID"
         Me.colMedicationID.Visible = True
         '
-        'colMedicationCurrent
-        '
-        Me.colMedicationCurrent.Caption = "Current"
-        Me.colMedicationCurrent.FieldName = "Current"
-        Me.colMedicationCurrent.Name = "colMedicationCurrent"
-        Me.colMedicationCurrent.Visible = True
-        '
-        'colMedicationPast
-        '
-        Me.colMedicationPast.Caption = "Past"
-        Me.colMedicationPast.FieldName = "Past"
-        Me.colMedicationPast.Name = "colMedicationPast"
-        Me.colMedicationPast.Visible = True
-        '
-        'colMedicationPastDate
-        '
-        Me.colMedicationPastDate.Caption = "PastDate"
-        Me.colMedicationPastDate.FieldName = "PastDate"
-        Me.colMedicationPastDate.Name = "colMedicationPastDate"
-        Me.colMedicationPastDate.Visible = True
-        '
-        'colMedicationNotes
-        '
-        Me.colMedicationNotes.Caption = "Notes"
-        Me.colMedicationNotes.FieldName = "Notes"
-        Me.colMedicationNotes.Name = "colMedicationNotes"
-        Me.colMedicationNotes.Visible = True
-        '
         'gvMedication
         '
-        Me.gvMedication.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicationID, Me.colClientID7, Me.colMedicationID, Me.colMedicationCurrent, Me.colMedicationPast, Me.colMedicationPastDate, Me.colMedicationNotes})
+        Me.gvMedication.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientMedicationID, Me.colClientID7, Me.colMedicationID})
         Me.gvMedication.GridControl = Me.ClientMedicationsGridControl
         Me.gvMedication.Name = "gvMedication"
         '
@@ -2502,16 +2382,9 @@ Partial Public Class ClientView
         Me.colSupplementID.Name = "colSupplementID"
         Me.colSupplementID.Visible = True
         '
-        'colSupplementQty
-        '
-        Me.colSupplementQty.Caption = "Qty"
-        Me.colSupplementQty.FieldName = "Qty"
-        Me.colSupplementQty.Name = "colSupplementQty"
-        Me.colSupplementQty.Visible = True
-        '
         'gvClientSupplements
         '
-        Me.gvClientSupplements.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientSupplementID, Me.colSupplementClientID, Me.colSupplementID, Me.colSupplementQty})
+        Me.gvClientSupplements.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colClientSupplementID, Me.colSupplementClientID, Me.colSupplementID})
         Me.gvClientSupplements.GridControl = Me.ClientSupplementsGridControl
         Me.gvClientSupplements.Name = "gvClientSupplements"
         '
@@ -2531,17 +2404,10 @@ Partial Public Class ClientView
         '
         'colApptStartTime
         '
-        Me.colApptStartTime.Caption = "StartTime"
-        Me.colApptStartTime.FieldName = "StartTime"
+        Me.colApptStartTime.Caption = "AppointmentStartTime"
+        Me.colApptStartTime.FieldName = "AppointmentStartTime"
         Me.colApptStartTime.Name = "colApptStartTime"
         Me.colApptStartTime.Visible = True
-        '
-        'colTime
-        '
-        Me.colTime.Caption = "StartTime"
-        Me.colTime.FieldName = "StartTime"
-        Me.colTime.Name = "colTime"
-        Me.colTime.Visible = True
         '
         'colPractitioner
         '
@@ -2553,14 +2419,14 @@ Partial Public Class ClientView
         '
         'colAppointmentCancelled
         '
-        Me.colAppointmentCancelled.Caption = "Cancelled"
-        Me.colAppointmentCancelled.FieldName = "Cancelled"
+        Me.colAppointmentCancelled.Caption = "AppointmentCancelled"
+        Me.colAppointmentCancelled.FieldName = "AppointmentCancelled"
         Me.colAppointmentCancelled.Name = "colAppointmentCancelled"
         Me.colAppointmentCancelled.Visible = True
         '
         'gvAppointmentList
         '
-        Me.gvAppointmentList.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAppointmentID, Me.colClientID6, Me.colApptStartTime, Me.colTime, Me.colPractitioner, Me.colAppointmentCancelled})
+        Me.gvAppointmentList.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAppointmentID, Me.colClientID6, Me.colApptStartTime, Me.colPractitioner, Me.colAppointmentCancelled})
         Me.gvAppointmentList.Name = "gvAppointmentList"
         Dim AppointmentRule0 As New DevExpress.XtraGrid.GridFormatRule()
         Dim AppointmentRuleValue0 As New DevExpress.XtraEditors.FormatConditionRuleValue()
@@ -2640,22 +2506,22 @@ Partial Public Class ClientView
         '
         'colReferrerOrganisationX
         '
-        Me.colReferrerOrganisationX.Caption = "Organisation"
-        Me.colReferrerOrganisationX.FieldName = "Organisation"
+        Me.colReferrerOrganisationX.Caption = "ReferrerOrganisation"
+        Me.colReferrerOrganisationX.FieldName = "ReferrerOrganisation"
         Me.colReferrerOrganisationX.Name = "colReferrerOrganisationX"
         Me.colReferrerOrganisationX.Visible = True
         '
         'colProviderIDX
         '
-        Me.colProviderIDX.Caption = "ProviderID"
-        Me.colProviderIDX.FieldName = "ProviderID"
+        Me.colProviderIDX.Caption = "ReferrerProviderID"
+        Me.colProviderIDX.FieldName = "ReferrerProviderID"
         Me.colProviderIDX.Name = "colProviderIDX"
         Me.colProviderIDX.Visible = True
         '
         'colReferrerInactiveX
         '
-        Me.colReferrerInactiveX.Caption = "Inactive"
-        Me.colReferrerInactiveX.FieldName = "Inactive"
+        Me.colReferrerInactiveX.Caption = "ReferrerInactive"
+        Me.colReferrerInactiveX.FieldName = "ReferrerInactive"
         Me.colReferrerInactiveX.Name = "colReferrerInactiveX"
         Me.colReferrerInactiveX.Visible = True
         '
@@ -2691,6 +2557,10 @@ Partial Public Class ClientView
         'colAccountName
         '
         Me.colAccountName.Name = "colAccountName"
+        '
+        'colAddressNotes
+        '
+        Me.colAddressNotes.Name = "colAddressNotes"
         '
         'colAppointmentID1
         '
@@ -2824,6 +2694,38 @@ Partial Public Class ClientView
         '
         Me.colLetterID.Name = "colLetterID"
         '
+        'colMedicalConditionCurrent
+        '
+        Me.colMedicalConditionCurrent.Name = "colMedicalConditionCurrent"
+        '
+        'colMedicalConditionNotes
+        '
+        Me.colMedicalConditionNotes.Name = "colMedicalConditionNotes"
+        '
+        'colMedicalConditionPast
+        '
+        Me.colMedicalConditionPast.Name = "colMedicalConditionPast"
+        '
+        'colMedicalConditionPastDate
+        '
+        Me.colMedicalConditionPastDate.Name = "colMedicalConditionPastDate"
+        '
+        'colMedicationCurrent
+        '
+        Me.colMedicationCurrent.Name = "colMedicationCurrent"
+        '
+        'colMedicationNotes
+        '
+        Me.colMedicationNotes.Name = "colMedicationNotes"
+        '
+        'colMedicationPast
+        '
+        Me.colMedicationPast.Name = "colMedicationPast"
+        '
+        'colMedicationPastDate
+        '
+        Me.colMedicationPastDate.Name = "colMedicationPastDate"
+        '
         'colOwingAmount
         '
         Me.colOwingAmount.Name = "colOwingAmount"
@@ -2836,9 +2738,25 @@ Partial Public Class ClientView
         '
         Me.colPermissions.Name = "colPermissions"
         '
+        'colPhoneNotes
+        '
+        Me.colPhoneNotes.Name = "colPhoneNotes"
+        '
         'colPrimaryPractitionerCA
         '
         Me.colPrimaryPractitionerCA.Name = "colPrimaryPractitionerCA"
+        '
+        'colStateID
+        '
+        Me.colStateID.Name = "colStateID"
+        '
+        'colSupplementQty
+        '
+        Me.colSupplementQty.Name = "colSupplementQty"
+        '
+        'colTime
+        '
+        Me.colTime.Name = "colTime"
         '
         'colUserCA
         '
@@ -3052,6 +2970,19 @@ Partial Public Class ClientView
         '
         Me.LayoutViewCard1.Name = "LayoutViewCard1"
         '
+        'ImagesRedNumeric
+        '
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        Me.ImagesRedNumeric.AddImage(New System.Drawing.Bitmap(16, 16))
+        '
         'DxErrorProvider1
         '
         Me.DxErrorProvider1.ContainerControl = Me
@@ -3059,6 +2990,10 @@ Partial Public Class ClientView
         'SpellChecker1
         '
         Me.SpellChecker1.ParentContainer = Me
+        Me.SpellChecker1.SetShowSpellCheckMenu(Me.NotesMemoEdit, True)
+        Me.SpellChecker1.SetCanCheckText(Me.NotesMemoEdit, True)
+        Me.SpellChecker1.SetShowSpellCheckMenu(Me.OccupationMemoEdit, True)
+        Me.SpellChecker1.SetCanCheckText(Me.OccupationMemoEdit, True)
         '
         'ClientCharts1
         '
@@ -3067,6 +3002,8 @@ Partial Public Class ClientView
         'LayoutControlGroup1
         '
         Me.LayoutControlGroup1.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup2, Me.tbcClient})
+        Me.LayoutControlGroup1.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup1.Size = New System.Drawing.Size(1000, 1764)
         Me.LayoutControlGroup1.Name = "LayoutControlGroup1"
         Me.LayoutControlGroup1.GroupBordersVisible = False
         Me.LayoutControlGroup1.TextVisible = False
@@ -3074,92 +3011,124 @@ Partial Public Class ClientView
         'LayoutControlGroup2
         '
         Me.LayoutControlGroup2.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem9, Me.LayoutControlItem15, Me.LayoutControlItem6, Me.EmptySpaceItem1, Me.LayoutControlItem7, Me.LayoutControlItem8, Me.PreferredNameTextEditLayoutItem, Me.LayoutControlItem10, Me.GenderLayoutControlItem, Me.AgeLayoutControlItem, Me.ClientIDLayoutControlItem, Me.LayoutControlItem16, Me.LayoutControlItem17, Me.BalanceOwingLayoutControlItem})
+        Me.LayoutControlGroup2.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup2.Size = New System.Drawing.Size(980, 264)
         Me.LayoutControlGroup2.Name = "LayoutControlGroup2"
         '
         'LayoutControlItem9
         '
         Me.LayoutControlItem9.Control = Me.PictureEdit1
+        Me.LayoutControlItem9.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlItem9.Size = New System.Drawing.Size(956, 80)
         Me.LayoutControlItem9.Name = "LayoutControlItem9"
         Me.LayoutControlItem9.TextVisible = False
         '
         'LayoutControlItem15
         '
         Me.LayoutControlItem15.Control = Me.btnAddImage
+        Me.LayoutControlItem15.Location = New System.Drawing.Point(0, 84)
+        Me.LayoutControlItem15.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem15.Name = "LayoutControlItem15"
         Me.LayoutControlItem15.TextVisible = False
         '
         'LayoutControlItem6
         '
         Me.LayoutControlItem6.Control = Me.ClientTitleGUIDLookUpEdit
+        Me.LayoutControlItem6.Location = New System.Drawing.Point(318, 84)
+        Me.LayoutControlItem6.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem6.Name = "LayoutControlItem6"
         Me.LayoutControlItem6.Text = "Title"
         '
         'EmptySpaceItem1
         '
+        Me.EmptySpaceItem1.Location = New System.Drawing.Point(636, 84)
+        Me.EmptySpaceItem1.Size = New System.Drawing.Size(312, 10)
         Me.EmptySpaceItem1.Name = "EmptySpaceItem1"
         '
         'LayoutControlItem7
         '
         Me.LayoutControlItem7.Control = Me.FirstNameTextEdit
+        Me.LayoutControlItem7.Location = New System.Drawing.Point(0, 112)
+        Me.LayoutControlItem7.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem7.Name = "LayoutControlItem7"
         Me.LayoutControlItem7.Text = "First Name"
         '
         'LayoutControlItem8
         '
         Me.LayoutControlItem8.Control = Me.LastNameTextEdit
+        Me.LayoutControlItem8.Location = New System.Drawing.Point(318, 112)
+        Me.LayoutControlItem8.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem8.Name = "LayoutControlItem8"
         Me.LayoutControlItem8.Text = "Last Name"
         '
         'PreferredNameTextEditLayoutItem
         '
         Me.PreferredNameTextEditLayoutItem.Control = Me.PreferredNameTextEdit
+        Me.PreferredNameTextEditLayoutItem.Location = New System.Drawing.Point(636, 112)
+        Me.PreferredNameTextEditLayoutItem.Size = New System.Drawing.Size(312, 24)
         Me.PreferredNameTextEditLayoutItem.Name = "PreferredNameTextEditLayoutItem"
         Me.PreferredNameTextEditLayoutItem.Text = "Preferred Name"
         '
         'LayoutControlItem10
         '
         Me.LayoutControlItem10.Control = Me.dteDOB
+        Me.LayoutControlItem10.Location = New System.Drawing.Point(0, 140)
+        Me.LayoutControlItem10.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem10.Name = "LayoutControlItem10"
         Me.LayoutControlItem10.Text = "Date of Birth"
         '
         'GenderLayoutControlItem
         '
         Me.GenderLayoutControlItem.Control = Me.ddGender
+        Me.GenderLayoutControlItem.Location = New System.Drawing.Point(318, 140)
+        Me.GenderLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.GenderLayoutControlItem.Name = "GenderLayoutControlItem"
         Me.GenderLayoutControlItem.Text = "Gender"
         '
         'AgeLayoutControlItem
         '
         Me.AgeLayoutControlItem.Control = Me.txtAge
+        Me.AgeLayoutControlItem.Location = New System.Drawing.Point(636, 140)
+        Me.AgeLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.AgeLayoutControlItem.Name = "AgeLayoutControlItem"
         Me.AgeLayoutControlItem.Text = "Age"
         '
         'ClientIDLayoutControlItem
         '
         Me.ClientIDLayoutControlItem.Control = Me.FriendlyIDTextEdit
+        Me.ClientIDLayoutControlItem.Location = New System.Drawing.Point(0, 168)
+        Me.ClientIDLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.ClientIDLayoutControlItem.Name = "ClientIDLayoutControlItem"
         Me.ClientIDLayoutControlItem.Text = "Client ID"
         '
         'LayoutControlItem16
         '
         Me.LayoutControlItem16.Control = Me.ddPractitioner
+        Me.LayoutControlItem16.Location = New System.Drawing.Point(318, 168)
+        Me.LayoutControlItem16.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem16.Name = "LayoutControlItem16"
         Me.LayoutControlItem16.Text = "Practitioner"
         '
         'LayoutControlItem17
         '
         Me.LayoutControlItem17.Control = Me.DeceasedCheckEdit
+        Me.LayoutControlItem17.Location = New System.Drawing.Point(636, 168)
+        Me.LayoutControlItem17.Size = New System.Drawing.Size(312, 24)
         Me.LayoutControlItem17.Name = "LayoutControlItem17"
         Me.LayoutControlItem17.Text = "Deceased"
         '
         'BalanceOwingLayoutControlItem
         '
         Me.BalanceOwingLayoutControlItem.Control = Me.txtBalanceOwing
+        Me.BalanceOwingLayoutControlItem.Location = New System.Drawing.Point(0, 196)
+        Me.BalanceOwingLayoutControlItem.Size = New System.Drawing.Size(312, 24)
         Me.BalanceOwingLayoutControlItem.Name = "BalanceOwingLayoutControlItem"
         Me.BalanceOwingLayoutControlItem.Text = "Balance Owing"
         '
         'tbcClient
         '
+        Me.tbcClient.Location = New System.Drawing.Point(0, 264)
+        Me.tbcClient.Size = New System.Drawing.Size(980, 1480)
         Me.tbcClient.Name = "tbcClient"
         Me.tbcClient.SelectedTabPage = Me.tbpContactDetails
         Me.tbcClient.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.tbpContactDetails, Me.grpReferrals, Me.tbpAppointments, Me.tbpHistory, Me.tbpDocuments, Me.tbpTasks, Me.tbpBodyChart})
@@ -3167,359 +3136,479 @@ Partial Public Class ClientView
         'tbpContactDetails
         '
         Me.tbpContactDetails.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup3, Me.LayoutControlGroup4, Me.HealthCareBenefitsLayoutGroup})
+        Me.tbpContactDetails.Location = New System.Drawing.Point(0, 0)
+        Me.tbpContactDetails.Size = New System.Drawing.Size(980, 1456)
         Me.tbpContactDetails.Name = "tbpContactDetails"
         Me.tbpContactDetails.Text = "Contact Details"
         '
         'LayoutControlGroup3
         '
         Me.LayoutControlGroup3.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlItem11, Me.LayoutControlItem12, Me.Addresses})
+        Me.LayoutControlGroup3.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup3.Size = New System.Drawing.Size(956, 532)
         Me.LayoutControlGroup3.Name = "LayoutControlGroup3"
         Me.LayoutControlGroup3.Text = "Phone, Email and Address"
         '
         'LayoutControlItem11
         '
         Me.LayoutControlItem11.Control = Me.grdPhone
+        Me.LayoutControlItem11.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlItem11.Size = New System.Drawing.Size(932, 160)
         Me.LayoutControlItem11.Name = "LayoutControlItem11"
         Me.LayoutControlItem11.Text = "Phone"
         '
         'LayoutControlItem12
         '
         Me.LayoutControlItem12.Control = Me.grdEmail
+        Me.LayoutControlItem12.Location = New System.Drawing.Point(0, 164)
+        Me.LayoutControlItem12.Size = New System.Drawing.Size(932, 160)
         Me.LayoutControlItem12.Name = "LayoutControlItem12"
         Me.LayoutControlItem12.Text = "Email"
         '
         'Addresses
         '
         Me.Addresses.Control = Me.grdAddress
+        Me.Addresses.Location = New System.Drawing.Point(0, 328)
+        Me.Addresses.Size = New System.Drawing.Size(932, 160)
         Me.Addresses.Name = "Addresses"
         Me.Addresses.Text = "Addresses"
         '
         'LayoutControlGroup4
         '
         Me.LayoutControlGroup4.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.OccupationList, Me.OccupationNotes, Me.EthnicityLayoutControlItem, Me.MaritalStatusLayoutControlItem, Me.NotesLayout, Me.chkMailingListLayoutItem, Me.SMSReminders, Me.EmailReminders, Me.PhoneReminderLayoutControl, Me.LayoutControlItem18, Me.PreferredPaymentTypeLayout, Me.ThirdPartyBillLookupEditLayoutControl, Me.PreferredConsultationTypeLayout, Me.LayoutControlItem19, Me.ClientCreatedDateLayout, Me.ClientCreatedByLayout, Me.ClientLastUpdatedDateLayout, Me.ClientLastUpdatedByLayout})
+        Me.LayoutControlGroup4.Location = New System.Drawing.Point(0, 532)
+        Me.LayoutControlGroup4.Size = New System.Drawing.Size(956, 556)
         Me.LayoutControlGroup4.Name = "LayoutControlGroup4"
         Me.LayoutControlGroup4.Text = "Other Details"
         '
         'OccupationList
         '
         Me.OccupationList.Control = Me.OccupationGUIDLookUpEdit
+        Me.OccupationList.Location = New System.Drawing.Point(0, 0)
+        Me.OccupationList.Size = New System.Drawing.Size(460, 24)
         Me.OccupationList.Name = "OccupationList"
         Me.OccupationList.Text = "Occupation"
         '
         'OccupationNotes
         '
         Me.OccupationNotes.Control = Me.OccupationMemoEdit
+        Me.OccupationNotes.Location = New System.Drawing.Point(0, 28)
+        Me.OccupationNotes.Size = New System.Drawing.Size(932, 60)
         Me.OccupationNotes.Name = "OccupationNotes"
         Me.OccupationNotes.Text = "Occupation Details"
         '
         'EthnicityLayoutControlItem
         '
         Me.EthnicityLayoutControlItem.Control = Me.EthnicityLookUpEdit
+        Me.EthnicityLayoutControlItem.Location = New System.Drawing.Point(0, 92)
+        Me.EthnicityLayoutControlItem.Size = New System.Drawing.Size(460, 24)
         Me.EthnicityLayoutControlItem.Name = "EthnicityLayoutControlItem"
         Me.EthnicityLayoutControlItem.Text = "Ethnicity"
         '
         'MaritalStatusLayoutControlItem
         '
         Me.MaritalStatusLayoutControlItem.Control = Me.ddMaritalStatus
+        Me.MaritalStatusLayoutControlItem.Location = New System.Drawing.Point(466, 92)
+        Me.MaritalStatusLayoutControlItem.Size = New System.Drawing.Size(460, 24)
         Me.MaritalStatusLayoutControlItem.Name = "MaritalStatusLayoutControlItem"
         Me.MaritalStatusLayoutControlItem.Text = "Marital Status"
         '
         'NotesLayout
         '
         Me.NotesLayout.Control = Me.NotesMemoEdit
+        Me.NotesLayout.Location = New System.Drawing.Point(0, 120)
+        Me.NotesLayout.Size = New System.Drawing.Size(932, 60)
         Me.NotesLayout.Name = "NotesLayout"
         Me.NotesLayout.Text = "Notes"
         '
         'chkMailingListLayoutItem
         '
         Me.chkMailingListLayoutItem.Control = Me.chkMailingList
+        Me.chkMailingListLayoutItem.Location = New System.Drawing.Point(0, 184)
+        Me.chkMailingListLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.chkMailingListLayoutItem.Name = "chkMailingListLayoutItem"
         Me.chkMailingListLayoutItem.Text = "Mailing List"
         '
         'SMSReminders
         '
         Me.SMSReminders.Control = Me.SMS_ReminderCheckEdit
+        Me.SMSReminders.Location = New System.Drawing.Point(466, 184)
+        Me.SMSReminders.Size = New System.Drawing.Size(460, 24)
         Me.SMSReminders.Name = "SMSReminders"
         Me.SMSReminders.Text = "SMS Reminders"
         '
         'EmailReminders
         '
         Me.EmailReminders.Control = Me.Email_ReminderCheckEdit
+        Me.EmailReminders.Location = New System.Drawing.Point(0, 212)
+        Me.EmailReminders.Size = New System.Drawing.Size(460, 24)
         Me.EmailReminders.Name = "EmailReminders"
         Me.EmailReminders.Text = "Email Reminders"
         '
         'PhoneReminderLayoutControl
         '
         Me.PhoneReminderLayoutControl.Control = Me.Phone_ReminderCheckEdit
+        Me.PhoneReminderLayoutControl.Location = New System.Drawing.Point(466, 212)
+        Me.PhoneReminderLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.PhoneReminderLayoutControl.Name = "PhoneReminderLayoutControl"
         Me.PhoneReminderLayoutControl.Text = "Phone Reminders"
         '
         'LayoutControlItem18
         '
         Me.LayoutControlItem18.Control = Me.PrivacyFormCheckEdit
+        Me.LayoutControlItem18.Location = New System.Drawing.Point(0, 240)
+        Me.LayoutControlItem18.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem18.Name = "LayoutControlItem18"
         Me.LayoutControlItem18.Text = "Privacy Form Signed"
         '
         'PreferredPaymentTypeLayout
         '
         Me.PreferredPaymentTypeLayout.Control = Me.PaymentTypeIDLookUpEdit
+        Me.PreferredPaymentTypeLayout.Location = New System.Drawing.Point(466, 240)
+        Me.PreferredPaymentTypeLayout.Size = New System.Drawing.Size(460, 24)
         Me.PreferredPaymentTypeLayout.Name = "PreferredPaymentTypeLayout"
         Me.PreferredPaymentTypeLayout.Text = "Preferred Payment Type"
         '
         'ThirdPartyBillLookupEditLayoutControl
         '
         Me.ThirdPartyBillLookupEditLayoutControl.Control = Me.ThirdPartyBillLookupEdit
+        Me.ThirdPartyBillLookupEditLayoutControl.Location = New System.Drawing.Point(0, 268)
+        Me.ThirdPartyBillLookupEditLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.ThirdPartyBillLookupEditLayoutControl.Name = "ThirdPartyBillLookupEditLayoutControl"
         Me.ThirdPartyBillLookupEditLayoutControl.Text = "Third Party Billing"
         '
         'PreferredConsultationTypeLayout
         '
         Me.PreferredConsultationTypeLayout.Control = Me.grdConsultationType
+        Me.PreferredConsultationTypeLayout.Location = New System.Drawing.Point(466, 268)
+        Me.PreferredConsultationTypeLayout.Size = New System.Drawing.Size(460, 24)
         Me.PreferredConsultationTypeLayout.Name = "PreferredConsultationTypeLayout"
         Me.PreferredConsultationTypeLayout.Text = "Preferred Consultation Type"
         '
         'LayoutControlItem19
         '
         Me.LayoutControlItem19.Control = Me.grdSegments
+        Me.LayoutControlItem19.Location = New System.Drawing.Point(0, 296)
+        Me.LayoutControlItem19.Size = New System.Drawing.Size(932, 160)
         Me.LayoutControlItem19.Name = "LayoutControlItem19"
         Me.LayoutControlItem19.Text = "Segments"
         '
         'ClientCreatedDateLayout
         '
         Me.ClientCreatedDateLayout.Control = Me.ClientCreatedDateEdit
+        Me.ClientCreatedDateLayout.Location = New System.Drawing.Point(0, 460)
+        Me.ClientCreatedDateLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientCreatedDateLayout.Name = "ClientCreatedDateLayout"
         Me.ClientCreatedDateLayout.Text = "Created"
         '
         'ClientCreatedByLayout
         '
         Me.ClientCreatedByLayout.Control = Me.ClientCreatedByLookUpEdit
+        Me.ClientCreatedByLayout.Location = New System.Drawing.Point(466, 460)
+        Me.ClientCreatedByLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientCreatedByLayout.Name = "ClientCreatedByLayout"
         Me.ClientCreatedByLayout.Text = "Created By"
         '
         'ClientLastUpdatedDateLayout
         '
         Me.ClientLastUpdatedDateLayout.Control = Me.ClientLastUpdatedDateEdit
+        Me.ClientLastUpdatedDateLayout.Location = New System.Drawing.Point(0, 488)
+        Me.ClientLastUpdatedDateLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientLastUpdatedDateLayout.Name = "ClientLastUpdatedDateLayout"
         Me.ClientLastUpdatedDateLayout.Text = "Last Updated"
         '
         'ClientLastUpdatedByLayout
         '
         Me.ClientLastUpdatedByLayout.Control = Me.ClientLastUpdatedByLookUpEdit
+        Me.ClientLastUpdatedByLayout.Location = New System.Drawing.Point(466, 488)
+        Me.ClientLastUpdatedByLayout.Size = New System.Drawing.Size(460, 24)
         Me.ClientLastUpdatedByLayout.Name = "ClientLastUpdatedByLayout"
         Me.ClientLastUpdatedByLayout.Text = "Last Updated By"
         '
         'HealthCareBenefitsLayoutGroup
         '
         Me.HealthCareBenefitsLayoutGroup.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.HealthFundLookup, Me.HealthFundMemberID, Me.HFFamilyNumber, Me.BenefitType, Me.MedicareNo, Me.MedicareReferenceNumberLayoutControl, Me.MedicareExpiryDate, Me.lciMedicareVerify, Me.MedicareDetailsLastVerifiedLayoutControl, Me.lciMedicareBankAccountRegistered, Me.DVANumberLayoutItem, Me.DVACardTypeLayoutItem, Me.DVADisabilityLayoutItem, Me.ClaimantsLayoutItem, Me.lciDVAVerify, Me.NDISNumberLayoutControlItem, Me.LayoutControlItem20, Me.LayoutControlItem25, Me.LayoutControlItem26, Me.LayoutControlHistoricalHealthIdentifiers, Me.LayoutControlItem27, Me.lciGenerateSLK})
+        Me.HealthCareBenefitsLayoutGroup.Location = New System.Drawing.Point(0, 1088)
+        Me.HealthCareBenefitsLayoutGroup.Size = New System.Drawing.Size(956, 348)
         Me.HealthCareBenefitsLayoutGroup.Name = "HealthCareBenefitsLayoutGroup"
         Me.HealthCareBenefitsLayoutGroup.Text = "Health Care Benefits"
         '
         'HealthFundLookup
         '
         Me.HealthFundLookup.Control = Me.HealthFundIDLookUpEdit
+        Me.HealthFundLookup.Location = New System.Drawing.Point(0, 0)
+        Me.HealthFundLookup.Size = New System.Drawing.Size(460, 24)
         Me.HealthFundLookup.Name = "HealthFundLookup"
         Me.HealthFundLookup.Text = "Health Fund"
         '
         'HealthFundMemberID
         '
         Me.HealthFundMemberID.Control = Me.HealthFundMemberIDTextEdit
+        Me.HealthFundMemberID.Location = New System.Drawing.Point(466, 0)
+        Me.HealthFundMemberID.Size = New System.Drawing.Size(460, 24)
         Me.HealthFundMemberID.Name = "HealthFundMemberID"
         Me.HealthFundMemberID.Text = "Member ID"
         '
         'HFFamilyNumber
         '
         Me.HFFamilyNumber.Control = Me.txtHFFamilyNo
+        Me.HFFamilyNumber.Location = New System.Drawing.Point(0, 28)
+        Me.HFFamilyNumber.Size = New System.Drawing.Size(460, 24)
         Me.HFFamilyNumber.Name = "HFFamilyNumber"
         Me.HFFamilyNumber.Text = "Family No"
         '
         'BenefitType
         '
         Me.BenefitType.Control = Me.BenefitTypeLookup
+        Me.BenefitType.Location = New System.Drawing.Point(466, 28)
+        Me.BenefitType.Size = New System.Drawing.Size(460, 24)
         Me.BenefitType.Name = "BenefitType"
         Me.BenefitType.Text = "Benefit Type"
         '
         'MedicareNo
         '
         Me.MedicareNo.Control = Me.MedicareNoTextEdit
+        Me.MedicareNo.Location = New System.Drawing.Point(0, 56)
+        Me.MedicareNo.Size = New System.Drawing.Size(460, 24)
         Me.MedicareNo.Name = "MedicareNo"
         Me.MedicareNo.Text = "Medicare No"
         '
         'MedicareReferenceNumberLayoutControl
         '
         Me.MedicareReferenceNumberLayoutControl.Control = Me.MedicareReferenceNumberList
+        Me.MedicareReferenceNumberLayoutControl.Location = New System.Drawing.Point(466, 56)
+        Me.MedicareReferenceNumberLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.MedicareReferenceNumberLayoutControl.Name = "MedicareReferenceNumberLayoutControl"
         Me.MedicareReferenceNumberLayoutControl.Text = "IRN"
         '
         'MedicareExpiryDate
         '
         Me.MedicareExpiryDate.Control = Me.MedicareExpiryDateEdit
+        Me.MedicareExpiryDate.Location = New System.Drawing.Point(0, 84)
+        Me.MedicareExpiryDate.Size = New System.Drawing.Size(460, 24)
         Me.MedicareExpiryDate.Name = "MedicareExpiryDate"
         Me.MedicareExpiryDate.Text = "Medicare Expiry"
         '
         'lciMedicareVerify
         '
         Me.lciMedicareVerify.Control = Me.btnMedicareVerify
+        Me.lciMedicareVerify.Location = New System.Drawing.Point(466, 84)
+        Me.lciMedicareVerify.Size = New System.Drawing.Size(460, 24)
         Me.lciMedicareVerify.Name = "lciMedicareVerify"
         Me.lciMedicareVerify.TextVisible = False
         '
         'MedicareDetailsLastVerifiedLayoutControl
         '
         Me.MedicareDetailsLastVerifiedLayoutControl.Control = Me.MedicareDetailsLastVerifiedDate
+        Me.MedicareDetailsLastVerifiedLayoutControl.Location = New System.Drawing.Point(0, 112)
+        Me.MedicareDetailsLastVerifiedLayoutControl.Size = New System.Drawing.Size(460, 24)
         Me.MedicareDetailsLastVerifiedLayoutControl.Name = "MedicareDetailsLastVerifiedLayoutControl"
         Me.MedicareDetailsLastVerifiedLayoutControl.Text = "Last Verified"
         '
         'lciMedicareBankAccountRegistered
         '
         Me.lciMedicareBankAccountRegistered.Control = Me.chkMedicareBankAccountRegistered
+        Me.lciMedicareBankAccountRegistered.Location = New System.Drawing.Point(466, 112)
+        Me.lciMedicareBankAccountRegistered.Size = New System.Drawing.Size(460, 24)
         Me.lciMedicareBankAccountRegistered.Name = "lciMedicareBankAccountRegistered"
         Me.lciMedicareBankAccountRegistered.Text = "Bank Account Registered"
         '
         'DVANumberLayoutItem
         '
         Me.DVANumberLayoutItem.Control = Me.DVANumberTextEdit
+        Me.DVANumberLayoutItem.Location = New System.Drawing.Point(0, 140)
+        Me.DVANumberLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.DVANumberLayoutItem.Name = "DVANumberLayoutItem"
         Me.DVANumberLayoutItem.Text = "DVA No"
         '
         'DVACardTypeLayoutItem
         '
         Me.DVACardTypeLayoutItem.Control = Me.DVACardTypeComboBoxEdit
+        Me.DVACardTypeLayoutItem.Location = New System.Drawing.Point(466, 140)
+        Me.DVACardTypeLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.DVACardTypeLayoutItem.Name = "DVACardTypeLayoutItem"
         Me.DVACardTypeLayoutItem.Text = "DVA Card Type"
         '
         'DVADisabilityLayoutItem
         '
         Me.DVADisabilityLayoutItem.Control = Me.DVADisabilityTextEdit
+        Me.DVADisabilityLayoutItem.Location = New System.Drawing.Point(0, 168)
+        Me.DVADisabilityLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.DVADisabilityLayoutItem.Name = "DVADisabilityLayoutItem"
         Me.DVADisabilityLayoutItem.Text = "DVA Disability"
         '
         'ClaimantsLayoutItem
         '
         Me.ClaimantsLayoutItem.Control = Me.btnClaimants
+        Me.ClaimantsLayoutItem.Location = New System.Drawing.Point(466, 168)
+        Me.ClaimantsLayoutItem.Size = New System.Drawing.Size(460, 24)
         Me.ClaimantsLayoutItem.Name = "ClaimantsLayoutItem"
         Me.ClaimantsLayoutItem.TextVisible = False
         '
         'lciDVAVerify
         '
         Me.lciDVAVerify.Control = Me.btnDVAVerify
+        Me.lciDVAVerify.Location = New System.Drawing.Point(0, 196)
+        Me.lciDVAVerify.Size = New System.Drawing.Size(460, 24)
         Me.lciDVAVerify.Name = "lciDVAVerify"
         Me.lciDVAVerify.TextVisible = False
         '
         'NDISNumberLayoutControlItem
         '
         Me.NDISNumberLayoutControlItem.Control = Me.NDISNumberTextEdit
+        Me.NDISNumberLayoutControlItem.Location = New System.Drawing.Point(466, 196)
+        Me.NDISNumberLayoutControlItem.Size = New System.Drawing.Size(460, 24)
         Me.NDISNumberLayoutControlItem.Name = "NDISNumberLayoutControlItem"
         Me.NDISNumberLayoutControlItem.Text = "NDIS No"
         '
         'LayoutControlItem20
         '
         Me.LayoutControlItem20.Control = Me.HealthIdentifierTextEdit
+        Me.LayoutControlItem20.Location = New System.Drawing.Point(0, 224)
+        Me.LayoutControlItem20.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem20.Name = "LayoutControlItem20"
         Me.LayoutControlItem20.Text = "IHI"
         '
         'LayoutControlItem25
         '
         Me.LayoutControlItem25.Control = Me.HealthIdentifierStatusTextEdit
+        Me.LayoutControlItem25.Location = New System.Drawing.Point(466, 224)
+        Me.LayoutControlItem25.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem25.Name = "LayoutControlItem25"
         Me.LayoutControlItem25.Text = "IHI Status"
         '
         'LayoutControlItem26
         '
         Me.LayoutControlItem26.Control = Me.btnFindHealthIdentifier
+        Me.LayoutControlItem26.Location = New System.Drawing.Point(0, 252)
+        Me.LayoutControlItem26.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem26.Name = "LayoutControlItem26"
         Me.LayoutControlItem26.TextVisible = False
         '
         'LayoutControlHistoricalHealthIdentifiers
         '
         Me.LayoutControlHistoricalHealthIdentifiers.Control = Me.HyperLinkHistoricalHealthIdentifiers
+        Me.LayoutControlHistoricalHealthIdentifiers.Location = New System.Drawing.Point(466, 252)
+        Me.LayoutControlHistoricalHealthIdentifiers.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlHistoricalHealthIdentifiers.Name = "LayoutControlHistoricalHealthIdentifiers"
         Me.LayoutControlHistoricalHealthIdentifiers.TextVisible = False
         '
         'LayoutControlItem27
         '
         Me.LayoutControlItem27.Control = Me.teSLK
+        Me.LayoutControlItem27.Location = New System.Drawing.Point(0, 280)
+        Me.LayoutControlItem27.Size = New System.Drawing.Size(460, 24)
         Me.LayoutControlItem27.Name = "LayoutControlItem27"
         Me.LayoutControlItem27.Text = "SLK"
         '
         'lciGenerateSLK
         '
         Me.lciGenerateSLK.Control = Me.btnGenerateSLK
+        Me.lciGenerateSLK.Location = New System.Drawing.Point(466, 280)
+        Me.lciGenerateSLK.Size = New System.Drawing.Size(460, 24)
         Me.lciGenerateSLK.Name = "lciGenerateSLK"
         Me.lciGenerateSLK.TextVisible = False
         '
         'grpReferrals
         '
         Me.grpReferrals.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grdReferralLayout, Me.lciReferredBy})
+        Me.grpReferrals.Location = New System.Drawing.Point(0, 0)
+        Me.grpReferrals.Size = New System.Drawing.Size(980, 212)
         Me.grpReferrals.Name = "grpReferrals"
         Me.grpReferrals.Text = "Referrals"
         '
         'grdReferralLayout
         '
         Me.grdReferralLayout.Control = Me.grdReferral
+        Me.grdReferralLayout.Location = New System.Drawing.Point(0, 0)
+        Me.grdReferralLayout.Size = New System.Drawing.Size(956, 160)
         Me.grdReferralLayout.Name = "grdReferralLayout"
         Me.grdReferralLayout.TextVisible = False
         '
         'lciReferredBy
         '
         Me.lciReferredBy.Control = Me.ddReferredByClient
+        Me.lciReferredBy.Location = New System.Drawing.Point(0, 164)
+        Me.lciReferredBy.Size = New System.Drawing.Size(950, 24)
         Me.lciReferredBy.Name = "lciReferredBy"
         Me.lciReferredBy.Text = "Referred By"
         '
         'tbpAppointments
         '
         Me.tbpAppointments.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.AppointmentList, Me.LayoutControlItem14, Me.lciCancelledQty, Me.lciAppointmentsBookedThisYear, Me.lciAppointmentsAttendedThisYear, Me.LayoutControlItem1, Me.lciLastAppointment, Me.lciNextAppointment, Me.grpConsultationLayout})
+        Me.tbpAppointments.Location = New System.Drawing.Point(0, 0)
+        Me.tbpAppointments.Size = New System.Drawing.Size(980, 190)
         Me.tbpAppointments.Name = "tbpAppointments"
         Me.tbpAppointments.Text = "Appointments"
         '
         'AppointmentList
         '
         Me.AppointmentList.Control = Me.AppointmentLookUpEdit
+        Me.AppointmentList.Location = New System.Drawing.Point(0, 0)
+        Me.AppointmentList.Size = New System.Drawing.Size(472, 24)
         Me.AppointmentList.Name = "AppointmentList"
         Me.AppointmentList.Text = "Appointment"
         '
         'LayoutControlItem14
         '
         Me.LayoutControlItem14.Control = Me.txtAppointmentQty
+        Me.LayoutControlItem14.Location = New System.Drawing.Point(478, 0)
+        Me.LayoutControlItem14.Size = New System.Drawing.Size(472, 24)
         Me.LayoutControlItem14.Name = "LayoutControlItem14"
         Me.LayoutControlItem14.Text = "Appointments"
         '
         'lciCancelledQty
         '
         Me.lciCancelledQty.Control = Me.txtCancellationQty
+        Me.lciCancelledQty.Location = New System.Drawing.Point(0, 28)
+        Me.lciCancelledQty.Size = New System.Drawing.Size(472, 24)
         Me.lciCancelledQty.Name = "lciCancelledQty"
         Me.lciCancelledQty.Text = "Cancelled"
         '
         'lciAppointmentsBookedThisYear
         '
         Me.lciAppointmentsBookedThisYear.Control = Me.txtAppointmentsBookedThisYear
+        Me.lciAppointmentsBookedThisYear.Location = New System.Drawing.Point(478, 28)
+        Me.lciAppointmentsBookedThisYear.Size = New System.Drawing.Size(472, 24)
         Me.lciAppointmentsBookedThisYear.Name = "lciAppointmentsBookedThisYear"
         Me.lciAppointmentsBookedThisYear.Text = "Booked This Year"
         '
         'lciAppointmentsAttendedThisYear
         '
         Me.lciAppointmentsAttendedThisYear.Control = Me.txtAppointmentsAttendedThisYear
+        Me.lciAppointmentsAttendedThisYear.Location = New System.Drawing.Point(0, 56)
+        Me.lciAppointmentsAttendedThisYear.Size = New System.Drawing.Size(472, 24)
         Me.lciAppointmentsAttendedThisYear.Name = "lciAppointmentsAttendedThisYear"
         Me.lciAppointmentsAttendedThisYear.Text = "Attended This Year"
         '
         'LayoutControlItem1
         '
         Me.LayoutControlItem1.Control = Me.dteFirstAppointment
+        Me.LayoutControlItem1.Location = New System.Drawing.Point(478, 56)
+        Me.LayoutControlItem1.Size = New System.Drawing.Size(472, 24)
         Me.LayoutControlItem1.Name = "LayoutControlItem1"
         Me.LayoutControlItem1.Text = "First Appointment"
         '
         'lciLastAppointment
         '
         Me.lciLastAppointment.Control = Me.dteLastAppointment
+        Me.lciLastAppointment.Location = New System.Drawing.Point(0, 84)
+        Me.lciLastAppointment.Size = New System.Drawing.Size(472, 24)
         Me.lciLastAppointment.Name = "lciLastAppointment"
         Me.lciLastAppointment.Text = "Last Appointment"
         '
         'lciNextAppointment
         '
         Me.lciNextAppointment.Control = Me.dteNextAppointment
+        Me.lciNextAppointment.Location = New System.Drawing.Point(478, 84)
+        Me.lciNextAppointment.Size = New System.Drawing.Size(472, 24)
         Me.lciNextAppointment.Name = "lciNextAppointment"
         Me.lciNextAppointment.Text = "Next Appointment"
         '
         'grpConsultationLayout
         '
+        Me.grpConsultationLayout.Location = New System.Drawing.Point(0, 112)
+        Me.grpConsultationLayout.Size = New System.Drawing.Size(956, 58)
         Me.grpConsultationLayout.Name = "grpConsultationLayout"
         Me.grpConsultationLayout.SelectedTabPage = Me.grpConsultationDetails
         Me.grpConsultationLayout.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grpConsultationDetails})
@@ -3527,144 +3616,194 @@ Partial Public Class ClientView
         'grpConsultationDetails
         '
         Me.grpConsultationDetails.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.EmptySpaceItem16})
+        Me.grpConsultationDetails.Location = New System.Drawing.Point(0, 0)
+        Me.grpConsultationDetails.Size = New System.Drawing.Size(956, 34)
         Me.grpConsultationDetails.Name = "grpConsultationDetails"
         Me.grpConsultationDetails.Text = "Consultation"
         '
         'EmptySpaceItem16
         '
+        Me.EmptySpaceItem16.Location = New System.Drawing.Point(0, 0)
+        Me.EmptySpaceItem16.Size = New System.Drawing.Size(926, 10)
         Me.EmptySpaceItem16.Name = "EmptySpaceItem16"
         '
         'tbpHistory
         '
         Me.tbpHistory.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grpHistoryLayout})
+        Me.tbpHistory.Location = New System.Drawing.Point(0, 0)
+        Me.tbpHistory.Size = New System.Drawing.Size(980, 556)
         Me.tbpHistory.Name = "tbpHistory"
         Me.tbpHistory.Text = "History"
         '
         'grpHistoryLayout
         '
+        Me.grpHistoryLayout.Location = New System.Drawing.Point(0, 0)
+        Me.grpHistoryLayout.Size = New System.Drawing.Size(956, 536)
         Me.grpHistoryLayout.Name = "grpHistoryLayout"
         Me.grpHistoryLayout.SelectedTabPage = Me.grpPersonalHistory
         Me.grpHistoryLayout.TabPages.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.grpPersonalHistory, Me.grpMedicalHistory, Me.grpOtherHistory, Me.grpDiet})
         '
         'grpPersonalHistory
         '
+        Me.grpPersonalHistory.Location = New System.Drawing.Point(0, 0)
+        Me.grpPersonalHistory.Size = New System.Drawing.Size(956, 20)
         Me.grpPersonalHistory.Name = "grpPersonalHistory"
         Me.grpPersonalHistory.Text = "Personal History"
         '
         'grpMedicalHistory
         '
         Me.grpMedicalHistory.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.MedicalConditionsGrid, Me.MedicationGridLayoutControl, Me.SupplementsGrid})
+        Me.grpMedicalHistory.Location = New System.Drawing.Point(0, 0)
+        Me.grpMedicalHistory.Size = New System.Drawing.Size(956, 512)
         Me.grpMedicalHistory.Name = "grpMedicalHistory"
         Me.grpMedicalHistory.Text = "Medical History"
         '
         'MedicalConditionsGrid
         '
         Me.MedicalConditionsGrid.Control = Me.ClientMedicalConditionsGridControl
+        Me.MedicalConditionsGrid.Location = New System.Drawing.Point(0, 0)
+        Me.MedicalConditionsGrid.Size = New System.Drawing.Size(932, 160)
         Me.MedicalConditionsGrid.Name = "MedicalConditionsGrid"
         Me.MedicalConditionsGrid.TextVisible = False
         '
         'MedicationGridLayoutControl
         '
         Me.MedicationGridLayoutControl.Control = Me.ClientMedicationsGridControl
+        Me.MedicationGridLayoutControl.Location = New System.Drawing.Point(0, 164)
+        Me.MedicationGridLayoutControl.Size = New System.Drawing.Size(932, 160)
         Me.MedicationGridLayoutControl.Name = "MedicationGridLayoutControl"
         Me.MedicationGridLayoutControl.TextVisible = False
         '
         'SupplementsGrid
         '
         Me.SupplementsGrid.Control = Me.ClientSupplementsGridControl
+        Me.SupplementsGrid.Location = New System.Drawing.Point(0, 328)
+        Me.SupplementsGrid.Size = New System.Drawing.Size(932, 160)
         Me.SupplementsGrid.Name = "SupplementsGrid"
         Me.SupplementsGrid.TextVisible = False
         '
         'grpOtherHistory
         '
+        Me.grpOtherHistory.Location = New System.Drawing.Point(0, 0)
+        Me.grpOtherHistory.Size = New System.Drawing.Size(956, 20)
         Me.grpOtherHistory.Name = "grpOtherHistory"
         Me.grpOtherHistory.Text = "Other History"
         '
         'grpDiet
         '
+        Me.grpDiet.Location = New System.Drawing.Point(0, 0)
+        Me.grpDiet.Size = New System.Drawing.Size(956, 20)
         Me.grpDiet.Name = "grpDiet"
         Me.grpDiet.Text = "Diet"
         '
         'tbpDocuments
         '
         Me.tbpDocuments.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.LayoutControlGroup10, Me.LayoutControlGroup11})
+        Me.tbpDocuments.Location = New System.Drawing.Point(0, 0)
+        Me.tbpDocuments.Size = New System.Drawing.Size(980, 540)
         Me.tbpDocuments.Name = "tbpDocuments"
         Me.tbpDocuments.Text = "Documents"
         '
         'LayoutControlGroup10
         '
         Me.LayoutControlGroup10.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.btnAddDocLayoutItem, Me.DocumentsLayoutControlItem, Me.btnPrintAllDocs_LayoutItem, Me.LayoutControlItem2})
+        Me.LayoutControlGroup10.Location = New System.Drawing.Point(0, 0)
+        Me.LayoutControlGroup10.Size = New System.Drawing.Size(956, 260)
         Me.LayoutControlGroup10.Name = "LayoutControlGroup10"
         Me.LayoutControlGroup10.Text = "Documents"
         '
         'btnAddDocLayoutItem
         '
         Me.btnAddDocLayoutItem.Control = Me.btnAddDocument
+        Me.btnAddDocLayoutItem.Location = New System.Drawing.Point(0, 0)
+        Me.btnAddDocLayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnAddDocLayoutItem.Name = "btnAddDocLayoutItem"
         Me.btnAddDocLayoutItem.TextVisible = False
         '
         'DocumentsLayoutControlItem
         '
         Me.DocumentsLayoutControlItem.Control = Me.grdDocuments
+        Me.DocumentsLayoutControlItem.Location = New System.Drawing.Point(0, 28)
+        Me.DocumentsLayoutControlItem.Size = New System.Drawing.Size(932, 160)
         Me.DocumentsLayoutControlItem.Name = "DocumentsLayoutControlItem"
         Me.DocumentsLayoutControlItem.TextVisible = False
         '
         'btnPrintAllDocs_LayoutItem
         '
         Me.btnPrintAllDocs_LayoutItem.Control = Me.btnPrintAllDocs
+        Me.btnPrintAllDocs_LayoutItem.Location = New System.Drawing.Point(0, 192)
+        Me.btnPrintAllDocs_LayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnPrintAllDocs_LayoutItem.Name = "btnPrintAllDocs_LayoutItem"
         Me.btnPrintAllDocs_LayoutItem.TextVisible = False
         '
         'LayoutControlItem2
         '
         Me.LayoutControlItem2.Control = Me.btnRefreshDocs
+        Me.LayoutControlItem2.Location = New System.Drawing.Point(233, 192)
+        Me.LayoutControlItem2.Size = New System.Drawing.Size(227, 24)
         Me.LayoutControlItem2.Name = "LayoutControlItem2"
         Me.LayoutControlItem2.TextVisible = False
         '
         'LayoutControlGroup11
         '
         Me.LayoutControlGroup11.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.btnAddPhoneLayoutItem, Me.AddEmailLayoutControlItem, Me.ContactsLayoutControlItem, Me.btnPrintAllContactsLayoutItem})
+        Me.LayoutControlGroup11.Location = New System.Drawing.Point(0, 260)
+        Me.LayoutControlGroup11.Size = New System.Drawing.Size(956, 260)
         Me.LayoutControlGroup11.Name = "LayoutControlGroup11"
         Me.LayoutControlGroup11.Text = "Contacts"
         '
         'btnAddPhoneLayoutItem
         '
         Me.btnAddPhoneLayoutItem.Control = Me.btnAddPhone
+        Me.btnAddPhoneLayoutItem.Location = New System.Drawing.Point(0, 0)
+        Me.btnAddPhoneLayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnAddPhoneLayoutItem.Name = "btnAddPhoneLayoutItem"
         Me.btnAddPhoneLayoutItem.TextVisible = False
         '
         'AddEmailLayoutControlItem
         '
         Me.AddEmailLayoutControlItem.Control = Me.btnAddEmail
+        Me.AddEmailLayoutControlItem.Location = New System.Drawing.Point(233, 0)
+        Me.AddEmailLayoutControlItem.Size = New System.Drawing.Size(227, 24)
         Me.AddEmailLayoutControlItem.Name = "AddEmailLayoutControlItem"
         Me.AddEmailLayoutControlItem.TextVisible = False
         '
         'ContactsLayoutControlItem
         '
         Me.ContactsLayoutControlItem.Control = Me.grdContacts
+        Me.ContactsLayoutControlItem.Location = New System.Drawing.Point(0, 28)
+        Me.ContactsLayoutControlItem.Size = New System.Drawing.Size(932, 160)
         Me.ContactsLayoutControlItem.Name = "ContactsLayoutControlItem"
         Me.ContactsLayoutControlItem.TextVisible = False
         '
         'btnPrintAllContactsLayoutItem
         '
         Me.btnPrintAllContactsLayoutItem.Control = Me.btnPrintAllContacts
+        Me.btnPrintAllContactsLayoutItem.Location = New System.Drawing.Point(0, 192)
+        Me.btnPrintAllContactsLayoutItem.Size = New System.Drawing.Size(227, 24)
         Me.btnPrintAllContactsLayoutItem.Name = "btnPrintAllContactsLayoutItem"
         Me.btnPrintAllContactsLayoutItem.TextVisible = False
         '
         'tbpTasks
         '
         Me.tbpTasks.Items.AddRange(New DevExpress.XtraLayout.BaseLayoutItem() {Me.lciGridTasks})
+        Me.tbpTasks.Location = New System.Drawing.Point(0, 0)
+        Me.tbpTasks.Size = New System.Drawing.Size(980, 184)
         Me.tbpTasks.Name = "tbpTasks"
         Me.tbpTasks.Text = "Tasks"
         '
         'lciGridTasks
         '
         Me.lciGridTasks.Control = Me.grdTasks
+        Me.lciGridTasks.Location = New System.Drawing.Point(0, 0)
+        Me.lciGridTasks.Size = New System.Drawing.Size(956, 160)
         Me.lciGridTasks.Name = "lciGridTasks"
         Me.lciGridTasks.TextVisible = False
         '
         'tbpBodyChart
         '
+        Me.tbpBodyChart.Location = New System.Drawing.Point(0, 0)
+        Me.tbpBodyChart.Size = New System.Drawing.Size(980, 20)
         Me.tbpBodyChart.Name = "tbpBodyChart"
         Me.tbpBodyChart.Text = "BodyChart"
         '
@@ -3835,247 +3974,240 @@ Partial Public Class ClientView
         'ClientView
         '
         Me.Controls.Add(Me.ClientLayout)
-        Me.Controls.Add(Me.ClientAccessPopup)
         Me.Name = "ClientView"
-        CType(Me.SegmentsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.TaskBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ReferralsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AddressesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmailsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PhonesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClaimantsLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DVACardTypeLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DVADisabilityLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HFFamilyNumber, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciMedicareBankAccountRegistered, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem6, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AppointmentsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbcClient, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem21, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem20, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem19, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem18, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem17, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem15, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem14, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem13, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem12, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem11, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem10, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem9, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem7, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.RepositoryItemGridLookUpEdit1View, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.xpcHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewCard1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colOrderNo, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colATAPSNo, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colReferralNumber, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colQtyUsed, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colQtyRemaining, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colDurationNoOfVisits, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colDurationMonths, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colReferralDate1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colReferralDetails1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colReferrer, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colReferralReason, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colCurrentReferral, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colReferralGUID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colClientGUID5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvReferral2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BalanceOwingLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciNextAppointment, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciAppointmentsAttendedThisYear, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NDISNumberLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.xpcConsult, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciGenerateSLK, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciDVAVerify, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem19, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciMedicareVerify, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem18, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientAccessBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlHistoricalHealthIdentifiers, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ContactsOtherBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ContactsDocsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem20, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ReferrerID1GridLookUpEdit1View, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem27, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem26, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbpBodyChart, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem25, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem17, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvSegments, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdSegments, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DVANumberLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.xpcClient, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup12, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup13, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciReferredBy, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciAppointmentsBookedThisYear, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PreferredConsultationTypeLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvConsultationItems, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciGridTasks, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbpTasks, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvTasks, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdTasks, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnPrintAllDocs_LayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnPrintAllDocs_EmptySpace, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnPrintAllContacts_EmptySpace, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnPrintAllContactsLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientIDLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PreferredNameTextEditLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciCancelledQty, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicareDetailsLastVerifiedLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicareReferenceNumberLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvEmail, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvAddress, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvPhone, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewField6, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewField5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Item12, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewField8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Item11, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewField4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewField3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicationsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AgeLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MaritalStatusLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AddEmailLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Item2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Item1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colEmailGUID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colClientGUID2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPrimaryPhone_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneExtension_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneNo_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneTypeID_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneGUID_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colClientGUID1_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressTypeID_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colStateID_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPostcodeID_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressLine2_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressLine1_1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutViewCard2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPrimaryPhone, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneExtension, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneNo, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneTypeID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressTypeID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPostcodeID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressLine2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressLine1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnAddDocLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.btnAddPhoneLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DietChartsLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EthnicityLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ThirdPartyBillLookupEditLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.chkMailingListLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.GenderLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ConsultExplanatoryNoteLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colPhoneGUID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colClientGUID1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colStateID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colAddressGUID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.layoutViewField_colClientGUID3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdAddress, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdEmail, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdPhone, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup11, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup10, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup9, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HealthCareBenefitsLayoutGroup, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup7, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup6, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup5, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup4, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem27, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem26, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem16, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem15, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem14, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.lciLastAppointment, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem12, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem11, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup3, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem10, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem25, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem24, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem22, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem9, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem7, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem6, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlGroup2, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ContactsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ContactsLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.DocumentsLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvDocuments, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdDocuments, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvContacts, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdContacts, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbpDocuments, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem16, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicalConditionsGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SupplementsGrid, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicationGridLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpMedicalHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NotesLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientCreatedDateLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientCreatedByLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientLastUpdatedDateLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientLastUpdatedByLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdReferralLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grdReferral, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpReferrals, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpDiet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpPersonalHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpOtherHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpHistoryLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpConsultationDetails, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.grpConsultationLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OccupationDetailsLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvMedication, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientMedicationsGridControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientHistoryBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ConsultationBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PhoneReminderLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PreferredPaymentTypeLayout, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicareExpiryDate, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.BenefitType, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmailReminders, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.SMSReminders, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MedicareNo, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HealthFundMemberID, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.HealthFundLookup, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OccupationList, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbpContactDetails, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.LayoutControlItem45, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.OccupationNotes, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvClientSupplements, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientSupplementsGridControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbpHistory, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvClientMedicalConditions, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClientMedicalConditionsGridControl, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem8, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.AppointmentList, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.tbpAppointments, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.gvAppointmentList, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.EmptySpaceItem23, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Addresses, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PhoneTypeBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Addresses, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvAppointmentList, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbpAppointments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AppointmentList, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientMedicalConditionsGridControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvClientMedicalConditions, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbpHistory, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientSupplementsGridControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvClientSupplements, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OccupationNotes, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbpContactDetails, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OccupationList, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HealthFundLookup, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HealthFundMemberID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicareNo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SMSReminders, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmailReminders, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BenefitType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicareExpiryDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PreferredPaymentTypeLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PhoneReminderLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ConsultationBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientHistoryBindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientMedicationsGridControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvMedication, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.OccupationDetailsLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpConsultationLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpConsultationDetails, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpHistoryLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpOtherHistory, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpPersonalHistory, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpDiet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpReferrals, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdReferral, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdReferralLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientLastUpdatedByLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientLastUpdatedDateLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientCreatedByLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientCreatedDateLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NotesLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grpMedicalHistory, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicationGridLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SupplementsGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicalConditionsGrid, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbpDocuments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdContacts, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvContacts, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdDocuments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvDocuments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DocumentsLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ContactsLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ContactsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciLastAppointment, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HealthCareBenefitsLayoutGroup, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdPhone, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdEmail, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colClientGUID3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressGUID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colStateID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colClientGUID1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneGUID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ConsultExplanatoryNoteLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.GenderLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkMailingListLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ThirdPartyBillLookupEditLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EthnicityLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DietChartsLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnAddPhoneLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnAddDocLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressLine1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressLine2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPostcodeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressTypeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneTypeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneNo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneExtension, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPrimaryPhone, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewCard2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressLine1_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressLine2_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPostcodeID_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colStateID_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colAddressTypeID_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colClientGUID1_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneGUID_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneTypeID_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneNo_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPhoneExtension_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colPrimaryPhone_1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colClientGUID2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colEmailGUID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Item1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Item2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AddEmailLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MaritalStatusLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AgeLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicationsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewField3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewField4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Item11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewField8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Item12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewField5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewField6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvPhone, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvEmail, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicareReferenceNumberLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MedicareDetailsLastVerifiedLayoutControl, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciCancelledQty, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PreferredNameTextEditLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientIDLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnPrintAllContactsLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnPrintAllContacts_EmptySpace, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnPrintAllDocs_EmptySpace, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.btnPrintAllDocs_LayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdTasks, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvTasks, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbpTasks, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciGridTasks, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvConsultationItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PreferredConsultationTypeLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciAppointmentsBookedThisYear, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciReferredBy, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.xpcClient, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DVANumberLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.grdSegments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvSegments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbpBodyChart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReferrerID1GridLookUpEdit1View, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ContactsDocsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ContactsOtherBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlHistoricalHealthIdentifiers, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientAccessBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciMedicareVerify, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlItem19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciDVAVerify, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciGenerateSLK, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.xpcConsult, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.NDISNumberLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciAppointmentsAttendedThisYear, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciNextAppointment, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BalanceOwingLayoutControlItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gvReferral2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colClientGUID5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colReferralGUID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colCurrentReferral, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colReferralReason, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colReferrer, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colReferralDetails1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colReferralDate1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colDurationMonths, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colDurationNoOfVisits, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colQtyRemaining, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colQtyUsed, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colReferralNumber, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colATAPSNo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.layoutViewField_colOrderNo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutViewCard1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.xpcHistory, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RepositoryItemGridLookUpEdit1View, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientLayout, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LayoutControlGroup1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClientBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.tbcClient, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AppointmentsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmptySpaceItem6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lciMedicareBankAccountRegistered, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HFFamilyNumber, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DVADisabilityLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DVACardTypeLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ClaimantsLayoutItem, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ClientLayout.ResumeLayout(False)
         Me.ResumeLayout(False)
 

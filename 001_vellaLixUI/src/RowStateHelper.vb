@@ -1,6 +1,6 @@
 Namespace vellaLix.UI
 ''' <summary>
-''' A component that ClientView's designer places on the form beside its grids (RowStateHelper1).
+''' A component that ClientView's designer holds (RowStateHelper1); no code of the program calls a member of it.
 ''' </summary>
 Public Class RowStateHelper
     Inherits System.ComponentModel.Component

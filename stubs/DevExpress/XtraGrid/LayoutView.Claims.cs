@@ -1,5 +1,5 @@
-// Stand-in for the DevExpress LayoutView, LayoutViewOptionsFilter and SimpleLabelItem members that
-// PelvaRio's ClaimDetails sets: plain settings kept for the form to read back.
+// Stand-in for the DevExpress LayoutView, LayoutViewOptionsFilter, SimpleLabelItem and DXValidationProvider
+// members that PelvaRio's ClaimDetails uses: plain settings kept for the form to read back.
 namespace DevExpress.XtraGrid.Views.Layout
 {
     public partial class LayoutView
