@@ -8,6 +8,9 @@ Partial Class TemplateEditorDX
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
+        Me.clItemTypeContainer = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.clKeyContainer = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
+        Me.clValueContainer = New DevExpress.XtraEditors.Repository.RepositoryItemTextEdit()
         Dim GridLevelNode2 As DevExpress.XtraGrid.GridLevelNode = New DevExpress.XtraGrid.GridLevelNode()
         Me.vwSnippets = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colSnippetGUID = New DevExpress.XtraGrid.Columns.GridColumn()
