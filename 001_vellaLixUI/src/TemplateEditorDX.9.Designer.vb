@@ -209,5 +209,8 @@ Partial Class TemplateEditorDX
     Private lbc As DevExpress.XtraEditors.ListBoxControl
     Private cp As DevExpress.XtraRichEdit.API.Native.CharacterProperties
     Private measureFont As System.Drawing.Font
+
+    ' Shows or hides the table tools category on the UI thread (SelectionChanged may come from another thread).
+    Private Delegate Sub showTableToolsRibbonPageCategory()
 End Class
 End Namespace
