@@ -262,10 +262,10 @@ Public Class ClientPermissionManagement
     ''' always applied.
     ''' </summary>
     Private Sub UpdateCheckBoxes( _
-        ByVal _4000Enabled As Boolean, ByVal _4000Checked, ByVal _4001Enabled As Boolean, ByVal _4001Checked, ByVal _4002Enabled As Boolean, ByVal _4002Checked,
-        ByVal _4003Enabled As Boolean, ByVal _4003Checked, ByVal _4004Enabled As Boolean, ByVal _4004Checked, ByVal _4005Enabled As Boolean, ByVal _4005Checked,
-        ByVal _4006Enabled As Boolean, ByVal _4006Checked, ByVal _4007Enabled As Boolean, ByVal _4007Checked, ByVal _4008Enabled As Boolean, ByVal _4008Checked,
-        ByVal _4009Enabled As Boolean, ByVal _4009Checked, ByVal _4010Enabled As Boolean, ByVal _4010Checked)
+        ByVal _4000Enabled As Boolean, ByVal _4000Checked As Boolean, ByVal _4001Enabled As Boolean, ByVal _4001Checked As Boolean, ByVal _4002Enabled As Boolean, ByVal _4002Checked As Boolean,
+        ByVal _4003Enabled As Boolean, ByVal _4003Checked As Boolean, ByVal _4004Enabled As Boolean, ByVal _4004Checked As Boolean, ByVal _4005Enabled As Boolean, ByVal _4005Checked As Boolean,
+        ByVal _4006Enabled As Boolean, ByVal _4006Checked As Boolean, ByVal _4007Enabled As Boolean, ByVal _4007Checked As Boolean, ByVal _4008Enabled As Boolean, ByVal _4008Checked As Boolean,
+        ByVal _4009Enabled As Boolean, ByVal _4009Checked As Boolean, ByVal _4010Enabled As Boolean, ByVal _4010Checked As Boolean)
         With Me
             .chk4000.Enabled = _4000Enabled
             ' A Boolean False passed in is not Nothing, so only a literal Nothing skips the

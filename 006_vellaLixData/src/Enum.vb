@@ -53,5 +53,6 @@ Namespace vellaLix.Data
 		GLQuote = Quote
 		Bank
 		Income
+		TaxInvoice = Invoice
 	End Enum
 End Namespace

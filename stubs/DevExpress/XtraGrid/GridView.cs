@@ -108,7 +108,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         public event RowObjectCustomDrawEventHandler CustomDrawGroupRow;
         public event PopupMenuShowingEventHandler PopupMenuShowing;
         public event CustomSummaryEventHandler CustomSummaryCalculate;
-        public event CustomColumnGroupEventHandler CustomColumnGroup;
+        public event CustomColumnSortEventHandler CustomColumnGroup;
         public event EventHandler EndGrouping;
 
         internal void RaiseRowClick(int rowHandle, GridColumn column)
@@ -404,16 +404,6 @@ namespace DevExpress.XtraGrid.Views.Grid
         }
     }
 
-    public partial class CustomColumnGroupEventArgs : EventArgs
-    {
-        public CustomColumnGroupEventArgs(GridColumn column, object value1, object value2) { Column = column; Value1 = value1; Value2 = value2; }
-        public GridColumn Column { get; private set; }
-        public object Value1 { get; private set; }
-        public object Value2 { get; private set; }
-        public int Result { get; set; }
-        public bool Handled { get; set; }
-    }
-    public delegate void CustomColumnGroupEventHandler(object sender, CustomColumnGroupEventArgs e);
 
     // ---- options: plain property bags ----
     public partial class GridOptionsBehavior : ColumnViewOptionsBehavior

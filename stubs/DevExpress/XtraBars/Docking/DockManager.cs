@@ -284,14 +284,18 @@ namespace DevExpress.XtraBars.Docking
 
         XDocument Save()
         {
-            var root = new XElement("Docking");
+            var root = new XElement("Docking", new XAttribute("Version", LayoutVersion ?? ""));
             foreach (DockPanel p in Panels)
                 root.Add(new XElement("Panel", new XAttribute("ID", p.ID), new XAttribute("Dock", p.Dock), new XAttribute("Visibility", p.Visibility), new XAttribute("Width", p.Width), new XAttribute("Height", p.Height)));
             return new XDocument(root);
         }
 
+        public event DevExpress.Utils.LayoutUpgradeEventHandler LayoutUpgrade;
+
         void Restore(XDocument doc)
         {
+            var version = (string)doc.Root.Attribute("Version") ?? "";
+            if (version != (LayoutVersion ?? "")) LayoutUpgrade?.Invoke(this, new DevExpress.Utils.LayoutUpgradeEventArgs(version));
             var panels = Panels;
             foreach (var el in doc.Root.Elements("Panel"))
             {
