@@ -20,7 +20,7 @@ Public Class ClientSegmentView : Implements MPPresenter.IClientSegment, IMainten
     Public Sub New(ByVal BaseMaintenance As MPPresenter.IBaseMaintenance)
         MainForm.ShowNewWaitDialog("Loading data...")
         InitializeComponent()
-        ShowFindPanelAndDisableFilters(MaintenanceGrid)
+        UI.BaseMaintenance.ShowFindPanelAndDisableFilters(MaintenanceGrid)
 
         presenter = New MPPresenter.ClientSegmentPresenter(Me)
         _baseMaintenance = BaseMaintenance

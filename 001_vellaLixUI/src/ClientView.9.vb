@@ -1,3 +1,4 @@
+Imports Utils = DevExpress.XtraLayout.Utils
 Imports DevExpress.Xpo
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.DXErrorProvider

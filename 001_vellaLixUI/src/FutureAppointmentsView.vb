@@ -88,7 +88,7 @@ Public Class FutureAppointmentsView
         Return New XPCollection(Of Users)(_session)
     End Function
     Function GetLocations() As XPCollection(Of Data.Locations)
-        Return New XPCollection(Of Locations)(_session)
+        Return New XPCollection(Of Data.Locations)(_session)
     End Function
 
     Private Sub sbOK_Click(sender As Object, e As EventArgs)

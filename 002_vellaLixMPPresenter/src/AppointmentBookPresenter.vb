@@ -55,6 +55,10 @@ Public Class AppointmentBookPresenter
         Edited
         Deleted
         Cancelled
+        EmailOnly = Inserted
+        AppointmentChanged = Edited
+        AppointmentDeleted = Deleted
+        AppointmentCancelled = Cancelled
     End Enum
 
     Private Function IsPractitionerChange(ByVal OriginalPractitioner As Integer, ByVal CurrentPractitioner As Integer) As Boolean

@@ -6,7 +6,7 @@ Imports vellaLix.Data
 ''' are practice options (options_ rows ClaimingComAccessMethod and MedicareLicense, as
 ''' vellaLix.Data.Utils reads them); the licence is kept as imported, still encrypted.
 ''' </summary>
-Public Class Options_CertificatesPresenter
+Partial Public Class Options_CertificatesPresenter
 
     Private Const OPTION_ACCESS_METHOD As String = "ClaimingComAccessMethod"
     Private Const OPTION_MEDICARE_LICENSE As String = "MedicareLicense"

@@ -26,13 +26,13 @@ Namespace vellaLix.Data
                 SetPropertyValue("ResourceID", fResourceID, value)
             End Set
         End Property
-        Private fLocation As Locations
-        <Persistent("LocationID")>
-        Public Property Location() As Locations
+        Private fLocation As String
+        <Size(255)>
+        Public Property Location() As String
             Get
                 Return fLocation
             End Get
-            Set(ByVal value As Locations)
+            Set(ByVal value As String)
                 SetPropertyValue("Location", fLocation, value)
             End Set
         End Property
@@ -179,9 +179,9 @@ Namespace vellaLix.Data
                     Return New OperandProperty(GetNestedName(ResourceIDFieldName))
                 End Get
             End Property
-            Public ReadOnly Property Location() As Global.vellaLix.Data.Locations.FieldsClass
+            Public ReadOnly Property Location() As OperandProperty
                 Get
-                    Return New Global.vellaLix.Data.Locations.FieldsClass(GetNestedName(LocationFieldName))
+                    Return New OperandProperty(GetNestedName(LocationFieldName))
                 End Get
             End Property
             Public ReadOnly Property Subject() As OperandProperty

@@ -10,7 +10,7 @@ using Mindscape.Raygun4Net.Messages;
 
 namespace Mindscape.Raygun4Net
 {
-    public class RaygunClient
+    public partial class RaygunClient
     {
         private static readonly object Gate = new object();
         private readonly string _apiKey;

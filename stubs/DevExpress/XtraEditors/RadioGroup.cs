@@ -296,7 +296,7 @@ namespace DevExpress.XtraEditors
             var li = item as ListBoxItem;
             return li != null ? li.Value : string.IsNullOrEmpty(ValueMember) ? item : RepositoryItemLookUpEditBase.GetFieldValue(item, ValueMember);
         }
-        public CheckedListBoxItem GetItem(int index) { return Items[index]; }
+        public object GetItem(int index) { return BaseItems[index]; }
         public int ItemCount { get { return base.Items.Count; } }
         public new bool GetItemChecked(int index) { return GetItemCheckState(index) == CheckState.Checked; }
         public void BeginInit() { }
