@@ -14,7 +14,7 @@ Partial Public Class ClientView
 #Region "Tab Fields Declarations"
 
 
-    Dim _checkAsYouType As Boolean
+    Friend _checkAsYouType As Boolean
     ''' <summary>
     ''' Evaluated as a field initialiser before the constructor body runs, so the current user must
     ''' already be set when this view is created.

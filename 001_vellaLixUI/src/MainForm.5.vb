@@ -21,8 +21,8 @@ Partial Public Class MainForm
     Implements IMain, ISyncView, IGCal, ITyro
     Dim _userDir As String = Path.Combine(My.MyApplication.MPS.UserFiles, My.MyApplication.CurrentUser.UserID.ToString)
     Dim _NotificationID As Guid = Guid.Empty
-    Dim arMRUClientList As MRUArrayList = Nothing
-    Dim arMRUTransactionList As MRUArrayList = Nothing
+    Friend arMRUClientList As MRUArrayList = Nothing
+    Friend arMRUTransactionList As MRUArrayList = Nothing
     Dim ShutDownOnClose As Boolean = False
 
 #Region "Fields"

@@ -392,7 +392,7 @@ Partial Public Class MainForm
 
     Public ReadOnly Property CountryCode As Integer Implements IMain.CountryCode
         Get
-            Return _countryCode
+            Return CInt(_countryCode)
         End Get
     End Property
 
@@ -503,7 +503,7 @@ Partial Public Class MainForm
                 Exit Sub
 
             End If
-            Colour = _locationList.Lookup(CType(baritmLocation.EditValue, Integer)).LocationColour
+            Colour = CInt(_locationList.Lookup(CType(baritmLocation.EditValue, Integer)).LocationColour)
         Catch nEx As NullReferenceException
             'we have a blank record in list             
             SetDefaultLocation()

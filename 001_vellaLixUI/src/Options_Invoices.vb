@@ -284,7 +284,7 @@ Public Class Options_Invoices
             firstRow(1) = "<ALL>"
             dt.Rows.Add(firstRow)
 
-            For Each loc As Locations In value
+            For Each loc As Data.Locations In value
                 Dim pRow As DataRow = dt.NewRow
                 pRow(0) = loc.LocationID
                 pRow(1) = loc.Location

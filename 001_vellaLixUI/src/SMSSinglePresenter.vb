@@ -25,7 +25,7 @@ Namespace vellaLix.UI
 
             ' Only templates with ContactTypeID 3 are offered, read through their own UnitOfWork
             ' on the default data layer.
-            Dim tlist As New XPCollection(Of Templates)(New UnitOfWork(XpoDefault.DataLayer), DevExpress.Data.Filtering.CriteriaOperator.Parse("ContactTypeID = 3"))
+            Dim tlist As New XPCollection(Of Data.Templates)(New UnitOfWork(XpoDefault.DataLayer), DevExpress.Data.Filtering.CriteriaOperator.Parse("ContactTypeID = 3"))
             view.SMSTemplateList = tlist
 
         End Sub

@@ -5,7 +5,7 @@
 Public Class MPBrowser
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
+    Public WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
 
     Public Sub New()
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser With {.Dock = DockStyle.Fill, .Name = "WebBrowser1"}

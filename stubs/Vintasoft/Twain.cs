@@ -132,7 +132,7 @@ namespace Vintasoft.Twain
     }
 
     /// <summary>A scanner. None exists here, so one is never handed out; its members keep the TWAIN states.</summary>
-    public class Device
+    public partial class Device
     {
         public DeviceInfo Info { get; } = new DeviceInfo();
         public DeviceState State { get; private set; } = DeviceState.Closed;

@@ -396,7 +396,7 @@ namespace DevExpress.Xpo
         public void AddRange(IEnumerable objects) { foreach (var o in objects) BaseAdd(o); }
     }
 
-    public class XPCollection<T> : XPBaseCollection, IList<T>
+    public partial class XPCollection<T> : XPBaseCollection, IList<T>
     {
         public XPCollection(Session session) { Session = session; ObjectType = typeof(T); }
         public XPCollection(Session session, CriteriaOperator theCriteria, params SortProperty[] sortProperties) : this(session)

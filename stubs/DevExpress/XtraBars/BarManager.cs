@@ -82,7 +82,7 @@ namespace DevExpress.XtraBars
         public int DockRow { get; set; }
         public Point FloatLocation { get; set; }
         public Size FloatSize { get; set; }
-        public Point Offset { get; set; }
+        public int Offset { get; set; }
         public BarOptions OptionsBar { get; } = new BarOptions();
         public AppearanceObject Appearance { get; } = new AppearanceObject();
         public BarItemLinkCollection ItemLinks { get; } = new BarItemLinkCollection();

@@ -1,4 +1,4 @@
-// Stand-in for DevExpress.XtraEditors.SimpleButton, CheckButton, LabelControl: Windows Forms Button, CheckBox (button look) and Label.
+// Stand-in for DevExpress.XtraEditors.SimpleButton, CheckButton, LabelControl: Windows Forms Button (CheckButton a SimpleButton that stays down) and Label.
 using System;
 using System.Drawing;
 using System.Windows.Forms;
@@ -42,29 +42,40 @@ namespace DevExpress.XtraEditors
         public new Image Image { get { return base.Image; } set { base.Image = value; ImageOptions.Image = value; } }
     }
 
-    public partial class CheckButton : CheckBox
+    public partial class CheckButton : SimpleButton
     {
-        public CheckButton() { base.Appearance = System.Windows.Forms.Appearance.Button; TextAlign = ContentAlignment.MiddleCenter; }
-        public new AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearancePressed { get; } = new AppearanceObject();
-        public UserLookAndFeel LookAndFeel { get; } = new UserLookAndFeel();
-        public IStyleController StyleController { get; set; }
-        public SuperToolTip SuperTip { get; set; }
+        public CheckButton() { }
         public int GroupIndex { get; set; } = -1;
         public bool AllowAllUnchecked { get; set; }
-        public new Image Image { get { return base.Image; } set { base.Image = value; } }
-        public ImageLocation ImageLocation { get; set; }
-        public SimpleButtonImageOptions ImageOptions { get; } = new SimpleButtonImageOptions();
-
-        protected override void OnCheckedChanged(EventArgs e)
+        bool _checked;
+        public bool Checked
         {
-            base.OnCheckedChanged(e);
+            get { return _checked; }
+            set
+            {
+                if (_checked == value) return;
+                _checked = value;
+                OnCheckedChanged(EventArgs.Empty);
+            }
+        }
+        public event EventHandler CheckedChanged;
+
+        protected override void OnClick(EventArgs e)
+        {
+            // A grouped button that is down stays down unless the group allows all up.
+            if (!(Checked && GroupIndex >= 0 && !AllowAllUnchecked)) Checked = !Checked;
+            base.OnClick(e);
+        }
+
+        protected virtual void OnCheckedChanged(EventArgs e)
+        {
             if (Checked && GroupIndex >= 0 && Parent != null)
                 foreach (Control c in Parent.Controls)
                 {
                     var other = c as CheckButton;
                     if (other != null && other != this && other.GroupIndex == GroupIndex) other.Checked = false;
                 }
+            CheckedChanged?.Invoke(this, e);
         }
     }
 

@@ -429,7 +429,7 @@ namespace DevExpress.XtraRichEdit.API.Native
         readonly List<KeyValuePair<string, object>> _items = new List<KeyValuePair<string, object>>();
         public int Count { get { return _items.Count; } }
         /// <summary>The value of a variable, or Nothing when the document has none of that name.</summary>
-        public object this[string name] { get { var i = _items.FindIndex(kv => kv.Key == name); return i < 0 ? null : _items[i].Value; } }
+        public object this[string name] { get { var i = _items.FindIndex(kv => kv.Key == name); return i < 0 ? null : _items[i].Value; } set { Add(name, value); } }
         public object this[int index] { get { return _items[index].Value; } }
         public void Add(string name, object value)
         {
@@ -447,8 +447,8 @@ namespace DevExpress.XtraRichEdit.API.Native
         readonly SubDocument _doc;
         internal ParagraphCollection(SubDocument doc) { _doc = doc; }
         public int Count { get { return _doc.Text.Split('\n').Length; } }
-        /// <summary>Starts a new paragraph at the position.</summary>
-        public void Insert(DocumentPosition pos) { _doc.Edit(pos.Offset, 0, "\n", false); }
+        /// <summary>Starts a new paragraph at the position: a mark goes in there, and the paragraph it ends is returned.</summary>
+        public Paragraph Insert(DocumentPosition pos) { int at = pos.Offset; _doc.Edit(at, 0, "\n", false); return Paragraph.Ending(_doc, at); }
         public void Append() { _doc.Edit(_doc.Length, 0, "\n", false); }
     }
 }

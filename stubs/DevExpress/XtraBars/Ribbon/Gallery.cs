@@ -2,6 +2,7 @@
 // XtraBars.Helpers.SkinHelper: a gallery drop-down shows its items as a menu; a click raises the gallery's ItemClick.
 using System;
 using System.Collections;
+using System.Linq;
 using System.ComponentModel;
 using System.Drawing;
 using System.Windows.Forms;
@@ -138,7 +139,7 @@ namespace DevExpress.XtraBars.Helpers
         public static void InitSkinGallery(DevExpress.XtraBars.Ribbon.RibbonGalleryBarItem galleryItem, bool useDefaultCustomSkins)
         {
             var group = new DevExpress.XtraBars.Ribbon.GalleryItemGroup { Caption = "Skins" };
-            foreach (var name in new[] { "DevExpress Style", "Office 2019 Colorful", "Office 2016 Colorful", "The Bezier", "Basic" })
+            foreach (var name in new[] { "DevExpress Style", "Office 2019 Colorful", "Office 2016 Colorful", "The Bezier", "Basic" }.Concat(DevExpress.UserSkins.BonusSkins.Registered).ToList())
                 group.Items.Add(new DevExpress.XtraBars.Ribbon.GalleryItem(null, name, "") { Tag = name });
             galleryItem.Gallery.Groups.Clear();
             galleryItem.Gallery.Groups.Add(group);
