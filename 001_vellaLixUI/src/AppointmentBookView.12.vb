@@ -440,7 +440,7 @@ Namespace vellaLix.UI
                     Dim lnt As Integer = _locationList.Count
                     If lnt > 0 Then
                         For lcnt As Integer = 0 To lnt - 1
-                            Dim _loc As Locations = _locationList(lcnt)
+                            Dim _loc As Data.Locations = _locationList(lcnt)
                             Dim locstr As String = _loc.Location
                             With .Items
                                 ' Each dropdown item is keyed by LocationID and shows the Location

@@ -9,6 +9,7 @@ Imports DevExpress.XtraEditors.Controls
 Imports TelriRa
 Imports vellaLix.MPPresenter
 Imports System.Text
+Imports My.MyApplication
 Namespace vellaLix.UI
 Public Class EFTDailySummary
     Implements IEFTDailySummary, IReport

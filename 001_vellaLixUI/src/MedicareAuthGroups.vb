@@ -169,7 +169,7 @@ Public Class MedicareAuthGroups
             ' Value mode exports the raw cell values rather than their formatted display text.
             .TextExportMode = TextExportMode.Value
             .ExportMode = DevExpress.XtraPrinting.XlsxExportMode.SingleFile
-            .ExportType = Export.ExportType.WYSIWYG
+            .ExportType = DevExpress.Export.ExportType.WYSIWYG
         End With
 
         'we dont want the master rows collapsed

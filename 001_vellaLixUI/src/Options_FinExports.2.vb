@@ -38,7 +38,7 @@ Namespace vellaLix.UI
                 If Not String.IsNullOrWhiteSpace(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString()) Then
                     lblMYOBFileFinYear.Text = "MYOB Financial Year: " _
                         & (MPMYOB.MYOBAPI.MYOBFinancialYear - 1).ToString() _
-                        & "-" & Right(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString(), 2)
+                        & "-" & Strings.Right(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString(), 2)
                 Else
                     lblMYOBFileFinYear.Text = "MYOB Financial Year: 0"
                 End If
@@ -103,7 +103,7 @@ Namespace vellaLix.UI
                     If MPMYOB.MYOBAPI.ConnectToMYOB(False) AndAlso Not String.IsNullOrWhiteSpace(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString()) Then
                         lblMYOBFileFinYear.Text = "MYOB Financial Year: " _
                             & (MPMYOB.MYOBAPI.MYOBFinancialYear - 1).ToString() _
-                            & "-" & Right(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString(), 2)
+                            & "-" & Strings.Right(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString(), 2)
                         ErrorProvider.ClearErrors()
                     Else
                         lblMYOBFileFinYear.Text = "MYOB Financial Year: 0"
@@ -220,7 +220,7 @@ Namespace vellaLix.UI
                 If Not String.IsNullOrWhiteSpace(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString()) Then
                     lblMYOBFileFinYear.Text = "MYOB Financial Year: " _
                         & (MPMYOB.MYOBAPI.MYOBFinancialYear - 1).ToString() _
-                        & "-" & Right(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString(), 2)
+                        & "-" & Strings.Right(MPMYOB.MYOBAPI.MYOBFinancialYear.ToString(), 2)
                 Else
                     lblMYOBFileFinYear.Text = "MYOB Financial Year: 0"
                 End If

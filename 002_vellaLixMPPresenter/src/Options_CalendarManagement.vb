@@ -127,7 +127,7 @@ Public Class Options_MailChimpPresenter
 
 #Region " Test Credentials "
 
-    Public Function TestCredentials() As String
+    Public Async Function TestCredentials() As Task(Of String)
 
         ' The key and list ID are kept in fields, so a later SyncClients call reads them from the
         ' view again anyway.
@@ -165,7 +165,7 @@ Public Class Options_MailChimpPresenter
 
 #Region " Sync Clients "
 
-    Public Function SyncClients() As String
+    Public Async Function SyncClients() As Task(Of String)
 
         ' MailChimp only keeps a list of the current subs and unsubs, it does not keep a list of everyone ever added to the list, and when subs unsub they are taken off the active list
         ' For this reason we need to get a list of everyone from MP and loop through trying to subscribe them.

@@ -54,5 +54,8 @@ Namespace vellaLix.Data
 		Bank
 		Income
 		TaxInvoice = Invoice
+		Fee = Invoice
+		InvoiceQuote = Quote
+		Client
 	End Enum
 End Namespace

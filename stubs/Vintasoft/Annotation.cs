@@ -166,7 +166,7 @@ namespace Vintasoft.Annotation
     }
 
     /// <summary>Shows an image with its annotations; the user draws the annotation BuildAnnotation gives.</summary>
-    public class AnnotationViewer : ScrollableControl
+    public partial class AnnotationViewer : ScrollableControl
     {
         private VintasoftImage _image;
         private AnnotationBase _building;

@@ -46,15 +46,10 @@ namespace DevExpress.XtraEditors
         }
     }
 
-    public partial class SplitGroupPanel : Panel, ISupportInitialize
+    public partial class SplitGroupPanel : GroupControl
     {
-        public AppearanceObject Appearance { get; } = new AppearanceObject();
-        public AppearanceObject AppearanceCaption { get; } = new AppearanceObject();
-        public Locations CaptionLocation { get; set; }
+        public SplitGroupPanel() { ShowCaption = false; Padding = System.Windows.Forms.Padding.Empty; base.BorderStyle = BorderStyles.NoBorder; }
         public int MinSize { get; set; }
-        public bool ShowCaption { get; set; }
-        public void BeginInit() { }
-        public void EndInit() { }
     }
 
     public enum SplitFixedPanel { None, Panel1, Panel2 }

@@ -192,7 +192,7 @@ namespace DevExpress.XtraLayout
         public override string ToString() { return string.IsNullOrEmpty(Text) ? Name : Text; }
     }
 
-    public partial class LayoutControlItem : BaseLayoutItem
+    public partial class LayoutControlItem : LayoutItem
     {
         Control _control;
         public LayoutControlItem() { }
