@@ -148,7 +148,7 @@ Public Class NotificationBackgroundWorker
                                                                  _location,
                                                                  _sentViaUserName,
                                                                  My.MyApplication.CurrentUser.UserID,
-                                                                 _previousPractitioner)
+                                                                 If(_previousPractitioner Is Nothing, -1, _previousPractitioner.UserID))
         Catch ex As ComponentModel.Win32Exception
             _sendResult = String.Format("error|Error:   {0}|{1}", ex.ErrorCode, ex.Message)
         End Try

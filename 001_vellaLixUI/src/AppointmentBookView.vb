@@ -412,7 +412,7 @@ Partial Public Class AppointmentBookView
 #End Region
 
 #Region "PractitionerSchedule"
-    Private _scheduleList As XPCollection(Of PractitionerSchedule)
+    Private _scheduleList As XPCollection(Of Data.PractitionerSchedule)
 
 #End Region
 

@@ -147,12 +147,12 @@ namespace DevExpress.Utils
         public void ShowHint(ToolTipControllerShowEventArgs e) { ShowHint(e, Cursor.Position); }
         public void ShowHint(ToolTipControllerShowEventArgs e, Point screenPoint)
         {
+            ActiveObject = e.SelectedObject ?? e.SelectedControl;
             BeforeShow?.Invoke(this, e);
             if (!e.Show) return;
             var ctl = e.SelectedControl ?? Form.ActiveForm;
             if (ctl == null) return;
             string text = e.ToolTip ?? e.SuperTip?.ToString();
-            ActiveObject = e.SelectedObject ?? e.SelectedControl;
             _tip.ToolTipTitle = e.Title ?? "";
             _tip.Show(text ?? "", ctl, ctl.PointToClient(screenPoint));
         }

@@ -311,7 +311,7 @@ namespace DevExpress.XtraScheduler
                             int w = b.Width / laneEnds.Count;
                             b = new Rectangle(b.X + lane * w, b.Y, w - 1, b.Height);
                         }
-                        info.AppointmentInfos.Add(new AppointmentViewInfo(a, r, b));
+                        info.AppointmentInfos.Add(new VerticalAppointmentViewInfo(a, r, b));
                     }
                     x += width;
                 }
