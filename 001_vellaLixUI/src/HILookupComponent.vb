@@ -305,21 +305,21 @@ Public Class HILookupComponent
             Select Case _hiLookupType
                 Case HILookupType.IHI
                     fileThumprint = My.MyApplication.MPS.HIServiceCertificateThumbprint
-                    Dim lookupService As New Core.Nehta.HealthIdentifiers.HIServiceBasicSearch(fileThumprint, lookupPracticeHpio, lookupPractitionerHpii, transactionReference, MPHIServiceDefaultSettings.Instance)
+                    Dim lookupService As New HIServiceBasicSearch(fileThumprint, lookupPracticeHpio, lookupPractitionerHpii, transactionReference, MPHIServiceDefaultSettings.Instance)
                     ' ClientGuid must have been set, because .Value throws on an unset Guid? and
                     ' the error lands in the Catch below.
                     _ihiResponse = lookupService.ExecuteSearch(_clientGuid.Value, _firstNameControl.Text, _lastNameControl.Text, _dobControl.DateTime, _genderControl.EditValue.ToString, FormattedHealthIdentifier)
 
                 Case HILookupType.Medicare
                     fileThumprint = My.MyApplication.MPS.HIServiceCertificateThumbprint
-                    Dim lookupService As New Core.Nehta.HealthIdentifiers.HIServiceMedicareSearch(fileThumprint, lookupPracticeHpio, lookupPractitionerHpii, transactionReference, MPHIServiceDefaultSettings.Instance)
+                    Dim lookupService As New HIServiceMedicareSearch(fileThumprint, lookupPracticeHpio, lookupPractitionerHpii, transactionReference, MPHIServiceDefaultSettings.Instance)
                     ' The Medicare number is stripped of spaces and dashes like the identifier,
                     ' and the IRN is parsed from the combo value.
                     _ihiResponse = lookupService.ExecuteSearch(_clientGuid.Value, _firstNameControl.Text, _lastNameControl.Text, _dobControl.DateTime, _genderControl.EditValue.ToString, Int64.Parse(_medicareNumberControl.Text.Replace(" ", "").Replace("-", "")), Integer.Parse(_medicareIRNControl.EditValue.ToString))
 
                 Case HILookupType.DVA
                     fileThumprint = My.MyApplication.MPS.HIServiceCertificateThumbprint
-                    Dim lookupService As New Core.Nehta.HealthIdentifiers.HIServiceDVASearch(fileThumprint, lookupPracticeHpio, lookupPractitionerHpii, transactionReference, MPHIServiceDefaultSettings.Instance)
+                    Dim lookupService As New HIServiceDVASearch(fileThumprint, lookupPracticeHpio, lookupPractitionerHpii, transactionReference, MPHIServiceDefaultSettings.Instance)
                     _ihiResponse = lookupService.ExecuteSearch(_clientGuid.Value, _firstNameControl.Text, _lastNameControl.Text, _dobControl.DateTime, _genderControl.EditValue.ToString, _dvaNumberControl.Text)
 
             End Select
