@@ -53,9 +53,9 @@ Namespace vellaLix.Data
 		GLQuote = Quote
 		Bank
 		Income
+		Client
 		TaxInvoice = Invoice
 		Fee = Invoice
 		InvoiceQuote = Quote
-		Client
 	End Enum
 End Namespace
