@@ -53,6 +53,9 @@ Namespace vellaLix.Data
 		GLQuote = Quote
 		Bank
 		Income
+		Client
 		TaxInvoice = Invoice
+		Fee = Invoice
+		InvoiceQuote = Quote
 	End Enum
 End Namespace
