@@ -355,7 +355,7 @@ Public Class BankingReport
         AddHandler Link.CreateReportHeaderArea, AddressOf PrintableComponentLink1_CreateReportHeaderArea
         AddHandler Link.CreateMarginalFooterArea, AddressOf PrintableComponentLink1_CreateMarginalFooterArea
 
-        Link.PaperKind = Drawing.Printing.PaperKind.A4
+        Link.PaperKind = System.Drawing.Printing.PaperKind.A4
         With Link.Margins
             .Left = 25
             .Right = 25

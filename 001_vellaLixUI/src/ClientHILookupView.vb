@@ -581,7 +581,7 @@ Public Class ClientHILookupView
 
             If isBold Then
                 ' Bold is derived from the grid's current row font.
-                gColumn.AppearanceCell.Font = New System.Drawing.Font(MyBase.GridView1.PaintAppearance.Row.Font, Drawing.FontStyle.Bold)
+                gColumn.AppearanceCell.Font = New System.Drawing.Font(MyBase.GridView1.PaintAppearance.Row.Font, System.Drawing.FontStyle.Bold)
             End If
 
 

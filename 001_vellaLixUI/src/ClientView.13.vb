@@ -456,7 +456,7 @@ Partial Public Class ClientView
     Private Function DeleteReferral() As Boolean
 
         ' Retrieve the Referral object
-        Dim theRefObject As Referral = CType(gvReferral2.GetRow(gvReferral2.FocusedRowHandle), Referral)
+        Dim theRefObject As Data.Referral = CType(gvReferral2.GetRow(gvReferral2.FocusedRowHandle), Data.Referral)
 
         Dim theRefName As Guid = theRefObject.ReferralGUID
 

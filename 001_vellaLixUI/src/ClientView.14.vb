@@ -90,29 +90,29 @@ Partial Public Class ClientView
                 ' Checked before status is read, because an empty reply would otherwise fault when
                 ' the nested status fields are accessed.
                 If IsNothing(opvResult) Then
-                    XtraMessageBox.Show("No result returned - system may be temporarily down.", oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    XtraMessageBox.Show("No result returned - system may be temporarily down.", ClientView.oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return
                 End If
                 ' Status codes other than 0 and 8005 fall through to the error branch, which shows
                 ' the code and the returned message.
                 If opvResult.status.dva.code = 0 Then           'code = 0 - Client validated successful and current.
                     btnDVAVerify.Image = My.Resources.ok_16     'change the button image to a green tick
-                    XtraMessageBox.Show("Client successfully verified by Medicare Online", oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    XtraMessageBox.Show("Client successfully verified by Medicare Online", ClientView.oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ElseIf opvResult.status.dva.code = 8005 Then
                     btnDVAVerify.Image = My.Resources.info_16   'change the button image to an info image
                     Dim msg As String = "Client verified by Medicare Online with some changes" & vbNewLine & "Message Returned: " & opvResult.status.dva.message
                     If opvResult.patient.dva.entitlement <> Client.DVACardTypeExpanded Then
-                        Dim suggestion As DialogResult = XtraMessageBox.Show(msg & vbNewLine & "Update DVA Card Type with this value?", oPVResult, MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
+                        Dim suggestion As DialogResult = XtraMessageBox.Show(msg & vbNewLine & "Update DVA Card Type with this value?", ClientView.oPVResult, MessageBoxButtons.OKCancel, MessageBoxIcon.Question)
                         ' Only OK writes the entitlement back to the client; Cancel leaves the
                         ' card type unchanged.
                         If suggestion = Windows.Forms.DialogResult.OK Then
                             Client.DVACardTypeExpanded = opvResult.patient.dva.entitlement
                         End If
                     Else
-                        XtraMessageBox.Show(msg, oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        XtraMessageBox.Show(msg, ClientView.oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Information)
                     End If
                 Else
-                    XtraMessageBox.Show(String.Format("Client Verification returned error {0}" & vbNewLine & "Message Returned: {1}", CStr(opvResult.status.dva.code), opvResult.status.dva.message), oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(String.Format("Client Verification returned error {0}" & vbNewLine & "Message Returned: {1}", CStr(opvResult.status.dva.code), opvResult.status.dva.message), ClientView.oPVResult, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
             End If
         Catch ex As Exception

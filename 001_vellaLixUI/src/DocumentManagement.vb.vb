@@ -72,27 +72,27 @@ Module DocumentManagement
         End Try
     End Sub
 
-    Public Sub OpenEditResource(ByVal FilePath As String, ClientGUID As Guid)
+    Public Function OpenEditResource(ByVal FilePath As String, ClientGUID As Guid) As Boolean
         Try
             If Not String.IsNullOrEmpty(FilePath) Then
                 ' Resources must pass PermittedToRun(3011, False) before opening. Documents skip
                 ' this check.
                 If Not MainForm.PermittedToRun(3011, False) Then
-                    Exit Sub
+                    Return False
                 End If
-                OpenDocument(TypeOfFileToOpen.Resource, FilePath, ClientGUID)
+                Return OpenDocument(TypeOfFileToOpen.Resource, FilePath, ClientGUID)
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show("Error opening file" & vbNewLine & "Error msg: " & ex.Message, "Unable to open file", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' A document path is appended to the storage root with no separator, so it needs its own
     ''' leading backslash, e.g. "\Letters\a.docx". For a resource only the file name is used, looked
     ''' up in the client's local then remote resource folder.
     ''' </summary>
-    Private Sub OpenDocument(type As TypeOfFileToOpen, strDocLocation As String, ClientGUID As Guid)
+    Private Function OpenDocument(type As TypeOfFileToOpen, strDocLocation As String, ClientGUID As Guid) As Boolean
 
         Dim LocationToCheck As String
         Dim strFileName As String = CalteBex.Config.getDocumentStorageLocal()
@@ -125,7 +125,7 @@ Module DocumentManagement
 
             If Not System.IO.File.Exists(LocationToCheck) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show("File not found in either the Local or Network document locations specified in Options > Documents", "Error retrieving file", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
-                Exit Sub
+                Return False
             End If
         End If
 
@@ -148,7 +148,7 @@ Module DocumentManagement
                             Case DialogResult.No
                                 OpenDocumentExternally(LocationToCheck)
                             Case Else
-                                Exit Sub
+                                Return False
                         End Select
                     End If
 
@@ -163,17 +163,18 @@ Module DocumentManagement
                             Case DialogResult.No
                                 OpenDocumentExternally(LocationToCheck)
                             Case Else
-                                Exit Sub 'do nothing if Cancel
+                                Return False 'do nothing if Cancel
                         End Select
                     End If
                 ' Any other extension opens in the program associated with it.
                 Case Else
                     OpenDocumentExternally(LocationToCheck)
             End Select
+            Return True
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, "Error retrieving file", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         End Try
-    End Sub
+    End Function
 
     Public Sub OpenDocumentExternally(_fileLocation As String)
         ' Process.Start with a file path uses the shell association for the extension. It throws

@@ -111,7 +111,7 @@ Public Class FutureAppointmentsView
         Dim ps = New DevExpress.XtraPrinting.PrintingSystem()
         Dim link1 = New PrintableComponentLink(ps)
         link1.Component = gcAppointments
-        link1.PaperKind = Drawing.Printing.PaperKind.A4
+        link1.PaperKind = System.Drawing.Printing.PaperKind.A4
         With link1.Margins
             .Left = 25
             .Right = 25
@@ -127,8 +127,8 @@ Public Class FutureAppointmentsView
         colDelete.Visible = True
     End Sub
     Private Sub link1_CreateReportHeaderArea(sender As Object, e As CreateAreaEventArgs)
-        e.Graph.StringFormat = e.Graph.StringFormat.ChangeAlignment(Drawing.StringAlignment.Near)
-        e.Graph.StringFormat = e.Graph.StringFormat.ChangeLineAlignment(Drawing.StringAlignment.Center)
+        e.Graph.StringFormat = e.Graph.StringFormat.ChangeAlignment(System.Drawing.StringAlignment.Near)
+        e.Graph.StringFormat = e.Graph.StringFormat.ChangeLineAlignment(System.Drawing.StringAlignment.Center)
         e.Graph.Font = New Font(Font.FontFamily, Font.Size, FontStyle.Bold)
 
         Dim text As String = "Future Appointments" & System.Environment.NewLine
@@ -136,7 +136,7 @@ Public Class FutureAppointmentsView
         text &= "Practice Name: " & Config.getDBOptionValue("PracticeName", "Not Set") & System.Environment.NewLine
         ' The 350 x 50 box holds the three header lines: title, practitioner and practice name.
         Dim rect As New Rectangle(0, 0, 350, 50)
-        e.Graph.DrawString(text, Drawing.Color.Blue, rect, BorderSide.None)
+        e.Graph.DrawString(text, System.Drawing.Color.Blue, rect, BorderSide.None)
 
     End Sub
 

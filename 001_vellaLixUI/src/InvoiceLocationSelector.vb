@@ -18,7 +18,7 @@ Public Class InvoiceLocationSelector
     End Sub
     WriteOnly Property LocationList As DevExpress.Xpo.XPCollection(Of Data.Locations)
         Set(value As DevExpress.Xpo.XPCollection(Of Data.Locations))
-            For Each loc In value
+            For Each loc As Data.Locations In value
                 ' Inactive locations get no radio item, so they can't be picked.
                 If loc.LocationInactive = False Then
                     Dim item As New DevExpress.XtraEditors.Controls.RadioGroupItem(loc.LocationID, loc.Location)

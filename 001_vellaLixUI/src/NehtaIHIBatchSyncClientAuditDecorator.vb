@@ -1,3 +1,4 @@
+Imports DevExpress.Xpo
 Imports nehta.VendorLibrary.HI
 Imports nehta.mcaR3.ConsumerSearchIHIBatchSync
 Imports System.Security.Cryptography.X509Certificates

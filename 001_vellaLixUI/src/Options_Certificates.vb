@@ -299,7 +299,7 @@ Public Class Options_Certificates
     End Sub
 
     Private Sub btnCheckRegistration_Click(sender As Object, e As EventArgs) Handles btnCheckMedicareCertificate.Click
-        Dim whoAmIResult As String = PelvaRio.WebMethods.WhoAmI(CertificateManager.GetCert(MedicareOnlineCertificateLocation))
+        Dim whoAmIResult As String = PelvaRio.WebMethods.WhoAmI(CalteBex.CertificateManager.GetCert(MedicareOnlineCertificateLocation))
         ' A certificate counts as confirmed only when WhoAmI returns text. A null or empty result
         ' shows no message at all. Chr(13) + Chr(10) puts the returned text on its own line.
         If Not String.IsNullOrEmpty(whoAmIResult) Then

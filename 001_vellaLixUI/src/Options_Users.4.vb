@@ -82,11 +82,11 @@ Partial Public Class Options_Users
                 ' chkGoogleInc_EditValueChanged must match Config.GoogleSyncIncludes for HasFlag
                 ' to read them back.
                 Dim inc As Config.GoogleSyncIncludes = IIf(IsDBNull(Me.User.DefaultA4Printer), 0, Me.User.DefaultA4Printer)
-                chkIncPhone.Checked = inc.HasFlag(Config.GoogleSyncIncludes.Phone)
+                chkIncPhone.Checked = inc.HasFlag(Config.GoogleSyncIncludes.Phones)
                 chkIncEmail.Checked = inc.HasFlag(Config.GoogleSyncIncludes.Email)
                 chkIncConsultType.Checked = inc.HasFlag(Config.GoogleSyncIncludes.ConsultType)
                 chkIncReferralQty.Checked = inc.HasFlag(Config.GoogleSyncIncludes.ReferralQty)
-                chkIncApptNotes.Checked = inc.HasFlag(Config.GoogleSyncIncludes.ApptNote)
+                chkIncApptNotes.Checked = inc.HasFlag(Config.GoogleSyncIncludes.ApptNotes)
 
                 ' Clears the previous record's Google test results; in these buttons ImageIndex 1
                 ' marks success and 0 marks failure.

@@ -84,7 +84,7 @@ Public Class QuoteReport
         Set(ByVal Value As String)
             ' Adds 86399 seconds (24 * 3600 - 1), so a midnight value becomes 23:59:59 of the same
             ' day and the range covers the whole last day.
-            dteTo.DateTime = DateAdd(DateInterval.Second, 86399, Value)
+            dteTo.DateTime = DateAdd(DateInterval.Second, 86399, CDate(Value))
         End Set
     End Property
 
@@ -161,7 +161,7 @@ Public Class QuoteReport
 
             If e.RowHandle = gvQuotes.FocusedRowHandle Then
                 Dim font = e.Appearance.Font
-                Dim myFont As Drawing.Font = New Drawing.Font(font, FontStyle.Bold)
+                Dim myFont As System.Drawing.Font = New System.Drawing.Font(font, FontStyle.Bold)
                 e.Appearance.Font = myFont
 
             End If

@@ -5,7 +5,7 @@ Namespace vellaLix.UI
 Public Class ReminderTemplatePresenter
     Private _view As IReminderTemplate
     Private _ContactTypeList As XPCollection(Of ContactTypes)
-    Private _ReminderTemplateList As XPCollection(Of Templates)
+    Private _ReminderTemplateList As XPCollection(Of Data.Templates)
     Private _uOW As UnitOfWork
 
     Public Sub New(ByVal view As IReminderTemplate)
@@ -17,7 +17,7 @@ Public Class ReminderTemplatePresenter
         ' Both lists share this unit of work, so it must exist before they are created, and one
         ' commit saves edits from either.
         uOW = New UnitOfWork(XpoDefault.DataLayer)
-        ReminderTemplateList = New XPCollection(Of Templates)(uOW)
+        ReminderTemplateList = New XPCollection(Of Data.Templates)(uOW)
         ' Only contact types with ReminderTemplateTypes equal to 1 reach the view.
         ContactTypeList = New XPCollection(Of ContactTypes)(uOW, ContactTypes.Fields.ReminderTemplateTypes = 1)
         _view.ReminderTemplateList = ReminderTemplateList
@@ -33,11 +33,11 @@ Public Class ReminderTemplatePresenter
         End Set
     End Property
 
-    Public Property ReminderTemplateList() As XPCollection(Of Templates)
+    Public Property ReminderTemplateList() As XPCollection(Of Data.Templates)
         Get
             Return _ReminderTemplateList
         End Get
-        Set(value As XPCollection(Of Templates))
+        Set(value As XPCollection(Of Data.Templates))
             _ReminderTemplateList = value
         End Set
     End Property

@@ -87,7 +87,7 @@ Public Class StatementHelper
     End Sub
 
     Private Sub GetPracticeInfo()
-        _location = _uowLocations.GetObjectByKey(Of Locations)(My.MyApplication.MPS.StatementLocationID)
+        _location = _uowLocations.GetObjectByKey(Of Data.Locations)(My.MyApplication.MPS.StatementLocationID)
     End Sub
 
     Private Sub GetData()
@@ -353,7 +353,7 @@ Public Class StatementHelper
     ''' The "a" controls get the same values as their plain-named counterparts.
     ''' </summary>
     Private Function ProcessPracticeAddress() As Integer
-        Dim _l As Locations = _location
+        Dim _l As Data.Locations = _location
 
         If Not _sTemplate.FindControl("lblLocation", True) Is Nothing Then
             If Not IsNothing(_l.Location) Then

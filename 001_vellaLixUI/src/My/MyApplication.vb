@@ -42,7 +42,7 @@ Partial Class MyApplication
 
     Public Shared CurrentUser As Data.Users
     Public Shared CurrentUserRole As Data.Role
-    Dim frmSplash As SplashScreen
+    Dim frmSplash As vellaLix.UI.SplashScreen
     Public Const DBVersionMin As Integer = 6000 ' This value should match that in the BPA_UPDATE database
     Public Shared StartupSynch As Boolean
     Public Shared Event NoteAndUpdateCheckCompleted()
@@ -214,7 +214,7 @@ Partial Class MyApplication
         '-------------------------------------------------------------------
         ' Startup Splash Screen and ensure it comes to the front
         '-------------------------------------------------------------------
-        frmSplash = New SplashScreen
+        frmSplash = New vellaLix.UI.SplashScreen
         ' DoEvents lets the splash paint before the blocking work below.
         frmSplash.Show()
         My.Application.DoEvents()

@@ -18,7 +18,7 @@ namespace DevExpress.XtraEditors.Repository
         public override string EditorTypeName { get { return "DateEdit"; } }
         public RepositoryItemTimeEdit CalendarTimeProperties { get; } = new RepositoryItemTimeEdit();
         public RepositoryItemTimeEdit VistaTimeProperties { get { return CalendarTimeProperties; } }
-        public DateTime NullDate { get; set; } = DateTime.MinValue;
+        public object NullDate { get; set; } = DateTime.MinValue;
         public DateTime MinValue { get; set; }
         public DateTime MaxValue { get; set; }
         public DefaultBoolean VistaDisplayMode { get; set; }
@@ -33,7 +33,7 @@ namespace DevExpress.XtraEditors.Repository
         public override BaseEdit CreateEditor() { var e = new DateEdit(); e.Properties.Assign(this); return e; }
         public override string GetDisplayText(FormatInfo format, object editValue)
         {
-            if (editValue is DateTime && ((DateTime)editValue == NullDate || (DateTime)editValue == DateTime.MinValue)) editValue = null;
+            if (editValue is DateTime && (Equals(editValue, NullDate) || (DateTime)editValue == DateTime.MinValue)) editValue = null;
             return base.GetDisplayText(format, editValue);
         }
     }
@@ -115,7 +115,7 @@ namespace DevExpress.XtraEditors
             set
             {
                 if (value is string) { DateTime d; value = DateTime.TryParse((string)value, out d) ? (object)d : null; }
-                if (value is DateTime && ((DateTime)value == Properties.NullDate || (DateTime)value == DateTime.MinValue)) value = null;
+                if (value is DateTime && (Equals(value, Properties.NullDate) || (DateTime)value == DateTime.MinValue)) value = null;
                 base.EditValue = value;
             }
         }

@@ -284,7 +284,7 @@ namespace DevExpress.XtraLayout
         public bool ExpandOnDoubleClick { get; set; }
         public DefaultBoolean ShowTabPageCloseButton { get; set; }
         public ContentAlignment ContentImageAlignment { get; set; }
-        public System.Windows.Forms.Padding CaptionImagePadding { get; set; }
+        public Utils.Padding CaptionImagePadding { get; set; }
         public DevExpress.XtraTab.Buttons.CustomHeaderButtonCollection CustomHeaderButtons { get; } = new DevExpress.XtraTab.Buttons.CustomHeaderButtonCollection();
         public bool Expanded
         {
