@@ -7,7 +7,7 @@ Imports System.Text.RegularExpressions
 ''' ISMSInfo over the MessageMedia REST API (JSON over HTTPS, basic authentication with the
 ''' account's API key as Username and secret as Password).
 ''' </summary>
-Public Class SMSInfoMessageMedia
+Partial Public Class SMSInfoMessageMedia
     Implements ISMSInfo
 
     Private Const strBaseURL As String = "https://api.messagemedia.com/v1/"

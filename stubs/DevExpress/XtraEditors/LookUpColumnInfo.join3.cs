@@ -7,6 +7,5 @@ namespace DevExpress.XtraEditors.Controls
     {
         public LookUpColumnInfo(string fieldName, string caption, int width, FormatType formatType, string formatString, bool visible, HorzAlignment alignment, DevExpress.Data.ColumnSortOrder sortOrder, DefaultBoolean allowSort)
             : this(fieldName, caption, width, formatType, formatString, visible, alignment, sortOrder) { AllowSort = allowSort; }
-        public DefaultBoolean AllowSort { get; set; }
     }
 }

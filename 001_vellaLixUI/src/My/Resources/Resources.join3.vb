@@ -2,12 +2,6 @@ Namespace My.Resources
 
     Partial Friend Module Resources
 
-        Friend ReadOnly Property LANVITORLogo() As System.Drawing.Bitmap
-            Get
-                Return CType(ResourceManager.GetObject("LANVITORLogo", resourceCulture), System.Drawing.Bitmap)
-            End Get
-        End Property
-
         Friend ReadOnly Property lanvitor64() As System.Drawing.Bitmap
             Get
                 Return CType(ResourceManager.GetObject("lanvitor64", resourceCulture), System.Drawing.Bitmap)
