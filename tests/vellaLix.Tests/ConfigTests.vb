@@ -14,7 +14,7 @@ Public Class ConfigTests
     Public Sub RegistryBaseTellsWhetherTheMachineKeyExists()
         Dim app = Config.RegistryBase_App, usr = Config.RegistryBase_User
         Try
-            My.Computer.Registry.LocalMachine.CreateSubKey("SOFTWARE\vellaLixRegBaseTest").Close()
+            Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\vellaLixRegBaseTest").Close()
             Assert.True(Config.RegistryBase("vellaLixRegBaseTest"))
             Assert.Equal("HKEY_CURRENT_USER\Software\vellaLixRegBaseTest", Config.RegistryBase_User)
             Assert.False(Config.RegistryBase("vellaLixNoSuchBase"))

@@ -15,6 +15,7 @@ Public Class FormsTests
             Global.My.MyApplication.CurrentUser = uow.GetObjectByKey(Of Users)(1)
             Global.My.MyApplication.CurrentUserRole = uow.GetObjectByKey(Of Role)(Global.My.MyApplication.CurrentUser.RoleID)
             Global.My.MyApplication.MPS = New MPPresenter.MPSettings()
+            Global.My.MyApplication.MPS.LoadSettings()
             Dim seeAll As New Permissions(uow) With {.ID = PermissionsManager.Permissions.CanSeeAllClients, .PermissionName = "CanSeeAllClients"}
             Dim granted As New RolePermissions(uow) With {.Role = Global.My.MyApplication.CurrentUserRole, .Permissions = seeAll, .Permitted = True}
             uow.CommitChanges()

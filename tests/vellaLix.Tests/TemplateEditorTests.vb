@@ -50,11 +50,12 @@ Public Class TemplateEditorTests
         TestDatabase.CreateDatabase("vellaLixTestTemplateEditor")
         TestDatabase.CreateFirstUser()
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            My.MyApplication.CurrentUser = uow.GetObjectByKey(Of Users)(1)
-            My.MyApplication.CurrentUserRole = uow.GetObjectByKey(Of Role)(My.MyApplication.CurrentUser.RoleID)
-            My.MyApplication.MPS = New MPPresenter.MPSettings()
+            Global.My.MyApplication.CurrentUser = uow.GetObjectByKey(Of Users)(1)
+            Global.My.MyApplication.CurrentUserRole = uow.GetObjectByKey(Of Role)(Global.My.MyApplication.CurrentUser.RoleID)
+            Global.My.MyApplication.MPS = New MPPresenter.MPSettings()
+            Global.My.MyApplication.MPS.LoadSettings()
         End Using
-        PermissionsManager.CurrentUser = My.MyApplication.CurrentUser
+        PermissionsManager.CurrentUser = Global.My.MyApplication.CurrentUser
 
         ' The editor takes the main window's ribbon, so the main window is open first, as in the program.
         Using main As New MainForm, editor As New TemplateEditorDX()

@@ -18,7 +18,7 @@ Public Module TestDatabase
     ' The settings of the program's local database, under the tests' registry bases (App.config).
     Public Sub UseDatabase(dbName As String)
         ' Config.SetRegistryValue expects the user base key to exist already.
-        My.Computer.Registry.CurrentUser.CreateSubKey(Mid(Config.RegistryBase_User, Len("HKEY_CURRENT_USER\") + 1)).Close()
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey(Mid(Config.RegistryBase_User, Len("HKEY_CURRENT_USER\") + 1)).Close()
         Config.SetRegistryValue("localsqlserver", LocalServer)
         Config.SetRegistryValue("localdbname", dbName)
         Config.SetRegistryValue("AnaeslLDBUsername", DBUser)

@@ -35,7 +35,7 @@ namespace DevExpress.XtraBars
         public BarManagerCategory this[string name] { get { foreach (BarManagerCategory c in List) if (c.Name == name) return c; return null; } }
         public int Add(BarManagerCategory category) { return List.Add(category); }
         public BarManagerCategory Add(string name) { var c = new BarManagerCategory(name); List.Add(c); return c; }
-        public void AddRange(BarManagerCategory[] categories) { foreach (var c in categories) List.Add(c); }
+        public void AddRange(BarManagerCategory[] categories) { foreach (var c in categories) if (c != null) List.Add(c); }
     }
 
     public partial class BarItems : CollectionBase
