@@ -53,32 +53,12 @@ Public Class ReferralValueReport
         dteFrom.DateTime = startDate
         dteTo.DateTime = endDate
 
-        Dim cmd As IDbCommand = CalteBex.Config.getDBCommand()
-        cmd.CommandText = ReportSQL
-        AddParameter(cmd, "@StartDate", startDate.Date)
-        AddParameter(cmd, "@EndDate", endDate.Date.AddDays(1))
-
-        Dim table As New DataTable("ReferralValueReport")
-        Try
-            cmd.Connection.Open()
-            Using reader As IDataReader = cmd.ExecuteReader()
-                table.Load(reader)
-            End Using
-        Finally
-            cmd.Connection.Close()
-        End Try
+        Dim table As DataTable = DateRangeReportQuery.Load(ReportSQL, "ReferralValueReport", startDate, endDate)
 
         _reportData = table
         grdReport.DataSource = table
         gvReport.BestFitColumns()
 
-    End Sub
-
-    Private Shared Sub AddParameter(cmd As IDbCommand, name As String, value As Object)
-        Dim p As IDbDataParameter = cmd.CreateParameter()
-        p.ParameterName = name
-        p.Value = value
-        cmd.Parameters.Add(p)
     End Sub
 
     Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
