@@ -112,6 +112,9 @@ namespace DevExpress.XtraBars
             editor.EditValue = _value;
             editor.EditValueChanged += (s, e) => EditValue = editor.EditValue;
             var host = new ToolStripControlHost(editor) { AutoSize = false, Width = EditWidth };
+            // Mono's ToolStripControlHost disposes its control from the finalizer thread too; hosts that a
+            // refresh replaces are left to the collector, so they are kept off the finalizer queue.
+            GC.SuppressFinalize(host);
             ShownEditor?.Invoke(this, EventArgs.Empty);
             return host;
         }
