@@ -24,6 +24,38 @@ Namespace vellaLix.Data
             End Get
         End Property
 
+        ''' <summary>
+        ''' The invoice's columns of totals, as the invoice screen shows them: its items' prices,
+        ''' discounts and GST, each times its quantity, and what has been paid.
+        ''' </summary>
+        <NonPersistent()>
+        Public ReadOnly Property InvoiceSellPriceTotal() As Decimal
+            Get
+                Return InvoicesItems.Sum(Function(i) i.InvoiceItemSellPriceTotal)
+            End Get
+        End Property
+
+        <NonPersistent()>
+        Public ReadOnly Property InvoiceDiscountTotal() As Decimal
+            Get
+                Return InvoicesItems.Sum(Function(i) i.InvoiceItemDiscountTotal)
+            End Get
+        End Property
+
+        <NonPersistent()>
+        Public ReadOnly Property InvoiceGSTTotal() As Decimal
+            Get
+                Return InvoicesItems.Sum(Function(i) i.InvoiceItemGSTTotal)
+            End Get
+        End Property
+
+        <NonPersistent()>
+        Public ReadOnly Property InvoiceTotalPaid() As Decimal
+            Get
+                Return InvoiceAmountPaid
+            End Get
+        End Property
+
         <NonPersistent()>
         Public ReadOnly Property InvoiceBalanceOwing() As Decimal
             Get

@@ -1,0 +1,102 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' InvoiceView as the program opens it: the Invoices window (InvoiceMasterForm with its
+' InvoiceMasterView) from the main window's ribbon, a client picked, a new invoice.
+Public Class InvoiceViewTests
+
+    ' Runs action; each dialog of type T that it opens is handled by the user's steps in act.
+    Private Shared Sub Driving(Of T As Form)(act As Action(Of T), action As Action)
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   For Each f In Application.OpenForms.OfType(Of T)().Where(Function(w) w.Modal AndAlso w.Visible).ToList()
+                                       act(f)
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Dispose()
+        End Try
+    End Sub
+
+    ' An invoice template in the layout format the report designer saves: one line per item and
+    ' the invoice's total.
+    Private Shared Function WriteTemplate() As String
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "vellaLixTestInvoice.repx")
+        File.WriteAllText(path,
+            "<XtraReportsLayoutSerializer ControlType=""vellaLix.UI.InvoiceTemplate"" Name=""InvoiceTemplate"" DataMember=""InvoiceItems""><Bands>" &
+            "<Item1 ControlType=""DetailBand"" Name=""Detail""><Controls>" &
+            "<Item1 ControlType=""XRLabel"" Name=""ItemDescriptionValue""><DataBindings><Item1 PropertyName=""Text"" DataMember=""InvoiceItems.InvoiceItemDescription"" /></DataBindings></Item1>" &
+            "<Item2 ControlType=""XRLabel"" Name=""ItemTotalAmount"" LocationFloat=""300, 0""><DataBindings><Item1 PropertyName=""Text"" DataMember=""InvoiceItems.ItemTotal"" FormatString=""{0:0.00}"" /></DataBindings></Item2>" &
+            "</Controls></Item1>" &
+            "<Item2 ControlType=""ReportFooterBand"" Name=""ReportFooter""><Controls>" &
+            "<Item1 ControlType=""XRLabel"" Name=""TotalAmountDue""><DataBindings><Item1 PropertyName=""Text"" DataMember=""InvoiceItems.ItemTotal"" FormatString=""Total {0:0.00}"" /></DataBindings><Summary Running=""Report"" Func=""Sum"" /></Item1>" &
+            "</Controls></Item2></Bands></XtraReportsLayoutSerializer>")
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub NewInvoiceTakesAnItemIsSavedIssuedAndPrintsItsItemsAndTotal()
+        ProgramStart.LogIn("vellaLixTestInvoiceView")
+        Dim clientGUID As Guid
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim c As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}
+            Dim invoicing As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
+                                                             .Permissions = New Permissions(uow) With {.ID = 2000, .PermissionName = "Invoices"}}
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R", .LocationColour = "-1"}
+            Dim item As New Items(uow) With {.ItemCode = "C1", .ItemDescription = "Consultation", .ItemSellPrice = 120}
+            uow.CommitChanges()
+            clientGUID = c.ClientGUID
+        End Using
+        Global.My.MyApplication.MPS.InvoiceFile = WriteTemplate()
+        Dim printer = Path.Combine(Path.GetTempPath(), "vellaLixTestInvoicePrinter")
+        If Directory.Exists(printer) Then Directory.Delete(printer, True)
+        Environment.SetEnvironmentVariable("DX_PRINTER_DIR", printer)
+
+        ' The program's start shows the splash screen, which the main window closes once loaded.
+        Using main As New MainForm, splash As New SplashScreen
+            splash.Show()
+            Dim loadSaid = Dialogs.Answer(Sub() main.Show())
+            Console.WriteLine(String.Join(vbLf, loadSaid))
+            main.barbtnitmInvoices.PerformClick()
+            Dim form = DirectCast(Application.OpenForms("InvoiceMasterForm"), InvoiceMasterForm)
+            form.baritmClient1.EditValue = clientGUID
+            ' New Invoice opens the add-item dialog; the user picks the item and clicks Add.
+            Driving(Of Form)(Sub(d)
+                                 Dim t = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                 If t IsNot Nothing Then Console.Error.WriteLine("MSGBOX: " & CStr(t.GetValue(d))) : Console.Error.Flush() : d.DialogResult = DialogResult.OK
+                                 If TypeOf d Is AddInvoiceItem Then DirectCast(d, AddInvoiceItem).btnAdd.PerformClick()
+                             End Sub, Sub() form.barbtnitmNewInvoice.PerformClick())
+            Dim view = form.InvMasterView.ctlInvoice
+            view.btnSave.PerformClick()
+            Dim glGUID = view.Invoice.GLGUID
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Dim saved = uow.GetObjectByKey(Of GeneralLedger)(glGUID)
+                Assert.Equal("Consultation", saved.InvoicesItems.Single().InvoiceItemDescription)
+                Assert.Equal(120D, saved.InvoiceGrandTotal)
+                Assert.Equal(CInt(MPPresenter.ApplicationEnums.InvoiceStatus.Draft), saved.InvoiceStatus)
+            End Using
+
+            ' Change Status: the user picks Awaiting Payment and clicks OK.
+            Driving(Of InvoiceStatusView)(Sub(d)
+                                              d.rgrpStatus.EditValue = CInt(MPPresenter.ApplicationEnums.InvoiceStatus.Outstanding)
+                                              d.btnOK.PerformClick()
+                                          End Sub, Sub() view.btnChangeStatus.PerformClick())
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Assert.Equal(CInt(MPPresenter.ApplicationEnums.InvoiceStatus.Outstanding), uow.GetObjectByKey(Of GeneralLedger)(glGUID).InvoiceStatus)
+            End Using
+
+            Dim said = Dialogs.Answer(Sub() view.btnPrint.PerformClick(), DialogResult.Yes)
+            Dim printed = File.ReadAllText(Directory.GetFiles(printer).Single())
+            Assert.Contains("Consultation", printed)
+            Assert.Contains("Total 120.00", printed)
+            form.Close()
+        End Using
+    End Sub
+
+End Class
