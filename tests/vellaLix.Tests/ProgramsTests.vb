@@ -7,6 +7,7 @@ Public Class ProgramsTests
 
     Friend Shared Function PlaceBesideProgram(name As String) As String
         Dim target = Path.Combine(System.Windows.Forms.Application.StartupPath, name)
+        Directory.CreateDirectory(Path.GetDirectoryName(target))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, name), target, True)
         Return target
     End Function
@@ -21,9 +22,7 @@ Public Class ProgramsTests
         End Try
     End Sub
 
-    ' MyApplication.UpdateDatabase starts MPNetworkDBUpdater.exe with Config.getUpdaterArguments(False,
-    ' DBVersionMin) and reads exit 0 or 7 as success. The UI does not compile yet, so the updater is
-    ' started here from the build's output with those same arguments.
+    ' Starts the updater from the build's output with the arguments given.
     Private Shared Function RunUpdater(arguments As String) As Integer
         Dim info As New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MPNetworkDBUpdater.exe"), arguments) With {
             .UseShellExecute = False, .WindowStyle = ProcessWindowStyle.Hidden}
@@ -41,15 +40,25 @@ Public Class ProgramsTests
         End Using
     End Sub
 
+    ' MyApplication's version check finds 5900 and starts MPNetworkDBUpdater.exe from its own folder
+    ' (with the schema script beside it) behind the wait form, which is closed again.
     <Fact>
-    Public Sub UpdaterBringsAnOlderDatabaseToTheProgramsVersion()
+    Public Sub StartUpdatesAnOlderDatabaseToTheProgramsVersion()
         TestDatabase.CreateDatabase("vellaLixTestUpdater")
         Execute("update dbinfo_ set KeyValue = '5900' where KeyName = 'DBVER'")
         Execute("drop table options_")
         Assert.Equal(5900, CalteBex.Config.getLocalDBVersion())
 
-        Assert.Equal(0, RunUpdater(CalteBex.Config.getUpdaterArguments(False, 6000)))
+        Dim placed = PlaceBesideProgram("MPNetworkDBUpdater.exe")
+        Dim script = PlaceBesideProgram(Path.Combine("Database", "vellaLix.sql"))
+        Try
+            Assert.True(CBool(ProgramStart.RunStep("CheckIfDatabaseUpgradeRequiredAndProcess")))
+        Finally
+            File.Delete(placed)
+            File.Delete(script)
+        End Try
 
+        Assert.Empty(System.Windows.Forms.Application.OpenForms.OfType(Of vellaLix.UI.NewWaitForm))
         Assert.Equal(6000, CalteBex.Config.getLocalDBVersion())
         Assert.Equal("6", CalteBex.Config.getDBOptionValue("Anaesthetist_Client_IDLength"))
     End Sub

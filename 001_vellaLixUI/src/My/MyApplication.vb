@@ -757,7 +757,7 @@ Partial Class MyApplication
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show("Error updating database" & vbCrLf & ex.Message, "Database Update", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Finally
-            wc.CloseWaitForm()
+            CloseForm(False)
         End Try
 
         Return False
