@@ -5,6 +5,7 @@ Imports CalteBex
 ''' Options > System): it shows the registry values CalteBex.Config reads for the database
 ''' servers and the document and user-file folders, and writes back what is changed, through
 ''' Config.SetRegistryValue, under the same registry bases as the program (/r name as there).
+''' With /newdatabase it makes the local database instead (NewDatabase).
 ''' </summary>
 Public Class SettingsForm
     Inherits Form
@@ -19,6 +20,11 @@ Public Class SettingsForm
     Public Shared Sub Main(args As String())
         Dim i = Array.FindIndex(args, Function(a) a.ToLower = "/r")
         If i >= 0 AndAlso i + 1 < args.Length Then Config.RegistryBase(args(i + 1))
+        Dim n = Array.FindIndex(args, Function(a) a.ToLower = "/newdatabase")
+        If n >= 0 AndAlso n + 4 < args.Length Then
+            Environment.ExitCode = NewDatabase.Make(args(n + 1), args(n + 2), args(n + 3), args(n + 4))
+            Return
+        End If
         Application.EnableVisualStyles()
         Application.Run(New SettingsForm)
     End Sub

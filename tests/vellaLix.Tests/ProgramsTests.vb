@@ -63,6 +63,26 @@ Public Class ProgramsTests
         Assert.Equal("6", CalteBex.Config.getDBOptionValue("Anaesthetist_Client_IDLength"))
     End Sub
 
+    ' The start command's first run: MPSettings.exe /newdatabase writes the database settings, makes
+    ' the database, has the updater apply the schema script and adds the first role and user.
+    <Fact>
+    Public Sub SettingsProgramMakesANewDatabaseWithTheFirstUser()
+        Dim info As New ProcessStartInfo(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MPSettings.exe"),
+            String.Format("/r vellaLixTestsNew /newdatabase {0} vellaLixTestNewDatabase {1} {1}", TestDatabase.LocalServer, TestDatabase.DBUser)) With {.UseShellExecute = False}
+        Using p = Process.Start(info)
+            p.WaitForExit()
+            Assert.Equal(0, p.ExitCode)
+        End Using
+
+        TestDatabase.UseDatabase("vellaLixTestNewDatabase")
+        Assert.Equal(6000, CalteBex.Config.getLocalDBVersion())
+        Using uow As New DevExpress.Xpo.UnitOfWork(DevExpress.Xpo.XpoDefault.GetDataLayer(CalteBex.Config.GetXPOConn, DevExpress.Xpo.DB.AutoCreateOption.SchemaOnly))
+            Dim first = uow.GetObjectByKey(Of vellaLix.Data.Users)(1)
+            Assert.Equal("Default User", first.UserFirstLastName)
+            Assert.Equal("Administrator", uow.GetObjectByKey(Of vellaLix.Data.Role)(first.RoleID).Role)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub UpdaterFailsWhenTheDatabaseCannotBeReached()
         Assert.Equal(1, RunUpdater("/connstring=""Data Source=127.0.0.1,1;Initial Catalog=none;User ID=x;Password=y;Connect Timeout=2"" /dbversionmin=6000"))
