@@ -1,0 +1,79 @@
+Imports System.Windows.Forms
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' The main window behind the licence check: it opens as My.MyApplication makes it the main form
+' (the splash screen still up), and its items open the program's screens.
+Public Class MainFormTests
+
+    ' Logs in on a new database whose practice has its rooms, its documents folder set and the
+    ' spelling dictionary that an installation keeps in the user files.
+    Private Shared Function LogInAtRooms(dbName As String) As Integer
+        ProgramStart.LogIn(dbName)
+        Dim rooms As Locations
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            rooms = New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
+            uow.CommitChanges()
+            ' As an installed database has them: the tables of the persistent classes (made by XPO
+            ' on first use), then the views over them.
+            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
+                Dim ci = uow.GetClassInfo(t)
+                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
+            Next
+            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Client).Assembly.Location), "Views.sql")
+            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+            Next
+        End Using
+        Global.My.MyApplication.MPS.RemoteDocumentPath = IO.Path.GetTempPath()
+        Dim dict = IO.Path.Combine(Global.My.MyApplication.MPS.UserFiles, "Dict")
+        IO.Directory.CreateDirectory(dict)
+        IO.File.WriteAllLines(IO.Path.Combine(dict, "en_AU.dic"), {"1", "clinic"})
+        Return rooms.LocationID
+    End Function
+
+    ' Shows MainForm as the start does: the splash is up, and the main form is My.MyApplication's
+    ' (the default instance, OnCreateMainForm). Returns the messages it showed.
+    Private Shared Function ShowMainForm(ByRef main As MainForm) As List(Of String)
+        Dim splash As New SplashScreen
+        splash.Show()
+        main = Global.My.MyProject.Forms.MainForm
+        Dim shown = main
+        Return Dialogs.Answer(Sub()
+                                  shown.Show()
+                                  Application.DoEvents()
+                              End Sub)
+    End Function
+
+    ' As the program closes it when it shuts down (MyApplication.ShutdownApplication).
+    Private Shared Sub CloseMainForm(main As MainForm)
+        main.RemoveCloseDownHandlers()
+        main.Close()
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MainFormOpensWithRibbonNavBarDateNavigatorAndStatusBar()
+        Dim rooms = LogInAtRooms("vellaLixTestMainForm")
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = True
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
+        Dim main As MainForm = Nothing
+        Dim said = ShowMainForm(main)
+        Try
+            Assert.Empty(said)
+            Assert.True(main.Visible)
+            Assert.Null(Application.OpenForms("SplashScreen"))
+            Assert.Equal(Today, main.DateNavigator1.DateTime)
+            Assert.Equal("Clients", main.NavBarControlMain.Groups("navgrpClients").Caption)
+            Assert.Same(main.pgeAppointments, main.RibbonControl1.SelectedPage)
+            Assert.Equal(rooms, CInt(main.baritmLocation.EditValue))
+            Assert.NotNull(Application.OpenForms("AppointmentBookView"))
+            Assert.Null(Application.OpenForms("ClientForm"))
+        Finally
+            CloseMainForm(main)
+        End Try
+    End Sub
+
+End Class
