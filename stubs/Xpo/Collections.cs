@@ -87,6 +87,16 @@ namespace DevExpress.Xpo
             return new PathPropertyDescriptor(path, type, t, get, set);
         }
 
+        /// <summary>"Member!Key": the key of the object a reference member holds; set, it puts there the object of the component's session with that key.</summary>
+        public static PathPropertyDescriptor ForKey(Type type, string name)
+        {
+            var member = TypeDescriptor.GetProperties(type).Find(name.Substring(0, name.Length - 4), true);
+            if (member == null || !typeof(PersistentBase).IsAssignableFrom(member.PropertyType)) return null;
+            var ci = XPClassInfo.Get(member.PropertyType);
+            return new PathPropertyDescriptor(name, type, ci.KeyProperty.MemberType, o => member.GetValue(o) == null ? null : ci.GetId(member.GetValue(o)),
+                (o, v) => member.SetValue(o, v == null || v is DBNull ? null : ((PersistentBase)o).Session.GetObjectByKey(ci, Session.ConvertTo(v, ci.KeyProperty.MemberType))));
+        }
+
         public override Type ComponentType { get { return componentType; } }
         public override Type PropertyType { get { return propertyType; } }
         public override bool IsReadOnly { get { return setter == null; } }
@@ -106,6 +116,7 @@ namespace DevExpress.Xpo
         {
             var pd = base.Find(name, ignoreCase);
             if (pd == null && name != null && name.Contains(".") && type != null) pd = PathPropertyDescriptor.ForPath(type, name);
+            if (pd == null && name != null && name.EndsWith("!Key") && type != null) pd = PathPropertyDescriptor.ForKey(type, name);
             return pd;
         }
     }

@@ -74,4 +74,32 @@ Public Class MaintenanceFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PostcodeAddedIsSavedWithItsStateAndOneInUseIsNotDeleted()
+        ProgramStart.LogIn("vellaLixTestMaintFormPostcodes")
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim nsw As New StateRegion(uow) With {.StateRegion = "NSW"}
+            Dim used As New Postcode(uow) With {.Postcode_ = "2000", .Suburb = "Sydney", .StateRegion = nsw}
+            Dim clinic As New Locations(uow) With {.Postcode = used}
+            uow.CommitChanges()
+        End Using
+
+        Using form = OpenList("PostcodesView")
+            Dim grid = GridOf(form)
+            TypeInto(grid, 0, "colPostcode", "2010")
+            TypeInto(grid, 0, "colSuburb", "Surry Hills")
+            TypeInto(grid, 0, "colStateID", "NSW")
+            Apply(form)
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Assert.Equal({"2000 NSW", "2010 NSW"}, New XPCollection(Of Postcode)(uow).Select(Function(p) p.Postcode_ & " " & p.StateText).OrderBy(Function(t) t))
+            End Using
+
+            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colPostcode").Value) = "2000").Cells("colPostcode")
+            Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
+            Assert.StartsWith("Linked records in database: The record you are attempting to delete is linked", said.Last())
+            Apply(form)
+            Assert.Equal({"2000", "2010"}, Saved(Of Postcode)(Function(p) p.Postcode_))
+        End Using
+    End Sub
+
 End Class

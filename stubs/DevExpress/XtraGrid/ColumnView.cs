@@ -395,7 +395,12 @@ namespace DevExpress.XtraGrid.Views.Base
                     value = _visible.Count == 0 ? GridControl.InvalidRowHandle : Math.Max(0, Math.Min(value, _visible.Count - 1));
                 if (value == _focused) return;
                 if (_focused != GridControl.InvalidRowHandle && value != _focused && (_rowModified || _newItemIndex >= 0))
+                {
+                    // Posting the row may sort the rows anew: the focus goes to the row asked for, wherever it is now.
+                    int target = SourceIndex(value);
                     if (!UpdateCurrentRow()) return;
+                    if (target >= 0) value = GetRowHandle(target);
+                }
                 if (BeforeLeaveRow != null && _focused != GridControl.InvalidRowHandle)
                 {
                     var a = new RowAllowEventArgs(_focused, true);

@@ -298,8 +298,12 @@ namespace DevExpress.XtraGrid
             view.FocusedColumn = ColumnOf(CurrentCell.ColumnIndex);
             var current = HandleOfRow(CurrentCell.RowIndex);
             if (current == AutoFilterRowHandle || (current == NewItemRowHandle && !view.IsAddingRow)) return;
+            var shown = DisplayHandles;
             view.FocusedRowHandle = HandleOfRow(CurrentCell.RowIndex);
+            // Posting the row left may have shown the rows anew in another order: the selection the grid makes next goes to the focused row.
+            _rowsMoved = !ReferenceEquals(shown, DisplayHandles);
         }
+        bool _rowsMoved;
 
         void OnGridCellBeginEdit(object sender, DataGridViewCellCancelEventArgs e)
         {
@@ -363,6 +367,14 @@ namespace DevExpress.XtraGrid
         {
             var view = MainView as ColumnView;
             if (_syncing || view == null || !view.IsMultiSelect) return;
+            if (_rowsMoved)
+            {
+                // The grid clears its selection, then selects the row clicked by its place before the rows moved.
+                if (SelectedRows.Count == 0) return;
+                _rowsMoved = false;
+                _syncing = true;
+                try { ClearSelection(); int i = DisplayHandles.IndexOf(view.FocusedRowHandle); if (i >= 0) Rows[i].Selected = true; } finally { _syncing = false; }
+            }
             view.SetSelectionFromGrid(SelectedRows.Cast<DataGridViewRow>().Select(r => HandleOfRow(r.Index)).Where(h => h != InvalidRowHandle));
         }
 
