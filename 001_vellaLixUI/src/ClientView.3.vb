@@ -493,10 +493,14 @@ Partial Public Class ClientView
                 ' Binding is suspended around the data source swap so bound controls refresh once,
                 ' with the new client only.
                 ClientBindingSource.SuspendBinding()
+                ' Mono reads the appointments of the current client before the new one is current,
+                ' so they are bound again once it is.
+                AppointmentsBindingSource.DataMember = String.Empty
                 ClientBindingSource.DataSource = value
                 ClientBindingSource.ResumeBinding()
                 ' Mono's binding manager does not push the new object to the editors on resume.
                 ClientBindingSource.ResetBindings(False)
+                AppointmentsBindingSource.DataMember = "Appointments"
             End If
             _clientrow = value
 

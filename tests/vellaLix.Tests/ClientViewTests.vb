@@ -1,30 +1,38 @@
-Imports System.Reflection
 Imports DevExpress.Xpo
 Imports vellaLix.Data
 Imports vellaLix.UI
 
 ' ClientView (001): the client-details screen inside ClientForm, built by its InitializeComponent
-' (ClientView.15.Designer.vb). Out of the build until 001 compiles (vellaLix.Tests.vbproj).
+' (ClientView.15.Designer.vb), opened from MainForm as the program opens it.
 Public Class ClientViewTests
 
-    ' The program's My.MyApplication is Friend: its shared state is set through reflection, with the
-    ' values MyApplication_Startup leaves after the licence check and the login.
-    Private Shared Sub LogIn()
-        Dim app = GetType(ClientForm).Assembly.GetType("My.MyApplication")
-        Dim startup = Activator.CreateInstance(app, True)
-        app.GetMethod("LoadUserLists", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(startup, Nothing)
-        Dim uow = DirectCast(app.GetProperty("Uow", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), UnitOfWork)
-        Dim user = uow.GetObjectByKey(Of Users)(1)
-        app.GetField("MPS").SetValue(Nothing, New MPPresenter.MPSettings(False))
-        app.GetField("CurrentUser").SetValue(Nothing, user)
-        app.GetField("CurrentUserRole").SetValue(Nothing, uow.GetObjectByKey(Of Role)(user.RoleID))
-        PermissionsManager.CurrentUser = user
-    End Sub
+    ' After ProgramStart.LogIn: the database as the program's updater leaves it (every class's table
+    ' and the views over them, Views.sql), the clinic's rooms, the program's splash screen and then
+    ' its MainForm (the default instance its forms use), which closes the splash when it loads.
+    Friend Shared Function ShowMainForm() As MainForm
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
+                Dim ci = uow.GetClassInfo(t)
+                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.FindObject(t, Nothing)
+            Next
+            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
+            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+            Next
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
+            uow.CommitChanges()
+        End Using
+        Dim splash As New SplashScreen
+        splash.Show()
+        Dim main = Global.My.MyProject.Forms.MainForm
+        ' The spell checker's dictionaries are not installed here: the user clicks OK.
+        Dialogs.Answer(Sub() main.Show())
+        Return main
+    End Function
 
     <Fact>
     Public Sub ClientFormShowsTheClientAndSavesItsLastName()
-        TestDatabase.CreateDatabase("vellaLixTestClientView")
-        TestDatabase.CreateFirstUser()
+        ProgramStart.LogIn("vellaLixTestClientView")
         Dim clientGUID As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim c As New Client(uow) With {.FirstName = "Mia", .LastName = "Rossi", .ClientEntryTypeID = CEntryType.CurrentClient}
@@ -33,26 +41,22 @@ Public Class ClientViewTests
             uow.CommitChanges()
             clientGUID = c.ClientGUID
         End Using
-        LogIn()
 
-        Using form As New ClientForm
-            form.Show()
-            form.LoadClientDetails(clientGUID)
+        Using main = ShowMainForm()
+            ' No client-details layout file is installed here: the user clicks OK and the default layout shows.
+            Dialogs.Answer(Sub() main.GetClientView(clientGUID))
+            Dim form = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
             ' The view's controls are Friend: the test finds them by the names the designer gives.
             Dim view = DirectCast(form.Controls.Find("ClientView1", True).Single(), ClientView)
-            Dim find = Function(name As String) view.Controls.Find(name, True).Single()
-            Assert.Equal("Mia", DirectCast(find("FirstNameTextEdit"), DevExpress.XtraEditors.TextEdit).EditValue)
-            Dim lastName = DirectCast(find("LastNameTextEdit"), DevExpress.XtraEditors.TextEdit)
-            Assert.Equal("Rossi", lastName.EditValue)
-            Dim phones = DirectCast(DirectCast(find("grdPhone"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
-            Assert.Equal("0412 345 678", phones.GetRowCellValue(0, "PhoneNo"))
-            Dim referrals = DirectCast(DirectCast(find("grdReferral"), DevExpress.XtraGrid.GridControl).MainView, DevExpress.XtraGrid.Views.Base.ColumnView)
-            Assert.Equal("Knee pain", referrals.GetRowCellValue(0, "ReferralDetails"))
+            Assert.Equal("Mia", view.FirstNameTextEdit.EditValue)
+            Assert.Equal("Rossi", view.LastNameTextEdit.EditValue)
+            Assert.Equal("0412 345 678", view.gvPhone.GetRowCellValue(0, "PhoneNo"))
+            Assert.Equal("Knee pain", view.gvReferral2.GetRowCellValue(0, "ReferralDetails"))
 
-            lastName.EditValue = "Rossi-Bianchi"
+            view.LastNameTextEdit.EditValue = "Rossi-Bianchi"
             ' Leaving the editor writes its value to the client, as when the user clicks Save.
             form.ValidateChildren()
-            Assert.True(view.SaveClient(False, False))
+            Assert.Empty(Dialogs.Answer(Sub() form.barbtnitmSave.PerformClick()))
         End Using
         Using s As New Session(XpoDefault.DataLayer)
             Assert.Equal("Rossi-Bianchi", s.GetObjectByKey(Of Client)(clientGUID).LastName)

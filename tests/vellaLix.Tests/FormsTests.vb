@@ -2,30 +2,12 @@ Imports DevExpress.Xpo
 Imports vellaLix.Data
 Imports vellaLix.UI
 
-' The missing 001 forms of issue 21. Out of the build until 001 compiles
-' (vellaLix.Tests.vbproj).
+' The missing 001 forms of issue 21, behind the licence check (ProgramStart).
 Public Class FormsTests
-
-    ' Behind the licence check, as MyApplication_Startup leaves the program after login; the user
-    ' may see all clients.
-    Private Shared Sub LogIn(dbName As String)
-        TestDatabase.CreateDatabase(dbName)
-        TestDatabase.CreateFirstUser()
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Global.My.MyApplication.CurrentUser = uow.GetObjectByKey(Of Users)(1)
-            Global.My.MyApplication.CurrentUserRole = uow.GetObjectByKey(Of Role)(Global.My.MyApplication.CurrentUser.RoleID)
-            Global.My.MyApplication.MPS = New MPPresenter.MPSettings()
-            Global.My.MyApplication.MPS.LoadSettings()
-            Dim seeAll As New Permissions(uow) With {.ID = PermissionsManager.Permissions.CanSeeAllClients, .PermissionName = "CanSeeAllClients"}
-            Dim granted As New RolePermissions(uow) With {.Role = Global.My.MyApplication.CurrentUserRole, .Permissions = seeAll, .Permitted = True}
-            uow.CommitChanges()
-        End Using
-        PermissionsManager.CurrentUser = Global.My.MyApplication.CurrentUser
-    End Sub
 
     <Fact>
     Public Sub ClientSearchFindsAClientByLastNameAndOpensIt()
-        LogIn("vellaLixTestFormsSearch")
+        ProgramStart.LogIn("vellaLixTestFormsSearch")
         Dim clientGUID As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim c As New Client(uow) With {.FirstName = "Ava", .LastName = "Lindqvist", .ClientEntryTypeID = CEntryType.CurrentClient}
@@ -34,18 +16,18 @@ Public Class FormsTests
             clientGUID = c.ClientGUID
         End Using
 
-        Using main As New MainForm, search As New ClientSearch
-            main.Show()
+        Using main = ClientViewTests.ShowMainForm(), search As New ClientSearch
             search.Show()
-            Dim control = DirectCast(search.Controls.Find("ClientSearchControlNew1", True).Single(), ClientSearchControlNew)
+            Dim control = search.ClientSearchControlNew1
             control.RadioGroupSelectedIndex = MPPresenter.ClientSearchPresenterNew.SearchByOption.NAME
-            control.Controls.Find("teSearch", True).Single().Text = "Lindqvist"
-            control.SearchClient()
+            control.teSearch.Text = "Lindqvist"
+            Assert.Empty(Dialogs.Answer(Sub() control.SearchClient()))
             Assert.Equal(1, control.ResultGridView.RowCount)
             Dim found = CType(control.ResultGridView.GetRowCellValue(0, "ClientGUID"), Guid)
             Assert.Equal(clientGUID, found)
 
-            ClientSearchControlNew.GoToClient(found, search)
+            ' No client-details layout file is installed here: the user clicks OK.
+            Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search))
             Dim clientForm = System.Windows.Forms.Application.OpenForms("ClientForm")
             Dim view = DirectCast(clientForm.Controls.Find("ClientView1", True).Single(), ClientView)
             Assert.Equal(clientGUID, view.ClientGUID)
@@ -55,7 +37,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub AppointmentSummaryCountsEachPractitionersAppointmentsInTheRange()
-        LogIn("vellaLixTestFormsApptSummary")
+        ProgramStart.LogIn("vellaLixTestFormsApptSummary")
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim day = New Date(2026, 3, 10)
             For Each a In {New With {.User = 1, .On = day, .Cancelled = False, .Arrived = True},
@@ -92,8 +74,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub OutstandingInvoicesListsAnUnpaidInvoiceAndNotAPaidOne()
-        TestDatabase.CreateDatabase("vellaLixTestFormsOutstanding")
-        TestDatabase.CreateFirstUser()
+        ProgramStart.LogIn("vellaLixTestFormsOutstanding")
         Dim unpaid, partPaid, paid As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim c As New Client(uow) With {.ClientGUID = Guid.NewGuid, .FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}

@@ -100,7 +100,7 @@ namespace DevExpress.XtraBars
             if (_strip == null)
             {
                 _strip = isMainMenu ? new MenuStrip() : DockStyle == BarDockStyle.Bottom ? new StatusStrip() : new ToolStrip();
-                _strip.Name = BarName;
+                _strip.Name = BarName ?? "";
                 _strip.Visible = _visible;
                 ItemLinks.CollectionChanged += (s, e) => LinkRenderer.Fill(_strip.Items, ItemLinks, false);
             }

@@ -24,7 +24,7 @@ namespace DevExpress.XtraGrid
         {
             if (!show) { if (_strip != null) { _grid.Controls.Remove(_strip); _strip = null; } return; }
             if (_strip != null) return;
-            _strip = new ToolStrip { Dock = DockStyle.Bottom, GripStyle = ToolStripGripStyle.Hidden, Name = Name };
+            _strip = new ToolStrip { Dock = DockStyle.Bottom, GripStyle = ToolStripGripStyle.Hidden, Name = Name ?? "" };
             foreach (var b in new[] { Buttons.First, Buttons.PrevPage, Buttons.Prev, Buttons.Next, Buttons.NextPage, Buttons.Last, Buttons.Append, Buttons.Remove, Buttons.Edit, Buttons.EndEdit, Buttons.CancelEdit })
             {
                 if (!b.Visible) continue;

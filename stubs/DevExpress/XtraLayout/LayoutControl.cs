@@ -173,6 +173,8 @@ namespace DevExpress.XtraLayout
                 int designW = Math.Max(1, _root.Size.Width - 20);
                 double sx = _root.Size.Width > 0 && ClientSize.Width > 20 ? (ClientSize.Width - 20) / (double)designW : 1.0;
                 PlaceGroup(_root, new Point(10, 10), true, sx, placed);
+                // A hidden item's control stays a (hidden) child of the layout control.
+                foreach (var h in HiddenItems.OfType<LayoutControlItem>()) if (h.Control != null && h.Control.Parent != this) Controls.Add(h.Control);
                 var withItem = new HashSet<Control>(Items.Cast<BaseLayoutItem>().OfType<LayoutControlItem>().Where(i => i.Control != null).Select(i => i.Control));
                 foreach (Control c in Controls)
                     if (!placed.Contains(c) && withItem.Contains(c)) c.Visible = false;
