@@ -22,6 +22,8 @@ Public Class ClientViewTests
             Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
             uow.CommitChanges()
         End Using
+        ' A practice past its first start: no getting-started window.
+        Global.My.MyApplication.MPS.RunStartupWizard = False
         Dim splash As New SplashScreen
         splash.Show()
         Dim main = Global.My.MyProject.Forms.MainForm
