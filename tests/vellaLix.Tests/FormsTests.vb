@@ -21,12 +21,13 @@ Public Class FormsTests
             Dim control = search.ClientSearchControlNew1
             control.RadioGroupSelectedIndex = MPPresenter.ClientSearchPresenterNew.SearchByOption.NAME
             control.teSearch.Text = "Lindqvist"
-            Assert.Empty(Dialogs.Answer(Sub() control.SearchClient()))
+            Assert.Empty(Dialogs.Answer(Sub() control.teSearch.PerformClick(control.teSearch.Properties.Buttons(0))))
             Assert.Equal(1, control.ResultGridView.RowCount)
             Dim found = CType(control.ResultGridView.GetRowCellValue(0, "ClientGUID"), Guid)
             Assert.Equal(clientGUID, found)
 
-            ' No client-details layout file is installed here: the user clicks OK.
+            ' The result's View/Edit link (repoClientRecordHLE); no client-details layout file is
+            ' installed here: the user clicks OK.
             Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search))
             Dim clientForm = System.Windows.Forms.Application.OpenForms("ClientForm")
             Dim view = DirectCast(clientForm.Controls.Find("ClientView1", True).Single(), ClientView)
