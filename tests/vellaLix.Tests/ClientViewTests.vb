@@ -28,7 +28,8 @@ Public Class ClientViewTests
         splash.Show()
         Dim main = Global.My.MyProject.Forms.MainForm
         ' The spell checker's dictionaries are not installed here: the user clicks OK.
-        Dialogs.Answer(Sub() main.Show())
+        Dim said = Dialogs.Answer(Sub() main.Show())
+        Assert.All(said, Sub(box) Assert.StartsWith("Error loading Spell Checker Dictionaries:", box))
         Return main
     End Function
 
@@ -46,7 +47,8 @@ Public Class ClientViewTests
 
         Using main = ShowMainForm()
             ' No client-details layout file is installed here: the user clicks OK and the default layout shows.
-            Dialogs.Answer(Sub() main.GetClientView(clientGUID))
+            Dim said = Dialogs.Answer(Sub() main.GetClientView(clientGUID))
+            Assert.All(said, Sub(box) Assert.Equal("vellaLix: Client Details Layout not found - Contact Support", box))
             Dim form = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
             ' The view's controls are Friend: the test finds them by the names the designer gives.
             Dim view = DirectCast(form.Controls.Find("ClientView1", True).Single(), ClientView)

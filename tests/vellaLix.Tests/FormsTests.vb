@@ -28,7 +28,8 @@ Public Class FormsTests
 
             ' The result's View/Edit link (repoClientRecordHLE); no client-details layout file is
             ' installed here: the user clicks OK.
-            Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search))
+            Dim said = Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search))
+            Assert.All(said, Sub(box) Assert.Equal("vellaLix: Client Details Layout not found - Contact Support", box))
             Dim clientForm = System.Windows.Forms.Application.OpenForms("ClientForm")
             Dim view = DirectCast(clientForm.Controls.Find("ClientView1", True).Single(), ClientView)
             Assert.Equal(clientGUID, view.ClientGUID)

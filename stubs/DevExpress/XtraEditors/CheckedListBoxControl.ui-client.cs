@@ -1,5 +1,5 @@
 // Stand-in for DevExpress.XtraEditors.CheckedListBoxControl's SelectionMode, which takes the multiple modes too
-// (Windows Forms' CheckedListBox refuses them); the list below selects one item at a time.
+// (Windows Forms' CheckedListBox refuses them); the Windows Forms list underneath selects one item at a time.
 using System.Windows.Forms;
 
 namespace DevExpress.XtraEditors
