@@ -50,8 +50,7 @@ Public Class ClientViewTests
             Dim said = Dialogs.Answer(Sub() main.GetClientView(clientGUID))
             Assert.All(said, Sub(box) Assert.Equal("vellaLix: Client Details Layout not found - Contact Support", box))
             Dim form = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
-            ' The view's controls are Friend: the test finds them by the names the designer gives.
-            Dim view = DirectCast(form.Controls.Find("ClientView1", True).Single(), ClientView)
+            Dim view = form.cControl
             Assert.Equal("Mia", view.FirstNameTextEdit.EditValue)
             Assert.Equal("Rossi", view.LastNameTextEdit.EditValue)
             Assert.Equal("0412 345 678", view.gvPhone.GetRowCellValue(0, "PhoneNo"))

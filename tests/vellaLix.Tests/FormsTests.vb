@@ -30,9 +30,8 @@ Public Class FormsTests
             ' installed here: the user clicks OK.
             Dim said = Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search))
             Assert.All(said, Sub(box) Assert.Equal("vellaLix: Client Details Layout not found - Contact Support", box))
-            Dim clientForm = System.Windows.Forms.Application.OpenForms("ClientForm")
-            Dim view = DirectCast(clientForm.Controls.Find("ClientView1", True).Single(), ClientView)
-            Assert.Equal(clientGUID, view.ClientGUID)
+            Dim clientForm = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
+            Assert.Equal(clientGUID, clientForm.cControl.ClientGUID)
             Assert.False(search.Visible)
         End Using
     End Sub
