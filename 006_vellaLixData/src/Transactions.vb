@@ -80,6 +80,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("InvoiceStatus", fInvoiceStatus, value)
             End Set
         End Property
+        ' What has been paid on the entry (its payment allocations); Nothing when none is.
+        Private fAmountPaid As Decimal?
+        Public Property AmountPaid() As Decimal?
+            Get
+                Return fAmountPaid
+            End Get
+            Set(ByVal value As Decimal?)
+                SetPropertyValue("AmountPaid", fAmountPaid, value)
+            End Set
+        End Property
         Public Sub New(ByVal session As Session)
             MyBase.New(session)
         End Sub

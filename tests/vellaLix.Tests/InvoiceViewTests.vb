@@ -40,32 +40,60 @@ Public Class InvoiceViewTests
         Return path
     End Function
 
-    <Fact>
-    Public Sub NewInvoiceTakesAnItemIsSavedIssuedAndPrintsItsItemsAndTotal()
-        ProgramStart.LogIn("vellaLixTestInvoiceView")
-        Dim clientGUID As Guid
+    ' A practice with its rooms, a client and an item, the invoicing permission for the role, and
+    ' the tables and views an installed database has (the tables of the persistent classes, then
+    ' Views.sql over them).
+    Private Shared Function LogInWithClientAndItem(dbName As String) As Guid
+        ProgramStart.LogIn(dbName)
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Dim c As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}
             Dim invoicing As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
                                                              .Permissions = New Permissions(uow) With {.ID = 2000, .PermissionName = "Invoices"}}
-            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R", .LocationColour = "-1"}
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
             Dim item As New Items(uow) With {.ItemCode = "C1", .ItemDescription = "Consultation", .ItemSellPrice = 120}
+            Dim c As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}
             uow.CommitChanges()
-            clientGUID = c.ClientGUID
+            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(x) GetType(PersistentBase).IsAssignableFrom(x) AndAlso Not x.IsAbstract)
+                Dim ci = uow.GetClassInfo(t)
+                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
+            Next
+            Dim views = Path.Combine(Path.GetDirectoryName(GetType(Client).Assembly.Location), "Views.sql")
+            For Each batch In Text.RegularExpressions.Regex.Split(File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+            Next
+            Return c.ClientGUID
         End Using
+    End Function
+
+    ' The main window as the start shows it (the splash up, My.MyApplication's own MainForm), then
+    ' the Invoices window from its ribbon with the client picked.
+    Private Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Dim splash As New SplashScreen
+        splash.Show()
+        Dim main = Global.My.MyProject.Forms.MainForm
+        Assert.Empty(Dialogs.Answer(Sub() main.Show()))
+        main.barbtnitmInvoices.PerformClick()
+        Dim form = DirectCast(Application.OpenForms("InvoiceMasterForm"), InvoiceMasterForm)
+        form.baritmClient1.EditValue = clientGUID
+        Return form
+    End Function
+
+    Private Shared Sub CloseMainForm()
+        Dim main = Global.My.MyProject.Forms.MainForm
+        main.RemoveCloseDownHandlers()
+        main.Close()
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub NewInvoiceTakesAnItemIsSavedIssuedAndPrintsItsItemsAndTotal()
+        Dim clientGUID = LogInWithClientAndItem("vellaLixTestInvoiceView")
         Global.My.MyApplication.MPS.InvoiceFile = WriteTemplate()
         Dim printer = Path.Combine(Path.GetTempPath(), "vellaLixTestInvoicePrinter")
         If Directory.Exists(printer) Then Directory.Delete(printer, True)
         Environment.SetEnvironmentVariable("DX_PRINTER_DIR", printer)
-
-        ' The program's start shows the splash screen, which the main window closes once loaded.
-        Using main As New MainForm, splash As New SplashScreen
-            splash.Show()
-            Dim loadSaid = Dialogs.Answer(Sub() main.Show())
-            Console.WriteLine(String.Join(vbLf, loadSaid))
-            main.barbtnitmInvoices.PerformClick()
-            Dim form = DirectCast(Application.OpenForms("InvoiceMasterForm"), InvoiceMasterForm)
-            form.baritmClient1.EditValue = clientGUID
+        Try
+            Dim form = OpenInvoices(clientGUID)
             ' New Invoice opens the add-item dialog; the user picks the item and clicks Add.
             Driving(Of Form)(Sub(d)
                                  Dim t = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
@@ -95,8 +123,9 @@ Public Class InvoiceViewTests
             Dim printed = File.ReadAllText(Directory.GetFiles(printer).Single())
             Assert.Contains("Consultation", printed)
             Assert.Contains("Total 120.00", printed)
-            form.Close()
-        End Using
+        Finally
+            CloseMainForm()
+        End Try
     End Sub
 
 End Class
