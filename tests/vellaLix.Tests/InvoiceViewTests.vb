@@ -56,7 +56,7 @@ Public Class InvoiceViewTests
                 Dim ci = uow.GetClassInfo(t)
                 If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
             Next
-            Dim views = Path.Combine(Path.GetDirectoryName(GetType(Client).Assembly.Location), "Views.sql")
+            Dim views = Path.Combine(Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
             For Each batch In Text.RegularExpressions.Regex.Split(File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
                 If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
             Next
@@ -95,11 +95,7 @@ Public Class InvoiceViewTests
         Try
             Dim form = OpenInvoices(clientGUID)
             ' New Invoice opens the add-item dialog; the user picks the item and clicks Add.
-            Driving(Of Form)(Sub(d)
-                                 Dim t = d.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                 If t IsNot Nothing Then Console.Error.WriteLine("MSGBOX: " & CStr(t.GetValue(d))) : Console.Error.Flush() : d.DialogResult = DialogResult.OK
-                                 If TypeOf d Is AddInvoiceItem Then DirectCast(d, AddInvoiceItem).btnAdd.PerformClick()
-                             End Sub, Sub() form.barbtnitmNewInvoice.PerformClick())
+            Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub() form.barbtnitmNewInvoice.PerformClick())
             Dim view = form.InvMasterView.ctlInvoice
             view.btnSave.PerformClick()
             Dim glGUID = view.Invoice.GLGUID
@@ -119,7 +115,7 @@ Public Class InvoiceViewTests
                 Assert.Equal(CInt(MPPresenter.ApplicationEnums.InvoiceStatus.Outstanding), uow.GetObjectByKey(Of GeneralLedger)(glGUID).InvoiceStatus)
             End Using
 
-            Dim said = Dialogs.Answer(Sub() view.btnPrint.PerformClick(), DialogResult.Yes)
+            Dialogs.Answer(Sub() view.btnPrint.PerformClick(), DialogResult.Yes)
             Dim printed = File.ReadAllText(Directory.GetFiles(printer).Single())
             Assert.Contains("Consultation", printed)
             Assert.Contains("Total 120.00", printed)
