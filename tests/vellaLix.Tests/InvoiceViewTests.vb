@@ -43,7 +43,7 @@ Public Class InvoiceViewTests
     ' A practice with its rooms, a client and an item, the invoicing permission for the role, and
     ' the tables and views an installed database has (the tables of the persistent classes, then
     ' Views.sql over them).
-    Private Shared Function LogInWithClientAndItem(dbName As String) As Guid
+    Friend Shared Function LogInAtPractice(dbName As String) As Guid
         ProgramStart.LogIn(dbName)
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim invoicing As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
@@ -64,21 +64,25 @@ Public Class InvoiceViewTests
         End Using
     End Function
 
-    ' The main window as the start shows it (the splash up, My.MyApplication's own MainForm), then
-    ' the Invoices window from its ribbon with the client picked.
-    Private Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
+    ' The main window as the start shows it: the splash up, My.MyApplication's own MainForm.
+    Friend Shared Function ShowMainForm() As MainForm
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Dim splash As New SplashScreen
         splash.Show()
         Dim main = Global.My.MyProject.Forms.MainForm
         Assert.Empty(Dialogs.Answer(Sub() main.Show()))
-        main.barbtnitmInvoices.PerformClick()
+        Return main
+    End Function
+
+    ' The Invoices window from the main window's ribbon, with the client picked.
+    Private Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
+        ShowMainForm().barbtnitmInvoices.PerformClick()
         Dim form = DirectCast(Application.OpenForms("InvoiceMasterForm"), InvoiceMasterForm)
         form.baritmClient1.EditValue = clientGUID
         Return form
     End Function
 
-    Private Shared Sub CloseMainForm()
+    Friend Shared Sub CloseMainForm()
         Dim main = Global.My.MyProject.Forms.MainForm
         main.RemoveCloseDownHandlers()
         main.Close()
@@ -87,7 +91,7 @@ Public Class InvoiceViewTests
 
     <Fact>
     Public Sub NewInvoiceTakesAnItemIsSavedIssuedAndPrintsItsItemsAndTotal()
-        Dim clientGUID = LogInWithClientAndItem("vellaLixTestInvoiceView")
+        Dim clientGUID = LogInAtPractice("vellaLixTestInvoiceView")
         Global.My.MyApplication.MPS.InvoiceFile = WriteTemplate()
         Dim printer = Path.Combine(Path.GetTempPath(), "vellaLixTestInvoicePrinter")
         If Directory.Exists(printer) Then Directory.Delete(printer, True)
