@@ -7,8 +7,9 @@ Imports vellaLix.UI
 ' (the splash screen still up), and its items open the program's screens.
 Public Class MainFormTests
 
-    ' Logs in on a new database whose practice has its rooms, its documents folder set and the
-    ' spelling dictionary that an installation keeps in the user files.
+    ' Logs in on a new database whose practice has its rooms, its documents folder set, and the
+    ' spelling dictionary and client details layout (as the designer lays it out) that an
+    ' installation keeps in the user files.
     Private Shared Function LogInAtRooms(dbName As String) As Integer
         ProgramStart.LogIn(dbName)
         Dim rooms As Locations
@@ -21,7 +22,7 @@ Public Class MainFormTests
                 Dim ci = uow.GetClassInfo(t)
                 If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
             Next
-            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Client).Assembly.Location), "Views.sql")
+            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
             For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
                 If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
             Next
@@ -30,6 +31,10 @@ Public Class MainFormTests
         Dim dict = IO.Path.Combine(Global.My.MyApplication.MPS.UserFiles, "Dict")
         IO.Directory.CreateDirectory(dict)
         IO.File.WriteAllLines(IO.Path.Combine(dict, "en_AU.dic"), {"1", "clinic"})
+        Dim layouts = IO.Directory.CreateDirectory(IO.Path.Combine(Global.My.MyApplication.MPS.UserFiles, "Layout")).FullName
+        Using view As New ClientView
+            view.ClientLayout.SaveLayoutToXml(IO.Path.Combine(layouts, "ClientDetailsLayout" & Global.My.MyApplication.MPS.PracticeType & ".xml"))
+        End Using
         Return rooms.LocationID
     End Function
 
@@ -58,7 +63,7 @@ Public Class MainFormTests
         Dim rooms = LogInAtRooms("vellaLixTestMainForm")
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = True
-        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = True
         Dim main As MainForm = Nothing
         Dim said = ShowMainForm(main)
         Try
@@ -67,10 +72,31 @@ Public Class MainFormTests
             Assert.Null(Application.OpenForms("SplashScreen"))
             Assert.Equal(Today, main.DateNavigator1.DateTime)
             Assert.Equal("Clients", main.NavBarControlMain.Groups("navgrpClients").Caption)
-            Assert.Same(main.pgeAppointments, main.RibbonControl1.SelectedPage)
+            Assert.Same(main.pgeClients, main.RibbonControl1.SelectedPage)
             Assert.Equal(rooms, CInt(main.baritmLocation.EditValue))
-            Assert.NotNull(Application.OpenForms("AppointmentBookView"))
+            Assert.Same(main, Application.OpenForms("AppointmentBookView").MdiParent)
+            Assert.Same(main, Application.OpenForms("ClientForm").MdiParent)
+        Finally
+            CloseMainForm(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ClientsItemOpensTheClientWindowInsideMainForm()
+        LogInAtRooms("vellaLixTestMainFormClients")
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
+        Dim main As MainForm = Nothing
+        Dim said = ShowMainForm(main)
+        Try
+            Assert.Null(Application.OpenForms("AppointmentBookView"))
             Assert.Null(Application.OpenForms("ClientForm"))
+            said.AddRange(Dialogs.Answer(Sub() main.barbtnitmClients.PerformClick()))
+            Assert.Empty(said)
+            Dim client = Application.OpenForms("ClientForm")
+            Assert.True(client.Visible)
+            Assert.Same(main, client.MdiParent)
         Finally
             CloseMainForm(main)
         End Try
