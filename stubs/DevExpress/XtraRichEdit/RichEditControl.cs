@@ -254,7 +254,7 @@ namespace DevExpress.XtraRichEdit
         public DevExpress.XtraSpellChecker.SpellChecker SpellChecker { get; set; }
         public bool ReadOnly { get { return Box.ReadOnly; } set { Box.ReadOnly = value; } }
         public bool IsSelectionInTable { get { int p = Box.SelectionStart; return Document.Tables.Any(t => p >= t.Range.Start.ToInt() && p <= t.Range.End.ToInt()); } }
-        public override string Text { get { return Box.Text; } set { Box.Text = value ?? string.Empty; } }
+        public override string Text { get { return Box != null ? Box.Text : base.Text; } set { Box.Text = value ?? string.Empty; } }
         public string RtfText { get { return Box.Rtf; } set { Box.Rtf = value; } }
         public string HtmlText { get { return _core.Html; } set { Box.Text = RichEditControlCore.HtmlToText(value); } }
         public bool Modified { get { return _modified; } set { if (_modified != value) { _modified = value; ModifiedChanged?.Invoke(this, EventArgs.Empty); } } }
