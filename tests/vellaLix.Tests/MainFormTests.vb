@@ -10,7 +10,7 @@ Public Class MainFormTests
     ' Logs in on a new database whose practice has its rooms, its documents folder set, and the
     ' spelling dictionary and client details layout (as the designer lays it out) that an
     ' installation keeps in the user files.
-    Private Shared Function LogInAtRooms(dbName As String) As Integer
+    Friend Shared Function LogInAtRooms(dbName As String) As Integer
         ProgramStart.LogIn(dbName)
         Dim rooms As Locations
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
@@ -40,7 +40,7 @@ Public Class MainFormTests
 
     ' Shows MainForm as the start does: the splash is up, and the main form is My.MyApplication's
     ' (the default instance, OnCreateMainForm). Returns the messages it showed.
-    Private Shared Function ShowMainForm(ByRef main As MainForm) As List(Of String)
+    Friend Shared Function ShowMainForm(ByRef main As MainForm) As List(Of String)
         Dim splash As New SplashScreen
         splash.Show()
         main = Global.My.MyProject.Forms.MainForm
@@ -52,7 +52,7 @@ Public Class MainFormTests
     End Function
 
     ' As the program closes it when it shuts down (MyApplication.ShutdownApplication).
-    Private Shared Sub CloseMainForm(main As MainForm)
+    Friend Shared Sub CloseMainForm(main As MainForm)
         main.RemoveCloseDownHandlers()
         main.Close()
         main.Dispose()
@@ -71,7 +71,9 @@ Public Class MainFormTests
             Assert.True(main.Visible)
             Assert.Null(Application.OpenForms("SplashScreen"))
             Assert.Equal(Today, main.DateNavigator1.DateTime)
-            Assert.Equal("Clients", main.NavBarControlMain.Groups("navgrpClients").Caption)
+            Assert.Same(MainForm.ApptBook.schAppointments, main.DateNavigator1.SchedulerControl)
+            ' The client window came last: the nav bar and the ribbon follow it.
+            Assert.True(main.NavBarControlMain.Groups("navgrpClients").Expanded)
             Assert.Same(main.pgeClients, main.RibbonControl1.SelectedPage)
             Assert.Equal(rooms, CInt(main.baritmLocation.EditValue))
             Assert.Same(main, Application.OpenForms("AppointmentBookView").MdiParent)
