@@ -11,7 +11,23 @@ Namespace vellaLix.Data
     ''' as an XPView over the class, or as an XPDataView filled by a SELECT of the class's
     ''' columns from the view with a WHERE clause whose values are parameters.
     ''' </summary>
-    Friend NotInheritable Class ViewData
+    Public NotInheritable Class ViewData
+        ''' <summary>
+        ''' As an installed database has them: the tables of every persistent class (XPO makes a
+        ''' class's table when it first reads it), then the views over them (Views.sql, beside
+        ''' this assembly).
+        ''' </summary>
+        Public Shared Sub MakeTablesAndViews(ByVal uow As Session)
+            For Each t As Type In GetType(ViewData).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
+                Dim ci As XPClassInfo = uow.GetClassInfo(t)
+                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
+            Next
+            Dim views As String = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(ViewData).Assembly.CodeBase).LocalPath), "Views.sql")
+            For Each batch As String In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+            Next
+        End Sub
+
         ''' <summary>
         ''' An XPView of every column of the view class, with the criteria, sorted by sortBy
         ''' when given.

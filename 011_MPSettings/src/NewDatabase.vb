@@ -7,7 +7,9 @@ Imports DevExpress.Xpo
 ''' writes the local database settings that CalteBex.Config reads, makes the database as the
 ''' program's /recreate does (Config.DropAndCreateLocalSQLDatabase), has MPNetworkDBUpdater.exe
 ''' beside it apply the schema script, and adds the first role and the first user ("Default User")
-''' that the login form takes for a system nobody has registered on yet. Returns the exit code.
+''' that the login form takes for a system nobody has registered on yet, the practice's first
+''' location (MainForm needs one), and the tables and views of an installed database. Returns the
+''' exit code.
 ''' </summary>
 Module NewDatabase
 
@@ -32,6 +34,9 @@ Module NewDatabase
             uow.CommitChanges()
             Dim firstUser As New vellaLix.Data.Users(uow) With {.UserFirstName = "Default", .UserLastName = "User", .UserEnabled = True, .RoleID = firstRole.RoleID}
             uow.CommitChanges()
+            Dim firstLocation As New vellaLix.Data.Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
+            uow.CommitChanges()
+            vellaLix.Data.ViewData.MakeTablesAndViews(uow)
         End Using
         Return 0
     End Function

@@ -11,14 +11,7 @@ Public Class ClientViewTests
     ' its MainForm (the default instance its forms use), which closes the splash when it loads.
     Friend Shared Function ShowMainForm() As MainForm
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
-                Dim ci = uow.GetClassInfo(t)
-                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.FindObject(t, Nothing)
-            Next
-            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
-            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
-                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
-            Next
+            ViewData.MakeTablesAndViews(uow)
             Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
             uow.CommitChanges()
         End Using

@@ -16,16 +16,8 @@ Public Class MainFormTests
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             rooms = New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
             uow.CommitChanges()
-            ' As an installed database has them: the tables of the persistent classes (made by XPO
-            ' on first use), then the views over them.
-            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
-                Dim ci = uow.GetClassInfo(t)
-                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
-            Next
-            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
-            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
-                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
-            Next
+            ' As an installed database has them: the tables of the persistent classes, the views over them.
+            ViewData.MakeTablesAndViews(uow)
         End Using
         Global.My.MyApplication.MPS.RemoteDocumentPath = IO.Path.GetTempPath()
         Dim dict = IO.Path.Combine(Global.My.MyApplication.MPS.UserFiles, "Dict")

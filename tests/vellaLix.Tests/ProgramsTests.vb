@@ -80,6 +80,9 @@ Public Class ProgramsTests
             Dim first = uow.GetObjectByKey(Of vellaLix.Data.Users)(1)
             Assert.Equal("Default User", first.UserFirstLastName)
             Assert.Equal("Administrator", uow.GetObjectByKey(Of vellaLix.Data.Role)(first.RoleID).Role)
+            ' The location MainForm needs, and the views over the classes' tables.
+            Assert.Equal(1, New DevExpress.Xpo.XPCollection(Of vellaLix.Data.Locations)(uow).Count)
+            Assert.Equal(1, CInt(uow.ExecuteScalar("SELECT COUNT(*) FROM vwUsers")))
         End Using
     End Sub
 
