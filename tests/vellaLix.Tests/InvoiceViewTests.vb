@@ -40,39 +40,31 @@ Public Class InvoiceViewTests
         Return path
     End Function
 
-    ' A practice with its rooms, a client and an item, the invoicing permission for the role, and
-    ' the tables and views an installed database has (the tables of the persistent classes, then
-    ' Views.sql over them).
+    ' The practice of MainFormTests.LogInAtRooms with a client, an item, and the invoicing
+    ' permission for the role.
     Friend Shared Function LogInAtPractice(dbName As String) As Guid
-        ProgramStart.LogIn(dbName)
+        MainFormTests.LogInAtRooms(dbName)
+        Global.My.MyApplication.MPS.RunStartupWizard = False
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim invoicing As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
                                                              .Permissions = New Permissions(uow) With {.ID = 2000, .PermissionName = "Invoices"}}
-            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
             Dim item As New Items(uow) With {.ItemCode = "C1", .ItemDescription = "Consultation", .ItemSellPrice = 120}
             Dim c As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}
             uow.CommitChanges()
-            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(x) GetType(PersistentBase).IsAssignableFrom(x) AndAlso Not x.IsAbstract)
-                Dim ci = uow.GetClassInfo(t)
-                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.GetObjects(ci, Nothing, Nothing, 1, False, True)
-            Next
-            Dim views = Path.Combine(Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
-            For Each batch In Text.RegularExpressions.Regex.Split(File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
-                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
-            Next
             Return c.ClientGUID
         End Using
     End Function
 
-    ' The main window as the start shows it: the splash up, My.MyApplication's own MainForm.
+    ' The main window as the start shows it (MainFormTests.ShowMainForm).
     Friend Shared Function ShowMainForm() As MainForm
-        Global.My.MyApplication.MPS.RunStartupWizard = False
-        Dim splash As New SplashScreen
-        splash.Show()
-        Dim main = Global.My.MyProject.Forms.MainForm
-        Assert.Empty(Dialogs.Answer(Sub() main.Show()))
+        Dim main As MainForm = Nothing
+        Assert.Empty(MainFormTests.ShowMainForm(main))
         Return main
     End Function
+
+    Friend Shared Sub CloseMainForm()
+        MainFormTests.CloseMainForm(Global.My.MyProject.Forms.MainForm)
+    End Sub
 
     ' The Invoices window from the main window's ribbon, with the client picked.
     Private Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
@@ -81,13 +73,6 @@ Public Class InvoiceViewTests
         form.baritmClient1.EditValue = clientGUID
         Return form
     End Function
-
-    Friend Shared Sub CloseMainForm()
-        Dim main = Global.My.MyProject.Forms.MainForm
-        main.RemoveCloseDownHandlers()
-        main.Close()
-        main.Dispose()
-    End Sub
 
     <Fact>
     Public Sub NewInvoiceTakesAnItemIsSavedIssuedAndPrintsItsItemsAndTotal()
