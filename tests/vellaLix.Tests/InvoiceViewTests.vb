@@ -83,15 +83,19 @@ Public Class InvoiceViewTests
         Environment.SetEnvironmentVariable("DX_PRINTER_DIR", printer)
         Try
             Dim form = OpenInvoices(clientGUID)
-            ' New Invoice opens the add-item dialog; the user picks the item and clicks Add.
-            Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub() form.barbtnitmNewInvoice.PerformClick())
+            ' New Invoice opens the add-item dialog, and so does Add Item: each time the user picks
+            ' the consultation and clicks Add.
             Dim view = form.InvMasterView.ctlInvoice
+            Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub()
+                                                                          form.barbtnitmNewInvoice.PerformClick()
+                                                                          view.btnAddNewItem.PerformClick()
+                                                                      End Sub)
             view.btnSave.PerformClick()
             Dim glGUID = view.Invoice.GLGUID
             Using uow As New UnitOfWork(XpoDefault.DataLayer)
                 Dim saved = uow.GetObjectByKey(Of GeneralLedger)(glGUID)
-                Assert.Equal("Consultation", saved.InvoicesItems.Single().InvoiceItemDescription)
-                Assert.Equal(120D, saved.InvoiceGrandTotal)
+                Assert.Equal({"Consultation", "Consultation"}, saved.InvoicesItems.Select(Function(i) i.InvoiceItemDescription))
+                Assert.Equal(240D, saved.InvoiceGrandTotal)
                 Assert.Equal(CInt(MPPresenter.ApplicationEnums.InvoiceStatus.Draft), saved.InvoiceStatus)
             End Using
 
@@ -107,8 +111,9 @@ Public Class InvoiceViewTests
             Dialogs.Answer(Sub() view.btnPrint.PerformClick(), DialogResult.Yes)
             Dim printed = File.ReadAllText(Directory.GetFiles(printer).Single())
             Assert.Contains("Consultation", printed)
-            Assert.Contains("Total 120.00", printed)
+            Assert.Contains("Total 240.00", printed)
         Finally
+            Environment.SetEnvironmentVariable("DX_PRINTER_DIR", Nothing)
             CloseMainForm()
         End Try
     End Sub
