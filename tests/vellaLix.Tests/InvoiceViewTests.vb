@@ -74,13 +74,19 @@ Public Class InvoiceViewTests
         Return form
     End Function
 
+    ' The stand-in printer's folder (DX_PRINTER_DIR), empty.
+    Private Shared Function EmptyPrinterFolder() As String
+        Dim printer = Path.Combine(Path.GetTempPath(), "vellaLixTestInvoicePrinter")
+        If Directory.Exists(printer) Then Directory.Delete(printer, True)
+        Environment.SetEnvironmentVariable("DX_PRINTER_DIR", printer)
+        Return printer
+    End Function
+
     <Fact>
     Public Sub NewInvoiceTakesAnItemIsSavedIssuedAndPrintsItsItemsAndTotal()
         Dim clientGUID = LogInAtPractice("vellaLixTestInvoiceView")
         Global.My.MyApplication.MPS.InvoiceFile = WriteTemplate()
-        Dim printer = Path.Combine(Path.GetTempPath(), "vellaLixTestInvoicePrinter")
-        If Directory.Exists(printer) Then Directory.Delete(printer, True)
-        Environment.SetEnvironmentVariable("DX_PRINTER_DIR", printer)
+        Dim printer = EmptyPrinterFolder()
         Try
             Dim form = OpenInvoices(clientGUID)
             ' New Invoice opens the add-item dialog, and so does Add Item: each time the user picks
@@ -112,6 +118,24 @@ Public Class InvoiceViewTests
             Dim printed = File.ReadAllText(Directory.GetFiles(printer).Single())
             Assert.Contains("Consultation", printed)
             Assert.Contains("Total 240.00", printed)
+        Finally
+            Environment.SetEnvironmentVariable("DX_PRINTER_DIR", Nothing)
+            CloseMainForm()
+        End Try
+    End Sub
+
+    ' With no invoice template chosen in Options > Invoices, Print says so and prints nothing.
+    <Fact>
+    Public Sub PrintWithoutAnInvoiceTemplateAsksForOneAndPrintsNothing()
+        Dim clientGUID = LogInAtPractice("vellaLixTestInvoiceNoTemplate")
+        Global.My.MyApplication.MPS.InvoiceFile = ""
+        Dim printer = EmptyPrinterFolder()
+        Try
+            Dim form = OpenInvoices(clientGUID)
+            Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub() form.barbtnitmNewInvoice.PerformClick())
+            Dim said = Dialogs.Answer(Sub() form.InvMasterView.ctlInvoice.btnPrint.PerformClick())
+            Assert.Equal({"No default Invoice Selected: Please select a default Invoice in 'Options > Invoices' before continuing"}, said)
+            Assert.False(Directory.Exists(printer))
         Finally
             Environment.SetEnvironmentVariable("DX_PRINTER_DIR", Nothing)
             CloseMainForm()
