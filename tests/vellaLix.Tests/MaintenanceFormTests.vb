@@ -10,13 +10,34 @@ Imports vellaLix.UI
 ' list's grid and the form's buttons.
 Public Class MaintenanceFormTests
 
-    Private Shared Function OpenList(appComponent As String) As BaseMaintenance
-        Dim form As New BaseMaintenance With {.StartPosition = FormStartPosition.CenterScreen}
-        form.Show()
+    ' The main window as the start shows it (the splash up, My.MyApplication's MainForm), opening no
+    ' screen of its own; the practice has its rooms.
+    Private Shared Function ShowMainForm() As MainForm
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
+        Dim splash As New SplashScreen
+        splash.Show()
+        Dim main = Global.My.MyProject.Forms.MainForm
+        Dim said = Dialogs.Answer(Sub() main.Show())
+        Assert.True(said.Count = 0, String.Join("|", said))
+        Return main
+    End Function
+
+    ' As MyApplication.ShutdownApplication closes it.
+    Private Shared Sub CloseMainForm(main As MainForm)
+        main.RemoveCloseDownHandlers()
+        main.Close()
+        main.Dispose()
+    End Sub
+
+    ' MainForm.GetMaintenanceView with the list's MaintenanceItems row, as a click on the list in the
+    ' Data Maintenance tree does.
+    Private Shared Function OpenList(main As MainForm, appComponent As String) As BaseMaintenance
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            form.SetControl(uow.FindObject(Of MaintenanceItems)(CriteriaOperator.Parse("AppComponent = ?", appComponent)))
+            GetType(MainForm).GetMethod("GetMaintenanceView", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {uow.FindObject(Of MaintenanceItems)(CriteriaOperator.Parse("AppComponent = ?", appComponent))})
         End Using
-        Return form
+        Return Global.My.MyProject.Forms.BaseMaintenance
     End Function
 
     Private Shared Function GridOf(form As BaseMaintenance) As GridControl
@@ -33,7 +54,7 @@ Public Class MaintenanceFormTests
 
     Private Shared Sub Apply(form As BaseMaintenance)
         Dim said = Dialogs.Answer(Sub() form.btnApply.PerformClick())
-        'TODO MainForm
+        Assert.True(said.Count = 0, String.Join("|", said))
     End Sub
 
     Private Shared Function Saved(Of T)(value As Func(Of T, String)) As String()
@@ -49,29 +70,35 @@ Public Class MaintenanceFormTests
             Dim dr As New Titles(uow) With {.Title = "Dr"}
             Dim rev As New Titles(uow) With {.Title = "Rev"}
             Dim aClient As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientTitleGUID = dr.TitleGUID}
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
             uow.CommitChanges()
         End Using
 
-        Using form = OpenList("TitlesView")
-            Dim grid = GridOf(form)
-            Assert.Equal({"", "Dr", "Rev"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colTitle").Value)))
-            TypeInto(grid, 0, "colTitle", "Prof")
-            Apply(form)
-            Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
+        Dim main = ShowMainForm()
+        Try
+            Using form = OpenList(main, "TitlesView")
+                Dim grid = GridOf(form)
+                Assert.Equal({"", "Dr", "Rev"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colTitle").Value)))
+                TypeInto(grid, 0, "colTitle", "Prof")
+                Apply(form)
+                Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
 
-            ' Delete (the navigator's Remove) on the title a client has: refused, with the list's message.
-            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colTitle").Value) = "Dr").Cells("colTitle")
-            Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
-            Assert.Equal("Linked records in database: The record you are attempting to delete is linked to other existing Records." & vbNewLine &
-                         "It cannot be removed until those links are removed or changed." & vbNewLine &
-                         "Do you want to see a list of the linked records?", said.Last())
-            Apply(form)
-            Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
+                ' Delete (the navigator's Remove) on the title a client has: refused, with the list's message.
+                grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colTitle").Value) = "Dr").Cells("colTitle")
+                Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
+                Assert.Equal("Linked records in database: The record you are attempting to delete is linked to other existing Records." & vbNewLine &
+                             "It cannot be removed until those links are removed or changed." & vbNewLine &
+                             "Do you want to see a list of the linked records?", said.Last())
+                Apply(form)
+                Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
 
-            TypeInto(grid, 0, "colTitle", "Sir")
-            Dialogs.Answer(Sub() form.btnCancel.PerformClick(), DialogResult.Yes)
-            Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
-        End Using
+                TypeInto(grid, 0, "colTitle", "Sir")
+                Dialogs.Answer(Sub() form.btnCancel.PerformClick(), DialogResult.Yes)
+                Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
+            End Using
+        Finally
+            CloseMainForm(main)
+        End Try
     End Sub
 
     <Fact>
@@ -80,26 +107,31 @@ Public Class MaintenanceFormTests
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim nsw As New StateRegion(uow) With {.StateRegion = "NSW"}
             Dim used As New Postcode(uow) With {.Postcode_ = "2000", .Suburb = "Sydney", .StateRegion = nsw}
-            Dim clinic As New Locations(uow) With {.Postcode = used}
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R", .Postcode = used}
             uow.CommitChanges()
         End Using
 
-        Using form = OpenList("PostcodesView")
-            Dim grid = GridOf(form)
-            TypeInto(grid, 0, "colPostcode", "2010")
-            TypeInto(grid, 0, "colSuburb", "Surry Hills")
-            TypeInto(grid, 0, "colStateID", "NSW")
-            Apply(form)
-            Using uow As New UnitOfWork(XpoDefault.DataLayer)
-                Assert.Equal({"2000 NSW", "2010 NSW"}, New XPCollection(Of Postcode)(uow).Select(Function(p) p.Postcode_ & " " & p.StateText).OrderBy(Function(t) t))
-            End Using
+        Dim main = ShowMainForm()
+        Try
+            Using form = OpenList(main, "PostcodesView")
+                Dim grid = GridOf(form)
+                TypeInto(grid, 0, "colPostcode", "2010")
+                TypeInto(grid, 0, "colSuburb", "Surry Hills")
+                TypeInto(grid, 0, "colStateID", "NSW")
+                Apply(form)
+                Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                    Assert.Equal({"2000 NSW", "2010 NSW"}, New XPCollection(Of Postcode)(uow).Select(Function(p) p.Postcode_ & " " & p.StateText).OrderBy(Function(t) t))
+                End Using
 
-            grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colPostcode").Value) = "2000").Cells("colPostcode")
-            Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
-            Assert.StartsWith("Linked records in database: The record you are attempting to delete is linked", said.Last())
-            Apply(form)
-            Assert.Equal({"2000", "2010"}, Saved(Of Postcode)(Function(p) p.Postcode_))
-        End Using
+                grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colPostcode").Value) = "2000").Cells("colPostcode")
+                Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
+                Assert.StartsWith("Linked records in database: The record you are attempting to delete is linked", said.Last())
+                Apply(form)
+                Assert.Equal({"2000", "2010"}, Saved(Of Postcode)(Function(p) p.Postcode_))
+            End Using
+        Finally
+            CloseMainForm(main)
+        End Try
     End Sub
 
 End Class
