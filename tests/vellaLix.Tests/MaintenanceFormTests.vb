@@ -86,14 +86,17 @@ Public Class MaintenanceFormTests
                 ' Delete (the navigator's Remove) on the title a client has: refused, with the list's message.
                 grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colTitle").Value) = "Dr").Cells("colTitle")
                 Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
-                Assert.Equal("Linked records in database: The record you are attempting to delete is linked to other existing Records." & vbNewLine &
-                             "It cannot be removed until those links are removed or changed." & vbNewLine &
-                             "Do you want to see a list of the linked records?", said.Last())
+                Assert.Equal({"Confirm Delete: Delete Record?",
+                              "Linked records in database: The record you are attempting to delete is linked to other existing Records." & vbNewLine &
+                              "It cannot be removed until those links are removed or changed." & vbNewLine &
+                              "Do you want to see a list of the linked records?"}, said)
                 Apply(form)
                 Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
 
                 TypeInto(grid, 0, "colTitle", "Sir")
-                Dialogs.Answer(Sub() form.btnCancel.PerformClick(), DialogResult.Yes)
+                ' Cancel drops the row typed in and closes the list without asking to save.
+                Assert.Empty(Dialogs.Answer(Sub() form.btnCancel.PerformClick()))
+                Assert.False(form.Visible)
                 Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
             End Using
         Finally
