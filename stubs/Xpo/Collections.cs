@@ -117,6 +117,8 @@ namespace DevExpress.Xpo
             var pd = base.Find(name, ignoreCase);
             if (pd == null && name != null && name.Contains(".") && type != null) pd = PathPropertyDescriptor.ForPath(type, name);
             if (pd == null && name != null && name.EndsWith("!Key") && type != null) pd = PathPropertyDescriptor.ForKey(type, name);
+            // Members not displayed (such as This) are bound by name too.
+            if (pd == null && name != null && type != null) pd = TypeDescriptor.GetProperties(type).Find(name, ignoreCase);
             return pd;
         }
     }

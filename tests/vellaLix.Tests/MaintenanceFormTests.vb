@@ -1,13 +1,12 @@
 Imports System.Windows.Forms
-Imports DevExpress.Data.Filtering
 Imports DevExpress.Xpo
 Imports DevExpress.XtraGrid
 Imports vellaLix.Data
 Imports vellaLix.UI
 
-' Issues 6 and 17: the Data Maintenance lists as the program opens them (MainForm.GetMaintenanceView:
-' BaseMaintenance shown, then SetControl with the list's MaintenanceItems row), driven through the
-' list's grid and the form's buttons.
+' Issues 6 and 17: the Data Maintenance lists as the program opens them from MainForm's Data
+' Maintenance tree (GetMaintenanceView: BaseMaintenance shown, then SetControl with the list's
+' MaintenanceItems row), driven through the list's grid and the form's buttons.
 Public Class MaintenanceFormTests
 
     ' The main window as the start shows it (the splash up, My.MyApplication's MainForm), opening no
@@ -31,13 +30,15 @@ Public Class MaintenanceFormTests
         main.Dispose()
     End Sub
 
-    ' MainForm.GetMaintenanceView with the list's MaintenanceItems row, as a click on the list in the
-    ' Data Maintenance tree does.
-    Private Shared Function OpenList(main As MainForm, appComponent As String) As BaseMaintenance
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            GetType(MainForm).GetMethod("GetMaintenanceView", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, {uow.FindObject(Of MaintenanceItems)(CriteriaOperator.Parse("AppComponent = ?", appComponent))})
-        End Using
-        Return Global.My.MyProject.Forms.BaseMaintenance
+    ' The user clicks Data Maintenance on the ribbon, then the list's item in the Data Maintenance tree
+    ' (MainForm's treelistDataMaintenance_MouseDown → GetMaintenanceView).
+    Private Shared Function OpenList(main As MainForm, description As String) As BaseMaintenance
+        main.barbtnitmDataMaintenance.PerformClick()
+        Dim tree As TreeView = main.treelistDataMaintenance
+        Dim item = tree.Nodes.Cast(Of TreeNode).Single(Function(n) CStr(DirectCast(n.Tag, DevExpress.XtraTreeList.Nodes.TreeListNode).GetValue("MaintenanceItemDescription")) = description)
+        Dim at = New Drawing.Point(item.Bounds.X + 2, item.Bounds.Y + item.Bounds.Height \ 2)
+        GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tree, {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)})
+        Return DirectCast(Application.OpenForms("BaseMaintenance"), BaseMaintenance)
     End Function
 
     Private Shared Function GridOf(form As BaseMaintenance) As GridControl
@@ -76,7 +77,7 @@ Public Class MaintenanceFormTests
 
         Dim main = ShowMainForm()
         Try
-            Using form = OpenList(main, "TitlesView")
+            Using form = OpenList(main, "Titles")
                 Dim grid = GridOf(form)
                 Assert.Equal({"", "Dr", "Rev"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colTitle").Value)))
                 TypeInto(grid, 0, "colTitle", "Prof")
@@ -116,7 +117,7 @@ Public Class MaintenanceFormTests
 
         Dim main = ShowMainForm()
         Try
-            Using form = OpenList(main, "PostcodesView")
+            Using form = OpenList(main, "Postcodes")
                 Dim grid = GridOf(form)
                 TypeInto(grid, 0, "colPostcode", "2010")
                 TypeInto(grid, 0, "colSuburb", "Surry Hills")

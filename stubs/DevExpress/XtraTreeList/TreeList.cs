@@ -144,10 +144,14 @@ namespace DevExpress.XtraTreeList
                 var parent = props.Find(ParentFieldName, true);
                 var byKey = new Dictionary<object, TreeListNode>();
                 var pending = new List<Tuple<TreeListNode, object>>();
+                // Columns bound to members the list does not display (such as This) take their values too.
+                var bound = Columns.Cast<TreeListColumn>().Where(c => !string.IsNullOrEmpty(c.FieldName) && !props.Cast<PropertyDescriptor>().Any(p => p.Name == c.FieldName))
+                    .Select(c => props.Find(c.FieldName, false)).Where(p => p != null).ToList();
                 foreach (var item in list)
                 {
                     var node = new TreeListNode(this, NextId());
                     foreach (PropertyDescriptor p in props) node.SetFieldValue(p.Name, p.GetValue(item));
+                    foreach (var p in bound) node.SetFieldValue(p.Name, p.GetValue(item));
                     var k = key?.GetValue(item);
                     if (k != null && !(k is DBNull)) byKey[k] = node;
                     pending.Add(Tuple.Create(node, parent?.GetValue(item)));
