@@ -65,7 +65,7 @@ Public Class MaintenanceFormTests
     End Function
 
     <Fact>
-    Public Sub TitlesListShowsAddsCancelsAndRefusesToDeleteATitleInUse()
+    Public Sub TitlesListShowsEditsAddsCancelsAndRefusesToDeleteATitleInUse()
         ProgramStart.LogIn("vellaLixTestMaintFormTitles")
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim dr As New Titles(uow) With {.Title = "Dr"}
@@ -80,9 +80,10 @@ Public Class MaintenanceFormTests
             Using form = OpenList(main, "Titles")
                 Dim grid = GridOf(form)
                 Assert.Equal({"", "Dr", "Rev"}, grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells("colTitle").Value)))
+                TypeInto(grid, 2, "colTitle", "Revd")
                 TypeInto(grid, 0, "colTitle", "Prof")
                 Apply(form)
-                Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
+                Assert.Equal({"Dr", "Prof", "Revd"}, Saved(Of Titles)(Function(t) t.Title))
 
                 ' Delete (the navigator's Remove) on the title a client has: refused, with the list's message.
                 grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colTitle").Value) = "Dr").Cells("colTitle")
@@ -92,13 +93,13 @@ Public Class MaintenanceFormTests
                               "It cannot be removed until those links are removed or changed." & vbNewLine &
                               "Do you want to see a list of the linked records?"}, said)
                 Apply(form)
-                Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
+                Assert.Equal({"Dr", "Prof", "Revd"}, Saved(Of Titles)(Function(t) t.Title))
 
                 TypeInto(grid, 0, "colTitle", "Sir")
                 ' Cancel drops the row typed in and closes the list without asking to save.
                 Assert.Empty(Dialogs.Answer(Sub() form.btnCancel.PerformClick()))
                 Assert.False(form.Visible)
-                Assert.Equal({"Dr", "Prof", "Rev"}, Saved(Of Titles)(Function(t) t.Title))
+                Assert.Equal({"Dr", "Prof", "Revd"}, Saved(Of Titles)(Function(t) t.Title))
             End Using
         Finally
             CloseMainForm(main)
