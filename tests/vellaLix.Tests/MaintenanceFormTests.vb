@@ -9,26 +9,16 @@ Imports vellaLix.UI
 ' MaintenanceItems row), driven through the list's grid and the form's buttons.
 Public Class MaintenanceFormTests
 
-    ' The main window as the start shows it (the splash up, My.MyApplication's MainForm), opening no
-    ' screen of its own; the practice has its rooms.
+    ' The main window as the start shows it (MainFormTests), opening no screen of its own; the
+    ' practice has its rooms.
     Private Shared Function ShowMainForm() As MainForm
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
         Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
-        Dim splash As New SplashScreen
-        splash.Show()
-        Dim main = Global.My.MyProject.Forms.MainForm
-        Dim said = Dialogs.Answer(Sub() main.Show())
-        Assert.True(said.Count = 0, String.Join("|", said))
+        Dim main As MainForm = Nothing
+        Assert.Empty(MainFormTests.ShowMainForm(main))
         Return main
     End Function
-
-    ' As MyApplication.ShutdownApplication closes it.
-    Private Shared Sub CloseMainForm(main As MainForm)
-        main.RemoveCloseDownHandlers()
-        main.Close()
-        main.Dispose()
-    End Sub
 
     ' The user clicks Data Maintenance on the ribbon, then the list's item in the Data Maintenance tree
     ' (MainForm's treelistDataMaintenance_MouseDown → GetMaintenanceView).
@@ -102,7 +92,7 @@ Public Class MaintenanceFormTests
                 Assert.Equal({"Dr", "Prof", "Revd"}, Saved(Of Titles)(Function(t) t.Title))
             End Using
         Finally
-            CloseMainForm(main)
+            MainFormTests.CloseMainForm(main)
         End Try
     End Sub
 
@@ -135,7 +125,7 @@ Public Class MaintenanceFormTests
                 Assert.Equal({"2000", "2010"}, Saved(Of Postcode)(Function(p) p.Postcode_))
             End Using
         Finally
-            CloseMainForm(main)
+            MainFormTests.CloseMainForm(main)
         End Try
     End Sub
 
