@@ -97,7 +97,7 @@ Public Class MaintenanceFormTests
     End Sub
 
     <Fact>
-    Public Sub PostcodeAddedIsSavedWithItsStateAndOneInUseIsNotDeleted()
+    Public Sub PostcodeAddedIsSavedWithItsStateOneCancelledIsNotAndOneInUseIsNotDeleted()
         ProgramStart.LogIn("vellaLixTestMaintFormPostcodes")
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim nsw As New StateRegion(uow) With {.StateRegion = "NSW"}
@@ -122,6 +122,8 @@ Public Class MaintenanceFormTests
                 Dim said = Dialogs.Answer(Sub() grid.EmbeddedNavigator.Buttons.DoClick(grid.EmbeddedNavigator.Buttons.Remove))
                 Assert.StartsWith("Linked records in database: The record you are attempting to delete is linked", said.Last())
                 Apply(form)
+                TypeInto(grid, 0, "colPostcode", "2999")
+                Assert.Empty(Dialogs.Answer(Sub() form.btnCancel.PerformClick()))
                 Assert.Equal({"2000", "2010"}, Saved(Of Postcode)(Function(p) p.Postcode_))
             End Using
         Finally
