@@ -9,8 +9,8 @@ Imports vellaLix.UI
 ' MaintenanceItems row), driven through the list's grid and the form's buttons.
 Public Class MaintenanceFormTests
 
-    ' The main window as the start shows it (MainFormTests), opening no screen of its own; the
-    ' practice has its rooms.
+    ' The main window as the start shows it (MainFormTests), opening no screen of its own; it needs
+    ' the practice's rooms (a Locations row), which each test makes.
     Private Shared Function ShowMainForm() As MainForm
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
