@@ -80,6 +80,16 @@ Namespace vellaLix.Data
                 SetPropertyValue("InvoiceStatus", fInvoiceStatus, value)
             End Set
         End Property
+        ' The user confirmed the invoice printed (when the practice asks after printing).
+        Private fInvoicePrinted As Boolean
+        Public Property InvoicePrinted() As Boolean
+            Get
+                Return fInvoicePrinted
+            End Get
+            Set(ByVal value As Boolean)
+                SetPropertyValue("InvoicePrinted", fInvoicePrinted, value)
+            End Set
+        End Property
         ' What has been paid on the entry (its payment allocations); Nothing when none is.
         Private fAmountPaid As Decimal?
         Public Property AmountPaid() As Decimal?

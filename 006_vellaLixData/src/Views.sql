@@ -150,7 +150,7 @@ GO
 
 -- the ledger entries as the transaction lists read them (class Transactions)
 CREATE VIEW [dbo].[vwTransactions] AS
-SELECT gl.GLGUID, gl.GLID, gl.GLTransactionTypeID, gl.ClientGUID, gl.GLReferenceToClientGUID, gl.GLTransactionDateTime, gl.GLAmount, gl.InvoiceStatus,
+SELECT gl.GLGUID, gl.GLID, gl.GLTransactionTypeID, gl.ClientGUID, gl.GLReferenceToClientGUID, gl.GLTransactionDateTime, gl.GLAmount, gl.InvoiceStatus, gl.InvoicePrinted,
 	(SELECT SUM(p.AmountPaid) FROM GeneralLedgerPayment p WHERE p.GLPaymentForGLGUID = gl.GLGUID) AS AmountPaid
 FROM GeneralLedger gl
 GO

@@ -142,4 +142,27 @@ Public Class InvoiceViewTests
         End Try
     End Sub
 
+    ' With "confirm the invoice printed" on (Options > Invoices), Print asks; Yes marks the invoice
+    ' printed, as the Invoices window's list shows.
+    <Fact>
+    Public Sub PrintAsksWhetherTheInvoicePrintedAndYesMarksItPrinted()
+        Dim clientGUID = LogInAtPractice("vellaLixTestInvoicePrinted")
+        CalteBex.Config.setDBOptionValue("ConfirmInvoicePrintedOK", "True")
+        Global.My.MyApplication.MPS.InvoiceFile = WriteTemplate()
+        EmptyPrinterFolder()
+        Try
+            Dim form = OpenInvoices(clientGUID)
+            Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub() form.barbtnitmNewInvoice.PerformClick())
+            Dim said = Dialogs.Answer(Sub() form.InvMasterView.ctlInvoice.btnPrint.PerformClick(), DialogResult.Yes)
+            Assert.Equal({"Invoice Print Confirmation: Please confirm - Did the Invoice print successfully?"}, said)
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Assert.True(uow.GetObjectByKey(Of GeneralLedger)(form.InvMasterView.ctlInvoice.Invoice.GLGUID).InvoicePrinted)
+            End Using
+            Assert.Equal(True, form.InvMasterView.gvTransactions.GetRowCellValue(0, "InvoicePrinted"))
+        Finally
+            Environment.SetEnvironmentVariable("DX_PRINTER_DIR", Nothing)
+            CloseMainForm()
+        End Try
+    End Sub
+
 End Class
