@@ -43,7 +43,7 @@ namespace DevExpress.XtraLayout.Utils
         public BaseLayoutItem FindByName(string name) { foreach (BaseLayoutItem i in List) if (i.Name == name) return i; return null; }
         internal void AddItem(BaseLayoutItem item) { if (!List.Contains(item)) List.Add(item); }
         public virtual void AddRange(BaseLayoutItem[] items) { foreach (var i in items) AddItem(i); }
-        internal void RemoveItem(BaseLayoutItem item) { List.Remove(item); }
+        internal void RemoveItem(BaseLayoutItem item) { if (List.Contains(item)) List.Remove(item); }
         public bool Contains(BaseLayoutItem item) { return List.Contains(item); }
         public int IndexOf(BaseLayoutItem item) { return List.IndexOf(item); }
     }
@@ -217,7 +217,7 @@ namespace DevExpress.XtraLayout
         public bool HighlightFocusedItem { get; set; }
     }
 
-    public partial class EmptySpaceItem : BaseLayoutItem
+    public partial class EmptySpaceItem : LayoutControlItem
     {
         public EmptySpaceItem() { TextVisible = false; }
         public EmptySpaceItem(LayoutControlGroup parent) : this() { parent?.AddItem(this); }

@@ -1,0 +1,75 @@
+Imports DevExpress.Xpo
+Imports DevExpress.XtraScheduler
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' The appointment book (AppointmentBookView in MainForm), booking through its edit form
+' (AppointmentEditView_Grid) and the daily appointment list (ApptBook_DailyReport), driven as a
+' user does behind the licence check.
+Public Class AppointmentBookTests
+
+    Private Shared ReadOnly Day As New Date(2026, 3, 10)
+
+    ' Pat Lee (signed in) and Sam Roe are practitioners whose calendars Pat sees; Mia sees Pat at
+    ' 9:00 and Ken sees Sam at 10:00 on Day. Returns Sam's UserID.
+    Private Shared Function BookTwoPractitioners(dbName As String) As Integer
+        ProgramStart.LogIn(dbName)
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
+            Dim sam As New Users(uow) With {.UserFirstName = "Sam", .UserLastName = "Roe", .UserEnabled = True, .RoleID = pat.RoleID}
+            uow.CommitChanges()
+            For Each p In {pat, sam}
+                Dim cv As New CalendarVisibility(uow) With {.User = pat, .Practitioner = p, .ShowCalendar = True, .CalendarOrder = p.UserID}
+            Next
+            For Each visit In {New With {.First = "Mia", .Who = pat, .At = 9}, New With {.First = "Ken", .Who = sam, .At = 10}}
+                Dim c As New Client(uow) With {.FirstName = visit.First, .LastName = "Rossi", .ClientEntryTypeID = CEntryType.CurrentClient}
+                Dim a As New Appointments(uow) With {.Client = c, .PractitionerID = visit.Who.UserID, .AppointmentDate = Day,
+                                                     .AppointmentStartTime = Day.AddHours(visit.At), .AppointmentEndTime = Day.AddHours(visit.At).AddMinutes(30), .AppointmentNotes = ""}
+            Next
+            uow.CommitChanges()
+            Return sam.UserID
+        End Using
+    End Function
+
+    ' The database as the program's updater leaves it (every class's table, the views of Views.sql,
+    ' a room), then the splash screen and MainForm (the default instance the forms use).
+    Private Shared Function ShowMainForm() As MainForm
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
+                Dim ci = uow.GetClassInfo(t)
+                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.FindObject(t, Nothing)
+            Next
+            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
+            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
+                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
+            Next
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
+            uow.CommitChanges()
+        End Using
+        Dim splash As New SplashScreen
+        splash.Show()
+        Dim main = Global.My.MyProject.Forms.MainForm
+        Dialogs.Answer(Sub() main.Show())
+        Return main
+    End Function
+
+    <Fact>
+    Public Sub AppointmentBookShowsTheDaysAppointmentsUnderTheirPractitioners()
+        BookTwoPractitioners("vellaLixTestApptBookShows")
+        Using main = ShowMainForm()
+            Assert.Empty(Dialogs.Answer(Sub() main.barbtnitmAppointments.PerformClick()))
+            Dim book = DirectCast(Windows.Forms.Application.OpenForms("AppointmentBookView"), AppointmentBookView)
+            main.DateNavigator1.SetDate(Day)
+            Windows.Forms.Application.DoEvents()
+            Dim sch = book.schAppointments
+            Assert.Equal(Day, sch.VisibleInterval.Start)
+            Dim shown = sch.ActiveView.GetFilteredResources().Cast(Of Resource)().ToDictionary(Function(r) r.Caption,
+                Function(r) sch.DataStorage.GetAppointments(sch.VisibleInterval).Where(Function(a) CInt(a.ResourceId) = CInt(r.Id)).
+                    Select(Function(a) DirectCast(a.CustomFields("Client"), Client).FirstName).Single())
+            Assert.Equal("Mia", shown("Pat Lee"))
+            Assert.Equal("Ken", shown("Sam Roe"))
+            Assert.Equal(2, shown.Count)
+        End Using
+    End Sub
+
+End Class
