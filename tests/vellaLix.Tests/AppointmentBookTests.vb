@@ -1,3 +1,5 @@
+Imports System.Reflection
+Imports System.Windows.Forms
 Imports DevExpress.Xpo
 Imports DevExpress.XtraScheduler
 Imports vellaLix.Data
@@ -10,10 +12,12 @@ Public Class AppointmentBookTests
 
     Private Shared ReadOnly Day As New Date(2026, 3, 10)
 
-    ' Pat Lee (signed in) and Sam Roe are practitioners whose calendars Pat sees; Mia sees Pat at
+    ' Pat Lee (signed in) and Sam Roe, who works 8:00-18:00 on Day, are practitioners whose calendars Pat sees; Mia sees Pat at
     ' 9:00 and Ken sees Sam at 10:00 on Day. Returns Sam's UserID.
     Private Shared Function BookTwoPractitioners(dbName As String) As Integer
         ProgramStart.LogIn(dbName)
+        ' The clinic's documents folder is set, so the book does not ask for one.
+        Global.My.MyApplication.MPS.RemoteDocumentPath = IO.Path.GetTempPath()
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
             Dim sam As New Users(uow) With {.UserFirstName = "Sam", .UserLastName = "Roe", .UserEnabled = True, .RoleID = pat.RoleID}
@@ -26,6 +30,8 @@ Public Class AppointmentBookTests
                 Dim a As New Appointments(uow) With {.Client = c, .PractitionerID = visit.Who.UserID, .AppointmentDate = Day,
                                                      .AppointmentStartTime = Day.AddHours(visit.At), .AppointmentEndTime = Day.AddHours(visit.At).AddMinutes(30), .AppointmentNotes = ""}
             Next
+            Dim samWorks As New Data.PractitionerSchedule(uow) With {.ResourceID = sam.UserID, .StartDate = Day.AddHours(8), .EndDate = Day.AddHours(18),
+                                                                 .Subject = "Available", .Status = AppointmentStatusType.Busy}
             uow.CommitChanges()
             Return sam.UserID
         End Using
@@ -53,15 +59,31 @@ Public Class AppointmentBookTests
         Return main
     End Function
 
+    ' Opens the appointment book from MainForm's ribbon on Day.
+    Private Shared Function OpenBook(main As MainForm) As AppointmentBookView
+        Assert.Empty(Dialogs.Answer(Sub() main.barbtnitmAppointments.PerformClick()))
+        Dim book = DirectCast(Application.OpenForms("AppointmentBookView"), AppointmentBookView)
+        main.DateNavigator1.SetDate(Day)
+        Application.DoEvents()
+        Return book
+    End Function
+
+    ' Double-clicks the book's time cell of the practitioner at the time, as a user does.
+    Private Shared Sub DoubleClickCell(sch As SchedulerControl, practitionerID As Integer, time As Date)
+        Dim pt = (From x In Enumerable.Range(0, sch.Width \ 4) From y In Enumerable.Range(0, sch.Height \ 4)
+                  Let p = New System.Drawing.Point(x * 4, y * 4) Let hit = sch.ActiveView.ViewInfo.CalcHitInfo(p, False)
+                  Where hit.HitTest = SchedulerHitTest.Cell AndAlso CInt(hit.Resource.Id) = practitionerID AndAlso hit.Interval.Start = time Select p).First()
+        Dim args As New MouseEventArgs(MouseButtons.Left, 2, pt.X, pt.Y, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(sch, {args})
+        Next
+    End Sub
+
     <Fact>
     Public Sub AppointmentBookShowsTheDaysAppointmentsUnderTheirPractitioners()
         BookTwoPractitioners("vellaLixTestApptBookShows")
         Using main = ShowMainForm()
-            Assert.Empty(Dialogs.Answer(Sub() main.barbtnitmAppointments.PerformClick()))
-            Dim book = DirectCast(Windows.Forms.Application.OpenForms("AppointmentBookView"), AppointmentBookView)
-            main.DateNavigator1.SetDate(Day)
-            Windows.Forms.Application.DoEvents()
-            Dim sch = book.schAppointments
+            Dim sch = OpenBook(main).schAppointments
             Assert.Equal(Day, sch.VisibleInterval.Start)
             Dim shown = sch.ActiveView.GetFilteredResources().Cast(Of Resource)().ToDictionary(Function(r) r.Caption,
                 Function(r) sch.DataStorage.GetAppointments(sch.VisibleInterval).Where(Function(a) CInt(a.ResourceId) = CInt(r.Id)).
@@ -69,6 +91,32 @@ Public Class AppointmentBookTests
             Assert.Equal("Mia", shown("Pat Lee"))
             Assert.Equal("Ken", shown("Sam Roe"))
             Assert.Equal(2, shown.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnAPractitionersTimeBooksTheClientThroughTheEditForm()
+        Dim samID = BookTwoPractitioners("vellaLixTestApptBookBooks")
+        Dim ava As Guid
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim c As New Client(uow) With {.FirstName = "Ava", .LastName = "Lindqvist", .ClientEntryTypeID = CEntryType.CurrentClient}
+            uow.CommitChanges()
+            ava = c.ClientGUID
+        End Using
+        Using main = ShowMainForm()
+            Dim sch = OpenBook(main).schAppointments
+            Dim said = Dialogs.Answer(Sub() DoubleClickCell(sch, samID, Day.AddHours(11)),
+                drive:=Sub(f)
+                           Dim edit = DirectCast(f, AppointmentEditView_Grid)
+                           edit.cboClients.EditValue = ava
+                           edit.btnOK.PerformClick()
+                       End Sub)
+            Assert.Equal({"AppointmentEditView_Grid"}, said)
+        End Using
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim booked = New XPCollection(Of Appointments)(uow).Single(Function(a) a.Client.ClientGUID = ava)
+            Assert.Equal(samID, booked.PractitionerID)
+            Assert.Equal(Day.AddHours(11), booked.AppointmentStartTime)
         End Using
     End Sub
 

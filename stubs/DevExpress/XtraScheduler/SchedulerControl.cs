@@ -595,7 +595,7 @@ namespace DevExpress.XtraScheduler
         bool AskAllow(AppointmentOperationEventHandler handler, UsedAppointmentType used, Appointment apt)
         {
             if (!Allowed(used, apt) && used != UsedAppointmentType.Custom) return false;
-            if (handler == null) return true;
+            if (handler == null || used != UsedAppointmentType.Custom) return true;
             var e = new AppointmentOperationEventArgs(apt);
             handler(this, e);
             return e.Allow;
@@ -633,7 +633,7 @@ namespace DevExpress.XtraScheduler
             var apt = storage.CreateAppointment(type, selectedInterval.Start, selectedInterval.Duration);
             apt.AllDay = allDay;
             if (!(selectedResource.Id is EmptyResourceId)) apt.ResourceId = selectedResource.Id;
-            if (!AskAllow(AllowAppointmentCreate, OptionsCustomization.AllowAppointmentCreate, apt)) return;
+            if (!Allowed(OptionsCustomization.AllowAppointmentCreate, apt) || !AskAllow(AllowAppointmentCreate, OptionsCustomization.AllowAppointmentCreate, null)) return;
             ShowEditAppointmentForm(apt, recurring);
         }
 
