@@ -68,13 +68,15 @@ Public Class AppointmentBookTests
         Return book
     End Function
 
-    ' Double-clicks the book's time cell of the practitioner at the time, as a user does.
-    Private Shared Sub DoubleClickCell(sch As SchedulerControl, practitionerID As Integer, time As Date)
+    ' Points the mouse at the book's time cell of the practitioner at the time and clicks it with
+    ' the button (OnMouseDown, OnMouseUp, then the handlers named), as a user does.
+    Private Shared Sub ClickCell(sch As SchedulerControl, practitionerID As Integer, time As Date, button As MouseButtons, ParamArray more() As String)
         Dim pt = (From x In Enumerable.Range(0, sch.Width \ 4) From y In Enumerable.Range(0, sch.Height \ 4)
                   Let p = New System.Drawing.Point(x * 4, y * 4) Let hit = sch.ActiveView.ViewInfo.CalcHitInfo(p, False)
                   Where hit.HitTest = SchedulerHitTest.Cell AndAlso CInt(hit.Resource.Id) = practitionerID AndAlso hit.Interval.Start = time Select p).First()
-        Dim args As New MouseEventArgs(MouseButtons.Left, 2, pt.X, pt.Y, 0)
-        For Each name In {"OnMouseDown", "OnMouseUp", "OnMouseDoubleClick"}
+        Cursor.Position = sch.PointToScreen(pt)
+        Dim args As New MouseEventArgs(button, 1, pt.X, pt.Y, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}.Concat(more)
             GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(sch, {args})
         Next
     End Sub
@@ -105,7 +107,7 @@ Public Class AppointmentBookTests
         End Using
         Using main = ShowMainForm()
             Dim sch = OpenBook(main).schAppointments
-            Dim said = Dialogs.Answer(Sub() DoubleClickCell(sch, samID, Day.AddHours(11)),
+            Dim said = Dialogs.Answer(Sub() ClickCell(sch, samID, Day.AddHours(11), MouseButtons.Left, "OnMouseDoubleClick"),
                 drive:=Sub(f)
                            Dim edit = DirectCast(f, AppointmentEditView_Grid)
                            edit.cboClients.EditValue = ava
@@ -117,6 +119,20 @@ Public Class AppointmentBookTests
             Dim booked = New XPCollection(Of Appointments)(uow).Single(Function(a) a.Client.ClientGUID = ava)
             Assert.Equal(samID, booked.PractitionerID)
             Assert.Equal(Day.AddHours(11), booked.AppointmentStartTime)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DailyListOfAPractitionersDayPreviewsTheirAppointments()
+        BookTwoPractitioners("vellaLixTestApptBookDayList")
+        Using main = ShowMainForm()
+            Dim book = OpenBook(main)
+            ClickCell(book.schAppointments, Global.My.MyApplication.CurrentUser.UserID, Day.AddHours(14), MouseButtons.Right)
+            Assert.Empty(Dialogs.Answer(Sub() book.mnuItmDailyApptList.GenerateClickEvent()))
+            Using preview = Application.OpenForms.OfType(Of DevExpress.XtraPrinting.PrintPreviewFormStub)().Single()
+                Assert.Contains("Mia", preview.Body.Text)
+                Assert.DoesNotContain("Ken", preview.Body.Text)
+            End Using
         End Using
     End Sub
 
