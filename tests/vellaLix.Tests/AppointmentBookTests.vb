@@ -12,12 +12,14 @@ Public Class AppointmentBookTests
 
     Private Shared ReadOnly Day As New Date(2026, 3, 10)
 
-    ' Pat Lee (signed in) and Sam Roe, who works 8:00-18:00 on Day, are practitioners whose calendars Pat sees; Mia sees Pat at
-    ' 9:00 and Ken sees Sam at 10:00 on Day. Returns Sam's UserID.
+    ' Pat Lee (signed in at the rooms) and Sam Roe, who works 8:00-18:00 on Day, are practitioners
+    ' whose calendars Pat sees; Mia sees Pat at 9:00 and Ken sees Sam at 10:00 on Day. Returns
+    ' Sam's UserID.
     Private Shared Function BookTwoPractitioners(dbName As String) As Integer
-        ProgramStart.LogIn(dbName)
-        ' The clinic's documents folder is set, so the book does not ask for one.
-        Global.My.MyApplication.MPS.RemoteDocumentPath = IO.Path.GetTempPath()
+        MainFormTests.LogInAtRooms(dbName)
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
             Dim sam As New Users(uow) With {.UserFirstName = "Sam", .UserLastName = "Roe", .UserEnabled = True, .RoleID = pat.RoleID}
@@ -37,35 +39,15 @@ Public Class AppointmentBookTests
         End Using
     End Function
 
-    ' The database as the program's updater leaves it (every class's table, the views of Views.sql,
-    ' a room), then the splash screen and MainForm (the default instance the forms use).
-    Private Shared Function ShowMainForm() As MainForm
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            For Each t In GetType(Client).Assembly.GetTypes().Where(Function(c) GetType(PersistentBase).IsAssignableFrom(c) AndAlso Not c.IsAbstract)
-                Dim ci = uow.GetClassInfo(t)
-                If ci.IsPersistent AndAlso ci.KeyProperty IsNot Nothing AndAlso Not ci.TableName.StartsWith("vw") Then uow.FindObject(t, Nothing)
-            Next
-            Dim views = IO.Path.Combine(IO.Path.GetDirectoryName(New Uri(GetType(Client).Assembly.CodeBase).LocalPath), "Views.sql")
-            For Each batch In Text.RegularExpressions.Regex.Split(IO.File.ReadAllText(views), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline)
-                If batch.Trim() <> "" Then uow.ExecuteNonQuery(batch)
-            Next
-            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
-            uow.CommitChanges()
-        End Using
-        Dim splash As New SplashScreen
-        splash.Show()
-        Dim main = Global.My.MyProject.Forms.MainForm
-        Dialogs.Answer(Sub() main.Show())
-        Return main
-    End Function
-
-    ' Opens the appointment book from MainForm's ribbon on Day.
-    Private Shared Function OpenBook(main As MainForm) As AppointmentBookView
-        Assert.Empty(Dialogs.Answer(Sub() main.barbtnitmAppointments.PerformClick()))
-        Dim book = DirectCast(Application.OpenForms("AppointmentBookView"), AppointmentBookView)
+    ' Shows MainForm as the start does, then opens the appointment book from its ribbon and picks
+    ' Day in its date navigator.
+    Private Shared Function OpenBook(ByRef main As MainForm) As AppointmentBookView
+        Assert.Empty(MainFormTests.ShowMainForm(main))
+        Dim shown = main
+        Assert.Empty(Dialogs.Answer(Sub() shown.barbtnitmAppointments.PerformClick()))
         main.DateNavigator1.SetDate(Day)
         Application.DoEvents()
-        Return book
+        Return DirectCast(Application.OpenForms("AppointmentBookView"), AppointmentBookView)
     End Function
 
     ' Points the mouse at the book's time cell of the practitioner at the time and clicks it with
@@ -84,7 +66,8 @@ Public Class AppointmentBookTests
     <Fact>
     Public Sub AppointmentBookShowsTheDaysAppointmentsUnderTheirPractitioners()
         BookTwoPractitioners("vellaLixTestApptBookShows")
-        Using main = ShowMainForm()
+        Dim main As MainForm = Nothing
+        Try
             Dim sch = OpenBook(main).schAppointments
             Assert.Equal(Day, sch.VisibleInterval.Start)
             Dim shown = sch.ActiveView.GetFilteredResources().Cast(Of Resource)().ToDictionary(Function(r) r.Caption,
@@ -93,7 +76,9 @@ Public Class AppointmentBookTests
             Assert.Equal("Mia", shown("Pat Lee"))
             Assert.Equal("Ken", shown("Sam Roe"))
             Assert.Equal(2, shown.Count)
-        End Using
+        Finally
+            MainFormTests.CloseMainForm(main)
+        End Try
     End Sub
 
     <Fact>
@@ -105,7 +90,8 @@ Public Class AppointmentBookTests
             uow.CommitChanges()
             ava = c.ClientGUID
         End Using
-        Using main = ShowMainForm()
+        Dim main As MainForm = Nothing
+        Try
             Dim sch = OpenBook(main).schAppointments
             Dim said = Dialogs.Answer(Sub() ClickCell(sch, samID, Day.AddHours(11), MouseButtons.Left, "OnMouseDoubleClick"),
                 drive:=Sub(f)
@@ -114,7 +100,9 @@ Public Class AppointmentBookTests
                            edit.btnOK.PerformClick()
                        End Sub)
             Assert.Equal({"AppointmentEditView_Grid"}, said)
-        End Using
+        Finally
+            MainFormTests.CloseMainForm(main)
+        End Try
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim booked = New XPCollection(Of Appointments)(uow).Single(Function(a) a.Client.ClientGUID = ava)
             Assert.Equal(samID, booked.PractitionerID)
@@ -125,7 +113,8 @@ Public Class AppointmentBookTests
     <Fact>
     Public Sub DailyListOfAPractitionersDayPreviewsTheirAppointments()
         BookTwoPractitioners("vellaLixTestApptBookDayList")
-        Using main = ShowMainForm()
+        Dim main As MainForm = Nothing
+        Try
             Dim book = OpenBook(main)
             ClickCell(book.schAppointments, Global.My.MyApplication.CurrentUser.UserID, Day.AddHours(14), MouseButtons.Right)
             Assert.Empty(Dialogs.Answer(Sub() book.mnuItmDailyApptList.GenerateClickEvent()))
@@ -133,7 +122,9 @@ Public Class AppointmentBookTests
                 Assert.Contains("Mia", preview.Body.Text)
                 Assert.DoesNotContain("Ken", preview.Body.Text)
             End Using
-        End Using
+        Finally
+            MainFormTests.CloseMainForm(main)
+        End Try
     End Sub
 
 End Class

@@ -1,8 +1,0 @@
-// Stand-in for DevExpress.XtraBars.Docking.DockPanelCollection (DevExpress WinForms): a panel found by its name.
-namespace DevExpress.XtraBars.Docking
-{
-    public partial class DockPanelCollection
-    {
-        public DockPanel this[string name] { get { foreach (DockPanel p in List) if (p.Name == name) return p; return null; } }
-    }
-}
