@@ -81,33 +81,57 @@ Public Class AppointmentBookTests
         End Try
     End Sub
 
-    <Fact>
-    Public Sub DoubleClickOnAPractitionersTimeBooksTheClientThroughTheEditForm()
-        Dim samID = BookTwoPractitioners("vellaLixTestApptBookBooks")
-        Dim ava As Guid
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Dim c As New Client(uow) With {.FirstName = "Ava", .LastName = "Lindqvist", .ClientEntryTypeID = CEntryType.CurrentClient}
-            uow.CommitChanges()
-            ava = c.ClientGUID
-        End Using
+    ' Double-clicks the practitioner's time in the book; in the edit form that opens, picks the
+    ' client and clicks OK. Every other dialog is answered with answer. Returns what was shown.
+    Private Shared Function BookThroughEditForm(practitionerID As Integer, time As Date, client As Object, answer As DialogResult) As List(Of String)
         Dim main As MainForm = Nothing
         Try
             Dim sch = OpenBook(main).schAppointments
-            Dim said = Dialogs.Answer(Sub() ClickCell(sch, samID, Day.AddHours(11), MouseButtons.Left, "OnMouseDoubleClick"),
-                drive:=Sub(f)
-                           Dim edit = DirectCast(f, AppointmentEditView_Grid)
-                           edit.cboClients.EditValue = ava
-                           edit.btnOK.PerformClick()
-                       End Sub)
-            Assert.Equal({"AppointmentEditView_Grid"}, said)
+            Return Dialogs.Answer(Sub() ClickCell(sch, practitionerID, time, MouseButtons.Left, "OnMouseDoubleClick"), answer,
+                Sub(f)
+                    Dim edit = DirectCast(f, AppointmentEditView_Grid)
+                    edit.cboClients.EditValue = client
+                    edit.btnOK.PerformClick()
+                End Sub)
         Finally
             MainFormTests.CloseMainForm(main)
         End Try
+    End Function
+
+    Private Shared Function NewClient(first As String) As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Dim booked = New XPCollection(Of Appointments)(uow).Single(Function(a) a.Client.ClientGUID = ava)
-            Assert.Equal(samID, booked.PractitionerID)
-            Assert.Equal(Day.AddHours(11), booked.AppointmentStartTime)
+            Dim c As New Client(uow) With {.FirstName = first, .LastName = "Lindqvist", .ClientEntryTypeID = CEntryType.CurrentClient}
+            uow.CommitChanges()
+            Return c.ClientGUID
         End Using
+    End Function
+
+    Private Shared Function AppointmentsOf(clientGUID As Guid) As List(Of Appointments)
+        Return New XPCollection(Of Appointments)(New UnitOfWork(XpoDefault.DataLayer)).Where(Function(a) a.Client.ClientGUID = clientGUID).ToList()
+    End Function
+
+    <Fact>
+    Public Sub DoubleClickOnAPractitionersTimeBooksTheClientThroughTheEditForm()
+        Dim samID = BookTwoPractitioners("vellaLixTestApptBookBooks")
+        Dim ava = NewClient("Ava")
+        Assert.Equal({"AppointmentEditView_Grid"}, BookThroughEditForm(samID, Day.AddHours(11), ava, DialogResult.OK))
+        Dim booked = AppointmentsOf(ava).Single()
+        Assert.Equal(samID, booked.PractitionerID)
+        Assert.Equal(Day.AddHours(11), booked.AppointmentStartTime)
+    End Sub
+
+    <Fact>
+    Public Sub EditFormSavesNothingWithoutAClientOrOutsideWorkingHoursRefused()
+        Dim samID = BookTwoPractitioners("vellaLixTestApptBookRefused")
+        Dim said = BookThroughEditForm(samID, Day.AddHours(11), Nothing, DialogResult.Cancel)
+        Assert.Equal("No Client Selected: You must select a Client before setting the Appointment", said(1))
+
+        ' Sam's hours end at 18:00: asked whether to book after them, the user answers No.
+        Dim ava = NewClient("Ava")
+        said = BookThroughEditForm(samID, Day.AddHours(18), ava, DialogResult.No)
+        Assert.StartsWith("Validate Start/End Times: The Appointment time falls outside of the usual Working Hours.", said(1))
+        Assert.Empty(AppointmentsOf(ava))
+        Assert.Equal(2, New XPCollection(Of Appointments)(New UnitOfWork(XpoDefault.DataLayer)).Count)
     End Sub
 
     <Fact>
