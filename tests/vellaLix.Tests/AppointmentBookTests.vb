@@ -16,7 +16,7 @@ Public Class AppointmentBookTests
     ' whose calendars Pat sees; Mia sees Pat at 9:00 and Ken sees Sam at 10:00 on Day. Returns
     ' Sam's UserID.
     Private Shared Function BookTwoPractitioners(dbName As String) As Integer
-        MainFormTests.LogInAtRooms(dbName)
+        ProgramStart.LogInAtRooms(dbName)
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
         Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
@@ -42,7 +42,7 @@ Public Class AppointmentBookTests
     ' Shows MainForm as the start does, then opens the appointment book from its ribbon and picks
     ' Day in its date navigator.
     Private Shared Function OpenBook(ByRef main As MainForm) As AppointmentBookView
-        Assert.Empty(MainFormTests.ShowMainForm(main))
+        Assert.Empty(ProgramStart.ShowMainForm(main))
         Dim shown = main
         Assert.Empty(Dialogs.Answer(Sub() shown.barbtnitmAppointments.PerformClick()))
         main.DateNavigator1.SetDate(Day)
@@ -77,7 +77,7 @@ Public Class AppointmentBookTests
             Assert.Equal("Ken", shown("Sam Roe"))
             Assert.Equal(2, shown.Count)
         Finally
-            MainFormTests.CloseMainForm(main)
+            ProgramStart.CloseMainForm(main)
         End Try
     End Sub
 
@@ -94,7 +94,7 @@ Public Class AppointmentBookTests
                     edit.btnOK.PerformClick()
                 End Sub)
         Finally
-            MainFormTests.CloseMainForm(main)
+            ProgramStart.CloseMainForm(main)
         End Try
     End Function
 
@@ -147,7 +147,7 @@ Public Class AppointmentBookTests
                 Assert.DoesNotContain("Ken", preview.Body.Text)
             End Using
         Finally
-            MainFormTests.CloseMainForm(main)
+            ProgramStart.CloseMainForm(main)
         End Try
     End Sub
 

@@ -6,29 +6,17 @@ Imports vellaLix.UI
 ' (ClientView.15.Designer.vb), opened from MainForm as the program opens it.
 Public Class ClientViewTests
 
-    ' After ProgramStart.LogIn: the database as the program's updater leaves it (every class's table
-    ' and the views over them, Views.sql), the clinic's rooms, the program's splash screen and then
-    ' its MainForm (the default instance its forms use), which closes the splash when it loads.
+    ' The main window as the start shows it, without the getting-started window.
     Friend Shared Function ShowMainForm() As MainForm
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            ViewData.MakeTablesAndViews(uow)
-            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
-            uow.CommitChanges()
-        End Using
-        ' A practice past its first start: no getting-started window.
         Global.My.MyApplication.MPS.RunStartupWizard = False
-        Dim splash As New SplashScreen
-        splash.Show()
-        Dim main = Global.My.MyProject.Forms.MainForm
-        ' The spell checker's dictionaries are not installed here: the user clicks OK.
-        Dim said = Dialogs.Answer(Sub() main.Show())
-        Assert.All(said, Sub(box) Assert.StartsWith("Error loading Spell Checker Dictionaries:", box))
+        Dim main As MainForm = Nothing
+        Assert.Empty(ProgramStart.ShowMainForm(main))
         Return main
     End Function
 
     <Fact>
     Public Sub ClientFormShowsTheClientAndSavesItsLastName()
-        ProgramStart.LogIn("vellaLixTestClientView")
+        ProgramStart.LogInAtRooms("vellaLixTestClientView")
         Dim clientGUID As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim c As New Client(uow) With {.FirstName = "Mia", .LastName = "Rossi", .ClientEntryTypeID = CEntryType.CurrentClient}
@@ -39,9 +27,7 @@ Public Class ClientViewTests
         End Using
 
         Using main = ShowMainForm()
-            ' No client-details layout file is installed here: the user clicks OK and the default layout shows.
-            Dim said = Dialogs.Answer(Sub() main.GetClientView(clientGUID))
-            Assert.All(said, Sub(box) Assert.Equal("vellaLix: Client Details Layout not found - Contact Support", box))
+            Assert.Empty(Dialogs.Answer(Sub() main.GetClientView(clientGUID)))
             Dim form = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
             Dim view = form.cControl
             Assert.Equal("Mia", view.FirstNameTextEdit.EditValue)

@@ -7,7 +7,7 @@ Public Class FormsTests
 
     <Fact>
     Public Sub ClientSearchFindsAClientByLastNameAndOpensIt()
-        ProgramStart.LogIn("vellaLixTestFormsSearch")
+        ProgramStart.LogInAtRooms("vellaLixTestFormsSearch")
         Dim clientGUID As Guid
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim c As New Client(uow) With {.FirstName = "Ava", .LastName = "Lindqvist", .ClientEntryTypeID = CEntryType.CurrentClient}
@@ -26,10 +26,8 @@ Public Class FormsTests
             Dim found = CType(control.ResultGridView.GetRowCellValue(0, "ClientGUID"), Guid)
             Assert.Equal(clientGUID, found)
 
-            ' The result's View/Edit link (repoClientRecordHLE); no client-details layout file is
-            ' installed here: the user clicks OK.
-            Dim said = Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search))
-            Assert.All(said, Sub(box) Assert.Equal("vellaLix: Client Details Layout not found - Contact Support", box))
+            ' The result's View/Edit link (repoClientRecordHLE).
+            Assert.Empty(Dialogs.Answer(Sub() ClientSearchControlNew.GoToClient(found, search)))
             Dim clientForm = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
             Assert.Equal(clientGUID, clientForm.cControl.ClientGUID)
             Assert.False(search.Visible)

@@ -40,10 +40,10 @@ Public Class InvoiceViewTests
         Return path
     End Function
 
-    ' The practice of MainFormTests.LogInAtRooms with a client, an item, and the invoicing
+    ' The practice of ProgramStart.LogInAtRooms with a client, an item, and the invoicing
     ' permission for the role.
     Friend Shared Function LogInAtPractice(dbName As String) As Guid
-        MainFormTests.LogInAtRooms(dbName)
+        ProgramStart.LogInAtRooms(dbName)
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim invoicing As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
@@ -55,15 +55,15 @@ Public Class InvoiceViewTests
         End Using
     End Function
 
-    ' The main window as the start shows it (MainFormTests.ShowMainForm).
+    ' The main window as the start shows it (ProgramStart.ShowMainForm).
     Friend Shared Function ShowMainForm() As MainForm
         Dim main As MainForm = Nothing
-        Assert.Empty(MainFormTests.ShowMainForm(main))
+        Assert.Empty(ProgramStart.ShowMainForm(main))
         Return main
     End Function
 
     Friend Shared Sub CloseMainForm()
-        MainFormTests.CloseMainForm(Global.My.MyProject.Forms.MainForm)
+        ProgramStart.CloseMainForm(Global.My.MyProject.Forms.MainForm)
     End Sub
 
     ' The Invoices window from the main window's ribbon, with the client picked.

@@ -16,7 +16,7 @@ Public Class MaintenanceFormTests
         Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
         Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
         Dim main As MainForm = Nothing
-        Assert.Empty(MainFormTests.ShowMainForm(main))
+        Assert.Empty(ProgramStart.ShowMainForm(main))
         Return main
     End Function
 
@@ -92,7 +92,7 @@ Public Class MaintenanceFormTests
                 Assert.Equal({"Dr", "Prof", "Revd"}, Saved(Of Titles)(Function(t) t.Title))
             End Using
         Finally
-            MainFormTests.CloseMainForm(main)
+            ProgramStart.CloseMainForm(main)
         End Try
     End Sub
 
@@ -127,7 +127,7 @@ Public Class MaintenanceFormTests
                 Assert.Equal({"2000", "2010"}, Saved(Of Postcode)(Function(p) p.Postcode_))
             End Using
         Finally
-            MainFormTests.CloseMainForm(main)
+            ProgramStart.CloseMainForm(main)
         End Try
     End Sub
 
