@@ -204,6 +204,8 @@ Public Class SMSInfoSMSCentral
                 Return rslt
             End Using
         Catch ex As WebException
+            ' Without a response (the gateway could not be reached) the error's own text is returned.
+            If ex.Response Is Nothing Then Return ex.Message
             Using stream As Stream = ex.Response.GetResponseStream()
                 Dim rslt As String = New StreamReader(stream).ReadToEnd()
                 Return rslt

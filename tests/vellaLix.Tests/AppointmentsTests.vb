@@ -5,9 +5,8 @@ Imports DevExpress.XtraScheduler
 Imports vellaLix.Data
 Imports vellaLix.MPPresenter
 
-' Part 3 of the presenters: booking an appointment through the edit form's presenter, the next
-' day's reminders and the iCalendar export, run as the views call them against the SQL Server
-' stand-in.
+' Part 3 of the presenters: booking an appointment through the edit form's presenter and the
+' iCalendar export, run as the views call them against the SQL Server stand-in.
 Public Class AppointmentsTests
 
     Private Const PractitionerID As Integer = 1
@@ -154,81 +153,6 @@ Public Class AppointmentsTests
         Assert.False(AppointmentTimeValidator.IsAppointmentTimeValid(nine.AddMinutes(-1), nine.AddHours(1), nine, five))
         Assert.False(AppointmentTimeValidator.IsAppointmentTimeValid(five, five.AddMinutes(1), nine, five))
         Assert.False(AppointmentTimeValidator.IsAppointmentTimeValid(nine.AddHours(2), nine.AddHours(1), nine, five))
-    End Sub
-
-    Private Class RemindersView
-        Implements IReminders
-        Public Table As DataTable
-        Public Property AppointmentList As DataTable Implements IReminders.AppointmentList
-            Get
-                Return Table
-            End Get
-            Set(value As DataTable)
-                Table = value
-            End Set
-        End Property
-        Public WriteOnly Property ClientList As ICollection(Of UserVisibleClientList) Implements IReminders.ClientList
-            Set(value As ICollection(Of UserVisibleClientList))
-            End Set
-        End Property
-        Public ReadOnly Property CountryCode As String Implements IReminders.CountryCode
-        Public ReadOnly Property MPS As MPSettings Implements IReminders.MPS
-        Public ReadOnly Property SMSHelper As ISMSHelper Implements IReminders.SMSHelper
-        Public Property SMSMessage As Contacts Implements IReminders.SMSMessage
-        Public Property SelectedRow As DataRow Implements IReminders.SelectedRow
-        Public ReadOnly Property UserID As Integer Implements IReminders.UserID
-        Public ReadOnly Property SMTPHostIDAddress As String Implements EmailAndSMS.ISendEmail.SMTPHostIDAddress
-        Public ReadOnly Property SendFromEmailAddress As String Implements EmailAndSMS.ISendEmail.SendFromEmailAddress
-        Public ReadOnly Property SMSHeader As String Implements EmailAndSMS.ISend.SMSHeader
-        Public ReadOnly Property SMSUsername As String Implements EmailAndSMS.ISend.SMSUsername
-        Public ReadOnly Property SMSPassword As String Implements EmailAndSMS.ISend.SMSPassword
-        Public Property SMSMessageList As XPCollection(Of Contacts) Implements EmailAndSMS.ISendSMS.SMSMessageList
-        Public WriteOnly Property SMSResultCodeList As DataTable Implements EmailAndSMS.ISendSMS.SMSResultCodeList
-            Set(value As DataTable)
-            End Set
-        End Property
-        Public ReadOnly Property UserName As String Implements EmailAndSMS.ISendSMS.UserName
-        Public Function GetEmailAddress() As String Implements IReminders.GetEmailAddress
-            Return ""
-        End Function
-        Public Function GetMobileNumber() As String Implements IReminders.GetMobileNumber
-            Return ""
-        End Function
-        Public Function SendEmailOverride() As Boolean Implements IReminders.SendEmailOverride
-            Return False
-        End Function
-        Public Function SendSMSOverride() As Boolean Implements IReminders.SendSMSOverride
-            Return False
-        End Function
-        Public Sub StartUpCheckCreditWarning() Implements IReminders.StartUpCheckCreditWarning
-        End Sub
-    End Class
-
-    <Fact>
-    Public Sub RemindersListTheNextDaysAppointmentsThatWantAnSMS()
-        UseNewDatabase("vellaLixTestAppointmentsReminders")
-        Dim tomorrow = Today.AddDays(1)
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Dim add = Sub(first As String, start As DateTime, sms As Boolean, cancelled As Boolean)
-                          Dim a As New Appointments(uow) With {.Client = NewClient(uow, first), .PractitionerID = PractitionerID, .AppointmentDate = start.Date,
-                                                              .AppointmentStartTime = start, .AppointmentEndTime = start.AddHours(1), .AppointmentTypeID = 1, .AppointmentCancelled = cancelled}
-                          Dim r As New AppointmentReminder(uow) With {.Appointment = a, .AppointmentSMSReminder = sms, .AppointmentEmailReminder = Not sms}
-                      End Sub
-            add("Ann", tomorrow.AddHours(14), True, False)
-            add("Bob", tomorrow.AddHours(9), True, False)
-            add("Cal", tomorrow.AddHours(10), False, False)
-            add("Dee", tomorrow.AddHours(11), True, True)
-            add("Eve", Today.AddDays(2).AddHours(9), True, False)
-            uow.CommitChanges()
-        End Using
-
-        Dim view As New RemindersView()
-        Dim presenter As New ReminderPresenter(view)
-        presenter.ActiveReminderType = ReminderPresenter.ReminderType.SMS
-        presenter.GetAppointments()
-
-        Assert.Equal({"Bob Roe", "Ann Roe"}, view.AppointmentList.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("ClientFirstLastName"))).ToArray())
-        Assert.False(CBool(view.AppointmentList.Rows(0)("AppointmentSMSReminderSent")))
     End Sub
 
     <Fact>

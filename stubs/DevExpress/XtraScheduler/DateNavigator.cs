@@ -37,17 +37,17 @@ namespace DevExpress.XtraScheduler
             }
         }
 
-        /// <summary>The first picked day.</summary>
+        /// <summary>The first picked day; a day before the calendar's first (a designer's zero date) picks its first.</summary>
         public DateTime DateTime
         {
             get { return SelectionStart; }
-            set { SetDate(value); }
+            set { SetDate(value < MinDate ? MinDate : value); }
         }
         [Bindable(true)]
         public object EditValue
         {
             get { return SelectionStart; }
-            set { if (value is DateTime) SetDate((DateTime)value); }
+            set { if (value is DateTime) DateTime = (DateTime)value; }
         }
         public event EventHandler EditValueChanged;
 
