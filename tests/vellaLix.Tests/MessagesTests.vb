@@ -94,7 +94,9 @@ Public Class MessagesTests
             Assert.Equal({"0412 345 678"}, numbers)
             Assert.Contains("SMS Account Details Check: SMS Account Information has not been entered in the Options form.", said)
         Finally
-            If main IsNot Nothing Then ProgramStart.CloseMainForm(main)
+            ' Closing the main window with the client window open shows a dialog: the user answers No.
+            Dim shown = main
+            If main IsNot Nothing Then Dialogs.Answer(Sub() ProgramStart.CloseMainForm(shown), DialogResult.No)
         End Try
         Assert.Empty(SMSContacts(clientGUID))
     End Sub
