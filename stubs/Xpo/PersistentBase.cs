@@ -9,6 +9,7 @@ using DevExpress.Xpo.Metadata;
 namespace DevExpress.Xpo
 {
     [NonPersistent]
+    [TypeDescriptionProvider(typeof(PersistentTypeDescriptionProvider))]
     public abstract class PersistentBase : INotifyPropertyChanged
     {
         readonly Dictionary<string, object> values = new Dictionary<string, object>();

@@ -67,43 +67,6 @@ Public Class PresentersMainTests
         Assert.False(presenter.Authenticate(user, ""))
     End Sub
 
-    Private Class PracticeInformationPage
-        Implements IOptions_PracticeInformation
-        Public Property DivisionOfGeneralPractice As String Implements IOptions_PracticeInformation.DivisionOfGeneralPractice
-        Public Postcodes As XPCollection(Of Postcode)
-        Public WriteOnly Property PostcodeList As XPCollection(Of Postcode) Implements IOptions_PracticeInformation.PostcodeList
-            Set(value As XPCollection(Of Postcode))
-                Postcodes = value
-            End Set
-        End Property
-    End Class
-
-    <Fact>
-    Public Sub PracticeInformationPageAppliesAChangedPracticeName()
-        UseNewDatabase("vellaLixTestPresMainPractice")
-        Using uow As New UnitOfWork
-            Dim l As New Locations(uow) With {.Location = "Main St", .LocationTypeCode = "R"}
-            uow.CommitChanges()
-        End Using
-        Dim page As New PracticeInformationPage()
-        Dim presenter As New Options_PracticeInformationPresenter(page)
-        ' As the page's LoadSettings, then its ApplyChanges (presenter, division, SaveSettings).
-        page.PostcodeList = presenter.ModelPostcodes
-        Assert.Equal("R", presenter.ModelLocationTypes.Rows(0)(0))
-        presenter.ModelLocations(0).Location = "High St"
-        page.DivisionOfGeneralPractice = "North"
-        presenter.ApplyChanges()
-        presenter.Update_DivisionOfGP()
-        Config.setDBOptionValue("PracticeName", "Bay Physio")
-
-        Dim settings As New MPSettings()
-        Assert.True(settings.LoadSettings())
-        Assert.Equal("Bay Physio", settings.PracticeName)
-        Dim again As New Options_PracticeInformationPresenter(New PracticeInformationPage())
-        Assert.Equal("North", again.GetDivisionOfGeneralPractice())
-        Assert.Equal("High St", again.ModelLocations(0).Location)
-    End Sub
-
     <Fact>
     Public Sub TitleInUseByAClientCannotBeDeleted()
         UseNewDatabase("vellaLixTestPresMainTitles")

@@ -363,7 +363,8 @@ namespace DevExpress.XtraEditors
             string text = c.Text;
             var selected = c.SelectedItem as ListEntry;
             if (selected != null && selected.Text == text) return;
-            if (text == "") { OnInnerChangedByUser(null); return; }
+            // Empty text clears the value only where the editor showed one (a value not in the list shows none).
+            if (text == "") { if (selected != null || Properties.GetDisplayText(null, EditValue) != "") OnInnerChangedByUser(null); return; }
             foreach (ListEntry it in c.Items)
                 if (string.Equals(it.Text, text, StringComparison.CurrentCultureIgnoreCase)) { OnInnerChangedByUser(it.Value); PushDisplay(); return; }
             var e = new ProcessNewValueEventArgs(text);

@@ -1,0 +1,63 @@
+Imports System.Windows.Forms
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' Jobs §8 and §19: the Options dialog and the users, role permissions and audit log screens as a
+' user opens them from MainForm's ribbon and works them through their controls.
+Public Class OptionsTests
+
+    Private Shared Function ShowMainForm(dbName As String) As MainForm
+        ProgramStart.LogInAtRooms(dbName)
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
+        Dim main As MainForm = Nothing
+        Assert.Empty(ProgramStart.ShowMainForm(main))
+        Return main
+    End Function
+
+    ' Clicks Options on the ribbon; drive works the modal Options dialog, on the page it opens.
+    Private Shared Function InOptions(main As MainForm, page As Func(Of OptionsView, DevExpress.XtraTab.XtraTabPage), drive As Action(Of OptionsView, Control)) As List(Of String)
+        Return Dialogs.Answer(Sub() main.barbtnitmOptions.PerformClick(), DialogResult.OK,
+                              Sub(f)
+                                  ' The appointment book page, opened first, asks for a notification sound file: none.
+                                  If TypeOf f IsNot OptionsView Then f.DialogResult = DialogResult.Cancel : Return
+                                  Dim options = DirectCast(f, OptionsView)
+                                  Dim tab = page(options)
+                                  options.tbcOptions.SelectedTabPage = tab
+                                  drive(options, tab.Controls(0))
+                              End Sub)
+    End Function
+
+    <Fact>
+    Public Sub PracticeInformationAppliedIsSavedInTheSettingsAndTheDatabase()
+        Dim main = ShowMainForm("vellaLixTestOptionsPractice")
+        Try
+            Dim said = InOptions(main, Function(f) f.tbpPractice,
+                                 Sub(f, page)
+                                     Dim practice = DirectCast(page, Options_PracticeInformation)
+                                     practice.PracticeNameTextEdit.Text = "Bay Physio"
+                                     practice.txtABN.Text = "51 824 753 556"
+                                     practice.txtDivisionOfGP.Text = "North"
+                                     practice.LocationTextEdit.Focus()
+                                     practice.LocationTextEdit.Text = "High St"
+                                     f.btnApply.Focus()
+                                     f.btnApply.PerformClick()
+                                     f.btnOK.PerformClick()
+                                 End Sub)
+            Assert.Contains("OptionsView", said)
+            Dim settings As New MPPresenter.MPSettings()
+            Assert.True(settings.LoadSettings())
+            Assert.Equal("Bay Physio", settings.PracticeName)
+            Assert.Equal("51 824 753 556", settings.ABN)
+            Assert.Equal("51 824 753 556", CalteBex.Config.getDBOptionValue("Bank_ABN", ""))
+            Dim again As New MPPresenter.Options_PracticeInformationPresenter(New Options_PracticeInformation)
+            Assert.Equal("North", again.GetDivisionOfGeneralPractice())
+            Assert.Equal("High St", again.ModelLocations(0).Location)
+        Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
+End Class
