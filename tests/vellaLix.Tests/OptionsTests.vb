@@ -7,8 +7,7 @@ Imports vellaLix.UI
 ' user opens them from MainForm's ribbon and works them through their controls.
 Public Class OptionsTests
 
-    Private Shared Function ShowMainForm(dbName As String) As MainForm
-        ProgramStart.LogInAtRooms(dbName)
+    Private Shared Function ShowMainForm() As MainForm
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
         Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
@@ -32,7 +31,8 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub PracticeInformationAppliedIsSavedInTheSettingsAndTheDatabase()
-        Dim main = ShowMainForm("vellaLixTestOptionsPractice")
+        ProgramStart.LogInAtRooms("vellaLixTestOptionsPractice")
+        Dim main = ShowMainForm()
         Try
             Dim said = InOptions(main, Function(f) f.tbpPractice,
                                  Sub(f, page)
@@ -56,6 +56,43 @@ Public Class OptionsTests
             Assert.Equal("North", again.GetDivisionOfGeneralPractice())
             Assert.Equal("High St", again.ModelLocations(0).Location)
         Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PermissionGrantedToARoleInManagePermissionsIsHeldByItsUsers()
+        ProgramStart.LogInAtRooms("vellaLixTestOptionsPermissions")
+        Dim rae As Users
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim admin = uow.GetObjectByKey(Of Role)(1)
+            Dim manage As New RolePermissions(uow) With {.Role = admin, .Permitted = True,
+                                                         .Permissions = New Permissions(uow) With {.ID = 5000, .PermissionName = "Manage users"}}
+            Dim reception As New Role(uow) With {.Role = "Reception"}
+            Dim exports As New RolePermissions(uow) With {.Role = reception, .Permitted = False,
+                                                          .Permissions = New Permissions(uow) With {.ID = 1025, .PermissionName = "Financial exports"}}
+            rae = New Users(uow) With {.UserFirstName = "Rae", .UserLastName = "Cole", .UserEnabled = True}
+            uow.CommitChanges()
+            rae.RoleID = reception.RoleID
+            uow.CommitChanges()
+        End Using
+        Dim main = ShowMainForm()
+        Dim pat = PermissionsManager.CurrentUser
+        Try
+            Assert.Empty(Dialogs.Answer(Sub() main.barbtnitmPermissions.PerformClick()))
+            Using form = DirectCast(Application.OpenForms("PermissionsManagement"), PermissionsManagement)
+                Dim grid As DataGridView = form.grdPermissions
+                Dim row = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colRole").Value) = "Reception" AndAlso CInt(r.Cells("colPermissionID").Value) = 1025)
+                grid.CurrentCell = row.Cells("colPermitted")
+                grid.BeginEdit(True)
+                DirectCast(grid.CurrentCell, DataGridViewCheckBoxCell).EditingCellFormattedValue = True
+                grid.EndEdit()
+                Assert.Empty(Dialogs.Answer(Sub() form.btnApply.PerformClick()))
+            End Using
+            PermissionsManager.CurrentUser = rae
+            Assert.True(PermissionsManager.HasPermission(1025))
+        Finally
+            PermissionsManager.CurrentUser = pat
             ProgramStart.CloseMainForm(main)
         End Try
     End Sub
