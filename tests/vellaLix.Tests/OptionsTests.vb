@@ -97,4 +97,31 @@ Public Class OptionsTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub AuditLogListsTheChangesOfTheWeekItShows()
+        ProgramStart.LogInAtRooms("vellaLixTestOptionsAuditLog")
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim audit As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
+                                                        .Permissions = New Permissions(uow) With {.ID = PermissionsManager.Permission.AccessAuditLogs, .PermissionName = "Audit logs"}}
+            ' Changes as the database records them: one this morning, one before the week shown.
+            For Each change In {New With {.At = Today.AddHours(9), .NewName = "Leigh"}, New With {.At = Today.AddDays(-10), .NewName = "Lea"}}
+                Dim a As New Audit(uow) With {.UserID = Global.My.MyApplication.CurrentUser.UserID, .AuditDate = change.At, .Action = "U",
+                                              .AuditedRecord = "Clients", .PropertyName = "LastName", .OldValue = "Lee", .NewValue = change.NewName}
+            Next
+            uow.CommitChanges()
+        End Using
+        Dim main = ShowMainForm()
+        Try
+            Assert.Empty(Dialogs.Answer(Sub() main.barBtnItmAuditLog.PerformClick()))
+            Using form = DirectCast(Application.OpenForms("AuditLog"), AuditLog)
+                Assert.Empty(Dialogs.Answer(Sub() form.btnLoad.PerformClick()))
+                Dim view = form.gvAuditLog
+                Assert.Equal({"LastName: Lee → Leigh"}, Enumerable.Range(0, view.DataRowCount).Select(
+                             Function(i) $"{view.GetRowCellValue(i, form.colPropertyName)}: {view.GetRowCellValue(i, form.colOldValue)} → {view.GetRowCellValue(i, form.colNewValue)}"))
+            End Using
+        Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
 End Class
