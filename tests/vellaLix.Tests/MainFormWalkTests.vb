@@ -1,0 +1,114 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DevExpress.XtraBars
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' Walks the items of MainForm that open a screen, as a user's click does: each opens its screen
+' (a window, or a dialog that is answered with Cancel) and shows no message box on the way.
+Public Class MainFormWalkTests
+
+    ' Logs in at a practice with its rooms and dictionary, as a role granted every permission the
+    ' screens ask for, and shows MainForm as the start does (splash up, the default instance).
+    Private Shared Function OpenMainForm(dbName As String) As MainForm
+        ProgramStart.LogIn(dbName)
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
+            Dim role = uow.GetObjectByKey(Of Role)(Global.My.MyApplication.CurrentUser.RoleID)
+            For Each id In Enumerable.Range(1000, 32).Concat({2000, 2020, 3000, 3001, 3010, 3011, 3020, 3021, 4000, 4023}).Concat(Enumerable.Range(5000, 14))
+                If id <> 1001 Then
+                    Dim granted As New RolePermissions(uow) With {.Role = role, .Permitted = True,
+                        .Permissions = New Permissions(uow) With {.ID = id, .PermissionName = "P" & id}}
+                End If
+            Next
+            uow.CommitChanges()
+        End Using
+        Dim dict = IO.Path.Combine(Global.My.MyApplication.MPS.UserFiles, "Dict")
+        IO.Directory.CreateDirectory(dict)
+        IO.File.WriteAllLines(IO.Path.Combine(dict, "en_AU.dic"), {"1", "clinic"})
+        With Global.My.MyApplication.MPS
+            .RunStartupWizard = False
+            .ShowAppointmentBookOnStartup = False
+            .ShowClientDetailsOnStartup = False
+        End With
+        Dim splash As New SplashScreen
+        splash.Show()
+        Dim main = Global.My.MyProject.Forms.MainForm
+        Assert.Empty(Dialogs.Answer(Sub()
+                                        main.Show()
+                                        Application.DoEvents()
+                                    End Sub))
+        Return main
+    End Function
+
+    ' Clicks, then closes what the click opened. Returns what went wrong, or Nothing: no screen
+    ' opened, or a message box (an error, a refusal) came up.
+    Private Shared Function Opens(what As String, click As Action) As String
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim said As New List(Of String), thrown As New List(Of Exception)
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(s, e) thrown.Add(e.Exception)
+        AddHandler Application.ThreadException, record
+        Try
+            said = Dialogs.Answer(Sub()
+                                      click()
+                                      Application.DoEvents()
+                                  End Sub, DialogResult.Cancel)
+        Catch ex As Exception
+            thrown.Add(ex)
+        End Try
+        Dim opened = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not before.Contains(f)).ToList()
+        said.AddRange(Dialogs.Answer(Sub()
+                                         opened.ForEach(Sub(f) f.Close())
+                                         For i = 1 To 5
+                                             Threading.Thread.Sleep(50)
+                                             Application.DoEvents()
+                                         Next
+                                     End Sub, DialogResult.Cancel))
+        RemoveHandler Application.ThreadException, record
+        If thrown.Any() Then Return what & " threw " & thrown(0).GetType().Name & ": " & thrown(0).Message & Where(thrown(0))
+        Dim boxes = said.Where(Function(s) s.Contains(": ")).ToList()
+        If boxes.Any() Then Return what & " said " & String.Join(" | ", boxes)
+        If opened.Count = 0 AndAlso said.Count = 0 Then Return what & " opened nothing"
+        Return Nothing
+    End Function
+
+    Private Shared Function Where(ex As Exception) As String
+        Try
+            Return vbLf & ex.StackTrace
+        Catch
+            Return ""
+        End Try
+    End Function
+
+    Private Shared Sub Close(main As MainForm)
+        main.RemoveCloseDownHandlers()
+        Dialogs.Answer(Sub() main.Close(), DialogResult.Cancel)
+        main.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub RibbonItemsOpenTheirScreens()
+        Dim main = OpenMainForm("vellaLixTestWalkRibbon")
+        Try
+            Dim items As BarItem() = {main.barbtnitmAppointments, main.barbtnitmNewAppointment, main.barbtnitmMenuNewAppointment,
+                main.barbtnitmClients, main.barbtnitmNewClientWindow, main.barbtnitmNewClient, main.barbtnitmMenuNewPatient,
+                main.barbtnitmFindClient, main.barbtnitmMergeClientRecords, main.barbtnitmClientDocument, main.barbtnitmClientEmail,
+                main.barbtnitmClientPhoneCall, main.barbtnitmInvoices, main.barbtnitmLetters, main.baritmTemplateEditor,
+                main.barbtnitmReminders, main.barbtnitmRemindersSmall, main.barbtnitmOptions, main.barbtnmnuOptions,
+                main.barbtnitmPermissions, main.barBtnItmAuditLog, main.barbtnitmGettingStarted, main.barbtnitmSetupWizard,
+                main.barbtnitmAbout, main.barbtnitmTestForm, main.barbtnitemClientImport, main.barbtnitemDraftInvoices,
+                main.barbtnitmApptNotInvoiced, main.barbtnitmApptSummary, main.barbtnitmClientBirthdays, main.barbtnitmClientExport,
+                main.barbtnitmClientStats, main.barbtnitmItemSalesReport, main.barbtnitmOutstandingBalance,
+                main.barbtnitmOutstandingInvoices, main.barbtnitmPaymentDetails, main.barbtnitmReferralReport,
+                main.barbtnitmTransactionSummary, main.barbtnItmClientAnalysis, main.barbtnitmFullClientExport}
+            Dim only = Environment.GetEnvironmentVariable("WALK_SKIP")
+            If only IsNot Nothing Then items = items.Where(Function(i) Not only.Split(","c).Contains(i.Name)).ToArray()
+            Dim failed = items.Select(Function(i) Opens(i.Name, Sub() i.PerformClick())).Where(Function(f) f IsNot Nothing).ToList()
+            Assert.True(failed.Count = 0, String.Join(vbLf, failed))
+        Finally
+            Close(main)
+        End Try
+    End Sub
+
+End Class
