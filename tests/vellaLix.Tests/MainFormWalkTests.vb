@@ -75,7 +75,7 @@ Public Class MainFormWalkTests
 
     Private Shared Function Where(ex As Exception) As String
         Try
-            Return vbLf & ex.StackTrace
+            Return vbLf & ex.GetBaseException().StackTrace
         Catch
             Return ""
         End Try

@@ -165,7 +165,7 @@ namespace DevExpress.XtraBars
 
     public partial class BarListItem : BarLinkContainerItem
     {
-        public StringCollection Strings { get; } = new StringCollection();
+        public BarListItemStrings Strings { get; } = new BarListItemStrings();
         public int ItemIndex { get; set; } = -1;
         public bool ShowChecks { get; set; }
         public event ListItemClickEventHandler ListItemClick;

@@ -41,13 +41,13 @@ namespace DevExpress.XtraScheduler
         public DateTime DateTime
         {
             get { return SelectionStart; }
-            set { SetDate(value); }
+            set { SetDate(value < MinDate ? MinDate : value); }
         }
         [Bindable(true)]
         public object EditValue
         {
             get { return SelectionStart; }
-            set { if (value is DateTime) SetDate((DateTime)value); }
+            set { if (value is DateTime) DateTime = (DateTime)value; }
         }
         public event EventHandler EditValueChanged;
 
