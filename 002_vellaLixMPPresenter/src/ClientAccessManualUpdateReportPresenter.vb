@@ -14,7 +14,8 @@ Public Class ClientAccessManualUpdateReportPresenter
     Public Sub New(ByVal view As IClientAccessReport)
         _view = view
         _view.ClientList = PermissionsManager.ClientList(True, True, False, True, False)
-        GetUserManualUpdateClientAccess()
+        _uow = New UnitOfWork(XpoDefault.DataLayer)
+        _view.UsersList = SortedList(Of Users)(_uow, "UserLastName")
     End Sub
 
     ''' <summary>

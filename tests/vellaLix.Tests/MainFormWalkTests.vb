@@ -31,6 +31,7 @@ Public Class MainFormWalkTests
             .RunStartupWizard = False
             .ShowAppointmentBookOnStartup = False
             .ShowClientDetailsOnStartup = False
+            .TyroMerchantID = "1234567"
         End With
         Dim splash As New SplashScreen
         splash.Show()
@@ -66,7 +67,7 @@ Public Class MainFormWalkTests
                                          Next
                                      End Sub, DialogResult.Cancel))
         RemoveHandler Application.ThreadException, record
-        If thrown.Any() Then Return what & " threw " & thrown(0).GetType().Name & ": " & thrown(0).Message & Where(thrown(0))
+        If thrown.Any() Then Return what & " threw " & thrown(0).GetBaseException().GetType().Name & ": " & thrown(0).GetBaseException().Message & Where(thrown(0))
         Dim boxes = said.Where(Function(s) s.Contains(": ")).ToList()
         If boxes.Any() Then Return what & " said " & String.Join(" | ", boxes)
         If opened.Count = 0 AndAlso said.Count = 0 Then Return what & " opened nothing"
@@ -79,6 +80,28 @@ Public Class MainFormWalkTests
         Catch
             Return ""
         End Try
+    End Function
+
+    ' Presses the mouse on a node of one of MainForm's trees, as a user's click does.
+    Private Shared Sub MouseDownOn(tree As TreeView, node As TreeNode)
+        node.EnsureVisible()
+        Dim at = node.Bounds
+        GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tree,
+            {New MouseEventArgs(MouseButtons.Left, 1, at.X + 2, at.Y + at.Height \ 2, 0)})
+    End Sub
+
+    Private Shared Function AllNodes(nodes As TreeNodeCollection) As List(Of TreeNode)
+        Return nodes.Cast(Of TreeNode)().SelectMany(Function(n) {n}.Concat(AllNodes(n.Nodes))).ToList()
+    End Function
+
+    ' Opens every node of a tree whose column value names a screen.
+    Private Shared Function WalkTree(main As MainForm, group As DevExpress.XtraNavBar.NavBarGroup, tree As TreeView,
+                                     column As DevExpress.XtraTreeList.Columns.TreeListColumn) As List(Of String)
+        main.NavBarControlMain.ActiveGroup = group
+        Application.DoEvents()
+        Dim nodes = AllNodes(tree.Nodes).Where(Function(n) DirectCast(n.Tag, DevExpress.XtraTreeList.Nodes.TreeListNode).GetValue(column) IsNot Nothing).ToList()
+        Assert.NotEmpty(nodes)
+        Return nodes.Select(Function(n) Opens(n.Text, Sub() MouseDownOn(tree, n))).Where(Function(f) f IsNot Nothing).ToList()
     End Function
 
     Private Shared Sub Close(main As MainForm)
@@ -107,6 +130,55 @@ Public Class MainFormWalkTests
             Dim failed = items.Select(Function(i) Opens(i.Name, Sub() i.PerformClick())).Where(Function(f) f IsNot Nothing).ToList()
             Assert.True(failed.Count = 0, String.Join(vbLf, failed))
         Finally
+            Close(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReportsTreeOpensEveryReport()
+        Dim main = OpenMainForm("vellaLixTestWalkReports")
+        Try
+            Dim failed = WalkTree(main, main.navgrpReports, main.treelistReports, main.treelistcolReportInfo)
+            Assert.True(failed.Count = 0, String.Join(vbLf, failed))
+        Finally
+            Close(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MaintenanceTreeOpensEveryList()
+        Dim main = OpenMainForm("vellaLixTestWalkMaintenance")
+        Try
+            Dim failed = WalkTree(main, main.navgrpDataMaintenance, main.treelistDataMaintenance, main.treelistcolMaintenanceItem)
+            Assert.True(failed.Count = 0, String.Join(vbLf, failed))
+        Finally
+            Close(main)
+        End Try
+    End Sub
+
+    ' The options dialog from the ribbon, each of its pages shown in turn while it is up.
+    <Fact>
+    Public Sub OptionsOpensWithEveryPage()
+        Dim main = OpenMainForm("vellaLixTestWalkOptions")
+        Dim pages As New List(Of String)
+        Dim walk As EventHandler =
+            Sub()
+                Dim options = Application.OpenForms.OfType(Of OptionsView)().FirstOrDefault()
+                If options Is Nothing OrElse pages.Any() Then Return
+                For Each page In options.tbcOptions.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage)().Where(Function(p) p.PageVisible)
+                    options.tbcOptions.SelectedTabPage = page
+                    Application.DoEvents()
+                    pages.Add(page.Name & "=" & page.Controls.Count)
+                Next
+            End Sub
+        AddHandler Application.Idle, walk
+        Try
+            Dim failed = Opens("barbtnitmOptions", Sub() main.barbtnitmOptions.PerformClick())
+            Assert.True(failed Is Nothing, failed)
+            Assert.True(pages.Count > 10, String.Join(", ", pages))
+            Assert.DoesNotContain(pages, Function(p) p.EndsWith("=0") AndAlso Not p.StartsWith("tbpLive") AndAlso Not p.StartsWith("tbpOfflineOnline"))
+        Finally
+            RemoveHandler Application.Idle, walk
             Close(main)
         End Try
     End Sub

@@ -395,7 +395,7 @@ namespace DevExpress.XtraLayout
         public DefaultBoolean ShowTabPageCloseButton { get; set; }
         public bool MultiLine { get; set; }
         public DefaultBoolean HeaderAutoFill { get; set; }
-        public DevExpress.Utils.Animation.Transition Transition { get; set; }
+        public DevExpress.Utils.Animation.Transition Transition { get; set; } = new DevExpress.Utils.Animation.Transition();
         public event DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventHandler CustomHeaderButtonClick;
         public void PerformCustomHeaderButtonClick(DevExpress.XtraTab.Buttons.CustomHeaderButton button) { CustomHeaderButtonClick?.Invoke(this, new DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(button, SelectedTabPage)); }
         public int SelectedTabPageIndex
