@@ -148,6 +148,9 @@ namespace DevExpress.XtraTreeList
                 {
                     var node = new TreeListNode(this, NextId());
                     foreach (PropertyDescriptor p in props) node.SetFieldValue(p.Name, p.GetValue(item));
+                    // A column may name a property the list does not offer for binding (e.g. an XPO object's "This").
+                    foreach (TreeListColumn c in Columns)
+                        if (!string.IsNullOrEmpty(c.FieldName) && props.Find(c.FieldName, true) == null && TypeDescriptor.GetProperties(item).Find(c.FieldName, true) is PropertyDescriptor pd) node.SetFieldValue(c.FieldName, pd.GetValue(item));
                     var k = key?.GetValue(item);
                     if (k != null && !(k is DBNull)) byKey[k] = node;
                     pending.Add(Tuple.Create(node, parent?.GetValue(item)));
