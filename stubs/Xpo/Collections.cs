@@ -106,6 +106,8 @@ namespace DevExpress.Xpo
         {
             var pd = base.Find(name, ignoreCase);
             if (pd == null && name != null && name.Contains(".") && type != null) pd = PathPropertyDescriptor.ForPath(type, name);
+            // "Reference!" binds to the referenced object itself.
+            if (pd == null && name != null && name.Length > 1 && name.EndsWith("!")) pd = Find(name.Substring(0, name.Length - 1), ignoreCase);
             return pd;
         }
     }

@@ -8,7 +8,7 @@ using DevExpress.Xpo.Metadata;
 
 namespace DevExpress.Xpo
 {
-    [NonPersistent]
+    [NonPersistent, TypeDescriptionProvider(typeof(ReferenceTypeDescriptionProvider))]
     public abstract class PersistentBase : INotifyPropertyChanged
     {
         readonly Dictionary<string, object> values = new Dictionary<string, object>();

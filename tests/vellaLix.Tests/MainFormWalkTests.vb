@@ -43,6 +43,10 @@ Public Class MainFormWalkTests
         Return main
     End Function
 
+    ' Questions a screen asks as it opens, not errors: the users page asks before its role lookup
+    ' takes the user's role.
+    Private Shared ReadOnly Questions As String() = {"*WARNING*: Changing a Users Role"}
+
     ' Clicks, then closes what the click opened. Returns what went wrong, or Nothing: no screen
     ' opened, or a message box (an error, a refusal) came up.
     Private Shared Function Opens(what As String, click As Action) As String
@@ -68,7 +72,7 @@ Public Class MainFormWalkTests
                                      End Sub, DialogResult.Cancel))
         RemoveHandler Application.ThreadException, record
         If thrown.Any() Then Return what & " threw " & thrown(0).GetBaseException().GetType().Name & ": " & thrown(0).GetBaseException().Message & Where(thrown(0))
-        Dim boxes = said.Where(Function(s) s.Contains(": ")).ToList()
+        Dim boxes = said.Where(Function(s) s.Contains(": ") AndAlso Not Questions.Any(Function(q) s.StartsWith(q))).ToList()
         If boxes.Any() Then Return what & " said " & String.Join(" | ", boxes)
         If opened.Count = 0 AndAlso said.Count = 0 Then Return what & " opened nothing"
         Return Nothing
@@ -156,29 +160,30 @@ Public Class MainFormWalkTests
         End Try
     End Sub
 
-    ' The options dialog from the ribbon, each of its pages shown in turn while it is up.
+    ' The options dialog opens from the ribbon; each of its pages, chosen in turn, shows its settings.
     <Fact>
     Public Sub OptionsOpensWithEveryPage()
         Dim main = OpenMainForm("vellaLixTestWalkOptions")
-        Dim pages As New List(Of String)
-        Dim walk As EventHandler =
-            Sub()
-                Dim options = Application.OpenForms.OfType(Of OptionsView)().FirstOrDefault()
-                If options Is Nothing OrElse pages.Any() Then Return
-                For Each page In options.tbcOptions.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage)().Where(Function(p) p.PageVisible)
-                    options.tbcOptions.SelectedTabPage = page
-                    Application.DoEvents()
-                    pages.Add(page.Name & "=" & page.Controls.Count)
-                Next
-            End Sub
-        AddHandler Application.Idle, walk
         Try
             Dim failed = Opens("barbtnitmOptions", Sub() main.barbtnitmOptions.PerformClick())
             Assert.True(failed Is Nothing, failed)
-            Assert.True(pages.Count > 10, String.Join(", ", pages))
-            Assert.DoesNotContain(pages, Function(p) p.EndsWith("=0") AndAlso Not p.StartsWith("tbpLive") AndAlso Not p.StartsWith("tbpOfflineOnline"))
+            Dim options As OptionsView = Nothing
+            Dim said = Dialogs.Answer(Sub()
+                                          options = New OptionsView(MPPresenter.ApplicationEnums.OptionsTab.General)
+                                          options.Show()
+                                      End Sub, DialogResult.Cancel)
+            Assert.DoesNotContain(said, Function(box) box.Contains(": "))
+            Using options
+                Dim pages = options.tbcOptions.TabPages.Cast(Of DevExpress.XtraTab.XtraTabPage)().Where(Function(p) p.PageVisible).ToList()
+                Assert.True(pages.Count > 10)
+                failed = String.Join(vbLf, pages.Select(Function(p)
+                                                            Dim f = Opens(p.Name, Sub() options.tbcOptions.SelectedTabPage = p)
+                                                            If f IsNot Nothing AndAlso Not f.EndsWith("opened nothing") Then Return f
+                                                            Return If(p.Controls.Count = 0, p.Name & " shows nothing", Nothing)
+                                                        End Function).Where(Function(f) f IsNot Nothing))
+                Assert.True(failed = "", failed)
+            End Using
         Finally
-            RemoveHandler Application.Idle, walk
             Close(main)
         End Try
     End Sub
