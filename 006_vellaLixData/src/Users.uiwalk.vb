@@ -3,7 +3,7 @@ Imports DevExpress.Xpo
 Namespace vellaLix.Data
     ''' <summary>
     ''' The user's details that Options_Users binds and no other piece declares: iCal file, Google sync days,
-    ''' online bookings, ABN and banking details, reminder templates (TemplateID, none for the practice's),
+    ''' online bookings, reminder templates (TemplateID, none for the practice's),
     ''' date of birth, qualifications, secure-messaging accounts, and the password in clear (kept encrypted in UserPassword).
     ''' </summary>
     Partial Public Class Users
@@ -53,16 +53,6 @@ Namespace vellaLix.Data
                 SetPropertyValue("OnlineBookingEnabled", fOnlineBookingEnabled, value)
             End Set
         End Property
-        Private fUserABN As String
-        <Size(50)>
-        Public Property UserABN() As String
-            Get
-                Return fUserABN
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("UserABN", fUserABN, value)
-            End Set
-        End Property
         Private fUserArgusPassword As String
         <Size(255)>
         Public Property UserArgusPassword() As String
@@ -71,46 +61,6 @@ Namespace vellaLix.Data
             End Get
             Set(ByVal value As String)
                 SetPropertyValue("UserArgusPassword", fUserArgusPassword, value)
-            End Set
-        End Property
-        Private fUserBankAccountName As String
-        <Size(100)>
-        Public Property UserBankAccountName() As String
-            Get
-                Return fUserBankAccountName
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("UserBankAccountName", fUserBankAccountName, value)
-            End Set
-        End Property
-        Private fUserBankAccountNumber As String
-        <Size(50)>
-        Public Property UserBankAccountNumber() As String
-            Get
-                Return fUserBankAccountNumber
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("UserBankAccountNumber", fUserBankAccountNumber, value)
-            End Set
-        End Property
-        Private fUserBankBSB As String
-        <Size(20)>
-        Public Property UserBankBSB() As String
-            Get
-                Return fUserBankBSB
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("UserBankBSB", fUserBankBSB, value)
-            End Set
-        End Property
-        Private fUserBankBranch As String
-        <Size(100)>
-        Public Property UserBankBranch() As String
-            Get
-                Return fUserBankBranch
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("UserBankBranch", fUserBankBranch, value)
             End Set
         End Property
         Private fUserConfirmationSMSTemplate As Integer?
@@ -167,24 +117,6 @@ Namespace vellaLix.Data
             End Get
             Set(ByVal value As String)
                 SetPropertyValue("UserReferralNetAccountPassword", fUserReferralNetAccountPassword, value)
-            End Set
-        End Property
-        Private fUserUseBusinessABN As Boolean
-        Public Property UserUseBusinessABN() As Boolean
-            Get
-                Return fUserUseBusinessABN
-            End Get
-            Set(ByVal value As Boolean)
-                SetPropertyValue("UserUseBusinessABN", fUserUseBusinessABN, value)
-            End Set
-        End Property
-        Private fUserUseBusinessBankingDetails As Boolean
-        Public Property UserUseBusinessBankingDetails() As Boolean
-            Get
-                Return fUserUseBusinessBankingDetails
-            End Get
-            Set(ByVal value As Boolean)
-                SetPropertyValue("UserUseBusinessBankingDetails", fUserUseBusinessBankingDetails, value)
             End Set
         End Property
 

@@ -9,13 +9,14 @@ Imports vellaLix.UI
 ' (a window, or a dialog that is answered with Cancel) and shows no message box on the way.
 Public Class MainFormWalkTests
 
-    ' Logs in at a practice with its rooms and dictionary, as a role granted every permission the
-    ' screens ask for, and shows MainForm as the start does (splash up, the default instance).
+    ' Logs in at the practice of MainFormTests, as a role granted every permission the screens ask
+    ' for, who sees their own calendar, with a Tyro merchant, and shows MainForm as the start does.
     Private Shared Function OpenMainForm(dbName As String) As MainForm
-        ProgramStart.LogIn(dbName)
+        MainFormTests.LogInAtRooms(dbName)
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Dim rooms As New Locations(uow) With {.Location = "Rooms", .LocationTypeCode = "R"}
-            Dim role = uow.GetObjectByKey(Of Role)(Global.My.MyApplication.CurrentUser.RoleID)
+            Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
+            Dim own As New CalendarVisibility(uow) With {.User = pat, .Practitioner = pat, .ShowCalendar = True, .CalendarOrder = 1}
+            Dim role = uow.GetObjectByKey(Of Role)(pat.RoleID)
             For Each id In Enumerable.Range(1000, 32).Concat({2000, 2020, 3000, 3001, 3010, 3011, 3020, 3021, 4000, 4023}).Concat(Enumerable.Range(5000, 14))
                 If id <> 1001 Then
                     Dim granted As New RolePermissions(uow) With {.Role = role, .Permitted = True,
@@ -24,22 +25,14 @@ Public Class MainFormWalkTests
             Next
             uow.CommitChanges()
         End Using
-        Dim dict = IO.Path.Combine(Global.My.MyApplication.MPS.UserFiles, "Dict")
-        IO.Directory.CreateDirectory(dict)
-        IO.File.WriteAllLines(IO.Path.Combine(dict, "en_AU.dic"), {"1", "clinic"})
         With Global.My.MyApplication.MPS
             .RunStartupWizard = False
             .ShowAppointmentBookOnStartup = False
             .ShowClientDetailsOnStartup = False
             .TyroMerchantID = "1234567"
         End With
-        Dim splash As New SplashScreen
-        splash.Show()
-        Dim main = Global.My.MyProject.Forms.MainForm
-        Assert.Empty(Dialogs.Answer(Sub()
-                                        main.Show()
-                                        Application.DoEvents()
-                                    End Sub))
+        Dim main As MainForm = Nothing
+        Assert.Empty(MainFormTests.ShowMainForm(main))
         Return main
     End Function
 

@@ -354,6 +354,7 @@ namespace DevExpress.XtraScheduler
 
         protected override void OnPaint(PaintEventArgs pe)
         {
+            FetchOnFirstShow();
             base.OnPaint(pe);
             var g = pe.Graphics;
             Layout(g);
