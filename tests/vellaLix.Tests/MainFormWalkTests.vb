@@ -11,8 +11,9 @@ Public Class MainFormWalkTests
 
     ' Logs in at the practice of MainFormTests, as a role granted every permission the screens ask
     ' for, who sees their own calendar, with a Tyro merchant, and shows MainForm as the start does.
-    Private Shared Function OpenMainForm(dbName As String) As MainForm
+    Private Shared Function OpenMainForm(dbName As String, Optional settings As Action = Nothing) As MainForm
         MainFormTests.LogInAtRooms(dbName)
+        settings?.Invoke()
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
             Dim own As New CalendarVisibility(uow) With {.User = pat, .Practitioner = pat, .ShowCalendar = True, .CalendarOrder = 1}
@@ -122,8 +123,6 @@ Public Class MainFormWalkTests
                 main.barbtnitmClientStats, main.barbtnitmItemSalesReport, main.barbtnitmOutstandingBalance,
                 main.barbtnitmOutstandingInvoices, main.barbtnitmPaymentDetails, main.barbtnitmReferralReport,
                 main.barbtnitmTransactionSummary, main.barbtnItmClientAnalysis, main.barbtnitmFullClientExport}
-            Dim only = Environment.GetEnvironmentVariable("WALK_SKIP")
-            If only IsNot Nothing Then items = items.Where(Function(i) Not only.Split(","c).Contains(i.Name)).ToArray()
             Dim failed = items.Select(Function(i) Opens(i.Name, Sub() i.PerformClick())).Where(Function(f) f IsNot Nothing).ToList()
             Assert.True(failed.Count = 0, String.Join(vbLf, failed))
         Finally
@@ -180,5 +179,32 @@ Public Class MainFormWalkTests
             Close(main)
         End Try
     End Sub
+
+    ' The nav bar's group captions that open a screen, and a letter template of the letters tree.
+    <Fact>
+    Public Sub NavBarGroupsAndLetterTemplatesOpen()
+        Dim templates = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "vellaLixTestWalkTemplates")).FullName
+        IO.File.WriteAllText(IO.Path.Combine(templates, "Welcome.rtf"), "{\rtf1\ansi Welcome to the clinic.\par}")
+        Dim main = OpenMainForm("vellaLixTestWalkNavBar", Sub() Global.My.MyApplication.MPS.TemplateLocation = templates)
+        Try
+            Dim nav = main.NavBarControlMain
+            Dim failed = {"Appointments", "Clients", "Invoices", "Reminders", "Letters"}.Select(
+                Function(caption)
+                    Dim header = AllControls(nav).Single(Function(h) TypeOf h.Tag Is DevExpress.XtraNavBar.NavBarGroup AndAlso DirectCast(h.Tag, DevExpress.XtraNavBar.NavBarGroup).Caption = caption)
+                    Dim at = nav.PointToClient(header.PointToScreen(New Drawing.Point(header.Width \ 2, header.Height \ 2)))
+                    Return Opens(caption, Sub() GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(nav,
+                                     {New MouseEventArgs(MouseButtons.Left, 1, at.X, at.Y, 0)}))
+                End Function).ToList()
+            failed.Add(WalkTree(main, main.navgrpLetters, main.treelistLetters, main.treelistcolLetters).FirstOrDefault())
+            failed = failed.Where(Function(f) f IsNot Nothing).ToList()
+            Assert.True(failed.Count = 0, String.Join(vbLf, failed))
+        Finally
+            Close(main)
+        End Try
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
 
 End Class
