@@ -9,10 +9,10 @@ Imports vellaLix.UI
 ' (a window, or a dialog that is answered with Cancel) and shows no message box on the way.
 Public Class MainFormWalkTests
 
-    ' Logs in at the practice of MainFormTests, as a role granted every permission the screens ask
+    ' Logs in at the practice of ProgramStart, as a role granted every permission the screens ask
     ' for, who sees their own calendar, with a Tyro merchant, and shows MainForm as the start does.
     Private Shared Function OpenMainForm(dbName As String, Optional settings As Action = Nothing) As MainForm
-        MainFormTests.LogInAtRooms(dbName)
+        ProgramStart.LogInAtRooms(dbName)
         settings?.Invoke()
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
@@ -33,7 +33,7 @@ Public Class MainFormWalkTests
             .TyroMerchantID = "1234567"
         End With
         Dim main As MainForm = Nothing
-        Assert.Empty(MainFormTests.ShowMainForm(main))
+        Assert.Empty(ProgramStart.ShowMainForm(main))
         Return main
     End Function
 
