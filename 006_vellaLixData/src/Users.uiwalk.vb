@@ -2,11 +2,21 @@ Imports DevExpress.Xpo
 
 Namespace vellaLix.Data
     ''' <summary>
-    ''' The members of a user that Options_Users binds (its designer's bindings) beyond those
-    ''' in Users.vb, and the sign-in password in clear, stored encrypted in UserPassword as
-    ''' LoginForm compares it.
+    ''' The user's details that Options_Users binds and no other piece declares: iCal file, Google sync days,
+    ''' online bookings, reminder templates (TemplateID, none for the practice's),
+    ''' date of birth, qualifications, secure-messaging accounts, and the password in clear (kept encrypted in UserPassword).
     ''' </summary>
     Partial Public Class Users
+        Private fiCalID As String
+        <Size(255)>
+        Public Property iCalID() As String
+            Get
+                Return fiCalID
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("iCalID", fiCalID, value)
+            End Set
+        End Property
         Private fGSyncDaysFwd As Integer
         Public Property GSyncDaysFwd() As Integer
             Get
@@ -43,26 +53,6 @@ Namespace vellaLix.Data
                 SetPropertyValue("OnlineBookingEnabled", fOnlineBookingEnabled, value)
             End Set
         End Property
-        Private fPractitionerQualifications1 As String
-        <Size(255)>
-        Public Property PractitionerQualifications1() As String
-            Get
-                Return fPractitionerQualifications1
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("PractitionerQualifications1", fPractitionerQualifications1, value)
-            End Set
-        End Property
-        Private fPractitionerQualifications2 As String
-        <Size(255)>
-        Public Property PractitionerQualifications2() As String
-            Get
-                Return fPractitionerQualifications2
-            End Get
-            Set(ByVal value As String)
-                SetPropertyValue("PractitionerQualifications2", fPractitionerQualifications2, value)
-            End Set
-        End Property
         Private fUserArgusPassword As String
         <Size(255)>
         Public Property UserArgusPassword() As String
@@ -73,31 +63,40 @@ Namespace vellaLix.Data
                 SetPropertyValue("UserArgusPassword", fUserArgusPassword, value)
             End Set
         End Property
-        Private fUserConfirmationSMSTemplate As Integer
-        Public Property UserConfirmationSMSTemplate() As Integer
+        Private fUserConfirmationSMSTemplate As Integer?
+        Public Property UserConfirmationSMSTemplate() As Integer?
             Get
                 Return fUserConfirmationSMSTemplate
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As Integer?)
                 SetPropertyValue("UserConfirmationSMSTemplate", fUserConfirmationSMSTemplate, value)
             End Set
         End Property
-        Private fUserDateOfBirth As DateTime
-        Public Property UserDateOfBirth() As DateTime
-            Get
-                Return fUserDateOfBirth
-            End Get
-            Set(ByVal value As DateTime)
-                SetPropertyValue("UserDateOfBirth", fUserDateOfBirth, value)
-            End Set
-        End Property
-        Private fUserEmailTemplate As Integer
-        Public Property UserEmailTemplate() As Integer
+        Private fUserEmailTemplate As Integer?
+        Public Property UserEmailTemplate() As Integer?
             Get
                 Return fUserEmailTemplate
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As Integer?)
                 SetPropertyValue("UserEmailTemplate", fUserEmailTemplate, value)
+            End Set
+        End Property
+        Private fUserSMSTemplate As Integer?
+        Public Property UserSMSTemplate() As Integer?
+            Get
+                Return fUserSMSTemplate
+            End Get
+            Set(ByVal value As Integer?)
+                SetPropertyValue("UserSMSTemplate", fUserSMSTemplate, value)
+            End Set
+        End Property
+        Private fUserDateOfBirth As Date?
+        Public Property UserDateOfBirth() As Date?
+            Get
+                Return fUserDateOfBirth
+            End Get
+            Set(ByVal value As Date?)
+                SetPropertyValue("UserDateOfBirth", fUserDateOfBirth, value)
             End Set
         End Property
         Private fUserReferralNetAccount As String
@@ -120,25 +119,28 @@ Namespace vellaLix.Data
                 SetPropertyValue("UserReferralNetAccountPassword", fUserReferralNetAccountPassword, value)
             End Set
         End Property
-        Private fUserSMSTemplate As Integer
-        Public Property UserSMSTemplate() As Integer
-            Get
-                Return fUserSMSTemplate
-            End Get
-            Set(ByVal value As Integer)
-                SetPropertyValue("UserSMSTemplate", fUserSMSTemplate, value)
-            End Set
-        End Property
-        Private fiCalID As String
+
+        Private fPractitionerQualifications1 As String
         <Size(255)>
-        Public Property iCalID() As String
+        Public Property PractitionerQualifications1() As String
             Get
-                Return fiCalID
+                Return fPractitionerQualifications1
             End Get
             Set(ByVal value As String)
-                SetPropertyValue("iCalID", fiCalID, value)
+                SetPropertyValue("PractitionerQualifications1", fPractitionerQualifications1, value)
             End Set
         End Property
+        Private fPractitionerQualifications2 As String
+        <Size(255)>
+        Public Property PractitionerQualifications2() As String
+            Get
+                Return fPractitionerQualifications2
+            End Get
+            Set(ByVal value As String)
+                SetPropertyValue("PractitionerQualifications2", fPractitionerQualifications2, value)
+            End Set
+        End Property
+
         <NonPersistent()>
         Public Property UnEncryptedPW() As String
             Get
