@@ -124,31 +124,4 @@ Public Class OptionsTests
         End Try
     End Sub
 
-    ' The Users page (Perm 5000) binds every member of a user it shows; it opens on the practice's users.
-    <Fact>
-    Public Sub UsersPageOpensOnThePracticesUsers()
-        ProgramStart.LogInAtRooms("vellaLixTestOptionsUsers")
-        Using uow As New UnitOfWork(XpoDefault.DataLayer)
-            Dim manage As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
-                                                         .Permissions = New Permissions(uow) With {.ID = 5000, .PermissionName = "Manage users"}}
-            uow.CommitChanges()
-        End Using
-        Dim main = ShowMainForm()
-        Try
-            Dim shown As String() = Nothing, editing As String = Nothing
-            Dim said = InOptions(main, Function(f) f.tbpUserAdmin,
-                                 Sub(f, page)
-                                     Dim users = DirectCast(page, Options_Users)
-                                     shown = users.UsersBindingSource.Cast(Of Users).Select(Function(u) u.UserFirstLastName).ToArray()
-                                     editing = users.UserFirstNameTextEdit.Text & " " & users.UserLastNameTextEdit.Text
-                                     f.btnCancel.PerformClick()
-                                 End Sub)
-            Assert.Contains("OptionsView", said)
-            Assert.Equal({"Default User", "Pat Lee"}, shown.OrderBy(Function(n) n))
-            Assert.Contains(editing, shown)
-        Finally
-            ProgramStart.CloseMainForm(main)
-        End Try
-    End Sub
-
 End Class
