@@ -69,7 +69,6 @@ Public Class Options_PracticeInformation
             CalteBex.Config.setDBOptionValue("Bank_Account_Number", teBankAccountNumber.Text)
             CalteBex.Config.setDBOptionValue("Bank_Account_Name", teBankAccountName.Text)
             CalteBex.Config.setDBOptionValue("GSTRate", txtGSTRate.Text)
-            .PracticeName = PracticeNameTextEdit.Text
             CalteBex.Config.setDBOptionValue("PracticeName", PracticeNameTextEdit.Text)
             CalteBex.Config.setDBOptionValue("NDISRegistrationNumber", txtNDISRegistrationNumber.Text)
         End With

@@ -646,7 +646,7 @@ Partial Public Class MPSettings
         SetRegistryValue("PlayNotificationSound", ToStored(_PlayNotificationSound))
         Config.setDBOptionValue("PracticeHPIO", ToStored(_PracticeHPIO))
         SetRegistryValue("PracticeLogoFile", ToStored(_PracticeLogoFile))
-        Config.setDBOptionValue("PracticeName", ToStored(_PracticeName))
+        ' PracticeName is written by the Practice Information page itself (options_ PracticeName).
         Config.setDBOptionValue("PracticeType", ToStored(_PracticeType))
         SetRegistryValue("PreferredDocType", ToStored(_PreferredDocType))
         SetRegistryValue("PreferredExcelSaveType", ToStored(_PreferredExcelSaveType))
