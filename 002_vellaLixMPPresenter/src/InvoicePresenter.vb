@@ -23,7 +23,7 @@ Public Class InvoicePresenter
 
     Public Sub New(ByVal view As IInvoice)
         _view = view
-        _uOW = New UnitOfWork(XpoDefault.DataLayer)
+        _uOW = New UOWBPA(XpoDefault.DataLayer)
         Init()
     End Sub
 
@@ -439,6 +439,8 @@ Public Class InvoicePresenter
             If dialogRecord.HealthFund IsNot Nothing Then pay.HealthFund = _uOW.GetObjectByKey(Of HealthFund)(dialogRecord.HealthFund.HealthFundGUID)
             pay.GLTyroTransactionID = dialogRecord.GLTyroTransactionID
             pay.ChequeNumber = dialogRecord.ChequeNumber
+            ' The dialog's record, new and not saved yet, is not kept beside the payment.
+            If dialogRecord.Session.IsNewObject(dialogRecord) Then dialogRecord.Delete()
         End If
         If payDetails.ProcessedBy <> 0 Then pay.GLEntryCreatedBy = payDetails.ProcessedBy
         payDetails.GLRecord = pay

@@ -9,7 +9,7 @@ Imports vellaLix.UI
 Public Class InvoiceViewTests
 
     ' Runs action; each dialog of type T that it opens is handled by the user's steps in act.
-    Private Shared Sub Driving(Of T As Form)(act As Action(Of T), action As Action)
+    Friend Shared Sub Driving(Of T As Form)(act As Action(Of T), action As Action)
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
                                    For Each f In Application.OpenForms.OfType(Of T)().Where(Function(w) w.Modal AndAlso w.Visible).ToList()
@@ -67,7 +67,7 @@ Public Class InvoiceViewTests
     End Sub
 
     ' The Invoices window from the main window's ribbon, with the client picked.
-    Private Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
+    Friend Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
         ShowMainForm().barbtnitmInvoices.PerformClick()
         Dim form = DirectCast(Application.OpenForms("InvoiceMasterForm"), InvoiceMasterForm)
         form.baritmClient1.EditValue = clientGUID

@@ -1,0 +1,60 @@
+Imports System.Windows.Forms
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.MPPresenter
+Imports vellaLix.UI
+
+' Payments taken from an invoice in the Invoices window (InvoiceView's Add Payment →
+' PaymentProcessing), as a user takes them.
+Public Class PaymentJobsTests
+
+    ' The practice of InvoiceViewTests.LogInAtPractice with a payment type (Maintenance > Payment
+    ' Types) and a new invoice for the consultation in the Invoices window.
+    Private Shared Function InvoiceToPay(dbName As String, typeGUID As Guid, typeName As String) As InvoiceView
+        Dim clientGUID = InvoiceViewTests.LogInAtPractice(dbName)
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim pt As New PaymentTypes(uow) With {.PaymentTypeGUID = typeGUID, .PaymentType = typeName, .Enabled = True}
+            uow.CommitChanges()
+        End Using
+        Dim form = InvoiceViewTests.OpenInvoices(clientGUID)
+        InvoiceViewTests.Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub() form.barbtnitmNewInvoice.PerformClick())
+        Return form.InvMasterView.ctlInvoice
+    End Function
+
+    ' Add Payment, the payment type picked and OK clicked in PaymentProcessing; returns what it said.
+    Private Shared Function Pay(view As InvoiceView, typeGUID As Guid) As List(Of String)
+        Return Dialogs.Answer(Sub() view.btnNewPayment.PerformClick(), DialogResult.OK,
+                              Sub(d)
+                                  Dim p = DirectCast(d, PaymentProcessing)
+                                  p.ddPaymentType1.EditValue = typeGUID
+                                  p.btnOK.PerformClick()
+                              End Sub)
+    End Function
+
+    ' The invoice and the client's other ledger rows, as stored.
+    Private Shared Function Stored(view As InvoiceView, ByRef payments As GeneralLedger()) As GeneralLedger
+        Dim uow As New UnitOfWork(XpoDefault.DataLayer)
+        Dim invoice = uow.GetObjectByKey(Of GeneralLedger)(view.Invoice.GLGUID)
+        payments = New XPCollection(Of GeneralLedger)(uow, DevExpress.Data.Filtering.CriteriaOperator.Parse("GLGUID <> ? And Client.ClientGUID = ?", invoice.GLGUID, invoice.Client.ClientGUID)).ToArray()
+        Return invoice
+    End Function
+
+    <Fact>
+    Public Sub CashPaymentOfTheBalancePaysTheInvoice()
+        Dim cash = Guid.NewGuid()
+        Try
+            Dim view = InvoiceToPay("vellaLixTestPayCash", cash, "Cash")
+            Assert.Equal({"PaymentProcessing"}, Pay(view, cash))
+            Dim payments As GeneralLedger() = Nothing
+            Dim invoice = Stored(view, payments)
+            Assert.Equal(CInt(TransactionType.Payment), payments.Single().GLTransactionTypeID)
+            Assert.Equal(120D, payments.Single().GLAmount)
+            Assert.Equal(cash, payments.Single().GLPaymentTypeGUID)
+            Assert.Equal(0D, invoice.InvoiceBalanceOwing)
+            Assert.Equal(CInt(ApplicationEnums.InvoiceStatus.Paid), invoice.InvoiceStatus)
+        Finally
+            InvoiceViewTests.CloseMainForm()
+        End Try
+    End Sub
+
+End Class
