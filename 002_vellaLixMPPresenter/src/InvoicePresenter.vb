@@ -430,17 +430,17 @@ Public Class InvoicePresenter
     ''' </summary>
     Public Function GeneratePayment(ByVal clientEntryTypeID As ApplicationEnums.ClientType, ByVal payDetails As PaymentDetails) As Integer
         If payDetails Is Nothing OrElse _view.Invoice Is Nothing Then Return -1
-        Dim pay As GeneralLedger = PayInvoice(_view.Invoice, payDetails.Amount, payDetails.Method, payDetails.LocationID, payDetails.PractitionerID, CInt(clientEntryTypeID))
-        If pay Is Nothing Then Return -1
         ' The dialog's own record carries the health fund, the Tyro transaction and the cheque
-        ' number; the payment made here takes them over and stands in its place.
+        ' number. New in this unit of work (its GLGUID already in the EFTPOS row of a Tyro
+        ' purchase), it becomes the payment; otherwise the payment made here takes them over.
         Dim dialogRecord As GeneralLedger = payDetails.GLRecord
-        If dialogRecord IsNot Nothing Then
+        Dim record As GeneralLedger = If(dialogRecord IsNot Nothing AndAlso dialogRecord.Session Is _uOW AndAlso _uOW.IsNewObject(dialogRecord), dialogRecord, Nothing)
+        Dim pay As GeneralLedger = PayInvoice(_view.Invoice, payDetails.Amount, payDetails.Method, payDetails.LocationID, payDetails.PractitionerID, CInt(clientEntryTypeID), record)
+        If pay Is Nothing Then Return -1
+        If dialogRecord IsNot Nothing AndAlso record Is Nothing Then
             If dialogRecord.HealthFund IsNot Nothing Then pay.HealthFund = _uOW.GetObjectByKey(Of HealthFund)(dialogRecord.HealthFund.HealthFundGUID)
             pay.GLTyroTransactionID = dialogRecord.GLTyroTransactionID
             pay.ChequeNumber = dialogRecord.ChequeNumber
-            ' The dialog's record, new and not saved yet, is not kept beside the payment.
-            If dialogRecord.Session.IsNewObject(dialogRecord) Then dialogRecord.Delete()
         End If
         If payDetails.ProcessedBy <> 0 Then pay.GLEntryCreatedBy = payDetails.ProcessedBy
         payDetails.GLRecord = pay
@@ -464,12 +464,12 @@ Public Class InvoicePresenter
     ''' <summary>
     ''' A payment row for the amount, allocated to the invoice up to its balance. An amount above the
     ''' balance is not allocated to the invoice: the rest stays on the payment as the client's
-    ''' credit.
+    ''' credit. The row is record when one is given (new, in this unit of work).
     ''' </summary>
-    Private Function PayInvoice(ByVal inv As GeneralLedger, ByVal amount As Decimal, ByVal method As Guid, ByVal locationID As Integer, ByVal practitionerID As Integer, ByVal entryType As Integer) As GeneralLedger
+    Private Function PayInvoice(ByVal inv As GeneralLedger, ByVal amount As Decimal, ByVal method As Guid, ByVal locationID As Integer, ByVal practitionerID As Integer, ByVal entryType As Integer, Optional ByVal record As GeneralLedger = Nothing) As GeneralLedger
         If amount <= 0 Then Return Nothing
-        Dim pay As New GeneralLedger(_uOW)
-        pay.GLGUID = Guid.NewGuid
+        Dim pay As GeneralLedger = If(record, New GeneralLedger(_uOW))
+        If record Is Nothing Then pay.GLGUID = Guid.NewGuid
         pay.GLTransactionTypeID = CInt(TransactionType.Payment)
         pay.GLID = NextTransactionID(_uOW, TransactionType.Payment, locationID)
         pay.GLLocationID = locationID

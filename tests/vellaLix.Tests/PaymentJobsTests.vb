@@ -57,4 +57,31 @@ Public Class PaymentJobsTests
         End Try
     End Sub
 
+    ' EFTPOS on (Options > Tyro), the Tyro software installed beside the program, the practice's
+    ' merchant and terminal IDs: the terminal stand-in approves the purchase.
+    <Fact>
+    Public Sub EftposPurchaseApprovedByTheTerminalPaysTheInvoice()
+        Dim eftpos As New Guid("11111111-1111-1111-1111-111111111111")
+        Try
+            Dim view = InvoiceToPay("vellaLixTestPayEftpos", eftpos, "EFTPOS")
+            CalteBex.Config.setDBOptionValue("ENABLE_TYRO_EFTPOS", "True")
+            Microsoft.Win32.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\Tyro\Tyro Eftpos", "InstallDir", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Tyro"))
+            Global.My.MyApplication.MPS.TyroMerchantID = "M100"
+            Global.My.MyApplication.MPS.TyroTerminalID = "T7"
+            Dim said = Pay(view, eftpos)
+            Assert.Equal({"PaymentProcessing", "Tyro EFT Transaction Details", "Tyro EFT Transaction"}, said.Select(Function(m) m.Split(":"c)(0)))
+            Dim payments As GeneralLedger() = Nothing
+            Dim invoice = Stored(view, payments)
+            Assert.Equal(120D, payments.Single().GLAmount)
+            Assert.Equal(0D, invoice.InvoiceBalanceOwing)
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Dim eft = New XPCollection(Of EFTPOSData)(uow).Single()
+                Assert.Equal({"APPROVED", "M100", "T7"}, {eft.Result, eft.MerchantID, eft.TerminalID})
+                Assert.Equal(payments.Single().GLGUID, eft.GLGUID)
+            End Using
+        Finally
+            InvoiceViewTests.CloseMainForm()
+        End Try
+    End Sub
+
 End Class
