@@ -8,7 +8,6 @@ Namespace vellaLix.Data
     Partial Public Class DVAAlliedHealthItems
         Inherits MPBaseObject
         Private fDVAAlliedHealthItemsGUID As Guid
-        <Key(False)>
         Public Property DVAAlliedHealthItemsGUID() As Guid
             Get
                 Return fDVAAlliedHealthItemsGUID
@@ -18,7 +17,8 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fItemNum As String
-        <Size(20)>
+        ' The key: callers look an item up by its item code (GetObjectByKey).
+        <Key(False), Size(20)>
         Public Property ItemNum() As String
             Get
                 Return fItemNum
@@ -83,7 +83,7 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
-            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
+            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored GUID.
             DVAAlliedHealthItemsGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass

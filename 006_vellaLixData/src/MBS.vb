@@ -8,7 +8,6 @@ Namespace vellaLix.Data
     Partial Public Class MBS
         Inherits MPBaseObject
         Private fMBSGUID As Guid
-        <Key(False)>
         Public Property MBSGUID() As Guid
             Get
                 Return fMBSGUID
@@ -18,7 +17,8 @@ Namespace vellaLix.Data
             End Set
         End Property
         Private fItemNum As String
-        <Size(20)>
+        ' The key: callers look an item up by its item code (GetObjectByKey).
+        <Key(False), Size(20)>
         Public Property ItemNum() As String
             Get
                 Return fItemNum
@@ -388,7 +388,7 @@ Namespace vellaLix.Data
         End Sub
         Public Overrides Sub AfterConstruction()
             MyBase.AfterConstruction()
-            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored key.
+            ' AfterConstruction runs only for new objects, so a loaded row keeps its stored GUID.
             MBSGUID = Guid.NewGuid()
         End Sub
         Private Shared _Fields As FieldsClass

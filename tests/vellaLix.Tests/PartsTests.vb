@@ -132,7 +132,7 @@ Public Class PartsTests
         Return t
     End Function
 
-    Private Shared Function StartClaimingService() As ClaimingService.ClaimingServer
+    Friend Shared Function StartClaimingService() As ClaimingService.ClaimingServer
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
         Dim port = CType(probe.LocalEndpoint, Net.IPEndPoint).Port

@@ -10,22 +10,30 @@ Public Class PaymentJobsTests
 
     ' The practice of InvoiceViewTests.LogInAtPractice with a payment type (Maintenance > Payment
     ' Types) and a new invoice for the consultation in the Invoices window.
-    Private Shared Function InvoiceToPay(dbName As String, typeGUID As Guid, typeName As String) As InvoiceView
+    ' With setUp, more of the practice is made first and the item is picked in the add-item dialog by pick.
+    Private Shared Function InvoiceToPay(dbName As String, typeGUID As Guid, typeName As String, Optional setUp As Action(Of UnitOfWork, Client) = Nothing,
+                                         Optional pick As Action(Of AddInvoiceItem) = Nothing) As InvoiceView
         Dim clientGUID = InvoiceViewTests.LogInAtPractice(dbName)
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim pt As New PaymentTypes(uow) With {.PaymentTypeGUID = typeGUID, .PaymentType = typeName, .Enabled = True}
+            setUp?.Invoke(uow, uow.GetObjectByKey(Of Client)(clientGUID))
             uow.CommitChanges()
         End Using
         Dim form = InvoiceViewTests.OpenInvoices(clientGUID)
-        InvoiceViewTests.Driving(Of AddInvoiceItem)(Sub(d) d.btnAdd.PerformClick(), Sub() form.barbtnitmNewInvoice.PerformClick())
+        InvoiceViewTests.Driving(Of AddInvoiceItem)(If(pick, Sub(d) d.btnAdd.PerformClick()), Sub() form.barbtnitmNewInvoice.PerformClick())
         Return form.InvMasterView.ctlInvoice
     End Function
 
-    ' Add Payment, the payment type picked and OK clicked in PaymentProcessing; returns what it said.
+    ' Add Payment, the payment type picked and OK clicked in PaymentProcessing; a claim's details are
+    ' confirmed and its voucher not printed. Returns what was said.
     Private Shared Function Pay(view As InvoiceView, typeGUID As Guid) As List(Of String)
         Return Dialogs.Answer(Sub() view.btnNewPayment.PerformClick(), DialogResult.OK,
                               Sub(d)
-                                  Dim p = DirectCast(d, PaymentProcessing)
+                                  Dim p = TryCast(d, PaymentProcessing)
+                                  If p Is Nothing Then
+                                      d.DialogResult = If(TypeOf d Is PelvaRio.ClaimDetails, DialogResult.OK, DialogResult.Cancel)
+                                      Return
+                                  End If
                                   p.ddPaymentType1.EditValue = typeGUID
                                   p.btnOK.PerformClick()
                               End Sub)
@@ -78,6 +86,47 @@ Public Class PaymentJobsTests
                 Dim eft = New XPCollection(Of EFTPOSData)(uow).Single()
                 Assert.Equal({"APPROVED", "M100", "T7"}, {eft.Result, eft.MerchantID, eft.TerminalID})
                 Assert.Equal(payments.Single().GLGUID, eft.GLGUID)
+            End Using
+        Finally
+            InvoiceViewTests.CloseMainForm()
+        End Try
+    End Sub
+
+    ' A client with a Medicare card and a referred appointment today; the practitioner's provider
+    ' number at the Rooms; the MBS item, invoiced for that appointment, bulk-billed through the
+    ' claiming service stand-in.
+    <Fact>
+    Public Sub BulkBillClaimIsLodgedAndPaysTheInvoice()
+        Dim bulkBill As New Guid("22222222-2222-2222-2222-222222222223")
+        Dim appt As Guid
+        Try
+            Using server = PartsTests.StartClaimingService()
+                Dim view = InvoiceToPay("vellaLixTestPayBulkBill", bulkBill, "Bulk Bill",
+                    Sub(uow, c)
+                        c.DateOfBirth = New Date(1970, 5, 1) : c.MedicareNo = "2950 12345 1" : c.MedicareReferenceNumber = 1
+                        Dim group As New MedicareAuthGroup(uow) With {.AuthGroupId = 4321, .AuthGroupName = "Practice", .AuthGroupActive = True}
+                        Dim pd As New ProviderDetails(uow) With {.User = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID), .ProviderNumber = "2447791K",
+                            .Location = uow.FindObject(Of Locations)(Nothing), .MedicareAuthGroup = group, .Active = True}
+                        Dim mbs As New MBS(uow) With {.ItemNum = "10960", .Description = "Physiotherapy health service", .Benefit85 = 55.35D}
+                        Dim item As New Items(uow) With {.ItemCode = "10960", .ItemDescription = "Physiotherapy", .ItemSellPrice = 55.35D, .IsConsultationType = True}
+                        Dim referral As New Referral(uow) With {.Client = c, .ReferralDate = Today.AddDays(-30), .Referrers = New Referrers(uow) With {.ReferrerProviderID = "2054321A"}}
+                        appt = New Appointments(uow) With {.Client = c, .PractitionerID = Global.My.MyApplication.CurrentUser.UserID, .AppointmentDate = Today,
+                            .AppointmentStartTime = Today.AddHours(9), .AppointmentEndTime = Today.AddHours(10), .AppointmentReferralGUID = referral, .AppointmentItemGUID = item}.AppointmentGUID
+                    End Sub,
+                    Sub(d)
+                        d.gvAccountItems.FocusedRowHandle = Enumerable.Range(0, d.gvAccountItems.RowCount).Single(Function(r) CStr(d.gvAccountItems.GetRowCellValue(r, "ItemCode")) = "10960")
+                        d.ddAppointments.EditValue = appt
+                        d.btnAdd.PerformClick()
+                    End Sub)
+                Dim said = Pay(view, bulkBill)
+                Assert.Equal("PaymentProcessing", said(0))
+                Assert.Contains(said, Function(m) m.StartsWith("Medicare Online Result Information (BulkBill): ") AndAlso m.Contains("ClaimID: 1000"))
+                Dim payments As GeneralLedger() = Nothing
+                Dim invoice = Stored(view, payments)
+                Assert.Equal(55.35D, payments.Single().GLAmount)
+                Assert.Equal(0D, invoice.InvoiceBalanceOwing)
+                Dim claim = New XPCollection(Of MedicareClaimHistory)(invoice.Session).Single()
+                Assert.Equal({"1000", "SUBMITTED"}, {claim.ClaimID, claim.ClaimStatus})
             End Using
         Finally
             InvoiceViewTests.CloseMainForm()
