@@ -318,12 +318,15 @@ Public Class PaymentPresenter
     Public Function CreateNewRefund(ByVal payDetails As PaymentDetails) As Integer
         If payDetails Is Nothing OrElse Payment Is Nothing Then Return -1
         If payDetails.Amount <= 0 OrElse payDetails.Amount > _view.AccountCredit Then Return -1
-        Dim refund As New GeneralLedger(_uow)
-        refund.GLGUID = Guid.NewGuid
+        ' The refund dialog's new record (its date and notes as entered, its GLGUID in the EFTPOS
+        ' row of a Tyro refund) becomes the refund.
+        Dim fromDialog As Boolean = payDetails.GLRecord IsNot Nothing AndAlso payDetails.GLRecord.Session Is _uow AndAlso _uow.IsNewObject(payDetails.GLRecord)
+        Dim refund As GeneralLedger = If(fromDialog, payDetails.GLRecord, New GeneralLedger(_uow))
+        If Not fromDialog Then refund.GLGUID = Guid.NewGuid
         refund.GLTransactionTypeID = CInt(TransactionType.Refund)
         refund.GLID = InvoicePresenter.NextTransactionID(_uow, TransactionType.Refund, If(payDetails.LocationID <> 0, payDetails.LocationID, Payment.GLLocationID))
         refund.GLLocationID = If(payDetails.LocationID <> 0, payDetails.LocationID, Payment.GLLocationID)
-        refund.GLTransactionDateTime = Now
+        If Not fromDialog Then refund.GLTransactionDateTime = Now
         refund.Client = Payment.Client
         refund.GLAmount = payDetails.Amount
         refund.GLPaymentTypeGUID = payDetails.Method

@@ -4,13 +4,14 @@ Imports vellaLix.Data
 Imports vellaLix.MPPresenter
 Imports vellaLix.UI
 
-' Payments taken from an invoice in the Invoices window (InvoiceView's Add Payment →
-' PaymentProcessing), as a user takes them.
+' Payments taken in the Invoices window as a user takes them: cash, EFTPOS and a bulk-bill claim
+' from an invoice (InvoiceView's Add Payment → PaymentProcessing), and a refund of a credit
+' (PaymentView's Refund → RefundProcessing).
 Public Class PaymentJobsTests
 
     ' The practice of InvoiceViewTests.LogInAtPractice with a payment type (Maintenance > Payment
-    ' Types) and a new invoice for the consultation in the Invoices window.
-    ' With setUp, more of the practice is made first and the item is picked in the add-item dialog by pick.
+    ' Types) and a new invoice for the consultation in the Invoices window. With setUp, more of the
+    ' practice is made first, and pick picks the item in the add-item dialog.
     Private Shared Function InvoiceToPay(dbName As String, typeGUID As Guid, typeName As String, Optional setUp As Action(Of UnitOfWork, Client) = Nothing,
                                          Optional pick As Action(Of AddInvoiceItem) = Nothing) As InvoiceView
         Dim clientGUID = InvoiceViewTests.LogInAtPractice(dbName)
@@ -128,6 +129,57 @@ Public Class PaymentJobsTests
                 Dim claim = New XPCollection(Of MedicareClaimHistory)(invoice.Session).Single()
                 Assert.Equal({"1000", "SUBMITTED"}, {claim.ClaimID, claim.ClaimStatus})
             End Using
+        Finally
+            InvoiceViewTests.CloseMainForm()
+        End Try
+    End Sub
+
+    ' A payment of 100 taken in the Invoices window with no invoice to put it on is the client's
+    ' credit; with the permissions to edit invoices and refund, 40 of it is refunded in cash, dated yesterday.
+    <Fact>
+    Public Sub RefundOfPartOfACreditIsStoredAndLeavesTheRest()
+        Dim cash = Guid.NewGuid()
+        Try
+            Dim clientGUID = InvoiceViewTests.LogInAtPractice("vellaLixTestRefund")
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Dim pt As New PaymentTypes(uow) With {.PaymentTypeGUID = cash, .PaymentType = "Cash", .Enabled = True, .Refundable = True}
+                For Each granted In {Permission.EditInvoices, Permission.CanIssueRefunds}
+                    Dim rp As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(1), .Permitted = True,
+                                                             .Permissions = New Permissions(uow) With {.ID = granted, .PermissionName = granted.ToString()}}
+                Next
+                uow.CommitChanges()
+            End Using
+            Dim form = InvoiceViewTests.OpenInvoices(clientGUID)
+            ' New Payment asks for the amount and method (PaymentProcessing), then says there is no
+            ' invoice to put it on; Save keeps it.
+            Dim said = Dialogs.Answer(Sub() form.barbtnitmNewPayment.PerformClick(), DialogResult.OK,
+                                      Sub(d)
+                                          Dim p = DirectCast(d, PaymentProcessing)
+                                          p.ddPaymentType1.EditValue = cash
+                                          p.txtAmount1.EditValue = 100D
+                                          p.btnOK.PerformClick()
+                                      End Sub)
+            Assert.Equal(2, said.Count)
+            Dim view = form.InvMasterView.ctlPayment
+            view.btnSave.PerformClick()
+            ' The saved payment picked again in the window's list of transactions.
+            form.InvMasterView.LoadTransaction(view.Payment.GLGUID)
+            said = Dialogs.Answer(Sub() view.btnRefund.PerformClick(), DialogResult.OK,
+                                      Sub(d)
+                                          Dim r = DirectCast(d, RefundProcessing)
+                                          r.ddPaymentType1.EditValue = cash
+                                          r.txtAmount1.EditValue = 40D
+                                          r.dteDate.DateTime = Today.AddDays(-1)
+                                          r.btnOK.PerformClick()
+                                      End Sub)
+            Assert.Equal({"RefundProcessing"}, said)
+            Using uow As New UnitOfWork(XpoDefault.DataLayer)
+                Dim rows = New XPCollection(Of GeneralLedger)(uow, DevExpress.Data.Filtering.CriteriaOperator.Parse("Client.ClientGUID = ?", clientGUID)).ToList()
+                Assert.Equal({CInt(TransactionType.Payment), CInt(TransactionType.Refund)}, rows.Select(Function(r) r.GLTransactionTypeID).OrderBy(Function(t) t))
+                Dim refund = rows.Single(Function(r) r.GLTransactionTypeID = TransactionType.Refund)
+                Assert.Equal({40D, Today.AddDays(-1)}, {refund.GLAmount, refund.GLTransactionDateTime.Date})
+            End Using
+            Assert.Equal(60D, view.AccountCredit)
         Finally
             InvoiceViewTests.CloseMainForm()
         End Try
