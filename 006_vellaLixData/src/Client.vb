@@ -134,12 +134,12 @@ Namespace vellaLix.Data
                 SetPropertyValue("MedicareReferenceNumber", fMedicareReferenceNumber, value)
             End Set
         End Property
-        Private fMedicareExpiry As DateTime
-        Public Property MedicareExpiry() As DateTime
+        Private fMedicareExpiry As String
+        Public Property MedicareExpiry() As String
             Get
                 Return fMedicareExpiry
             End Get
-            Set(ByVal value As DateTime)
+            Set(ByVal value As String)
                 SetPropertyValue("MedicareExpiry", fMedicareExpiry, value)
             End Set
         End Property

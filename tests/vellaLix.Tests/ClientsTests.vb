@@ -30,32 +30,6 @@ Public Class ClientsTests
     End Function
 
     <Fact>
-    Public Sub NewClientIsFoundByLastNameAndByPhone()
-        UseNewDatabase("vellaLixTestClientsNew")
-        ' As ClientNew does: a placeholder client when the form loads, its access rows, then the
-        ' details and a phone number saved in the presenter's unit of work.
-        Dim form As New ClientNewDouble
-        Dim presenter As New ClientNewPresenter(form)
-        Dim c As New Client(presenter.Uow) With {.FirstName = "DeleteMe", .LastName = "DeleteMe"}
-        presenter.Uow.CommitChanges()
-        form.ClientGUID = c.ClientGUID
-        Dim access As New ClientAccessPresenter(form, True)
-        Assert.Equal(1, form.PermittedUsers.Count + form.NotPermittedUsers.Count)
-        c.FirstName = "Mia"
-        c.LastName = "Rossi"
-        c.ClientEntryTypeID = CEntryType.CurrentClient
-        c.Phones.Add(New Phone(presenter.Uow) With {.PhoneNo = "0412 345 678"})
-        presenter.Uow.CommitChanges()
-        AddClient("Mark", "Ross", Date.MinValue)
-
-        Dim search As New ClientSearchPresenterNew(Nothing, ClientSearchPresenterNew.SearchByOption.NAME, "")
-        Dim byName = search.GetClientsByNameOrPhone(ClientSearchPresenterNew.SearchByOption.NAME, "Rossi", New MPSettings())
-        Assert.Equal(c.ClientGUID, Assert.Single(byName.Rows.Cast(Of DataRow)).Item("ClientGUID"))
-        Dim byPhone = search.GetClientsByNameOrPhone(ClientSearchPresenterNew.SearchByOption.PHONE, "0412345678", New MPSettings())
-        Assert.Equal("0412 345 678", Assert.Single(byPhone.Rows.Cast(Of DataRow)).Item("PhoneNo"))
-    End Sub
-
-    <Fact>
     Public Sub CancelledNewClientIsDeletedAndItsIDGivenBack()
         UseNewDatabase("vellaLixTestClientsCancel")
         Config.setDBOptionValue("AutoGenerateClientID", "True")

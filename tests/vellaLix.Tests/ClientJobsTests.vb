@@ -1,0 +1,66 @@
+Imports System.Windows.Forms
+Imports DevExpress.Xpo
+Imports vellaLix.Data
+Imports vellaLix.UI
+
+' Client jobs as a user runs them from the main window: a new client, and the client's tasks.
+Public Class ClientJobsTests
+
+    ' The first control of type T inside parent.
+    Private Shared Function Find(Of T As Control)(parent As Control) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T Then Return DirectCast(c, T)
+            Dim inner = Find(Of T)(c)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub NewClientIsSavedWithItsPhoneAndOpensInTheClientWindow()
+        ProgramStart.LogInAtRooms("vellaLixTestClientJobsNew")
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim mobile As New PhoneType(uow) With {.PhoneType_ = "Mobile", .IsMobilePhoneType = True}
+            uow.CommitChanges()
+        End Using
+        Dim main As MainForm = Nothing
+        Assert.Empty(ProgramStart.ShowMainForm(main))
+        Try
+            Dim said = Dialogs.Answer(Sub() main.barbtnitmNewClient.PerformClick(), DialogResult.Yes,
+                Sub(dialog)
+                    If TypeOf dialog Is ClientAccessView Then
+                        ' The user makes Pat Lee the primary practitioner.
+                        Dim grid = Find(Of ClientAccessGrid)(dialog)
+                        Dim row = Enumerable.Range(0, grid.gvPermitted.RowCount).Single(Function(r) CType(grid.gvPermitted.GetRow(r), ClientAccess).User.UserFirstLastName = "Pat Lee")
+                        grid.gvPermitted.FocusedRowHandle = row
+                        grid.gvPermitted.SetRowCellValue(row, grid.colPrimaryPractitioner1, True)
+                        DirectCast(dialog, ClientAccessView).btOK.PerformClick()
+                        Return
+                    End If
+                    Dim form = DirectCast(dialog, ClientNew)
+                    form.FirstNameTextEdit.EditValue = "Mia"
+                    form.LastNameTextEdit.EditValue = "Rossi"
+                    form.deBirthdate.EditValue = New Date(1990, 5, 6)
+                    form.PhoneNoTextEdit.EditValue = "0412 345 678"
+                    form.PhoneTypeIDLookUpEdit.EditValue = CType(form.PhoneTypeIDLookUpEdit.Properties.DataSource, XPCollection(Of PhoneType))(0)
+                    form.ddPractitionerList.PerformClick(form.ddPractitionerList.Properties.Buttons(1))
+                    form.btnOK.PerformClick()
+                End Sub)
+            Assert.Equal({"ClientNew", "ClientAccessView", "New Client: Open Client Record now?"}, said)
+
+            Using s As New Session(XpoDefault.DataLayer)
+                Dim mia = s.FindObject(Of Client)(DevExpress.Data.Filtering.CriteriaOperator.Parse("LastName = 'Rossi'"))
+                Assert.Equal("Mia", mia.FirstName)
+                Assert.Equal(New Date(1990, 5, 6), mia.DateOfBirth)
+                Assert.Equal("0412 345 678", Assert.Single(mia.Phones).PhoneNo)
+            End Using
+            Dim view = DirectCast(Application.OpenForms("ClientForm"), ClientForm).cControl
+            Assert.Equal("Rossi", view.LastNameTextEdit.EditValue)
+            Assert.Equal("0412 345 678", view.gvPhone.GetRowCellValue(0, "PhoneNo"))
+        Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
+End Class
