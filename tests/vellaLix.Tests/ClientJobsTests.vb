@@ -63,4 +63,50 @@ Public Class ClientJobsTests
         End Try
     End Sub
 
+    ' A client of the practice at the rooms, where Pat Lee is signed in.
+    Private Shared Function LogInWithClient(dbName As String) As Guid
+        ProgramStart.LogInAtRooms(dbName)
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim c As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}
+            uow.CommitChanges()
+            Return c.ClientGUID
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub NewTaskFromTheAppointmentBookIsSavedForTheClientAndListed()
+        Dim ann = LogInWithClient("vellaLixTestClientJobsTask")
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = True
+        Dim main As MainForm = Nothing
+        Assert.Empty(ProgramStart.ShowMainForm(main))
+        Try
+            Dim book = MainForm.ApptBook
+            Dim pat = Global.My.MyApplication.CurrentUser.UserID
+            Dim said = Dialogs.Answer(Sub() book.btnTaskNew.PerformClick(), DialogResult.OK,
+                Sub(dialog)
+                    Dim form = DirectCast(dialog, NewTaskView)
+                    form.ddClient.EditValue = ann
+                    form.MessageMemoEdit.EditValue = "Send the knee report"
+                    form.DateDueDateEdit.EditValue = Today.AddDays(7)
+                    Dim items = form.UsersCCBE.Properties.Items.Cast(Of DevExpress.XtraEditors.Controls.CheckedListBoxItem).ToList()
+                    form.UsersCCBE.SetItemCheckState(items.FindIndex(Function(i) CInt(i.Value) = pat), CheckState.Checked)
+                    form.btnOK.PerformClick()
+                End Sub)
+            Assert.Equal({"NewTaskView"}, said)
+
+            Using s As New Session(XpoDefault.DataLayer)
+                Dim task = Assert.Single(New XPCollection(Of Task)(s))
+                Assert.Equal(ann, task.Client.ClientGUID)
+                Assert.Equal("Send the knee report", task.Message)
+                Assert.Equal(Today.AddDays(7), task.DateDue)
+                Assert.Equal(CStr(pat), task.UserIDs)
+            End Using
+            Assert.Equal(1, book.gvClientTasks.RowCount)
+            Assert.Equal("Send the knee report", book.gvClientTasks.GetRowCellValue(0, "Message"))
+        Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
 End Class
