@@ -109,4 +109,66 @@ Public Class ClientJobsTests
         End Try
     End Sub
 
+    ' Right-clicks the client's appointment in the book (the mouse over it, as PopupMenuShowing reads
+    ' it), as a user opens its menu.
+    Private Shared Sub RightClickAppointment(sch As DevExpress.XtraScheduler.SchedulerControl)
+        Dim pt = (From x In Enumerable.Range(0, sch.Width \ 4) From y In Enumerable.Range(0, sch.Height \ 4)
+                  Let p = New System.Drawing.Point(x * 4, y * 4)
+                  Where sch.ActiveView.ViewInfo.CalcHitInfo(p, False).HitTest = DevExpress.XtraScheduler.SchedulerHitTest.AppointmentContent Select p).First()
+        Cursor.Position = sch.PointToScreen(pt)
+        Dim args As New MouseEventArgs(MouseButtons.Right, 1, pt.X, pt.Y, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(sch, {args})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub TasksDialogFromTheAppointmentListsTheClientsTasksAndDeletesOne()
+        Dim ann = LogInWithClient("vellaLixTestClientJobsTasksForm")
+        Dim day As New Date(2026, 3, 10)
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim pat = uow.GetObjectByKey(Of Users)(Global.My.MyApplication.CurrentUser.UserID)
+            Dim client = uow.GetObjectByKey(Of Client)(ann)
+            Dim sees As New CalendarVisibility(uow) With {.User = pat, .Practitioner = pat, .ShowCalendar = True}
+            Dim visit As New Appointments(uow) With {.Client = client, .PractitionerID = pat.UserID, .AppointmentDate = day, .AppointmentNotes = "", .AppointmentTypeID = 1,
+                                                     .AppointmentStartTime = day.AddHours(9), .AppointmentEndTime = day.AddHours(9.5)}
+            For Each message In {"Call about the scan", "Post the exercises"}
+                Dim task As New Task(uow) With {.Client = client, .Message = message, .UserIDs = CStr(pat.UserID), .DateDue = day}
+            Next
+            Dim deleting As New RolePermissions(uow) With {.Role = uow.GetObjectByKey(Of Role)(pat.RoleID), .Permitted = True,
+                                                         .Permissions = New Permissions(uow) With {.ID = 4024, .PermissionName = "DeleteTask"}}
+            uow.CommitChanges()
+        End Using
+        Dim main As MainForm = Nothing
+        Assert.Empty(ProgramStart.ShowMainForm(main))
+        Try
+            Assert.Empty(Dialogs.Answer(Sub() main.barbtnitmAppointments.PerformClick()))
+            main.DateNavigator1.SetDate(day)
+            Application.DoEvents()
+            Dim book = MainForm.ApptBook
+            RightClickAppointment(book.schAppointments)
+            Dim listed As New List(Of String)
+            Dim said = Dialogs.Answer(Sub() book.mnuItmClientTasks.GenerateClickEvent(), DialogResult.OK,
+                Sub(dialog)
+                    Dim form = DirectCast(dialog, TasksForm)
+                    Dim view = form.gvTasksAssigned
+                    listed.AddRange(Enumerable.Range(0, view.RowCount).Select(Function(r) CStr(view.GetRowCellValue(r, "Message"))))
+                    ' The user clicks the delete button of the scan task's row, then Save.
+                    Dim grid = form.gcTasksAssigned
+                    Dim row = grid.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells("colMessage").Value) = "Call about the scan")
+                    grid.CurrentCell = row.Cells("colDelete")
+                    GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                        Invoke(grid, {New DataGridViewCellEventArgs(grid.CurrentCell.ColumnIndex, row.Index)})
+                    form.beSave.PerformClick()
+                End Sub)
+            Assert.Equal({"TasksForm", "Confirm Delete: Are you sure you want to delete this Task?"}, said)
+            Assert.Equal({"Call about the scan", "Post the exercises"}, listed.OrderBy(Function(m) m))
+            Using s As New Session(XpoDefault.DataLayer)
+                Assert.Equal("Post the exercises", Assert.Single(New XPCollection(Of Task)(s)).Message)
+            End Using
+        Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
 End Class
