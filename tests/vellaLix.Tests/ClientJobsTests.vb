@@ -63,12 +63,14 @@ Public Class ClientJobsTests
         End Try
     End Sub
 
-    ' A client of the practice at the rooms, where Pat Lee is signed in.
+    ' A client of the practice at the rooms, where Pat Lee is signed in, with the history row that
+    ' the program gives each new client.
     Private Shared Function LogInWithClient(dbName As String) As Guid
         ProgramStart.LogInAtRooms(dbName)
         Global.My.MyApplication.MPS.RunStartupWizard = False
         Using uow As New UnitOfWork(XpoDefault.DataLayer)
             Dim c As New Client(uow) With {.FirstName = "Ann", .LastName = "Lee", .ClientEntryTypeID = CEntryType.CurrentClient}
+            Dim history As New ClientHistory(uow) With {.Client = c}
             uow.CommitChanges()
             Return c.ClientGUID
         End Using
@@ -166,6 +168,33 @@ Public Class ClientJobsTests
             Using s As New Session(XpoDefault.DataLayer)
                 Assert.Equal("Post the exercises", Assert.Single(New XPCollection(Of Task)(s)).Message)
             End Using
+        Finally
+            ProgramStart.CloseMainForm(main)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PickingAnotherClientInTheClientWindowShowsThatClient()
+        Dim ann = LogInWithClient("vellaLixTestClientJobsSwitch")
+        Dim bea As Guid
+        Using uow As New UnitOfWork(XpoDefault.DataLayer)
+            Dim c As New Client(uow) With {.FirstName = "Bea", .LastName = "Moss", .ClientEntryTypeID = CEntryType.CurrentClient}
+            c.Phones.Add(New Phone(uow) With {.PhoneNo = "0498 765 432"})
+            Dim history As New ClientHistory(uow) With {.Client = c}
+            uow.CommitChanges()
+            bea = c.ClientGUID
+        End Using
+        Dim main As MainForm = Nothing
+        Assert.Empty(ProgramStart.ShowMainForm(main))
+        Try
+            Assert.Empty(Dialogs.Answer(Sub() main.GetClientView(ann)))
+            Dim form = DirectCast(Application.OpenForms("ClientForm"), ClientForm)
+            Assert.Equal("Lee", form.cControl.LastNameTextEdit.EditValue)
+            Assert.Empty(Dialogs.Answer(Sub() form.baritmClient.EditValue = bea))
+            Assert.Equal("Client Details - Moss, Bea", form.Text)
+            Assert.Equal("Moss", form.cControl.LastNameTextEdit.EditValue)
+            Assert.Equal("0498 765 432", form.cControl.gvPhone.GetRowCellValue(0, "PhoneNo"))
+            Assert.Equal(bea, form.ClientGUID)
         Finally
             ProgramStart.CloseMainForm(main)
         End Try
