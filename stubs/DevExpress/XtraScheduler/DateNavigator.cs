@@ -37,7 +37,7 @@ namespace DevExpress.XtraScheduler
             }
         }
 
-        /// <summary>The first picked day; a day before the calendar's first (a designer's zero date) picks its first.</summary>
+        /// <summary>The first picked day.</summary>
         public DateTime DateTime
         {
             get { return SelectionStart; }
