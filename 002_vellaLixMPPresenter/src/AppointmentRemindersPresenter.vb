@@ -82,10 +82,7 @@ Public Class AppointmentRemindersPresenter
     ''' Warns when the SMS credit has fallen below the level the settings name.
     ''' </summary>
     Public Sub CheckCreditWarning(ByVal MPS As MPSettings)
-        If ReminderPresenter.CreditIsLow(MPS, _view.SMSHelper) Then
-            XtraMessageBox.Show(String.Format("Your SMS credit is below {0} messages. Please buy more credit to keep sending reminders.", MPS.MessageMediaCreditWarningCredits),
-                                "SMS credit low", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-        End If
+        ReminderPresenter.WarnIfCreditIsLow(MPS, _view.SMSHelper)
     End Sub
 
 End Class

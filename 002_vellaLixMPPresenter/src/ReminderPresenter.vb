@@ -193,11 +193,18 @@ Public Class ReminderPresenter
     End Sub
 
     ''' <summary>
-    ''' Warns through the view when the SMS credit has fallen below the level the settings name.
+    ''' Warns when the SMS credit has fallen below the level the settings name. (The view's
+    ''' StartUpCheckCreditWarning calls this, so the warning is shown here.)
     ''' </summary>
     Public Sub CheckCreditWarning(ByVal MPS As MPSettings)
-        If Not CreditIsLow(MPS, _view.SMSHelper) Then Return
-        _view.StartUpCheckCreditWarning()
+        WarnIfCreditIsLow(MPS, _view.SMSHelper)
+    End Sub
+
+    Friend Shared Sub WarnIfCreditIsLow(ByVal MPS As MPSettings, ByVal helper As ISMSHelper)
+        If CreditIsLow(MPS, helper) Then
+            DevExpress.XtraEditors.XtraMessageBox.Show(String.Format("Your SMS credit is below {0} messages. Please buy more credit to keep sending reminders.", MPS.MessageMediaCreditWarningCredits),
+                                                       "SMS credit low", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End If
     End Sub
 
     Friend Shared Function CreditIsLow(ByVal MPS As MPSettings, ByVal helper As ISMSHelper) As Boolean
