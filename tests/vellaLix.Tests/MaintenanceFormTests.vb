@@ -9,17 +9,6 @@ Imports vellaLix.UI
 ' MaintenanceItems row), driven through the list's grid and the form's buttons.
 Public Class MaintenanceFormTests
 
-    ' The main window as the start shows it (MainFormTests), opening no screen of its own; it needs
-    ' the practice's rooms (a Locations row), which each test makes.
-    Private Shared Function ShowMainForm() As MainForm
-        Global.My.MyApplication.MPS.RunStartupWizard = False
-        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
-        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
-        Dim main As MainForm = Nothing
-        Assert.Empty(ProgramStart.ShowMainForm(main))
-        Return main
-    End Function
-
     ' The user clicks Data Maintenance on the ribbon, then the list's item in the Data Maintenance tree
     ' (MainForm's treelistDataMaintenance_MouseDown → GetMaintenanceView).
     Private Shared Function OpenList(main As MainForm, description As String) As BaseMaintenance

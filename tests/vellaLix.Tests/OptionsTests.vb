@@ -7,15 +7,6 @@ Imports vellaLix.UI
 ' user opens them from MainForm's ribbon and works them through their controls.
 Public Class OptionsTests
 
-    Private Shared Function ShowMainForm() As MainForm
-        Global.My.MyApplication.MPS.RunStartupWizard = False
-        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
-        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
-        Dim main As MainForm = Nothing
-        Assert.Empty(ProgramStart.ShowMainForm(main))
-        Return main
-    End Function
-
     ' Clicks Options on the ribbon; drive works the modal Options dialog, on the page it opens.
     Private Shared Function InOptions(main As MainForm, page As Func(Of OptionsView, DevExpress.XtraTab.XtraTabPage), drive As Action(Of OptionsView, Control)) As List(Of String)
         Return Dialogs.Answer(Sub() main.barbtnitmOptions.PerformClick(), DialogResult.OK,

@@ -101,4 +101,15 @@ Public Module ProgramStart
         main.Dispose()
     End Sub
 
+    ' The main window with nothing of its own open at start (no getting-started window, appointment
+    ' book or client window), showing no message.
+    Public Function ShowMainForm() As MainForm
+        Global.My.MyApplication.MPS.RunStartupWizard = False
+        Global.My.MyApplication.MPS.ShowAppointmentBookOnStartup = False
+        Global.My.MyApplication.MPS.ShowClientDetailsOnStartup = False
+        Dim main As MainForm = Nothing
+        Assert.Empty(ShowMainForm(main))
+        Return main
+    End Function
+
 End Module
