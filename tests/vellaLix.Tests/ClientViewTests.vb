@@ -6,14 +6,6 @@ Imports vellaLix.UI
 ' (ClientView.15.Designer.vb), opened from MainForm as the program opens it.
 Public Class ClientViewTests
 
-    ' The main window as the start shows it, without the getting-started window.
-    Friend Shared Function ShowMainForm() As MainForm
-        Global.My.MyApplication.MPS.RunStartupWizard = False
-        Dim main As MainForm = Nothing
-        Assert.Empty(ProgramStart.ShowMainForm(main))
-        Return main
-    End Function
-
     <Fact>
     Public Sub ClientFormShowsTheClientAndSavesItsLastName()
         ProgramStart.LogInAtRooms("vellaLixTestClientView")
@@ -26,7 +18,7 @@ Public Class ClientViewTests
             clientGUID = c.ClientGUID
         End Using
 
-        Using main = ShowMainForm()
+        Using main = ProgramStart.ShowMainForm()
             Assert.Empty(Dialogs.Answer(Sub() main.GetClientView(clientGUID)))
             Dim form = DirectCast(System.Windows.Forms.Application.OpenForms("ClientForm"), ClientForm)
             Dim view = form.cControl

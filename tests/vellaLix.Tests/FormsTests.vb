@@ -16,7 +16,7 @@ Public Class FormsTests
             clientGUID = c.ClientGUID
         End Using
 
-        Using main = ClientViewTests.ShowMainForm(), search As New ClientSearch
+        Using main = ProgramStart.ShowMainForm(), search As New ClientSearch
             search.Show()
             Dim control = search.ClientSearchControlNew1
             control.RadioGroupSelectedIndex = MPPresenter.ClientSearchPresenterNew.SearchByOption.NAME

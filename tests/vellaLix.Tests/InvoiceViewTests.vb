@@ -55,20 +55,13 @@ Public Class InvoiceViewTests
         End Using
     End Function
 
-    ' The main window as the start shows it (ProgramStart.ShowMainForm).
-    Friend Shared Function ShowMainForm() As MainForm
-        Dim main As MainForm = Nothing
-        Assert.Empty(ProgramStart.ShowMainForm(main))
-        Return main
-    End Function
-
     Friend Shared Sub CloseMainForm()
         ProgramStart.CloseMainForm(Global.My.MyProject.Forms.MainForm)
     End Sub
 
     ' The Invoices window from the main window's ribbon, with the client picked.
     Friend Shared Function OpenInvoices(clientGUID As Guid) As InvoiceMasterForm
-        ShowMainForm().barbtnitmInvoices.PerformClick()
+        ProgramStart.ShowMainForm().barbtnitmInvoices.PerformClick()
         Dim form = DirectCast(Application.OpenForms("InvoiceMasterForm"), InvoiceMasterForm)
         form.baritmClient1.EditValue = clientGUID
         Return form

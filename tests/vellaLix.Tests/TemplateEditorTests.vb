@@ -8,7 +8,7 @@ Public Class TemplateEditorTests
     <Fact>
     Public Sub TemplateEditorOpensFromTheMainWindowWithItsRibbonAndEditor()
         InvoiceViewTests.LogInAtPractice("vellaLixTestTemplateEditor")
-        Dim main = InvoiceViewTests.ShowMainForm()
+        Dim main = ProgramStart.ShowMainForm()
         Try
             Assert.Empty(Dialogs.Answer(Sub() main.baritmTemplateEditor.PerformClick()))
             Using editor = Application.OpenForms.OfType(Of TemplateEditorDX)().Single()
